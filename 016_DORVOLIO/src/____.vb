@@ -1,0 +1,146 @@
+''' <summary>
+''' Column label table for English, Chinese and Spanish screens.
+''' </summary>
+Public Class 翻译字段
+    ''' <summary>
+    ''' Each line is one entry of key, Chinese label and Spanish label, split by '|' and ended by
+    ''' ';'. Keys are English column names or Chinese labels, and several keys share a label, e.g.
+    ''' Employee, EmployeeID and UserID all give Vendedor. Whitespace is part of the text:
+    ''' RequiredDate's labels end with a space, so they differ from OrderDate's.
+    ''' </summary>
+    Public Shared transString As String = "
+OrderID|流水号|N°pedido;
+OrderDate|日期|Fecha;
+CompanyName|客户|Cliente;
+SupplierName|供应商|Proveedor;
+FacturaID|发票|Factura;
+AlbaranID|订单|Albaran;
+SubTotal|合计|Total;
+QuantityTotal|商品数量|Cantidad;
+Remark|备注|Nota;
+Receivd|已付款|Pagado;
+Cash|现金|Efectivo;
+VISA|VISA|VISA;
+PayOthers|其他|Otros;
+Profits|利润|Ganancia;
+CustomerID|客户号|N°cliente;
+Bank|银行|Banco;
+PayOthersCount|代金券数量|Número de vales;
+Status|状态|Estado;
+RequiredDate|日期 |Fecha ;
+PayMode|付款方式|Forma de pago;
+Discount|折扣|Descuento;
+Order Record|单据数量|N°orden;
+TaxNumber|税号|CIF/NIF;
+PriceBase|不含税|Base;
+TaxC|税|Iva;
+AttachTax|附加税|Req;
+TaxInclude|含税|IvaInc;
+ProductName|商品|Articulo;
+StockAvailable|可用|Stock.Disponible;
+Bultos|包数|Caja;
+Bultos2nd|箱数|Bultos;
+Quantity|数量|Pieza;
+UnitsInStock|库存|Stock;
+UserCode|编号|Referencia;
+Barcode|条码|Código;
+UnitPrice|售价|Precio;
+Gana|利润}Gana;
+UnitPricePuchase|进价|P.Compra;
+Total|合计|Total;
+参考号|参考号|UKEY;
+总数量|总数量|Can.Total;
+Phone|电话|Teléfono;
+UserName|用户名|Usuario;
+Password|密码|Clave;
+admin|管理员|Administrador;
+usertype|类型|Tipo;
+dbname|数据库|dbname;
+dbpassword|密码|Clave;
+dbddns|DDNS|DDNS;
+dnservername|服务器|Servidor;
+dbport|端口|Puerto;
+token|登录令牌|token;
+ShipName|运输公司|Empresa de transporte;
+ShipSN|运输单号|N°transporte;
+PacketStatus|包裹状态|Eatado de Parcela;
+Weight|重量|Peso;
+Dimensions|体积|Dimensiones;
+Freight|运费|Carga;
+Insurance|保险|Seguro;
+Cost|打包费用|Costo de embalaje;
+Cost1|打包费用1|Costo de embalaje 1;
+Cost2|打包费用2|Costo de embalaje 2;
+Cost3|打包费用3|Costo de embalaje 3;
+AttCost|附加费用|Costo adicional;
+AttCost1|附加费用1|Costo adicional 1;
+AttCost2|附加费用2|Costo adicional 2;
+AttCost3|附加费用3|Costo adicional 3;
+ColumnPOK|对货|Comparación;
+QuantityOrg|原数量|Can.Orginal;
+Value|费用|Coste;
+project|项目|Proyecto;
+EmployeeID|销售员ID|Vendedor;
+Employee|销售员|Vendedor;
+UserID|销售员|Vendedor;
+mounth|月份|Mes;
+UKEY|参考号|UKEY;
+StorageLocation|存放位置|Ubicación;
+StockName|库位|Ubicación;
+Vouchers|饭票|Vales;
+Body|人数|Pers;
+Address|地址|Dirección;
+PostalCode|邮编|Codigo postal;
+City|城市|Ciudad;
+ShipAddress|机器|Ordenador;
+Review|审核|Revisión;
+RecordID|销售登记表ID|RecordID;
+StockId|库位ID|N°Ubicación;
+库位ID|库位ID|N°Ubicación;
+stock_ID|库位|Ubicación;
+CustomerName|客户|Cliente;
+ CustomerName|客户|Cliente;
+OrderTotal|单据金额|Total;
+OrderType|单据类型|Tipo;
+CommissionRate|佣金比例%|Relación de comisión;
+Commission|佣金|Comisión;
+EmployeeName|业务员|Vendedor;
+操作|操作|Operación;
+进价/卖价|进价/卖价|Coste/Precio;
+编号/条码|编号/条码|Referencia/Código;
+尺寸/重量|尺寸/重量|Talla/Peso;
+步骤|步骤|Paso;
+接口|接口|Interfaz;
+收件人|收件人|Destinatario;
+数量/箱|数量/箱|Cantidad/Bultos;
+拆箱|拆箱|Unboxing;
+库位/区位|库位/区位|Ubicación/Zona;
+包装|包装|包装 Embalaje;
+PaymentDate|付款日期|Fecha pagar;
+CheckDueDate|到期时间|CheckDueDate;
+Remark2|备注2|Nota2;
+Received|已收款|Recibido;
+Arrears|欠款|Atrasos;
+RemindDate|到期时间|RemindDate;
+OrgOrderID|原单号|OrgOrderID;
+ExUKEY|外部单号|ExUKEY;
+StockAge|库龄|StockAge;
+ProductsBatch|批次|ProductsBatch;
+SnapDate|快照日期|SnapDate;
+SupplierID|供应商ID|SupplierID;
+ProductID|商品ID|ProductID;
+PurchaseID|入库单|PurchaseID;
+StocksCount|库存|StocksCount;
+lable|库年龄区间|lable;
+SaveId|存档ID|SaveId;
+id|ID|ID;
+Date|日期|Date;
+销售量|销售量|Cantidad;
+销售额II|销售额II|TotalII;
+成本|成本|PrecioCcomprar;
+利润II|利润II|Gana;
+销售额|销售额|Total;
+提成|提成|Comision;
+NeedPay|欠款|Atrasos;
+"
+End Class

@@ -1,0 +1,74 @@
+Namespace tienda_Sql
+Partial Class FormConfig
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label59 As Label
+    Friend WithEvents LinkLabel2 As LinkLabel
+    Friend WithEvents Label53 As Label
+    Friend WithEvents TabPageNormal As TabPage
+    Friend WithEvents LinkLabel8 As LinkLabel
+    Friend WithEvents LinkLabel5 As LinkLabel
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents GroupBox19 As GroupBox
+    Friend WithEvents CheckBox23 As CheckBox
+    Friend WithEvents CheckBox48 As CheckBox
+    Friend WithEvents CheckBox74 As CheckBox
+    Friend WithEvents B0016_AutoOpenSaleWindow_CheckBox As CheckBox
+    Friend WithEvents AutoLoginCheckBox As CheckBox
+    Friend WithEvents CheckBox53 As CheckBox
+    Friend WithEvents GroupBox11 As GroupBox
+    Friend WithEvents CheckBoxLockTaxStyle As CheckBox
+    Friend WithEvents TaxTypeToAllTypeCheckBox As CheckBox
+    Friend WithEvents Label72 As Label
+    Friend WithEvents NumericUpDown6 As NumericUpDown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents ComboBoxLanguage As ComboBox
+    Friend WithEvents LabelLanguage As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents TaxTypeComboBox As ComboBox
+    Friend WithEvents GroupBox15 As GroupBox
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label86 As Label
+    Friend WithEvents Label87 As Label
+    Friend WithEvents NumericUpDown13 As NumericUpDown
+    Friend WithEvents NumericUpDown14 As NumericUpDown
+    Friend WithEvents NumericUpDown15 As NumericUpDown
+    Friend WithEvents Label84 As Label
+    Friend WithEvents Label83 As Label
+    Friend WithEvents Label50 As Label
+    Friend WithEvents NumericUpDown12 As NumericUpDown
+    Friend WithEvents NumericUpDown11 As NumericUpDown
+    Friend WithEvents NumericUpDown10 As NumericUpDown
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPageColor As TabPage
+    Friend WithEvents TabPageWinPostion As TabPage
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents CheckBox84 As CheckBox
+    Friend WithEvents CheckBox85 As CheckBox
+    Friend WithEvents CheckBox86 As CheckBox
+    Friend WithEvents CheckBox87 As CheckBox
+    Friend WithEvents CheckBox88 As CheckBox
+    Friend WithEvents CheckBox89 As CheckBox
+    Friend WithEvents ComboBoxMes As ComboBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents DateTimePickerStart As DateTimePicker
+    Friend WithEvents DateTimePickerEnd As DateTimePicker
+    Friend WithEvents CheckBox92 As CheckBox
+    Friend WithEvents CheckBox93 As CheckBox
+    Friend WithEvents CheckBox94 As CheckBox
+    Friend WithEvents CheckBox95 As CheckBox
+    Friend WithEvents LinkLabelConfigTicket As LinkLabel
+    Friend WithEvents CheckBox96 As CheckBox
+    Friend WithEvents CheckBoxOrderUsePayModeBank As CheckBox
+    Friend WithEvents CheckBox97 As CheckBox
+    Friend WithEvents LinkLabel3 As LinkLabel
+    Friend WithEvents CheckBoxPuntoEnCode As CheckBox
+    Friend WithEvents CheckBox98 As CheckBox
+    Friend WithEvents LinkSyncDateTime As LinkLabel
+    Friend WithEvents NumericUpDownOrderValeUseDateLimit As NumericUpDown
+    Friend WithEvents Label34 As Label
+    Friend WithEvents CheckBoxvale As CheckBox
+    Friend WithEvents CheckBox99 As CheckBox
+End Class
+End Namespace

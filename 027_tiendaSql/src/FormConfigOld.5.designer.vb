@@ -1,0 +1,77 @@
+Namespace tienda_Sql
+Partial Class FormConfigOld
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox38 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox39 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxDirectPrint As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox41 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox42 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox46 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox47 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox51 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox55 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxPucheseCount As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox56 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox57 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox58 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox59 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TransStringBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TransStringTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.TransStringTableAdapter
+    Friend WithEvents String1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox60 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox61 As System.Windows.Forms.CheckBox
+    Friend WithEvents Stock_RemoteSQLStock_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SMSserverDDNS_CheckBox63 As System.Windows.Forms.CheckBox
+    Friend WithEvents Stock_RemoteSQLStock_Label76 As System.Windows.Forms.Label
+    Friend WithEvents SMSserver_TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox64 As System.Windows.Forms.CheckBox
+    Friend WithEvents PUNTOServerDDNS_CheckBox65 As System.Windows.Forms.CheckBox
+    Friend WithEvents PUNTOServer_Label79 As System.Windows.Forms.Label
+    Friend WithEvents PUNTOServer_TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents RemotePunto_CheckBox66 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox67 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox68 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox69 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox70 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox72 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox73 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox74 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox2010MBID As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox75 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox76 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox77 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox71 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox79 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+End Class
+End Namespace

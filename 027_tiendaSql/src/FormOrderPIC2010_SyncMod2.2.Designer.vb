@@ -1,0 +1,70 @@
+Namespace tienda_Sql
+Partial Class FormOrderPIC2010_SyncMod2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JalvitiaDataSet As tienda_Sql.jalvitiaDataSet
+    Friend WithEvents CategoriesTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.CategoriesTableAdapter
+    Friend WithEvents RemoteStrsDataGridView As DataGridView
+    Friend WithEvents ContextMenuStripRemote As ContextMenuStrip
+    Friend WithEvents 连接ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 下载商品列表ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 下载供应商ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 同步ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoteStrsBindingSource As BindingSource
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents ProductsBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents RemoteStrsTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.RemoteStrsTableAdapter
+    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents ProductsTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.ProductsTableAdapter
+    Friend WithEvents CategoriesBindingSource As BindingSource
+    Friend WithEvents SuppliersTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.SuppliersTableAdapter
+    Friend WithEvents SuppliersBindingSource As BindingSource
+    Friend WithEvents Products1BindingSource As BindingSource
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Products1TableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.Products1TableAdapter
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ButtonDownload As Button
+    Friend WithEvents LabelRemoteIP As Label
+    Friend WithEvents ProductsDataGridView As DataGridView
+    Friend WithEvents ListBoxLog As ListBox
+    Friend WithEvents ListBoxERR As ListBox
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DDNS1 As DataGridViewTextBoxColumn
+    Friend WithEvents SQL1 As DataGridViewTextBoxColumn
+    Friend WithEvents Name1 As DataGridViewTextBoxColumn
+    Friend WithEvents Ver As DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As DataGridViewButtonColumn
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As DataGridViewTextBoxColumn
+    Friend WithEvents MarketingNO1 As DataGridViewTextBoxColumn
+    Friend WithEvents CheckBoxProxy As CheckBox
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents 强制同步类别ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents 强制同步供应山ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CheckBoxOnlyView As CheckBox
+    Friend WithEvents NumericUpDown3 As NumericUpDown
+    Friend WithEvents Label14 As Label
+End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace tienda_Sql
+Partial Class FormOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 优惠券ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 导出Excel和PDFToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 显示折扣折扣I折扣IIToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductID As DataGridViewTextBoxColumn
+    Friend WithEvents SupplierID As DataGridViewTextBoxColumn
+    Friend WithEvents ReorderLevel As DataGridViewTextBoxColumn
+    Friend WithEvents UserCode As DataGridViewTextBoxColumn
+    Friend WithEvents ProductName4 As DataGridViewTextBoxColumn
+    Friend WithEvents BarCode As DataGridViewTextBoxColumn
+    Private WithEvents ProductName As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit2 As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit As DataGridViewTextBoxColumn
+    Friend WithEvents PricePurchase As DataGridViewTextBoxColumn
+    Friend WithEvents Discontinued As DataGridViewCheckBoxColumn
+    Friend WithEvents UnitPrice As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice2 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice3 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice4 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice5 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice6 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice7 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice8 As DataGridViewTextBoxColumn
+    Friend WithEvents Discount As DataGridViewTextBoxColumn
+    Friend WithEvents Tax888 As DataGridViewTextBoxColumn
+    Friend WithEvents Units2InStockP As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPurchaseTotal As DataGridViewTextBoxColumn
+    Friend WithEvents UnitsInStock As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnCurAlmacen As DataGridViewTextBoxColumn
+    Friend WithEvents ProductName3 As DataGridViewTextBoxColumn
+    Friend WithEvents MenuTableOrderDiscount As ToolStripMenuItem
+    Friend WithEvents Menu打印A4格式 As ToolStripMenuItem
+    Friend WithEvents Menu设置为不打折商品 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents 扩展面板ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductID_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents UserCode_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Bultos2nd As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit2nd As DataGridViewTextBoxColumn
+    Friend WithEvents bultos_orders As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Quantity_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents PricePurchase_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Discount_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents ProductName_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents BarCode_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents DiscountedPrice As DataGridViewTextBoxColumn
+    Friend WithEvents Discounttotal_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Tax As DataGridViewTextBoxColumn
+    Friend WithEvents TaxC As DataGridViewTextBoxColumn
+    Friend WithEvents Profits As DataGridViewTextBoxColumn
+    Friend WithEvents Subtotal_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents PriceBase As DataGridViewTextBoxColumn
+    Friend WithEvents PriceIncTax As DataGridViewTextBoxColumn
+    Friend WithEvents ID As DataGridViewTextBoxColumn
+    Friend WithEvents fjson As DataGridViewTextBoxColumn
+    Friend WithEvents EDiscount As DataGridViewTextBoxColumn
+    Friend WithEvents EC As DataGridViewTextBoxColumn
+    Friend WithEvents Weight As DataGridViewTextBoxColumn
+    Friend WithEvents Remark As DataGridViewTextBoxColumn
+    Friend WithEvents DiscountO As DataGridViewTextBoxColumn
+    Friend WithEvents DiscountI As DataGridViewTextBoxColumn
+    Friend WithEvents DiscountII As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPIC As DataGridViewImageColumn
+    Friend WithEvents UnitPrice_Orders_ReadOnly As DataGridViewLinkColumn
+    Friend WithEvents ColumnBarCode As DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace tienda_Sql
+Partial Class FormOrdersSimple
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UnitsInStock As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JalvitiaDataSet As tienda_Sql.jalvitiaDataSet
+    Friend WithEvents UnitPrice As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PricePurchase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripLabelFindCount As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents OrdersTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.OrdersTableAdapter
+    Friend WithEvents Order_DetailsTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.Order_DetailsTableAdapter
+    Friend WithEvents ReceivdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrdersBindingSource As System.Windows.Forms.BindingSource
+    Public WithEvents TimerUserCodeFromProduct As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripButtonOrder_DetailsAdd As System.Windows.Forms.ToolStripButton
+    Private WithEvents ProductName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextBoxPay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOthers As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVISA As System.Windows.Forms.TextBox
+    Friend WithEvents PriceBase As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PriceIncTax As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextBoxPayMode As System.Windows.Forms.TextBox
+    Friend WithEvents UserCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BarCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReorderLevel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Tax888 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Order_Subtotals_MonthBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StringBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CheckBoxFac As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxAttachTax As System.Windows.Forms.CheckBox
+    Friend WithEvents TaxTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ProductsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents QuantityTotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents SubtotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents FacturaIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrderDateLabel1 As System.Windows.Forms.Label
+    Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents OrderIDTextBox As System.Windows.Forms.Label
+    Friend WithEvents CustomerIDLabel1 As System.Windows.Forms.Label
+    Friend WithEvents AlbaranIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FinalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StringTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.StringTableAdapter
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents BindingNavigatorOrder_Details As System.Windows.Forms.BindingNavigator
+    Friend WithEvents Order_DetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProductsBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ProductsTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.ProductsTableAdapter
+    Friend WithEvents Order_Subtotals_MonthTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.Order_Subtotals_MonthTableAdapter
+    Friend WithEvents PanelHide As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxProfits As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxTax As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAttachTax As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPriceIncTax As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxBase As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PanelTax As System.Windows.Forms.Panel
+    Friend WithEvents TaxC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace tienda_Sql
+Partial Class FormPurchase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 小票打印机打印方案ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 每包打印一张条码ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents 每箱打印一张条码ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents 原生数据ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PurchaseDetailsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 打印输出ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 传送至RalletroToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents 刷新ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents 调换条码编号列数据ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PictureBoxNoInDB As PictureBox
+    Friend WithEvents LabelMsgProductNameAndPrice As Label
+    Friend WithEvents ProductID As DataGridViewTextBoxColumn
+    Friend WithEvents ProductName2 As DataGridViewTextBoxColumn
+    Friend WithEvents Discount As DataGridViewTextBoxColumn
+    Friend WithEvents Remark As DataGridViewTextBoxColumn
+    Friend WithEvents Tax888 As DataGridViewTextBoxColumn
+    Friend WithEvents ReorderLevel As DataGridViewTextBoxColumn
+    Friend WithEvents UserCode As DataGridViewTextBoxColumn
+    Friend WithEvents BarCode As DataGridViewTextBoxColumn
+    Private WithEvents ProductName As DataGridViewTextBoxColumn
+    Friend WithEvents Units2InStock As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit As DataGridViewTextBoxColumn
+    Friend WithEvents Units3InStock As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit2 As DataGridViewTextBoxColumn
+    Friend WithEvents PricePurchase As DataGridViewTextBoxColumn
+    Friend WithEvents infoPriceFactory As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPurchaseTotal As DataGridViewTextBoxColumn
+    Friend WithEvents UnitsInStock As DataGridViewTextBoxColumn
+    Friend WithEvents UnitsInStock2 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice1 As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice2 As DataGridViewTextBoxColumn
+    Friend WithEvents SupplierID As DataGridViewTextBoxColumn
+    Friend WithEvents 显示销售折扣ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UserCode_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit2nd As DataGridViewTextBoxColumn
+    Friend WithEvents Bultos2nd As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents bultos_orders As DataGridViewTextBoxColumn
+    Friend WithEvents Quantity_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnStock As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice1_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Discount_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents ProductName_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Discounttotal_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents Tax As DataGridViewTextBoxColumn
+    Friend WithEvents Subtotal_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents puPriceFactory As DataGridViewTextBoxColumn
+    Friend WithEvents puPriceFactoryTotal As DataGridViewTextBoxColumn
+    Friend WithEvents puBarCode As DataGridViewTextBoxColumn
+    Friend WithEvents ProductID_Orders As DataGridViewTextBoxColumn
+    Friend WithEvents ID As DataGridViewTextBoxColumn
+    Friend WithEvents fjson As DataGridViewTextBoxColumn
+    Friend WithEvents UserCode2 As DataGridViewTextBoxColumn
+    Friend WithEvents Discount2 As DataGridViewTextBoxColumn
+    Friend WithEvents Remark2 As DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As DataGridViewCheckBoxColumn
+    Friend WithEvents ColumnPOK As DataGridViewCheckBoxColumn
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+End Class
+End Namespace

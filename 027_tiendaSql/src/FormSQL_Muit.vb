@@ -1,0 +1,116 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Namespace tienda_Sql
+Public Class FormSQL_Muit
+
+    Private Sub FormSQL_Muit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.Save()
+    End Sub
+
+    Private Sub FormSQL_Muit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim mt As Boolean = My.Settings.MultiUser
+    End Sub
+
+    Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
+        If RadioButton1.Checked Then
+            sql(CheckBoxSQLDDNS1.Checked, TextBoxRemoteCon1.Text, False)
+        ElseIf RadioButton2.Checked Then
+            sql(CheckBoxSQLDDNS2.Checked, TextBoxRemoteCon2.Text, False)
+        ElseIf RadioButton3.Checked Then
+            sql(CheckBoxSQLDDNS3.Checked, TextBoxRemoteCon3.Text, False)
+        ElseIf RadioButton4.Checked Then
+            sql(CheckBoxSQLDDNS4.Checked, TextBoxRemoteCon4.Text, False)
+        ElseIf RadioButton5.Checked Then
+            sql(CheckBoxSQLDDNS5.Checked, TextBoxRemoteCon5.Text, False)
+        End If
+    End Sub
+    Private Sub sql(ByVal DDNS As Boolean, ByVal ip As String, ByVal save As Boolean)
+        Dim cnn As New SqlConnection
+
+        Dim Pot As String = "1433"
+        If My.Settings.RemotePort > 0 Then Pot = My.Settings.RemotePort
+        Dim banse As String = ";Initial Catalog=jalvitia;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
+        If ip.IndexOf(",") > 0 Then
+            banse = ip.Substring(ip.IndexOf(",") + 1, ip.Length - ip.IndexOf(",") - 1)
+            If banse.IndexOf(",") > 0 Then
+                Pot = banse.Substring(banse.IndexOf(",") + 1, banse.Length - banse.IndexOf(",") - 1)
+                banse = banse.Substring(0, banse.IndexOf(","))
+            End If
+            banse = ";Initial Catalog=" & banse & ";Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
+            ip = ip.Substring(0, ip.IndexOf(","))
+        End If
+        If DDNS Then
+            Try
+                My.Computer.FileSystem.DeleteFile("ip1.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            Catch ex As Exception
+
+            End Try
+            Dim path = "http://dvr.example/sql/?user=" & ip
+            If TextBoxRemoteCon1.Text.IndexOf(",") > 0 Then
+                Pot = TextBoxRemoteCon1.Text.Substring(TextBoxRemoteCon1.Text.IndexOf(",") + 1, TextBoxRemoteCon1.Text.Length - TextBoxRemoteCon1.Text.IndexOf(",") - 1)
+                path = "http://dvr.example/sql/?user=" & TextBoxRemoteCon1.Text.Substring(0, TextBoxRemoteCon1.Text.IndexOf(","))
+            End If
+            My.Computer.Network.DownloadFile(path, "ip1.txt")
+            Dim str As String = My.Computer.FileSystem.ReadAllText("ip1.txt")
+            If str.IndexOf(":") > 0 Then
+                str = str.Substring(0, str.IndexOf(":"))
+            End If
+            Dim csb As New SqlConnectionStringBuilder(banse.Substring(1))
+            csb.DataSource = str.Trim() & "\sqlexpress," & Pot
+            cnn.ConnectionString = csb.ConnectionString
+        Else
+
+            cnn.ConnectionString = "Data Source=" & ip & "\sqlexpress," & Pot & banse
+
+        End If
+
+        Try
+            cnn.Open()
+            TextBoxMsg.Text = Now & " " & ip & "　成功连接"
+            If save Then
+                My.Settings.ConnectionString = cnn.ConnectionString
+                My.Settings.SqlServer_Tpye = 0
+                My.Settings.Net_Remote_Connecting1 = ip
+                My.Settings.SQLDDNS = True
+                My.Settings.Save()
+            End If
+        Catch ex As Exception
+            TextBoxMsg.Text = Now & ex.Message & " 使用备用连接"
+
+            cnn.ConnectionString = "Data Source=" & ip & "\sqlexpress," & banse
+            Try
+                cnn.Open()
+                TextBoxMsg.Text = Now & " " & ip & "　成功连接"
+            Catch ex2 As Exception
+                TextBoxMsg.Text = Now & ex.Message
+            End Try
+        End Try
+
+    End Sub
+
+    Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+        If RadioButton1.Checked Then
+            sql(CheckBoxSQLDDNS1.Checked, TextBoxRemoteCon1.Text, True)
+        ElseIf RadioButton2.Checked Then
+            sql(CheckBoxSQLDDNS2.Checked, TextBoxRemoteCon2.Text, True)
+        ElseIf RadioButton3.Checked Then
+            sql(CheckBoxSQLDDNS3.Checked, TextBoxRemoteCon3.Text, True)
+        ElseIf RadioButton4.Checked Then
+            sql(CheckBoxSQLDDNS4.Checked, TextBoxRemoteCon4.Text, True)
+        ElseIf RadioButton5.Checked Then
+            sql(CheckBoxSQLDDNS5.Checked, TextBoxRemoteCon5.Text, True)
+        End If
+        Try
+            FormMainMenu.Hide()
+        Catch ex As Exception
+
+        End Try
+        FormLogin.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        FormRemoteUpdate.Show()
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace tienda_Sql
+Partial Class FormSyncApp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TimerRepeat As System.Windows.Forms.Timer
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 导出数据文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxSplit As System.Windows.Forms.CheckBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 察看详细资料ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents ImageList1 As ImageList
+    Friend WithEvents OpenFileDialogIMG As OpenFileDialog
+    Friend WithEvents HomeBindingSource As BindingSource
+    Friend WithEvents ButtonPic2DB As Button
+    Friend WithEvents MD5ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label3 As Label
+    Friend WithEvents DianHuoJxEmpSetPW As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TextBoxYunA0 As TextBox
+    Friend WithEvents TextBoxYunA31 As TextBox
+    Friend WithEvents TextBoxYunA3 As TextBox
+    Friend WithEvents TextBoxYunA21 As TextBox
+    Friend WithEvents TextBoxYunA2 As TextBox
+    Friend WithEvents TextBoxYunA11 As TextBox
+    Friend WithEvents TextBoxYunA1 As TextBox
+    Friend WithEvents TextBoxYunA01 As TextBox
+    Friend WithEvents LinkLabel5 As LinkLabel
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents TextBoxYunS As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents TextBoxYunS01 As TextBox
+    Friend WithEvents TextBoxYunS0 As TextBox
+    Friend WithEvents TextBoxAbout As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ProductID1 As DataGridViewTextBoxColumn
+    Friend WithEvents QUserCode As DataGridViewTextBoxColumn
+    Friend WithEvents QBarCode As DataGridViewTextBoxColumn
+    Friend WithEvents QProductName As DataGridViewTextBoxColumn
+    Friend WithEvents QUnitPrice As DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDBPic As DataGridViewTextBoxColumn
+    Friend WithEvents ColumnPIC As DataGridViewImageColumn
+    Friend WithEvents ColumnSync As DataGridViewTextBoxColumn
+    Friend WithEvents LinkLabel7 As LinkLabel
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents 上传数据文件ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TabPage4 As TabPage
+    Private WithEvents ProductsRemoteTableAdapter As jalvitiaDataSetTableAdapters.ProductsRemoteTableAdapter
+    Private WithEvents Products11TableAdapter As jalvitiaDataSetTableAdapters.Products11TableAdapter
+    Private WithEvents Products1TableAdapter As jalvitiaDataSetTableAdapters.Products1TableAdapter
+    Private WithEvents HomeTableAdapter As jalvitiaDataSetTableAdapters.homeTableAdapter
+    Friend WithEvents LinkLabel9 As LinkLabel
+    Friend WithEvents LinkLabel8 As LinkLabel
+    Friend WithEvents 压缩数据文件ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label8 As Label
+    Friend WithEvents TextBoxIndexNewCount As TextBox
+    Friend WithEvents CheckBoxVerticalIndustry As CheckBox
+    Friend WithEvents GroupBox5 As GroupBox
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace tienda_Sql
+Friend Class SplashScreenDS2
+End Class
+End Namespace

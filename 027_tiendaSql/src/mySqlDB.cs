@@ -1,0 +1,9 @@
+using System.Windows.Forms;
+
+
+namespace tienda_Sql
+{
+	public class mySqlDB
+	{
+	}
+}
