@@ -28,14 +28,10 @@ namespace BriraRix
 
         #region BriraRix连接信息
 
-        [AlsoNotifyFor(nameof(Keys))]
-        [AlsoNotifyFor(nameof(KeysWeb))]
-        [AlsoNotifyFor(nameof(Name))]
+        [AlsoNotifyFor(nameof(Keys), nameof(KeysWeb), nameof(Name))]
         public string Name { get; set; }
 
-        [AlsoNotifyFor(nameof(Keys))]
-        [AlsoNotifyFor(nameof(KeysWeb))]
-        [AlsoNotifyFor(nameof(Key))]
+        [AlsoNotifyFor(nameof(Keys), nameof(KeysWeb), nameof(Key))]
         public string Key { get; set; }
 
         public string IP { get; set; } = "192.168.1.39";
