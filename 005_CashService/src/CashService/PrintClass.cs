@@ -70,7 +70,7 @@ namespace CashService
             // The buffer is pre-filled to 255 characters so its Length sizes the native call;
             // ToString returns the value trimmed to the length that call writes back.
             RetVal = new System.Text.StringBuilder(Space(255));
-            GetPrivateProfileString(ApName, KeyName, Defaults, RetVal, (UInt32)RetVal.Length, Filename);
+            PrivateProfile.GetPrivateProfileString(ApName, KeyName, Defaults, RetVal, (UInt32)RetVal.Length, Filename);
             return RetVal.ToString();
         }
 
@@ -196,10 +196,9 @@ namespace CashService
                     string price = string.Format("{0:f2}", den.Piece * agh);
                     string unitprice = string.Format("{0:f2}", agh);
                     total += (int)(den.Piece * denimFV);
-                    // Each pass overwrites str, so the returned text holds only the last
-                    // denomination after the heading is dropped; an empty list returns only the
+                    // One line per denomination under the heading; an empty list returns only the
                     // heading.
-                    str = string.Format("{0} x {1} = {2}     \n", unitprice, den.Piece, price);
+                    str += string.Format("{0} x {1} = {2}     \n", unitprice, den.Piece, price);
 
                     PrintJournal(unitprice + Space(15 - unitprice.Length) + Space(8 - den.Piece.ToString().Length) + den.Piece.ToString() + Space(12 - price.Length) + price);
                 }
