@@ -273,7 +273,7 @@ Public Class FormCreatDB
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Form1.Show()
+        FormSqlServerConfig.Show()
     End Sub
 
     ''' <summary>
