@@ -1,3 +1,4 @@
+using Abtracts = DORVOLIO.EnumsRes;
 using System;
 using System.ComponentModel;
 using System.ComponentModel.DataAnnotations;

@@ -1,4 +1,4 @@
-using DORVOLIO.Model.Pay;
+using static DORVOLIO.Model.Pay;
 using DORVOLIO.Services.Models.WinForm;
 using Newtonsoft.Json.Linq;
 using System;

@@ -1,4 +1,4 @@
-using DORVOLIO.Model.Pay;
+using static DORVOLIO.Model.Pay;
 using DORVOLIO.Models.Dto;
 using DORVOLIO.Services.Models.WinForm;
 using System;

@@ -5,7 +5,6 @@ using BootstrapBlazor.Components;
 
 namespace DORVOLIO.Winforms;
 
-[AutoGenerateClass(Searchable = true, Sortable = true, Filterable = true)]
 public partial class SettingsBase:INotifyPropertyChanged
 {
     #region 业务

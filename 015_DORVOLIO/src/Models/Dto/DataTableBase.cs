@@ -11,7 +11,7 @@ namespace DORVOLIO.Models.Dto;
 
 [AutoGenerateClass(Searchable = true, Filterable = true, Sortable = true)]
 [AddINotifyPropertyChangedInterface]
-public class DataTableBase : INotifyPropertyChanged
+public partial class DataTableBase : INotifyPropertyChanged
 {
     /// <summary>
     /// Overload with the callback before the optional name, so a callback can be passed

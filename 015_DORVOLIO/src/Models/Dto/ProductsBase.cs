@@ -1,5 +1,5 @@
-using DORVOLIO.Models.Entities.Sync;
-using DORVOLIO.Enums;
+using DORVOLIO.Models.Entity;
+using static DORVOLIO.Enums;
 
 namespace DORVOLIO.Models.Dto;
 

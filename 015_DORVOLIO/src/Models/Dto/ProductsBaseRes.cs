@@ -1,3 +1,8 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using DORVOLIO.Models.Dto;
 using DORVOLIO.Models.Entity;
 using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;
@@ -84,7 +89,7 @@ public partial class ProductsBaseRes1:ProductsBase
     /// <summary>
     /// The lookup key names the category list that feeds the select box in the grid.
     /// </summary>
-    [AutoGenerateColumn(Order = 1, LookupServiceKey = nameof(类别列表), ShowSearchWhenSelect = true)]
+    [AutoGenerateColumn(Order = 1, LookupServiceKey = nameof(Enums.LookupServiceType_WMS.类别列表), ShowSearchWhenSelect = true)]
     [DisplayName("类别")]
     [JsonProperty]
     public int? CategoryID {

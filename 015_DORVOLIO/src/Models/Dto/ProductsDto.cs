@@ -1,3 +1,8 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using DORVOLIO.Models.Dto;
 using DORVOLIO.Models.Entity;
 using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;

@@ -1,3 +1,10 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using FreeSql.DataAnnotations;
+using BootstrapBlazor.Components;
+using DORVOLIO.Models.Dto;
 using Newtonsoft.Json;
 
 namespace DORVOLIO.Models.Dto;

@@ -1,3 +1,11 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using Newtonsoft.Json;
+using FreeSql.DataAnnotations;
+using BootstrapBlazor.Components;
+using DORVOLIO.Models.Dto;
 namespace DORVOLIO.Models.Entity;
 
 /// <summary>

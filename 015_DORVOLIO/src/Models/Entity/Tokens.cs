@@ -1,4 +1,4 @@
-using DORVOLIO.Models.Enums;
+using static DORVOLIO.Enums;
 using System;
 using System.ComponentModel;
 

@@ -1,5 +1,5 @@
 using DORVOLIO.Models.Dto;
-using DORVOLIO.Models.Enums;
+using static DORVOLIO.Enums;
 using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;
 using MiniExcelLibs.Attributes;
@@ -284,7 +284,7 @@ public class ResOrderDetailPro : DataTableBase
     /// <summary>
     /// 关联单据 (进货单FK-订单表PK)
     /// </summary>
-    [Navigate(nameof(ResOrderDetail.OrderID))]
+    [Navigate(nameof(ResOrderDetails.OrderID))]
     [AutoGenerateColumn(Ignore = true)]
     public virtual ResPurchase? Purchases
     {

@@ -1,5 +1,5 @@
 using DORVOLIO.Models.Dto;
-using DORVOLIO.Models.Enums;
+using static DORVOLIO.Enums;
 using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;
 using Newtonsoft.Json;

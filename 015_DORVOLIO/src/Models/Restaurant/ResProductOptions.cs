@@ -474,7 +474,7 @@ namespace DORVOLIO.Models.Restaurant
 					{
 						// Set before the branch below so that a later call skips the defaults even
 						// if the minimum branch replaces it.
-						this.SelectValues = new cc<string>(mult.ProductName);
+						this.SelectValues = [mult.ProductName];
 						if (this.MultiSelectValues.Count == 0 && minQty == 0)
 						{
 							this.MultiSelectValues.Add(mult);

@@ -1,3 +1,9 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using FreeSql.DataAnnotations;
+using DORVOLIO.Models.Dto;
 using BootstrapBlazor.Components;
 using Newtonsoft.Json;
 

@@ -1,3 +1,4 @@
+using FreeSql.DataAnnotations;
 using Newtonsoft.Json;
 using BootstrapBlazor.Components;
 

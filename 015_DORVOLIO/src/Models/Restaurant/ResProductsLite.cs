@@ -6,6 +6,7 @@ using System.ComponentModel.DataAnnotations;
 using System.Diagnostics;
 
 using DORVOLIO.Models.Dto;
+using DORVOLIO.Models.Entity;
 using FreeSql.DataAnnotations;
 using Newtonsoft.Json;
 

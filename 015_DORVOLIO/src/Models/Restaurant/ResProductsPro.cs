@@ -5,6 +5,7 @@ using System.ComponentModel.DataAnnotations;
 using System.Diagnostics;
 
 using DORVOLIO.Models.Dto;
+using DORVOLIO.Models.Entity;
 using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;
 using MiniExcelLibs.Attributes;
@@ -18,7 +19,7 @@ namespace DORVOLIO.Models.Restaurant
     /// UserCode, and DisableSyncStructure keeps the schema untouched by FreeSql.
     /// </summary>
     [AutoGenerateClass(Searchable = true, Filterable = true, Sortable = true)]
-    [Table(Name = nameof(Products), DisableSyncStructure = true), Index("uk_BarCode", nameof(BarCode), true), Index("uk_UserCode", nameof(UserCode), true)]
+    [Table(Name = nameof(Products), DisableSyncStructure = true), Index("uk_BarCode", "BarCode", true), Index("uk_UserCode", nameof(UserCode), true)]
     [JsonObject(MemberSerialization.OptIn)]
     public class ResProductsPro : DataTableBase
     {
