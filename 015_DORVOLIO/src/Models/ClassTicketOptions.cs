@@ -2,6 +2,7 @@ using static DORVOLIO.Model.Pay;
 using DORVOLIO.Services.Models.WinForm;
 using Newtonsoft.Json.Linq;
 using System;
+using FreeSql;
 
 namespace DORVOLIO.Models
 {

@@ -1,4 +1,5 @@
 using System;
+using FreeSql;
 
 namespace DORVOLIO.Models
 {

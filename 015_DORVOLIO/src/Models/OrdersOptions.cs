@@ -2,6 +2,7 @@ using static DORVOLIO.Model.Pay;
 using DORVOLIO.Models.Dto;
 using DORVOLIO.Services.Models.WinForm;
 using System;
+using FreeSql;
 
 namespace DORVOLIO.Models
 {

@@ -29,7 +29,7 @@ namespace DORVOLIO.Salvador
         /// Writes an amount in upper-case Spanish words plus cents over 100. For example, 1250.75
         /// gives "MIL DOSCIENTOS CINCUENTA DOLARES CON 75/100".
         /// </summary>
-        public static string NumeroALetras(decimal numero)
+        public static string NumeroALetras(this decimal numero)
         {
             long parteEntera = (long)Math.Floor(numero);
             // Cents are truncated, not rounded: 12.349 yields 34.

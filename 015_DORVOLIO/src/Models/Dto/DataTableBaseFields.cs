@@ -60,15 +60,26 @@ public partial class DataTableBase
     protected T GetField<T>(Func<T> compute) => compute();
 
     /// <summary>
-    /// The change notice of the property whose setter asks for it.
+    /// The change notice of the property whose setter asks for it; `with { PropertyName = … }`
+    /// names another property.
     /// </summary>
-    protected PropertyChangedEventArgs PropertyChangedCurrentInfo
+    protected PropertyChangedInfo PropertyChangedCurrentInfo
     {
         [MethodImpl(MethodImplOptions.NoInlining)]
         get
         {
             var name = new StackFrame(1).GetMethod()?.Name ?? "";
-            return new PropertyChangedEventArgs(name.StartsWith("set_") ? name.Substring(4) : string.Empty);
+            return new PropertyChangedInfo { PropertyName = name.StartsWith("set_") ? name.Substring(4) : string.Empty };
         }
+    }
+
+    /// <summary>
+    /// Name of a changed property, handed to OnPropertyChanged.
+    /// </summary>
+    protected struct PropertyChangedInfo
+    {
+        public string PropertyName { get; set; }
+
+        public static implicit operator PropertyChangedEventArgs(PropertyChangedInfo info) => new PropertyChangedEventArgs(info.PropertyName);
     }
 }

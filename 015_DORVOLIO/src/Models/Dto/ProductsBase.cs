@@ -147,7 +147,7 @@ public class ProductsBase : DataTableBase
     [Newtonsoft.Json.JsonProperty]
     [FreeSql.DataAnnotations.Column(IsIgnore = true)]
     [System.ComponentModel.DisplayName("图片")]
-    public string PhotoUrl { get => $"{nameof(Product)}/{ this.UserCode  }.jpg"; set { if (PhotoUrl == value) return; OnPropertyChanged(nameof(PhotoUrl)); } }
+    public string PhotoUrl { get => $"Product/{ this.UserCode  }.jpg"; set { if (PhotoUrl == value) return; OnPropertyChanged(nameof(PhotoUrl)); } }
 
     private string? productName2;
     [BootstrapBlazor.Components.AutoGenerateColumn(TextEllipsis = true, ShowTips = true, Visible = false)]
