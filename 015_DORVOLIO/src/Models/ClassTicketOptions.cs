@@ -1,7 +1,8 @@
-using DORVOLIO.Model.Pay;
+using static DORVOLIO.Model.Pay;
 using DORVOLIO.Services.Models.WinForm;
 using Newtonsoft.Json.Linq;
 using System;
+using FreeSql;
 
 namespace DORVOLIO.Models
 {

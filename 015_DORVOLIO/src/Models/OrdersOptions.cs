@@ -1,7 +1,8 @@
-using DORVOLIO.Model.Pay;
+using static DORVOLIO.Model.Pay;
 using DORVOLIO.Models.Dto;
 using DORVOLIO.Services.Models.WinForm;
 using System;
+using FreeSql;
 
 namespace DORVOLIO.Models
 {
