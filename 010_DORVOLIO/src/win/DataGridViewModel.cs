@@ -2,6 +2,7 @@ using MiniExcelLibs.Attributes;
 using System;
 using System.Drawing;
 using System.Windows.Forms;
+using static DORVOLIO.Enums;
 
 namespace DORVOLIO.win
 {
