@@ -44,6 +44,11 @@ namespace CashlogyConnectorDLL
         /// 严重错误
         /// </summary>
         严重错误
+        ,
+        /// <summary>
+        /// 成功: the same code as 正常 ("0").
+        /// </summary>
+        成功 = 正常
     }
 
 }

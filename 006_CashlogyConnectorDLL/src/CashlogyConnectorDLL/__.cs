@@ -8,7 +8,7 @@ namespace CashlogyConnectorDLL
     /// are all "#V#1#", 查看算账金额 and 查看加钱金额 are both "#Q#", and 结束算账 and 结束加钱 are both "#J#". The
     /// machine therefore cannot tell these pairs apart.
     /// </summary>
-    public class 命令
+    public partial class 命令
     {
 
       

@@ -1,0 +1,47 @@
+using System.Threading.Tasks;
+using CashlogyConnectorDLL;
+using CashlogyConnectorStandIn;
+using Xunit;
+
+[Collection("Cashlogy")]
+public class CashlogyTests
+{
+    [Fact]
+    public async Task ASaleCollectedOnTheMachineGivesTheCashAndTheChange()
+    {
+        using (var machine = new CashlogyMachine())
+        {
+            Cashlogy.Port = machine.Port;
+            var cashtor = new Cashlogy();
+            Assert.False(cashtor.IsError);
+            Assert.Equal("1.0.0-standin", cashtor.message);
+
+            var sale = cashtor.收钱Async("operador1", "caja1", 12.50M);
+            while (!machine.Insert(2000)) await Task.Delay(20);
+
+            Assert.Equal(new[] { 20M, 7.50M }, await sale);
+            Assert.StartsWith("#C#operador1#caja1#1250#", machine.Commands[1]);
+            Assert.Equal(9, machine.Pieces(500));
+        }
+    }
+
+    [Fact]
+    public async Task TheLevelCheckListsTheDenominationsThatRunLow()
+    {
+        using (var machine = new CashlogyMachine())
+        {
+            Cashlogy.Port = machine.Port;
+            machine.SetPieces(50, 1);
+            machine.SetPieces(5000, 0);
+            var cashtor = new Cashlogy();
+
+            var all = await cashtor.检查货币数量II(false, false);
+            Assert.Equal(1, all.Code);
+            Assert.Equal(new[] { 50M, 0.50M }, all.CurrencyLevel.ConvertAll(a => a.面值));
+
+            var but20 = await cashtor.检查货币数量II(false, true);
+            Assert.Equal(new[] { 0.50M }, but20.CurrencyLevel.ConvertAll(a => a.面值));
+            Assert.Equal(but20.CurrencyLevel, cashtor.货币下限警告);
+        }
+    }
+}
