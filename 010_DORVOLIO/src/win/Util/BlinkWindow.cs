@@ -68,7 +68,15 @@ namespace DORVOLIO.win.Util
 
             // The return value reports whether the window was active before the call, not whether
             // flashing succeeded.
-            return FlashWindowEx(ref flashInfo);
+            try
+            {
+                return FlashWindowEx(ref flashInfo);
+            }
+            catch (DllNotFoundException)
+            {
+                // No user32 (Mono on Linux): there is no taskbar button to flash.
+                return false;
+            }
 
         }
 
