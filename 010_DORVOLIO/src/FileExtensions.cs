@@ -41,6 +41,12 @@ public static class FileExtensions
     /// </summary>
     public static FileInfo Locatefile(this FileInfo t)
     {
+        if (Environment.OSVersion.Platform == PlatformID.Unix)
+        {
+            // No Explorer here: the desktop's file manager opens the file's folder, when there is one.
+            try { Process.Start("xdg-open", $"\"{t.DirectoryName}\""); } catch (System.ComponentModel.Win32Exception) { }
+            return t;
+        }
         // The path is quoted so that spaces in it reach Explorer as a single argument.
         Process.Start("Explorer", $"/select,\"{t.FullName}\"");
         return t;

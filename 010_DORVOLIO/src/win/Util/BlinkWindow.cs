@@ -72,7 +72,7 @@ namespace DORVOLIO.win.Util
             {
                 return FlashWindowEx(ref flashInfo);
             }
-            catch (DllNotFoundException)
+            catch (Exception e) when (e is DllNotFoundException || e is EntryPointNotFoundException)
             {
                 // No user32 (Mono on Linux): there is no taskbar button to flash.
                 return false;
