@@ -1,0 +1,25 @@
+// Stand-in for the controls of Rookie.Component and RookieControls (not served): InputNumber is a NumericUpDown in a
+// user control; RoundButton is a plain button.
+using System.Windows.Forms;
+
+namespace Rookie.Component
+{
+    public class InputNumber : UserControl
+    {
+        public NumericUpDown numericUpDown1 = new NumericUpDown { Dock = DockStyle.Fill };
+
+        public InputNumber()
+        {
+            Controls.Add(numericUpDown1);
+        }
+
+        public decimal Maximum { get => numericUpDown1.Maximum; set => numericUpDown1.Maximum = value; }
+        public decimal Minimum { get => numericUpDown1.Minimum; set => numericUpDown1.Minimum = value; }
+        public decimal Step { get => numericUpDown1.Increment; set => numericUpDown1.Increment = value; }
+    }
+}
+
+namespace RookieControls
+{
+    public class RoundButton : Button { }
+}
