@@ -48,9 +48,3 @@ namespace Microsoft.VisualBasic.PowerPacks.Printing
         }
     }
 }
-
-// FormCustomerPay imports this namespace and uses nothing of it; a namespace needs a type to exist.
-namespace Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6
-{
-    public static class CompatibilityInfo { }
-}

@@ -1,21 +1,6 @@
-// Stand-in for namespaces of Rookie.Component / RookieControls (not served) that the program imports and uses
-// nothing of. A namespace needs a type to exist, so each holds an empty one.
+// Stand-in for a namespace of Rookie.Component (not served) that a C# file imports and uses nothing of. A namespace
+// needs a type to exist, so it holds an empty one.
 namespace Rookie.Component.ToastMsg
 {
     public static class ToastMsgInfo { }
-}
-
-namespace Rookie.Component.FormExtensions
-{
-    public static class FormExtensionsInfo { }
-}
-
-namespace RookieControls.Notifications
-{
-    public static class NotificationsInfo { }
-}
-
-namespace RookieControls.RookieMessageBox
-{
-    public static class RookieMessageBoxInfo { }
 }
