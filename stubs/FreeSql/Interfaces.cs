@@ -7,31 +7,33 @@ using System.Data.Common;
 using System.Linq.Expressions;
 using System.Threading.Tasks;
 using FreeSql.Aop;
+using FreeSql;
 using FreeSql.Internal.Model;
+
+/// <summary>FreeSql's main object; like the original it stands in the global namespace.</summary>
+public interface IFreeSql : IDisposable
+{
+    ISelect<T> Select<T>() where T : class;
+    ISelect<T> Select<T>(object dywhere) where T : class;
+    IInsert<T> Insert<T>() where T : class;
+    IInsert<T> Insert<T>(T source) where T : class;
+    IInsert<T> Insert<T>(T[] source) where T : class;
+    IInsert<T> Insert<T>(List<T> source) where T : class;
+    IInsert<T> Insert<T>(IEnumerable<T> source) where T : class;
+    IUpdate<T> Update<T>() where T : class;
+    IUpdate<T> Update<T>(object dywhere) where T : class;
+    IDelete<T> Delete<T>() where T : class;
+    IDelete<T> Delete<T>(object dywhere) where T : class;
+    IInsertOrUpdate<T> InsertOrUpdate<T>() where T : class;
+    void Transaction(Action handler);
+    IAdo Ado { get; }
+    IAop Aop { get; }
+    ICodeFirst CodeFirst { get; }
+}
 
 namespace FreeSql
 {
     public enum DataType { MySql, SqlServer, PostgreSQL, Oracle, Sqlite }
-
-    public interface IFreeSql : IDisposable
-    {
-        ISelect<T> Select<T>() where T : class;
-        ISelect<T> Select<T>(object dywhere) where T : class;
-        IInsert<T> Insert<T>() where T : class;
-        IInsert<T> Insert<T>(T source) where T : class;
-        IInsert<T> Insert<T>(T[] source) where T : class;
-        IInsert<T> Insert<T>(List<T> source) where T : class;
-        IInsert<T> Insert<T>(IEnumerable<T> source) where T : class;
-        IUpdate<T> Update<T>() where T : class;
-        IUpdate<T> Update<T>(object dywhere) where T : class;
-        IDelete<T> Delete<T>() where T : class;
-        IDelete<T> Delete<T>(object dywhere) where T : class;
-        IInsertOrUpdate<T> InsertOrUpdate<T>() where T : class;
-        void Transaction(Action handler);
-        IAdo Ado { get; }
-        IAop Aop { get; }
-        ICodeFirst CodeFirst { get; }
-    }
 
     public interface ISelect<T> where T : class
     {
