@@ -83,7 +83,13 @@ namespace FreeSql
         long Execute(bool identity, Action<T, long> onIdentity = null)
         {
             if (_source.Count == 0) return 0;
-            foreach (var item in _source) Curd.Audit(_orm, item, AuditValueType.Insert);
+            var guids = _orm.Mapper.Table(typeof(T)).Primary.Where(c => c.CsType == typeof(Guid) || c.CsType == typeof(Guid?)).ToList();
+            foreach (var item in _source)
+            {
+                foreach (var g in guids)   // an empty Guid key gets a new time-ordered one, as FreeSql does
+                    if (((Guid?)g.Property.GetValue(item) ?? Guid.Empty) == Guid.Empty) g.Property.SetValue(item, FreeUtil.NewMongodbId());
+                Curd.Audit(_orm, item, AuditValueType.Insert);
+            }
             var size = _batch > 0 ? _batch : _source.Count;
             var chunks = _source.Select((item, i) => new { item, i }).GroupBy(x => x.i / size, x => x.item).Select(g => g.ToArray()).ToList();
             return _orm.Run(typeof(T), CurdType.Insert, dc =>

@@ -93,3 +93,14 @@ public static class FreeUtil
         return new Guid(bytes);
     }
 }
+
+public static class FreeSqlGlobalLinqToSqlExtensions
+{
+    /// <summary>Makes a select usable as the source of a Visual Basic or C# query expression
+    /// (From a In fsql.Select(Of T)() Where …); a projection is written with ToList(select).</summary>
+    public static ISelect<TReturn> Select<T1, TReturn>(this ISelect<T1> that, System.Linq.Expressions.Expression<Func<T1, TReturn>> select) where T1 : class where TReturn : class
+    {
+        if (select.Body == select.Parameters[0]) return (ISelect<TReturn>)that;
+        throw new NotSupportedException("FreeSql: a query expression with a Select clause; use ToList(select)");
+    }
+}

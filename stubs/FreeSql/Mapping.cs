@@ -81,7 +81,7 @@ namespace FreeSql
 
         static bool IsEntity(Type t) =>
             t.IsClass && !IsScalar(t) && !typeof(IEnumerable).IsAssignableFrom(t) && t != typeof(object)
-            && !t.Namespace?.StartsWith("System") == true;
+            && !(t.Namespace ?? "").StartsWith("System");
 
         string Convert(string name)
         {
@@ -137,6 +137,8 @@ namespace FreeSql
             {
                 var pk = map.Columns.FirstOrDefault(c => c.IsIdentity) ?? map.Columns.FirstOrDefault(c => string.Equals(c.Property.Name, "id", StringComparison.OrdinalIgnoreCase));
                 if (pk != null) pk.IsPrimary = true;
+                // an int/long key named Id with no identity declared is numbered by the database
+                if (pk != null && !map.Columns.Any(c => c.IsIdentity) && (pk.CsType == typeof(int) || pk.CsType == typeof(long))) pk.IsIdentity = true;
             }
             map.Columns.Sort((a, b) => Order(a).CompareTo(Order(b)));
             _tables[type] = map;   // navigations may look back at this type
