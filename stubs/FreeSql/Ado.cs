@@ -33,7 +33,7 @@ namespace FreeSql
                     _orm.Before(cmd);
                     return work(cmd);
                 }
-            });
+            }, sql);
 
         internal static void AddParameters(DbCommand cmd, object parms)
         {

@@ -102,7 +102,7 @@ namespace FreeSql
         internal DataConnection Open() => new DataConnection(_options);
 
         /// <summary>Runs one CRUD step on this thread's transaction or a connection of its own, and raises CurdAfter.</summary>
-        internal R Run<R>(Type entity, CurdType curd, Func<DataConnection, R> work)
+        internal R Run<R>(Type entity, CurdType curd, Func<DataConnection, R> work, string text = null)
         {
             var tx = _transaction.Value;
             var dc = tx ?? Open();
@@ -120,7 +120,7 @@ namespace FreeSql
             finally
             {
                 Interlocked.Decrement(ref InUse);
-                var sql = dc.LastQuery;
+                var sql = text ?? dc.LastQuery;
                 if (tx == null) dc.Dispose();
                 AopImpl.Raise(new CurdAfterEventArgs
                 {
