@@ -1,0 +1,40 @@
+// NO SQL SERVER. A stand-in for Microsoft SQL Server, which Debian does not have: it answers System.Data.SqlClient
+// (also Mono's) over the TDS protocol on 127.0.0.1 and keeps the data in SQLite, one file per Initial Catalog in a
+// data folder. It rewrites the T-SQL that the program sends into SQLite's dialect as far as the program's jobs need.
+// A working subset only: no encryption, no authentication check, no MARS, no hardening.
+// Usage: dotnet SqlServer.dll [--port 1433] [--data folder]
+using System.Net;
+using System.Net.Sockets;
+
+namespace SqlServerStandIn;
+
+public static class Program
+{
+    public static string DataFolder = "data";
+
+    public static int Main(string[] args)
+    {
+        int port = 1433;
+        for (int i = 0; i + 1 < args.Length; i++)
+        {
+            if (args[i] == "--port") port = int.Parse(args[++i]);
+            else if (args[i] == "--data") DataFolder = args[++i];
+        }
+        Directory.CreateDirectory(DataFolder);
+        var listener = new TcpListener(IPAddress.Loopback, port);
+        listener.Start();
+        Console.WriteLine($"SQL Server stand-in (SQLite in {Path.GetFullPath(DataFolder)}) listening on 127.0.0.1,{port}");
+        while (true)
+        {
+            var client = listener.AcceptTcpClient();
+            client.NoDelay = true;
+            new Thread(() =>
+            {
+                try { new TdsSession(client.GetStream()).Run(); }
+                catch (Exception e) when (e is IOException || e is EndOfStreamException || e is SocketException) { }
+                catch (Exception e) { Console.Error.WriteLine(e); }
+                finally { client.Close(); }
+            }) { IsBackground = true }.Start();
+        }
+    }
+}
