@@ -7,8 +7,15 @@ namespace SqlServerStandIn;
 public sealed class TdsSession
 {
     const int OutPacket = 4096;
-    static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 }; // Latin1_General CI_AS, code page 1252
-    static readonly Encoding Ansi = Encoding.Latin1;
+    static readonly byte[] Collation = { 0x04, 0x08, 0xD0, 0x00, 0x00 }; // Chinese_PRC_CI_AS: varchar in code page 936
+    static TdsSession() => Encoding.RegisterProvider(CodePagesEncodingProvider.Instance);
+
+    // the code page of a collation's locale, for varchar and text values
+    static Encoding Ansi(byte[] collation)
+    {
+        int lcid = collation[0] | collation[1] << 8 | (collation[2] & 0x0F) << 16;
+        return Encoding.GetEncoding(lcid is 0x0804 or 0x1004 ? 936 : lcid is 0x0404 or 0x0C04 or 0x1404 ? 950 : 1252);
+    }
 
     readonly Stream _net;
     readonly MemoryStream _out = new MemoryStream();
@@ -466,12 +473,12 @@ public sealed class TdsSession
                 case 0x24: { Byte(); int n = Byte(); return n == 0 ? DBNull.Value : new Guid(Take(16)).ToString().ToUpperInvariant(); }
                 case 0xE7: case 0xEF: case 0xA7: case 0xAF:
                     {
-                        int max = U16(); Take(5);
+                        int max = U16(); var collation = Take(5);
                         bool unicode = type == 0xE7 || type == 0xEF;
                         byte[] b;
                         if (max == 0xFFFF) b = Plp();
                         else { int n = U16(); b = n == 0xFFFF ? null : Take(n); }
-                        return b == null ? DBNull.Value : unicode ? Encoding.Unicode.GetString(b) : Ansi.GetString(b);
+                        return b == null ? DBNull.Value : unicode ? Encoding.Unicode.GetString(b) : Ansi(collation).GetString(b);
                     }
                 case 0xA5: case 0xAD:
                     {
@@ -482,9 +489,9 @@ public sealed class TdsSession
                     }
                 case 0x63: case 0x23: case 0x22:
                     {
-                        I32(); if (type != 0x22) Take(5);
+                        I32(); var collation = type != 0x22 ? Take(5) : null;
                         int n = I32(); if (n == -1) return DBNull.Value; var b = Take(n);
-                        return type == 0x22 ? b : type == 0x63 ? Encoding.Unicode.GetString(b) : Ansi.GetString(b);
+                        return type == 0x22 ? b : type == 0x63 ? Encoding.Unicode.GetString(b) : Ansi(collation).GetString(b);
                     }
                 case 0xF1:
                     {
