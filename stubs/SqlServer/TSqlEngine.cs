@@ -46,10 +46,10 @@ public sealed partial class TSqlEngine
         RegisterFunctions();
         Run("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=30000;");
         Run(@"CREATE TEMP VIEW sysobjects AS SELECT name, rowid AS id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS xtype,
-                CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS type, 0 AS uid FROM main.sqlite_master;
+                CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS type, 0 AS uid FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW syscolumns AS SELECT m.rowid AS id, p.name AS name, p.cid + 1 AS colid, 0 AS cdefault FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
-              CREATE TEMP VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'K' END AS type, 1 AS schema_id FROM main.sqlite_master;
-              CREATE TEMP VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
+              CREATE TEMP VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'K' END AS type, 1 AS schema_id FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
+              CREATE TEMP VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW sys_columns AS SELECT m.rowid AS object_id, p.name AS name, p.cid + 1 AS column_id, p.type AS type_name, 1 - p.""notnull"" AS is_nullable FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
               CREATE TEMP VIEW information_schema_tables AS SELECT '" + name.Replace("'", "''") + @"' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, lower(p.type) AS DATA_TYPE, CASE p.""notnull"" WHEN 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');");
@@ -86,7 +86,8 @@ public sealed partial class TSqlEngine
     {
         string m = e.Message, x;
         if ((x = After(m, "no such table: ")) != null) return new SqlError(208, $"Invalid object name '{x}'.");
-        if ((x = After(m, "no such column: ")) != null) return new SqlError(207, $"Invalid column name '{x}'.");
+        if ((x = After(m, "no such column: ")) != null || (x = After(m, "has no column named ")) != null) return new SqlError(207, $"Invalid column name '{x}'.");
+        if (m.Contains("Conversion failed")) return new SqlError(241, "Conversion failed when converting date and/or time from character string.");
         if ((x = After(m, "NOT NULL constraint failed: ")) != null) return new SqlError(515, $"Cannot insert the value NULL into column '{x}'; column does not allow nulls. INSERT fails.");
         if ((x = After(m, "UNIQUE constraint failed: ")) != null) return new SqlError(2627, $"Violation of PRIMARY KEY constraint. Cannot insert duplicate key ({x}).");
         if (m.Contains("already exists")) return new SqlError(2714, $"There is already an object with that name in the database. ({m})");
@@ -153,7 +154,16 @@ public sealed partial class TSqlEngine
                 Exec(Rewrite(st), results, 0xC1);
                 return;
             case "INSERT": Exec(Rewrite(st), results, 0xC3); return;
-            case "UPDATE": Exec(Rewrite(st), results, 0xC5); return;
+            case "UPDATE":
+                int fromAt = IndexOfTopWord(st, "FROM", 1), whereAt = IndexOfTopWord(st, "WHERE", 1);
+                if (fromAt > 0 && (whereAt < 0 || whereAt > fromAt))
+                {
+                    var source = st.Skip(fromAt + 1).Take((whereAt < 0 ? st.Count : whereAt) - fromAt - 1).Where(x => x.Kind != K.WS).ToList();
+                    if (source.Count == 1 && source[0].Value.Equals(Sig(st, 1).Value, StringComparison.OrdinalIgnoreCase))
+                        st = st.Take(fromAt).Concat(whereAt < 0 ? new Tok[0] : st.Skip(whereAt)).ToList(); // T-SQL's UPDATE t ... FROM t
+                }
+                Exec(Rewrite(st), results, 0xC5);
+                return;
             case "DELETE": Exec(Rewrite(st), results, 0xC4); return;
             default: Exec(Rewrite(st), results, 0); return;
         }
@@ -176,7 +186,9 @@ public sealed partial class TSqlEngine
                 string decl = null;
                 try { decl = reader.GetDataTypeName(i); } catch (Exception) { }
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
-                r.Columns.Add(new Column { Name = reader.GetName(i), DeclType = decl });
+                string name = reader.GetName(i);
+                if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name
+                r.Columns.Add(new Column { Name = name, DeclType = decl });
             }
             while (reader.Read())
             {

@@ -154,12 +154,12 @@ public sealed partial class TSqlEngine
             if (t[i].Kind is K.Word or K.Ident && i + 1 < t.Count && t[i + 1].Text == ".")
             {
                 string u = t[i].Up;
-                if (u == "DBO" || (i + 2 < t.Count && t[i + 2].Text == ".") || (i + 3 < t.Count && t[i + 2].Up == "DBO" && t[i + 3].Text == "."))
+                if (u == "DBO" || (i + 3 < t.Count && t[i + 2].Up == "DBO" && t[i + 3].Text == "."))
                 { t.RemoveRange(i, 2); i--; continue; }
+                if (i + 2 < t.Count && t[i + 2].Text == ".") { t.RemoveRange(i, 3); i--; continue; } // db..table
                 if ((u == "SYS" || u == "INFORMATION_SCHEMA") && i + 2 < t.Count)
                 { t[i] = new Tok(K.Word, (u == "SYS" ? "sys_" : "information_schema_") + t[i + 2].Value.ToLowerInvariant()); t.RemoveRange(i + 1, 2); }
             }
-            else if (t[i].Text == "." && i + 1 < t.Count && t[i + 1].Text == "." && i > 0) { t.RemoveRange(i - 1, 3); i -= 2; if (i < -1) i = -1; }
         }
         // table hints
         for (int i = 0; i < t.Count; i++)
@@ -434,8 +434,11 @@ public sealed partial class TSqlEngine
                 }
             case "datetime": case "smalldatetime": case "datetime2": case "date":
                 {
-                    DateTime? dd = TdsSession.ToDate(v);
-                    if (dd == null && v is string s && DateTime.TryParseExact(s.Trim(), new[] { "yyyyMMdd", "dd/MM/yyyy", "dd/MM/yyyy HH:mm:ss", "yyyy/MM/dd HH:mm:ss" }, Inv, DateTimeStyles.None, out var p)) dd = p;
+                    DateTime? dd = v is long days ? new DateTime(1900, 1, 1).AddDays(days) : null;
+                    if (v is string s && style >= 0 && DateStyles.TryGetValue(style, out var sf)
+                        && DateTime.TryParseExact(s.Trim(), new[] { sf, sf + " HH:mm:ss", sf + " HH:mm" }, Inv, DateTimeStyles.None, out var ps)) dd = ps;
+                    dd ??= TdsSession.ToDate(v);
+                    if (dd == null && v is string s2 && DateTime.TryParseExact(s2.Trim(), new[] { "yyyyMMdd", "dd/MM/yyyy", "dd/MM/yyyy HH:mm:ss", "yyyy/MM/dd HH:mm:ss" }, Inv, DateTimeStyles.None, out var p)) dd = p;
                     if (dd == null) throw new SqlError(241, "Conversion failed when converting date and/or time from character string.");
                     return DateString(bare == "date" ? dd.Value.Date : dd.Value);
                 }

@@ -292,7 +292,7 @@ public sealed class TdsSession
         }
     }
 
-    static readonly System.Text.RegularExpressions.Regex DateText = new(@"^\d{4}-\d\d-\d\d( \d\d:\d\d(:\d\d(\.\d+)?)?)?$");
+    static readonly System.Text.RegularExpressions.Regex DateText = new(@"^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$"); // as dates are stored
 
     static (Kind, int) KindOf(string decl, List<object[]> rows, int c)
     {
