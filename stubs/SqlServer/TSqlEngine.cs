@@ -36,7 +36,7 @@ public sealed partial class TSqlEngine
 
     void Open(string database)
     {
-        var name = Path.GetFileNameWithoutExtension(database.Trim());
+        var name = Path.GetFileNameWithoutExtension(database.Trim().Split('\\', '/').Last());
         foreach (var c in Path.GetInvalidFileNameChars()) name = name.Replace(c, '_');
         _file = Path.Combine(Program.DataFolder, name + ".db");
         _db?.Dispose();
@@ -136,11 +136,20 @@ public sealed partial class TSqlEngine
             case "COMMIT": Commit(); return;
             case "ROLLBACK": Rollback(); return;
             case "USE": Open(Sig(st, 1).Value); DatabaseChanged = true; return;
-            case "EXEC": case "EXECUTE": throw new SqlError(2812, $"Could not find stored procedure '{Sig(st, 1).Value}'.");
+            case "EXEC": case "EXECUTE":
+                if (w1 == "SP_RENAME") // sp_rename 'table', 'new' or 'table.column', 'new', 'COLUMN'
+                {
+                    var names = st.Where(x => x.Kind == K.Str).Select(x => x.Value).ToList();
+                    var old = names[0].Split('.').Select(Unquote).ToList();
+                    Exec(old.Count > 1 ? $"ALTER TABLE \"{old[^2]}\" RENAME COLUMN \"{old[^1]}\" TO \"{names[1]}\"" : $"ALTER TABLE \"{old[0]}\" RENAME TO \"{names[1]}\"", results, 0);
+                    return;
+                }
+                throw new SqlError(2812, $"Could not find stored procedure '{Sig(st, 1).Value}'.");
             case "TRUNCATE": Exec(Rewrite(Concat(new[] { new Tok(K.Word, "DELETE"), new Tok(K.WS, " "), new Tok(K.Word, "FROM") }, st.Skip(3))), results, 0xC4); return;
             case "CREATE":
                 if (w1 == "DATABASE") { new TSqlEngine(Sig(st, 2).Value)._db.Dispose(); return; }
                 if (w1 == "TABLE") { CreateTable(st, results); return; }
+                if (w1 == "STATISTICS") return;
                 if (w1 == "PROCEDURE" || w1 == "PROC" || w1 == "FUNCTION" || w1 == "TRIGGER")
                     throw new SqlError(50000, "CREATE " + w1 + " is not supported by the stand-in.");
                 Exec(Rewrite(StripIndexOptions(st)), results, 0);
@@ -151,6 +160,14 @@ public sealed partial class TSqlEngine
             case "SELECT":
                 int at = NextSig(st, 1);
                 if (at < st.Count && st[at].Kind == K.Var && NextSig(st, at + 1) < st.Count && st[NextSig(st, at + 1)].Text == "=") { SelectAssign(st); return; }
+                int into = IndexOfTopWord(st, "INTO", 1);
+                if (into > 0) // SELECT ... INTO t FROM ... makes the table
+                {
+                    int name = NextSig(st, into + 1);
+                    var select = st.Take(into).Concat(st.Skip(name + 1)).ToList();
+                    Exec($"CREATE TABLE \"{st[name].Value}\" AS " + Rewrite(select), results, 0);
+                    return;
+                }
                 Exec(Rewrite(st), results, 0xC1);
                 return;
             case "INSERT": Exec(Rewrite(st), results, 0xC3); return;
@@ -384,7 +401,7 @@ public sealed partial class TSqlEngine
             foreach (var part in SplitTop(st.Skip(verb + 1).ToList(), ","))
             {
                 var d = Trim(part);
-                if (d.Count == 0 || IsConstraint(d)) continue;
+                if (d.Count == 0 || IsConstraint(d) || d[0].Up == "DEFAULT") continue;
                 if (d[0].Up == "COLUMN") d = Trim(d.Skip(1).ToList());
                 Exec($"ALTER TABLE \"{table}\" ADD COLUMN {ColumnDef(d, null, true)}", results, 0);
             }
@@ -403,6 +420,7 @@ public sealed partial class TSqlEngine
         {
             string u = st[i].Up;
             if (u is "CLUSTERED" or "NONCLUSTERED") continue;
+            if (u == "INCLUDE" && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Text == "(") { i = Matching(st, NextSig(st, i + 1)); continue; }
             if (u == "WITH" && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Text == "(") { i = Matching(st, NextSig(st, i + 1)); continue; }
             if ((u == "ON" || u == "TEXTIMAGE_ON") && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Up is "[PRIMARY]" or "PRIMARY") { i = NextSig(st, i + 1); continue; }
             r.Add(st[i]);

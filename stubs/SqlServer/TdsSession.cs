@@ -145,6 +145,7 @@ public sealed class TdsSession
         string Field(int at) { int off = d[at] | d[at + 1] << 8, len = d[at + 2] | d[at + 3] << 8; return Encoding.Unicode.GetString(d, off, len * 2); }
         int packetSize = BitConverter.ToInt32(d, 8);
         string database = Field(68);
+        if (database.Length == 0) database = Field(82); // AttachDbFilename: the file's name is the catalog
         if (database.Length == 0) database = "master";
         try { _engine = new TSqlEngine(database); }
         catch (Exception e) { Error(4060, $"Cannot open database \"{database}\" requested by the login. {e.Message}", 11); Done(0xFD, 0x02, 0, 0); Flush(); return; }
