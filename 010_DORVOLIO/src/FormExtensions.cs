@@ -156,7 +156,7 @@ public static class FormExtensions
     public static string GetTitle(this string formName,bool i18n = false)
     {
         // Both branches drop the first four characters, so formName must have at least four.
-        return i18n && Extensions.i18nExtensions.IsChnUICulture() ? formName.Substring(4).ToI18nText() : formName.Substring(4).ToI18nText();
+        return i18n && i18nExtensions.IsChnUICulture() ? formName.Substring(4).ToI18nText() : formName.Substring(4).ToI18nText();
     }
 
     public static void Toast(this Form formA, string InfoChn, AlertType alertType = AlertType.Info)

@@ -41,19 +41,19 @@ namespace DORVOLIO.TouchScreen
             double hRatio = (double)Height / Width;
             // Thresholds are in scaled units: at factor 1.5, screens wider than 1950 pixels get
             // half the screen width.
-            if (Screen.PrimaryScreen?.Bounds.Width > FormExtensions.GetDisplayScaleFactor2(this) * 1300)
+            if (Screen.PrimaryScreen?.Bounds.Width > global::FormExtensions.GetDisplayScaleFactor2(this) * 1300)
             {
                 Width = Screen.PrimaryScreen.Bounds.Width/2;
             }
             else
             {
-                if (Screen.PrimaryScreen?.Bounds.Width >= FormExtensions.GetDisplayScaleFactor2(this) * 1024)
+                if (Screen.PrimaryScreen?.Bounds.Width >= global::FormExtensions.GetDisplayScaleFactor2(this) * 1024)
                 {
-                    Width = Convert.ToInt32(FormExtensions.GetDisplayScaleFactor2(this) * 1000);
+                    Width = Convert.ToInt32(global::FormExtensions.GetDisplayScaleFactor2(this) * 1000);
                 }
                 else
                 {
-                   Width = Convert.ToInt32(FormExtensions.GetDisplayScaleFactor2(this) * 800);
+                   Width = Convert.ToInt32(global::FormExtensions.GetDisplayScaleFactor2(this) * 800);
                 }
             }
             
