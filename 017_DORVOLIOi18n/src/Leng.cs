@@ -127,6 +127,11 @@ namespace DORVOLIO.i18n
                 I18nCacheTemp = ls;
                 Debug.WriteLine("i18n 初始化临时文件");
             }
+            else if (I18nXlsxCache == null && I18nCache == null)
+            {
+                // Without the files, the built-in entries are the dictionary on every call, not only the first.
+                ls.AddRange(I18nCacheTemp);
+            }
             string fileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "i18n", "i18n.xlsx");
             if (File.Exists(fileName))
             {
