@@ -3,7 +3,7 @@ using System.Collections.Generic;
 using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 
 namespace DORVOLIO.Winforms
 {
@@ -77,7 +77,7 @@ namespace DORVOLIO.Winforms
                 // Binds the Checked property to the setting of the same name on ds.
                 ctrl.绑定设置项(item.Name, propertyName绑定.Checked, ds);
             }
-            else if (item.控件 is 控件.Password)
+            else if (item.控件 is 控件.PasswordBox)
             {
                 // Panel row: the label is docked left and the field fills the rest. The same
                 // layout is used for the text and number branches.
@@ -175,7 +175,7 @@ namespace DORVOLIO.Winforms
                 ctrlBasePanel.Controls.Add(paddedTextbox);
                 paddedTextbox.BringToFront();
             }
-            else if (item.控件 is 控件.Decimal or 控件.Integer)
+            else if (item.控件 is 控件.NumberBox or 控件.NumberBox0)
             {
                 Panel ctrlBasePanel = new()
                 {
@@ -212,7 +212,7 @@ namespace DORVOLIO.Winforms
                     Text = item.DisplayName,
                     Tag = item.DisplayName,
                     AutoSize = false,
-                    DecimalPlaces = item.控件 is 控件.Decimal ? 2 : 0,
+                    DecimalPlaces = item.控件 is 控件.NumberBox ? 2 : 0,
                     Maximum = item.MaxLength == 0 ? 1000000 : item.MaxLength,
                     Dock = DockStyle.Fill,
                     BackColor = BackColor,
@@ -228,7 +228,7 @@ namespace DORVOLIO.Winforms
                 ctrlBasePanel.Controls.Add(paddedNumericUpDown);
                 paddedNumericUpDown.BringToFront();
             }
-            else if (item.控件 is 控件.SeparatorLabel)//标签
+            else if (item.控件 is 控件.Label)//标签
             {
                 // Separator: a plain label with no binding. It is added at once, so ctrl stays
                 // null and the common tail below is skipped.
@@ -376,7 +376,7 @@ namespace DORVOLIO.Winforms
                 tt.SetToolTip(ctrl, item.DisplayName + "\r\n" + item.Description);
                 ctrl.绑定设置项(item.Name, propertyName绑定.Checked, ds);
             }
-            else if (item.控件 is 控件.Password)
+            else if (item.控件 is 控件.PasswordBox)
             {
                 Label label = new()
                 {
@@ -447,7 +447,7 @@ namespace DORVOLIO.Winforms
                 tt.SetToolTip(ctrl, item.DisplayName + "\r\n" + item.Description);
                 ctrl.绑定设置项(item.Name, propertyName绑定.Text, ds);
             }
-            else if (item.控件 is 控件.Decimal or 控件.Integer)
+            else if (item.控件 is 控件.NumberBox or 控件.NumberBox0)
             {
                 Label label = new()
                 {
@@ -475,7 +475,7 @@ namespace DORVOLIO.Winforms
                     Left = ColTop + topX * ColWidth + (newLine ? 0 : twoLineTextBoxWidth),
                     Text = item.DisplayName,
                     AutoSize = false,
-                    DecimalPlaces = item.控件 is 控件.Decimal ? 2 : 0,
+                    DecimalPlaces = item.控件 is 控件.NumberBox ? 2 : 0,
                     Maximum = item.MaxLength == 0 ? 1000000 : item.MaxLength,
                     Height = itemH,
                     TextAlign = HorizontalAlignment.Center
@@ -487,7 +487,7 @@ namespace DORVOLIO.Winforms
                 }
                 ctrl.绑定设置项(item.Name, propertyName绑定.Value, ds);
             }
-            else if (item.控件 is 控件.SeparatorLabel)//标签
+            else if (item.控件 is 控件.Label)//标签
             {
                 // A separator always restarts at row 1. It moves to a new column only when the
                 // cursor is not already in the first one.

@@ -1,4 +1,4 @@
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using MiniExcelLibs.Attributes;
 using System.ComponentModel;
 using Microsoft.Extensions.Logging;

@@ -10,6 +10,7 @@ using System.Runtime.InteropServices;
 using System.Threading.Tasks;
 using System.Windows.Forms;
 using DORVOLIO.Models.Entity;
+using DORVOLIO.win;
 using GalaSoft.MvvmLight.Messaging;
 using Rookie.Component;
 using FreeSqlGlobalExtensions = global::FreeSqlGlobalExtensions;

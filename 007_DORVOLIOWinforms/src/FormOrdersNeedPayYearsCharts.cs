@@ -1,3 +1,9 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Drawing;
+using System.Windows.Forms;
+using System.Threading.Tasks;
 using DORVOLIO.Data;
 using DORVOLIO.Models;
 using DORVOLIO.Models.Dto;

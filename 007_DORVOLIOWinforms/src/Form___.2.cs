@@ -8,7 +8,7 @@ using Microsoft.Extensions.DependencyInjection;
 using DORVOLIO.Services;
 using DORVOLIO.Models;
 using DORVOLIO.Models.Dto;
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using DORVOLIO.Models.Entity;
 
 namespace DORVOLIO.Winforms

@@ -1,4 +1,4 @@
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using DORVOLIO.Models;
 using DORVOLIO.Services;
 using BootstrapBlazor.Components;

@@ -1,3 +1,7 @@
+using System;
+using System.Linq;
+using System.Drawing;
+using System.Threading.Tasks;
 using System.Collections.Generic;
 using System.Windows.Forms;
 

@@ -6,7 +6,7 @@ using System.Threading.Tasks;
 using System.Windows.Forms;
 
 using DORVOLIO.Connector;
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using DORVOLIO.Extensions;
 using DORVOLIO.i18n;
 using DORVOLIO.Services;

@@ -1,4 +1,4 @@
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using DORVOLIO.Extensions;
 using DORVOLIO.i18n;
 using BootstrapBlazor.Components;
