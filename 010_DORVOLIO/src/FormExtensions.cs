@@ -1,3 +1,4 @@
+using System;
 using System.Collections.Generic;
 using System.Diagnostics;
 using System.Drawing;
@@ -150,6 +151,14 @@ public static class FormExtensions
         // The entry is tagged when it is the form's current screen and when it is the primary.
         return $@"{screen.DeviceName}{(currentScreenName == screen.DeviceName ? "(当前)" : "")}{(screen.Primary ? "(主屏)" : "")},WorkingArea:{screen.WorkingArea},Bounds:{screen.Bounds},BitsPerPixel:{screen.BitsPerPixel}";
     }
+
+    /// <summary>
+    /// 动态附加多语言菜单: the language menu of i18nExtensions, in the form the program calls it. The translation
+    /// switches (翻译dgv, checktitle, 翻译dgvAll) are the caller's: its MenuChangeLanguage callback applies them.
+    /// </summary>
+    public static void 动态附加多语言菜单(this Form formA, MenuStrip MenuStrip1, BindingNavigator MenuStrip2,
+        bool 翻译dgv, bool checktitle, bool 翻译dgvAll, Func<string, bool> MenuChangeLanguage)
+        => formA.动态附加多语言菜单(MenuStrip1, MenuStrip2, null, MenuChangeLanguage);
 
     #region toast
 
