@@ -115,6 +115,16 @@ public sealed partial class TSqlEngine
     {
         st = Trim(st);
         if (st.Count == 0) return;
+        // a statement that names another catalog ([shop]..T, shop.dbo.T) runs in that catalog
+        for (int i = 0; i + 2 < st.Count && !_inTransaction; i++)
+            if (st[i].Kind is K.Word or K.Ident && st[i + 1].Text == "." && (st[i + 2].Text == "." || st[i + 2].Up == "DBO")
+                && st[i].Up != "DBO" && !string.Equals(st[i].Value, Database, StringComparison.OrdinalIgnoreCase))
+            {
+                string home = Database;
+                Open(st[i].Value);
+                try { RunStatement(st, results); } finally { Open(home); }
+                return;
+            }
         string w0 = st[0].Up, w1 = Word(st, 1);
         switch (w0)
         {
