@@ -15,10 +15,10 @@ namespace DORVOLIO.Salvador
     public static class SalvadorUltis
     {
         /// <summary>
-        /// Resolved once when the class is first used. FindSystemTimeZoneById throws if the host
-        /// has no zone with this Windows id, which makes every member of the class unusable.
+        /// Resolved once when the class is first used: the zone of the Windows id, or of the IANA id
+        /// on other hosts, or a fixed UTC-6 (El Salvador keeps no summer time) when the host has neither.
         /// </summary>
-        public static TimeZoneInfo SalvadorTimeZone = TimeZoneInfo.FindSystemTimeZoneById("Central America Standard Time");
+        public static TimeZoneInfo SalvadorTimeZone = TimeZoneInfo.GetSystemTimeZones().FirstOrDefault(z => z.Id == "Central America Standard Time" || z.Id == "America/El_Salvador") ?? TimeZoneInfo.CreateCustomTimeZone("America/El_Salvador", TimeSpan.FromHours(-6), "El Salvador", "El Salvador");
 
         /// <summary>
         /// Converts from the machine's local clock, so the result is correct whatever zone the

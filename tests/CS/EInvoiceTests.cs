@@ -1,0 +1,28 @@
+using DORVOLIO.Salvador;
+using Xunit;
+
+public class EInvoiceTests
+{
+    [Fact]
+    public void SalvadorRequestCarriesCodesTaxAndAmountInWords()
+    {
+        var request = new AltaFacturaRequest
+        {
+            identificacion = new AltaFacturaRequest.IdentificacionFactura { DTEType = enumSalvadorDTEType.D01_FC_Factura, AmbienteType = enumAmbiente.Pruebas },
+            resumen = new AltaFacturaRequest.Resumen
+            {
+                subTotal = 1250.75m,
+                tributos = new System.Collections.Generic.List<AltaFacturaRequest.Tributo> { new AltaFacturaRequest.Tributo { valor = 13m } },
+            },
+        };
+
+        var json = System.Text.Json.JsonSerializer.Serialize(request, DORVOLIO.Verifac.Utils.Options);
+
+        Assert.Contains("\"tipoDte\": \"01\"", json);
+        Assert.Contains("\"ambiente\": \"00\"", json);
+        Assert.Contains("\"codigo\": \"20\"", json);
+        Assert.Contains("\"descripcion\": \"Impuesto al Valor Agregado 13%\"", json);
+        Assert.Equal("MIL DOSCIENTOS CINCUENTA DOLARES CON 75/100", request.resumen.totalLetras);
+        Assert.Equal(1, request.identificacion.version);
+    }
+}
