@@ -3,6 +3,9 @@ using App.Extensions;
 using App.Models;
 using App.vb;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
+using DORVOLIO.Services;
 using System.Data;
 using System.Data.SqlClient;
 

@@ -1,5 +1,7 @@
 using App.Models;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
 using System.Collections.Generic;
 using System.Data;
 using App.vb;

@@ -1,6 +1,8 @@
 using App.vb;
 using App.Models;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
 using System.Collections.Generic;
 using System.Data;
 using App.Extensions;

@@ -1,6 +1,8 @@
 using App.Extensions;
 using App.Models;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
 using System.Collections.Generic;
 using System.Data;
 

@@ -1,5 +1,6 @@
 using DORVOLIO.vb;
 using System;
+using App.Services;
 using System.Collections.Generic;
 using System.Data;
 using System.Data.SqlClient;
@@ -461,7 +462,7 @@ ORDER BY DATALENGTH(Products.BarCode),Products.BarCode", 可编辑, New_OrderID,
             return dt;
         }
 
-        public static OrderXamarin 新建单据(POSLogService _log , ReportService _reportService)
+        public static OrderXamarin 新建单据(POSLogService _log , 报表 _reportService)
         {
                 _log.sale(0, "   {Button新建单据.Click}");
                 var O = new OrdersOld(_log, _reportService);
