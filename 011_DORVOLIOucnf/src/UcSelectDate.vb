@@ -40,6 +40,38 @@ Public Class UcSelectDate
 
     Public 查询条件 As Object
 
+    ' The names the hosts use for the bar's controls.
+    Public ReadOnly Property btnSearch As Button
+        Get
+            Return DatebtnSearch
+        End Get
+    End Property
+    Public ReadOnly Property btnExportExcel As Button
+        Get
+            Return DatebtnExportExcel
+        End Get
+    End Property
+    Public ReadOnly Property ComboBox1 As ComboBox
+        Get
+            Return DateComboBox1
+        End Get
+    End Property
+    Public ReadOnly Property ComboBox2 As ComboBox
+        Get
+            Return DateComboBox2
+        End Get
+    End Property
+    Public ReadOnly Property CheckBox1 As CheckBox
+        Get
+            Return DateCheckBox1
+        End Get
+    End Property
+    Public ReadOnly Property ComboBoxMes As ComboBox
+        Get
+            Return DateComboBoxMes
+        End Get
+    End Property
+
     Public Sub New()
         ' 此调用是设计器所必需的。
         InitializeComponent()

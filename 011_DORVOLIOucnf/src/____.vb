@@ -1,4 +1,4 @@
-Module 全局调试
+Public Module 全局调试
 
     ''' <summary>
     ''' Off by default; Log writes nothing until this is set.
@@ -8,7 +8,7 @@ Module 全局调试
     ''' <summary>
     ''' 日志输出
     ''' </summary>
-    Friend Sub Log(LogStr As String, Optional tag1 As String = "")
+    Public Sub Log(LogStr As String, Optional tag1 As String = "", Optional 级别 As Integer = 0)
         If ConsoleWriteLine Then
             ' Debug.WriteLine is compiled out of builds without DEBUG.
             Debug.WriteLine($"时间 {Date.Now} :  {LogStr}  , Tag {tag1} ")
