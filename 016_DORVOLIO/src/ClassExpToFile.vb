@@ -26,6 +26,43 @@ Public Class ClassExpToFile
     Public Shared AutoExpXLSFilename As String = ""
 
     ''' <summary>
+    ''' The program's service container, set by the program at its start; the calls below that
+    ''' take no ServiceProvider use it.
+    ''' </summary>
+    Public Shared Property ServiceProvider As ServiceProvider
+
+    ''' <summary>
+    ''' ExpExcel in the form the program calls it: the file name in fifth place, then the minimum
+    ''' row count, two flags it no longer reads, the two silent modes, a text it no longer reads
+    ''' and the footer grid.
+    ''' </summary>
+    Public Shared Function ExpExcel(exportToXlsxformat As Boolean, AddSimploFront As Boolean, Optional subDir As String = Nothing, Optional dgv As DataGridView = Nothing, Optional ByVal fileName As String = "", Optional ByVal miniRow As Integer = 1, Optional unused1 As Boolean = False, Optional unused2 As Boolean = False, Optional ByVal slient As Boolean = False, Optional slient2 As Boolean = False, Optional unused3 As String = "", Optional dgvFoot As DataGridView = Nothing) As String
+        Return ExpExcel(exportToXlsxformat, AddSimploFront, If(subDir = "", Nothing, subDir), dgv, ServiceProvider, fileName, miniRow, slient, slient2, dgvFoot)
+    End Function
+
+    ''' <summary>ExpExceljx in the form the program calls it, with the program's services.</summary>
+    Public Shared Sub ExpExceljx(DataGridViewEXP As DataGridView, Optional ByVal FileName As String = "", Optional ByVal miniRow As Integer = 1, Optional ByVal slient As Boolean = False, Optional slient2 As Boolean = False)
+        ExpExceljx(DataGridViewEXP, ServiceProvider, FileName, miniRow, slient, slient2)
+    End Sub
+
+    ''' <summary>
+    ''' Saves a query's rows as FileName with its extension replaced: .csv when 是CSV, else .xlsx.
+    ''' </summary>
+    Public Shared Sub Sql2csv(ByVal queryString As String, ByVal ConnectionString As String, ByVal FileName As String, 是CSV As Boolean, Optional AddSimploFront As Boolean = False)
+        SqlSaveAs(queryString, ConnectionString, Path.Combine(Path.GetDirectoryName(FileName), Path.GetFileNameWithoutExtension(FileName)), ServiceProvider, If(是CSV, ExcelType.CSV, ExcelType.XLSX))
+    End Sub
+
+    ''' <summary>
+    ''' The Italian e-invoice of an order in the form the program calls it: the company's data as
+    ''' twelve texts in ClientInfo's order (name, tax no., tax attribute, address, postcode, city,
+    ''' region, country, PEC, e-mail, transmitter code, second tax no.).
+    ''' </summary>
+    Public Shared Function 意大利导出XML(OrderID As String, ConnectionString As String, MyTaxCalcForce2Dits As Boolean, 公司信息 As String()) As String
+        Dim c As New Italia.ClientInfo With {.CompanyName = 公司信息(0), .TaxNo = 公司信息(1), .TaxNumberAtt = 公司信息(2), .Adress = 公司信息(3), .PostalCode = 公司信息(4), .City = 公司信息(5), .Region = 公司信息(6), .Country = 公司信息(7), .MyPEC = 公司信息(8), .MyEmail = 公司信息(9), .MyIdCodice = 公司信息(10), .TaxNo2 = 公司信息(11)}
+        Return 意大利电子发票导出XML(CInt(OrderID), ConnectionString, c, ServiceProvider, My.Computer.Name)
+    End Function
+
+    ''' <summary>
     ''' Builds a path under AfterCheckoutExportPath. When that setting is blank it is set to
     ''' Desktop\EXP_PDF. The optional subPath, subDir and subDir2 are nested in that order.
     ''' </summary>

@@ -2,6 +2,35 @@ Imports System.Text
 Imports DORVOLIO.Services
 
 Public Class Class_ESC_POS
+    Inherits Printer_ESC_POS
+
+    ''' <summary>The ticket printer the program prints to (a share, an address with an optional :port, or a port name).</summary>
+    Public Shared CFG_PrinterED As String = ""
+
+    Public Const GENERIC_READ As UInteger = &H80000000UI
+    Public Const GENERIC_WRITE As UInteger = &H40000000UI
+    Public Const OPEN_EXISTING As Integer = 3
+
+    Public Declare Unicode Function CreateFileW Lib "kernel32" (lpFileName As String, dwDesiredAccess As UInteger, dwShareMode As Integer, lpSecurityAttributes As IntPtr, dwCreationDisposition As Integer, dwFlagsAndAttributes As Integer, hTemplateFile As IntPtr) As Microsoft.Win32.SafeHandles.SafeFileHandle
+    Public Declare Unicode Function CreateFileW Lib "kernel32" (lpFileName As String, dwDesiredAccess As UInteger, dwShareMode As Integer, lpSecurityAttributes As Integer, dwCreationDisposition As Integer, dwFlagsAndAttributes As Integer, hTemplateFile As Integer) As Microsoft.Win32.SafeHandles.SafeFileHandle
+
+    ''' <summary>
+    ''' The device path of the USB printer whose hardware id ("USB\VID_…&amp;PID_…") is given, read
+    ''' from the USB printing interface class of the registry; the id itself when none is found.
+    ''' </summary>
+    Public Shared Function ReadPrnGUIDKey(ByVal usbId As String) As String
+        Try
+            Dim key = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\DeviceClasses\{28d78fad-5a12-11d1-ae5b-0000f803a8c2}")
+            If key IsNot Nothing Then
+                Dim vid As String = usbId.ToUpper().Replace("\", "#")
+                For Each name In key.GetSubKeyNames()
+                    If name.ToUpper().Contains(vid) Then Return name.Replace("##?#", "\\?\")
+                Next
+            End If
+        Catch ex As Exception
+        End Try
+        Return usbId
+    End Function
 
     Shared Function MsgBoxDS(ByVal InfoChn As String, Optional ByVal Infotitle As String = "系统提示") As Integer
         Return MsgBox(InfoChn, vbOKOnly, Infotitle)

@@ -73,6 +73,14 @@ Public Class Sysinfo
         End Set
     End Property
 
+    ''' <summary>
+    ''' Reads the diagnostic information again (see GetSystemInfo), as the program does when it
+    ''' loads its settings.
+    ''' </summary>
+    Public Shared Function Sysinfo() As String
+        Return GetSystemInfo()
+    End Function
+
     Public Shared Function GetSystemInfo(Optional ByVal checkFile As Boolean = False, Optional ByVal macid As String = Nothing) As String
         Dim strsqlite As String = "SQLite:"
         Dim urlzip As String = "ZIP:"

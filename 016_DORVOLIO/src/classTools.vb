@@ -273,7 +273,7 @@ Public Class ClassTools
     End Function
     Shared Sub SevenZip(ByVal ZipFileName As String,
                             ByVal ZipSourcePath As String,
-                            ByVal ZipPassWord As String)
+                            Optional ByVal ZipPassWord As String = "")
         Dim FileName As String
         Dim Arguments As String
         Dim MyProcess As New Process
@@ -385,7 +385,7 @@ Public Class ClassTools
     End Sub
     Shared Async Function DownFileAsync(URL As String, Filename As String, Optional Prog As ToolStripProgressBar = Nothing, Optional Txt As ToolStripLabel = Nothing) As Task
         If Prog IsNot Nothing Then Prog.Visible = True
-        Await New Winforms.DownFileExtensions() With {.OnStatus = Function(args) As Task
+        Await New DownFileExtensions() With {.OnStatus = Function(args) As Task
                                                                       If Prog IsNot Nothing Then
                                                                           Prog.Visible = Not args.Finish
                                                                           Prog.Maximum = args.TotalBytes
@@ -408,7 +408,7 @@ Public Class ClassTools
             Process.Start(FileB)
         Else
             Try
-                Await New Winforms.DownFileExtensions() With {.OnStatus = Function(args) As Task
+                Await New DownFileExtensions() With {.OnStatus = Function(args) As Task
                                                                               Prog.Visible = Not args.Finish
                                                                               Prog.Maximum = args.TotalBytes
                                                                               Prog.Value = args.TotalDownloadedByte

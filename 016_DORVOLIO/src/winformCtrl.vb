@@ -128,6 +128,22 @@ Public Class winformCtrl
 
     End Sub
 
+    ''' <summary>
+    ''' Lays out a grid for display: hidden, shown ("name|width"), number and extra columns,
+    ''' sorting, sizing and selection; see FormExtensions.GenDgv, which does the work.
+    ''' </summary>
+    Public Shared Function MethodTransGridViewTitle(GridViewA As DataGridView, Optional HideColumn As String() = Nothing, Optional ShowColumn As String() = Nothing, Optional NumberColumn As String() = Nothing, Optional AdditionalColumn As String() = Nothing, Optional FormatNumber As Integer = 2, Optional SortMode As DataGridViewColumnSortMode? = Nothing, Optional ReadOnlyColumn As String() = Nothing, Optional FrozenColumn As String() = Nothing, Optional Language As String = "", Optional AutoSizeColumnMode As DataGridViewAutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None, Optional taxlist As Object = Nothing, Optional dpirate As Double = 1, Optional BigFontColumn As String() = Nothing, Optional ShowColumns As Object = Nothing, Optional RowHeight As Integer = 0, Optional ShowNO As Boolean = False, Optional StyleColumn As String() = Nothing, Optional SelectionMode As DataGridViewSelectionMode = DataGridViewSelectionMode.FullRowSelect, Optional IsReadOnly As Boolean = True, Optional AllowUserToAddRows As Boolean = False) As DataGridView
+        Return DataGridViewExtensions.MethodTransGridViewTitle(GridViewA, HideColumn, ShowColumn, NumberColumn, AdditionalColumn, FormatNumber, SortMode, ReadOnlyColumn, FrozenColumn, Language, AutoSizeColumnMode, taxlist, dpirate, BigFontColumn, ShowColumns, RowHeight, ShowNO, StyleColumn, SelectionMode, IsReadOnly, AllowUserToAddRows)
+    End Function
+
+    ''' <summary>
+    ''' Translates a form or panel and its controls (i18nExtensions.TransTitleForeachPanelControls);
+    ''' checktitleForce translates the title as checktitle does.
+    ''' </summary>
+    Public Shared Sub TransTitleForeachPanelControls(Controls1 As Control, Optional Language As String = "", Optional resources As ComponentResourceManager = Nothing, Optional checktitle As Boolean = True, Optional TransDgv As Boolean = True, Optional TransDgvHideCols As Boolean = False, Optional checktitleForce As Boolean = False)
+        i18nExtensions.TransTitleForeachPanelControls(Controls1, Language, resources, checktitle OrElse checktitleForce, TransDgv, TransDgvHideCols)
+    End Sub
+
     '通用和界面相关的修改函数
     Public Shared Sub 改UI(ByVal ctrl As Control, ByVal ctrlchilden As Object, ByVal 属性 As Object, ByVal 值 As Object)
         ' Invoke runs the change on the control's UI thread and blocks until it completes. ctrl
