@@ -105,10 +105,10 @@ Public Class FormDI
         End With
 
 
-        DataGridViewExtensions.DGV点击排序(Me.dgv商品, DataGridViewColumnSortMode.Programmatic)
+        DataGridViewCellExtensions.DGV点击排序(Me.dgv商品, DataGridViewColumnSortMode.Programmatic)
 
 
-        DataGridViewExtensions.DGV点击排序Handler(Me.dgv商品,
+        DataGridViewCellExtensions.DGV点击排序Handler(Me.dgv商品,
             Sub(columnBindingName As String, sortMode As String, dgv As DataGridView)
                 ' A sortMode of "asc" sorts ascending and any other value sorts descending. The
                 ' sorted result replaces the grid's DataSource that was set by the binding above.

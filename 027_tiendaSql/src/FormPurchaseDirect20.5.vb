@@ -259,7 +259,7 @@ Partial Public Class FormPurchaseDirect20
 
             ' Runs on a background thread. It returns when the search grid is empty or its first
             ' row has no ProductID.
-            If dgv商品查找.Rows.Count = 0 OrElse DORVOLIO.DataGridViewExtensions.IsNull(dgv商品查找.Rows(0).Cells("ProductID")) Then Exit Sub
+            If dgv商品查找.Rows.Count = 0 OrElse DORVOLIO.DataGridViewCellExtensions.IsNull(dgv商品查找.Rows(0).Cells("ProductID")) Then Exit Sub
             If Me.dgv商品查找.InvokeRequired Then
                 Dim d As New DelegateProductSearchClick(AddressOf LoadColumnPuTotal)
                 Me.Invoke(d, New Object() {})
