@@ -44,7 +44,7 @@ Public Class FormCategoriesEdit
                                           ' single "name" column.
                                           Me.dgv父类.Rows.Add({a})
                                       End Sub)
-        DORVOLIO.winformCtrl.翻译DGV(Me.dgv父类, False)
+        DORVOLIO.i18nExtensions.翻译DGV(Me.dgv父类, False)
 
     End Sub
 
