@@ -77,7 +77,7 @@ Friend Class App
         LogManager.LoadConfiguration("nlog.config")
         services.AddDorvolioServices(New DORVOLIOServiceCollectionExtensions.DorvolioServicesExtensions With {
             .Configuration = _config,
-            .RedisServer = "redis.example:6379,password=REDIS_PASSWORD,poolsize=50,ssl=false,writeBuffer=10240"
+            .RedisServer = _config("RedisServer")
         })
 
         ' Transient registration means every resolve creates a new instance, so each ShowForm call
