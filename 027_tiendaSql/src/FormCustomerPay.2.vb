@@ -8,7 +8,6 @@ Imports System.Text.Json
 Imports DORVOLIO.Api.CVS
 Imports DORVOLIO.Services
 Imports Microsoft.Extensions.DependencyInjection
-Imports KeyEventHandler = System.Windows.Forms.KeyEventHandler
 Imports DORVOLIO.SocketClient
 
 Namespace tienda_Sql

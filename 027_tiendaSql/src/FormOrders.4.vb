@@ -19,7 +19,6 @@ Partial Public Class FormOrders
     Inherits System.Windows.Forms.Form
 
 #Region "service$实例 extend"
-    Private Property _销售 As 销售
 
     Friend Function 退款到预付费(Optional pay_info As Pay_Information = Nothing) As Boolean
 

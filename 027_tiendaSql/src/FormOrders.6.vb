@@ -15,7 +15,6 @@ Namespace tienda_Sql
 Partial Public Class FormOrders
     Inherits Form
 
-    Private Property _销售 As 销售
 
 #Region "0xy 保存订单详单"
 

@@ -32,7 +32,6 @@ Partial Public Class FormPurchaseDirect20
     Friend DialogResult1 As String
     Friend pid As String
     Private step1 As Integer
-    Dim stop1 As Boolean
     ''' <summary>
     ''' Each field holds one thread reference. Assigning a new Thread to it does not stop or join
     ''' the thread it held before.
@@ -48,9 +47,6 @@ Partial Public Class FormPurchaseDirect20
     Private AddProduct_UnitPrice3 As Double
     Private AddProduct_UnitPrice4 As Double
     Private AddProduct_Iva As Double
-    Private AddProduct_Pwidth As Double
-    Private AddProduct_Pheight As Double
-    Private AddProduct_Pweight As Double
     ''' <summary>
     ''' The counters start at 0 with the form and are never reset on their own. Each run must clear
     ''' them itself.
