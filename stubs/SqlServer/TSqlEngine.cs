@@ -36,7 +36,7 @@ public sealed partial class TSqlEngine
 
     void Open(string database)
     {
-        var name = Path.GetFileNameWithoutExtension(database.Trim());
+        var name = Path.GetFileNameWithoutExtension(database.Trim().Split('\\', '/').Last());
         foreach (var c in Path.GetInvalidFileNameChars()) name = name.Replace(c, '_');
         _file = Path.Combine(Program.DataFolder, name + ".db");
         _db?.Dispose();
@@ -46,10 +46,10 @@ public sealed partial class TSqlEngine
         RegisterFunctions();
         Run("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=30000;");
         Run(@"CREATE TEMP VIEW sysobjects AS SELECT name, rowid AS id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS xtype,
-                CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS type, 0 AS uid FROM main.sqlite_master;
+                CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS type, 0 AS uid FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW syscolumns AS SELECT m.rowid AS id, p.name AS name, p.cid + 1 AS colid, 0 AS cdefault FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
-              CREATE TEMP VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'K' END AS type, 1 AS schema_id FROM main.sqlite_master;
-              CREATE TEMP VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table';
+              CREATE TEMP VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'K' END AS type, 1 AS schema_id FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
+              CREATE TEMP VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW sys_columns AS SELECT m.rowid AS object_id, p.name AS name, p.cid + 1 AS column_id, p.type AS type_name, 1 - p.""notnull"" AS is_nullable FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
               CREATE TEMP VIEW information_schema_tables AS SELECT '" + name.Replace("'", "''") + @"' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW information_schema_columns AS SELECT 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, lower(p.type) AS DATA_TYPE, CASE p.""notnull"" WHEN 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');");
@@ -86,7 +86,8 @@ public sealed partial class TSqlEngine
     {
         string m = e.Message, x;
         if ((x = After(m, "no such table: ")) != null) return new SqlError(208, $"Invalid object name '{x}'.");
-        if ((x = After(m, "no such column: ")) != null) return new SqlError(207, $"Invalid column name '{x}'.");
+        if ((x = After(m, "no such column: ")) != null || (x = After(m, "has no column named ")) != null) return new SqlError(207, $"Invalid column name '{x}'.");
+        if (m.Contains("Conversion failed")) return new SqlError(241, "Conversion failed when converting date and/or time from character string.");
         if ((x = After(m, "NOT NULL constraint failed: ")) != null) return new SqlError(515, $"Cannot insert the value NULL into column '{x}'; column does not allow nulls. INSERT fails.");
         if ((x = After(m, "UNIQUE constraint failed: ")) != null) return new SqlError(2627, $"Violation of PRIMARY KEY constraint. Cannot insert duplicate key ({x}).");
         if (m.Contains("already exists")) return new SqlError(2714, $"There is already an object with that name in the database. ({m})");
@@ -135,11 +136,20 @@ public sealed partial class TSqlEngine
             case "COMMIT": Commit(); return;
             case "ROLLBACK": Rollback(); return;
             case "USE": Open(Sig(st, 1).Value); DatabaseChanged = true; return;
-            case "EXEC": case "EXECUTE": throw new SqlError(2812, $"Could not find stored procedure '{Sig(st, 1).Value}'.");
+            case "EXEC": case "EXECUTE":
+                if (w1 == "SP_RENAME") // sp_rename 'table', 'new' or 'table.column', 'new', 'COLUMN'
+                {
+                    var names = st.Where(x => x.Kind == K.Str).Select(x => x.Value).ToList();
+                    var old = names[0].Split('.').Select(Unquote).ToList();
+                    Exec(old.Count > 1 ? $"ALTER TABLE \"{old[^2]}\" RENAME COLUMN \"{old[^1]}\" TO \"{names[1]}\"" : $"ALTER TABLE \"{old[0]}\" RENAME TO \"{names[1]}\"", results, 0);
+                    return;
+                }
+                throw new SqlError(2812, $"Could not find stored procedure '{Sig(st, 1).Value}'.");
             case "TRUNCATE": Exec(Rewrite(Concat(new[] { new Tok(K.Word, "DELETE"), new Tok(K.WS, " "), new Tok(K.Word, "FROM") }, st.Skip(3))), results, 0xC4); return;
             case "CREATE":
                 if (w1 == "DATABASE") { new TSqlEngine(Sig(st, 2).Value)._db.Dispose(); return; }
                 if (w1 == "TABLE") { CreateTable(st, results); return; }
+                if (w1 == "STATISTICS") return;
                 if (w1 == "PROCEDURE" || w1 == "PROC" || w1 == "FUNCTION" || w1 == "TRIGGER")
                     throw new SqlError(50000, "CREATE " + w1 + " is not supported by the stand-in.");
                 Exec(Rewrite(StripIndexOptions(st)), results, 0);
@@ -150,10 +160,27 @@ public sealed partial class TSqlEngine
             case "SELECT":
                 int at = NextSig(st, 1);
                 if (at < st.Count && st[at].Kind == K.Var && NextSig(st, at + 1) < st.Count && st[NextSig(st, at + 1)].Text == "=") { SelectAssign(st); return; }
+                int into = IndexOfTopWord(st, "INTO", 1);
+                if (into > 0) // SELECT ... INTO t FROM ... makes the table
+                {
+                    int name = NextSig(st, into + 1);
+                    var select = st.Take(into).Concat(st.Skip(name + 1)).ToList();
+                    Exec($"CREATE TABLE \"{st[name].Value}\" AS " + Rewrite(select), results, 0);
+                    return;
+                }
                 Exec(Rewrite(st), results, 0xC1);
                 return;
             case "INSERT": Exec(Rewrite(st), results, 0xC3); return;
-            case "UPDATE": Exec(Rewrite(st), results, 0xC5); return;
+            case "UPDATE":
+                int fromAt = IndexOfTopWord(st, "FROM", 1), whereAt = IndexOfTopWord(st, "WHERE", 1);
+                if (fromAt > 0 && (whereAt < 0 || whereAt > fromAt))
+                {
+                    var source = st.Skip(fromAt + 1).Take((whereAt < 0 ? st.Count : whereAt) - fromAt - 1).Where(x => x.Kind != K.WS).ToList();
+                    if (source.Count == 1 && source[0].Value.Equals(Sig(st, 1).Value, StringComparison.OrdinalIgnoreCase))
+                        st = st.Take(fromAt).Concat(whereAt < 0 ? new Tok[0] : st.Skip(whereAt)).ToList(); // T-SQL's UPDATE t ... FROM t
+                }
+                Exec(Rewrite(st), results, 0xC5);
+                return;
             case "DELETE": Exec(Rewrite(st), results, 0xC4); return;
             default: Exec(Rewrite(st), results, 0); return;
         }
@@ -176,7 +203,9 @@ public sealed partial class TSqlEngine
                 string decl = null;
                 try { decl = reader.GetDataTypeName(i); } catch (Exception) { }
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
-                r.Columns.Add(new Column { Name = reader.GetName(i), DeclType = decl });
+                string name = reader.GetName(i);
+                if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name
+                r.Columns.Add(new Column { Name = name, DeclType = decl });
             }
             while (reader.Read())
             {
@@ -372,7 +401,7 @@ public sealed partial class TSqlEngine
             foreach (var part in SplitTop(st.Skip(verb + 1).ToList(), ","))
             {
                 var d = Trim(part);
-                if (d.Count == 0 || IsConstraint(d)) continue;
+                if (d.Count == 0 || IsConstraint(d) || d[0].Up == "DEFAULT") continue;
                 if (d[0].Up == "COLUMN") d = Trim(d.Skip(1).ToList());
                 Exec($"ALTER TABLE \"{table}\" ADD COLUMN {ColumnDef(d, null, true)}", results, 0);
             }
@@ -391,6 +420,7 @@ public sealed partial class TSqlEngine
         {
             string u = st[i].Up;
             if (u is "CLUSTERED" or "NONCLUSTERED") continue;
+            if (u == "INCLUDE" && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Text == "(") { i = Matching(st, NextSig(st, i + 1)); continue; }
             if (u == "WITH" && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Text == "(") { i = Matching(st, NextSig(st, i + 1)); continue; }
             if ((u == "ON" || u == "TEXTIMAGE_ON") && NextSig(st, i + 1) < st.Count && st[NextSig(st, i + 1)].Up is "[PRIMARY]" or "PRIMARY") { i = NextSig(st, i + 1); continue; }
             r.Add(st[i]);
