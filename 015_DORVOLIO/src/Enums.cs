@@ -70,7 +70,8 @@ namespace DORVOLIO
             none,
             yun,
             zakuii,
-            zakuiii
+            zakuiii,
+            sqlserver,
         }
 
         public enum EnumOfficeDocStatus
@@ -97,7 +98,8 @@ namespace DORVOLIO
             登录后台_仓库,
             登录后台_配送,
             远程查账,
-            远程管理
+            远程管理,
+            OneTime,
         }
 
         public enum Excel导入导出方式
@@ -415,6 +417,8 @@ namespace DORVOLIO
             Client,
             [Description("配货")]
             WMS,
+            Operate,
+            Update,
         }
         public enum MessengerType
         {
@@ -521,7 +525,12 @@ namespace DORVOLIO
             ListBox,
             GroupBox,
             Label,
-            NumberBox0
+            NumberBox0,
+            NumericUpdown,
+            Password,
+            Decimal,
+            Integer,
+            SeparatorLabel,
         }
 
         /// <summary>
@@ -620,7 +629,8 @@ namespace DORVOLIO
             隐藏,
             实验,
             促销,
-            定价策略
+            定价策略,
+            单据打印,
         }
         public enum 进货单状态_进货窗体
         {
@@ -737,7 +747,14 @@ namespace DORVOLIO
             前一张,   //onclick
             后一张,   //onclick
 
-            单行折扣组_DG_ED_CUS验证并使用_行对象 //当前行折扣组使用
+            单行折扣组_DG_ED_CUS验证并使用_行对象, //当前行折扣组使用
+            FocusTopDraw,
+            ShowJson弹窗,
+            刷新折扣组_ED后,
+            已经全部选择,
+            新建点击,
+            虚拟单元格重新计算,
+            计算合计_1BD,
         }
         /// <summary>
         /// Order differs from EnumsSalesRecord: 无授权 is last, so 单据 = 0 and 超级用户 = 4.
@@ -892,11 +909,21 @@ namespace DORVOLIO
         {
             按钮0, 按钮1_OK, 按钮2_Cancel, 按钮3, 按钮4, 取消,
             验证码输入正确,
-            验证码输入错误
+            验证码输入错误,
+            KEY5,
+            KEY6,
+            KEY_FORCE_CLOSE,
+            确定,
+            KEY0 = 按钮0,
+            KEY1_OK = 按钮1_OK,
+            KEY2_CANCEL = 按钮2_Cancel,
+            KEY3 = 按钮3,
+            KEY4 = 按钮4,
         }
         public enum 对齐
         {
-            左, 中, 右, 无
+            左, 中, 右, 无,
+            中间 = 中,
         }
         public enum 刷新合计
         {
@@ -1024,7 +1051,8 @@ namespace DORVOLIO
         /// </summary>
         public enum 附加单据类型
         {
-            无, 运输单, 采购单, 清关单, 路单, 发票, 退单, 作废, POS注销单据, 其他, 抽奖单, 不扣库存
+            无, 运输单, 采购单, 清关单, 路单, 发票, 退单, 作废, POS注销单据, 其他, 抽奖单, 不扣库存,
+            TransportDocs2,
         }
         /// <summary>
         /// 无 = 0 shifts the real types by one against 单据类型2WMS.
@@ -1150,6 +1178,11 @@ namespace DORVOLIO
             cell跳转,
             执行堆栈,
             除错,
+            一般,
+            信息,
+            基础,
+            调试,
+            错误,
         }
         /// <summary>
         /// Output targets numbered 0 to 4 in order.
@@ -1226,6 +1259,7 @@ namespace DORVOLIO
             AppendData,
             EndEdit,
             I,
+            更新,
         }
         public enum 保存类型
         {
@@ -1259,8 +1293,7 @@ namespace DORVOLIO
             CheckState,
             Image,
             SelectedValue,
-
-
+            FilterStock,
         }
         public enum SysLog类型
         {
@@ -1273,7 +1306,8 @@ namespace DORVOLIO
             登录,
             刷卡机,
             Office,
-            备份
+            备份,
+            同步故障,
         }
         public enum 商品多语言分隔方式
         {
@@ -1303,7 +1337,31 @@ namespace DORVOLIO
             销售找钱,
             销售关闭,
             再见,
-            销售删除一行商品信息
+            销售删除一行商品信息,
+            主消息,
+            产品没库存,
+            产品没找到,
+            产品重复,
+            关闭,
+            复位,
+            客显消息OK,
+            总计,
+            找零,
+            显示查找出的商品列表_提示客户选择,
+            没有查到商品_请重试,
+            登陆,
+            登陆OK,
+            登陆false,
+            登陆中,
+            登陆中2,
+            系统消息,
+            附助消息,
+        }
+        /// <summary>
+        /// How Chinese text is filtered out of the A4 order lines (FormOrdersA4_2).
+        /// </summary>
+        public enum 过滤中文类型
+        {
         }
         /// <summary>
         /// 未设置 = -1 keeps the default 0 for 正常. A field never assigned therefore reads as 正常, not
@@ -1312,7 +1370,8 @@ namespace DORVOLIO
         public enum 商品状态
         {
             正常, 预定, 停产, 断货, 状态, 特价, 促销, 热卖, 新品,
-            未设置 = -1
+            未设置 = -1,
+            Normal = 正常,
         }
         public enum VoiceStyle
         {
@@ -1387,7 +1446,8 @@ namespace DORVOLIO
             流水账,
             定时任务,
             货道销售排行, //15
-            全部
+            全部,
+            同步Sage队列任务,
         }
         /// <summary>
         /// These are plain codes, not [Flags]. The combined platforms 7 to 9 are their own values,
@@ -1405,7 +1465,8 @@ namespace DORVOLIO
             WinformWPF = 7,
             WinformBlazor = 8,
             WinformBlazorAPI = 9,
-            WPF_RES = 10
+            WPF_RES = 10,
+            tienda_Sql,
         }
 
         public enum ResLogType
