@@ -1,3 +1,4 @@
+using DORVOLIO.vb;
 using App;
 using App.Extensions;
 using App.Models;

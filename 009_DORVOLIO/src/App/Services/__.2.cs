@@ -1,3 +1,4 @@
+using DORVOLIO.vb;
 using App.Models;
 using System;
 using DORVOLIO;

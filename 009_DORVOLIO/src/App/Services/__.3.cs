@@ -1,3 +1,4 @@
+using DORVOLIO.vb;
 using App.vb;
 using App.Models;
 using System;

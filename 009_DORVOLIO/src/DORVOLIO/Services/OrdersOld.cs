@@ -1,3 +1,4 @@
+using DORVOLIO.vb;
 using App.Services;
 using System;
 using System.Data.SqlClient;
