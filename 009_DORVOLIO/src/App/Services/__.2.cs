@@ -1,5 +1,8 @@
+using DORVOLIO.vb;
 using App.Models;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
 using System.Collections.Generic;
 using System.Data;
 using App.vb;
