@@ -9,7 +9,7 @@ using System.ComponentModel;
 using System.Linq;
 using System.Threading.Tasks;
 using System.Windows.Forms;
-using static DORVOLIO.Winforms.DataGridViewCellExtensions;
+using static DORVOLIO.DataGridViewCellExtensions;
 
 namespace DORVOLIO.Winforms
 {

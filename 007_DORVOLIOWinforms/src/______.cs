@@ -5,6 +5,7 @@ using System.Drawing;
 using System.Windows.Forms;
 using System.Threading.Tasks;
 using GalaSoft.MvvmLight.Messaging;
+using static DORVOLIO.Services.ServiceCollectionExtension;
 
 namespace DORVOLIO.Winforms
 {
