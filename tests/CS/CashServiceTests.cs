@@ -38,6 +38,8 @@ public class CashServiceTests
             foreach (var paid in new[] { 20.0, 5.0, 2.0, 0.5 })
                 Assert.Contains(string.Format("{0:f2} x 1 = {0:f2}", paid), text);
             lock (journal) Assert.Contains(journal, line => line.Trim() == "Tienda Sol");
+            // The operator's return key ends the inventory polling that follows a sale.
+            service.btnReturnDeposit();
         }
         finally
         {
