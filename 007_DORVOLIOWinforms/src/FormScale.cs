@@ -75,11 +75,11 @@ namespace DORVOLIO.Winforms
         private void ScaleService_OnScaleSuccessfulEvent(ScaleService.ScaleResult gramWeight)
         {
             this.GramWeight = gramWeight;
-            this.Text = gramWeight.Status == ScaleService.ScaleStatus.Stable ? "Scale" : $"Scale:{gramWeight.Status}";
+            this.Text = gramWeight.Status == ScaleService.ScaleStatus.稳定 ? "Scale" : $"Scale:{gramWeight.Status}";
             this.labelValue.Text = $"{gramWeight.Weight} {gramWeight.Unit}";
-            this.BackColor = gramWeight.Status == ScaleService.ScaleStatus.Stable ? System.Drawing.Color.LightGreen : System.Drawing.Color.LightPink;
+            this.BackColor = gramWeight.Status == ScaleService.ScaleStatus.稳定 ? System.Drawing.Color.LightGreen : System.Drawing.Color.LightPink;
             // Unstable or zero readings never trigger the automatic send.
-            if (this.Auto == true && gramWeight.Status == ScaleService.ScaleStatus.Stable && gramWeight.Weight > 0)
+            if (this.Auto == true && gramWeight.Status == ScaleService.ScaleStatus.稳定 && gramWeight.Weight > 0)
             {
                 // Turns Auto off first so readings that arrive before the window closes are not
                 // sent again.

@@ -581,7 +581,10 @@ public static class i18nExtensions
         // "$this.Text".
         if (checktitle && Controls1 is Form)
         {//翻译窗口标题
-            翻译替换相应语言标签(Language, Controls1, resources, resources.GetString("$this.Text"), ignoreTags: ignoreTags);
+            // A form with no designer resources has no "$this.Text": its title then has no fallback.
+            string deftext = null;
+            try { deftext = resources.GetString("$this.Text"); } catch (System.Resources.MissingManifestResourceException) { }
+            翻译替换相应语言标签(Language, Controls1, resources, deftext, ignoreTags: ignoreTags);
         }
 
         if (Controls1.ContextMenuStrip != null)
