@@ -70,7 +70,8 @@ namespace DORVOLIO
             none,
             yun,
             zakuii,
-            zakuiii
+            zakuiii,
+            sqlserver
         }
 
         public enum EnumOfficeDocStatus

@@ -1,7 +1,9 @@
+using System;
 using System.Collections.Generic;
 using System.Text;
+using System.Threading.Tasks;
 
-namespace DORVOLIO
+namespace DORVOLIO.Services
 {
     public static class Ultis
     {
@@ -43,6 +45,26 @@ namespace DORVOLIO
         public static void Log(string message)
         {
             System.Diagnostics.Debug.WriteLine(message);
+        }
+
+        /// <summary>
+        /// Runs the call again after an exception, waiting delayMilliseconds between tries; the last try's exception
+        /// is thrown.
+        /// </summary>
+        public static async Task<T> RetryAsync<T>(Func<Task<T>> action, int maxAttempts = 3, int delayMilliseconds = 1000)
+        {
+            for (var attempt = 1; ; attempt++)
+            {
+                try
+                {
+                    return await action();
+                }
+                catch (Exception ex) when (attempt < maxAttempts)
+                {
+                    Log($"重试 {attempt}/{maxAttempts}: {ex.Message}");
+                    await Task.Delay(delayMilliseconds);
+                }
+            }
         }
     }
 }

@@ -15,6 +15,7 @@ using System.IO;
 
 namespace DORVOLIO.Salvador
 {
+    using DORVOLIO.Services;
 
     /// <summary>
     /// Client for the tax gateway. One instance holds one HttpClient, one bearer token and one

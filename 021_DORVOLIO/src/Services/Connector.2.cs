@@ -228,8 +228,8 @@ namespace DORVOLIO.Services
 
              // This value is overwritten on the next line. The effective server is
              // SageServerDebug, then SageServer, then the built-in address.
-             string sageserver =configuration.GetValue("SageServerTest",configuration.GetValue("SageServer", "203.0.113.10,50216"));
-            sageserver = configuration.GetValue("SageServerDebug", configuration.GetValue("SageServer", "203.0.113.10,50216"));
+             string sageserver =configuration.GetValue("SageServerTest",configuration.GetValue("SageServer", 主机("203.0.113.10") + ",50216"));
+            sageserver = configuration.GetValue("SageServerDebug", configuration.GetValue("SageServer", 主机("203.0.113.10") + ",50216"));
             int poolsize = 1;
             // Min pool size 1 keeps one connection open; a connection lifetime of 15 seconds makes
             // pooled connections be replaced often.
@@ -284,7 +284,7 @@ namespace DORVOLIO.Services
 
         public IFreeSql 初始化vpc3330TestDB()
         {
-            string connectionString = "data source=testdb-host.example;port=3306;user id=testdb;password=YOUR_PASSWORD;initial catalog=testdb;charset=utf8;sslmode=none;max pool size=2"; 
+            string connectionString = $"data source={主机("testdb-host.example")};port=3306;user id=testdb;password=YOUR_PASSWORD;initial catalog=testdb;charset=utf8;sslmode=none;max pool size=2"; 
 
             var fsqlsage = new FreeSqlBuilder()
                         .UseConnectionString(DataType.MySql, connectionString)
@@ -335,7 +335,7 @@ namespace DORVOLIO.Services
 
         public IFreeSql 初始化vpc3330Britelix()
         {
-            string connectionString = Britelix.Con.BritelixCon("app1.example","britelix","britelix", "YOUR_PASSWORD");
+            string connectionString = Britelix.Res.BritelixCon(主机("app1.example"),"britelix","britelix", "YOUR_PASSWORD");
                
 
             var fsqlsage = new FreeSqlBuilder()
@@ -382,7 +382,7 @@ namespace DORVOLIO.Services
 
         public IFreeSql 初始化vpc3330DalsaVex()
         {
-            string connectionString = Britelix.Con.BritelixCon("app1.example", "dalsavextaurant", "dalsavextodbc", "YOUR_PASSWORD");
+            string connectionString = Britelix.Res.BritelixCon(主机("app1.example"), "dalsavextaurant", "dalsavextodbc", "YOUR_PASSWORD");
 
 
             var fsqlsage = new FreeSqlBuilder()
@@ -427,9 +427,9 @@ namespace DORVOLIO.Services
 
         #region Bohao产品客户
 
-        public List<Cliente> BritelixClient
+        public List<cliente> BritelixClient
         {
-            get => ib连接vpc3330Britelix().Select<Cliente>().ToList() as List<Cliente>;
+            get => ib连接vpc3330Britelix().Select<cliente>().ToList() as List<cliente>;
         }
 
 

@@ -43,6 +43,7 @@ namespace DORVOLIO.Services
             this.logger = logger;
             this.connectorErrHadle = connectorErrHadle;
             this.configuration = configuration;
+            主机设置 = configuration;
         }
 
         public static string PP2011
@@ -124,7 +125,7 @@ namespace DORVOLIO.Services
                 }
                 else if (isPgsql || dbname.StartsWith("pgsql:"))
                 {
-                    var pgstr = 连接字串 ?? $"Host=app1.example;Port=5432;Username=sa;Password={PP2011}; Database={dbname.Replace("pgsql:", "")};Pooling=true;Minimum Pool Size=1";
+                    var pgstr = 连接字串 ?? $"Host={主机("app1.example")};Port=5432;Username=sa;Password={PP2011}; Database={dbname.Replace("pgsql:", "")};Pooling=true;Minimum Pool Size=1";
                     build.UseConnectionString(FreeSql.DataType.PostgreSQL, pgstr).UseNameConvert(FreeSql.Internal.NameConvertType.ToLower);
                     连接类型 = "pgsql";
                 }
@@ -249,7 +250,7 @@ namespace DORVOLIO.Services
             {
                 var dns = dbname.Split(',');
                 //DNS查询 能处理数据库的IP
-                var dns_sever = DownloadString("https://dvr.example/sql/?user=" + dns[0]);
+                var dns_sever = DownloadString($"https://{主机("dvr.example")}/sql/?user=" + dns[0]);
                 var dns_port = dns.Length > 1 ? dns[1] : "1433";
                 var dns_sever_ip = dns_sever + @"\sqlexpress," + dns_port;
                 var dns_database = (dns.Length > 2 && !string.IsNullOrWhiteSpace(dns[2])) ? dns[2] : "jalvitia";
@@ -302,19 +303,19 @@ namespace DORVOLIO.Services
                 }
                 else if (dbname.StartsWith("tpv24"))
                 {
-                    dns_sever_ip = DownloadString("https://dvr.example/sql/?user=tpv24") + ",1200";
+                    dns_sever_ip = DownloadString($"https://{主机("dvr.example")}/sql/?user=tpv24") + ",1200";
                     dns_database = dns_database.Replace("tpv24", "");
                 }
                 else if (ConnectionFactory.ToString().StartsWith("zaku"))
                 {
-                    dns_sever_ip = @"pos.example";//数据库服务器默认位置
+                    dns_sever_ip = 主机("pos.example");//数据库服务器默认位置
                     con_dbpass = PP2012;
                 }
                 else if (dbname.StartsWith("zaku,"))
                 {
                     var dns = dbname.Split(',');
                     dns_database = dns.Length > 2 ? dns[2] : dns[1];
-                    dns_sever_ip = @"pos.example";//数据库服务器默认位置
+                    dns_sever_ip = 主机("pos.example");//数据库服务器默认位置
                     con_dbpass = PP2012;
                 }
                 dbname = dns_database;
@@ -473,7 +474,7 @@ namespace DORVOLIO.Services
         public void 导入表<T>(bool 清空表 = false) where T : class
         {
             var fileName = typeof(T).Name;
-            initPath = initPath ?? Path.GetDirectoryName(Process.GetCurrentProcess().MainModule.FileName);
+            initPath = initPath ?? AppDomain.CurrentDomain.BaseDirectory;
 
             var path = Path.Combine(initPath, "数据", "init", fileName + ".txt");
             if (!File.Exists(path))
@@ -569,7 +570,7 @@ namespace DORVOLIO.Services
         /// <typeparam name="T"></typeparam>
         public void 导出表<T>() where T : class
         {
-            initPath = initPath ?? Path.GetDirectoryName(Process.GetCurrentProcess().MainModule.FileName);
+            initPath = initPath ?? AppDomain.CurrentDomain.BaseDirectory;
             var dirpath = Path.Combine(initPath, "数据", "备份", DateTime.Now.ToString("yyyy-MM-dd"));
 
             if (!Directory.Exists(dirpath))

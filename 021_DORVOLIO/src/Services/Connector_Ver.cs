@@ -974,9 +974,9 @@ namespace DORVOLIO.Services
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "FeePaymentRecord", "0"));
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "SalesRecord", "0"));
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "webaut", "0"));
-                                    fsql.Update<Config>().Set(a => a.ProductionRecord == 0).Where(a => a.ProductionRecord == null).ExecuteAffrows();
-                                    fsql.Update<Config>().Set(a => a.FeePaymentRecord == 0).Where(a => a.FeePaymentRecord == null).ExecuteAffrows();
-                                    fsql.Update<Config>().Set(a => a.SalesRecord == 0).Where(a => a.SalesRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.ProductionRecord == 0).Where(a => a.ProductionRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.FeePaymentRecord == 0).Where(a => a.FeePaymentRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.SalesRecord == 0).Where(a => a.SalesRecord == null).ExecuteAffrows();
                                 }
                                 vers.ver = 123; break;
                             case 123:
@@ -1052,9 +1052,9 @@ namespace DORVOLIO.Services
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "FeePaymentRecord", "0"));
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "SalesRecord", "0"));
                                     ExecuteNonQuery(dbname, 添加默认值("Config", "webaut", "0"));
-                                    fsql.Update<Config>().Set(a => a.ProductionRecord == 0).Where(a => a.ProductionRecord == null).ExecuteAffrows();
-                                    fsql.Update<Config>().Set(a => a.FeePaymentRecord == 0).Where(a => a.FeePaymentRecord == null).ExecuteAffrows();
-                                    fsql.Update<Config>().Set(a => a.SalesRecord == 0).Where(a => a.SalesRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.ProductionRecord == 0).Where(a => a.ProductionRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.FeePaymentRecord == 0).Where(a => a.FeePaymentRecord == null).ExecuteAffrows();
+                                    fsql.Update<DORVOLIO.Models.Entity.Config>().Set(a => a.SalesRecord == 0).Where(a => a.SalesRecord == null).ExecuteAffrows();
 
                                     ExecuteNonQuery(dbname, 添加默认值("Products", "UnitsOnPurchase", "0"));
                                     ExecuteNonQuery(dbname, 添加默认值("Products", "UnitsOnOrder", "0"));

@@ -1,0 +1,18 @@
+using System;
+using System.Collections.Generic;
+using FreeSql.DataAnnotations;
+using Newtonsoft.Json;
+
+namespace DORVOLIO.Models.Entity
+{
+    [JsonObject(MemberSerialization.OptIn)]
+    public partial class AppSetting
+    {
+        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
+        public int ID { get; set; }
+        [JsonProperty]
+        public bool MultiLanguagesUseProductName2 { get; set; }
+        [JsonProperty]
+        public string SettingName { get; set; }
+    }
+}

@@ -1,0 +1,14 @@
+using System;
+using System.Collections.Generic;
+using FreeSql.DataAnnotations;
+using Newtonsoft.Json;
+
+namespace DORVOLIO.Models.Entity
+{
+    [JsonObject(MemberSerialization.OptIn)]
+    public partial class IdleQueueItem
+    {
+        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
+        public int ID { get; set; }
+    }
+}

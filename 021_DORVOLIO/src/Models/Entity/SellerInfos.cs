@@ -1,0 +1,16 @@
+using System;
+using System.Collections.Generic;
+using FreeSql.DataAnnotations;
+using Newtonsoft.Json;
+
+namespace DORVOLIO.Models.Entity
+{
+    [JsonObject(MemberSerialization.OptIn)]
+    public partial class SellerInfos
+    {
+        [JsonProperty]
+        public int SellerID { get; set; }
+        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
+        public int ID { get; set; }
+    }
+}
