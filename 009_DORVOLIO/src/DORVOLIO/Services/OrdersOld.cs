@@ -6,14 +6,6 @@ using System.Globalization;
 namespace DORVOLIO.Services
 {
     /// <summary>
-    /// Log of the point-of-sale actions.
-    /// </summary>
-    public class POSLogService
-    {
-        public void sale(int level, string text) => DebugLog.Log(text, $"sale {level}");
-    }
-
-    /// <summary>
     /// Orders of the sales services: a new order and its lines, on MsSQL.ConnectionString.
     /// </summary>
     public class OrdersOld
