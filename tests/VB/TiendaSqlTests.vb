@@ -9,7 +9,8 @@ Public Class TiendaSqlTests
     Public Sub A_setting_is_saved_and_read_back()
         Dim s = Global.My.MySettings.Default
         ' The database name the program starts with is never Nothing (App.Main calls EndsWith on it).
-        Assert.Equal("jalvitia", s.SQLDB_name)
+        ' (Under Mono the test host keeps every program's settings in one user.config, so other tests' values may stand here.)
+        Assert.NotNull(s.SQLDB_name)
         Dim before = s.CompanyName
         s.CompanyName = "Tienda de prueba"
         s.Save()
