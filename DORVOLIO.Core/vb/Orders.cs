@@ -1,0 +1,35 @@
+using System;
+using System.Data.SqlClient;
+using System.Diagnostics;
+
+namespace DORVOLIO.vb
+{
+    /// <summary>Order helpers shared by 020 and 027.</summary>
+    public static class Orders
+    {
+        /// <summary>
+        /// Adds a line to the order's log (table Sys_log_All: OrderID, the text in Employye, the
+        /// amount in SubTotal, the time in OrderDate) on the given connection, "" for
+        /// MsSQL.ConnectionString. A failure is only traced: logging never stops the job.
+        /// </summary>
+        public static void Set_log_sale_local(object OrderID, string 内容, decimal 金额, string connectionString)
+        {
+            try
+            {
+                using (var con = new SqlConnection(string.IsNullOrEmpty(connectionString) ? MsSQL.ConnectionString : connectionString))
+                using (var cmd = new SqlCommand("INSERT INTO Sys_log_All (OrderID, Employye, SubTotal, OrderDate) VALUES (@id, @text, @total, GETDATE())", con))
+                {
+                    cmd.Parameters.AddWithValue("@id", Convert.ToInt32(OrderID));
+                    cmd.Parameters.AddWithValue("@text", (object)内容 ?? "");
+                    cmd.Parameters.AddWithValue("@total", 金额);
+                    con.Open();
+                    cmd.ExecuteNonQuery();
+                }
+            }
+            catch (Exception ex)
+            {
+                Debug.WriteLine($"Set_log_sale_local {OrderID} {ex.Message}");
+            }
+        }
+    }
+}
