@@ -1,6 +1,9 @@
+using DORVOLIO.vb;
 using App.vb;
 using App.Models;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
 using System.Collections.Generic;
 using System.Data;
 using App.Extensions;
