@@ -4,10 +4,9 @@ Namespace Core
     ''' </summary>
     Public Class Tools
 
-        ''' <summary>True when the value is text or a number that reads as a number; Nothing and "" are not.</summary>
+        ''' <summary>True when the text reads as a number (the C# library's DORVOLIO.Tools.IsNumeric); Nothing and "" do not.</summary>
         Public Shared Function IsNumeric(ByVal value As Object) As Boolean
-            If value Is Nothing OrElse TypeOf value Is DBNull Then Return False
-            Return Microsoft.VisualBasic.IsNumeric(value)
+            Return DORVOLIO.Tools.IsNumeric(CStr(value))
         End Function
 
         ''' <summary>A duration in milliseconds as clock time, hh:mm:ss.fff, with the days before it when there are any.</summary>
