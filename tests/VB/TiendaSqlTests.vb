@@ -15,6 +15,8 @@ Public Class TiendaSqlTests
         s.Save()
         s.Reload()
         Assert.Equal("Tienda de prueba", s.CompanyName)
+        ' A save keeps the settings that were not changed.
+        Assert.Equal("jalvitia", s.SQLDB_name)
         s.CompanyName = before
         s.Save()
     End Sub

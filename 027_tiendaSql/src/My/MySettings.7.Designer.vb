@@ -16,6 +16,15 @@ Namespace My
             End Get
         End Property
 
+        'Mono's settings provider writes a value that was not changed since it was read as empty, so a
+        'Save would blank every other setting: each value is set again before it is saved.
+        Protected Overrides Sub OnSettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs)
+            For Each v As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                v.PropertyValue = v.PropertyValue
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
