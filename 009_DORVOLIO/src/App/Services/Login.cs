@@ -1,8 +1,12 @@
+using DORVOLIO.vb;
 using App;
 using App.Extensions;
 using App.Models;
 using App.vb;
 using System;
+using DORVOLIO;
+using DORVOLIO.Models;
+using DORVOLIO.Services;
 using System.Data;
 using System.Data.SqlClient;
 
