@@ -8,17 +8,24 @@ Public Class TiendaSqlTests
     <Fact>
     Public Sub A_setting_is_saved_and_read_back()
         Dim s = Global.My.MySettings.Default
+        ' As on a fresh machine: the test host keeps no saved values of the program's settings.
+        Dim data = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        For Each saved In IO.Directory.GetFiles(data, "user.config", IO.SearchOption.AllDirectories)
+            If Not saved.Contains("Tests.VB") Then Continue For
+            Dim doc = XDocument.Load(saved)
+            doc.Descendants("My.MySettings").Remove()
+            doc.Save(saved)
+        Next
+        s.Reload()
         ' The database name the program starts with is never Nothing (App.Main calls EndsWith on it).
         Assert.Equal("jalvitia", s.SQLDB_name)
-        Dim before = s.CompanyName
         s.CompanyName = "Tienda de prueba"
         s.Save()
         s.Reload()
         Assert.Equal("Tienda de prueba", s.CompanyName)
         ' A save keeps the settings that were not changed.
         Assert.Equal("jalvitia", s.SQLDB_name)
-        s.CompanyName = before
-        s.Save()
+        s.Reset()
     End Sub
 
     <Fact>
