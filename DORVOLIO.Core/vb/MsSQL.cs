@@ -191,16 +191,16 @@ ELSE
 
         /// <summary>
         /// The condition of a product search, to append to a WHERE: " and (…)" on the barcode,
-        /// the user code and the name (containing the text when 模糊, else equal to it);
-        /// 模式 1 searches the codes only.
+        /// the user code and the name (equal to the text when 精确, else code starting with and
+        /// name containing it), within the category 类别 when it is above 0.
         /// </summary>
-        public static string 查询商品Where(string 查询文字, int 模式 = 0, bool 模糊 = true)
+        public static string 查询商品Where(string 查询文字, int 类别 = 0, bool 精确 = false)
         {
-            var s = (查询文字 ?? "").Trim().Replace("'", "''");
-            var where = $"(Products.BarCode = N'{s}') OR (Products.UserCode = N'{s}')";
-            if (模式 != 1)
-                where += 模糊 ? $" OR (Products.ProductName LIKE N'%{s}%')" : $" OR (Products.ProductName = N'{s}')";
-            return $" and ({where})";
+            var t = (查询文字 ?? "").Trim().Replace("'", "''");
+            var where = 精确
+                ? $" and (Products.BarCode = N'{t}' or Products.UserCode = N'{t}' or Products.ProductName = N'{t}')"
+                : $" and (Products.BarCode = N'{t}' or Products.UserCode like N'{t}%' or Products.ProductName like N'%{t}%')";
+            return 类别 > 0 ? where + $" and Products.CategoryID = {类别}" : where;
         }
     }
 }
