@@ -39,6 +39,8 @@ Partial Friend Class MyApplication
         ' 设置系统全局异常处理函数
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf AppDomain_UnhandledException
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf app_ThreadException
+        ' The service container and connections, before the main form (FormSQLSelect) is made.
+        tienda_Sql.App.Main()
     End Sub
 
     Private Sub app_ThreadException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
