@@ -1,0 +1,6 @@
+Namespace tienda_Sql
+''' <summary>The advanced report (btnFormReportAdvance, registered in App): FormAdvReport.</summary>
+Public Class FormReportAdvance
+    Inherits FormAdvReport
+End Class
+End Namespace
