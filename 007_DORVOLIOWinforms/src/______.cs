@@ -1,4 +1,11 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Drawing;
+using System.Windows.Forms;
+using System.Threading.Tasks;
 using GalaSoft.MvvmLight.Messaging;
+using static DORVOLIO.Services.ServiceCollectionExtension;
 
 namespace DORVOLIO.Winforms
 {
