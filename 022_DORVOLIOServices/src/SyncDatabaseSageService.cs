@@ -1,4 +1,4 @@
-using DORVOLIO.Enums;
+using static DORVOLIO.Enums;
 using DORVOLIO.Models;
 using DORVOLIO.Models.Sage;
 using DORVOLIO.Models.Dto;
@@ -227,7 +227,7 @@ namespace DORVOLIO.Services
                         }
                         if (!同步状态)
                         {
-                            temp.MarketingNO = 商品状态.Normal;
+                            temp.MarketingNO = 商品状态.正常;
                         }
 
                         //根据客户选择是否保留单价

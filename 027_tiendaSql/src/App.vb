@@ -82,7 +82,7 @@ Friend Class App
 
         ' Transient registration means every resolve creates a new instance, so each ShowForm call
         ' opens a new window.
-        services.AddTransient(Of SyncDatabaseService)
+        services.AddTransient(Of SyncDatabaseSageService)
         services.AddTransient(Of FormDI)()
         services.AddTransient(Of FormMiniWebAPP)()
         services.AddTransient(Of FormCheckError)()

@@ -55,6 +55,8 @@ public class ConnectorTests : IDisposable
         Assert.NotNull(_provider.GetRequiredService<Connector>());
         Assert.NotNull(_provider.GetRequiredService<POSLogService>());
         Assert.NotNull(_provider.GetRequiredService<AppResService>());
+        Assert.NotNull(_provider.GetRequiredService<SageDataService>());
+        Assert.NotNull(_provider.GetRequiredService<SignalRNoticeService>());
         Assert.Null(state.fsql);   // no store chosen yet
 
         // App.Main's steps: the settings file, the shop's name, the folders.

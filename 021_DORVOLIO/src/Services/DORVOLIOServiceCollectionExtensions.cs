@@ -9,7 +9,8 @@ namespace DORVOLIO.Services
 {
     /// <summary>
     /// Registers the program's own services (App.ConfigureServices): settings, session, start-up, the Connector and
-    /// its error handler, the log and the web client; and starts the Redis helper the program's status calls use.
+    /// its error handler, the log, the web client and what the sync services take (022); and starts the Redis
+    /// helper the program's status calls use.
     /// </summary>
     public static class DORVOLIOServiceCollectionExtensions
     {
@@ -31,6 +32,9 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
+            services.AddSingleton<UserAuthority>();
+            services.AddSingleton<SignalRNoticeService>();
+            services.AddSingleton<SageDataService>();
 
             var redis = configuration["RedisServer"] ?? Redis连接(options?.RedisServer);
             if (!string.IsNullOrEmpty(redis))

@@ -46,6 +46,19 @@ namespace DORVOLIO.Services
             return 写入();
         });
 
+        /// <summary>A line of the system log (Sys_log) of the store given, marked with its kind; errors are dropped.</summary>
+        public static void saleLog(IFreeSql fsql, string msg, DORVOLIO.Enums.SysLog类型 type, int orderID, decimal subTotal)
+        {
+            try
+            {
+                fsql?.Insert(new Sys_log { OrderID = orderID, OrderDate = DateTime.Now, Employye = $"[{type}] {msg}", SubTotal = subTotal }).ExecuteAffrows();
+            }
+            catch (Exception ex)
+            {
+                Ultis.Log("saleLog: " + ex.Message);
+            }
+        }
+
         private void 写(object line)
         {
             logger?.LogInformation(line is cus_log c ? $"[cus {c.CID}] {c.Employye} {c.SubTotal}" : line is Sys_log s ? $"[{s.OrderID}] {s.Employye} {s.SubTotal}" : line.ToString());

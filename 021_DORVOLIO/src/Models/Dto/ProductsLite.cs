@@ -16,15 +16,15 @@ namespace DORVOLIO.Models.Dto
         [Navigate("CategoryID")]
         public DORVOLIO.Models.Entity.Categories categories { get; set; }
         [JsonProperty]
-        public decimal? UnitsInStock { get; set; }
+        public double? UnitsInStock { get; set; }
         [JsonProperty]
-        public decimal? UnitsOnOrder { get; set; }
+        public double? UnitsOnOrder { get; set; }
         [JsonProperty]
-        public decimal? UnitsOnPurchase { get; set; }
+        public double? UnitsOnPurchase { get; set; }
         [JsonProperty]
-        public decimal? QuantityPerUnit { get; set; }
+        public int QuantityPerUnit { get; set; }
         [JsonProperty]
-        public decimal? QuantityPerUnit2nd { get; set; }
+        public int QuantityPerUnit2nd { get; set; }
         [JsonProperty]
         public decimal? UnitPriceAVG { get; set; }
         [JsonProperty]
@@ -33,5 +33,45 @@ namespace DORVOLIO.Models.Dto
         public string BarCode { get; set; }
         [JsonProperty]
         public string ProductName { get; set; }
+        [JsonProperty]
+        public string ProductName2 { get; set; }
+        [JsonProperty]
+        public decimal UnitPrice { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice2 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice3 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice4 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice5 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice6 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice7 { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice8 { get; set; }
+        [JsonProperty]
+        public decimal? PricePurchase { get; set; }
+        [JsonProperty]
+        public DORVOLIO.Enums.商品状态? MarketingNO { get; set; }
+        [JsonProperty]
+        public string Picture { get; set; }
+        [JsonProperty]
+        public float? Tax { get; set; }
+        [JsonProperty]
+        public int? Discount { get; set; }
+        [JsonProperty]
+        public string StorageLocation { get; set; }
+        [JsonProperty]
+        public string Remark { get; set; }
+        [JsonProperty]
+        public string ProductName3 { get; set; }
+        [JsonProperty]
+        public string Leng5Remark { get; set; }
+        [JsonProperty]
+        public string Leng2Remark { get; set; }
+        [JsonProperty]
+        public Guid? UUID { get; set; }
     }
 }

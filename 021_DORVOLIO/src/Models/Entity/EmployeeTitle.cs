@@ -10,5 +10,9 @@ namespace DORVOLIO.Models.Entity
     {
         [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
         public int ID { get; set; }
+        [JsonProperty]
+        public string Title { get; set; }
+        [JsonProperty]
+        public string Description { get; set; }
     }
 }

@@ -14,5 +14,9 @@ namespace DORVOLIO.Models.Entity
         public bool? Req { get; set; }
         [JsonProperty]
         public decimal? ReqTotal { get; set; }
+        [JsonProperty]
+        public string MiniOrderId { get; set; }
+        [JsonProperty]
+        public string Status { get; set; }
     }
 }

@@ -8,9 +8,11 @@ namespace DORVOLIO.Models.Entity
     [JsonObject(MemberSerialization.OptIn)]
     public partial class StockName
     {
-        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
         [JsonProperty]
         public int? StockZoneID { get; set; }
+        [JsonProperty]
+        public string stock_ID { get; set; }
+        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
+        public int id { get; set; }
     }
 }

@@ -9,11 +9,13 @@ namespace DORVOLIO.Models.Entity
     [JsonObject(MemberSerialization.OptIn)]
     public partial class StringK
     {
-        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
-        [JsonProperty]
+        [JsonProperty, Column(IsPrimary = true)]
         public int TaxType { get; set; }
         [JsonProperty]
         public string LanguageName { get; set; }
+        [JsonProperty]
+        public string LanguageString { get; set; }
+        [JsonProperty]
+        public string TaxTypeName { get; set; }
     }
 }

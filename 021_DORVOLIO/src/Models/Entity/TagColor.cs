@@ -9,6 +9,10 @@ namespace DORVOLIO.Models.Entity
     public partial class TagColor
     {
         [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
+        public int ColorID { get; set; }
+        [JsonProperty]
+        public string Colorname { get; set; }
+        [JsonProperty]
+        public string Colorvalue { get; set; }
     }
 }

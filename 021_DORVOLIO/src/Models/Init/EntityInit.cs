@@ -60,3 +60,28 @@ namespace DORVOLIO.Models.Entity
         }
     }
 }
+
+namespace DORVOLIO.Models.Entity
+{
+    public partial class SystemEvents
+    {
+        public SystemEvents()
+        {
+        }
+
+        /// <summary>An event of this kind about associationTable, done now with this result.</summary>
+        public SystemEvents(事件类型 type, string result, string associationTable)
+        {
+            Complete(type, result, associationTable);
+        }
+
+        /// <summary>Marks the event done again now, with its new result.</summary>
+        public void Complete(事件类型 type, string result, string associationTable)
+        {
+            EventsType = type;
+            Result = result;
+            AssociationTable = associationTable;
+            EventsDate = DateTime.Now;
+        }
+    }
+}

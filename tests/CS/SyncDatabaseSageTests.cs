@@ -1,0 +1,51 @@
+using System;
+using System.Collections.Generic;
+using System.Diagnostics;
+using System.IO;
+using System.Linq;
+using DORVOLIO.Models.Dto;
+using DORVOLIO.Models.Entity;
+using DORVOLIO.Models.Sage;
+using DORVOLIO.Services;
+using FreeSql;
+using Xunit;
+
+/// <summary>022's sync steps write the Sage ERP's rows into a shop's store (a sqlite store of the Connector).</summary>
+public class SyncDatabaseSageTests : IDisposable
+{
+    readonly string _db = Path.Combine(Path.GetTempPath(), "sync-" + Guid.NewGuid().ToString("N") + ".db");
+    readonly IFreeSql _store;
+
+    public SyncDatabaseSageTests()
+    {
+        _store = new FreeSqlBuilder().UseConnectionString(DataType.Sqlite, $"data source={_db};", typeof(FreeSql.Sqlite.SqliteProvider<>)).Build();
+        _store.CodeFirst.SyncStructure<Customers>();
+        _store.CodeFirst.SyncStructure<Sys_log>();
+    }
+
+    public void Dispose()
+    {
+        _store.Dispose();
+        File.Delete(_db);
+    }
+
+    [Fact]
+    public void SyncingCustomersReplacesTheShopsCustomersButTheDefaultOne()
+    {
+        _store.Insert(new Customers { CompanyName = "默认客户" }).ExecuteAffrows();
+        _store.Insert(new Customers { CompanyName = "old" }).ExecuteAffrows();
+        var sage = new List<sage_Customer>
+        {
+            new sage_Customer { CUSTOMERID_0 = "C001", CUSTOMERNAME_0 = "Bar Central", TEL_0 = "600111222", CRN_0 = "B123", ADDRESS_0 = "Calle 1", CITY_0 = "Madrid", ROWID = 77 },
+            new sage_Customer { CUSTOMERID_0 = " ", CUSTOMERNAME_0 = "no id" },
+        };
+
+        var info = SyncDatabaseSageService.同步客户("shop", sage, _store, Stopwatch.StartNew(), "| 来源 : Sage | 目标 : shop");
+
+        Assert.Contains("成功1", info);
+        var rows = _store.Select<CustomersLite>().OrderBy(a => a.CustomerID).ToList();
+        Assert.Equal(new[] { "默认客户", "Bar Central" }, rows.Select(a => a.CompanyName));
+        var moved = rows[1];
+        Assert.Equal(("C001", "C001", "77", "Madrid", true), (moved.username, moved.pw, moved.VIPID, moved.City, moved.app));
+    }
+}
