@@ -1,0 +1,31 @@
+Imports System.Data.SqlClient
+
+Namespace tienda_Sql
+''' <summary>The list of other shops' servers that the remote orders screen connects to (table RemoteStrs: Name, SQL, DDNS); 保存 stores the edits.</summary>
+Public Class FormRemoteConfig
+    Inherits FormQueryGrid
+
+    Friend WithEvents ButtonSave As New Button With {.Text = "保存", .AutoSize = True}
+    Private _da As SqlDataAdapter
+
+    Public Sub New()
+        Text = "远程设置"
+        DataGridView1.ReadOnly = False
+        DataGridView1.AllowUserToAddRows = True
+        工具栏.Controls.Add(ButtonSave)
+    End Sub
+
+    Private Sub FormRemoteConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        _da = New SqlDataAdapter("SELECT ID, Name, SQL, DDNS FROM RemoteStrs", Global.DORVOLIO.vb.MsSQL.ConnectionString)
+        Dim cb As New SqlCommandBuilder(_da)
+        Dim dt As New DataTable
+        _da.Fill(dt)
+        DataGridView1.DataSource = dt
+    End Sub
+
+    Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
+        DataGridView1.EndEdit()
+        _da.Update(CType(DataGridView1.DataSource, DataTable))
+    End Sub
+End Class
+End Namespace
