@@ -1,0 +1,225 @@
+Namespace tienda_Sql
+Partial Public Class FormMainMenu
+
+    ' The menu items that neither a Tag nor the registration routines (FormMainMenu.5) hook: each
+    ' opens the screen its name stands for.
+
+    Private Sub TSMenuItem_MM_Buy_初期数据录入_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_初期数据录入.Click
+        App.ShowForm(GetType(FormPurchaseDirect20))
+    End Sub
+
+    Private Sub TSMenuItem_MM_Buy_月报表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_月报表.Click
+        FormPucharseMonthReport.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Buy_进货统计_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_进货统计.Click
+        FormPucharseTotal.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Client_付款单_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_付款单.Click
+        FormCustomerPay.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Client_付款单列表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_付款单列表.Click
+        FormCustomerPayHis.Show()
+    End Sub
+
+    ' The customer import is the import screen (FormImportDatas, registered in App) on its
+    ' customer page.
+    Private Sub TSMenuItem_MM_Client_客户资料导入_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_客户资料导入.Click
+        App.ShowForm(GetType(FormImportDatas))
+    End Sub
+
+    Private Sub TSMenuItem_MM_Client_查询发票_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_查询发票.Click
+        FormOrdersList.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Client_欠款记录_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_欠款记录.Click
+        FormCustometPayStatus.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Config_同步远程客户_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_同步远程客户.Click
+        App.ShowForm(GetType(FormRemoteCustomer))
+    End Sub
+
+    Private Sub TSMenuItem_MM_Config_多点数据连接_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_多点数据连接.Click
+        FormSQL_Muit.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Config_清除打印列表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_清除打印列表.Click
+        Call New FormTaskList(_state.fsql).Show()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the other copies of this program that still run (same process name), not this one.
+    ''' </summary>
+    Private Sub TSMenuItem_MM_Config_清除重复进程_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_清除重复进程.Click
+        Dim current = Process.GetCurrentProcess()
+        For Each p In Process.GetProcessesByName(current.ProcessName)
+            If p.Id <> current.Id Then
+                Try
+                    p.Kill()
+                Catch ex As Exception
+                    ' A copy that has just ended, or one of another user, stays as it is.
+                End Try
+            End If
+        Next
+    End Sub
+
+    Private Sub TSMenuItem_MM_Config_高级_发送数据_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_高级_发送数据.Click
+        FormSyncApp.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Finacial_往来货款管理_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Finacial_往来货款管理.Click
+        FormBatchPay.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_保存最后位置_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_保存最后位置.Click
+        TSMenuItem_MM_Help_主界面_保存最后位置.Checked = Not My.Settings.MainSaveLocation
+        My.Settings.MainSaveLocation = TSMenuItem_MM_Help_主界面_保存最后位置.Checked
+        ' 界面和权限初始化 restores these three at the next start.
+        If WindowState = FormWindowState.Normal Then
+            My.Settings.MainLocation = Location
+            My.Settings.MainHeight = Height
+            My.Settings.MainWidth = Width
+        End If
+        My.Settings.Save()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_在线更新_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_在线更新.Click
+        FormPos2017update.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_数据管理入口_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_数据管理入口.Click
+        FormSpaceInfo.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_查看本公司最新促销_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_查看本公司最新促销.Click
+        FormAD.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_Separator_IVA_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_Separator_IVA.Click
+        FormTaxTotal.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_商品经营历程_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_商品经营历程.Click
+        FormHistoryProduct.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_按商品查询单据_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_按商品查询单据.Click
+        FormProductStatsFromOrders.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_按销售员查询_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_按销售员查询.Click
+        FormEmpOrderAnalytics.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_月报表带客户税号_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_月报表带客户税号.Click
+        FormReportMounthIvaDetalles.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_调整中心_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_调整中心.Click
+        FormCusTotalFix.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Inquiry_销售员提成_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_销售员提成.Click
+        FormEmployeeComisions.Show()
+    End Sub
+
+    ' The language names are those of the language menu of the libraries (List多语言菜单).
+    Private Sub TSMenuItem_MM_Language_正體中文_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_正體中文.Click
+        MenuChangeLanguage(Me, "zh-CHT")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Language_波兰语_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_波兰语.Click
+        MenuChangeLanguage(Me, "pl")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Language_英文_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_英文.Click
+        MenuChangeLanguage(Me, "en")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Orders_Client_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Orders_Client.Click
+        FormCustomer.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Orders_PicOrder_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Orders_PicOrder.Click, TSMenuItem_MM_Orders_PicOrder2012.Click
+        FormOrderPic2013.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Orders_Sync2012_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Orders_Sync2012.Click
+        FormOrderPIC2010_SyncMod2.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Orders_SysMSG_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Orders_SysMSG.Click
+        FormChatOnline.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_保质期查询_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_保质期查询.Click
+        FormBaoZhiQi.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_库位商品存放管理_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_库位商品存放管理.Click
+        FormWMSMain.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_库存总额_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_库存总额.Click
+        FormAdvStockReport.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_折扣促销管理_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_折扣促销管理.Click
+        FormPromotionManagement.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_查询_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_查询.Click
+        FormStockAdmin.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_查询商品图片_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_查询商品图片.Click
+        FormProductImage.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_盘点机接口_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_盘点机接口.Click
+        FormPDAProducts.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_远程查询_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_远程查询.Click
+        FormRemoteStock.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_鞋类管理_尺寸_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_鞋类管理_尺寸.Click
+        FormRopaSize.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_鞋类管理_服装Plus_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_鞋类管理_服装Plus.Click
+        FormRopaMulti2.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_鞋类管理_生成条码_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_鞋类管理_生成条码.Click
+        FormBarcode.Show()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Stock_鞋类管理_颜色_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_鞋类管理_颜色.Click
+        FormRopaColor.Show()
+    End Sub
+
+    ' In the "B" edition this button reads "图片下单 2012" (界面和权限初始化) and stands for the
+    ' picture order; otherwise it is the simple ticket.
+    Private Sub ToolStripButton_SimpleSale_Click(sender As Object, e As EventArgs) Handles ToolStripButton_SimpleSale.Click
+        If My.Settings.REG.Length > 16 AndAlso My.Settings.REG.Substring(16, 1) = "B" Then
+            FormOrderPic2013.Show()
+        Else
+            FormOrdersSimple.Show()
+        End If
+    End Sub
+
+    Private Sub 成品条码库ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 成品条码库ToolStripMenuItem.Click
+        FormPreBarcodeMain.ShowDialog()
+    End Sub
+
+    Private Sub 成品条码经营历程ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 成品条码经营历程ToolStripMenuItem.Click
+        FormPreBarcodeLog.Show()
+    End Sub
+
+End Class
+End Namespace
