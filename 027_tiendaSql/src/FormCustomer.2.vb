@@ -8,7 +8,7 @@ Namespace tienda_Sql
 Partial Public Class FormCustomer
     Inherits System.Windows.Forms.Form
 
-    Private Sub 会员生日表ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub 会员生日表ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 会员生日表ToolStripMenuItem1.Click
         Dim sqlOrg2 As String
         Try
             ' sqlOrg0 must not contain its own WHERE, since this one is appended; rows with a null
@@ -41,7 +41,7 @@ ORDER BY VIPID, CompanyName"
     Private Sub CustomersDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub 修复商品客户供应商名称异常字符ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 修复商品客户供应商名称异常字符ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 修复商品客户供应商名称异常字符ToolStripMenuItem.Click
         MsSQL.SQL_quiry1(DORVOLIO.vb.Report.修复语句.修复商品客户供应商名称异常字符, False, False)
         MsgBoxDS("完成", "POS", "", "", False, "", "", "", "", 232, "", "确定", "取消", "", "", "OK", "Cancelar", "", "", "OK", "Cancel", "", False, "")
     End Sub
