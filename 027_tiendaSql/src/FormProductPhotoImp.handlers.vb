@@ -1,0 +1,180 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports DORVOLIO
+Imports DORVOLIO.vb
+Imports NLog
+Imports SaleSystemCashlogyV4
+Imports System.Threading
+Imports DORVOLIO.Services
+Imports DORVOLIO.Tools
+Imports System.Security.Cryptography
+Imports System.Text
+Imports System.ComponentModel
+Imports System.Data.SQLite
+Imports Microsoft.Extensions.DependencyInjection
+Imports FluentFTP
+Imports System
+Imports Newtonsoft.Json
+Imports DORVOLIO.Extensions
+Imports System.Net.Sockets
+Imports CSRedis
+Imports FreeSql.DataAnnotations
+Imports tienda_Sql.ModuleMain
+Imports Microsoft.Win32
+Imports System.Drawing.Printing
+Imports System.Drawing.Printing.PrintDocument
+Imports System.Management
+Imports System.Diagnostics.Eventing.Reader
+Imports System.Drawing.Imaging
+Imports System.IO.Ports
+Imports System.Security.Permissions
+Imports System.Threading.Thread
+Imports System.Windows.Forms.LinkLabel
+Imports DORVOLIO.win.Util
+Imports AMZWebAPI_SyncApp
+Imports DSMF
+Imports RookieControls
+Imports tienda_Sql.jalvitiaDataSetTableAdapters
+Imports DSMF.Exportar
+Imports FreeSql
+
+Namespace tienda_Sql
+Partial Class FormProductPhotoImp
+
+    ' The handlers of this form, as its other version FormSyncApp has them.
+
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Try
+            System.Diagnostics.Process.Start(picpath)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+        FormProductExport.Show()
+
+    End Sub
+
+    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
+        商品编辑(ProductsRemoteDataGridView.Rows(ProductsRemoteDataGridView.CurrentCell.RowIndex).Cells("QUserCode").Value.ToString, Nothing, Nothing, False)
+
+
+    End Sub
+
+    Private Sub ProductsRemoteDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellContentClick
+
+    End Sub
+
+    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
+        Dim str As String = ""
+        Dim ex As String
+
+        ' Only files directly in picpath are listed, not subfolders, with the .jpg, .jpeg and .png
+        ' extensions.
+        For Each file As String In My.Computer.FileSystem.GetFiles(
+                picpath, FileIO.SearchOption.SearchTopLevelOnly, "*.jpg", "*.jpeg", "*.png")
+            Try
+                ex = file.Replace(".jpg", "").Replace(picpath, "")
+
+                ' One tab-separated line per file: the name three times, then 0 and 0. The result
+                ' is pasted into the purchase form below.
+                str = str & ex & vbTab & ex & vbTab & ex & vbTab & "0" & vbTab & "0" & vbCrLf
+
+
+            Catch ex1 As Exception
+                MsgBox("ERROR  " + ex1.Message)
+            End Try
+
+        Next
+        ' With no matching files, str stays empty, and Clipboard.SetText throws on empty text.
+        My.Computer.Clipboard.SetText(str)
+        MsgBox("数据已经复制,按确定打开期初商品录入窗口")
+        Dim AddBatchFrmNew As New FormPurchaseDirect()
+        AddBatchFrmNew.Show()
+        AddBatchFrmNew.Activate()
+        ' Clicking the paste button lets the new form take in the clipboard text prepared above.
+        AddBatchFrmNew.Button粘贴.PerformClick()
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        FolderBrowserDialog1.SelectedPath = picpath
+        If (FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK) Then
+            picpath = FolderBrowserDialog1.SelectedPath
+            Try
+                ' The chosen path is saved only after the folder opens. If Process.Start throws,
+                ' the setting keeps its old value while picpath already holds the new one.
+                System.Diagnostics.Process.Start(picpath)
+                My.Settings.ProductsPicPath = picpath
+                My.Settings.Save()
+                InitPhotoDirs()
+            Catch ex As Exception
+
+            End Try
+
+        End If
+        FolderBrowserDialog1.Dispose()
+    End Sub
+
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
+
+
+    End Sub
+
+    Private Sub 上传FTP文件夹数据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 上传FTP文件夹数据ToolStripMenuItem.Click
+        remindSecounds = 0
+        upload_skip = 0
+        uploadsucess = 0
+        异步上传商品图片()
+
+    End Sub
+
+    Private Sub TimerStartUpload_Tick(sender As Object, e As EventArgs) Handles TimerStartUpload.Tick
+        Me.Text = 4 - remindSecounds & " 秒后开始上传资料"
+        remindSecounds += 1
+        ' The title counts down 4, 3, 2, 1 and the upload starts on the fourth tick. If StopUpload
+        ' is set, the countdown ends and the upload starts at once.
+        If remindSecounds = 4 Or StopUpload Then
+            remindSecounds = 0
+            TimerStartUpload.Enabled = False
+            异步上传商品图片()
+        End If
+    End Sub
+
+    Private Sub TimerRepeat_Tick_1(sender As Object, e As EventArgs) Handles TimerRepeat.Tick
+        If Me.ButtonSync.Text <> "停止上传" And Me.ButtonSync.Text <> "扫描文件" Then '需要同步
+            ' totalTime counts down by one per tick. At zero it reloads from totalTime2 and starts
+            ' a sync, unless one is already running, as the button text shows.
+            totalTime -= 1
+            Dim startFromNow As Date = DateAndTime.Now.AddSeconds(totalTime)
+            Dim nextTime As String = startFromNow.ToLongTimeString
+            Me.Text = "下次执行：" & nextTime & "     -" & totalTime & "s"
+            If totalTime = 0 Then
+                totalTime = totalTime2
+                Me.Text = "下次执行：" & DateAndTime.Now.AddMinutes(Convert.ToDouble(My.Settings.SyncTimes))
+                If Me.ButtonSync.Text <> "停止上传" And Me.ButtonSync.Text <> "STOP" Then
+                    Me.ButtonSync.PerformClick()
+                End If
+
+            End If
+        End If
+
+    End Sub
+
+    Private Sub GroupBox2_Enter(sender As Object, e As EventArgs) Handles GroupBox2.Enter
+
+    End Sub
+
+    Private Sub 察看详细资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 察看详细资料ToolStripMenuItem.Click
+        商品编辑(ProductsRemoteDataGridView?.Rows(ProductsRemoteDataGridView.CurrentCell?.RowIndex).Cells("QUserCode")?.Value?.ToString, Nothing, Nothing, False)
+    End Sub
+
+    Private Sub ButtonPic2DB_Click(sender As Object, e As EventArgs) Handles ButtonPic2DB.Click
+        SyncConfig()
+        MsgBox("完成", MsgBoxStyle.Information, "提示")
+    End Sub
+
+End Class
+End Namespace

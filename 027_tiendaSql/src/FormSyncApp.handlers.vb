@@ -1,0 +1,279 @@
+Imports System.IO
+Imports System.Text
+Imports System.Data.SqlClient
+Imports tienda_Sql.jalvitiaDataSetTableAdapters
+Imports System.Threading
+Imports System.Drawing.Imaging
+Imports System.IO.Compression
+
+Namespace tienda_Sql
+Partial Class FormSyncApp
+
+    ' The handlers of this form, as its other version FormProductPhotoImp has them.
+
+    Private Sub 点货数据时间戳ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 点货数据时间戳ToolStripMenuItem.Click
+
+
+        Dim md5_sqlite3_db As String = ""
+        Try
+            md5_sqlite3_db = getFileMd5Hash(ftpPath & "\dsorder2013.db3")
+        Catch ex As Exception
+            ' On failure the status label shows this text instead of a hash.
+            md5_sqlite3_db = "获取dsorder2013.db3 MD5码出错"
+        End Try
+        ToolStripStatusLabel2.Text = md5_sqlite3_db
+
+
+    End Sub
+
+    Private Sub ButtonSetIPadBG_Click(sender As Object, e As EventArgs) Handles ButtonSetIPadBG.Click
+        Try
+            If OpenFileDialogIMG.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                ' FileShare.Delete lets the delete below remove the file while this stream is
+                ' still open. That matters when the picked file is the destination itself.
+                myStream = New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete)
+                ' Image.FromStream needs its stream open for the life of the image, so the stream
+                ' is closed only after the PNG has been written.
+                Try
+                    PictureBoxBGiPad.Image = Image.FromStream(myStream)
+                Catch ex As Exception
+                Finally
+                End Try
+
+                ' If loadingbgipad is empty or Nothing, the delete or save throws and ends in the
+                ' format message.
+                Dim dest As String = loadingbgipad
+                If My.Computer.FileSystem.FileExists(dest) Then
+                    My.Computer.FileSystem.DeleteFile(dest)
+                End If
+                ' Always written as PNG, whatever the format of the picked file. If decoding
+                ' failed above and the box has no image, this throws and the outer catch shows the
+                ' format message.
+                PictureBoxBGiPad.Image.Save(dest, Imaging.ImageFormat.Png)
+
+                myStream.Close()
+            End If
+        Catch ex As Exception
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Formato err")
+            Else
+                MsgBox("文件不存在或者格式不能识别")
+            End If
+
+        End Try
+    End Sub
+
+    Private Sub LinkLabel11_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        Try
+            Dim picExportPath As String
+            picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
+
+            Try
+                ' "And" evaluates both sides. If the setting is Nothing, .Length throws and the
+                ' catch falls back to the desktop folder.
+                If My.Settings.DianHuoExpCSVPath.Length > 0 And My.Computer.FileSystem.DirectoryExists(My.Settings.DianHuoExpCSVPath) Then
+                    picExportPath = My.Settings.DianHuoExpCSVPath
+                End If
+                If Not My.Computer.FileSystem.DirectoryExists(picExportPath) Then
+                    My.Computer.FileSystem.CreateDirectory(picExportPath)
+                End If
+            Catch ex As Exception
+                ' The fallback folder is not created here. If it does not exist, opening it fails
+                ' and the outer catch hides the error.
+                picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
+            End Try
+
+            System.Diagnostics.Process.Start(picExportPath)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+
+        Dim picExportPath As String
+        picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
+
+        Try
+            If My.Settings.DianHuoExpCSVPath.Length > 0 And My.Computer.FileSystem.DirectoryExists(My.Settings.DianHuoExpCSVPath) Then
+                picExportPath = My.Settings.DianHuoExpCSVPath
+            End If
+            If Not My.Computer.FileSystem.DirectoryExists(picExportPath) Then
+                My.Computer.FileSystem.CreateDirectory(picExportPath)
+            End If
+        Catch ex As Exception
+            picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
+        End Try
+
+
+        FolderBrowserDialog1.SelectedPath = picExportPath
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            picExportPath = FolderBrowserDialog1.SelectedPath
+            Try
+                System.Diagnostics.Process.Start(picExportPath)
+                ' The choice is saved only after the folder opened without an exception.
+                My.Settings.DianHuoExpCSVPath = picExportPath
+                My.Settings.Save()
+            Catch ex As Exception
+
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+
+        ' Tab 1 reloads the supplier name from settings every time it is selected.
+        If TabControl1.SelectedIndex = 1 Then
+            ComboBox4.Text = My.Settings.DianHuoOnlyDownloadOneSupName
+        End If
+    End Sub
+
+    Private Sub MD5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MD5ToolStripMenuItem.Click
+        Try
+            ' The header is renamed after the fill because the column is only populated then.
+            Me.ProductsRemoteTableAdapter.FillBySYNC(Me.JalvitiaDataSet.ProductsRemote)
+            Me.ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "售价"
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs) Handles Label4.Click
+
+    End Sub
+
+    Private Sub LinkLabel7_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        Dim Clientips As String
+        Clientips = "数据下载:写数据下载相关说明$" & vbCrLf &
+        "运费减免:   写运费减免相关说明1." & vbCrLf &
+        "   写运费减免相关说明2$" & vbCrLf &
+        "用户须知:   写用户须知相关说明, 用户须知, 用户须知 用户须知2$" & vbCrLf &
+         "积分规则:写积分规则相关说明." & vbCrLf & vbCrLf &
+               "积分规则hang$ "
+
+        ' The sample text replaces the About box only on Yes.
+        If MsgBox(Clientips, MsgBoxStyle.YesNo, "是否使用示例说明") = MsgBoxResult.Yes Then
+
+
+            Me.TextBoxAbout.Text = Clientips
+        End If
+    End Sub
+
+    Private Sub 上传数据文件ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 上传数据文件ToolStripMenuItem.Click
+        Me.updatos()
+
+    End Sub
+
+    Private Sub LinkLabel8_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        FormProductCatalogPhotoAdmin.Show()
+
+    End Sub
+
+    Private Sub LinkLabel9_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        FormCategories.Show()
+
+    End Sub
+
+    Private Sub LinkLabel5_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        Try
+            Dim Amount As Object = InputBox("金额", "输入测试金额", "100")
+            If IsNumeric(Amount) Then
+                ' Tiers are checked from the highest threshold down, and the first one the amount
+                ' exceeds sets the fee. An amount equal to a threshold falls to the tier below,
+                ' and an amount not above A0 shows nothing. With A0=0, A1=50, A2=100, A3=200: 150
+                ' shows A21's fee and 100 shows A11's fee.
+                Select Case CDbl(Amount)
+                    Case Is > Val(TextBoxYunA3.Text)
+                        MsgBox("运费:" & TextBoxYunA31.Text)
+                    Case Is > Val(TextBoxYunA2.Text)
+                        MsgBox("运费:" & TextBoxYunA21.Text)
+                    Case Is > Val(TextBoxYunA1.Text)
+                        MsgBox("运费:" & TextBoxYunA11.Text)
+                    Case Is > Val(TextBoxYunA0.Text)
+                        MsgBox("运费:" & TextBoxYunA01.Text)
+
+                End Select
+
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub 压缩数据文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 压缩数据文件ToolStripMenuItem.Click
+        Try
+            Me.Text = " 压缩 dsorder2013.db3"
+
+            Dim zip_path As String = Me.ftpPath & "\db.zip"
+            Dim SourcePath As String = Me.ftpPath & "\dsorder2013.db3"
+            ToolStripStatusLabel1.Text = ModuleMain.getshortname(SourcePath)
+            ' Packs the exported database into db.zip in the same folder. Any failure, including a
+            ' missing source, lands in the Catch message.
+            ModuleMain.SevenZip(zip_path, SourcePath, "")
+            Me.Text = "压缩 dsorder2013.db3 完毕。数据导出完毕"
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("fin")
+            Else
+                MsgBox("完成")
+            End If
+
+            ' Opens the output folder in the shell so the zip can be found.
+            Process.Start(Me.ftpPath)
+        Catch ex As Exception
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Archivo no esta valido")
+            Else
+                MsgBox("文件不存在或者格式不能识别")
+            End If
+
+        End Try
+    End Sub
+
+    Private Sub RadioButton5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButtonDianHuoPublicShowStatus.CheckedChanged
+
+    End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSetIPhoneBG.Click
+
+        Try
+            If OpenFileDialogIMG.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+                ' The stream stays open until after the save below, because an image made by
+                ' Image.FromStream needs its stream for as long as the image is used.
+                myStream = CType(New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete), FileStream)
+                Try
+                    PictureBoxBG.Image = Image.FromStream(myStream)
+                Catch ex As Exception
+                Finally
+
+                End Try
+                Dim filename = Me.loadingbg
+                ' Any existing file is deleted before saving, so the old background is always
+                ' replaced.
+                If My.Computer.FileSystem.FileExists(filename) Then My.Computer.FileSystem.DeleteFile(filename)
+                ' Saved as PNG whatever format was picked, matching the .png name it is uploaded
+                ' under.
+                PictureBoxBG.Image.Save(filename, System.Drawing.Imaging.ImageFormat.Png)
+
+                myStream.Close()
+
+            End If
+        Catch ex As Exception
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Formato err")
+            Else
+                MsgBox("文件不存在或者格式不能识别")
+            End If
+
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonUploadIPhoneBG.Click
+        Me.syncCatalogPhoto()
+    End Sub
+
+End Class
+End Namespace
