@@ -38,7 +38,7 @@ ORDER BY VIPID, CompanyName"
         CustomersDataGridView.Columns("email").Visible = True '邮箱
     End Sub
 
-    Private Sub CustomersDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub CustomersDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles CustomersDataGridView.CellContentClick
     End Sub
 
     Private Sub 修复商品客户供应商名称异常字符ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 修复商品客户供应商名称异常字符ToolStripMenuItem.Click

@@ -384,7 +384,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         FormOrderPIC2010_Sync.Show()
         Me.Close()
     End Sub
@@ -393,7 +393,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
 
     End Sub
 
-    Private Sub CheckBoxSpecial1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxSpecial1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxSpecial1.CheckedChanged
         MsgBox("勾选:强制同步数据,强制同步数据检测到数据不匹配,用户选择强制执行删除")
     End Sub
 

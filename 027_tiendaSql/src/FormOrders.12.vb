@@ -57,7 +57,7 @@ Partial Public Class FormOrders
     Private Sub OrderDateLabel_Click(sender As Object, e As EventArgs)
         编辑日期()
     End Sub
-    Private Sub OrderDateLabel1_Click(sender As Object, e As EventArgs)
+    Private Sub OrderDateLabel1_Click(sender As Object, e As EventArgs) Handles OrderDateLabel1.Click
         编辑日期()
     End Sub
     Private Sub 编辑日期()
@@ -439,7 +439,7 @@ ORDER BY Orders.OrderID, Orders.OrderDate"
         End Try
     End Sub
 
-    Private Sub FormOrders_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub FormOrders_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused while a cell is being edited, so the pending edit is not lost.
         If 是否正在编辑单元格() Then
             e.Cancel = True

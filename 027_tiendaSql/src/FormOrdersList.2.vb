@@ -2,7 +2,7 @@ Namespace tienda_Sql
 Partial Public Class FormOrdersList
     Inherits System.Windows.Forms.Form
 
-    Private Sub 流水号ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub 流水号ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 流水号ToolStripMenuItem1.Click
         ' The grid column, the check mark and the saved setting are each negated on their own.
         ' They stay in step only if they already agree when the form loads.
         OrdersDataGridView.Columns("OrderID").Visible = Not OrdersDataGridView.Columns("OrderID").Visible
@@ -11,7 +11,7 @@ Partial Public Class FormOrdersList
         My.Settings.Save()
     End Sub
 
-    Private Sub AlbToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AlbToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlbToolStripMenuItem.Click
         OrdersDataGridView.Columns("AlbaranID").Visible = Not OrdersDataGridView.Columns("AlbaranID").Visible
         AlbToolStripMenuItem.Checked = Not AlbToolStripMenuItem.Checked
 
@@ -19,7 +19,7 @@ Partial Public Class FormOrdersList
         My.Settings.Save()
     End Sub
 
-    Private Sub FacToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FacToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FacToolStripMenuItem.Click
         FacToolStripMenuItem.Checked = Not FacToolStripMenuItem.Checked
 
         My.Settings.OrderListShowFacID = Not My.Settings.OrderListShowFacID
@@ -44,7 +44,7 @@ Partial Public Class FormOrdersList
         OrdersDataGridView.Columns("FacturaID").Visible = My.Settings.OrderListShowFacID
     End Sub
 
-    Private Sub 备注ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub 备注ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 备注ToolStripMenuItem1.Click
         OrdersDataGridView.Columns("DataGridViewTextBoxColumn20").Visible = Not OrdersDataGridView.Columns("DataGridViewTextBoxColumn20").Visible
         备注ToolStripMenuItem1.Checked = Not 备注ToolStripMenuItem1.Checked
 
@@ -52,7 +52,7 @@ Partial Public Class FormOrdersList
         My.Settings.Save()
     End Sub
 
-    Private Sub 保存窗口位置ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 保存窗口位置ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存窗口位置ToolStripMenuItem.Click
         保存窗口位置ToolStripMenuItem.Checked = Not 保存窗口位置ToolStripMenuItem.Checked
         ' Here the check mark is the source and the setting copies it, instead of negating the
         ' setting.
@@ -60,7 +60,7 @@ Partial Public Class FormOrdersList
         My.Settings.Save()
     End Sub
 
-    Private Sub 保存销售窗口位置ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 保存销售窗口位置ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存销售窗口位置ToolStripMenuItem.Click
         保存销售窗口位置ToolStripMenuItem.Checked = Not 保存销售窗口位置ToolStripMenuItem.Checked
         My.Settings.Order_SaveLocation = 保存销售窗口位置ToolStripMenuItem.Checked
         My.Settings.Save()
@@ -147,13 +147,13 @@ Partial Public Class FormOrdersList
         End Try
     End Sub
 
-    Private Sub OrdersDataGridView_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub OrdersDataGridView_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles OrdersDataGridView.CellMouseDoubleClick
         ' Double-click and Enter both go through ToolStripButtonOrders, so opening an order
         ' follows a single path.
         ToolStripButtonOrders.PerformClick()
     End Sub
 
-    Private Sub OrdersDataGridView_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OrdersDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles OrdersDataGridView.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Handled stops the DataGridView from moving to the next row before the order opens.
             e.Handled = True
@@ -169,7 +169,7 @@ Partial Public Class FormOrdersList
         My.Settings.Save()
     End Sub
 
-    Private Sub 欠款ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 欠款ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 欠款ToolStripMenuItem.Click
         ' These toggles flip appSetting first and copy it into the column and the check mark, so
         ' all three cannot drift apart. They never call My.Settings.Save.
         _公共.appSetting.OrdersListShowNeedPay = Not _公共.appSetting.OrdersListShowNeedPay
@@ -177,25 +177,25 @@ Partial Public Class FormOrdersList
         欠款ToolStripMenuItem.Checked = _公共.appSetting.OrdersListShowNeedPay
     End Sub
 
-    Private Sub 备注IIToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 备注IIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 备注IIToolStripMenuItem.Click
         _公共.appSetting.OrdersListShowFreePosRemark = Not _公共.appSetting.OrdersListShowFreePosRemark
         OrdersDataGridView.Columns("FreePosRemark").Visible = _公共.appSetting.OrdersListShowFreePosRemark
         备注IIToolStripMenuItem.Checked = _公共.appSetting.OrdersListShowFreePosRemark
     End Sub
 
-    Private Sub 支票ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 支票ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 支票ToolStripMenuItem.Click
         _公共.appSetting.OrdersListShowCheckRemark = Not _公共.appSetting.OrdersListShowCheckRemark
         OrdersDataGridView.Columns("CheckRemark").Visible = _公共.appSetting.OrdersListShowCheckRemark
         支票ToolStripMenuItem.Checked = _公共.appSetting.OrdersListShowCheckRemark
     End Sub
 
-    Private Sub 计税类型ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 计税类型ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 计税类型ToolStripMenuItem.Click
         _公共.appSetting.OrdersListShowTaxType = Not _公共.appSetting.OrdersListShowTaxType
         OrdersDataGridView.Columns("TaxType").Visible = _公共.appSetting.OrdersListShowTaxType
         计税类型ToolStripMenuItem.Checked = _公共.appSetting.OrdersListShowTaxType
     End Sub
 
-    Private Sub ContextMenuStripR_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub ContextMenuStripR_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripR.Opening
         Try
             If Me.OrdersDataGridView.RowCount = 0 Then Exit Sub
 

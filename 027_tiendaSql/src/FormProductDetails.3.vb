@@ -8,7 +8,7 @@ Partial Public Class FormProductDetails
 #Region "EDIT_SHOW"
 
 #End Region
-    Private Sub ButtonSaleMore_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonSaleMore_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSaleMore.Click
 
 
         ' The close button's visibility doubles as the open/closed state of the history panel.
@@ -30,7 +30,7 @@ Partial Public Class FormProductDetails
 
     End Sub
 
-    Private Sub ButtonSaleMoreClose_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonSaleMoreClose_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSaleMoreClose.Click
         ButtonSaleMoreClose.Visible = False
         D_OrdersHistoryDataGridView.Visible = False
     End Sub
@@ -93,7 +93,7 @@ Partial Public Class FormProductDetails
 
     End Sub
 
-    Private Sub LabelTimeStampPicture_Click(sender As Object, e As EventArgs)
+    Private Sub LabelTimeStampPicture_Click(sender As Object, e As EventArgs) Handles LabelTimeStampPicture.Click
         ' The user code and timestamp are copied on separate lines, matching the confirmation
         ' message.
         My.Computer.Clipboard.SetText(UserCodeTextBox.Text & vbCrLf & LabelTimeStampPicture.Text)
@@ -101,7 +101,7 @@ Partial Public Class FormProductDetails
     End Sub
 
 
-    Private Sub TextBoxCategory2_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub TextBoxCategory2_MouseClick(sender As Object, e As MouseEventArgs) Handles TextBoxCategory2.MouseClick
         Try
 
             If DialogProductCateforie2.ShowDialog = DialogResult.OK Then
@@ -214,7 +214,7 @@ Partial Public Class FormProductDetails
         End Select
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
 
         Try
             If OpenFileDialogIMG.ShowDialog = DialogResult.OK Then
@@ -231,7 +231,7 @@ Partial Public Class FormProductDetails
     End Sub
 
 
-    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
         Try
             ' SelectedIndex must stay within Items, so "状态 N" entries are appended from the
             ' current count up to the value inclusive. E.g. 3 items and value 5 adds "状态 3", "状态
@@ -253,7 +253,7 @@ Partial Public Class FormProductDetails
 
     End Sub
 
-    Private Sub ComboBoxStatus_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBoxStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxStatus.SelectedIndexChanged
         Try
             If ComboBoxStatus.SelectedIndex <> NumericUpDown1.Value Then
                 ' An index the NumericUpDown rejects, such as -1 with nothing selected, throws and
@@ -265,11 +265,11 @@ Partial Public Class FormProductDetails
         End Try
     End Sub
 
-    Private Sub LabelCategory2_Click(sender As Object, e As EventArgs)
+    Private Sub LabelCategory2_Click(sender As Object, e As EventArgs) Handles LabelCategory2.Click
 
     End Sub
 
-    Private Sub 刷新ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 刷新ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 刷新ToolStripMenuItem.Click
 
         If IsNumeric(ProductIDTextBox.Text) Then
             ' Non-numeric IDs are skipped rather than passed to the fill.
@@ -278,7 +278,7 @@ Partial Public Class FormProductDetails
 
     End Sub
 
-    Private Sub ButtonMore_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonMore_Click(sender As Object, e As EventArgs) Handles ButtonMore.Click
 
         Try
 
@@ -390,7 +390,7 @@ Partial Public Class FormProductDetails
         End Try
     End Sub
 
-    Private Sub LabelDtoStartDate_Click(sender As Object, e As EventArgs)
+    Private Sub LabelDtoStartDate_Click(sender As Object, e As EventArgs) Handles LabelDtoStartDate.Click
         LabelDtoStartDate.Visible = False
         DateTimePickerDtoStartDate.Enabled = True
         ' Enabling a discount date starts it at today with no time part.
@@ -398,14 +398,14 @@ Partial Public Class FormProductDetails
         ButtonAddDaysDtoStart.Visible = True
     End Sub
 
-    Private Sub LabelDtoExipDate_Click(sender As Object, e As EventArgs)
+    Private Sub LabelDtoExipDate_Click(sender As Object, e As EventArgs) Handles LabelDtoExipDate.Click
         LabelDtoExipDate.Visible = False
         DtoExipDateDateTimePicker.Enabled = True
         DtoExipDateDateTimePicker.Value = Now.Date
         ButtonAddDaysDtoExip.Visible = True
     End Sub
 
-    Private Sub LabelDtoStartDateC_Click(sender As Object, e As EventArgs)
+    Private Sub LabelDtoStartDateC_Click(sender As Object, e As EventArgs) Handles LabelDtoStartDateC.Click
         LabelDtoStartDate.Visible = True
         DateTimePickerDtoStartDate.Enabled = False
         ' Clearing restores the same disabled state used when the database has no date.
@@ -413,14 +413,14 @@ Partial Public Class FormProductDetails
         ButtonAddDaysDtoStart.Visible = False
     End Sub
 
-    Private Sub LabelDtoExipDateC_Click(sender As Object, e As EventArgs)
+    Private Sub LabelDtoExipDateC_Click(sender As Object, e As EventArgs) Handles LabelDtoExipDateC.Click
         LabelDtoExipDate.Visible = True
         DtoExipDateDateTimePicker.Enabled = False
         DtoExipDateDateTimePicker.Value = CDate("#1/1/01#")
         ButtonAddDaysDtoExip.Visible = False
     End Sub
 
-    Private Sub ButtonAddDaysDtoStart_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonAddDaysDtoStart_Click(sender As Object, e As EventArgs) Handles ButtonAddDaysDtoStart.Click
         Try
             ' Cancel or non-integer input makes CInt throw. The message is shown and the date is
             ' left unchanged. Negative numbers move the date back; e.g. 30 moves it 30 days
@@ -435,7 +435,7 @@ Partial Public Class FormProductDetails
 
     End Sub
 
-    Private Sub ButtonAddDaysDtoExip_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonAddDaysDtoExip_Click(sender As Object, e As EventArgs) Handles ButtonAddDaysDtoExip.Click
         Try
             ' Same input rules as the start-date button.
             Dim nNewData As Integer = CInt(InputBox(multi_leng_str.FROM_FormProductsDisExip, Me.Text, "0"))
@@ -484,7 +484,7 @@ Partial Public Class FormProductDetails
         DialogMultiBarcodes.Dispose()
     End Sub
 
-    Private Sub 强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem.Click
 
         If MsgBox("强制更新单据商品名称为当前名称(只更新[未结账] [未出库]的单据)", MsgBoxStyle.YesNo, "强制更新单据商品名称为当前名称") = MsgBoxResult.Yes Then
             ' Save first so Products.ProductName holds the current name before the UPDATE copies

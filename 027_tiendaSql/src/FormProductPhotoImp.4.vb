@@ -240,19 +240,19 @@ Partial Public Class FormProductPhotoImp
         End If
     End Sub
 
-    Private Sub 临时文件夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 临时文件夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 临时文件夹ToolStripMenuItem.Click
         Dim tempPath As String
         tempPath = ftpPath
         System.Diagnostics.Process.Start(tempPath)
     End Sub
 
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick
         Dim tempPath As String
         tempPath = ftpPath
         System.Diagnostics.Process.Start(tempPath)
     End Sub
 
-    Private Sub 服务器图像MD5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 服务器图像MD5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 服务器图像MD5ToolStripMenuItem.Click
         Me.Text = "扫描服务器图像MD5 "
         Try
             ' A result of "F" stops the action before any request is sent.
@@ -276,7 +276,7 @@ Partial Public Class FormProductPhotoImp
         End Try
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         FolderBrowserDialog1.SelectedPath = picpathexp1
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -307,7 +307,7 @@ Partial Public Class FormProductPhotoImp
 
     End Sub
 
-    Private Sub 下载服务器图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 下载服务器图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 下载服务器图片ToolStripMenuItem.Click
         Try
             Me.Text = "扫描文件 "
             'Log
@@ -419,11 +419,11 @@ Partial Public Class FormProductPhotoImp
     End Sub
 
 
-    Private Sub FTP设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FTP设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FTP设置ToolStripMenuItem.Click
         FormFTPconfig.Show()
     End Sub
 
-    Private Sub 批量缩小图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 批量缩小图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 批量缩小图片ToolStripMenuItem.Click
         FormScaleImage.Show()
     End Sub
 
@@ -433,7 +433,7 @@ Partial Public Class FormProductPhotoImp
 
     End Sub
 
-    Private Sub ToolStripStatusLabel7_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripStatusLabel7_Click(sender As Object, e As EventArgs) Handles ToolStripStatusLabel7.Click
         Try
             ToolStripStatusLabel7.Text = ModuleMain.getReg(My.Settings.URL_upload_to_web_HttpPath & "/files.php", "")
         Catch ex As Exception
@@ -441,7 +441,7 @@ Partial Public Class FormProductPhotoImp
         End Try
     End Sub
 
-    Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
 
         ' Photo-only mode reuses the price column to show image size in KB.
         If CheckBoxsyncNoPhoto.Checked Then
@@ -467,7 +467,7 @@ Partial Public Class FormProductPhotoImp
 
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
 
 
         If IsNumeric(TextBoxIndexNewCount.Text) Then

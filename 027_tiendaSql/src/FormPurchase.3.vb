@@ -65,7 +65,7 @@ Partial Public Class FormPurchase
     End Sub
 
 
-    Private Sub TimerShowInfo_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerShowInfo_Tick(sender As Object, e As EventArgs) Handles TimerShowInfo.Tick
         ' The timer is disabled before it does any work, so each Enable gives exactly one refresh.
         TimerShowInfo.Enabled = False
         Task.Run(

@@ -399,7 +399,7 @@ Partial Public Class FormPurchaseDirect20
         End Try
 
     End Sub
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
 
         FormImportCustomer.Show()

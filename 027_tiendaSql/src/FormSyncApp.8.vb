@@ -409,7 +409,7 @@ CloseDB:
         商品编辑(ProductsRemoteDataGridView?.Rows(ProductsRemoteDataGridView.CurrentCell?.RowIndex).Cells("QUserCode")?.Value?.ToString, Nothing, Nothing, False)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Try
             ' This opens the home picture folder in Windows Explorer. A missing folder is ignored.
