@@ -112,5 +112,14 @@ Partial Class FormOrders
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Saves the ticket: the header first (a new order gets its OrderID there), then its lines under
+    ''' that ID.
+    ''' </summary>
+    Private Sub OrdersBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
+        ORM_保存主单SaveSqlOrders()
+        If IsNumeric(OrderIDTextBox.Text) Then ORM_保存详单(CInt(OrderIDTextBox.Text))
+    End Sub
+
 End Class
 End Namespace
