@@ -176,5 +176,15 @@ Partial Class FormProductPhotoImp
         MsgBox("完成", MsgBoxStyle.Information, "提示")
     End Sub
 
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+
+        Try
+            ' This opens the home picture folder in Windows Explorer. A missing folder is ignored.
+            System.Diagnostics.Process.Start(AppPath & "\Bakup\Photo\home\")
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
 End Class
 End Namespace

@@ -160,11 +160,6 @@ Partial Class FormSyncApp
         End If
     End Sub
 
-    Private Sub 上传数据文件ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 上传数据文件ToolStripMenuItem.Click
-        Me.updatos()
-
-    End Sub
-
     Private Sub LinkLabel8_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         FormProductCatalogPhotoAdmin.Show()
 
@@ -271,8 +266,16 @@ Partial Class FormSyncApp
         End Try
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonUploadIPhoneBG.Click
-        Me.syncCatalogPhoto()
+    Private Sub 临时文件夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 临时文件夹ToolStripMenuItem.Click
+        Dim tempPath As String
+        tempPath = ftpPath
+        System.Diagnostics.Process.Start(tempPath)
+    End Sub
+
+    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick
+        Dim tempPath As String
+        tempPath = ftpPath
+        System.Diagnostics.Process.Start(tempPath)
     End Sub
 
 End Class
