@@ -485,7 +485,7 @@ Partial Public Class jalvitiaDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     <Global.System.ComponentModel.Browsable(false)>  _
     <Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property [String]() As StringDataTable
+    Public ReadOnly Property _String() As StringDataTable
         Get
             Return Me.tableString
         End Get
@@ -989,7 +989,7 @@ Partial Public Class jalvitiaDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function ShouldSerializeString() As Boolean
+    Private Function ShouldSerialize_String() As Boolean
         Return false
     End Function
     
