@@ -164,7 +164,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "() OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoStartDate IS NULL) AND (DtoExipDate >= getdate() OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoExipDate IS NULL) THEN Discount ELSE 0 END) AS Disco"& _ 
                 "unt, PriceFactory, PricePurchase, ProductID, ProductName, ProductName2, ProductN"& _ 
-                "dorvolio3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
+                "ame3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
                 "erLevel, SupplierID, Tax, UnitPrice, UnitPrice2, UnitPrice3, UnitPrice4, UnitsInS"& _ 
                 "tock / QuantityPerUnit AS Units2InStock, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            UnitsInStock /"& _ 
                 " QuantityPerUnit2nd AS Units3InStock, UnitsInStock, UserCode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM "& _ 
@@ -179,7 +179,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "() OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoStartDate IS NULL) AND (DtoExipDate >= getdate() OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoExipDate IS NULL) THEN Discount ELSE 0 END) AS Disco"& _ 
                 "unt, PriceFactory, PricePurchase, ProductID, ProductName, ProductName2, ProductN"& _ 
-                "dorvolio3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
+                "ame3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
                 "erLevel, SupplierID, Tax, UnitPrice, UnitPrice2, UnitPrice3, UnitPrice4, UnitsInS"& _ 
                 "tock / QuantityPerUnit AS Units2InStock, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            UnitsInStock /"& _ 
                 " QuantityPerUnit2nd AS Units3InStock, UnitsInStock, UserCode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM "& _ 
@@ -194,7 +194,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "() OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoStartDate IS NULL) AND (DtoExipDate >= getdate() OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoExipDate IS NULL) THEN Discount ELSE 0 END) AS Disco"& _ 
                 "unt, PriceFactory, PricePurchase, ProductID, ProductName, ProductName2, ProductN"& _ 
-                "dorvolio3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
+                "ame3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
                 "erLevel, SupplierID, Tax, UnitPrice, UnitPrice2, UnitPrice3, UnitPrice4, UnitsInS"& _ 
                 "tock / QuantityPerUnit AS Units2InStock, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            UnitsInStock /"& _ 
                 " QuantityPerUnit2nd AS Units3InStock, UnitsInStock, UserCode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM "& _ 
@@ -210,7 +210,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "() OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoStartDate IS NULL) AND (DtoExipDate >= getdate() OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoExipDate IS NULL) THEN Discount ELSE 0 END) AS Disco"& _ 
                 "unt, PriceFactory, PricePurchase, ProductID, ProductName, ProductName2, ProductN"& _ 
-                "dorvolio3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
+                "ame3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
                 "erLevel, SupplierID, Tax, UnitPrice, UnitPrice2, UnitPrice3, UnitPrice4, UnitsInS"& _ 
                 "tock / QuantityPerUnit AS Units2InStock, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            UnitsInStock /"& _ 
                 " QuantityPerUnit2nd AS Units3InStock, UnitsInStock, UserCode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM "& _ 
@@ -225,7 +225,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "() OR" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoStartDate IS NULL) AND (DtoExipDate >= getdate() OR"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            DtoExipDate IS NULL) THEN Discount ELSE 0 END) AS Disco"& _ 
                 "unt, PriceFactory, PricePurchase, ProductID, ProductName, ProductName2, ProductN"& _ 
-                "dorvolio3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
+                "ame3, QuantityPerUnit, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            QuantityPerUnit2nd, Remark, Reord"& _ 
                 "erLevel, SupplierID, Tax, UnitPrice, UnitPrice2, UnitPrice3, UnitPrice4, UnitsInS"& _ 
                 "tock / QuantityPerUnit AS Units2InStock, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            UnitsInStock /"& _ 
                 " QuantityPerUnit2nd AS Units3InStock, UnitsInStock, UserCode" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM "& _ 

@@ -167,7 +167,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "PerUnit2nd) AND ([QuantityPerUnit] = @Original_QuantityPerUnit) AND ((@IsNull_Un" & _
                 "itsInStock = 1 AND [UnitsInStock] IS NULL) OR ([UnitsInStock] = @Original_UnitsI" & _
                 "nStock)) AND ((@IsNull_ProductName3 = 1 AND [ProductName3] IS NULL) OR ([ProductN" & _
-                "dorvolio3] = @Original_ProductName3)) AND ((@IsNull_UnitPrice3 = 1 AND [UnitPrice3] IS" & _
+                "ame3] = @Original_ProductName3)) AND ((@IsNull_UnitPrice3 = 1 AND [UnitPrice3] IS" & _
                 " NULL) OR ([UnitPrice3] = @Original_UnitPrice3)) AND ((@IsNull_UnitPrice4 = 1 AN" & _
                 "D [UnitPrice4] IS NULL) OR ([UnitPrice4] = @Original_UnitPrice4)) AND ((@IsNull_S" & _
                 "upplierID = 1 AND [SupplierID] IS NULL) OR ([SupplierID] = @Original_SupplierID))" & _

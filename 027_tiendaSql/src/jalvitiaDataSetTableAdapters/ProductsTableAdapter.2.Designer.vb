@@ -994,7 +994,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
             Me._commandCollection(86) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(86).Connection = Me.Connection
             Me._commandCollection(86).CommandText = "UPDATE   Products" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SET          BarCode = @BarCode, ProductName = @ProductN"& _ 
-                "dorvolio, PricePurchase = @PricePurchase, UnitPrice = @UnitPrice, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 ProductName3 = @ProductName3, QuantityP"& _ 
+                "ame, PricePurchase = @PricePurchase, UnitPrice = @UnitPrice, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 ProductName3 = @ProductName3, QuantityP"& _ 
                 "erUnit = @QuantityPerUnit, QuantityPerUnit2nd = @QuantityPerUnit2nd" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE    (UserCode = @Original_UserC"& _ 
                 "ode)"
             Me._commandCollection(86).CommandType = Global.System.Data.CommandType.Text

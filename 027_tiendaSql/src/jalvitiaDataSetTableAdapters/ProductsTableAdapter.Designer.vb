@@ -115,7 +115,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "e] IS NULL) OR ([Leng3ProductName] = @Original_Leng3ProductName)) AND ((@IsNull_"& _ 
                 "Leng4ProductName = 1 AND [Leng4ProductName] IS NULL) OR ([Leng4ProductName] = @O"& _ 
                 "riginal_Leng4ProductName)) AND ((@IsNull_Leng5ProductName = 1 AND [Leng5ProductN"& _ 
-                "dorvolio] IS NULL) OR ([Leng5ProductName] = @Original_Leng5ProductName)) AND ((@IsNul"& _ 
+                "ame] IS NULL) OR ([Leng5ProductName] = @Original_Leng5ProductName)) AND ((@IsNul"& _ 
                 "l_Leng2Remark = 1 AND [Leng2Remark] IS NULL) OR ([Leng2Remark] = @Original_Leng2"& _ 
                 "Remark)) AND ((@IsNull_Leng3Remark = 1 AND [Leng3Remark] IS NULL) OR ([Leng3Rema"& _ 
                 "rk] = @Original_Leng3Remark)) AND ((@IsNull_Leng4Remark = 1 AND [Leng4Remark] IS "& _ 
@@ -248,7 +248,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "@Remark, @BigProductID, @UnitsOnPurchase, @Image, @QuantityPerUnit, @QuantityPer"& _ 
                 "Unit2nd, @Discount, @PriceTransport, @PriceFactory, @DtoExipDate, @timestamp, @c"& _ 
                 "olorsize, @StorageLocation, @Leng2ProductName, @Leng3ProductName, @Leng4ProductN"& _ 
-                "dorvolio, @Leng5ProductName, @Leng2Remark, @Leng3Remark, @Leng4Remark, @Leng5Remark,"& _ 
+                "ame, @Leng5ProductName, @Leng2Remark, @Leng3Remark, @Leng4Remark, @Leng5Remark,"& _ 
                 " @UnitPrice5, @UnitPrice6, @UnitPrice7, @UnitPrice8, @DtoStartDate, @fjson, @fjs"& _ 
                 "on2, @length, @width, @height, @weight, @hide)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
@@ -370,7 +370,7 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "e = 1 AND [Leng2ProductName] IS NULL) OR ([Leng2ProductName] = @Original_Leng2Pr"& _ 
                 "oductName)) AND ((@IsNull_Leng3ProductName = 1 AND [Leng3ProductName] IS NULL) O"& _ 
                 "R ([Leng3ProductName] = @Original_Leng3ProductName)) AND ((@IsNull_Leng4ProductN"& _ 
-                "dorvolio = 1 AND [Leng4ProductName] IS NULL) OR ([Leng4ProductName] = @Original_Leng4"& _ 
+                "ame = 1 AND [Leng4ProductName] IS NULL) OR ([Leng4ProductName] = @Original_Leng4"& _ 
                 "ProductName)) AND ((@IsNull_Leng5ProductName = 1 AND [Leng5ProductName] IS NULL)"& _ 
                 " OR ([Leng5ProductName] = @Original_Leng5ProductName)) AND ((@IsNull_Leng2Remark "& _ 
                 "= 1 AND [Leng2Remark] IS NULL) OR ([Leng2Remark] = @Original_Leng2Remark)) AND (("& _ 
