@@ -29,5 +29,63 @@ Partial Module ModuleMain
         Return DORVOLIO.vb.MsSQL.SQL_quiry1(sql, 读取, 显示错误)
     End Function
 
+    ''' <summary>Adds a dated line to log.txt in AppTempPath; a log that cannot be written is skipped.</summary>
+    Friend Sub Log(ByVal msg As String, Optional ByVal tag As String = "")
+        Try
+            My.Computer.FileSystem.CreateDirectory(AppTempPath)
+            My.Computer.FileSystem.WriteAllText(AppTempPath & "\log.txt", Now & "  " & tag & " " & msg & vbCrLf, True)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>A line of an error report: the time and the text.</summary>
+    Friend Function TraceMessage(ByVal message As String) As String
+        Return Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & message & vbCrLf
+    End Function
+
+    ''' <summary>The milliseconds since starttime, as the debug log shows them.</summary>
+    Friend Function 花费时间(ByVal starttime As Date) As String
+        Return CLng((Now - starttime).TotalMilliseconds) & "ms"
+    End Function
+
+    ''' <summary>Who did it, for the sale and system logs: "[computer/employee number] ".</summary>
+    Friend Function PCNameAndUid() As String
+        Return String.Format("[{0}/{1}] ", Environment.MachineName, 当前用户.EmployeeID)
+    End Function
+
+    ''' <summary>
+    ''' The connection string of another shop's SQL Server: Data Source=address[\sqlexpress],port;
+    ''' Initial Catalog=database (jalvitia when empty), with the sa login of My.Settings.sqlpw. With
+    ''' ddns the address is a name that is looked up first; "ERROR" when there is no address or the
+    ''' name does not resolve.
+    ''' </summary>
+    Friend Function Exp_sql_ConnectionString(ByVal ddns As Boolean, ByVal address As String, ByVal database As String, ByVal port As Decimal, Optional ByVal sqlexpress As Boolean = False) As String
+        Try
+            address = address.Trim()
+            If address.Length = 0 Then Return "ERROR"
+            If ddns Then address = Net.Dns.GetHostAddresses(address)(0).ToString()
+            Dim csb As New SqlConnectionStringBuilder With {
+                .DataSource = address & If(sqlexpress, "\sqlexpress", "") & "," & If(port > 0, port, 1433),
+                .InitialCatalog = If(String.IsNullOrEmpty(database), "jalvitia", database),
+                .PersistSecurityInfo = True,
+                .UserID = "sa",
+                .Password = My.Settings.sqlpw}
+            Return csb.ConnectionString
+        Catch ex As Exception
+            Return "ERROR"
+        End Try
+    End Function
+
+    ''' <summary>The text at an http address; defaultText when it cannot be read.</summary>
+    Friend Function GetHttpFile(ByVal url As String, ByVal defaultText As String) As String
+        Try
+            Using client As New Net.WebClient With {.Encoding = Text.Encoding.UTF8}
+                Return client.DownloadString(url)
+            End Using
+        Catch ex As Exception
+            Return defaultText
+        End Try
+    End Function
+
 End Module
 End Namespace
