@@ -8,7 +8,8 @@ Imports Microsoft.Extensions.Configuration
 Imports Microsoft.Extensions.DependencyInjection
 Imports Microsoft.Extensions.logging.abstractions
 Imports Microsoft.Extensions.Logging
-Imports NLog
+' Only NLog's LogManager: its ILogger and LogLevel would hide those of Microsoft.Extensions.Logging.
+Imports LogManager = NLog.LogManager
 Imports NLog.Extensions.Logging
 
 Namespace tienda_Sql

@@ -6,6 +6,7 @@ Imports DORVOLIO.Services
 Imports DORVOLIO.vb
 Imports GalaSoft.MvvmLight.Messaging
 Imports Microsoft.Extensions.DependencyInjection
+Imports Microsoft.Extensions.Logging
 Imports Rookie.Component
 
 Namespace tienda_Sql
@@ -79,7 +80,7 @@ Partial Public Class FormMainMenu
     ''' </summary>
     Sub 设定外观主线程()
         Try
-            TransFrom(Me)
+            TransFrom()
         Catch ex As Exception
             _logger?.LogError(ex, "设定外观主线程")
         End Try
@@ -153,7 +154,7 @@ Partial Public Class FormMainMenu
         End If
         If My.Settings.DebugDispSQL Then Timer_DBG_info()
         ' Network orders: checked every minute while a source is configured (TimerRepeat_Tick).
-        TimerRepeatChkNewOrder = New Timer With {.Interval = 60000}
+        TimerRepeatChkNewOrder = New System.Windows.Forms.Timer With {.Interval = 60000}
         AddHandler TimerRepeatChkNewOrder.Tick, AddressOf TimerRepeat_Tick
         TimerRepeatChkNewOrder.Enabled = My.Settings.DianHuoFTP.Length > 0 OrElse IO.Directory.Exists(My.Settings.FxDir) OrElse IO.Directory.Exists(My.Settings.BosonDir)
         AddHandler 打印服务器ToolStripMenuItem.Click, AddressOf 打印服务器ToolStripMenuItem_Click

@@ -1,6 +1,8 @@
 Imports System.Threading
 Imports System.IO
 Imports Microsoft.Extensions.DependencyInjection
+' The program's classes and modules (the root namespace is empty; App alone names the namespace App of the C# library).
+Imports tienda_Sql
 
 
 Namespace My
@@ -30,7 +32,7 @@ Partial Friend Class MyApplication
 
             Dim subject = "BUG / " & compiletime & "/ " & My.Settings.CompanyName & " / " & GetHWFingerPrinter()
             SentMail(subject, compiletime & vbCrLf & errorlog, "bugreports@mail.example")
-            App.发送消息(compiletime & vbCrLf & errorlog)
+            tienda_Sql.App.发送消息(compiletime & vbCrLf & errorlog)
         Finally
         End Try
     End Sub
@@ -60,7 +62,7 @@ Partial Friend Class MyApplication
 
     Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
         ShowDebugOutput(e.Exception)
-        Dim Log As DORVOLIO.Services.POSLogService = App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)()
+        Dim Log As DORVOLIO.Services.POSLogService = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)()
         ' This runs after the report, so if ShowDebugOutput throws, no log entry is written.
         Log.sale(0, String.Format("{0}[系统错误] :", PCNameAndUid()) & e.Exception.Message, 9999D)
     End Sub
