@@ -27,6 +27,8 @@ Partial Public Class FormMainMenu
     Private isdsds As Boolean
     Private oem_ver As String
     Private WangLuoDingDan As Integer
+    ' True while GetNewOrders imports the FTP orders (TimerRepeat_Tick skips the source then).
+    Private getNewOrdersing As Boolean
     Private RepeatSync As String
 
     ''' <summary>
