@@ -21,5 +21,6 @@ Enum 客显信息
   销售找钱
   销售关闭
   再见
+  正常
 End Enum
 End Namespace
