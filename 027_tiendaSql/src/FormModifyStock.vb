@@ -15,7 +15,8 @@ Public Class FormModifyStock
 
     Public Sub Orders_PtotalWii_menos_s2(OrderID As Integer)
         Using con As New SqlConnection(Global.DORVOLIO.vb.MsSQL.ConnectionString),
-              cmd As New SqlCommand("UPDATE p SET p.UnitsInStock = ISNULL(p.UnitsInStock, 0) + d.Quantity FROM Products p JOIN (SELECT ProductID, SUM(Quantity) AS Quantity FROM [Order Details] WHERE OrderID = @id GROUP BY ProductID) d ON d.ProductID = p.ProductID", con)
+              cmd As New SqlCommand("UPDATE Products SET UnitsInStock = ISNULL(UnitsInStock, 0) + (SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = @id AND ProductID = Products.ProductID) " &
+                             "WHERE ProductID IN (SELECT ProductID FROM [Order Details] WHERE OrderID = @id)", con)
             cmd.Parameters.AddWithValue("@id", OrderID)
             con.Open()
             cmd.ExecuteNonQuery()

@@ -37,7 +37,7 @@ Public Class FormTicketHead
         s.Append(Details).Append(vbNewLine)
         If guid <> "" Then s.Append(ESC & "|cA").Append(guid).Append(vbNewLine)
         Dim ticket = s.ToString()
-        RichTextBox1.Text = Regex.Replace(ticket, ESC & "\|[0-9#]*[A-Za-z]+", "")
+        RichTextBox1.Text = Regex.Replace(ticket, ESC & "\|[0-9#]*[a-z]*[A-Z]", "")
         If My.Settings.ipPrinterIpAdress <> "" Then
             FormTicketLPT.发送(转ESCPOS(ticket) & vbLf & vbLf & vbLf & Chr(&H1D) & "V" & Chr(66) & Chr(0), My.Settings.ipPrinterIpAdress & ":" & My.Settings.ipPrinterPort)
         Else
@@ -62,7 +62,7 @@ Public Class FormTicketHead
 
     ''' <summary>The receipt escapes as ESC/POS commands; escapes without one are dropped.</summary>
     Friend Shared Function 转ESCPOS(text As String) As String
-        Return Regex.Replace(text, ESC & "\|([0-9#]*)([A-Za-z]+)",
+        Return Regex.Replace(text, ESC & "\|([0-9#]*)([a-z]*[A-Z])",
             Function(m)
                 Select Case m.Groups(2).Value
                     Case "N" : Return ESC & "!" & Chr(0) & ESC & "E" & Chr(0) & ESC & "-" & Chr(0) & ESC & "a" & Chr(0)

@@ -51,6 +51,8 @@ Public Class FormTicketLPT
     ''' </summary>
     Friend Shared Sub 发送(data As String, printer As String)
         If String.IsNullOrWhiteSpace(printer) Then Return
+        ' ñ Ñ ¡ ¿ go as the printer's Spanish character set, as the program's ESC/POS sender does.
+        data = Global.DORVOLIO.Services.Printer.TransESpos(data)
         If printer.Split("."c).Length > 2 AndAlso Not printer.StartsWith("\\") Then
             Dim r = Global.DORVOLIO.Services.Printer.SocketPrn(data, printer)
             If r <> "Send!" Then Throw New System.IO.IOException(r)
