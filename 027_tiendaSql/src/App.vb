@@ -8,7 +8,8 @@ Imports Microsoft.Extensions.Configuration
 Imports Microsoft.Extensions.DependencyInjection
 Imports Microsoft.Extensions.logging.abstractions
 Imports Microsoft.Extensions.Logging
-Imports NLog
+' Only NLog's LogManager: its ILogger and LogLevel would hide those of Microsoft.Extensions.Logging.
+Imports LogManager = NLog.LogManager
 Imports NLog.Extensions.Logging
 
 Namespace tienda_Sql
@@ -82,7 +83,7 @@ Friend Class App
 
         ' Transient registration means every resolve creates a new instance, so each ShowForm call
         ' opens a new window.
-        services.AddTransient(Of SyncDatabaseService)
+        services.AddTransient(Of SyncDatabaseSageService)
         services.AddTransient(Of FormDI)()
         services.AddTransient(Of FormMiniWebAPP)()
         services.AddTransient(Of FormCheckError)()
