@@ -9,7 +9,7 @@ using Microsoft.Extensions.Logging;
 /// What the program's list services share (the sync services of 022, the cash machine's service of 006): a title,
 /// the busy flag and progress, one page of items of T and the store they come from.
 /// </summary>
-public class BaseService<T> : INotifyPropertyChanged
+public partial class BaseService<T> : INotifyPropertyChanged
 {
     public event PropertyChangedEventHandler PropertyChanged;
 

@@ -1,4 +1,5 @@
 using System.Threading.Tasks;
+using CashlogyConnector;
 using CashlogyConnectorDLL;
 using CashlogyConnectorStandIn;
 using Xunit;
@@ -42,6 +43,35 @@ public class CashlogyTests
             var but20 = await cashtor.检查货币数量II(false, true);
             Assert.Equal(new[] { 0.50M }, but20.CurrencyLevel.ConvertAll(a => a.面值));
             Assert.Equal(but20.CurrencyLevel, cashtor.货币下限警告);
+        }
+    }
+
+    [Fact]
+    public async Task TheServiceCollectsASaleAndPaysTheChangeOnceEnoughCashIsIn()
+    {
+        using (var machine = new CashlogyMachine())
+        {
+            Cashlogy.Port = machine.Port;
+            var service = new CashlogyConnectorService();
+            var paid = new TaskCompletionSource<bool>();
+            service.OnPaySuccessfulEvent += ok => paid.TrySetResult(ok);
+            while (service.Cashtor == null || service.IsRefreshing) await Task.Delay(50);
+            Assert.False(service.IsError);
+
+            Assert.True(await service.自动收钱II("12.50"));
+            Assert.True(service.IsPaying);
+            machine.Insert(1000);
+            await Task.Delay(1500);
+            Assert.False(paid.Task.IsCompleted);
+            machine.Insert(1000);
+
+            Assert.Same(paid.Task, await Task.WhenAny(paid.Task, Task.Delay(15000)));
+            Assert.True(paid.Task.Result);
+            Assert.Equal(20M, service.OrderPaid);
+            Assert.Equal(12.50M, service.OrderTotal);
+            Assert.Contains("#P#750#0#0#0#", machine.Commands);
+            Assert.False(service.IsPaying);
+            service.Dispose();
         }
     }
 }

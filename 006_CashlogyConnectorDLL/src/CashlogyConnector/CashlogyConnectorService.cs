@@ -10,7 +10,7 @@ using System.Linq;
 using System.Runtime.CompilerServices;
 using System.Threading;
 using System.Threading.Tasks;
-using System.Windows.InputB;
+using Prism.Commands;
 namespace CashlogyConnector
 {
     /// <summary>
