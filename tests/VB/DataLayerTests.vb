@@ -118,4 +118,36 @@ Public Class DataLayerTests
         Assert.Equal(40D, back.CustomerPay.Single().Receivd)
         Assert.Equal(40D, Convert.ToDecimal(New CustomerPayTableAdapter().ScalarQueryTotal(New Date(2024, 3, 1), New Date(2024, 3, 31))))
     End Sub
+    ' Every statement of every adapter (its queries and its insert, update and delete) runs on the
+    ' schema the program ships, so the two name the same tables and columns.
+    <Fact>
+    Public Sub EveryAdapterStatementRunsOnTheSchema()
+        Dim failures As New List(Of String)
+        Using con As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
+            con.Open()
+            For Each type As Type In GetType(ProductsTableAdapter).Assembly.GetTypes().Where(Function(t) t.Namespace = GetType(ProductsTableAdapter).Namespace AndAlso t.Name.EndsWith("TableAdapter"))
+                Dim adapter As Object = Activator.CreateInstance(type)
+                Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+                Dim commands As New List(Of SqlCommand)(CType(type.GetProperty("CommandCollection", flags).GetValue(adapter), SqlCommand()))
+                Dim data As SqlDataAdapter = CType(type.GetProperty("Adapter", flags).GetValue(adapter), SqlDataAdapter)
+                commands.AddRange({data.InsertCommand, data.UpdateCommand, data.DeleteCommand}.Where(Function(c) c IsNot Nothing))
+                For Each command As SqlCommand In commands.Where(Function(c) c.CommandType = CommandType.Text)
+                    Using transaction As SqlTransaction = con.BeginTransaction()
+                        command.Connection = con
+                        command.Transaction = transaction
+                        For Each parameter As SqlParameter In command.Parameters
+                            parameter.Value = DBNull.Value
+                        Next
+                        Try
+                            command.ExecuteReader().Close()
+                        Catch ex As SqlException
+                            failures.Add(type.Name & ": " & ex.Message)
+                        End Try
+                        transaction.Rollback()
+                    End Using
+                Next
+            Next
+        End Using
+        Assert.Empty(failures)
+    End Sub
 End Class
