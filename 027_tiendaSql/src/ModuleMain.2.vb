@@ -25,7 +25,7 @@ Partial Module ModuleMain
     ''' program has not told it another one).
     ''' </summary>
     Public Function SQL_quiry1(ByVal sql As String, Optional ByVal 读取 As Boolean = False, Optional ByVal 显示错误 As Boolean = False) As String
-        If String.IsNullOrEmpty(DORVOLIO.vb.MsSQL.ConnectionString) Then DORVOLIO.vb.MsSQL.ConnectionString = ConPublic.ConnectionString
+        UseConPublicInMsSQL()
         Return DORVOLIO.vb.MsSQL.SQL_quiry1(sql, 读取, 显示错误)
     End Function
 
@@ -87,5 +87,44 @@ Partial Module ModuleMain
         End Try
     End Function
 
+    ''' <summary>True while the sale form (FormOrders) is open; the stock moves log to its order then.</summary>
+    Friend Form_Ordering As Boolean
+
+    ''' <summary>The units the sale asks the stock move to bring to the selling store (0: none).</summary>
+    Friend StockMoveOrders_Need As Integer
+
+    ''' <summary>True while the category photos are being sent to the web.</summary>
+    Friend isSyncingCatalogPhotoPic As Boolean
+
+    ''' <summary>True while the home photos are being sent to the web.</summary>
+    Friend isSyncingHomePic As Boolean
+
+    ''' <summary>An amount with as many decimals as the MainSaleDiamelBits setting asks for.</summary>
+    Friend Function FormatNumber_SaleDiamelBits(ByVal value As Object) As String
+        Return FormatNumber(CDbl(value), CInt(My.Settings.MainSaleDiamelBits))
+    End Function
+
+    ''' <summary>A setting kept in the database (table TransString by default), through DORVOLIO.vb.MsSQL.</summary>
+    Friend Function GetSettings(ByVal 名称 As String, Optional ByVal 表 As String = "TransString") As String
+        UseConPublicInMsSQL()
+        Return DORVOLIO.vb.MsSQL.GetSettings(名称, 表)
+    End Function
+
+    ''' <summary>Saves a setting in table TransString, through DORVOLIO.vb.MsSQL.</summary>
+    Friend Function SetSettings(ByVal 名称 As String, ByVal 值 As String, Optional ByVal 说明 As String = "") As String
+        UseConPublicInMsSQL()
+        Return DORVOLIO.vb.MsSQL.SetSettings(名称, 值, 说明)
+    End Function
+
+    ''' <summary>The SQL with dbo.fn_parsejson turned into JSON_VALUE where the server has it (DORVOLIO.vb.MsSQL).</summary>
+    Friend Function AdvJSON(ByVal sql As String, Optional ByVal 检测 As Boolean = True) As String
+        UseConPublicInMsSQL()
+        Return DORVOLIO.vb.MsSQL.AdvJSON(sql, 检测)
+    End Function
+
+    ''' <summary>DORVOLIO.vb.MsSQL works on ConPublic's database when the program has not told it another one.</summary>
+    Private Sub UseConPublicInMsSQL()
+        If String.IsNullOrEmpty(DORVOLIO.vb.MsSQL.ConnectionString) Then DORVOLIO.vb.MsSQL.ConnectionString = ConPublic.ConnectionString
+    End Sub
 End Module
 End Namespace
