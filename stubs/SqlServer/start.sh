@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the SQL Server stand-in (no SQL Server: TDS on 127.0.0.1 in front of SQLite) in the background.
-# Usage: stubs/SqlServer/start.sh [PORT] [DATA_FOLDER]   (defaults: 1433, stubs/SqlServer/data)
+# Usage: stubs/SqlServer/start.sh [PORT] [DATA_FOLDER] [--init CATALOG=SCRIPT.sql ...]   (defaults: 1433, stubs/SqlServer/data)
 # Builds it when needed, waits until it listens, writes its process id to DATA_FOLDER/server.pid and prints it.
 set -euo pipefail
 here="$(cd "$(dirname "$0")" && pwd)"
@@ -14,7 +14,7 @@ fi
 if (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; then
   echo "port $port is already taken" >&2; exit 1
 fi
-nohup dotnet "$dll" --port "$port" --data "$data" >"$data/server.log" 2>&1 &
+nohup dotnet "$dll" --port "$port" --data "$data" "${@:3}" >"$data/server.log" 2>&1 &
 pid=$!
 echo "$pid" >"$data/server.pid"
 for _ in $(seq 1 100); do
