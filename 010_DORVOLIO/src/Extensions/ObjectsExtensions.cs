@@ -1,3 +1,8 @@
+using System;
+using System.Collections;
+using System.ComponentModel;
+using System.ComponentModel.DataAnnotations;
+using System.Linq;
 using System.Reflection;
 
 namespace DORVOLIO;
@@ -43,5 +48,26 @@ public static class ObjectsExtensions
         }
 
         type.GetField(name, Members)?.SetValue(obj, value);
+    }
+
+    /// <summary>
+    /// The display name of the object's property (DisplayName, Display or Description attribute), translated by the
+    /// i18n dictionary; defaultText, or the property's name, when it has none.
+    /// </summary>
+    public static string GetDisplayNameI(this object obj, string propertyName, string defaultText = null) =>
+        obj == null ? defaultText ?? propertyName : obj.GetType().GetDisplayNameI(propertyName, defaultText);
+
+    /// <summary>
+    /// The display name of the type's property, translated; for a list type, of its items' property.
+    /// </summary>
+    public static string GetDisplayNameI(this Type type, string propertyName, string defaultText = null)
+    {
+        if (type != typeof(string) && typeof(IEnumerable).IsAssignableFrom(type))
+            type = type.IsArray ? type.GetElementType() : type.GetGenericArguments().FirstOrDefault() ?? type;
+        var property = string.IsNullOrEmpty(propertyName) ? null : type.GetProperty(propertyName, BindingFlags.Public | BindingFlags.Instance);
+        var name = property?.GetCustomAttribute<DisplayNameAttribute>()?.DisplayName
+                   ?? property?.GetCustomAttribute<DisplayAttribute>()?.Name
+                   ?? property?.GetCustomAttribute<DescriptionAttribute>()?.Description;
+        return name == null ? defaultText ?? propertyName : name.ToI18nText();
     }
 }
