@@ -94,6 +94,56 @@ public class ConnectorTests : IDisposable
     }
 
     [Fact]
+    public void ABackupOfATableGoesToTheProgramsFolderAndIsRestoredFromThere()
+    {
+        var connector = _provider.GetRequiredService<Connector>();
+        var from = connector.初始化FreeSql("sqlite:" + Path.Combine(_dir, "from"));
+        from.CodeFirst.SyncStructure<TagColor>();
+        from.Insert(new TagColor { Colorname = "红", Colorvalue = "#ff0000" }).ExecuteAffrows();
+        var backup = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "数据", "备份", DateTime.Now.ToString("yyyy-MM-dd"), "TagColor.txt");
+        var init = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "数据", "init", "TagColor.txt");
+        try
+        {
+            connector.导出表<TagColor>();
+            Assert.True(File.Exists(backup));
+
+            Directory.CreateDirectory(Path.GetDirectoryName(init));
+            File.Copy(backup, init, true);
+            var to = connector.初始化FreeSql("sqlite:" + Path.Combine(_dir, "to"));
+            connector.导入表<TagColor>(true);
+            Assert.Equal("#ff0000", to.Select<TagColor>().Where(a => a.Colorname == "红").First().Colorvalue);
+        }
+        finally
+        {
+            File.Delete(backup);
+            File.Delete(init);
+        }
+    }
+
+    [Fact]
+    public void TheProductCheckListsRepeatedNumbersAndTheRepairGivesEachItsOwn()
+    {
+        var connector = _provider.GetRequiredService<Connector>();
+        var dbname = "sqlite:" + Path.Combine(_dir, "products");
+        var fsql = connector.ib连接数据(dbname);
+        fsql.CodeFirst.SyncStructure<ProductsLiteTable>();
+        foreach (var (code, name) in new[] { ("A1", "苹果"), ("A1", "梨"), ("B2", "桃") })
+            fsql.Insert(new ProductsLiteTable { UserCode = code, BarCode = code + name, ProductName = name }).ExecuteAffrows();
+
+        Assert.Equal(new[] { "苹果", "梨" }, connector.检查商品表(dbname).Select(a => a.ProductName));
+        connector.修复餐馆商品表重复编号(dbname);
+
+        Assert.Empty(connector.检查商品表(dbname));
+        Assert.Equal(new[] { "A1", "A1_2", "B2" }, fsql.Select<DORVOLIO.Models.Dto.ProductsLite>().OrderBy(a => a.ProductID).ToList(a => a.UserCode));
+    }
+
+    /// <summary>The products table with ProductsLite's columns (ProductsLite maps the table without making it).</summary>
+    [FreeSql.DataAnnotations.Table(Name = "Products")]
+    public class ProductsLiteTable : DORVOLIO.Models.Dto.ProductsLite
+    {
+    }
+
+    [Fact]
     public void TheLogWaitsForTheStoreAndThenWritesItsLines()
     {
         var state = _provider.GetRequiredService<SessionState>();
