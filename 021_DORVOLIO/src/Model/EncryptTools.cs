@@ -17,3 +17,17 @@ namespace DORVOLIO.Model
         }
     }
 }
+
+namespace DORVOLIO.Model.tools
+{
+    /// <summary>
+    /// The same AES helpers as the Visual Basic program names them. Without the key no cipher is made: EncryptByAES
+    /// gives null, which no stored code equals, so a code check made with it (the cash machine's) always refuses.
+    /// </summary>
+    public static class cryptAES
+    {
+        public static string EncryptByAES(string text) => null;
+
+        public static string DecryptByAES(string text) => EncryptTools.CryptAES.DecryptByAES(text);
+    }
+}
