@@ -22,5 +22,9 @@ namespace DORVOLIO.Models.Entity
         public int? EmployeeID { get; set; }
         [JsonProperty]
         public string UserID { get; set; }
+        [JsonProperty]
+        public int? CustomerID { get; set; }
+        [JsonProperty]
+        public string Status { get; set; }
     }
 }

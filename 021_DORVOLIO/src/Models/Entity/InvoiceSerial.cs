@@ -10,5 +10,13 @@ namespace DORVOLIO.Models.Entity
     {
         [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
         public int ID { get; set; }
+        [JsonProperty]
+        public int? OrderID { get; set; }
+        [JsonProperty]
+        public int? InvoiceA { get; set; }
+        [JsonProperty]
+        public int? InvoiceB { get; set; }
+        [JsonProperty]
+        public int? InvoiceC { get; set; }
     }
 }

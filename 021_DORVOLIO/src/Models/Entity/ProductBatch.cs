@@ -10,5 +10,7 @@ namespace DORVOLIO.Models.Entity
     {
         [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
         public int ID { get; set; }
+        [JsonProperty]
+        public int? ProductID { get; set; }
     }
 }
