@@ -32,6 +32,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
+            services.AddSingleton<ReportService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();

@@ -158,5 +158,9 @@ namespace DORVOLIO.Models.Entity
         public string ticketInfo { get; set; }
         [JsonProperty]
         public int? Type19 { get; set; }
+        [JsonProperty]
+        public string EInvoiceUUID { get; set; }
+        [JsonProperty]
+        public string EInvoiceNumber { get; set; }
     }
 }
