@@ -57,6 +57,7 @@ public class ConnectorTests : IDisposable
         Assert.NotNull(_provider.GetRequiredService<AppResService>());
         Assert.NotNull(_provider.GetRequiredService<SageDataService>());
         Assert.NotNull(_provider.GetRequiredService<SignalRNoticeService>());
+        Assert.NotNull(_provider.GetRequiredService<ReportService>());
         Assert.Null(state.fsql);   // no store chosen yet
 
         // App.Main's steps: the settings file, the shop's name, the folders.
@@ -73,6 +74,12 @@ public class ConnectorTests : IDisposable
         var next = new GlobalValue();
         new SystemInit(next, null).初始化设置项("config", false, _dir);
         Assert.True(next.appSetting.WarmupDataConnection);
+
+        // The settings forms' options are saved beside it and read back by the next start.
+        var options = _provider.GetRequiredService<AppSettingDataService>();
+        options.AppSettingAPI_461.ExportExcelPacksFormat = 2;
+        options.AppSettingAPI461_Save(true);
+        Assert.Equal(2, new AppSettingDataService(next).AppSettingAPI_461.ExportExcelPacksFormat);
     }
 
     [Fact]

@@ -33,6 +33,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
             services.AddSingleton<ReportService>();
+            services.AddSingleton<AppSettingDataService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();

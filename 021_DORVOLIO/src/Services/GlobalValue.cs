@@ -45,7 +45,7 @@ namespace DORVOLIO.Services
         }
     }
 
-    /// <summary>The plain on/off options of the settings form (Form附加设置).</summary>
+    /// <summary>The plain options of the settings forms (Form附加设置 and the forms of 007), saved by AppSettingDataService.</summary>
     public class AppSettingSimple : INotifyPropertyChanged
     {
         public event PropertyChangedEventHandler PropertyChanged;
@@ -68,5 +68,9 @@ namespace DORVOLIO.Services
         public bool AfterExportPDFLocatefile { get; set; }
         public bool AfterExportExcelLocatefile { get; set; }
         public bool A4WithNaturalOrdering { get; set; }
+        public bool ProductGroupEnable { get; set; }
+        public bool ProductsDatesGroupEnable { get; set; }
+        public bool EnableOrderEmployeesSelectStyleSimple { get; set; }
+        public int ExportExcelPacksFormat { get; set; }
     }
 }
