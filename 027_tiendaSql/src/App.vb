@@ -8,7 +8,7 @@ Imports Microsoft.Extensions.Configuration
 Imports Microsoft.Extensions.DependencyInjection
 Imports Microsoft.Extensions.logging.abstractions
 Imports Microsoft.Extensions.Logging
-Imports NLog
+Imports LogManager = NLog.LogManager
 Imports NLog.Extensions.Logging
 
 Namespace tienda_Sql
