@@ -1,0 +1,64 @@
+Imports System.ComponentModel
+Imports System.Globalization
+
+Namespace tienda_Sql
+    ''' <summary>
+    ''' The forms' language and screen-scale helper: ChangeLanguage applies a form's own resources
+    ''' in another culture (MenuChangeLanguage calls it before the texts are translated), and
+    ''' HiDpiForeachPanelControls fits the grids of a form to the screen's DPI.
+    ''' </summary>
+    Friend Module ClassLanguageHelper
+
+        ''' <summary>
+        ''' Applies the resources of the form's class (its .resx) in the given culture to the form,
+        ''' its controls and the items of its tool strips, as the designer applied them at creation.
+        ''' </summary>
+        Public Sub ChangeLanguage(formA As Form, gstrAppCulture As String)
+            Dim culture As New CultureInfo(If(gstrAppCulture, ""))
+            Dim resources As New ComponentResourceManager(formA.GetType())
+            resources.ApplyResources(formA, "$this", culture)
+            ApplyToControls(formA.Controls, resources, culture)
+        End Sub
+
+        Private Sub ApplyToControls(controls As Control.ControlCollection, resources As ComponentResourceManager, culture As CultureInfo)
+            For Each c As Control In controls
+                resources.ApplyResources(c, c.Name, culture)
+                Dim strip = TryCast(c, ToolStrip)
+                If strip IsNot Nothing Then ApplyToItems(strip.Items, resources, culture)
+                ApplyToControls(c.Controls, resources, culture)
+            Next
+        End Sub
+
+        Private Sub ApplyToItems(items As ToolStripItemCollection, resources As ComponentResourceManager, culture As CultureInfo)
+            For Each item As ToolStripItem In items
+                resources.ApplyResources(item, item.Name, culture)
+                Dim dropDown = TryCast(item, ToolStripDropDownItem)
+                If dropDown IsNot Nothing Then ApplyToItems(dropDown.DropDownItems, resources, culture)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Grids do not scale their row and header heights with the form: on a screen above 96 DPI
+        ''' each DataGridView under the control gets them scaled by the screen's DPI / 96.
+        ''' </summary>
+        Public Sub HiDpiForeachPanelControls(Controls1 As Control)
+            Dim rate As Single
+            Using g = Controls1.CreateGraphics()
+                rate = g.DpiY / 96.0F
+            End Using
+            If rate <= 1.0F Then Return
+            ScaleGrids(Controls1, rate)
+        End Sub
+
+        Private Sub ScaleGrids(parent As Control, rate As Single)
+            For Each c As Control In parent.Controls
+                Dim dgv = TryCast(c, DataGridView)
+                If dgv IsNot Nothing Then
+                    dgv.RowTemplate.Height = CInt(dgv.RowTemplate.Height * rate)
+                    dgv.ColumnHeadersHeight = CInt(dgv.ColumnHeadersHeight * rate)
+                End If
+                ScaleGrids(c, rate)
+            Next
+        End Sub
+    End Module
+End Namespace
