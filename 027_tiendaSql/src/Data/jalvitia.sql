@@ -606,3 +606,14 @@ CREATE TABLE [tb_SpaceInfoTable] (
     [index_size] money NULL,
     [unused] money NULL
 );
+
+-- The shop's settings in the database (DORVOLIO.vb.ConfigLocalOld, 付费接口).
+CREATE TABLE [configLocal] (
+    [keyname] nvarchar(100) NOT NULL PRIMARY KEY,
+    [kevalue] nvarchar(max) NULL,
+    [Descr] nvarchar(max) NULL
+);
+
+-- The first login (FormLogin): user admin, no password, every right.
+INSERT INTO [Config] ([UserID], [UserPW], [OrderList], [Config], [ReportDay], [ReportMonth], [ReportHide], [DelDB], [EditProduct], [EditCustomer], [CustomerPay], [User_hide], [Authority_Vouchers])
+VALUES (N'admin', N'', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1);
