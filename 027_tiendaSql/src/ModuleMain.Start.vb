@@ -28,6 +28,16 @@ Partial Module ModuleMain
     Friend UcLog1 As New UcLog
 
     ''' <summary>
+    ''' True when some product sells with a discount ratio (主界面流程.读取系统设定 counts them).
+    ''' </summary>
+    Friend DiscountRatio As Boolean
+
+    ''' <summary>
+    ''' The folder of the active user.config (ClassIniCfgs.OpenDirIni finds it).
+    ''' </summary>
+    Friend LastIni As String = ""
+
+    ''' <summary>
     ''' The head of the program's log lines: this machine and the logged-in user, "[PC][1]admin ".
     ''' </summary>
     Friend Function PCNameAndUid() As String

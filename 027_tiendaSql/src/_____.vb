@@ -44,7 +44,7 @@ Namespace tienda_Sql
                 _log.sale(0, "-------- ID: " & GetHWFingerPrinter, 9999)
                 _log.sale(0, "---------" & DORVOLIO.ClassTools.GetOSVer, 9999)
 
-                OpenDirIni(False)
+                ClassIniCfgs.OpenDirIni(False)
             Catch ex As Exception
 
             End Try
