@@ -1,5 +1,6 @@
 Imports DORVOLIO
 Imports DORVOLIO.Enums
+Imports DORVOLIO.uc.nf
 
 Namespace tienda_Sql
 Partial Public Class FormMainMenu

@@ -22,6 +22,7 @@ Module 调试常量
 
     cell跳转
     执行堆栈
+    DEBUG
   End Enum
 
   Public Enum 调试输出
