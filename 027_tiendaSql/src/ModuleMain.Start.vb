@@ -38,13 +38,6 @@ Partial Module ModuleMain
     Friend LastIni As String = ""
 
     ''' <summary>
-    ''' The head of the program's log lines: this machine and the logged-in user, "[PC][1]admin ".
-    ''' </summary>
-    Friend Function PCNameAndUid() As String
-        Return $"[{Environment.MachineName}]{当前用户.UidPublic} "
-    End Function
-
-    ''' <summary>
     ''' An id of this machine (its name, processor count and system, hashed), for the device
     ''' records, bug reports and add-on codes.
     ''' </summary>
@@ -56,42 +49,10 @@ Partial Module ModuleMain
     End Function
 
     ''' <summary>
-    ''' One line of a bug report: the time and the text.
-    ''' </summary>
-    Friend Function TraceMessage(message As String) As String
-        Return $"{Now:yyyy-MM-dd HH:mm:ss} {message}{vbCrLf}"
-    End Function
-
-    ''' <summary>
-    ''' The SqlClient string of a server written as FormSQL_Muit takes it, "address[,database[,port]]"
-    ''' (database jalvitia, port RemotePort or 1433, the SQL Server Express instance when
-    ''' 命名实例), with the user and password of the program's connection. A whole "Data Source=…"
-    ''' string is taken as it is; a DDNS name goes through the Connector's DDNS lookup. "ERROR" when
-    ''' no string can be made.
-    ''' </summary>
-    Friend Function Exp_sql_ConnectionString(DDNS As Boolean, SQL As String, Name As String, Port As Decimal, 命名实例 As Boolean) As String
-        Try
-            SQL = SQL.Trim()
-            If SQL.StartsWith("Data Source=", StringComparison.OrdinalIgnoreCase) Then Return SQL
-            Dim parts = SQL.Split(","c)
-            Dim database = If(parts.Length > 1 AndAlso parts(1).Trim() <> "", parts(1).Trim(), "jalvitia")
-            Dim serverPort = If(parts.Length > 2 AndAlso parts(2).Trim() <> "", parts(2).Trim(), If(Port > 0, Port.ToString(), "1433"))
-            If DDNS Then Return DORVOLIO.Services.Connector.建立连接字符串($"ddns:{parts(0).Trim()},{serverPort},{database}")(0)
-            Dim csb As New SqlConnectionStringBuilder(My.Settings.ConnectionString) With {
-                .DataSource = parts(0).Trim() & If(命名实例, "\sqlexpress,", ",") & serverPort,
-                .InitialCatalog = database,
-                .AttachDBFilename = ""}
-            Return csb.ConnectionString
-        Catch ex As Exception
-            Return "ERROR"
-        End Try
-    End Function
-
-    ''' <summary>
     ''' The branch server (PUNTOServer) as a connection string.
     ''' </summary>
     Friend Function 远程Punto主机() As (成功 As Boolean, 连接字符串 As String)
-        Dim s = Exp_sql_ConnectionString(My.Settings.PUNTOServerDDNS, My.Settings.PUNTOServer, "PUNTO", My.Settings.RemotePort, True)
+        Dim s = Exp_sql_ConnectionString(My.Settings.PUNTOServerDDNS, My.Settings.PUNTOServer, "", My.Settings.RemotePort, True)
         Return (s <> "ERROR", s)
     End Function
 
@@ -99,7 +60,7 @@ Partial Module ModuleMain
     ''' The backup server (bakupServer) as a connection string.
     ''' </summary>
     Friend Function 备份服务器() As (成功 As Boolean, 连接字符串 As String)
-        Dim s = Exp_sql_ConnectionString(My.Settings.bakupServerDDNS, My.Settings.bakupServer, "bakup", My.Settings.RemotePort, True)
+        Dim s = Exp_sql_ConnectionString(My.Settings.bakupServerDDNS, My.Settings.bakupServer, "", My.Settings.RemotePort, True)
         Return (s <> "ERROR", s)
     End Function
 End Module
