@@ -213,9 +213,9 @@ Class ClassIniCfgs
         Try
 
             Dim 重置路径位置 As String = Application.LocalUserAppDataPath
-            Dim 重置路径位置上级 = 重置路径位置.Substring(0, 重置路径位置.LastIndexOf("\"))
-            重置路径位置上级 = 重置路径位置上级.Substring(0, 重置路径位置上级.LastIndexOf("\"))
-            重置路径位置上级 = 重置路径位置上级.Substring(0, 重置路径位置上级.LastIndexOf("\"))
+            Dim 重置路径位置上级 = IO.Path.GetDirectoryName(重置路径位置)
+            重置路径位置上级 = IO.Path.GetDirectoryName(重置路径位置上级)
+            重置路径位置上级 = IO.Path.GetDirectoryName(重置路径位置上级)
             ' Saving writes the active user.config, giving it a write time close to this stamp.
             My.Settings.LastIni = Now
             My.Settings.Save()
