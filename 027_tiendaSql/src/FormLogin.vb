@@ -38,10 +38,10 @@ Public Class FormLogin
             LabelMsg.Text = ex.Message
             Return
         End Try
-        ' A login on the open (hidden) main menu gives it the new user's rights.
-        Dim menuOpen = My.Forms.m_FormMainMenu IsNot Nothing AndAlso Not My.Forms.m_FormMainMenu.IsDisposed
+        ' The main menu takes this user's rights, also when it is open already (a new login after
+        ' a logout), and his name after its Load has set the texts of its language.
         FormMainMenu.Show()
-        If menuOpen Then FormMainMenu.Rights()
+        FormMainMenu.Rights()
         Close()
     End Sub
 
