@@ -110,7 +110,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
     '''' <summary>
     '''' POS日志
     '''' </summary>
-    Friend _log As Services.POSLogService
+    Friend _log As DORVOLIO.Services.POSLogService
 
     Dim timestampJM As String
 
