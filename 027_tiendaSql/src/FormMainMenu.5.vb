@@ -219,7 +219,8 @@ Partial Public Class FormMainMenu
 
     ''' <summary>
     ''' Hooks every item of the list (and its submenus) whose Tag, or whose name btnFormX /
-    ''' btnexeX, names what it opens. An item whose form is not in the program is disabled.
+    ''' ToolStripButtonFormX / btnexeX, names what it opens. An item whose form is not in the
+    ''' program is disabled.
     ''' </summary>
     Private Sub 注册功能(items As ToolStripItemCollection)
         For Each item As ToolStripItem In items
@@ -241,6 +242,7 @@ Partial Public Class FormMainMenu
         Dim tag = TryCast(item.Tag, String)
         If Not String.IsNullOrEmpty(tag) Then Return tag
         If item.Name.StartsWith("btnForm") Then Return item.Name.Substring(3)
+        If item.Name.StartsWith("ToolStripButtonForm") Then Return item.Name.Substring(15)
         If item.Name.StartsWith("btnexe") Then Return item.Name.Substring(6) & ".exe"
         Return ""
     End Function

@@ -38,6 +38,11 @@ Partial Module ModuleMain
     Friend LastIni As String = ""
 
     ''' <summary>
+    ''' Set when the reminders (FormAlert) open the customers' overdue debts.
+    ''' </summary>
+    Friend ShowPassDateNeedPay As Boolean
+
+    ''' <summary>
     ''' An id of this machine (its name, processor count and system, hashed), for the device
     ''' records, bug reports and add-on codes.
     ''' </summary>
