@@ -10,5 +10,12 @@ Partial Module ModuleMain
         Return If(caller Is Nothing, "", caller.DeclaringType?.Name & "." & caller.Name & " ") & text
     End Function
 
+    ''' <summary>The program's one cache (window colours, colour tags), made when first used.</summary>
+    Friend ReadOnly Property 全局缓存 As 缓存
+        Get
+            Return 缓存.Create()
+        End Get
+    End Property
+
 End Module
 End Namespace
