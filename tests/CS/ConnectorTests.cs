@@ -57,6 +57,7 @@ public class ConnectorTests : IDisposable
         Assert.NotNull(_provider.GetRequiredService<AppResService>());
         Assert.NotNull(_provider.GetRequiredService<SageDataService>());
         Assert.NotNull(_provider.GetRequiredService<SignalRNoticeService>());
+        Assert.NotNull(_provider.GetRequiredService<ReportService>());
         Assert.Null(state.fsql);   // no store chosen yet
 
         // App.Main's steps: the settings file, the shop's name, the folders.
@@ -73,6 +74,12 @@ public class ConnectorTests : IDisposable
         var next = new GlobalValue();
         new SystemInit(next, null).初始化设置项("config", false, _dir);
         Assert.True(next.appSetting.WarmupDataConnection);
+
+        // The settings forms' options are saved beside it and read back by the next start.
+        var options = _provider.GetRequiredService<AppSettingDataService>();
+        options.AppSettingAPI_461.ExportExcelPacksFormat = 2;
+        options.AppSettingAPI461_Save(true);
+        Assert.Equal(2, new AppSettingDataService(next).AppSettingAPI_461.ExportExcelPacksFormat);
     }
 
     [Fact]
@@ -91,6 +98,56 @@ public class ConnectorTests : IDisposable
         // A second opening finds the store at its version and leaves it so.
         connector.升级POS数据库Unique(dbname, true);
         Assert.Equal(1, fsql.Select<Dbver>().Count());
+    }
+
+    [Fact]
+    public void ABackupOfATableGoesToTheProgramsFolderAndIsRestoredFromThere()
+    {
+        var connector = _provider.GetRequiredService<Connector>();
+        var from = connector.初始化FreeSql("sqlite:" + Path.Combine(_dir, "from"));
+        from.CodeFirst.SyncStructure<TagColor>();
+        from.Insert(new TagColor { Colorname = "红", Colorvalue = "#ff0000" }).ExecuteAffrows();
+        var backup = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "数据", "备份", DateTime.Now.ToString("yyyy-MM-dd"), "TagColor.txt");
+        var init = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "数据", "init", "TagColor.txt");
+        try
+        {
+            connector.导出表<TagColor>();
+            Assert.True(File.Exists(backup));
+
+            Directory.CreateDirectory(Path.GetDirectoryName(init));
+            File.Copy(backup, init, true);
+            var to = connector.初始化FreeSql("sqlite:" + Path.Combine(_dir, "to"));
+            connector.导入表<TagColor>(true);
+            Assert.Equal("#ff0000", to.Select<TagColor>().Where(a => a.Colorname == "红").First().Colorvalue);
+        }
+        finally
+        {
+            File.Delete(backup);
+            File.Delete(init);
+        }
+    }
+
+    [Fact]
+    public void TheProductCheckListsRepeatedNumbersAndTheRepairGivesEachItsOwn()
+    {
+        var connector = _provider.GetRequiredService<Connector>();
+        var dbname = "sqlite:" + Path.Combine(_dir, "products");
+        var fsql = connector.ib连接数据(dbname);
+        fsql.CodeFirst.SyncStructure<ProductsLiteTable>();
+        foreach (var (code, name) in new[] { ("A1", "苹果"), ("A1", "梨"), ("B2", "桃") })
+            fsql.Insert(new ProductsLiteTable { UserCode = code, BarCode = code + name, ProductName = name }).ExecuteAffrows();
+
+        Assert.Equal(new[] { "苹果", "梨" }, connector.检查商品表(dbname).Select(a => a.ProductName));
+        connector.修复餐馆商品表重复编号(dbname);
+
+        Assert.Empty(connector.检查商品表(dbname));
+        Assert.Equal(new[] { "A1", "A1_2", "B2" }, fsql.Select<DORVOLIO.Models.Dto.ProductsLite>().OrderBy(a => a.ProductID).ToList(a => a.UserCode));
+    }
+
+    /// <summary>The products table with ProductsLite's columns (ProductsLite maps the table without making it).</summary>
+    [FreeSql.DataAnnotations.Table(Name = "Products")]
+    public class ProductsLiteTable : DORVOLIO.Models.Dto.ProductsLite
+    {
     }
 
     [Fact]
