@@ -5,7 +5,7 @@ using System.Drawing;
 using System.Windows.Forms;
 using System.Threading.Tasks;
 using DORVOLIO.API;
-using DORVOLIO.Connector;
+using static DORVOLIO.Services.Connector;
 using DORVOLIO.Data;
 using DORVOLIO.Models;
 using DORVOLIO.Services;

@@ -1,7 +1,7 @@
 using DORVOLIO.Models;
 using DORVOLIO.Models.Entity;
 using DORVOLIO.Services;
-using DORVOLIO.Services.ServiceCollectionExtension;
+using static DORVOLIO.Services.ServiceCollectionExtension;
 using GalaSoft.MvvmLight.Messaging;
 using System;
 using System.Collections.Generic;

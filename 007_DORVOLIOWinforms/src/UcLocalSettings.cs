@@ -5,7 +5,7 @@ using System.Threading;
 using System.Threading.Tasks;
 using System.Windows.Forms;
 
-using DORVOLIO.Connector;
+using static DORVOLIO.Services.Connector;
 using static DORVOLIO.Enums;
 using DORVOLIO.Extensions;
 using DORVOLIO.i18n;

@@ -5,6 +5,10 @@ using System.Drawing;
 using System.Windows.Forms;
 using System.Threading.Tasks;
 using GalaSoft.MvvmLight.Messaging;
+using DORVOLIO.Models;
+using DORVOLIO.Models.Dto;
+using DORVOLIO.Models.Entity;
+using DORVOLIO.Services;
 using static DORVOLIO.Services.ServiceCollectionExtension;
 
 namespace DORVOLIO.Winforms
