@@ -7,7 +7,7 @@ namespace DORVOLIO
     /// <summary>
     /// Value checks, date text and byte helpers of the report and product services.
     /// </summary>
-    public static class Tools
+    public static partial class Tools
     {
         public static bool IsDate(string text) => DateTime.TryParse(text, out _);
 

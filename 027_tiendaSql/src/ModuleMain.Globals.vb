@@ -1,0 +1,139 @@
+Imports System.Data.SqlClient
+
+Namespace tienda_Sql
+' The module's shared values and small helpers that the forms name and no file of the program held:
+' the order or purchase a form hands to the next one, the purchase entry's stock lists, the print
+' flags and the number formats of the sale and the ticket.
+Partial Module ModuleMain
+    ''' <summary>The sale (OrderID) that the next FormOrders loads; 0 opens a new one.</summary>
+    Friend Load_Order_ID As Integer
+
+    ''' <summary>The purchase (PurchaseOrderID) that the next purchase form loads; 0 opens a new one.</summary>
+    Friend Load_Purcharse_ID As Integer
+
+    ''' <summary>The delivery note of the purchase that FormSplitPucharseBySup splits (0: none, the purchase id is used).</summary>
+    Friend Load_Purcharse_Alb_ID As Integer
+
+    ''' <summary>
+    ''' The purchase entry's stock updates: PidI holds the barcodes, PidC the quantities, PidCount how
+    ''' many of them are filled.
+    ''' </summary>
+    Friend PidCount As Integer
+    Friend PidI() As String = {}
+    Friend PidC() As Object = {}
+
+    ''' <summary>The order number printed as a barcode on the ticket ("" prints none).</summary>
+    Friend barcodeNo As String = ""
+
+    ''' <summary>The order number printed as a barcode at the foot of the ticket.</summary>
+    Friend barcodeFoot As String = ""
+
+    ''' <summary>
+    ''' The customer number that FormClienteInfo shows; the form puts the customer's details in its
+    ''' place for the caller to print.
+    ''' </summary>
+    Friend CustomerInfoID As String = ""
+
+    ''' <summary>The supplier chosen in the purchase entry (its SupplierIDComboBox).</summary>
+    Friend SupplierInfoID As Object
+
+    ''' <summary>The parking card of the sale (ClassParking), "" when none.</summary>
+    Friend Public_ParkingCard As String = ""
+
+    ''' <summary>True while the second screen (FormDSP2monitor) is open.</summary>
+    Friend FormDSP2monitor_runing As Boolean
+
+    ''' <summary>True while a ticket goes to the OPOS printer; the next one waits.</summary>
+    Friend IsOPOSPrinting As Boolean
+
+    ''' <summary>True while the branch server (PUNTOServer) answers the VIP card queries.</summary>
+    Friend VIP_puntoserver_online As Boolean
+
+    ''' <summary>How many times the save of the sale has been tried again.</summary>
+    Friend RetryTimes As Integer
+
+    ''' <summary>A remark that the remote order forms leave for the next sale to add and show.</summary>
+    Friend ordersremark As String = ""
+
+    ''' <summary>The employee who logged in (当前用户), as the logs write him.</summary>
+    Friend ReadOnly Property EmployeID As String
+        Get
+            Return CStr(当前用户.EmployeeID)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The mark of a reprinted ticket, kept in the database's settings (TransString): "auto" prints
+    ''' the language's duplicate text, "." a blank line, other text as it is, "" nothing.
+    ''' </summary>
+    Friend ReadOnly Property Ticket_dublicadotxt As String
+        Get
+            Try
+                Return GetSettings("Ticket_dublicadotxt")
+            Catch ex As Exception
+                Return ""
+            End Try
+        End Get
+    End Property
+
+    ''' <summary>The branch server (PUNTOServer) as a connection string ("ERROR" when it has none).</summary>
+    Friend Function ConnectionString_Punto() As String
+        Return 远程Punto主机().连接字符串
+    End Function
+
+    ''' <summary>A purchase amount with as many decimals as the MainDiamelBits setting asks for.</summary>
+    Friend Function FormatNumber_BuyDiamelBits(ByVal value As Object) As String
+        Return FormatNumber(CDbl(value), CInt(My.Settings.MainDiamelBits))
+    End Function
+
+    ''' <summary>An amount of the printed ticket (FormOrders_Style2's ticket) with MainDiamelBits decimals.</summary>
+    Friend Function FormatNumber_BuyDalriNex(ByVal value As Object) As String
+        Return FormatNumber(CDbl(value), CInt(My.Settings.MainDiamelBits))
+    End Function
+
+    ''' <summary>A total of the ticket with as many decimals as MainSaleTitcktTotalDiamelBits asks for.</summary>
+    Friend Function FormatNumber_SaleTitcktTotalDiamelBits(ByVal value As Object) As String
+        Return FormatNumber(CDbl(value), CInt(My.Settings.MainSaleTitcktTotalDiamelBits))
+    End Function
+
+    ''' <summary>A number with two decimals.</summary>
+    Friend Function FormatNumber_SaleDiamelBits2(ByVal value As Object) As String
+        Return FormatNumber(CDbl(value), 2)
+    End Function
+
+    ''' <summary>Visual Basic's IsNumeric, in the module so that the two-argument form below stands beside it.</summary>
+    Friend Function IsNumeric(ByVal value As Object) As Boolean
+        Return Information.IsNumeric(value)
+    End Function
+
+    ''' <summary>The number test in the form the purchase and sale code call it (DORVOLIO.Tools.IsNumeric).</summary>
+    Friend Function IsNumeric(ByVal value As Object, ByVal flag As Boolean) As Boolean
+        Return DORVOLIO.Tools.IsNumeric(value, flag)
+    End Function
+
+    ''' <summary>Today's date as products keep it in ProductName3 (DORVOLIO.Tools.NowDate).</summary>
+    Friend Function NowDate() As String
+        Return DORVOLIO.Tools.NowDate()
+    End Function
+
+    ''' <summary>The picture in the file, without holding the file (DORVOLIO.Tools.FileToImage).</summary>
+    Friend Function FileToImage(ByVal path As String) As Image
+        Return DORVOLIO.Tools.FileToImage(path)
+    End Function
+
+    ''' <summary>The MD5 of the file as hex text (DORVOLIO.Tools.GetFileMd5Hash).</summary>
+    Friend Function GetFileMd5Hash(ByVal path As String) As String
+        Return DORVOLIO.Tools.GetFileMd5Hash(path)
+    End Function
+
+    ''' <summary>The product's picture (Products.Image) as bytes; Nothing when it has none.</summary>
+    Friend Function SQL_quiryIMG(ByVal productID As Object) As Object
+        Using con As New SqlConnection(ConPublic.ConnectionString), cmd As New SqlCommand("SELECT [Image] FROM Products WHERE ProductID = @ProductID", con)
+            cmd.Parameters.AddWithValue("@ProductID", CInt(productID))
+            con.Open()
+            Dim result = cmd.ExecuteScalar()
+            Return If(result Is DBNull.Value, Nothing, result)
+        End Using
+    End Function
+End Module
+End Namespace
