@@ -32,6 +32,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
+            services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
             services.AddSingleton<UserAuthority>();
