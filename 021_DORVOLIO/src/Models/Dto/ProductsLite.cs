@@ -35,6 +35,9 @@ namespace DORVOLIO.Models.Dto
         public string ProductName { get; set; }
         [JsonProperty]
         public string ProductName2 { get; set; }
+        /// <summary>The best-before date (the main menu's expiry check reads it as a date).</summary>
+        [JsonProperty]
+        public string ProductName4 { get; set; }
         [JsonProperty]
         public decimal UnitPrice { get; set; }
         [JsonProperty]
