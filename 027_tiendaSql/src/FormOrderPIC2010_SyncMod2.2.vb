@@ -359,6 +359,15 @@ Partial Public Class FormOrderPIC2010_SyncMod2
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The sync the main menu starts (FormMainMenu.SYNCP): categories, then suppliers, from the
+    ''' chosen shop.
+    ''' </summary>
+    Friend Sub sync()
+        强制同步类别()
+        强制同步供应商()
+    End Sub
+
     Private Delegate Sub TestDelegate()
     Private Sub 强制同步供应山ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 强制同步供应山ToolStripMenuItem.Click
         强制同步供应商
