@@ -32,12 +32,12 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
+            services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
-            services.AddSingleton<DORVOLIO.Services.Interfaces.IQRCodeService, QRCodeService>();
 
             var redis = configuration["RedisServer"] ?? Redis连接(options?.RedisServer);
             if (!string.IsNullOrEmpty(redis))

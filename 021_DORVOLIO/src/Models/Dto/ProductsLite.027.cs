@@ -5,12 +5,11 @@ namespace DORVOLIO.Models.Dto
 {
     /// <summary>
     /// The product columns that the purchase entry (027's FormPurchaseDirect) copies into a new product: supplier,
-    /// the other names and the package size and weight (the columns of the Products table, DORVOLIO.Models.Entity.Products).
+    /// the other languages' names and the package size and weight (the columns of the Products table, DORVOLIO.Models.Entity.Products).
     /// </summary>
     public partial class ProductsLite
     {
         [JsonProperty] public int? SupplierID { get; set; }
-        [JsonProperty] public string ProductName4 { get; set; }
         [JsonProperty] public string Leng3ProductName { get; set; }
         [JsonProperty] public string Leng4ProductName { get; set; }
         [JsonProperty] public string Leng5ProductName { get; set; }
