@@ -37,6 +37,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
+            services.AddDorvolioDataServices();
 
             var redis = configuration["RedisServer"] ?? Redis连接(options?.RedisServer);
             if (!string.IsNullOrEmpty(redis))

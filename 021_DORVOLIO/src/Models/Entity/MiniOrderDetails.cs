@@ -12,5 +12,21 @@ namespace DORVOLIO.Models.Entity
         public int ID { get; set; }
         [JsonProperty]
         public decimal? Tax { get; set; }
+        [JsonProperty]
+        public string MiniOrderId { get; set; }
+        [JsonProperty]
+        public string UserCode { get; set; }
+        [JsonProperty]
+        public string ProductName { get; set; }
+        [JsonProperty]
+        public decimal? UnitPrice { get; set; }
+        [JsonProperty]
+        public string Remark { get; set; }
+        [JsonProperty]
+        public decimal? QuantityII { get; set; }
+        [JsonProperty]
+        public decimal? Quantity { get; set; }
+        [JsonProperty]
+        public decimal? Total { get; set; }
     }
 }

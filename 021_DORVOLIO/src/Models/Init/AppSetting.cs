@@ -109,5 +109,7 @@ namespace DORVOLIO.Models.Entity
         public int Port { get; set; } = 21;
         public string Username { get; set; }
         public string Password { get; set; }
+        /// <summary>The session key a web service gave on login (FormSaveB2B).</summary>
+        public string Token { get; set; }
     }
 }
