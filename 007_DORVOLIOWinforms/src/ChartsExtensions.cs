@@ -42,7 +42,7 @@ namespace DORVOLIO.Winforms
             return tabControlTemp;
         }
 
-        public static (TabPage, CartesianChart?, PieChart?) AddTabPage(this TabControl tabControl1, ChartsExtensions.ChartColumnOptions options, TabPage? tabPageTemp = null, string? title = null)
+        public static (TabPage tabPage, CartesianChart? chartControl, PieChart? pieChart) AddTabPage(this TabControl tabControl1, ChartsExtensions.ChartColumnOptions options, TabPage? tabPageTemp = null, string? title = null)
         {
             // The number is taken before the page is added. With two pages already present it
             // gives "tabPage3" and "Page3".

@@ -13,7 +13,7 @@ namespace DORVOLIO.Services
     /// <summary>
     /// The program's reports and repairs over the store of this session (SessionState.fsql).
     /// </summary>
-    public class ReportService
+    public partial class ReportService
     {
         private readonly SessionState state;
 

@@ -1,0 +1,87 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using DORVOLIO.Models;
+using DORVOLIO.Models.Entity;
+using DORVOLIO.Services;
+using DORVOLIO.Winforms;
+using Microsoft.Extensions.DependencyInjection;
+using Microsoft.Extensions.Logging;
+using Xunit;
+
+/// <summary>007's forms over a sqlite store opened through the program's container.</summary>
+public class WinformsFormsTests : IDisposable
+{
+    readonly string _db = Path.Combine(Path.GetTempPath(), "forms007-" + Guid.NewGuid().ToString("N"));
+    readonly ServiceProvider _provider;
+    readonly IFreeSql _fsql;
+
+    public WinformsFormsTests()
+    {
+        var services = new ServiceCollection();
+        services.AddSingleton<ILoggerFactory>(LoggerFactory.Create(b => b.SetMinimumLevel(LogLevel.Critical)));
+        services.AddDorvolioServices(new DORVOLIOServiceCollectionExtensions.DorvolioServicesExtensions());
+        services.AddSingleton(typeof(ILogger<>), typeof(Logger<>));
+        services.AddSingleton(new IdleBus<IFreeSql>(TimeSpan.FromMinutes(10)));
+        _provider = services.BuildServiceProvider();
+        _provider.GetRequiredService<SessionState>().dbname = "sqlite:" + _db;
+        _fsql = _provider.GetRequiredService<SessionState>().fsql;
+        _fsql.CodeFirst.SyncStructure<Orders>();
+        _fsql.CodeFirst.SyncStructure<OrderDetails>();
+    }
+
+    public void Dispose()
+    {
+        _provider.GetRequiredService<IdleBus<IFreeSql>>().Dispose();
+        _provider.Dispose();
+        File.Delete(_db + ".db");
+    }
+
+    static LiveCharts.WinForms.CartesianChart ChartOf(Form form) =>
+        form.Controls.OfType<TabControl>().Single().TabPages[0].Controls.OfType<LiveCharts.WinForms.CartesianChart>().Single();
+
+    [Fact]
+    public void TheTopSalesChartShowsThisMonthsClosedSalesByQuantity()
+    {
+        var today = DateTime.Today;
+        _fsql.Insert(new Orders { OrderDate = today, Status = "已结账", SubTotal = 10m }).ExecuteAffrows();
+        _fsql.Insert(new Orders { OrderDate = today, Status = "未结账", SubTotal = 90m }).ExecuteAffrows();
+        _fsql.Insert(new Orders { OrderDate = today.AddMonths(-1), Status = "已结账", SubTotal = 5m }).ExecuteAffrows();
+        _fsql.Insert(new OrderDetails { OrderID = 1, BarCode = "1", ProductName = "Té", Quantity = 2, UnitPrice = 1 }).ExecuteAffrows();
+        _fsql.Insert(new OrderDetails { OrderID = 1, BarCode = "2", ProductName = "Café", Quantity = 5, UnitPrice = 1 }).ExecuteAffrows();
+        _fsql.Insert(new OrderDetails { OrderID = 1, BarCode = "1", ProductName = "Té", Quantity = 4, UnitPrice = 1 }).ExecuteAffrows();
+        _fsql.Insert(new OrderDetails { OrderID = 2, BarCode = "3", ProductName = "Pan", Quantity = 50, UnitPrice = 1 }).ExecuteAffrows();
+        _fsql.Insert(new OrderDetails { OrderID = 3, BarCode = "3", ProductName = "Pan", Quantity = 70, UnitPrice = 1 }).ExecuteAffrows();
+
+        using var form = ActivatorUtilities.CreateInstance<FormOrdersTopSalesCharts>(_provider);
+        form.Show();
+
+        Assert.Equal($"销售排行榜 {today.Year}年 {today.Month}月", form.Text);
+        var chart = ChartOf(form);
+        Assert.Equal(new[] { "Té", "Café" }, chart.AxisX[0].Labels);
+        Assert.Equal(new[] { 6m, 5m }, chart.Series[0].Values.Cast<decimal>());
+    }
+
+    [Fact]
+    public void TheMonthChartCountsTicketsAndTotalsPerDayAndStepsBackAMonth()
+    {
+        var first = new DateTime(DateTime.Today.Year, DateTime.Today.Month, 1);
+        _fsql.Insert(new Orders { OrderDate = first.AddDays(1), Status = "已结账", SubTotal = 10m }).ExecuteAffrows();
+        _fsql.Insert(new Orders { OrderDate = first.AddDays(1), Status = "已结账", SubTotal = 2.5m }).ExecuteAffrows();
+        _fsql.Insert(new Orders { OrderDate = first.AddDays(-1), Status = "已结账", SubTotal = 7m }).ExecuteAffrows();
+
+        using var form = new FormOrdersCharts(_provider.GetRequiredService<SessionState>());
+        form.Show();
+        var chart = ChartOf(form);
+        Assert.Equal(DateTime.DaysInMonth(first.Year, first.Month), chart.Series[0].Values.Count);
+        Assert.Equal(2, chart.Series[0].Values.Cast<int>().ElementAt(1));
+        Assert.Equal(12.5m, chart.Series[1].Values.Cast<decimal>().Sum());
+
+        var menu = form.Controls.OfType<MenuStrip>().Single();
+        menu.Items.Cast<ToolStripItem>().Single(a => a.Text == "<<月份").PerformClick();
+        var last = first.AddMonths(-1);
+        Assert.Equal($"月报表 {last.Year}年 {last.Month}月", form.Text);
+        Assert.Equal(7m, chart.Series[1].Values.Cast<decimal>().Sum());
+    }
+}
