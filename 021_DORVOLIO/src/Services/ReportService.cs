@@ -16,13 +16,16 @@ namespace DORVOLIO.Services
     public partial class ReportService
     {
         private readonly SessionState state;
+        private readonly Connector connector;
 
-        public ReportService(SessionState state)
+        public ReportService(SessionState state, Connector connector = null)
         {
             this.state = state;
+            this.connector = connector;
         }
 
-        private IFreeSql fsql => state.fsql;
+        /// <summary>The branch store chosen (多点数据选定, pooled by the warm-up under its name), else this session's.</summary>
+        private IFreeSql fsql => string.IsNullOrEmpty(多点数据选定) || connector == null ? state.fsql : connector.ib连接数据(多点数据选定);
 
         /// <summary>A grid's rows sorted by the property its clicked column shows (nulls first when ascending).</summary>
         public static List<T> CustomSort<T>(string columnName, bool asc, List<T> list, object options = null)

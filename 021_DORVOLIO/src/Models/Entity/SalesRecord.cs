@@ -24,5 +24,15 @@ namespace DORVOLIO.Models.Entity
         public DateTime? 到期日期 { get; set; }
         [JsonProperty]
         public DORVOLIO.Enums.到期情况 到期情况 { get; set; }
+        [JsonProperty]
+        public DateTime? SalesDate { get; set; }
+        [JsonProperty]
+        public int? OrderID { get; set; }
+        [JsonProperty]
+        public decimal? OrderTotal { get; set; }
+        [JsonProperty]
+        public string EmployeeName { get; set; }
+        [JsonProperty]
+        public string Remark { get; set; }
     }
 }
