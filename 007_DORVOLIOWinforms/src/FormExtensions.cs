@@ -22,7 +22,7 @@ namespace DORVOLIO.Winforms;
 /// toast notices and DataGridView column setup. Every form helper returns early when the form is
 /// already disposed.
 /// </summary>
-public static class FormExtensions
+public static partial class FormExtensions
 {
 
 

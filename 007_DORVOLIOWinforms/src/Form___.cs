@@ -73,7 +73,7 @@ namespace DORVOLIO.Winforms
 
         private System.ComponentModel.IContainer components = null;
 
-        public Form分析器(SessionState state, DORVOLIO.Services.ReportService reportService, DORVOLIO.Services.ImportExportsService importExportsService, DORVOLIO.Services.Connector connector, DORVOLIO.Services.POSLogService _log) : base(state, reportService, importExportsService, connector: connector, _log: _log)
+        public Form分析器(SessionState state, DORVOLIO.Services.ReportService reportService, DORVOLIO.Services.ImportExportsService importExportsService, DORVOLIO.Services.Connector connector, DORVOLIO.Services.POSLogService _log) : base(state, reportService, importExportsService, connector: connector, log: _log)
         {
             this.InitializeComponent();
             this.MessageID = Guid.NewGuid();

@@ -43,7 +43,7 @@ namespace DORVOLIO.Winforms
                 else
                 {
                     // 当数据已经全部显示完毕了就走本地排序
-                    Sort(ItemList, columnBindingName, sortMode == "asc");
+                    ItemList.Sort(columnBindingName, sortMode == "asc");
                 }
             });
             this.dgv.Scroll += (s, c) =>

@@ -12,6 +12,7 @@ using DORVOLIO.Services;
 using DORVOLIO.Services.Extensions;
 
 using GalaSoft.MvvmLight.Messaging;
+using static DORVOLIO.Enums.MessengerType;
 
 using RookieControls;
 

@@ -110,7 +110,7 @@ namespace DORVOLIO.Winforms
         {
             // New tokens are always OneTime with a fixed description. UpdateTime stays unset until
             // the first edit.
-            var token = new Tokens() { Token = new Models.Entity.LocalUniqueShortString().Create(), Description = "一次性登录", CreateTime = DateTime.Now, Type = Enums.EnumsTokenType.OneTime };
+            var token = new Tokens() { Token = new Unique.LocalUniqueShortString().Create(), Description = "一次性登录", CreateTime = DateTime.Now, Type = Enums.EnumsTokenType.OneTime };
             State.fsql.Insert(token).ExecuteAffrows();
             getData();
         }

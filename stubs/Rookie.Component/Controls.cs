@@ -1,5 +1,6 @@
 // Stand-in for the controls of Rookie.Component and RookieControls (not served): InputNumber is a NumericUpDown in a
-// user control; RoundButton is a plain button.
+// user control; RoundButton is a plain button, which the library also names DORVOLIO.Winforms.RoundButton (the
+// forms' designers create the one and declare the other).
 using System.Windows.Forms;
 
 namespace Rookie.Component
@@ -20,6 +21,11 @@ namespace Rookie.Component
 }
 
 namespace RookieControls
+{
+    public class RoundButton : DORVOLIO.Winforms.RoundButton { }
+}
+
+namespace DORVOLIO.Winforms
 {
     public class RoundButton : Button { }
 }

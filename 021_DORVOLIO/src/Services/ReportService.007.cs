@@ -14,6 +14,22 @@ namespace DORVOLIO.Services
         public decimal Total { get; set; }
     }
 
+    /// <summary>A row of the category filter: the name shown, the other name and the ID.</summary>
+    public class 类别选项
+    {
+        public string CategoryName { get; set; }
+        public string CategoryName2 { get; set; }
+        public int CategoryID { get; set; }
+    }
+
+    /// <summary>A row of the supplier filter: the ID, the name shown and the contact.</summary>
+    public class 供应商选项
+    {
+        public int SupplierID { get; set; }
+        public string CompanyName { get; set; }
+        public string ContactName { get; set; }
+    }
+
     /// <summary>The reports and edits that 007's forms call.</summary>
     public partial class ReportService
     {
@@ -44,6 +60,51 @@ namespace DORVOLIO.Services
                 });
             rows = 按金额 ? rows.OrderByDescending(a => a.Total) : rows.OrderByDescending(a => a.Quantity);
             return (top > 0 ? rows.Take(top) : rows).ToList();
+        }
+
+        /// <summary>
+        /// The batches (with their product) whose code, product barcode, user code or name holds 查找; of one product
+        /// when productID is above 0; with 过期 only those expiring within 天数 days; with 过滤隐藏 not the hidden
+        /// ones; with 过滤库存 only those with more stock than 库存.
+        /// </summary>
+        public List<ProductBatch> 批次查询(string 查找, int productID, bool 过期, int 天数, bool 过滤隐藏, bool 过滤库存, decimal 库存)
+        {
+            var limit = DateTime.Today.AddDays(天数);
+            var stock = (int)库存;
+            return fsql.Select<ProductBatch>().Include(a => a.ProductsNamePrices)
+                .WhereIf(productID > 0, a => a.ProductID == productID)
+                .WhereIf(过期, a => a.ExpiryDate <= limit)
+                .WhereIf(过滤隐藏, a => a.Hide == false)
+                .WhereIf(过滤库存, a => a.Quantity > stock)
+                .ToList()
+                .Where(a => string.IsNullOrWhiteSpace(查找) || new[] { a.BatchCode, a.BarCode, a.ProductsNamePrices?.UserCode, a.ProductName }.Any(t => t != null && t.Contains(查找)))
+                .ToList();
+        }
+
+        /// <summary>
+        /// The categories for a filter grid: the name (CategoryName2 with 中文), the other name and the ID; unless a
+        /// choice is required (必选), a first row "all" with ID 0. The grids choose one row (单选).
+        /// </summary>
+        public List<类别选项> 类别列表(bool b单选, bool b必选 = false, bool filllByCN = false, string all = null)
+        {
+            var list = fsql.Select<Categories>().OrderBy(a => a.CategoryName).ToList()
+                .Select(a => new 类别选项
+                {
+                    CategoryName = filllByCN && !string.IsNullOrEmpty(a.CategoryName2) ? a.CategoryName2 : a.CategoryName,
+                    CategoryName2 = filllByCN ? a.CategoryName : a.CategoryName2,
+                    CategoryID = a.CategoryID,
+                }).ToList();
+            if (!b必选) list.Insert(0, new 类别选项 { CategoryName = all ?? "", CategoryID = 0 });
+            return list;
+        }
+
+        /// <summary>The suppliers for a filter grid (ID, name, contact); unless required, a first row "all" with ID 0.</summary>
+        public List<供应商选项> 供应商列表(bool b单选, bool b必选 = false, bool filllByCN = false, string all = null)
+        {
+            var list = fsql.Select<Suppliers>().OrderBy(a => a.CompanyName).ToList()
+                .Select(a => new 供应商选项 { SupplierID = a.SupplierID, CompanyName = a.CompanyName, ContactName = a.ContactName }).ToList();
+            if (!b必选) list.Insert(0, new 供应商选项 { SupplierID = 0, CompanyName = all ?? "" });
+            return list;
         }
     }
 }
