@@ -84,13 +84,13 @@ namespace DORVOLIO.Services
     /// <summary>The Excel import templates (FormDI's Excel menu).</summary>
     public class MagicodesIEService
     {
-        /// <summary>A workbook with only the header row of the products import (ProductsImport), in the program's Export folder; its path.</summary>
+        /// <summary>A workbook with only the header row of the products (their columns as ProductsLite reads them), in the program's Export folder; its path.</summary>
         public string ExportHeader_MagicodesIE()
         {
             var dir = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Export");
             Directory.CreateDirectory(dir);
-            var path = Path.Combine(dir, "ProductsImport_Template.xlsx");
-            var header = typeof(ProductsImport).GetProperties().Select(p => p.GetCustomAttributes(typeof(DisplayNameAttribute), true).OfType<DisplayNameAttribute>().FirstOrDefault()?.DisplayName ?? p.Name)
+            var path = Path.Combine(dir, "Products_Template.xlsx");
+            var header = typeof(ProductsLite).GetProperties().Where(p => Type.GetTypeCode(Nullable.GetUnderlyingType(p.PropertyType) ?? p.PropertyType) != TypeCode.Object).Select(p => p.GetCustomAttributes(typeof(DisplayNameAttribute), true).OfType<DisplayNameAttribute>().FirstOrDefault()?.DisplayName ?? p.Name)
                 .Distinct().ToDictionary(n => n, n => (object)n);
             MiniExcel.SaveAs(path, new[] { header }, printHeader: false, overwriteFile: true);
             return path;
