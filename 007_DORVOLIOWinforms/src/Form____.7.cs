@@ -5,6 +5,7 @@ using BootstrapBlazor.Components;
 using FontAwesome.Sharp;
 using FreeSql;
 using GalaSoft.MvvmLight.Messaging;
+using static DORVOLIO.Enums.MessengerType;
 using System;
 using System.ComponentModel;
 using System.Data;

@@ -34,6 +34,8 @@ namespace DORVOLIO.Services
             services.AddSingleton<AppResService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
+            services.AddSingleton<ImportExportsService>();
+            services.AddSingleton<ExternalDatasService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();

@@ -106,5 +106,17 @@ namespace DORVOLIO.Services
             if (!b必选) list.Insert(0, new 供应商选项 { SupplierID = 0, CompanyName = all ?? "" });
             return list;
         }
+
+        /// <summary>
+        /// Saves an employee edited under a job title (it keeps that title); the message says what failed, empty
+        /// when saved.
+        /// </summary>
+        public string 职员管理详单SaveData(EmployeeTitle title, EmployeesLite employee)
+        {
+            if (title == null) return "请选择职称";
+            if (employee == null) return "";
+            employee.Title = title.Title;
+            return fsql.Update<EmployeesLite>().SetSource(employee).ExecuteAffrows() == 0 ? $"保存职员出错 {employee.EmployeeID}" : "";
+        }
     }
 }
