@@ -13,6 +13,7 @@ using System.Drawing;
 using System.Linq;
 using Rookie.Component;
 using static DORVOLIO.Services.ServiceCollectionExtension;
+using MessageToken = DORVOLIO.Enums.MessengerType;
 
 namespace DORVOLIO.Winforms
 {

@@ -118,5 +118,28 @@ namespace DORVOLIO.Services
             employee.Title = title.Title;
             return fsql.Update<EmployeesLite>().SetSource(employee).ExecuteAffrows() == 0 ? $"保存职员出错 {employee.EmployeeID}" : "";
         }
+
+        /// <summary>A new expiry-date group for the product (007 Form商品过期日), as stored.</summary>
+        public ProductsDatesGroup 新建商品过期日(int productID)
+        {
+            var group = new ProductsDatesGroup { ProductID = productID };
+            group.ID = (int)fsql.Insert(group).ExecuteIdentity();
+            return group;
+        }
+
+        /// <summary>
+        /// Saves a date line of the group (it stays the group's and its product's) with the time of the edit in
+        /// LastOperation; the message says what failed, empty when saved.
+        /// </summary>
+        public string 商品过期日详单SaveData(ProductsDatesGroup group, ProductsDates line)
+        {
+            if (group == null) return "请选择商品";
+            if (line == null) return "";
+            line.GroupID = group.ID;
+            line.ProductID ??= group.ProductID;
+            line.LastOperation = DateTime.Now.ToString("yyyy-MM-dd HH:mm");
+            var n = line.ID == 0 ? fsql.Insert(line).ExecuteAffrows() : fsql.Update<ProductsDates>().SetSource(line).ExecuteAffrows();
+            return n == 0 ? "保存详单出错" : "";
+        }
     }
 }
