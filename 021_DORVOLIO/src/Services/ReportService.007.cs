@@ -106,5 +106,40 @@ namespace DORVOLIO.Services
             if (!b必选) list.Insert(0, new 供应商选项 { SupplierID = 0, CompanyName = all ?? "" });
             return list;
         }
+
+        /// <summary>
+        /// Saves an employee edited under a job title (it keeps that title); the message says what failed, empty
+        /// when saved.
+        /// </summary>
+        public string 职员管理详单SaveData(EmployeeTitle title, EmployeesLite employee)
+        {
+            if (title == null) return "请选择职称";
+            if (employee == null) return "";
+            employee.Title = title.Title;
+            return fsql.Update<EmployeesLite>().SetSource(employee).ExecuteAffrows() == 0 ? $"保存职员出错 {employee.EmployeeID}" : "";
+        }
+
+        /// <summary>A new expiry-date group for the product (007 Form商品过期日), as stored.</summary>
+        public ProductsDatesGroup 新建商品过期日(int productID)
+        {
+            var group = new ProductsDatesGroup { ProductID = productID };
+            group.ID = (int)fsql.Insert(group).ExecuteIdentity();
+            return group;
+        }
+
+        /// <summary>
+        /// Saves a date line of the group (it stays the group's and its product's) with the time of the edit in
+        /// LastOperation; the message says what failed, empty when saved.
+        /// </summary>
+        public string 商品过期日详单SaveData(ProductsDatesGroup group, ProductsDates line)
+        {
+            if (group == null) return "请选择商品";
+            if (line == null) return "";
+            line.GroupID = group.ID;
+            line.ProductID ??= group.ProductID;
+            line.LastOperation = DateTime.Now.ToString("yyyy-MM-dd HH:mm");
+            var n = line.ID == 0 ? fsql.Insert(line).ExecuteAffrows() : fsql.Update<ProductsDates>().SetSource(line).ExecuteAffrows();
+            return n == 0 ? "保存详单出错" : "";
+        }
     }
 }
