@@ -35,9 +35,12 @@ namespace DORVOLIO.Services
             services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
+            services.AddSingleton<ImportExportsService>();
+            services.AddSingleton<ExternalDatasService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
+            services.AddDorvolioDataServices();
 
             var redis = configuration["RedisServer"] ?? Redis连接(options?.RedisServer);
             if (!string.IsNullOrEmpty(redis))
