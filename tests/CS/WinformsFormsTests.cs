@@ -84,4 +84,49 @@ public class WinformsFormsTests : IDisposable
         Assert.Equal($"月报表 {last.Year}年 {last.Month}月", form.Text);
         Assert.Equal(7m, chart.Series[1].Values.Cast<decimal>().Sum());
     }
+
+    [Fact]
+    public void TheUserControlBaseResolvesEveryServiceItTakesFromTheProgramsContainer()
+    {
+        Assert.Null(Record.Exception(() => new BaseDI(_provider)));
+    }
+
+    [Fact]
+    public void AnOrdersStaffListStartsWithEachDefaultTitlesDefaultEmployeeAndIsKept()
+    {
+        _fsql.CodeFirst.SyncStructure<EmployeeTitle>();
+        _fsql.CodeFirst.SyncStructure<Employees>();
+        _fsql.CodeFirst.SyncStructure<OrderAnalytics>();
+        _fsql.Insert(new EmployeeTitle { Title = "Cajero", IsDefault = true }).ExecuteAffrows();
+        _fsql.Insert(new EmployeeTitle { Title = "Mozo", IsDefault = false }).ExecuteAffrows();
+        _fsql.Insert(new EmployeesLite { LastName = "Ana", Title = "Cajero" }).ExecuteAffrows();
+        _fsql.Insert(new EmployeesLite { LastName = "Luis", Title = "Cajero", IsDefault = true }).ExecuteAffrows();
+        _fsql.Insert(new EmployeesLite { LastName = "Eva", Title = "Mozo", IsDefault = true }).ExecuteAffrows();
+
+        using (ActivatorUtilities.CreateInstance<Form销售单职员列表>(_provider, "Pedido 7", 7)) { }
+        using (ActivatorUtilities.CreateInstance<Form销售单职员列表>(_provider, "Pedido 7", 7)) { }
+
+        var rows = _fsql.Select<OrderAnalytics>().ToList();
+        Assert.Equal(("Cajero", 7, "Luis", (int?)2), rows.Select(a => (a.Title, a.OrderID, a.Name, a.EmployeeID)).Single());
+    }
+
+    [Fact]
+    public void TheBatchQueryFiltersByTextProductExpiryHiddenAndStock()
+    {
+        _fsql.CodeFirst.SyncStructure<ProductBatch>();
+        _fsql.CodeFirst.SyncStructure<Products>();
+        var soon = DateTime.Today.AddDays(5);
+        _fsql.Insert(new ProductBatch { ProductID = 1, BatchCode = "L1", Quantity = 10, ExpiryDate = soon }).ExecuteAffrows();
+        _fsql.Insert(new ProductBatch { ProductID = 1, BatchCode = "L2", Quantity = 0, ExpiryDate = soon.AddDays(60) }).ExecuteAffrows();
+        _fsql.Insert(new ProductBatch { ProductID = 2, BatchCode = "X9", Quantity = 3, Hide = true }).ExecuteAffrows();
+        var reports = _provider.GetRequiredService<ReportService>();
+
+        string[] Codes(System.Collections.Generic.List<ProductBatch> list) => list.Select(a => a.BatchCode).ToArray();
+        Assert.Equal(new[] { "L1", "L2", "X9" }, Codes(reports.批次查询("", 0, false, 0, false, false, 0)));
+        Assert.Equal(new[] { "L1", "L2" }, Codes(reports.批次查询("L", 0, false, 0, false, false, 0)));
+        Assert.Equal(new[] { "X9" }, Codes(reports.批次查询("", 2, false, 0, false, false, 0)));
+        Assert.Equal(new[] { "L1" }, Codes(reports.批次查询("", 0, true, 30, false, false, 0)));
+        Assert.Equal(new[] { "L1", "L2" }, Codes(reports.批次查询("", 0, false, 0, true, false, 0)));
+        Assert.Equal(new[] { "L1", "X9" }, Codes(reports.批次查询("", 0, false, 0, false, true, 0)));
+    }
 }

@@ -4,10 +4,14 @@ using Newtonsoft.Json;
 
 namespace DORVOLIO.Models.Entity
 {
-    /// <summary>The employee as 007's staff forms edit it (Employees' columns); IsDefault marks the one a new order's
-    /// title gets.</summary>
+    /// <summary>The employee as 007's staff forms edit it: Employees' columns.</summary>
     [Table(Name = "Employees", DisableSyncStructure = true)]
     public class EmployeesLite : Employees
+    {
+    }
+
+    /// <summary>IsDefault marks the employee a new order's job title gets (the upgrade adds the column).</summary>
+    public partial class Employees
     {
         [JsonProperty]
         public bool IsDefault { get; set; }
