@@ -2,6 +2,10 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
 Imports System.Threading.Tasks
+Imports System.IO
+Imports DORVOLIO.Services
+Imports Microsoft.Extensions.DependencyInjection
+Imports MiniExcelLibs
 
 Public Class DORVOLIOTests
     ' A ticket printed as the program prints it (Class_ESC_POS.Prn_txt to the printer setting)
@@ -38,6 +42,39 @@ Public Class DORVOLIOTests
             Assert.EndsWith(ChrW(29) & "V" & ChrW(65) & ChrW(3), text)
         Finally
             listener.Stop()
+        End Try
+    End Sub
+
+    ' A grid showing a DataTable, exported as the program exports it (silently, under the export
+    ' folder of the settings): an .xlsx with the grid's headers and rows.
+    <Fact>
+    Public Sub GridOfADataTableExportedToExcel()
+        Dim dt As New DataTable()
+        dt.Columns.Add("BarCode", GetType(String))
+        dt.Columns.Add("Quantity", GetType(Integer))
+        dt.Rows.Add("8410001", 3)
+        dt.Rows.Add("8410002", 12)
+        Dim services As New ServiceCollection()
+        services.AddSingleton(Of GlobalValue)()
+        Dim sp = services.BuildServiceProvider()
+        Dim dir = Path.Combine(Path.GetTempPath(), "exp-" & Guid.NewGuid().ToString("N"))
+        sp.GetRequiredService(Of GlobalValue)().appSetting.AfterCheckoutExportPath = dir
+        DORVOLIO.ClassExpToFile.ServiceProvider = sp
+        Try
+            Using f As New Form(), dgv As New DataGridView()
+                f.Controls.Add(dgv)
+                dgv.DataSource = dt
+                f.Show()
+                dgv.Columns("Quantity").HeaderText = "Cantidad"
+                Dim file = DORVOLIO.ClassExpToFile.ExpExcel(True, False, "", dgv, "Ventas 2024/03", 1, False, False, True, False, "", Nothing)
+                Assert.Equal(Path.Combine(dir, "EXP_SUP", "Ventas 2024-03.xlsx"), file)
+                Dim rows = MiniExcel.Query(file, useHeaderRow:=True).Cast(Of IDictionary(Of String, Object)).ToList()
+                Assert.Equal(2, rows.Count)
+                Assert.Equal("8410002", CStr(rows(1)("BarCode")))
+                Assert.Equal(12, CInt(rows(1)("Cantidad")))
+            End Using
+        Finally
+            If Directory.Exists(dir) Then Directory.Delete(dir, True)
         End Try
     End Sub
 End Class
