@@ -45,6 +45,7 @@ Friend Class App
         _config = New ConfigurationBuilder().AddJsonFile("appsettings.json", True).Build()
         ConfigureServices(myServices)
         tienda_Sql.App.serviceProvider = myServices.BuildServiceProvider()
+        DORVOLIO.ClassExpToFile.ServiceProvider = tienda_Sql.App.serviceProvider
         Dim logger = serviceProvider.GetRequiredService(Of ILogger)()
         Dim globals = serviceProvider.GetRequiredService(Of GlobalValue)
         Dim _systemInit = serviceProvider.GetRequiredService(Of SystemInit)

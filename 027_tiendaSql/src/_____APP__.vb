@@ -3,6 +3,7 @@ Imports System.Threading
 Imports System.Text
 Imports DORVOLIO
 Imports DORVOLIO.vb
+Imports DORVOLIO.winformCtrl
 Imports DORVOLIO.Enums
 
 Namespace tienda_Sql
