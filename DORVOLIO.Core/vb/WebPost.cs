@@ -13,7 +13,7 @@ namespace DORVOLIO.vb
     public class WebPost : tienda_Sql.WebRequestPost
     {
         /// <summary>Where GetCurrency asks for a rate; {0} is the currency code. A setting of the program may point it elsewhere.</summary>
-        public static string CurrencyUrl = "http://127.0.0.1/currency/?from={0}&to=EUR";
+        public static string CurrencyUrl = "http://127.0.0.1/currency/?from=EUR&to={0}";
 
         private static string Read(WebRequest request)
         {
@@ -87,7 +87,7 @@ namespace DORVOLIO.vb
             }
         }
 
-        /// <summary>The rate of one unit of the currency in euros, read from CurrencyUrl; 0 when it can't be had.</summary>
+        /// <summary>How much of the currency one euro buys (prices in it are divided by this), read from CurrencyUrl; 0 when it can't be had.</summary>
         public static double GetCurrency(string currency)
         {
             double rate;
