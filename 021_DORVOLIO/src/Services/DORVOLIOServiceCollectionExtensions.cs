@@ -35,6 +35,8 @@ namespace DORVOLIO.Services
             services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
+            services.AddSingleton<ImportExportsService>();
+            services.AddSingleton<ExternalDatasService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
