@@ -32,6 +32,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
+            services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
             services.AddSingleton<ImportExportsService>();
@@ -39,6 +40,7 @@ namespace DORVOLIO.Services
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
+            services.AddDorvolioDataServices();
 
             var redis = configuration["RedisServer"] ?? Redis连接(options?.RedisServer);
             if (!string.IsNullOrEmpty(redis))
