@@ -32,11 +32,8 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
-            services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
-            services.AddSingleton<ImportExportsService>();
-            services.AddSingleton<ExternalDatasService>();
             services.AddSingleton<UserAuthority>();
             services.AddSingleton<SignalRNoticeService>();
             services.AddSingleton<SageDataService>();
