@@ -1,0 +1,145 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using DORVOLIO.Models.Entity;
+
+namespace DORVOLIO.Services
+{
+    /// <summary>One product of the sales ranking.</summary>
+    public class 销售排行项
+    {
+        public string BarCode { get; set; }
+        public string ProductName { get; set; }
+        public decimal Quantity { get; set; }
+        public decimal Total { get; set; }
+    }
+
+    /// <summary>A row of the category filter: the name shown, the other name and the ID.</summary>
+    public class 类别选项
+    {
+        public string CategoryName { get; set; }
+        public string CategoryName2 { get; set; }
+        public int CategoryID { get; set; }
+    }
+
+    /// <summary>A row of the supplier filter: the ID, the name shown and the contact.</summary>
+    public class 供应商选项
+    {
+        public int SupplierID { get; set; }
+        public string CompanyName { get; set; }
+        public string ContactName { get; set; }
+    }
+
+    /// <summary>The reports and edits that 007's forms call.</summary>
+    public partial class ReportService
+    {
+        /// <summary>
+        /// The products sold between two days (closed orders; with 含未结账 all orders), by quantity or, with 按金额, by
+        /// amount, optionally only those whose name or barcode holds 查找 and only one customer's; top rows (0: all).
+        /// </summary>
+        public List<销售排行项> 销售排行榜(DateTime start, DateTime end, string 查找, bool 按金额, bool 含未结账, int? customerID, int top)
+        {
+            var to = end.Date.AddDays(1);
+            var orders = fsql.Select<Orders>().Where(a => a.OrderDate >= start.Date && a.OrderDate < to)
+                .WhereIf(!含未结账, a => a.Status == "已结账")
+                .WhereIf(customerID.HasValue, a => a.CustomerID == customerID)
+                .ToList().Select(a => a.OrderID).ToList();
+            if (orders.Count == 0) return new List<销售排行项>();
+            int min = orders.Min(), max = orders.Max();
+            var ids = new HashSet<int>(orders);
+            var rows = fsql.Select<OrderDetails>().Where(a => a.OrderID >= min && a.OrderID <= max).ToList()
+                .Where(a => ids.Contains(a.OrderID ?? 0))
+                .Where(a => string.IsNullOrEmpty(查找) || (a.ProductName ?? "").Contains(查找) || (a.BarCode ?? "").Contains(查找))
+                .GroupBy(a => new { a.BarCode, a.ProductName })
+                .Select(g => new 销售排行项
+                {
+                    BarCode = g.Key.BarCode,
+                    ProductName = g.Key.ProductName,
+                    Quantity = g.Sum(a => a.Quantity ?? 0),
+                    Total = g.Sum(a => (a.UnitPrice ?? 0) * (a.Quantity ?? 0) * (100 - (decimal)(a.Discount ?? 0)) / 100),
+                });
+            rows = 按金额 ? rows.OrderByDescending(a => a.Total) : rows.OrderByDescending(a => a.Quantity);
+            return (top > 0 ? rows.Take(top) : rows).ToList();
+        }
+
+        /// <summary>
+        /// The batches (with their product) whose code, product barcode, user code or name holds 查找; of one product
+        /// when productID is above 0; with 过期 only those expiring within 天数 days; with 过滤隐藏 not the hidden
+        /// ones; with 过滤库存 only those with more stock than 库存.
+        /// </summary>
+        public List<ProductBatch> 批次查询(string 查找, int productID, bool 过期, int 天数, bool 过滤隐藏, bool 过滤库存, decimal 库存)
+        {
+            var limit = DateTime.Today.AddDays(天数);
+            var stock = (int)库存;
+            return fsql.Select<ProductBatch>().Include(a => a.ProductsNamePrices)
+                .WhereIf(productID > 0, a => a.ProductID == productID)
+                .WhereIf(过期, a => a.ExpiryDate <= limit)
+                .WhereIf(过滤隐藏, a => a.Hide == false)
+                .WhereIf(过滤库存, a => a.Quantity > stock)
+                .ToList()
+                .Where(a => string.IsNullOrWhiteSpace(查找) || new[] { a.BatchCode, a.BarCode, a.ProductsNamePrices?.UserCode, a.ProductName }.Any(t => t != null && t.Contains(查找)))
+                .ToList();
+        }
+
+        /// <summary>
+        /// The categories for a filter grid: the name (CategoryName2 with 中文), the other name and the ID; unless a
+        /// choice is required (必选), a first row "all" with ID 0. The grids choose one row (单选).
+        /// </summary>
+        public List<类别选项> 类别列表(bool b单选, bool b必选 = false, bool filllByCN = false, string all = null)
+        {
+            var list = fsql.Select<Categories>().OrderBy(a => a.CategoryName).ToList()
+                .Select(a => new 类别选项
+                {
+                    CategoryName = filllByCN && !string.IsNullOrEmpty(a.CategoryName2) ? a.CategoryName2 : a.CategoryName,
+                    CategoryName2 = filllByCN ? a.CategoryName : a.CategoryName2,
+                    CategoryID = a.CategoryID,
+                }).ToList();
+            if (!b必选) list.Insert(0, new 类别选项 { CategoryName = all ?? "", CategoryID = 0 });
+            return list;
+        }
+
+        /// <summary>The suppliers for a filter grid (ID, name, contact); unless required, a first row "all" with ID 0.</summary>
+        public List<供应商选项> 供应商列表(bool b单选, bool b必选 = false, bool filllByCN = false, string all = null)
+        {
+            var list = fsql.Select<Suppliers>().OrderBy(a => a.CompanyName).ToList()
+                .Select(a => new 供应商选项 { SupplierID = a.SupplierID, CompanyName = a.CompanyName, ContactName = a.ContactName }).ToList();
+            if (!b必选) list.Insert(0, new 供应商选项 { SupplierID = 0, CompanyName = all ?? "" });
+            return list;
+        }
+
+        /// <summary>
+        /// Saves an employee edited under a job title (it keeps that title); the message says what failed, empty
+        /// when saved.
+        /// </summary>
+        public string 职员管理详单SaveData(EmployeeTitle title, EmployeesLite employee)
+        {
+            if (title == null) return "请选择职称";
+            if (employee == null) return "";
+            employee.Title = title.Title;
+            return fsql.Update<EmployeesLite>().SetSource(employee).ExecuteAffrows() == 0 ? $"保存职员出错 {employee.EmployeeID}" : "";
+        }
+
+        /// <summary>A new expiry-date group for the product (007 Form商品过期日), as stored.</summary>
+        public ProductsDatesGroup 新建商品过期日(int productID)
+        {
+            var group = new ProductsDatesGroup { ProductID = productID };
+            group.ID = (int)fsql.Insert(group).ExecuteIdentity();
+            return group;
+        }
+
+        /// <summary>
+        /// Saves a date line of the group (it stays the group's and its product's) with the time of the edit in
+        /// LastOperation; the message says what failed, empty when saved.
+        /// </summary>
+        public string 商品过期日详单SaveData(ProductsDatesGroup group, ProductsDates line)
+        {
+            if (group == null) return "请选择商品";
+            if (line == null) return "";
+            line.GroupID = group.ID;
+            line.ProductID ??= group.ProductID;
+            line.LastOperation = DateTime.Now.ToString("yyyy-MM-dd HH:mm");
+            var n = line.ID == 0 ? fsql.Insert(line).ExecuteAffrows() : fsql.Update<ProductsDates>().SetSource(line).ExecuteAffrows();
+            return n == 0 ? "保存详单出错" : "";
+        }
+    }
+}
