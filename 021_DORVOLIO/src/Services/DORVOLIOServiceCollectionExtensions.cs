@@ -32,7 +32,6 @@ namespace DORVOLIO.Services
             services.AddSingleton<Connector>();
             services.AddSingleton<POSLogService>();
             services.AddSingleton<AppResService>();
-            services.AddSingleton<Interfaces.IQRCodeService, QRCodeService>();
             services.AddSingleton<ReportService>();
             services.AddSingleton<AppSettingDataService>();
             services.AddSingleton<ImportExportsService>();

@@ -4,7 +4,6 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.ClassTools
 ' The program's classes and modules (the root namespace is empty; App alone names the namespace App of the C# library).
 Imports tienda_Sql
-Imports DORVOLIO.ClassTools
 
 
 Namespace My

@@ -9,7 +9,6 @@ namespace DORVOLIO.Models.Dto
     /// </summary>
     public partial class ProductsLite
     {
-        [JsonProperty] public int? SupplierID { get; set; }
         [JsonProperty] public string Leng3ProductName { get; set; }
         [JsonProperty] public string Leng4ProductName { get; set; }
         [JsonProperty] public string Leng5ProductName { get; set; }
@@ -17,14 +16,6 @@ namespace DORVOLIO.Models.Dto
         [JsonProperty] public double? width { get; set; }
         [JsonProperty] public double? height { get; set; }
         [JsonProperty] public double? weight { get; set; }
-    }
-
-    /// <summary>A product as the sale's product search lists it (ReportService.Products_FillOrderForm).</summary>
-    [Table(Name = "Products", DisableSyncStructure = true)]
-    public class ProductsOrder : ProductsLite
-    {
-        /// <summary>1: the product is sold by weight.</summary>
-        [JsonProperty] public int? Option5 { get; set; }
     }
 
     /// <summary>A product in the product list (FormProduct).</summary>
