@@ -4,7 +4,7 @@ Namespace tienda_Sql
 ''' on sqlstr0, with the search button, date picker, search box and search menu its callers
 ''' name; ButtonSQLStr runs the query again.
 ''' </summary>
-Public Class FormAdvPlan
+Friend Class FormAdvPlan
     Inherits FormAdvReport
 
     Friend WithEvents ButtonSQLStr As New Button With {.Dock = DockStyle.Top}

@@ -9,7 +9,7 @@ Namespace tienda_Sql
 ''' The category list the product, purchase and promotion screens open by its default instance:
 ''' FormCategoriesEdit, the category editor, with its services taken from App's container.
 ''' </summary>
-Public Class FormCategories
+Friend Class FormCategories
     Inherits FormCategoriesEdit
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Namespace tienda_Sql
 ''' <summary>A customer's account log (FormCustomerDetails20): FormCusLog2 with the customer's name in the title.</summary>
-Public Class FormCusLog
+Friend Class FormCusLog
     Inherits FormCusLog2
 
     Public Cname As String = ""

@@ -4,7 +4,7 @@ Namespace tienda_Sql
 ''' Load still bears this name). FindHistory2 finds the product by its ID; with
 ''' updatePID2Usercode the search box then shows the product's code instead of the ID.
 ''' </summary>
-Public Class FormHistoryProduct
+Friend Class FormHistoryProduct
     Inherits FormModiPrice
 
     Public updatePID2Usercode As Boolean = False

@@ -8,7 +8,7 @@ Namespace tienda_Sql
 ''' formats (FormPurchaseDirect's link, registered in App): FormPurchaseDirect20, the newer
 ''' direct-entry screen that does these imports.
 ''' </summary>
-Public Class FormImportDatas
+Friend Class FormImportDatas
     Inherits FormPurchaseDirect20
 
     Public Sub New(state As SessionState, logger As ILogger(Of FormPurchaseDirect20), dataService As ProductsDataService, dataServiceSearch As ProductsDataService, 公共 As GlobalValue)

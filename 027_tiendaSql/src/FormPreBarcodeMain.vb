@@ -4,7 +4,7 @@ Namespace tienda_Sql
 ''' screen; its KeyDown still bears this name) in "orders" mode, with one pick row per unit
 ''' (PCount) and the product's ID and code. The picks end up in 销售静态变量.BarcodeFinished.
 ''' </summary>
-Public Class FormPreBarcodeMain
+Friend Class FormPreBarcodeMain
     Inherits FormFormPreBarcodeRepair
 
     Public PUCODE As String = ""

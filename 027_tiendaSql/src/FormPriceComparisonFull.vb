@@ -5,7 +5,7 @@ Imports Microsoft.Extensions.Logging
 
 Namespace tienda_Sql
 ''' <summary>The full price comparison (btnFormPriceComparisonFull, registered in App): FormPriceComparison opened maximised.</summary>
-Public Class FormPriceComparisonFull
+Friend Class FormPriceComparisonFull
     Inherits FormPriceComparison
 
     Sub New(dataService As ReportService, wxUserDataService As WxUserDataService, couponDataService As CouponDataService, couponListDataService As CouponListDataService, qrCode As IQRCodeService, formPurchaseDirectNew As FormPurchaseDirect, 公共 As GlobalValue, state As DORVOLIO.Models.SessionState, logger As ILogger, connector As Connector)

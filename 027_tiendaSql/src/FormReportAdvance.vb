@@ -1,6 +1,6 @@
 Namespace tienda_Sql
 ''' <summary>The advanced report (btnFormReportAdvance, registered in App): FormAdvReport.</summary>
-Public Class FormReportAdvance
+Friend Class FormReportAdvance
     Inherits FormAdvReport
 End Class
 End Namespace
