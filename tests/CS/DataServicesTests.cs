@@ -196,6 +196,48 @@ public class DataServicesTests : IDisposable
     }
 
     [Fact]
+    public void TheWebShopLoginGivesATokenAndTheProductsGoInBatches()
+    {
+        AddProducts(3);
+        var port = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
+        port.Start();
+        var url = $"http://127.0.0.1:{((System.Net.IPEndPoint)port.LocalEndpoint).Port}/";
+        port.Stop();
+        var shop = new System.Net.HttpListener();
+        shop.Prefixes.Add(url);
+        shop.Start();
+        var batches = new List<string>();
+        var serving = System.Threading.Tasks.Task.Run(() =>
+        {
+            for (var i = 0; i < 3; i++)
+            {
+                var c = shop.GetContext();
+                var body = new StreamReader(c.Request.InputStream).ReadToEnd();
+                var reply = c.Request.Url.AbsolutePath == "/api/login" ? "{\"token\":\"T1\"}" : "";
+                if (c.Request.Url.AbsolutePath == "/api/products") batches.Add(c.Request.Headers["Authorization"] + " " + body);
+                var bytes = System.Text.Encoding.UTF8.GetBytes(reply);
+                c.Response.OutputStream.Write(bytes, 0, bytes.Length);
+                c.Response.Close();
+            }
+        });
+        try
+        {
+            var settings = Get<GlobalValue>().appSetting;
+            settings.FTPs.Add(new FtpSetting { HostName = url, Username = "shop", Password = "pw" });
+            var external = Get<ExternalDatasService>();
+
+            settings.FTPs[1].Token = external.Saveb2b_getToken().Result;
+            Assert.Equal("T1", settings.FTPs[1].Token);
+            Assert.Equal("3/3", external.Saveb2b_产品(2, null).Result);
+            serving.Wait(5000);
+            Assert.Equal(2, batches.Count);
+            Assert.StartsWith("Bearer T1 [", batches[0]);
+            Assert.Contains("Pan 3", batches[1]);
+        }
+        finally { shop.Stop(); }
+    }
+
+    [Fact]
     public void TheImportTemplateIsAWorkbookOfTheProductColumns()
     {
         var path = Get<MagicodesIEService>().ExportHeader_MagicodesIE();
