@@ -104,7 +104,6 @@ namespace DORVOLIO.Services
             services.AddSingleton<SignalRService>();
             services.AddSingleton<ExternalDatasService>();
             services.AddSingleton<ImportExportsService>();
-            services.AddSingleton<CacheService>();
             services.AddSingleton<VIPCardService>();
             services.AddSingleton<CouponDataService>();
             services.AddSingleton<CouponListDataService>();

@@ -30,7 +30,6 @@ namespace DORVOLIO.Services
         public MiniProgramOrderDataService()
         {
             Title = "小程序订单";
-            逆序 = true;
             排序字段 = nameof(MiniOrders.OrderDate);
         }
 
