@@ -49,6 +49,16 @@ public class DataServicesTests : IDisposable
     }
 
     [Fact]
+    public void TheContainerGivesEveryServiceTheProgramsFormsTake()
+    {
+        foreach (var t in new[] { typeof(ProductsDataService), typeof(SpecDataService), typeof(FacturaSerielDataService), typeof(FacturaSerielInfoDataService),
+            typeof(CategoriesDto3DataService), typeof(MiniProgramOrderDataService), typeof(IQRCodeService), typeof(UsersDataService), typeof(PrintService),
+            typeof(MagicodesIEService), typeof(SignalRService), typeof(ExternalDatasService), typeof(ImportExportsService), typeof(VIPCardService),
+            typeof(CouponDataService), typeof(CouponListDataService), typeof(WxUserDataService), typeof(CustomersDataService), typeof(OrderDetailsDataService) })
+            Assert.NotNull(_provider.GetRequiredService(t));
+    }
+
+    [Fact]
     public void TheProductListPagesSearchesAndResets()
     {
         AddProducts(5);
