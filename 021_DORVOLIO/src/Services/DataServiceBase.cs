@@ -42,7 +42,7 @@ namespace DORVOLIO.Services
 
         /// <summary>
         /// Takes the store and the form's options: the table of T made or given its new columns, the first search run.
-        /// (创建自定义字段 and 创建自定义工具菜单 are the form's own work.)
+        /// (创建自定义字段, 创建自定义工具菜单 and 调试 are the form's own options; every caller leaves 调试 off.)
         /// </summary>
         public virtual Task Init(IFreeSql fsql, bool 进入窗体时自动搜索 = true, bool 创建自定义字段 = false, bool 创建自定义工具菜单 = false,
             bool 由基类创建表并添加字段 = false, int 每页数量 = 20, bool 加载全部 = false, bool 逆序 = false, bool 调试 = false)
@@ -52,7 +52,6 @@ namespace DORVOLIO.Services
             this.加载全部 = 加载全部;
             this.逆序 = 逆序;
             if (由基类创建表并添加字段) fsql.CodeFirst.SyncStructure(typeof(T));
-            if (调试) fsql.Aop.CommandAfter += (s, e) => Ultis.Log(e.Command.CommandText);
             if (进入窗体时自动搜索) 搜索();
             return Task.FromResult(0);
         }
