@@ -13,7 +13,7 @@ namespace DORVOLIO.Winforms
     public class InputDialog : FormBase
     {
         // 数字选择框
-        public (int, bool) ShowNumberInputDialog(int defaultValue, string prom = null, string prom1 = null)
+        public (int Value, bool Success) ShowNumberInputDialog(int defaultValue, string prom = null, string prom1 = null)
         {
             Form inputForm = new Form
             {

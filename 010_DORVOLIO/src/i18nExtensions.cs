@@ -573,7 +573,7 @@ public static class i18nExtensions
     /// <param name="TransDgvHideCols">默认翻译Dgv不可见部分内容</param>
     /// <param name="ignoreTags">不被翻译的Tag</param>
     /// <param name="TransDataSource">默认不翻译ComboBox ListBox数据源的文本</param> 
-    public static void TransTitleForeachPanelControls(Control Controls1, string Language = "", System.ComponentModel.ComponentResourceManager resources = null, bool checktitle = true, bool TransDgv = true, bool TransDgvHideCols = false, string[]? ignoreTags = null, bool TransDataSource = false)
+    public static void TransTitleForeachPanelControls(this Control Controls1, string Language = "", System.ComponentModel.ComponentResourceManager resources = null, bool checktitle = true, bool TransDgv = true, bool TransDgvHideCols = false, string[]? ignoreTags = null, bool TransDataSource = false)
     {
 
         resources ??= new System.ComponentModel.ComponentResourceManager(Controls1.GetType());

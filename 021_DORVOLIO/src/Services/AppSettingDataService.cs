@@ -8,7 +8,7 @@ namespace DORVOLIO.Services
     /// The settings forms' options (GlobalValue.AppSettingSimple): read from AppSettingAPI461.json beside the program's
     /// settings file when the service is made, written back by AppSettingAPI461_Save.
     /// </summary>
-    public class AppSettingDataService
+    public partial class AppSettingDataService
     {
         private readonly GlobalValue 公共;
 

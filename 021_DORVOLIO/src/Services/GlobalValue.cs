@@ -46,9 +46,8 @@ namespace DORVOLIO.Services
     }
 
     /// <summary>The plain options of the settings forms (Form附加设置 and the forms of 007), saved by AppSettingDataService.</summary>
-    public class AppSettingSimple : INotifyPropertyChanged
+    public class AppSettingSimple : DORVOLIO.Models.Dto.DataTableBase
     {
-        public event PropertyChangedEventHandler PropertyChanged;
 
         public bool UseTemplateOrderA4 { get; set; }
         public bool TemplateOrderA4Preview { get; set; }

@@ -141,5 +141,54 @@ namespace DORVOLIO.Services
             var n = line.ID == 0 ? fsql.Insert(line).ExecuteAffrows() : fsql.Update<ProductsDates>().SetSource(line).ExecuteAffrows();
             return n == 0 ? "保存详单出错" : "";
         }
+
+        /// <summary>The settings screen's entries for this machine's settings (GlobalValue.appSetting).</summary>
+        public List<设置类> GetWinformConfig() => 设置项(typeof(AppSetting));
+
+        /// <summary>The settings screen's entries for the roaming options (AppSettingDataService.AppSettingAPI_461).</summary>
+        public List<设置类> GetAppSetting461Config(object ds) => 设置项(ds.GetType());
+
+        /// <summary>
+        /// One entry per stored setting of the type: a check box for a flag, a number box for a number (whole or with
+        /// decimals), a text box for a text; group, names and limits from its 特性 where it has one.
+        /// </summary>
+        private static List<设置类> 设置项(Type type) =>
+            type.GetProperties(System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.Instance)
+                .Where(p => p.CanRead && p.CanWrite && p.GetCustomAttributes(typeof(FreeSql.DataAnnotations.ColumnAttribute), true)
+                    .OfType<FreeSql.DataAnnotations.ColumnAttribute>().All(c => !c.IsIgnore))
+                .Select(p => (p, t: Nullable.GetUnderlyingType(p.PropertyType) ?? p.PropertyType, a: (特性)Attribute.GetCustomAttribute(p, typeof(特性))))
+                .Where(x => x.t == typeof(bool) || x.t == typeof(string) || x.t == typeof(int) || x.t == typeof(long) || x.t == typeof(decimal) || x.t == typeof(double) || x.t == typeof(float))
+                .Select(x => new 设置类
+                {
+                    Name = x.p.Name,
+                    DisplayName = x.a?.TextCN ?? x.p.Name,
+                    Description = x.a?.Description,
+                    设置分组 = x.a?.分组 ?? Enums.设置分组.通用,
+                    子分组 = x.a?.子分组 ?? "通用",
+                    平台 = Enums.平台.Winform,
+                    MaxLength = x.a?.MaxLength ?? 0,
+                    控件 = x.t == typeof(bool) ? Enums.控件.CheckBox : x.t == typeof(string) ? Enums.控件.TextBox
+                        : x.t == typeof(int) || x.t == typeof(long) ? Enums.控件.NumberBox0 : Enums.控件.NumberBox,
+                })
+                .OrderBy(a => a.Name).ToList();
+
+        /// <summary>A new, unnamed product group (007 Form商品组合), as stored.</summary>
+        public ProductGroup 新建商品组合()
+        {
+            var group = new ProductGroup { GroupName = "" };
+            group.ID = (int)fsql.Insert(group).ExecuteIdentity();
+            return group;
+        }
+
+        /// <summary>Saves a product line of the group (it stays the group's); the message says what failed, empty when
+        /// saved.</summary>
+        public string 商品组合详单SaveData(ProductGroup group, ProductGroupDetails detail)
+        {
+            if (group == null) return "请选择商品组合";
+            if (detail == null) return "";
+            detail.GroupID = group.ID;
+            var n = detail.ID == 0 ? fsql.Insert(detail).ExecuteAffrows() : fsql.Update<ProductGroupDetails>().SetSource(detail).ExecuteAffrows();
+            return n == 0 ? "保存详单出错" : "";
+        }
     }
 }
