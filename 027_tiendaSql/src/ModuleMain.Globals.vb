@@ -11,6 +11,12 @@ Partial Module ModuleMain
     ''' <summary>The purchase (PurchaseOrderID) that the next purchase form loads; 0 opens a new one.</summary>
     Friend Load_Purcharse_ID As Integer
 
+    ''' <summary>The delivery note (AlbaranID) of the sale that FormSplitOrdersBySup splits (0: none).</summary>
+    Friend Load_Alb_ID As Integer
+
+    ''' <summary>The sale whose lines FormSplitOrdersBySup splits by supplier (0: none).</summary>
+    Friend SplitOrdersBySupOrder_ID As Integer
+
     ''' <summary>The delivery note of the purchase that FormSplitPucharseBySup splits (0: none, the purchase id is used).</summary>
     Friend Load_Purcharse_Alb_ID As Integer
 

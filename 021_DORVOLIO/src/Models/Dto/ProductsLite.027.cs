@@ -15,6 +15,21 @@ namespace DORVOLIO.Models.Dto
         [JsonProperty] public double? width { get; set; }
         [JsonProperty] public double? height { get; set; }
         [JsonProperty] public double? weight { get; set; }
+
+        // A pasted or imported product's other values (the price comparison's paste): not columns of Products.
+        [Column(IsIgnore = true)] public double? Quantity { get; set; }
+        [Column(IsIgnore = true)] public string CategoryName { get; set; }
+        [Column(IsIgnore = true)] public string CategoryName2 { get; set; }
+        [Column(IsIgnore = true)] public string CompanyName { get; set; }
+        [Column(IsIgnore = true)] public string StockName { get; set; }
+    }
+
+    /// <summary>A product's stock to set: the price comparison sends the quantities of the pasted products by barcode.</summary>
+    public class ProductsDtoQty
+    {
+        public int ProductID { get; set; }
+        public string BarCode { get; set; }
+        public double? UnitsInStock { get; set; }
     }
 
     /// <summary>A product in the product list (FormProduct).</summary>
@@ -38,7 +53,6 @@ namespace DORVOLIO.Models.Dto
     {
         [JsonProperty] public decimal? PricePurchaseAtt { get; set; }
         [JsonProperty] public decimal? UnitPriceAtt { get; set; }
-        [JsonProperty] public double? Quantity { get; set; }
     }
 
     /// <summary>A line of a sale as the A4 invoice prints it.</summary>
