@@ -190,5 +190,13 @@ namespace DORVOLIO.Services
             var n = detail.ID == 0 ? fsql.Insert(detail).ExecuteAffrows() : fsql.Update<ProductGroupDetails>().SetSource(detail).ExecuteAffrows();
             return n == 0 ? "保存详单出错" : "";
         }
+
+        /// <summary>A new customs document for the order (007 Form清关单), as stored.</summary>
+        public TransportDocs2 新建清关单(int? orderID)
+        {
+            var doc = new TransportDocs2 { OrderID = orderID, ModifyDate = DateTime.Now };
+            doc.ID = (int)fsql.Insert(doc).ExecuteIdentity();
+            return doc;
+        }
     }
 }
