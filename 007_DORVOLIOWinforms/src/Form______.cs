@@ -13,6 +13,7 @@ using DORVOLIO.Models;
 using DORVOLIO.Models.Dto;
 using DORVOLIO.Models.Entity;
 using DORVOLIO.Services;
+using DORVOLIO.win;
 using MiniExcelLibs;
 
 namespace DORVOLIO.Winforms

@@ -63,6 +63,11 @@ namespace DORVOLIO.win
             this.只读 = 只读;
         }
 
+        /// <summary>The same column as the newer forms name its options: the text colour and read-only.</summary>
+        public DgvColumns(string 列名, int 比例, Color? foreColor = null, bool ReadOnly = false) : this(列名, 比例, 字体颜色: foreColor, 只读: ReadOnly)
+        {
+        }
+
 
 
     }

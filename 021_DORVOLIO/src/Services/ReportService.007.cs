@@ -198,5 +198,69 @@ namespace DORVOLIO.Services
             doc.ID = (int)fsql.Insert(doc).ExecuteIdentity();
             return doc;
         }
+
+        /// <summary>
+        /// The products in transit (with their product) whose code or name holds 查找; of one product when productID
+        /// is above 0; with 到货 only those arriving within 天数 days; with 过滤隐藏 not the hidden ones; with 过滤库存
+        /// only products with no more stock than 库存; with 仅在途 only lines still to arrive.
+        /// </summary>
+        public List<ProductsInTransit> 在途查询(string 查找, int productID, bool 到货, int 天数, bool 过滤隐藏, bool 过滤库存, decimal 库存, bool 仅在途)
+        {
+            var limit = DateTime.Today.AddDays(天数 + 1);
+            var today = DateTime.Today;
+            return fsql.Select<ProductsInTransit>().Include(a => a.Products)
+                .WhereIf(productID > 0, a => a.ProductID == productID)
+                .WhereIf(到货, a => a.ArrivalDate < limit)
+                .WhereIf(过滤隐藏, a => a.Hide == false)
+                .WhereIf(仅在途, a => a.ArrivalDate >= today)
+                .OrderBy(a => a.ArrivalDate)
+                .ToList()
+                .Where(a => !过滤库存 || (decimal)(a.UnitsInStock ?? 0) <= 库存)
+                .Where(a => string.IsNullOrWhiteSpace(查找) || new[] { a.UserCode, a.BarCode, a.ProductName }.Any(t => t != null && t.Contains(查找)))
+                .ToList();
+        }
+
+        /// <summary>
+        /// The products in transit as a table: a row per product (编号, 品名), a column per arrival day (yyyy-MM-dd)
+        /// with its quantity and, with 订货数, one beside it with the quantity ordered ("yyyy-MM-dd订货数"); then the
+        /// totals (合计) and their purchase value (金额).
+        /// </summary>
+        public System.Data.DataTable 在途导出(List<ProductsInTransit> list, bool 订货数)
+        {
+            var table = new System.Data.DataTable("在途");
+            table.Columns.Add("编号");
+            table.Columns.Add("品名");
+            var days = list.Where(a => a.ArrivalDate.HasValue).Select(a => a.ArrivalDate.Value.Date).Distinct().OrderBy(a => a).ToList();
+            foreach (var day in days)
+            {
+                table.Columns.Add(day.ToString("yyyy-MM-dd"), typeof(int));
+                if (订货数) table.Columns.Add(day.ToString("yyyy-MM-dd") + "订货数", typeof(int));
+            }
+            if (list.Count == 0) return table;
+            foreach (var product in list.Where(a => a.ArrivalDate.HasValue).GroupBy(a => a.UserCode))
+            {
+                var row = table.NewRow();
+                row["编号"] = product.Key;
+                row["品名"] = product.First().ProductName;
+                foreach (var day in product.GroupBy(a => a.ArrivalDate.Value.Date))
+                {
+                    row[day.Key.ToString("yyyy-MM-dd")] = day.Sum(a => a.Quantity);
+                    if (订货数) row[day.Key.ToString("yyyy-MM-dd") + "订货数"] = day.Sum(a => a.OrderQuantity ?? 0);
+                }
+                table.Rows.Add(row);
+            }
+            var total = table.NewRow();
+            var value = table.NewRow();
+            total["编号"] = "合计";
+            value["编号"] = "金额";
+            foreach (var day in list.Where(a => a.ArrivalDate.HasValue).GroupBy(a => a.ArrivalDate.Value.Date))
+            {
+                total[day.Key.ToString("yyyy-MM-dd")] = day.Sum(a => a.Quantity);
+                value[day.Key.ToString("yyyy-MM-dd")] = (int)day.Sum(a => a.Quantity * (a.PricePurchase ?? 0));
+            }
+            table.Rows.Add(total);
+            table.Rows.Add(value);
+            return table;
+        }
     }
 }
