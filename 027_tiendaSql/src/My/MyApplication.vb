@@ -3,6 +3,7 @@ Imports System.IO
 Imports Microsoft.Extensions.DependencyInjection
 ' The program's classes and modules (the root namespace is empty; App alone names the namespace App of the C# library).
 Imports tienda_Sql
+Imports DORVOLIO.ClassTools
 
 
 Namespace My
