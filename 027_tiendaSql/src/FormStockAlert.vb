@@ -18,7 +18,7 @@ Public Class FormStockAlert
 
         '如果勾选，那么启用按照供应商附表的单据。
         If CheckBoxSuppliers.Checked Then
-            ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert2.rdlc"
+            ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert2.rdlc"
             ProductsDataGridView.Columns("ProductName4").Visible = True
             Try
                 Me.ProductsRemoteTableAdapter.FillByStockPP(Me.JalvitiaDataSet.ProductsRemote)
@@ -26,7 +26,7 @@ Public Class FormStockAlert
             End Try
 
         Else
-            ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert1.rdlc"
+            ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert1.rdlc"
             Me.ProductsRemoteTableAdapter.FillByStockAlert(Me.JalvitiaDataSet.ProductsRemote)
         End If
 
@@ -91,7 +91,7 @@ Public Class FormStockAlert
 
         Try
             If CheckBoxSuppliers.Checked Then
-                ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert2.rdlc"
+                ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert2.rdlc"
                 ProductsDataGridView.Columns("ProductName4").Visible = True
                 Try
                     Me.ProductsRemoteTableAdapter.FillByStockPP(Me.JalvitiaDataSet.ProductsRemote)
@@ -100,7 +100,7 @@ Public Class FormStockAlert
                 End Try
 
             Else
-                ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert1.rdlc"
+                ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert1.rdlc"
                 ProductsDataGridView.Columns("ProductName4").Visible = False
                 Me.ProductsRemoteTableAdapter.FillByStockAlert(Me.JalvitiaDataSet.ProductsRemote)
             End If
@@ -151,7 +151,7 @@ Public Class FormStockAlert
             Dim ProductId As String = ProductsDataGridView?.Rows(ProductsDataGridView.CurrentCell?.RowIndex).Cells("UserCode")?.Value?.ToString()
             商品编辑(ProductId, Nothing, Nothing, False)
             If CheckBoxSuppliers.Checked Then
-                ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert2.rdlc"
+                ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert2.rdlc"
                 ProductsDataGridView.Columns("ProductName4").Visible = True
                 Try
                     Me.ProductsRemoteTableAdapter.FillByStockPP(Me.JalvitiaDataSet.ProductsRemote)
@@ -160,7 +160,7 @@ Public Class FormStockAlert
                 End Try
 
             Else
-                ReportViewer1.LocalReport.ReportPath = AppPath() & "\Product\StockAlert\ReportStockAlert1.rdlc"
+                ReportViewer1.LocalReport.ReportPath = AppPath & "\Product\StockAlert\ReportStockAlert1.rdlc"
                 Me.ProductsRemoteTableAdapter.FillByStockAlert(Me.JalvitiaDataSet.ProductsRemote)
             End If
             ' The refill rebuilds the grid rows and drops the unbound difference values, so they
