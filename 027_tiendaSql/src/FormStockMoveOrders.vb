@@ -17,7 +17,7 @@ Public Class FormStockMoveOrders
 
         ' Load only adjusts the layout. Data loading waits for Timer1 so the form is visible
         ' before init, and init2 may open its own modal dialog.
-        Call DORVOLIO.win.Util.ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        Call ClassLanguageHelper.HiDpiForeachPanelControls(Me)
 
     End Sub
     Private Sub init()

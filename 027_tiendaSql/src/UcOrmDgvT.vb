@@ -18,7 +18,7 @@ Public Class UcOrmDgvT
 
     Friend Function 初始化A(mytitle As String) As String
 
-        DORVOLIO.ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        ClassLanguageHelper.HiDpiForeachPanelControls(Me)
 
         Me._mytitle = mytitle
         AddHandler UcSelectDate1.btnExportExcel.Click, Sub() 导出()
@@ -27,7 +27,7 @@ Public Class UcOrmDgvT
     End Function
     Friend Function 初始化B(dataService As DORVOLIO.Services.ReportService, 公共 As DORVOLIO.Services.GlobalValue, state As DORVOLIO.Models.SessionState, logger As Microsoft.Extensions.Logging.ILogger, mytitle As String) As String
 
-        DORVOLIO.ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        ClassLanguageHelper.HiDpiForeachPanelControls(Me)
 
         Me._dataService = dataService
         Me._公共 = 公共
