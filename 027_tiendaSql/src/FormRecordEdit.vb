@@ -29,7 +29,7 @@ Public Class FormRecordEdit
         Dim t As New TableLayoutPanel With {.Dock = DockStyle.Fill, .ColumnCount = 2, .Padding = New Padding(8), .AutoScroll = True}
         For Each c In columns
             t.Controls.Add(New Label With {.Text = c, .AutoSize = True, .Anchor = AnchorStyles.Left})
-            Dim box As New TextBox With {.Width = 240}
+            Dim box As New TextBox With {.Width = 240, .Name = c}
             输入(c) = box
             t.Controls.Add(box)
         Next

@@ -171,14 +171,14 @@ Public Class MissingFormsTests
     Public Sub The_record_editors_add_and_edit_rows()
         Using f As New FormSupplierDetails
             f.Show()
-            CType(f.Controls(0).Controls(1), TextBox).Text = "Frutas SL"
+            f.Controls.Find("CompanyName", True)(0).Text = "Frutas SL"
             f.OK_Button.PerformClick()
         End Using
         Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Suppliers WHERE CompanyName = N'Frutas SL'", True))
         MsSQL.SQL_quiry1("INSERT INTO Employees (LastName, FirstName) VALUES (N'Ruiz', N'Eva')")
         Using f As New FormEmpEdit With {.editid = 1}
             f.Show()
-            Dim first = CType(f.Controls(0).Controls(3), TextBox)
+            Dim first = f.Controls.Find("FirstName", True)(0)
             Assert.Equal("Eva", first.Text)
             first.Text = "Eva María"
             f.OK_Button.PerformClick()
@@ -202,5 +202,60 @@ Public Class MissingFormsTests
         End Using
         Assert.Equal(12.0, Convert.ToDouble(MsSQL.SQL_quiry1("SELECT UnitsInStock FROM Products WHERE ProductID = 1", True)), 3)
         Assert.Equal(8.0, Convert.ToDouble(MsSQL.SQL_quiry1("SELECT UnitsInStock FROM Products WHERE ProductID = 2", True)), 3)
+    End Sub
+End Class
+
+' The missing forms opened from their callers in the program, on the program's schema (Data/jalvitia.sql).
+Public Class MissingFormsFromCallersTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("forms027"))
+        MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
+        Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_employee_list_edits_an_employee_through_FormEmpEdit()
+        MsSQL.SQL_quiry1("INSERT INTO Employees (LastName, FirstName) VALUES (N'Ruiz', N'Eva')")
+        Using list As New FormEmp
+            list.Show()
+            Application.DoEvents()
+            Dim 编辑 As New Timer With {.Interval = 100}
+            AddHandler 编辑.Tick, Sub()
+                                    Dim f = Application.OpenForms.OfType(Of FormEmpEdit)().FirstOrDefault()
+                                    If f Is Nothing OrElse Not f.Visible Then Return
+                                    编辑.Stop()
+                                    f.Controls.Find("FirstName", True)(0).Text = "Eva María"
+                                    f.OK_Button.PerformClick()
+                                End Sub
+            编辑.Start()
+            list.ToolStripButtonEdit.PerformClick()
+            编辑.Dispose()
+            Assert.Equal("Eva María", MsSQL.SQL_quiry1("SELECT FirstName FROM Employees WHERE LastName = N'Ruiz'", True))
+            ' The list reloads after the dialog.
+            Assert.Contains(list.JalvitiaDataSet.Employees, Function(r) r.FirstName = "Eva María")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Closing_the_bin_names_opens_the_stock_per_bin()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'C3', N'Café')")
+        Dim pid = MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'C3'", True)
+        MsSQL.SQL_quiry1("INSERT INTO Stock (StockId, ProductID, Units) VALUES (12, " & pid & ", 4)")
+        MsSQL.SQL_quiry1("INSERT INTO Stock (StockId, ProductID, Units) VALUES (12, " & pid & ", 3)")
+        Using bins As New FormStockName
+            bins.Show()
+            bins.Close()
+        End Using
+        Dim stock = Application.OpenForms.OfType(Of FormStockSQL)().FirstOrDefault()
+        Assert.NotNull(stock)
+        Dim row = stock.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) "C3".Equals(r.Cells("UserCode").Value))
+        Assert.Equal(7, Convert.ToInt32(row.Cells("Units").Value))
+        stock.Close()
     End Sub
 End Class
