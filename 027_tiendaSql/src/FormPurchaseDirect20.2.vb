@@ -96,7 +96,7 @@ Partial Public Class FormPurchaseDirect20
         单据 = dgv录入.Columns
         商品 = dgv商品查找.Columns
         ' Row numbers are painted onto the grid by DGV显示序号 rather than stored in a column.
-        AddHandler dgv录入.RowPostPaint, AddressOf DGV显示序号
+        AddHandler dgv录入.RowPostPaint, AddressOf DORVOLIO.DataGridViewExtension.DGV显示序号
 
         初始化()
 
