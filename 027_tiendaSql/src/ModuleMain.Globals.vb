@@ -27,6 +27,10 @@ Partial Module ModuleMain
     Friend PidCount As Integer
     Friend PidI() As String = {}
     Friend PidC() As Object = {}
+    Friend PidJSON() As Object = {}
+
+    ''' <summary>The problems met by the product import, shown in FormErr when it ends.</summary>
+    Friend ErrsBuilder As New Text.StringBuilder
 
     ''' <summary>The order number printed as a barcode on the ticket ("" prints none).</summary>
     Friend barcodeNo As String = ""
@@ -81,6 +85,15 @@ Partial Module ModuleMain
             End Try
         End Get
     End Property
+
+    ''' <summary>
+    ''' The text without the line breaks and tabs that would break the SQL and the tab-separated
+    ''' lists it goes into (product names, the customer's details on a web order), trimmed.
+    ''' </summary>
+    Friend Function ReplaceStringSQL(ByVal text As String) As String
+        If text Is Nothing Then Return ""
+        Return text.Replace(vbCr, " ").Replace(vbLf, " ").Replace(vbTab, " ").Trim()
+    End Function
 
     ''' <summary>The branch server (PUNTOServer) as a connection string ("ERROR" when it has none).</summary>
     Friend Function ConnectionString_Punto() As String

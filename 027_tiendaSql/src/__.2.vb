@@ -23,6 +23,8 @@ Module 调试常量
     cell跳转
     执行堆栈
     DEBUG
+    信息
+    调试
   End Enum
 
   Public Enum 调试输出

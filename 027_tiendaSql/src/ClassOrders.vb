@@ -1,0 +1,45 @@
+Imports System.Data.SqlClient
+
+Namespace tienda_Sql
+''' <summary>
+''' The sales that other screens make: the direct entry's lines (ModuleMain's PidI barcodes and PidC
+''' quantities) sent on as a new sale.
+''' </summary>
+Friend Class ClassOrders
+    ''' <summary>
+    ''' A new sale of the customer with the first PidCount lines of PidI/PidC at each product's
+    ''' price. With 打开 the sale becomes the one FormOrders loads next (Load_Order_ID); with 提示
+    ''' its number is shown. Returns the new OrderID (0 when there is nothing to send).
+    ''' </summary>
+    Friend Shared Function NewExport2Orders(备注 As String, 状态 As String, 打开 As Boolean, 客户 As Object, 提示 As Boolean, 附加 As Object) As Integer
+        If PidCount = 0 Then Return 0
+        Dim orderID As Integer
+        Using con As New SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            Using tr = con.BeginTransaction()
+                Using cmd As New SqlCommand("INSERT INTO Orders (CustomerID, EmployeeID, OrderDate, OrderTime, Status, Remark) VALUES (@CustomerID, @EmployeeID, @Now, @Now, @Status, @Remark); SELECT CAST(SCOPE_IDENTITY() AS int);", con, tr)
+                    cmd.Parameters.AddWithValue("@CustomerID", If(客户 Is Nothing, 1, 客户))
+                    cmd.Parameters.AddWithValue("@EmployeeID", 当前用户.EmployeeID)
+                    cmd.Parameters.AddWithValue("@Now", Now)
+                    cmd.Parameters.AddWithValue("@Status", 状态)
+                    cmd.Parameters.AddWithValue("@Remark", 备注)
+                    orderID = CInt(cmd.ExecuteScalar())
+                End Using
+                For i = 0 To PidCount - 1
+                    If PidI(i) Is Nothing Then Continue For
+                    Using cmd As New SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, QuantityPerUnit, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, Tax, PricePurchase, UnitPrice, QuantityPerUnit, @Quantity FROM Products WHERE BarCode = @BarCode", con, tr)
+                        cmd.Parameters.AddWithValue("@OrderID", orderID)
+                        cmd.Parameters.AddWithValue("@Quantity", CDec(PidC(i)))
+                        cmd.Parameters.AddWithValue("@BarCode", PidI(i))
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
+                tr.Commit()
+            End Using
+        End Using
+        If 打开 Then Load_Order_ID = orderID
+        If 提示 Then MsgBox(备注 & " : " & orderID, MsgBoxStyle.Information, msg_1)
+        Return orderID
+    End Function
+End Class
+End Namespace
