@@ -40,5 +40,18 @@ Friend Class ClassPurchase
         If 打开 Then Load_Purcharse_ID = orderID
         Return orderID
     End Function
+
+    ''' <summary>
+    ''' The purchase's units into the stock of its products: "ADD" adds them, "ADDDev" (a return)
+    ''' takes them off.
+    ''' </summary>
+    Friend Shared Sub Purchase_Stock_CalcNew(OrderID As Integer, 模式 As String)
+        Using con As New SqlConnection(ConPublic.ConnectionString), cmd As New SqlCommand("UPDATE p SET p.UnitsInStock = ISNULL(p.UnitsInStock, 0) + @Sign * t.Q FROM Products p INNER JOIN (SELECT ProductID, SUM(Quantity) AS Q FROM [Purchase Details] WHERE OrderID = @OrderID GROUP BY ProductID) t ON p.ProductID = t.ProductID", con)
+            cmd.Parameters.AddWithValue("@Sign", If(模式 = "ADDDev", -1, 1))
+            cmd.Parameters.AddWithValue("@OrderID", OrderID)
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 End Class
 End Namespace

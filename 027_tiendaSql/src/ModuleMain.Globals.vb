@@ -65,6 +65,31 @@ Partial Module ModuleMain
     ''' <summary>A remark that the remote order forms leave for the next sale to add and show.</summary>
     Friend ordersremark As String = ""
 
+    ''' <summary>True while the sale window works on an order; the remote transfer waits for it.</summary>
+    Friend ordersIsRun As Boolean
+
+    ''' <summary>This machine's key (GetHWFingerPrinter), printed on the printer's test page.</summary>
+    Friend ReadOnly Property HWFingerPrinterKey As String
+        Get
+            Return GetHWFingerPrinter()
+        End Get
+    End Property
+
+    ''' <summary>The web app's customers carry their tax number (setting appWithTaxNO of the database).</summary>
+    Friend Property appWithTaxNO As Boolean
+        Get
+            Return GetSettings("appWithTaxNO") = "True"
+        End Get
+        Set(value As Boolean)
+            SetSettings("appWithTaxNO", value.ToString(), "VIP+税号")
+        End Set
+    End Property
+
+    ''' <summary>Without the month report right (当前用户.ReportMonth) a date can go back seven days only.</summary>
+    Friend Sub 日期控件非月报表权限只显示7天(ByVal picker As DateTimePicker)
+        If Not 当前用户.ReportMonth Then picker.MinDate = Today.AddDays(-7)
+    End Sub
+
     ''' <summary>The employee who logged in (当前用户), as the logs write him.</summary>
     Friend ReadOnly Property EmployeID As String
         Get
@@ -143,6 +168,33 @@ Partial Module ModuleMain
     ''' <summary>The MD5 of the file as hex text (DORVOLIO.Tools.GetFileMd5Hash).</summary>
     Friend Function GetFileMd5Hash(ByVal path As String) As String
         Return DORVOLIO.Tools.GetFileMd5Hash(path)
+    End Function
+
+    ''' <summary>
+    ''' Runs one statement on the database of the connection string given and returns the first field
+    ''' of the first row as text ("" when none, or the rows changed when it reads nothing), like
+    ''' SQL_quiry1 does on the program's own database; "" when it fails.
+    ''' </summary>
+    Friend Function SQL_quiry(ByVal connectionString As String, ByVal sql As String, Optional ByVal 读取 As Boolean = False) As String
+        Try
+            Using con As New SqlConnection(connectionString), cmd As New SqlCommand(sql, con)
+                con.Open()
+                Using rd = cmd.ExecuteReader()
+                    If rd.FieldCount > 0 AndAlso rd.Read() Then Return If(rd.IsDBNull(0), "", Convert.ToString(rd.GetValue(0)))
+                    rd.Close()
+                    Return If(读取, "", rd.RecordsAffected.ToString())
+                End Using
+            End Using
+        Catch ex As Exception
+            Log("SQL_quiry " & ex.Message)
+            Return ""
+        End Try
+    End Function
+
+    ''' <summary>The rows of a query on the program's database (DORVOLIO.vb.MsSQL.GetData); Nothing when it fails.</summary>
+    Friend Function GetData(ByVal sql As String, Optional ByVal 显示错误 As Boolean = False) As DataTable
+        UseConPublicInMsSQL()
+        Return DORVOLIO.vb.MsSQL.GetData(sql, 显示错误)
     End Function
 
     ''' <summary>The product's picture (Products.Image) as bytes; Nothing when it has none.</summary>
