@@ -68,5 +68,26 @@ Partial Module ModuleMain
         Dim s = Exp_sql_ConnectionString(My.Settings.bakupServerDDNS, My.Settings.bakupServer, "", My.Settings.RemotePort, True)
         Return (s <> "ERROR", s)
     End Function
+
+    ''' <summary>
+    ''' SQL_quiry1 on another database (another shop's server, the sync target): the first field of
+    ''' the first row as text ("" for NULL), else the rows changed, or "" when 读取 is set; "" on an
+    ''' error, which 显示错误 shows.
+    ''' </summary>
+    Friend Function SQL_quiry(connectionString As String, sql As String, Optional 读取 As Boolean = False, Optional 显示错误 As Boolean = False) As String
+        Try
+            Using cnn As New SqlConnection(connectionString), cmd As New SqlCommand(sql, cnn)
+                cnn.Open()
+                Using rd = cmd.ExecuteReader()
+                    If rd.FieldCount > 0 AndAlso rd.Read() Then Return If(rd.IsDBNull(0), "", Convert.ToString(rd.GetValue(0)))
+                    rd.Close()
+                    Return If(读取, "", rd.RecordsAffected.ToString())
+                End Using
+            End Using
+        Catch ex As Exception
+            If 显示错误 Then MsgBox(ex.Message, MsgBoxStyle.OkOnly, "SQL")
+            Return ""
+        End Try
+    End Function
 End Module
 End Namespace
