@@ -3,6 +3,11 @@ Imports DORVOLIO.vb
 Namespace tienda_Sql
 Partial Module ModuleMain
     ''' <summary>
+    ''' The program's local settings (AppSettingVB, kept beside it): the import screens bind to it.
+    ''' </summary>
+    Friend 全局设置 As AppSettingVB = AppSettingVB.Create()
+
+    ''' <summary>
     ''' The shop's settings that Save_config_roman keeps in the database (TransString), read back
     ''' into the module's fields at the start (主界面流程.读取系统设定).
     ''' </summary>
