@@ -97,7 +97,7 @@ Partial Public Class FormPurchaseDirect20
                 MsgBox("系统异常：导入文件格式错误/文件不能识别/数据为空。" & ClassFiles.Session_lastErrMsg)
                 Exit Sub
             End If
-            Dim t = ClassFiles.ExcelDataSource(f.FileName, {names(0)}, False).Tables(0)
+            Dim t = ClassFiles.ExcelDataSource(f.FileName, New ArrayList From {names(0)}, False).Tables(0)
             text2 = String.Join(vbCr, t.Rows.Cast(Of DataRow).Select(Function(r) String.Join(CRLF2, r.ItemArray.Select(Function(v) If(IsDBNull(v), "", v.ToString())))))
             If t.Rows.Count > 1 Then dgv录入.Rows.AddCopies(0, t.Rows.Count - 1)
             粘贴()
