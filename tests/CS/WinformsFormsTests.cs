@@ -129,4 +129,26 @@ public class WinformsFormsTests : IDisposable
         Assert.Equal(new[] { "L1", "L2" }, Codes(reports.批次查询("", 0, false, 0, true, false, 0)));
         Assert.Equal(new[] { "L1", "X9" }, Codes(reports.批次查询("", 0, false, 0, false, true, 0)));
     }
+
+    [Fact]
+    public void EveryFormOfThePartIsMadeWithTheServicesOfTheContainer()
+    {
+        var forms = typeof(FormBase).Assembly.GetTypes()
+            .Where(t => t.Namespace == "DORVOLIO.Winforms" && typeof(Form).IsAssignableFrom(t) && !t.IsAbstract
+                && typeof(ServiceCollectionExtension.ITransientDependency).IsAssignableFrom(t))
+            .ToList();
+        Assert.True(forms.Count > 20);
+        BindingExtensions.ServiceProvider = _provider;
+        _fsql.CodeFirst.SyncStructure<EmployeeTitle>();
+        _fsql.CodeFirst.SyncStructure<Employees>();
+        _fsql.CodeFirst.SyncStructure<OrderAnalytics>();
+        foreach (var type in forms)
+        {
+            // The fullest constructor, its services from the container and a title or an order number where it asks for one.
+            var ctor = type.GetConstructors().OrderByDescending(c => c.GetParameters().Length).First();
+            var args = ctor.GetParameters().Select(p => _provider.GetService(p.ParameterType)
+                ?? (p.HasDefaultValue ? p.DefaultValue : p.ParameterType == typeof(string) ? "标题" : (object)1)).ToArray();
+            using var form = (Form)ctor.Invoke(args);
+        }
+    }
 }
