@@ -131,6 +131,28 @@ public class WinformsFormsTests : IDisposable
     }
 
     [Fact]
+    public void ABatchsStockIsRepairedFromItsPurchasesLessItsSales()
+    {
+        _fsql.CodeFirst.SyncStructure<ProductBatch>();
+        _fsql.CodeFirst.SyncStructure<ProductBatchList>();
+        _fsql.CodeFirst.SyncStructure<Products>();
+        _fsql.Insert(new Products { ProductID = 1, BarCode = "84001", ProductName = "Queso" }).ExecuteAffrows();
+        _fsql.Insert(new ProductBatch { ProductID = 1, BatchCode = "L7", Quantity = 9 }).ExecuteAffrows();
+        _fsql.Insert(new ProductBatchList { ProductID = 1, BarCode = "84001", BatchCode = "L7", Quantity = 10, SupplierID = 3 }).ExecuteAffrows();
+        _fsql.Insert(new ProductBatchList { ProductID = 1, BarCode = "84001", BatchCode = "L7", Quantity = 4, CustomerID = 5 }).ExecuteAffrows();
+        var reports = _provider.GetRequiredService<ReportService>();
+
+        Assert.Equal("1 个批次待修复", reports.Gen批次待修复().msg);
+        Assert.Equal(2, reports.Gen批次历史查询("84001 L7", 0, false, false).Count());
+        Assert.Equal(1, reports.Gen批次历史查询("L7", 0, true, false).Count());
+        var (list, msg) = reports.Gen批次修复(new[] { "84001", "L7" });
+        Assert.Equal(2, list.Count);
+        Assert.Equal(6, _fsql.Select<ProductBatch>().First().Quantity);
+        Assert.Equal("无异常", reports.Gen批次修复(new[] { "84001", "L7" }).msg);
+        Assert.Equal("无异常", reports.Gen批次待修复().msg);
+    }
+
+    [Fact]
     public void EveryFormOfThePartIsMadeWithTheServicesOfTheContainer()
     {
         var forms = typeof(FormBase).Assembly.GetTypes()

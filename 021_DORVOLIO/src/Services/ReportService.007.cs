@@ -262,5 +262,66 @@ namespace DORVOLIO.Services
             table.Rows.Add(value);
             return table;
         }
+
+        /// <summary>
+        /// The batch movements (with product, customer and supplier) of "条码 批次" when 查找 holds both, else those whose
+        /// barcode or batch holds it; of one product when productID is above 0; only sales or only purchases.
+        /// </summary>
+        public FreeSql.ISelect<ProductBatchList> Gen批次历史查询(string 查找, int productID, bool 仅销售, bool 仅进货)
+        {
+            var cb = 条码批次(查找);
+            var text = 查找?.Trim();
+            return fsql.Select<ProductBatchList>().Include(a => a.ProductsNamePrices).Include(a => a.CustomersNameOnlys).Include(a => a.SuppliersNameOnlys)
+                .WhereIf(cb != null, a => a.BarCode == cb[0] && a.BatchCode == cb[1])
+                .WhereIf(cb == null && !string.IsNullOrEmpty(text), a => a.BarCode.Contains(text) || a.BatchCode.Contains(text))
+                .WhereIf(productID > 0, a => a.ProductID == productID)
+                .WhereIf(仅销售, a => a.CustomerID != null)
+                .WhereIf(仅进货, a => a.SupplierID != null);
+        }
+
+        /// <summary>
+        /// Sets the stock of batch cb[1] of barcode cb[0] to what its movements give (bought less sold); its movements
+        /// and "无异常" when it was right, else what changed.
+        /// </summary>
+        public (List<ProductBatchList> list, string msg) Gen批次修复(string[] cb)
+        {
+            string barCode = cb[0], batchCode = cb[1];
+            var list = fsql.Select<ProductBatchList>().Where(a => a.BarCode == barCode && a.BatchCode == batchCode).ToList();
+            var stock = (int)批次库存(list);
+            var batches = fsql.Select<ProductBatch>().Include(a => a.ProductsNamePrices).Where(a => a.BatchCode == batchCode).ToList()
+                .Where(a => a.BarCode == barCode).ToList();
+            if (batches.Count == 0) return (list, $"没有批次 {barCode} {batchCode}");
+            var wrong = batches.Where(a => a.Quantity != stock).ToList();
+            if (wrong.Count == 0) return (list, "无异常");
+            var msg = string.Join("\r\n", wrong.Select(a => $"{barCode} {batchCode}: {a.Quantity} → {stock}"));
+            wrong.ForEach(a =>
+            {
+                a.Quantity = stock;
+                a.ModifyDate = DateTime.Now;
+                fsql.Update<ProductBatch>().SetSource(a).ExecuteAffrows();
+            });
+            return (list, msg);
+        }
+
+        /// <summary>The movements of every batch whose stock differs from what they give; "无异常" when there is none.</summary>
+        public (List<ProductBatchList> list, string msg) Gen批次待修复()
+        {
+            var moves = fsql.Select<ProductBatchList>().ToList();
+            var batches = fsql.Select<ProductBatch>().ToList();
+            var wrong = moves.GroupBy(a => (a.ProductID, a.BatchCode))
+                .Where(g => batches.Any(b => b.ProductID == g.Key.ProductID && b.BatchCode == g.Key.BatchCode && b.Quantity != (int)批次库存(g)))
+                .ToList();
+            return (wrong.SelectMany(a => a).ToList(), wrong.Count == 0 ? "无异常" : $"{wrong.Count} 个批次待修复");
+        }
+
+        private static decimal 批次库存(IEnumerable<ProductBatchList> moves) =>
+            moves.Where(a => a.SupplierID != null).Sum(a => a.Quantity) - moves.Where(a => a.CustomerID != null).Sum(a => a.Quantity);
+
+        /// <summary>"条码 批次" (or with a comma) as its two parts; null when the text is not two parts.</summary>
+        private static string[] 条码批次(string text)
+        {
+            var cb = (text ?? "").Split(new[] { ' ', ',', '，' }, StringSplitOptions.RemoveEmptyEntries);
+            return cb.Length == 2 ? cb : null;
+        }
     }
 }
