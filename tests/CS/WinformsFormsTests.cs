@@ -2,6 +2,7 @@ using System;
 using System.IO;
 using System.Linq;
 using System.Windows.Forms;
+using DORVOLIO;
 using DORVOLIO.Models;
 using DORVOLIO.Models.Entity;
 using DORVOLIO.Services;
@@ -150,6 +151,50 @@ public class WinformsFormsTests : IDisposable
         Assert.Equal(6, _fsql.Select<ProductBatch>().First().Quantity);
         Assert.Equal("无异常", reports.Gen批次修复(new[] { "84001", "L7" }).msg);
         Assert.Equal("无异常", reports.Gen批次待修复().msg);
+    }
+
+    [Fact]
+    public void ProductsInTransitAreListedAndLaidOutByArrivalDayWithTotals()
+    {
+        _fsql.CodeFirst.SyncStructure<ProductsInTransit>();
+        _fsql.CodeFirst.SyncStructure<Products>();
+        _fsql.Insert(new Products { ProductID = 1, UserCode = "A1", BarCode = "8401", ProductName = "Arroz" }).ExecuteAffrows();
+        _fsql.Insert(new Products { ProductID = 2, UserCode = "B2", BarCode = "8402", ProductName = "Sal" }).ExecuteAffrows();
+        var day1 = DateTime.Today.AddDays(2);
+        var day2 = DateTime.Today.AddDays(20);
+        _fsql.Insert(new ProductsInTransit { ProductID = 1, Quantity = 5, PricePurchase = 2m, ArrivalDate = day1 }).ExecuteAffrows();
+        _fsql.Insert(new ProductsInTransit { ProductID = 1, Quantity = 3, PricePurchase = 2m, ArrivalDate = day2, OrderQuantity = 1 }).ExecuteAffrows();
+        _fsql.Insert(new ProductsInTransit { ProductID = 2, Quantity = 7, PricePurchase = 1m, ArrivalDate = day1, Hide = true }).ExecuteAffrows();
+        var reports = _provider.GetRequiredService<ReportService>();
+
+        Assert.Equal(new[] { "A1", "A1" }, reports.在途查询("", 0, false, 0, true, false, 0, true).Select(a => a.UserCode));
+        Assert.Equal(new[] { "A1", "B2" }, reports.在途查询("", 0, true, 5, false, false, 0, false).Select(a => a.UserCode));
+        Assert.Equal(new[] { "B2" }, reports.在途查询("Sal", 0, false, 0, false, false, 0, false).Select(a => a.UserCode));
+
+        var table = reports.在途导出(reports.在途查询("", 0, false, 0, false, false, 0, false), true);
+        string d1 = day1.ToString("yyyy-MM-dd"), d2 = day2.ToString("yyyy-MM-dd");
+        Assert.Equal(new[] { "编号", "品名", d1, d1 + "订货数", d2, d2 + "订货数" }, table.Columns.Cast<System.Data.DataColumn>().Select(c => c.ColumnName));
+        Assert.Equal(new[] { "A1", "B2", "合计", "金额" }, table.Rows.Cast<System.Data.DataRow>().Select(r => r["编号"]));
+        Assert.Equal(1, table.Rows[0][d2 + "订货数"]);
+        Assert.Equal(12, table.Rows[2][d1]);
+        Assert.Equal(17, table.Rows[3][d1]);
+    }
+
+    [Fact]
+    public void TheSettingsScreenListsEachSettingWithItsControlAndCopiesTheLocalSettingsToTheStore()
+    {
+        var reports = _provider.GetRequiredService<ReportService>();
+        var entries = reports.GetWinformConfig();
+        Assert.Equal(Enums.控件.CheckBox, entries.Single(a => a.Name == nameof(AppSetting.UseCache)).控件);
+        Assert.Equal(Enums.控件.TextBox, entries.Single(a => a.Name == nameof(AppSetting.DSID)).控件);
+        Assert.DoesNotContain(entries, a => a.Name == nameof(AppSetting.DSIDsin));
+        Assert.Contains(reports.GetAppSetting461Config(new AppSettingSimple()), a => a.Name == nameof(AppSettingSimple.TicketBeep));
+
+        _fsql.CodeFirst.SyncStructure<AppSetting>();
+        var settings = _provider.GetRequiredService<GlobalValue>().appSetting;
+        settings.DSID = "tienda1";
+        var id = _provider.GetRequiredService<AppSettingDataService>().SaveLocalSettingsToRoaming(settings);
+        Assert.Equal("tienda1", _fsql.Select<AppSetting>().Where(a => a.ID == id).First().DSID);
     }
 
     [Fact]
