@@ -90,6 +90,24 @@ Partial Module ModuleMain
         If Not 当前用户.ReportMonth Then picker.MinDate = Today.AddDays(-7)
     End Sub
 
+    ''' <summary>
+    ''' A toast as the program's message bus ("总线消息") carries it from any thread to the main menu,
+    ''' which shows it (ShowToastInvoke): the text, the form it belongs to, its kind and how long it stays.
+    ''' </summary>
+    Friend Class OptionToast
+        Public Property Message As String
+        Public Property form As Form
+        Public Property alertType As Rookie.Component.AlertType
+        Public Property duration As Rookie.Component.AlertDuration
+
+        Public Sub New(message As String, Optional form As Form = Nothing, Optional alertType As Rookie.Component.AlertType = Rookie.Component.AlertType.Default, Optional duration As Rookie.Component.AlertDuration = Rookie.Component.AlertDuration.Default)
+            Me.Message = message
+            Me.form = form
+            Me.alertType = alertType
+            Me.duration = duration
+        End Sub
+    End Class
+
     ''' <summary>The employee who logged in (当前用户), as the logs write him.</summary>
     Friend ReadOnly Property EmployeID As String
         Get
