@@ -65,6 +65,12 @@ Partial Module ModuleMain
     ''' <summary>A remark that the remote order forms leave for the next sale to add and show.</summary>
     Friend ordersremark As String = ""
 
+    ''' <summary>The VIP card (Customers.VIPID) of the sale's customer; Nothing when the sale has none.</summary>
+    Friend VIPID As String
+
+    ''' <summary>True while a report is printed to be sent as PDF (the automatic mails and the sale's export).</summary>
+    Friend PublicReportAutoExpPDF As Boolean
+
     ''' <summary>True while the sale window works on an order; the remote transfer waits for it.</summary>
     Friend ordersIsRun As Boolean
 

@@ -103,6 +103,32 @@ Module 调试常量
 
     即时堆栈执行
     同步执行推销员折扣ED计算
+    DGV_设置单元格内容的显示格式_CellFormatting
+    Event函数结束
+    Event折扣组DG完成改变
+    Event折扣组DG改变
+    FocusTopDraw
+    POS扩展功能管理
+    ShowJson弹窗
+    保存单据
+    保存单据引发
+    切换中文输入
+    刷新折扣组_ED后
+    取消输入号码
+    多次输入赋值
+    完成输入商品
+    已经全部选择
+    已输入号码
+    打折
+    新建点击
+    虚拟单元格重新计算
+    行中_硬件_添加一个新的空行
+    计算合计_1BD
+    设定客户编号
+    设置只读_更新后的最后一行
+    載入Stock提貨單到DG2
+    載入Stock提貨單到DG2_保存Order
+    重新计算汇总物品数量
   End Enum
 
   Public Enum 预览版功能 As Integer
