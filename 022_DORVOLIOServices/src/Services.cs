@@ -27,6 +27,8 @@ namespace DORVOLIO.Services
     {
         /// <summary>The picture of an app user who has none (a file of the program's web folder).</summary>
         public static string DefaultUserIcon = "/images/default_user.png";
+        /// <summary>The help FormFXmain opens when Excel files no longer import after a Windows 10 update: Microsoft's Access Database Engine (OLEDB.12) download.</summary>
+        public static string Fixwin10excel = "https://www.microsoft.com/en-us/download/details.aspx?id=54920";
     }
 
     /// <summary>

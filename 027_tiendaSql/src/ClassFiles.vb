@@ -13,6 +13,8 @@ Public NotInheritable Class ClassFiles
     ''' <summary>The scratch-card lines of FormBosonMain.</summary>
     Public Shared Session_tbScratchCard As DataTable
     Public Shared Session_lastErrMsg As String
+    ''' <summary>The rows an import screen could not take, shown in its grid after the import.</summary>
+    Public Shared Session_tbExp As DataTable
 
     ''' <summary>A .csv file as the one table of a DataSet; Nothing when it cannot be read.</summary>
     Public Shared Function ReadFile(fileName As String, 显示错误 As Boolean) As DataSet
@@ -50,6 +52,13 @@ Public NotInheritable Class ClassFiles
         Catch ex As Exception
             Return 错误(ex, 显示错误)
         End Try
+    End Function
+
+    ''' <summary>All sheets of a workbook (.xlsx), one table each; Nothing when it cannot be read.</summary>
+    Public Shared Function ImportExcel(fileName As String, serviceProvider As IServiceProvider, 显示错误 As Boolean) As DataSet
+        Dim sheets = ExcelSheetName(fileName, 显示错误)
+        If sheets Is Nothing Then Return Nothing
+        Return ExcelDataSource(fileName, sheets, 显示错误)
     End Function
 
     Private Shared Function 错误(ex As Exception, 显示错误 As Boolean) As Object

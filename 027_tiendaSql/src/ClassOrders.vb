@@ -41,5 +41,24 @@ Friend Class ClassOrders
         If 提示 Then MsgBox(备注 & " : " & orderID, MsgBoxStyle.Information, msg_1)
         Return orderID
     End Function
+
+    ''' <summary>
+    ''' A new empty sale that the import screens and the returns fill line by line: 备注 as its
+    ''' remark, 状态 as its status, of the customer 客户 (the first customer when empty), by the user
+    ''' logged in. Returns the new OrderID.
+    ''' </summary>
+    Friend Shared Function NewOrder(备注 As String, 状态 As String, 客户 As Object, 附加 As Object) As Integer
+        Using con As New SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            Using cmd As New SqlCommand("INSERT INTO Orders (CustomerID, EmployeeID, OrderDate, OrderTime, Status, Remark) VALUES (@CustomerID, @EmployeeID, @Now, @Now, @Status, @Remark); SELECT CAST(SCOPE_IDENTITY() AS int);", con)
+                cmd.Parameters.AddWithValue("@CustomerID", If(客户 Is Nothing OrElse 客户.ToString() = "", 1, 客户))
+                cmd.Parameters.AddWithValue("@EmployeeID", 当前用户.EmployeeID)
+                cmd.Parameters.AddWithValue("@Now", Now)
+                cmd.Parameters.AddWithValue("@Status", 状态)
+                cmd.Parameters.AddWithValue("@Remark", 备注)
+                Return CInt(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
 End Class
 End Namespace

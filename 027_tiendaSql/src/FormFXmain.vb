@@ -4,6 +4,7 @@ Imports DORVOLIO
 Imports DORVOLIO.Extensions
 Imports DORVOLIO.Services
 Imports DORVOLIO.vb
+Imports DORVOLIO.Models.Entity
 Imports Microsoft.Extensions.DependencyInjection
 
 Namespace tienda_Sql

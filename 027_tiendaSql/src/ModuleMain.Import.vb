@@ -32,5 +32,18 @@ Partial Module ModuleMain
             End Try
         Next
     End Sub
+    Private 参考号序号 As Integer
+    ''' <summary>
+    ''' A new reference, unique in this program: the prefix ("C" an imported order, "S" a sale, ""
+    ''' an import batch), the time to the millisecond and a running number.
+    ''' </summary>
+    Friend Function 新参考号(前缀 As String) As String
+        Return 前缀 & Now.ToString("yyyyMMddHHmmssfff") & (Threading.Interlocked.Increment(参考号序号) Mod 1000).ToString("000")
+    End Function
+
+    ''' <summary>An import screen's result, shown to the user.</summary>
+    Friend Sub ShowMessage(消息 As String)
+        MsgBox(消息, MsgBoxStyle.Information, msg_1)
+    End Sub
 End Module
 End Namespace

@@ -62,6 +62,8 @@ namespace DORVOLIO.Models.Entity
         [JsonProperty] public string DSP2minitorConfigPicDir { get; set; }
         [JsonProperty] public int DSP2minitorConfigPicTick { get; set; } = 5;
         [JsonProperty] public int DSP2minitorConfigSplit { get; set; } = 400;
+        /// <summary>How FormFXmain reads an Excel file: [0] OLEDB, [1] NPOI, [2] EPPlus (all three no longer used), [3] MagicodesIE.</summary>
+        [JsonProperty] public int ExcelImportMethod { get; set; } = 3;
 
         // The sync plan (计划同步) of each shop: where it sends, and what.
         [JsonProperty, JsonMap] public List<CoreIdSetting> COREIDS { get; set; } = new List<CoreIdSetting>();
