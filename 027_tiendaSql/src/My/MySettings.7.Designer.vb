@@ -25,6 +25,15 @@ Namespace My
             MyBase.OnSettingsSaving(sender, e)
         End Sub
 
+        'Mono does not lock a save of synchronized settings: two threads saving at once collide on user.config.
+        Private Shared ReadOnly saveLock As New Object
+
+        Public Overrides Sub Save()
+            SyncLock saveLock
+                MyBase.Save()
+            End SyncLock
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
