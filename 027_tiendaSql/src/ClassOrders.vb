@@ -60,5 +60,19 @@ Friend Class ClassOrders
             End Using
         End Using
     End Function
+
+    ''' <summary>
+    ''' True when the sale OrderID may no longer be opened or written: it is marked deleted (Del = 1).
+    ''' The screens that open a sale check it first and open nothing then.
+    ''' </summary>
+    Friend Shared Function IsLockOrder(OrderID As Object) As Boolean
+        Using con As New SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            Using cmd As New SqlCommand("SELECT COUNT(*) FROM Orders WHERE OrderID = @OrderID AND Del = N'1'", con)
+                cmd.Parameters.AddWithValue("@OrderID", OrderID)
+                Return CInt(cmd.ExecuteScalar()) > 0
+            End Using
+        End Using
+    End Function
 End Class
 End Namespace

@@ -213,10 +213,6 @@ Partial Public Class FormMainMenu
         End If
     End Sub
 
-    Private Sub 成品条码库ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 成品条码库ToolStripMenuItem.Click
-        FormPreBarcodeMain.ShowDialog()
-    End Sub
-
     Private Sub 成品条码经营历程ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 成品条码经营历程ToolStripMenuItem.Click
         FormPreBarcodeLog.Show()
     End Sub
