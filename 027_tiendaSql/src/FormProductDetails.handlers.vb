@@ -107,7 +107,7 @@ Partial Class FormProductDetails
             e.Graphics.FillRectangle(SystemBrushes.Window, rect)
         End If
         Dim itemText As String = ComboBox1.Items.Item(e.Index).ToString()
-        Dim colorBrush As New SolidBrush(Color.FromName(itemText))
+        Dim colorBrush As New SolidBrush(System.Drawing.Color.FromName(itemText))
         ' Shrinks the swatch 16 px per side horizontally and 2 px vertically, leaving the
         ' highlight visible around it.
         rect.Inflate(-16, -2)
@@ -203,7 +203,7 @@ Partial Class FormProductDetails
             Try
                 ' Any failure reading the stored value is swallowed, so the dialog still opens
                 ' with its default colour.
-                colord.Color = Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
+                colord.Color = System.Drawing.Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
 
 
             Catch ex As Exception
@@ -218,7 +218,7 @@ Partial Class FormProductDetails
                 DataGridView1.CurrentRow.Cells("color").Value = colord.Color.ToArgb
 
                 DataGridView1.CurrentRow.Cells("ColorName").Value = colord.Color.ToArgb
-                DataGridView1.CurrentRow.Cells(0).Style.BackColor = Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
+                DataGridView1.CurrentRow.Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
                 DataGridView1.CurrentRow.Cells(0).Style.SelectionBackColor = colord.Color
                 ' ForeColor equals BackColor, so any text in the swatch cell blends into its
                 ' colour.
@@ -244,7 +244,7 @@ Partial Class FormProductDetails
             colord.CustomColors = New Integer() {6916092, 15195440, 16107657, 1836924, 3758726, 12566463, 7526079, 7405793, 6945974, 241502, 2296476, 5130294, 3102017, 7324121, 14993507, 11730944}
 
             Try
-                colord.Color = Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
+                colord.Color = System.Drawing.Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
 
 
             Catch ex As Exception
@@ -257,7 +257,7 @@ Partial Class FormProductDetails
                 DataGridView1.CurrentRow.Cells("color").Value = colord.Color.ToArgb
 
                 DataGridView1.CurrentRow.Cells("ColorName").Value = colord.Color.ToArgb
-                DataGridView1.CurrentRow.Cells(0).Style.BackColor = Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
+                DataGridView1.CurrentRow.Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
                 DataGridView1.CurrentRow.Cells(0).Style.SelectionBackColor = colord.Color
                 DataGridView1.CurrentRow.Cells(0).Style.ForeColor = colord.Color
 
