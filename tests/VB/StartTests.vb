@@ -49,6 +49,11 @@ Public Class StartTests
                 Assert.Equal("jalvitia", menu.ToolStripStatusLabel_DBname.Text)
                 Assert.True(menu.TSMenuItem_MM_Config.Enabled)
 
+                ' The stock menu's 查询 opens the stock query.
+                menu.TSMenuItem_MM_Stock_查询.PerformClick()
+                Assert.True(Global.My.MyProject.Forms.FormStockAdmin.Visible)
+                Global.My.MyProject.Forms.FormStockAdmin.Close()
+
                 ' Log in from the menu: another user, with fewer rights, on the same main menu.
                 menu.TSMenuItem_MM_Login.PerformClick()
                 Assert.False(menu.Visible)
