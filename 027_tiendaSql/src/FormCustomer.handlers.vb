@@ -196,6 +196,14 @@ Partial Public Class FormCustomer
         FormCusPuntoReport.Show()
     End Sub
 
+    ' The grid shows the customers that sql selects (sqlOrg0 with a WHERE of its own, or alone).
+    Private Sub FillOrders(sql As String)
+        JalvitiaDataSet.Customers.Clear()
+        Using da As New SqlDataAdapter(sql, ConPublic.ConnectionString)
+            da.Fill(JalvitiaDataSet.Customers)
+        End Using
+    End Sub
+
     ' Batch settings: the value asked for goes to every selected customer.
     Private Sub 批量设置(column As String, prompt As String)
         Dim v = InputBox(prompt)

@@ -38,6 +38,6 @@ Partial Public Class FormCustomer
 
     Friend isNoSelectCID As Boolean
     Private isExit As Boolean
-    Private sqlOrg0 As String
+    Private sqlOrg0 As String = "SELECT * FROM Customers"
 End Class
 End Namespace
