@@ -96,6 +96,19 @@ Partial Module ModuleMain
         If Not 当前用户.ReportMonth Then picker.MinDate = Today.AddDays(-7)
     End Sub
 
+    ''' <summary>The start and end pickers of a report: without the month report right only the last eight days, up to today.</summary>
+    Friend Function DateTimePicker1(ByVal DateTimePickerMonthF As DateTimePicker) As DateTimePicker
+        If Not 当前用户.ReportMonth Then
+            DateTimePickerMonthF.MinDate = Today.AddDays(-7)
+            DateTimePickerMonthF.MaxDate = Today
+        End If
+        Return DateTimePickerMonthF
+    End Function
+
+    Friend Function DateTimePicker2(ByVal DateTimePickerMonthF_end As DateTimePicker) As DateTimePicker
+        Return DateTimePicker1(DateTimePickerMonthF_end)
+    End Function
+
     ''' <summary>
     ''' A toast as the program's message bus ("总线消息") carries it from any thread to the main menu,
     ''' which shows it (ShowToastInvoke): the text, the form it belongs to, its kind and how long it stays.
