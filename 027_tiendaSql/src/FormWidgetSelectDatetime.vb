@@ -34,7 +34,7 @@ Public Class FormWidgetSelectDatetime
 
     Private Sub FormWidgetSelectDatetime_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Month choice is only usable with the ReportMonth permission.
-        ComboBoxMes.Enabled = DORVOLIO.vb.Authoritys.ReportMonth
+        ComboBoxMes.Enabled = DORVOLIO.vb.AuthoritysOld.ReportMonth
         DateTimePickerMonthF = DateTimePicker1(DateTimePickerMonthF)
         DateTimePickerMonthF_end = DateTimePicker2(DateTimePickerMonthF_end)
 

@@ -109,6 +109,18 @@ Partial Module ModuleMain
         Return DateTimePicker1(DateTimePickerMonthF_end)
     End Function
 
+    ''' <summary>date1 on the start picker, or its MinDate when date1 is earlier; returns the value set.</summary>
+    Friend Function DateTimePickerMin(ByVal DateTimePickerMonthF As DateTimePicker, ByVal date1 As Date) As Date
+        DateTimePickerMonthF.Value = If(date1 <= DateTimePickerMonthF.MinDate, DateTimePickerMonthF.MinDate, date1)
+        Return DateTimePickerMonthF.Value
+    End Function
+
+    ''' <summary>date1 on the end picker when it lies in its range, else its MaxDate; returns the value set.</summary>
+    Friend Function DateTimePickerMax(ByVal DateTimePickerMonthF_end As DateTimePicker, ByVal date1 As Date) As Date
+        DateTimePickerMonthF_end.Value = If(date1 >= DateTimePickerMonthF_end.MinDate AndAlso date1 <= DateTimePickerMonthF_end.MaxDate, date1, DateTimePickerMonthF_end.MaxDate)
+        Return DateTimePickerMonthF_end.Value
+    End Function
+
     ''' <summary>
     ''' A toast as the program's message bus ("总线消息") carries it from any thread to the main menu,
     ''' which shows it (ShowToastInvoke): the text, the form it belongs to, its kind and how long it stays.
