@@ -109,6 +109,12 @@ Partial Module ModuleMain
         Return DateTimePicker1(DateTimePickerMonthF_end)
     End Function
 
+    ''' <summary>Reads the barcode reader on the serial port (StartBarcodeFromSerialPort) on its own thread, barcodeLoop4.</summary>
+    Friend Sub StartBarcodeFromSerialPortT()
+        barcodeLoop4 = New Threading.Thread(AddressOf StartBarcodeFromSerialPort) With {.IsBackground = True}
+        barcodeLoop4.Start()
+    End Sub
+
     ''' <summary>date1 on the start picker, or its MinDate when date1 is earlier; returns the value set.</summary>
     Friend Function DateTimePickerMin(ByVal DateTimePickerMonthF As DateTimePicker, ByVal date1 As Date) As Date
         DateTimePickerMonthF.Value = If(date1 <= DateTimePickerMonthF.MinDate, DateTimePickerMonthF.MinDate, date1)
