@@ -109,6 +109,9 @@ Partial Module ModuleMain
         Return DateTimePicker1(DateTimePickerMonthF_end)
     End Function
 
+    ''' <summary>The search text the sale hands to the clothes pick (FormRopaPopSelect).</summary>
+    Friend FormProduct_TextBoxFind_Text As String
+
     ''' <summary>Reads the barcode reader on the serial port (StartBarcodeFromSerialPort) on its own thread, barcodeLoop4.</summary>
     Friend Sub StartBarcodeFromSerialPortT()
         barcodeLoop4 = New Threading.Thread(AddressOf StartBarcodeFromSerialPort) With {.IsBackground = True}
