@@ -96,6 +96,40 @@ Partial Module ModuleMain
         If Not 当前用户.ReportMonth Then picker.MinDate = Today.AddDays(-7)
     End Sub
 
+    ''' <summary>The start and end pickers of a report: without the month report right only the last eight days, up to today.</summary>
+    Friend Function DateTimePicker1(ByVal DateTimePickerMonthF As DateTimePicker) As DateTimePicker
+        If Not 当前用户.ReportMonth Then
+            DateTimePickerMonthF.MinDate = Today.AddDays(-7)
+            DateTimePickerMonthF.MaxDate = Today
+        End If
+        Return DateTimePickerMonthF
+    End Function
+
+    Friend Function DateTimePicker2(ByVal DateTimePickerMonthF_end As DateTimePicker) As DateTimePicker
+        Return DateTimePicker1(DateTimePickerMonthF_end)
+    End Function
+
+    ''' <summary>The search text the sale hands to the clothes pick (FormRopaPopSelect).</summary>
+    Friend FormProduct_TextBoxFind_Text As String
+
+    ''' <summary>Reads the barcode reader on the serial port (StartBarcodeFromSerialPort) on its own thread, barcodeLoop4.</summary>
+    Friend Sub StartBarcodeFromSerialPortT()
+        barcodeLoop4 = New Threading.Thread(AddressOf StartBarcodeFromSerialPort) With {.IsBackground = True}
+        barcodeLoop4.Start()
+    End Sub
+
+    ''' <summary>date1 on the start picker, or its MinDate when date1 is earlier; returns the value set.</summary>
+    Friend Function DateTimePickerMin(ByVal DateTimePickerMonthF As DateTimePicker, ByVal date1 As Date) As Date
+        DateTimePickerMonthF.Value = If(date1 <= DateTimePickerMonthF.MinDate, DateTimePickerMonthF.MinDate, date1)
+        Return DateTimePickerMonthF.Value
+    End Function
+
+    ''' <summary>date1 on the end picker when it lies in its range, else its MaxDate; returns the value set.</summary>
+    Friend Function DateTimePickerMax(ByVal DateTimePickerMonthF_end As DateTimePicker, ByVal date1 As Date) As Date
+        DateTimePickerMonthF_end.Value = If(date1 >= DateTimePickerMonthF_end.MinDate AndAlso date1 <= DateTimePickerMonthF_end.MaxDate, date1, DateTimePickerMonthF_end.MaxDate)
+        Return DateTimePickerMonthF_end.Value
+    End Function
+
     ''' <summary>
     ''' A toast as the program's message bus ("总线消息") carries it from any thread to the main menu,
     ''' which shows it (ShowToastInvoke): the text, the form it belongs to, its kind and how long it stays.
