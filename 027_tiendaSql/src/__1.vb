@@ -1,5 +1,6 @@
 Imports System.Runtime.Remoting.Contexts
 Imports System.Threading
+Imports DORVOLIO
 Imports DORVOLIO.Models
 Imports DORVOLIO.Models.Entity
 Imports DORVOLIO.Services
