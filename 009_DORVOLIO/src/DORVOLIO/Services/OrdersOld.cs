@@ -3,8 +3,11 @@ using App.Services;
 using System;
 using System.Data.SqlClient;
 using System.Globalization;
+using DORVOLIO.Models;
+using DORVOLIO.Services;
+using Newtonsoft.Json;
 
-namespace DORVOLIO.Services
+namespace DORVOLIO.vb
 {
     /// <summary>
     /// Orders of the sales services: a new order and its lines, on MsSQL.ConnectionString.
@@ -18,6 +21,54 @@ namespace DORVOLIO.Services
         {
             this.log = log;
             this.reports = reports;
+        }
+
+        public OrdersOld(POSLogService log) : this(log, null) { }
+
+        /// <summary>
+        /// How many of the product may still go on an invoice under its own name: the quantity bought on
+        /// purchases with an invoice number less the quantity sold on sales with one.
+        /// </summary>
+        public static decimal GetFAuto(int productID)
+        {
+            using (var connection = new SqlConnection(MsSQL.ConnectionString))
+            using (var command = new SqlCommand("SELECT ISNULL((SELECT SUM(d.Quantity) FROM [Purchase Details] d INNER JOIN Purchase p ON p.OrderID = d.OrderID WHERE d.ProductID = @ProductID AND p.FacturaID > 0), 0) - ISNULL((SELECT SUM(d.Quantity) FROM [Order Details] d INNER JOIN Orders o ON o.OrderID = d.OrderID WHERE d.ProductID = @ProductID AND o.FacturaID > 0), 0)", connection))
+            {
+                command.Parameters.AddWithValue("@ProductID", productID);
+                connection.Open();
+                return Convert.ToDecimal(command.ExecuteScalar() is object v && v != DBNull.Value ? v : 0, CultureInfo.InvariantCulture);
+            }
+        }
+
+        /// <summary>
+        /// The price of quantity of the product (bar code or user code) by its quantity tiers (量比折扣, the product's
+        /// fjson: DiscountRatioN the quantity from which DiscountRatioPriceN applies): the price of the highest tier
+        /// reached, else defaultPrice; defaultPrice at once when no product sells by tiers (discountRatio false).
+        /// </summary>
+        public static decimal CalcDiscountRatio(string barCode, decimal quantity, decimal price, bool discountRatio, decimal defaultPrice)
+        {
+            if (!discountRatio) return defaultPrice;
+            string fjson;
+            ProductsJson2 ratio;
+            using (var connection = new SqlConnection(MsSQL.ConnectionString))
+            using (var command = new SqlCommand("SELECT TOP 1 fjson FROM Products WHERE BarCode = @Code OR UserCode = @Code ORDER BY CASE WHEN BarCode = @Code THEN 0 ELSE 1 END", connection))
+            {
+                command.Parameters.AddWithValue("@Code", barCode ?? "");
+                connection.Open();
+                fjson = Convert.ToString(command.ExecuteScalar(), CultureInfo.InvariantCulture);
+            }
+            try { ratio = string.IsNullOrWhiteSpace(fjson) ? null : JsonConvert.DeserializeObject<ProductsJson2>(fjson); }
+            catch (JsonException) { ratio = null; }
+            if (ratio == null || !ratio.DiscountRatioOn) return defaultPrice;
+            var tiers = new[] {
+                (ratio.DiscountRatio2, ratio.DiscountRatioPrice2), (ratio.DiscountRatio3, ratio.DiscountRatioPrice3),
+                (ratio.DiscountRatio4, ratio.DiscountRatioPrice4), (ratio.DiscountRatio5, ratio.DiscountRatioPrice5),
+                (ratio.DiscountRatio6, ratio.DiscountRatioPrice6), (ratio.DiscountRatio7, ratio.DiscountRatioPrice7),
+                (ratio.DiscountRatio8, ratio.DiscountRatioPrice8) };
+            decimal reached = 0, result = defaultPrice;
+            foreach (var (from, tierPrice) in tiers)
+                if (from > 0 && tierPrice > 0 && quantity >= from && from > reached) { reached = from; result = tierPrice; }
+            return result;
         }
 
         /// <summary>
