@@ -30,11 +30,11 @@ Namespace tienda_Sql
 
 #Region "多语言"
         Public Sub 应用多语言界面(Optional checktitle As Boolean = True)
-            TransFrom(Me, checktitle)
+            TransFrom(checktitle)
         End Sub
 
         Public Sub 附加_多语言菜单(MenuStrip1 As MenuStrip)
-            附加多语言菜单(Me, MenuStrip1)
+            附加多语言菜单(MenuStrip1)
         End Sub
 #End Region
 

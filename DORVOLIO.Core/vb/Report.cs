@@ -7,6 +7,7 @@ namespace DORVOLIO.vb.Report
 {
     static class Sql
     {
+        internal static string Date(System.DateTime d) => "'" + d.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture) + "'";
         internal static string Id(string id) => long.Parse(id.Trim(), NumberStyles.Integer, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture);
     }
 
@@ -53,6 +54,7 @@ namespace DORVOLIO.vb.Report
         public static string Fill(string OrderID) => Lines(OrderID, "[Order Details].ID");
         public static string FillByBarCode(string OrderID) => Lines(OrderID, "[Order Details].BarCode, [Order Details].ID");
         public static string FillByUserCode(string OrderID) => Lines(OrderID, "[Order Details].UserCode, [Order Details].ID");
+        public static string FillByProductNameII(string OrderID) => Lines(OrderID, "[Order Details].ProductName, [Order Details].ID");
         /// <summary>Sorted on the last character of the code, then the code.</summary>
         public static string FillByLastCode(string OrderID) => Lines(OrderID, "RIGHT([Order Details].UserCode, 1), [Order Details].UserCode");
         public static string FillByLastBarCode(string OrderID) => Lines(OrderID, "RIGHT([Order Details].BarCode, 1), [Order Details].BarCode");
@@ -75,5 +77,15 @@ namespace DORVOLIO.vb.Report
         public static string FillByWANGYIPrecio2(string OrderID) => Lines(OrderID, "[Order Details].ID", unitPrice: "ISNULL(Products.UnitPrice2, [Order Details].UnitPrice)", join: ByProduct);
         /// <summary>How many lines of the order carry a discount.</summary>
         public static string ScalarQuery(string OrderID) => "SELECT COUNT(*) FROM [Order Details] WHERE (OrderID = " + Sql.Id(OrderID) + ") AND (Discount <> 0)";
+    }
+
+    /// <summary>The paid sales of a period by tax rate (the data set Order_Tax): sale, tax and base totals.</summary>
+    public static class Order_TaxTableAdapter
+    {
+        public static string FillBy2DateNew(System.DateTime Date1, System.DateTime Date2) =>
+            "SELECT SUM([Order Details].UnitPrice * [Order Details].Quantity * (100 - [Order Details].Discount) / 100) AS Subtotal, [Order Details].Tax, " +
+            "SUM([Order Details].TaxC * [Order Details].Quantity) AS TaxTotal, SUM([Order Details].PriceBase * [Order Details].Quantity) AS Basetotal " +
+            "FROM [Order Details] INNER JOIN Orders ON [Order Details].OrderID = Orders.OrderID " +
+            "WHERE (Orders.OrderDate BETWEEN " + Sql.Date(Date1) + " AND " + Sql.Date(Date2) + ") AND (Orders.Status = N'已结账') GROUP BY [Order Details].Tax ORDER BY [Order Details].Tax";
     }
 }
