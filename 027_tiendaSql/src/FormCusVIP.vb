@@ -4,7 +4,7 @@ Namespace tienda_Sql
 ''' <summary>
 ''' A VIP card's customer (FormCustomerDetails20): name, points (ConsumerOnPurchase), prepaid
 ''' balance and last purchase of the customer with that VIPID, taken from the customer screen's
-''' TextBoxVIP when VIPID is not set.
+''' CustomerVIP when VIPID is not set.
 ''' </summary>
 Public Class FormCusVIP
     Inherits System.Windows.Forms.Form
@@ -19,10 +19,7 @@ Public Class FormCusVIP
     End Sub
 
     Private Sub FormCusVIP_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If VIPID = "" Then
-            Dim f = Application.OpenForms("FormCustomerDetails20")
-            If f IsNot Nothing Then VIPID = If(f.Controls.Find("TextBoxVIP", True).FirstOrDefault()?.Text, "")
-        End If
+        If VIPID = "" Then VIPID = CustomerVIP
         Dim ds = Global.DORVOLIO.vb.MsSQL.GetDataSet("SELECT CustomerID, CompanyName, ConsumerOnPurchase, Prepaid, LastPurchaseDate FROM Customers WHERE VIPID = @v", "", {New SqlParameter("@v", VIPID)})
         If ds Is Nothing OrElse ds.Tables(0).Rows.Count = 0 Then
             LabelInfo.Text = "VIP " & VIPID & ": -"
