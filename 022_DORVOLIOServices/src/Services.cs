@@ -22,15 +22,6 @@ namespace DORVOLIO.Services
         public bool IsAdmin { get; set; }
     }
 
-    /// <summary>Fixed addresses of the program's web pictures.</summary>
-    public static class StaticURL
-    {
-        /// <summary>The picture of an app user who has none (a file of the program's web folder).</summary>
-        public static string DefaultUserIcon = "/images/default_user.png";
-        /// <summary>The help FormFXmain opens when Excel files no longer import after a Windows 10 update: Microsoft's Access Database Engine (OLEDB.12) download.</summary>
-        public static string Fixwin10excel = "https://www.microsoft.com/en-us/download/details.aspx?id=54920";
-    }
-
     /// <summary>
     /// Tells the shops' screens (a SignalR group per DSID) that a sync is done. The hub is the setting SignalR:Hub;
     /// with none set, each notice is only logged.
