@@ -525,7 +525,7 @@ Partial Public Class FormProductEditor20
             e.Graphics.FillRectangle(SystemBrushes.Window, rect)
         End If
         Dim itemText As String = ComboBox1.Items.Item(e.Index).ToString()
-        Dim colorBrush As New SolidBrush(Color.FromName(itemText))
+        Dim colorBrush As New SolidBrush(System.Drawing.Color.FromName(itemText))
         ' Shrinks the swatch 16 px per side horizontally and 2 px vertically, leaving the
         ' highlight visible around it.
         rect.Inflate(-16, -2)
@@ -545,7 +545,7 @@ Partial Public Class FormProductEditor20
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim br As Color = Color.FromName(ComboBox1.Text)
+        Dim br As Color = System.Drawing.Color.FromName(ComboBox1.Text)
         ComboBox1.BackColor = br
 
     End Sub

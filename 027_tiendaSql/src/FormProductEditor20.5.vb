@@ -18,7 +18,7 @@ Partial Public Class FormProductEditor20
             Try
                 ' Any failure reading the stored value is swallowed, so the dialog still opens
                 ' with its default colour.
-                colord.Color = Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
+                colord.Color = System.Drawing.Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
 
 
             Catch ex As Exception
@@ -33,7 +33,7 @@ Partial Public Class FormProductEditor20
                 DataGridView1.CurrentRow.Cells("color").Value = colord.Color.ToArgb
 
                 DataGridView1.CurrentRow.Cells("ColorName").Value = colord.Color.ToArgb
-                DataGridView1.CurrentRow.Cells(0).Style.BackColor = Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
+                DataGridView1.CurrentRow.Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
                 DataGridView1.CurrentRow.Cells(0).Style.SelectionBackColor = colord.Color
                 ' ForeColor equals BackColor, so any text in the swatch cell blends into its
                 ' colour.
@@ -59,7 +59,7 @@ Partial Public Class FormProductEditor20
             colord.CustomColors = New Integer() {6916092, 15195440, 16107657, 1836924, 3758726, 12566463, 7526079, 7405793, 6945974, 241502, 2296476, 5130294, 3102017, 7324121, 14993507, 11730944}
 
             Try
-                colord.Color = Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
+                colord.Color = System.Drawing.Color.FromName(DataGridView1.CurrentRow.Cells("color").Value)
 
 
             Catch ex As Exception
@@ -72,7 +72,7 @@ Partial Public Class FormProductEditor20
                 DataGridView1.CurrentRow.Cells("color").Value = colord.Color.ToArgb
 
                 DataGridView1.CurrentRow.Cells("ColorName").Value = colord.Color.ToArgb
-                DataGridView1.CurrentRow.Cells(0).Style.BackColor = Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
+                DataGridView1.CurrentRow.Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.CurrentRow.Cells("color").Value)
                 DataGridView1.CurrentRow.Cells(0).Style.SelectionBackColor = colord.Color
                 DataGridView1.CurrentRow.Cells(0).Style.ForeColor = colord.Color
 
@@ -130,9 +130,9 @@ Partial Public Class FormProductEditor20
                 DataGridView1.Rows(I).Cells("Quanty").Value = s2(2)
 
 
-                DataGridView1.Rows(I).Cells(0).Style.BackColor = Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
-                DataGridView1.Rows(I).Cells(0).Style.SelectionBackColor = Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
-                DataGridView1.Rows(I).Cells(0).Style.ForeColor = Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+                DataGridView1.Rows(I).Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+                DataGridView1.Rows(I).Cells(0).Style.SelectionBackColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+                DataGridView1.Rows(I).Cells(0).Style.ForeColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
 
             Next
         Catch ex As Exception

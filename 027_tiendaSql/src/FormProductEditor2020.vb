@@ -324,7 +324,7 @@ FormProduct.TextBoxFind.Text.Length > 0 Then
             Exit Sub
         End If
         Try
-            TextBoxEditDate.Text = ReplaceString(DORVOLIO.Tools.NowDate)
+            TextBoxEditDate.Text = ReplaceStringSQL(DORVOLIO.Tools.NowDate)
             LabeTimeStamp.Text = Now.Ticks.ToString
             ' This is written before the record, so it changes even when the write below fails.
             MsSQL.SetSettings("LastUpdate", Now.Ticks.ToString(), "最后更新资料时间")

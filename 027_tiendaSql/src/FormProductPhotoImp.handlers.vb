@@ -186,5 +186,20 @@ Partial Class FormProductPhotoImp
 
     End Sub
 
+    Private Sub TimerRefreshUpload_Tick(sender As Object, e As EventArgs) Handles TimerRefreshUpload.Tick
+        ' Each second: the files sent and not sent so far; at the end of the upload the button is
+        ' free again and the end goes to the log.
+        ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, uploadsucess + upload_skip)
+        Me.Text = "上传资料 " & uploadsucess & "/" & ProgressBar1.Maximum & "   跳过" & upload_skip
+        If 上传线程 IsNot Nothing AndAlso 上传线程.IsAlive Then Exit Sub
+        TimerRefreshUpload.Enabled = False
+        ButtonSync.Text = "发送点货版数据"
+        ToolStripStatusLabel1.Text = "上传完毕。成功上传" & uploadsucess & "个文件。"
+        Try
+            Set_log_sale("0", "--------------(" & My.Computer.Name & ")[" & EmployeID & "][同步系统] 上传完毕 " & uploadsucess & "/" & upload_skip, 9999)
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class
 End Namespace

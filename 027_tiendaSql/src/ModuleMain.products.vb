@@ -7,6 +7,19 @@ Namespace tienda_Sql
 ' the program held: the sync log, the data file's packing and the product pictures into the database
 ' and onto the web.
 Partial Module ModuleMain
+    ''' <summary>The ESC character that opens the receipt printer's commands (ESC/POS).</summary>
+    Friend Const vbEsc As String = ChrW(27)
+
+    ''' <summary>A message box (MsgBox).</summary>
+    Friend Function MsgBoxSimple(ByVal Prompt As Object, Optional ByVal Buttons As MsgBoxStyle = MsgBoxStyle.OkOnly, Optional ByVal Title As Object = Nothing) As MsgBoxResult
+        Return MsgBox(Prompt, Buttons, Title)
+    End Function
+
+    ''' <summary>Runs one statement (a change of the schema) on the program's database (SQL_quiry1).</summary>
+    Friend Sub MSSqlEzc(ByVal sql As String)
+        SQL_quiry1(sql, False)
+    End Sub
+
     ''' <summary>Adds a line to the log (Sys_log_All) under the order (DORVOLIO.vb.Orders.Set_log_sale_local on the program's database).</summary>
     Friend Sub Set_log_sale(ByVal OrderID As Object, ByVal 内容 As String, ByVal 金额 As Decimal)
         DORVOLIO.vb.Orders.Set_log_sale_local(OrderID, 内容, 金额, "")
@@ -74,7 +87,13 @@ Partial Module ModuleMain
     Friend Function 异步上传商品图片(ByVal ftpPath As String, Optional ByVal 停止 As Func(Of Boolean) = Nothing, Optional ByVal 每个文件 As Action(Of String, Boolean) = Nothing) As Thread
         Dim t As New Thread(
             Sub()
-                For Each f In Directory.GetFiles(ftpPath)
+                Dim files As String() = {}
+                Try
+                    files = Directory.GetFiles(ftpPath)
+                Catch ex As Exception
+                    Log("异步上传商品图片 " & ftpPath & " " & ex.Message)
+                End Try
+                For Each f In files
                     If 停止 IsNot Nothing AndAlso 停止() Then Exit For
                     Dim ok As Boolean
                     Try
