@@ -152,7 +152,7 @@ namespace DORVOLIO.Services
         /// One entry per stored setting of the type: a check box for a flag, a number box for a number (whole or with
         /// decimals), a text box for a text; group, names and limits from its 特性 where it has one.
         /// </summary>
-        private static List<设置类> 设置项(Type type) =>
+        internal static List<设置类> 设置项(Type type) =>
             type.GetProperties(System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.Instance)
                 .Where(p => p.CanRead && p.CanWrite && p.GetCustomAttributes(typeof(FreeSql.DataAnnotations.ColumnAttribute), true)
                     .OfType<FreeSql.DataAnnotations.ColumnAttribute>().All(c => !c.IsIgnore))
