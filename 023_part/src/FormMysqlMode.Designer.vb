@@ -82,6 +82,8 @@ Partial Class FormMysqlMode
         '
         'Order_DetailsDataGridView
         '
+        'No new-row line: Mono's grid, sizing AllCells columns, fails on binding a table while that row is there.
+        Me.Order_DetailsDataGridView.AllowUserToAddRows = False
         Me.Order_DetailsDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.Order_DetailsDataGridView.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.Order_DetailsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
