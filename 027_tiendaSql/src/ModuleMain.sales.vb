@@ -23,6 +23,15 @@ Partial Module ModuleMain
     Friend FormProduct_Orders_Format As String = ""
 
     ''' <summary>
+    ''' A grid column's number format preset: 0 the sale's amounts (MainSaleDiamelBits decimals),
+    ''' else the purchase amounts (MainDiamelBits).
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension>
+    Friend Sub 预设单位(列 As DataGridViewColumn, 单位 As Integer)
+        DORVOLIO.DataGridViewCellExtensions.SetCellFormat(列, CInt(If(单位 = 0, My.Settings.MainSaleDiamelBits, My.Settings.MainDiamelBits)))
+    End Sub
+
+    ''' <summary>
     ''' The sale screen's trace of its steps, in the debug log.
     ''' </summary>
     Friend Sub DebugMsg(msg As String)
@@ -71,6 +80,28 @@ Partial Module ModuleMain
         Catch ex As Exception
             Config_log(DsDebug("") & vbCrLf & ex.Message, True, 0)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The customer display from the sale's screens: a line's name, price and quantity
+    ''' (描述价格数量) go to the display as a sale line, the rest as 外设.客户显示屏 shows them.
+    ''' </summary>
+    Friend Sub 客户显示屏(信息 As DORVOLIO.Enums.客显信息, ParamArray 附加信息() As String)
+        If 信息 = DORVOLIO.Enums.客显信息.描述价格数量 AndAlso 附加信息 IsNot Nothing AndAlso 附加信息.Length >= 3 Then
+            客显接口.SendSerialData(附加信息(0), 附加信息(1), 附加信息(2))
+        Else
+            外设.客户显示屏(信息, 附加信息)
+        End If
+    End Sub
+
+    ''' <summary>A sale line (name, price, quantity) on the customer display (客显接口).</summary>
+    Friend Sub SendSerialData(Name As String, Price As String, Cant As String)
+        客显接口.SendSerialData(Name, Price, Cant)
+    End Sub
+
+    ''' <summary>A text on the customer display (客显接口).</summary>
+    Friend Sub SendSerialData2(Msg As String)
+        客显接口.SendSerialData2(Msg)
     End Sub
 
 End Module

@@ -25,6 +25,7 @@ Module 调试常量
     DEBUG
     信息
     调试
+    低
   End Enum
 
   Public Enum 调试输出

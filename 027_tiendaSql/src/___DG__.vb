@@ -1,6 +1,7 @@
 Imports System.Threading
 Imports DORVOLIO
 Imports DORVOLIO.Enums
+Imports DORVOLIO.i18nExtensions
 Imports DORVOLIO.winformCtrl
 
 Namespace tienda_Sql

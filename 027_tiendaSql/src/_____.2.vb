@@ -11,8 +11,8 @@ Namespace tienda_Sql
 Public Class 客制化功能
     Implements I销售流程
 
-    Public Property _静态 As 销售静态变量
-    Public Property _销售 As 销售
+    Public Property _静态 As 销售静态变量 Implements I销售流程._静态
+    Public Property _销售 As 销售 Implements I销售流程._销售
 
     Public Event Event执行 As I销售流程.Event执行EventHandler Implements I销售流程.Event执行
     Public Event Event执行Invoke As I销售流程.Event执行InvokeEventHandler Implements I销售流程.Event执行Invoke
