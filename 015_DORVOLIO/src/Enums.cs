@@ -1356,10 +1356,6 @@ namespace DORVOLIO
             登陆中2,
             系统消息,
             附助消息,
-            // The sale screen's names for three of the above.
-            描述价格数量 = 销售商品信息,
-            库存不足 = 产品没库存,
-            号码重复 = 产品重复,
         }
         /// <summary>
         /// How Chinese text is filtered out of the A4 order lines (FormOrdersA4_2).

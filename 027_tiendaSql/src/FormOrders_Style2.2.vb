@@ -259,7 +259,7 @@ Partial Public Class FormOrders_Style2
         ' The timer is switched off first, so each time it is armed it opens the product list only
         ' once. The list then opens after CellValidating has returned.
         TimerFind.Enabled = False
-        FormProduct.TimerFind10.Enabled = True
+        FormProduct.TimerFind.Enabled = True
         FormProduct.ShowDialog()
         FormProduct.Close()
     End Sub

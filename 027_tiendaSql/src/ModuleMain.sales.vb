@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports Newtonsoft.Json.Linq
+Imports Microsoft.Extensions.DependencyInjection
 
 Namespace tienda_Sql
 Partial Module ModuleMain
@@ -21,6 +22,25 @@ Partial Module ModuleMain
     ''' choice back there.
     ''' </summary>
     Friend FormProduct_Orders_Format As String = ""
+
+    ''' <summary>The user's right to the hidden reports (AuthoritysOld.ReportHide) under the older sale screen's name.</summary>
+    Friend ReadOnly Property Authority_ReportHide As Boolean
+        Get
+            Return DORVOLIO.vb.AuthoritysOld.ReportHide
+        End Get
+    End Property
+
+    ''' <summary>The user's right to delete and edit paid sales (AuthoritysOld.DelDB) under the older sale screen's name.</summary>
+    Friend ReadOnly Property Authority_DelDB As Boolean
+        Get
+            Return DORVOLIO.vb.AuthoritysOld.DelDB
+        End Get
+    End Property
+
+    ''' <summary>A line of the sales log (POSLogService.sale): the sale, what happened, the amount.</summary>
+    Friend Sub Set_log(OrderID As Object, 内容 As String, 金额 As Decimal)
+        App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)().sale(OrderID, 内容, 金额)
+    End Sub
 
     ''' <summary>
     ''' A grid column's number format preset: 0 the sale's amounts (MainSaleDiamelBits decimals),
@@ -84,10 +104,10 @@ Partial Module ModuleMain
 
     ''' <summary>
     ''' The customer display from the sale's screens: a line's name, price and quantity
-    ''' (描述价格数量) go to the display as a sale line, the rest as 外设.客户显示屏 shows them.
+    ''' (描述价格数量, 销售商品信息) go to the display as a sale line, the rest as 外设.客户显示屏 shows them.
     ''' </summary>
     Friend Sub 客户显示屏(信息 As DORVOLIO.Enums.客显信息, ParamArray 附加信息() As String)
-        If 信息 = DORVOLIO.Enums.客显信息.描述价格数量 AndAlso 附加信息 IsNot Nothing AndAlso 附加信息.Length >= 3 Then
+        If 信息 = DORVOLIO.Enums.客显信息.销售商品信息 AndAlso 附加信息 IsNot Nothing AndAlso 附加信息.Length >= 3 Then
             客显接口.SendSerialData(附加信息(0), 附加信息(1), 附加信息(2))
         Else
             外设.客户显示屏(信息, 附加信息)

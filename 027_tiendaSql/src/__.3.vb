@@ -22,5 +22,10 @@ Enum 客显信息
   销售关闭
   再见
   正常
+  ' The sale screens' names for four of the above.
+  初始状态 = 重置
+  号码重复 = 商品搜索结果重复
+  库存不足 = 库存小于当前开单数量
+  描述价格数量 = 销售商品信息
 End Enum
 End Namespace
