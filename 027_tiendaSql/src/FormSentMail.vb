@@ -46,7 +46,7 @@ Public Class FormSentMail
         If ListBox1.Items.Count > 1 Then strpart = strpart + "&file2=incoming/" + ListBox1.Items(1).ToString
 
         If TextBoxJson.TextLength > 1 Then strpart = strpart + "&json=" + TextBoxJson.Text
-        Dim PostURL2 As String = "https://mailservice.example/app/mail/mailwithfiles.php"
+        Dim PostURL2 As String = 邮件服务器 & "/app/mail/mailwithfiles.php"
         MsgBox(vb.WebPost.postRequest(PostURL2, strpart, "Accept-Language:cn", "application/x-www-form-urlencoded", ""), MsgBoxStyle.OkOnly, "系统提示")
     End Sub
     Friend Function expFile4Email(PrnOrderID As String) As String
@@ -89,7 +89,7 @@ Public Class FormSentMail
             Try
                 'Post PDF FILE
                 查看PDF附件.Tag = PDFfile1
-                Dim re1 As String = vb.WebPost.PostFile("https://mailservice.example/app/mail/up.php", PDFfile1, "Accept-Language:cn")
+                Dim re1 As String = vb.WebPost.PostFile(邮件服务器 & "/app/mail/up.php", PDFfile1, "Accept-Language:cn")
                 Dim reitem1 = JsonConvert.DeserializeObject(Of EmailWithFile)(re1)
                 Try
                     If reitem1 IsNot Nothing Then
@@ -107,7 +107,7 @@ Public Class FormSentMail
                 If xlsfile1.Length > 0 Then
                     'Post XLS FILE
                     查看EXCEL附件.Tag = xlsfile1
-                    re1 = vb.WebPost.PostFile("https://mailservice.example/app/mail/up.php", xlsfile1, "Accept-Language:cn")
+                    re1 = vb.WebPost.PostFile(邮件服务器 & "/app/mail/up.php", xlsfile1, "Accept-Language:cn")
                     reitem1 = JsonConvert.DeserializeObject(Of EmailWithFile)(re1)
                     Try
                         If reitem1 IsNot Nothing Then
@@ -170,7 +170,7 @@ Public Class FormSentMail
             ' by the uploaded name.
             XMLfile1 = xmlfile1
             Try
-                Dim re1 As String = vb.WebPost.PostFile("https://mailservice.example/app/mail/upxml.php", xmlfile1, "Accept-Language:cn")
+                Dim re1 As String = vb.WebPost.PostFile(邮件服务器 & "/app/mail/upxml.php", xmlfile1, "Accept-Language:cn")
                 Dim reitem1 = JsonConvert.DeserializeObject(Of EmailWithFile)(re1)
                 If reitem1 IsNot Nothing Then
                     If String.IsNullOrEmpty(reitem1.error) = False Then
