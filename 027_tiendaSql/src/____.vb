@@ -196,7 +196,7 @@ Public Class 打印处理
                 ' turns on the duplicate mark and copies into si_fac, which later skips the
                 ' voucher-after-checkout and auto-gift sections. Change is recomputed from the
                 ' stored order payments instead of pay_info.
-                If ov.Status = 销售单状态_销售窗体.收款.ToString AndAlso 是销售重打小票 Then
+                If ov.Status = 销售单状态_销售窗体.已结账.ToString AndAlso 是销售重打小票 Then
                     是销售重打小票 = False
                     Total_ticket_OK = True
                     si_fac = Total_ticket_OK
