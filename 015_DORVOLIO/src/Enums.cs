@@ -1260,6 +1260,7 @@ namespace DORVOLIO
             EndEdit,
             I,
             更新,
+            修改,
         }
         public enum 保存类型
         {

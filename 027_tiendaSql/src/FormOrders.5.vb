@@ -253,7 +253,7 @@ Partial Public Class FormOrders
                 ' When stock is checked in the default warehouse, an unset selection is filled
                 ' from DefaultAlmacen, then 0. ShipVia then takes the selected warehouse ID.
                 If My.Settings.OrderCheckStockInDefaultAlmacen Then
-                    ComboBoxAlmacen.SelectedValue = If(ComboBoxAlmacen.SelectedValue, If(My.Settings.DefaultAlmacen, 0))
+                    ComboBoxAlmacen.SelectedValue = If(ComboBoxAlmacen.SelectedValue, If(CObj(My.Settings.DefaultAlmacen), 0))
                     _销售._orders.ShipVia = Convert.ToInt32(ComboBoxAlmacen.SelectedValue)
                 End If
                 Dim tp As Decimal? = _销售._orders.Profits

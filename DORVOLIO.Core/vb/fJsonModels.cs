@@ -37,6 +37,9 @@ namespace DORVOLIO.Models
         public int? StockID { get; set; }
         public string StockName { get; set; }
         public decimal? SQL_QtyOrg { get; set; }
+
+        /// <summary>An order line's fjson column holds it as JSON text (the sale's save hands the object to the column).</summary>
+        public static implicit operator string(OrderDetailsfJson o) => o == null ? null : Newtonsoft.Json.JsonConvert.SerializeObject(o);
     }
 
     /// <summary>The JSON kept in the fjson column of a purchase line.</summary>

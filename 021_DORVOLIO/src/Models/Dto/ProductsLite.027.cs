@@ -15,6 +15,8 @@ namespace DORVOLIO.Models.Dto
         [JsonProperty] public double? width { get; set; }
         [JsonProperty] public double? height { get; set; }
         [JsonProperty] public double? weight { get; set; }
+        // No longer sold: the sale's invoice gives such a product the generic name (NOFACTURANAME).
+        [JsonProperty] public bool? Discontinued { get; set; }
 
         // A pasted or imported product's other values (the price comparison's paste): not columns of Products.
         [Column(IsIgnore = true)] public double? Quantity { get; set; }
