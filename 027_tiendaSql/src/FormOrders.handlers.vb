@@ -121,5 +121,160 @@ Partial Class FormOrders
         If IsNumeric(OrderIDTextBox.Text) Then ORM_保存详单(CInt(OrderIDTextBox.Text))
     End Sub
 
+    ''' <summary>A new ticket: a new sale row, shown empty and open for entry.</summary>
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        If 是否正在编辑单元格() Then Exit Sub
+        If StatusComboBox.SelectedIndex = 0 AndAlso Order_DetailsDataGridView.RowCount > 1 Then SaveOrders("新建单据,保存单据", False, Nothing)
+        Load_Order_ID = 0
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+        CheckBoxFac.Checked = False
+        TextBoxRemark.Visible = False
+    End Sub
+
+    ''' <summary>Only an open ticket (服务中) or an order (订货单) takes new lines.</summary>
+    Private Sub StatusComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StatusComboBox.SelectedIndexChanged
+        Dim 可编辑 = StatusComboBox.SelectedIndex = 0 OrElse StatusComboBox.SelectedIndex = 6
+        Order_DetailsDataGridView.ReadOnly = Not 可编辑
+        Order_DetailsDataGridView.SelectionMode = If(可编辑, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+        ToolStripButtonMenu.Enabled = 可编辑
+        ToolStripButtonDiscunt.Enabled = 可编辑
+        SaveToolStripMenuItem.Enabled = 可编辑
+        ClearToolStripMenuItem.Enabled = 可编辑
+        LabelPaid.Text = StatusComboBox.Text
+        LabelPaid.Visible = Not 可编辑
+    End Sub
+
+    Private Sub ToolStripButtonEdit_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
+        If Not Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        编辑单据()
+    End Sub
+
+    ''' <summary>An open ticket is cancelled: saved as 被注销.</summary>
+    Private Sub ClearToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearToolStripMenuItem.Click
+        If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
+        StatusComboBox.SelectedIndex = 3
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        SaveOrders("注销单据,保存单据", False, Nothing)
+        If MsgBox("建立新单据吗?", MsgBoxStyle.YesNo, "销售") = MsgBoxResult.Yes Then BindingNavigatorAddNewItem.PerformClick()
+    End Sub
+
+    ''' <summary>Opens a ticket by its number; none typed opens the order list.</summary>
+    Private Sub LoadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadToolStripMenuItem.Click, ToolStripMenuItemLoad.Click, 打开销售单ToolStripMenuItem.Click
+        If 是否正在编辑单元格() Then Exit Sub
+        SaveToolStripMenuItem.PerformClick()
+        Dim id As Integer
+        If Integer.TryParse(InputBox(If(My.Settings.Language = "es-ES", "entre codico de venta", "请输入流水号"), "POS"), id) AndAlso id > 0 AndAlso Not ClassOrders.IsLockOrder(id) Then
+            Load_Order_ID = id
+            打开单据(id)
+        Else
+            FormOrdersList.Show()
+        End If
+    End Sub
+
+    Private Sub 保存单据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存单据ToolStripMenuItem.Click, ToolStripMenuItemSave.Click
+        SaveOrders("保存单据", False, Nothing)
+    End Sub
+
+    Private Sub TimerAutoSave_Tick(sender As Object, e As EventArgs) Handles TimerAutoSave.Tick
+        If StatusComboBox.SelectedIndex = 0 AndAlso 界面可用 AndAlso Not _销售.EditIng Then SaveOrders("定时保存单据", False, Nothing)
+    End Sub
+
+    Private Sub 刷新ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 刷新ToolStripMenuItem.Click
+        打开单据(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click, BindingDetailsNavigatorDeleteItem.Click
+        If Order_DetailsDataGridView.ReadOnly OrElse Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Then Exit Sub
+        Order_DetailsDataGridView.Rows.Remove(Order_DetailsDataGridView.CurrentRow)
+        _单据合计处理.计算合计接口("删除一行", True)
+    End Sub
+
+    Private Sub 税率改变(sender As Object, e As EventArgs) Handles CheckBoxFac.CheckedChanged, CheckBoxAttachTax.CheckedChanged, CheckBoxAttachTaxInc.CheckedChanged, TaxTypeComboBox.SelectedIndexChanged
+        If _销售 Is Nothing OrElse Not _销售.loadok Then Exit Sub
+        _单据合计处理.计算税率接口(CType(sender, Control).Name)
+        _单据合计处理.计算合计接口(CType(sender, Control).Name, True)
+    End Sub
+
+    ''' <summary>The customer's name beside its number.</summary>
+    Private Sub Label_CID_TextChanged(sender As Object, e As EventArgs) Handles Label_CID.TextChanged
+        Dim cid As Integer
+        If Not Integer.TryParse(Label_CID.Text, cid) OrElse _销售 Is Nothing Then Exit Sub
+        LabelCustomer.Text = _销售._state.fsql.Select(Of DORVOLIO.Models.Dto.CustomersLite)().Where(Function(a) a.CustomerID = cid).First(Function(a) a.CompanyName)
+    End Sub
+
+    ''' <summary>Another customer for the ticket, chosen in the customer list.</summary>
+    Private Sub ToolStripButtonClient_Click(sender As Object, e As EventArgs) Handles ToolStripButtonClient.Click, LabelCustomer.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        If FormCustomer.ShowDialog = DialogResult.Yes AndAlso Convert.ToDecimal(FormCustomer.id_from_Customer_list) <> 0 Then
+            _静态.id_from_Customer = FormCustomer.id_from_Customer_list
+            _静态.AttcTax = FormCustomer.AttcTax
+            _静态.Tax_Type = FormCustomer.Tax_Type
+            VIPID = FormCustomer.VIPID
+            Label_CID.Text = _静态.id_from_Customer.ToString
+            _销售._orders.CustomerID = _静态.id_from_Customer
+        End If
+        FormCustomer.Dispose()
+    End Sub
+
+    ''' <summary>The product list, whose choice goes into the current row.</summary>
+    Private Sub ToolStripButtonMenu_Click(sender As Object, e As EventArgs) Handles ToolStripButtonMenu.Click
+        _销售.Rowid_from_nemu = If(Order_DetailsDataGridView.CurrentRow Is Nothing, 0, Order_DetailsDataGridView.CurrentRow.Index)
+        FormProduct_Orders_Format = "Orders"
+        FormProduct.ShowDialog()
+        FormProduct.Close()
+    End Sub
+
+    Private Sub menuInvoice_Click(sender As Object, e As EventArgs) Handles menuInvoiceA.Click, menuInvoiceB.Click, menuInvoiceC.Click
+        GodMode2(sender)
+    End Sub
+
+    Private Sub OrderDateDateTimePicker_ValueChanged(sender As Object, e As EventArgs) Handles OrderDateDateTimePicker.ValueChanged
+        If OrderDateDateTimePicker.Visible Then OrderDateLabel1.Text = OrderDateDateTimePicker.Value.ToString("yyyy-M-d")
+    End Sub
+
+    Private Sub ButtonChgDate_Click(sender As Object, e As EventArgs) Handles ButtonChgDate.Click
+        OrderDateLabel1.Text = OrderDateDateTimePicker.Value.ToString("yyyy-M-d")
+        编辑日期()
+        SaveOrders("修改日期,保存单据", False, Nothing)
+    End Sub
+
+    Private Sub 单据用邮件发送ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 单据用邮件发送ToolStripMenuItem.Click, 单据用邮件发送ToolStripMenuItem1.Click
+        SaveOrders("单据用邮件发送,保存单据", False, Nothing)
+        _开单工具.单据用邮件发送(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub 单据用邮件发送XMLToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 单据用邮件发送XMLToolStripMenuItem1.Click
+        _开单工具.单据用邮件发送XML()
+    End Sub
+
+    Private Sub 导出XML文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出XML文件ToolStripMenuItem.Click
+        _开单工具.导出XML文件()
+    End Sub
+
+    Private Sub 按供应商分单输出Excel文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 按供应商分单输出Excel文件ToolStripMenuItem.Click
+        _开单工具.按供应商分单输出(Convert.ToInt32(OrderIDTextBox.Text), StatusComboBox.SelectedIndex, AlbaranIDTextBox.Text, True)
+    End Sub
+
+    Private Sub 打印到服务器ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印到服务器ToolStripMenuItem.Click
+        SaveOrders("打印到服务器,保存单据", False, Nothing)
+        _开单工具.打印到服务器(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub Menu从单据备注JSON生成新客户_Click(sender As Object, e As EventArgs) Handles Menu从单据备注JSON生成新客户.Click
+        _开单工具.单据备注JSON生成新客户(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub ToolStripMenuItem打印折扣II单据_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem打印折扣II单据.Click
+        打印折扣II单据()
+    End Sub
+
+    ''' <summary>The menu's options that are kept as checked or not.</summary>
+    Private Sub 选项_Click(sender As Object, e As EventArgs) Handles 出票使用条形码ToolStripMenuItem.Click, 出票类型为调货单进价售价为空ToolStripMenuItem.Click, 自由编辑ToolStripMenuItem.Click, 结账后提示供应商分单ToolStripMenuItem.Click, 结账后提示单据用邮件发送ToolStripMenuItem.Click, 显示折扣折扣I折扣IIToolStripMenuItem.Click, 扩展面板ToolStripMenuItem.Click, 临时设置为特殊商品ToolStripMenuItem.Click
+        Dim item = CType(sender, ToolStripMenuItem)
+        item.Checked = Not item.Checked
+        If sender Is 自由编辑ToolStripMenuItem Then My.Settings.OrdersFreeStyleEdit = item.Checked
+    End Sub
+
 End Class
 End Namespace
