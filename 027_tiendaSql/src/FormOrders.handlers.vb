@@ -276,5 +276,24 @@ Partial Class FormOrders
         If sender Is 自由编辑ToolStripMenuItem Then My.Settings.OrdersFreeStyleEdit = item.Checked
     End Sub
 
+    ''' <summary>A code handed over by another screen (id_from_nemu) goes into the current line, or a new one on the last.</summary>
+    Private Sub TimerUserCodeFromProduct_Tick(sender As Object, e As EventArgs) Handles TimerUserCodeFromProduct.Tick
+        TimerUserCodeFromProduct.Enabled = False
+        If String.IsNullOrEmpty(id_from_nemu) Then Exit Sub
+        Try
+            If Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Then ToolStripButtonOrder_DetailsAdd.PerformClick()
+            Order_DetailsDataGridView.CurrentRow.Cells("UserCode_Orders").Value = id_from_nemu
+        Catch ex As Exception
+            Order_DetailsDataGridView.Rows(0).Cells("UserCode_Orders").Value = id_from_nemu
+        End Try
+        id_from_nemu = Nothing
+    End Sub
+
+    ''' <summary>The assembly list's codes (获取订单) go into the ticket one tick at a time.</summary>
+    Private Sub TimerPIDSerial_Tick(sender As Object, e As EventArgs) Handles TimerPIDSerial.Tick
+        TimerPIDSerial.Enabled = False
+        OrderByDenssen()
+    End Sub
+
 End Class
 End Namespace

@@ -12,10 +12,17 @@ Partial Public Class FormOrders
 
 #Region "属性和变量声明"
     ''' <summary>
-    ''' A code handed to the grid by the assembly list (FormDensenPC) or a picker, typed into the
-    ''' current row.
+    ''' A code handed to the grid by the assembly list (FormDensenPC) or a picker (the finished
+    ''' barcodes' repair sets it on the shared sale state), typed into the current row.
     ''' </summary>
-    Friend id_from_nemu As String
+    Friend Property id_from_nemu As String
+        Get
+            Return _静态.id_from_nemu
+        End Get
+        Set(value As String)
+            _静态.id_from_nemu = value
+        End Set
+    End Property
 
     ''' <summary>The salesman's ED rate of this sale (销售静态变量.EDG1).</summary>
     Private ReadOnly Property EDG1 As Integer

@@ -22,5 +22,7 @@ Enum 客显信息
   销售关闭
   再见
   正常
+  ' The display back to its start (重置), as the sale screen leaves it when it closes.
+  初始状态 = 0
 End Enum
 End Namespace
