@@ -38,6 +38,13 @@ Partial Public Class FormOrders
         End Get
     End Property
 
+    ''' <summary>The sale's total on screen (SubtotalLabel1), as the parking ticket's price reads it.</summary>
+    Friend ReadOnly Property 合计Label As Label
+        Get
+            Return SubtotalLabel1
+        End Get
+    End Property
+
     ''' <summary>
     ''' The screen takes input: it is enabled, no save runs and the last payment has finished
     ''' printing.
