@@ -295,5 +295,73 @@ Partial Class FormOrders
         OrderByDenssen()
     End Sub
 
+    ''' <summary>The sale's price (价格1 … 价格5) for the lines entered next.</summary>
+    Private Sub MenuItem价格_Click(sender As Object, e As EventArgs) Handles MenuItem价格1.Click, MenuItem价格2.Click, MenuItem价格3.Click, MenuItem价格4.Click, MenuItem价格5.Click
+        Dim items = {MenuItem价格1, MenuItem价格2, MenuItem价格3, MenuItem价格4, MenuItem价格5}
+        _静态.PriceType = Array.IndexOf(items, sender) + 1
+        For Each item In items
+            item.Checked = item Is sender
+        Next
+    End Sub
+
+    Private Sub EspanolToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EspanolToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "es-ES", True)
+    End Sub
+
+    Private Sub 中文ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 中文ToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "zh", True)
+    End Sub
+
+    Private Sub Timer_NewTicket_Tick(sender As Object, e As EventArgs) Handles Timer_NewTicket.Tick
+        Timer_NewTicket.Enabled = False
+        BindingNavigatorAddNewItem.PerformClick()
+    End Sub
+
+    Private Sub TimerPriceTotal_Tick(sender As Object, e As EventArgs) Handles TimerPriceTotal.Tick
+        TimerPriceTotal.Enabled = False
+        _单据合计处理.计算合计接口("TimerPriceTotal", True)
+    End Sub
+
+    Private Sub ComboBoxAlmacen_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAlmacen.SelectedIndexChanged
+        If _销售 IsNot Nothing AndAlso IsNumeric(ComboBoxAlmacen.SelectedValue, False) Then _销售._orders.ShipVia = Convert.ToInt32(ComboBoxAlmacen.SelectedValue)
+    End Sub
+
+    ''' <summary>Today's sales on the ticket printer.</summary>
+    Private Sub InformeDeHoyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformeDeHoyToolStripMenuItem.Click
+        PrnDay()
+    End Sub
+
+    Private Sub Menu刷新库存列_Click(sender As Object, e As EventArgs) Handles Menu刷新库存列.Click
+        Call New 客制化功能(_销售, _静态).刷新库存列(Order_DetailsDataGridView)
+    End Sub
+
+    Private Sub 传送至上级主机ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 传送至上级主机ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).传送至上级主机(sender, e)
+    End Sub
+
+    Private Sub 库位查询ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 库位查询ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).库位查询(sender, e)
+    End Sub
+
+    Private Sub 打印推销员折扣单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印推销员折扣单ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).打印推销员折扣Base提成(sender, e)
+    End Sub
+
+    Private Sub 测试随机开单500行ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试随机开单500行ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).测试随机开单500行ToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub 输出销售到ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).输出销售到(sender, e)
+    End Sub
+
+    Private Sub 输出销售到输出ExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到输出ExcelToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).输出销售到输出Excel表格(sender, e)
+    End Sub
+
+    Private Sub 选择成品条码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 选择成品条码ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).选择成品条码(sender, e)
+    End Sub
+
 End Class
 End Namespace

@@ -69,6 +69,15 @@ Partial Public Class FormOrders
         _单据合计处理 = New 单据合计处理(销售Optons)
         _开单工具 = New 开单工具(销售Optons)
         _单据输入处理 = New 单据输入处理(销售Optons)
+        _初始化 = New 初始化(销售Optons)
+        _初始化.设置DGV格式()
+        _初始化.预设价格方式()
+        ' The lines are typed in the grid and completed by the sale's input steps.
+        AddHandler Order_DetailsDataGridView.CellEndEdit, AddressOf _单据输入处理.DGV_单元格的编辑模式停止_CellEndEdit
+        AddHandler Order_DetailsDataGridView.KeyUp, AddressOf _单据输入处理.DGV_KeyUp
+        AddHandler Order_DetailsDataGridView.KeyPress, AddressOf _单据输入处理.DGV_KeyPress
+        AddHandler Order_DetailsDataGridView.DataError, AddressOf _单据输入处理.DGV_DataError
+        AddHandler Order_DetailsDataGridView.CellFormatting, AddressOf _单据输入处理.DGV_设置单元格内容的显示格式_CellFormatting
         Form_Ordering = True
         ordersIsRun = True
         If My.Settings.Order_Width > 0 AndAlso My.Settings.Order_Height > 0 Then Size = New Size(My.Settings.Order_Width, My.Settings.Order_Height)
@@ -152,12 +161,18 @@ Partial Public Class FormOrders
 
 #Region "销售流程事件"
     ''' <summary>The sale's helpers ask the screen for a step by its 销售Handler.</summary>
-    Private Sub 销售流程_Event执行(obj As Object, arr2 As Object) Handles _开单工具.Event执行, _单据输入处理.Event执行
+    Private Sub 销售流程_Event执行(obj As Object, arr2 As Object) Handles _开单工具.Event执行, _单据输入处理.Event执行, _初始化.Event执行
         执行Handler(obj, arr2)
     End Sub
 
     Private Sub 销售流程_Event屏幕回显信息(msg As String, reset As Boolean) Handles _开单工具.Event屏幕回显信息, _单据输入处理.Event屏幕回显信息
         屏幕回显信息(msg, reset, "")
+    End Sub
+
+    ''' <summary>A code typed in the code column is looked up and completes its line.</summary>
+    Private Sub Order_DetailsDataGridView_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Order_DetailsDataGridView.CellValidating
+        If _单据输入处理 Is Nothing OrElse Order_DetailsDataGridView.ReadOnly OrElse Not Order_DetailsDataGridView.IsCurrentCellDirty Then Exit Sub
+        If Order_DetailsDataGridView.Columns(e.ColumnIndex).Name = "UserCode_Orders" Then _单据输入处理.验证号码UserCode(e)
     End Sub
 
     ''' <summary>
@@ -174,6 +189,8 @@ Partial Public Class FormOrders
                 BindingNavigatorAddNewItem.PerformClick()
             Case "计算合计接口", "计算合计_1BD", "重新计算汇总物品数量", "虚拟单元格重新计算"
                 _单据合计处理.计算合计接口(handler.ToString, True)
+            Case "设置窗口标题"
+                设置窗口标题("")
             Case "关闭销售窗口"
                 Close()
         End Select
