@@ -363,5 +363,95 @@ Partial Class FormOrders
         Call New 客制化功能(_销售, _静态).选择成品条码(sender, e)
     End Sub
 
+    ''' <summary>The ticket's lines (code, quantity, price, discount), one a line, to the clipboard.</summary>
+    Private Sub 复制ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 复制ToolStripMenuItem.Click
+        Dim sb As New System.Text.StringBuilder
+        For Each r As DataGridViewRow In Order_DetailsDataGridView.Rows
+            If r.IsNewRow Then Continue For
+            sb.AppendLine(String.Join(vbTab, r.Cells("UserCode_Orders").Value, r.Cells("Quantity_Orders").Value, r.Cells("UnitPrice_Orders").Value, r.Cells("Discount_Orders").Value))
+        Next
+        If sb.Length > 0 Then Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ''' <summary>Codes from the clipboard (one a line, a code first) become lines of the ticket, as the assembly list's are.</summary>
+    Private Sub 粘贴ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 粘贴ToolStripMenuItem.Click, 粘贴ToolStripMenuItem1.Click, 粘贴2ToolStripMenuItem.Click, TimerPaste.Tick
+        TimerPaste.Enabled = False
+        If Order_DetailsDataGridView.ReadOnly OrElse Not Clipboard.ContainsText Then Exit Sub
+        For Each linea In Clipboard.GetText.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            id_from_nemu = linea.Split(vbTab(0))(0).Trim
+            If id_from_nemu.Length = 0 Then Continue For
+            ToolStripButtonOrder_DetailsAdd.PerformClick()
+            Order_DetailsDataGridView.CurrentRow.Cells("UserCode_Orders").Value = id_from_nemu
+        Next
+        id_from_nemu = Nothing
+        _单据合计处理.计算合计接口("粘贴", True)
+    End Sub
+
+    Private Sub 查找号码CtrlF2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查找号码CtrlF2ToolStripMenuItem.Click
+        ToolStripButtonMenu.PerformClick()
+    End Sub
+
+    Private Sub TextBoxRemark_TextChanged(sender As Object, e As EventArgs) Handles TextBoxRemark.TextChanged
+        If _销售 IsNot Nothing Then _销售._orders.Remark = TextBoxRemark.Text
+    End Sub
+
+    Private Sub ReceivdTextBox_Click(sender As Object, e As EventArgs) Handles ReceivdTextBox.Click
+        ReceivdTextBox.SelectAll()
+    End Sub
+
+    ''' <summary>The ticket becomes an invoice (CheckBoxFac) with its invoice number.</summary>
+    Private Sub 正式发票ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 正式发票ToolStripMenuItem.Click
+        CheckBoxFac.Checked = True
+        生成发票序列3("", "正式发票")
+    End Sub
+
+    ''' <summary>A quotation or order becomes a sale ticket again (服务中).</summary>
+    Private Sub 销售单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 销售单ToolStripMenuItem.Click, 确认订单ToolStripMenuItem.Click
+        If StatusComboBox.SelectedIndex <> 5 AndAlso StatusComboBox.SelectedIndex <> 6 Then Exit Sub
+        StatusComboBox.SelectedIndex = 0
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        SaveOrders(CType(sender, ToolStripItem).Name & ",保存单据", False, Nothing)
+    End Sub
+
+    ''' <summary>The ticket is kept as a quotation (报价单) and printed on A4.</summary>
+    Private Sub ToolStripMenuItem打印报价单_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem打印报价单.Click
+        If StatusComboBox.SelectedIndex = 0 Then
+            StatusComboBox.SelectedIndex = 5
+            TextBoxStatus.Text = StatusComboBox.Text
+            _销售._orders.Status = StatusComboBox.Text
+            SaveOrders("打印报价单,保存单据", False, Nothing)
+        End If
+        FormOrderA4_3.Prn_OrderID = Convert.ToInt32(OrderIDTextBox.Text)
+        FormOrderA4_3.Show()
+    End Sub
+
+    ''' <summary>A new ticket with the lines of this one.</summary>
+    Private Sub CopyCreartNewOrderToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyCreartNewOrderToolStripMenuItem1.Click
+        If StatusComboBox.SelectedIndex = 0 Then SaveOrders("复制单据,保存单据", False, Nothing)
+        Dim 原单 = Convert.ToInt32(OrderIDTextBox.Text)
+        Dim 新单 = ClassOrders.NewOrder("复制 " & 原单, "服务中", Label_CID.Text, Nothing)
+        Using con As New SqlClient.SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            Using cmd As New SqlClient.SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, QuantityPerUnit, Quantity) SELECT @New, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, QuantityPerUnit, Quantity FROM [Order Details] WHERE OrderID = @Old", con)
+                cmd.Parameters.AddWithValue("@New", 新单)
+                cmd.Parameters.AddWithValue("@Old", 原单)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        打开单据(新单)
+    End Sub
+
+    ''' <summary>The ticket printed to the preview instead of the printer.</summary>
+    Private Sub 打印预览ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印预览ToolStripMenuItem.Click
+        Dim 预览 = My.Settings.PRINT_PREVIEW
+        My.Settings.PRINT_PREVIEW = True
+        Try
+            PrnTicket()
+        Finally
+            My.Settings.PRINT_PREVIEW = 预览
+        End Try
+    End Sub
+
 End Class
 End Namespace
