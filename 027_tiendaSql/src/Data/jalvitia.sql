@@ -180,7 +180,12 @@ CREATE TABLE [Orders] (
     [ShipType] nvarchar(max) NULL,
     [PaymentType] nvarchar(max) NULL,
     [ticketInfo] nvarchar(max) NULL,
-    [Type19] int NULL
+    [Type19] int NULL,
+    [EInvoiceUUID] nvarchar(max) NULL,
+    [EInvoiceNumber] nvarchar(max) NULL,
+    [NeedPay] money NULL,
+    [DocType] int NULL,
+    [DocID] int NULL
 );
 
 CREATE TABLE [CustomerPay] (
@@ -258,7 +263,10 @@ CREATE TABLE [Order Details] (
     [DiscountII] float NULL DEFAULT (0),
     [DiscountI] float NULL DEFAULT (0),
     [DiscountO] float NULL DEFAULT (0),
-    [DGvip] int NULL
+    [DGvip] int NULL,
+    [DiscountedPrice] float NULL,
+    [Discounttotal] float NULL,
+    [Subtotal] nvarchar(50) NULL
 );
 
 CREATE TABLE [Purchase Details] (
@@ -482,7 +490,7 @@ CREATE TABLE [OrdersRemoteVIP] (
     [RequiredDate] datetime NULL,
     [ShipAddress] nvarchar(128) NULL,
     [Remark] nvarchar(max) NULL,
-    [Subtotal] money NULL
+    [Subtotal] nvarchar(50) NULL
 );
 
 CREATE TABLE [PuechasePreBarcode] (
