@@ -1,0 +1,159 @@
+Namespace tienda_Sql
+''' <summary>
+''' The simple retail ticket (零售单): its designer slices hold InitializeComponent and part of the
+''' controls; here are its other controls, its start and its handlers, as its other version
+''' FormOrders_Style2 has them, with the members this form holds.
+''' </summary>
+Partial Class FormOrdersSimple
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClearToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Discount_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Discounttotal_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Order_DetailsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents OrdersBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents OrdersBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PricePurchase_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductID_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Profits As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityPerUnit_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Quantity_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Subtotal_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Tax As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCash As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonClient As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonMenu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSYS As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UnitPrice_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserCode_Orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents bultos_orders As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 价格单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印中文小票ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印大票ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印预览ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    ''' <summary>The product code FormProduct hands over; TimerUserCodeFromProduct puts it on the ticket.</summary>
+    Friend id_from_nemu As String = ""
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ''' <summary>
+    ''' Tax types 0, 3 and 4 hide the tax columns and clear the attach-tax box; totals are recomputed
+    ''' either way.
+    ''' </summary>
+    Private Sub TaxTypeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TaxTypeComboBox.SelectedIndexChanged
+        Dim conTax As Boolean = Not (TaxTypeComboBox.SelectedIndex = 0 Or TaxTypeComboBox.SelectedIndex = 3 Or TaxTypeComboBox.SelectedIndex = 4)
+        PanelTax.Visible = conTax
+        CheckBoxAttachTax.Enabled = conTax
+        If Not conTax Then CheckBoxAttachTax.Checked = False
+        Order_DetailsDataGridView.Columns("Tax").Visible = conTax
+        ProductsDataGridView.Columns("Tax888").Visible = conTax
+        tax_Ptotal()
+    End Sub
+
+    Private Sub CheckBoxAttachTax_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxAttachTax.CheckedChanged
+        tax_Ptotal()
+    End Sub
+
+    ''' <summary>An invoice takes the default tax type; a plain ticket type 0, which hides the tax columns.</summary>
+    Private Sub CheckBoxFac_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxFac.CheckedChanged
+        If CheckBoxFac.Checked = True Then
+            TaxTypeComboBox.SelectedIndex = My.Settings.DefaultTaxType
+        Else
+            TaxTypeComboBox.SelectedIndex = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 (服务中) is the only editable status: every other one locks the lines and the print,
+    ''' products, hold and clear commands.
+    ''' </summary>
+    Private Sub StatusComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles StatusComboBox.SelectedIndexChanged
+        Dim editable As Boolean = StatusComboBox.SelectedIndex = 0
+        Order_DetailsDataGridView.ReadOnly = Not editable
+        Order_DetailsDataGridView.SelectionMode = If(editable, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+        ToolStripButtonPrint.Enabled = editable
+        ToolStripButtonMenu.Enabled = editable
+        SaveToolStripMenuItem.Enabled = editable
+        ClearToolStripMenuItem.Enabled = editable
+    End Sub
+
+    ''' <summary>A new ticket: status 服务中, today's date, and written at once.</summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        StatusComboBox.SelectedIndex = 0
+        OrderDateLabel1.Text = Now.Date
+        Try
+            Me.Validate()
+            Me.OrdersBindingSource.EndEdit()
+            Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
+        Catch ex As Exception
+        End Try
+        Order_DetailsDataGridView.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The code picked in FormProduct goes into the current line, or into a new one when the
+    ''' current line is the last.
+    ''' </summary>
+    Private Sub TimerUserCodeFromProduct_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerUserCodeFromProduct.Tick
+        TimerUserCodeFromProduct.Enabled = False
+        If id_from_nemu.Length = 0 Then Exit Sub
+        Try
+            If Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Then
+                ToolStripButtonOrder_DetailsAdd.PerformClick()
+            End If
+            Order_DetailsDataGridView.CurrentRow.Cells("UserCode_Orders").Value = id_from_nemu
+        Catch ex As Exception
+        End Try
+        Order_DetailsDataGridView.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The ticket's totals for the mode in TaxTypeComboBox: mode 1 adds each line's rate on top of
+    ''' its subtotal, mode 2 takes it out of it, the others show no tax. The attach tax is 4% of the base.
+    ''' </summary>
+    Private Sub tax_Ptotal()
+        Dim base As Double = 0, taxTotal As Double = 0, total As Double = 0
+        For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
+            If row.IsNewRow OrElse Not IsNumeric(row.Cells("Subtotal_Orders").Value) Then Continue For
+            Dim subtotal As Double = CDbl(row.Cells("Subtotal_Orders").Value)
+            Dim rate As Double = If(IsNumeric(row.Cells("Tax").Value), CDbl(row.Cells("Tax").Value), 0)
+            Select Case TaxTypeComboBox.SelectedIndex
+                Case 1
+                    base += subtotal : taxTotal += subtotal * rate : total += subtotal * (1 + rate)
+                Case 2
+                    base += subtotal / (1 + rate) : taxTotal += subtotal - subtotal / (1 + rate) : total += subtotal
+                Case Else
+                    total += subtotal
+            End Select
+        Next
+        Dim attachtax As Double = If(CheckBoxAttachTax.Checked, base * 0.04, 0)
+        TextBoxBase.Text = FormatNumber_BuyDiamelBits(base)
+        TextBoxTax.Text = FormatNumber_BuyDiamelBits(taxTotal)
+        TextBoxPriceIncTax.Text = FormatNumber_BuyDiamelBits(If(TaxTypeComboBox.SelectedIndex = 1 Or TaxTypeComboBox.SelectedIndex = 2, total, 0))
+        TextBoxAttachTax.Text = FormatNumber_BuyDiamelBits(attachtax)
+        SubtotalLabel1.Text = FormatNumber_BuyDiamelBits(total + attachtax)
+    End Sub
+End Class
+End Namespace
