@@ -119,8 +119,8 @@ Public Class FormInvoiceSerial
         '先第一次绑定设置标题
         绑定设置项String(Me, "Title", dataService, DataSourceUpdateMode.OnPropertyChanged)
 
-        TabPage1.DataBindings.Add("Text", dataService2, "Title", , DataSourceUpdateMode.OnPropertyChanged)
-        dgv活动.DataBindings.Add("DataSource", dataService2, "_itemList", , DataSourceUpdateMode.OnPropertyChanged)
+        TabPage1.DataBindings.Add("Text", dataService2, "Title", True, DataSourceUpdateMode.OnPropertyChanged)
+        dgv活动.DataBindings.Add("DataSource", dataService2, "_itemList", True, DataSourceUpdateMode.OnPropertyChanged)
         Await dataService2.Init(_state.fsql)
 
         '参考DGV方法连接自定义列
@@ -139,12 +139,12 @@ Public Class FormInvoiceSerial
             .SelectionMode = DataGridViewSelectionMode.CellSelect
         End With
 
-        dgv查询.DataBindings.Add("DataSource", dataService, "_itemList", , DataSourceUpdateMode.OnPropertyChanged)
+        dgv查询.DataBindings.Add("DataSource", dataService, "_itemList", True, DataSourceUpdateMode.OnPropertyChanged)
         DGV点击排序(dgv查询)
         DGV点击排序Handler(dgv查询, Sub(columnBindingName, sortMode, dgv)
                                 dgv.DataSource = ReportService.CustomSort(Of InvoiceSerial)(columnBindingName, sortMode = "asc", dataService._itemList)
                             End Sub)
-        btnMore.DataBindings.Add("Visible", dataService, "Ctrl后一页", , DataSourceUpdateMode.OnPropertyChanged)
+        btnMore.DataBindings.Add("Visible", dataService, "Ctrl后一页", True, DataSourceUpdateMode.OnPropertyChanged)
         ' Visibility follows Ctrl后一页, so the button shows only while that property is true.
         AddHandler btnMore.Click, AddressOf dataService.LoadMore
         Await dataService.Init(_state.fsql)

@@ -72,7 +72,7 @@ Public Class FormShowMergeOrders
         ' Only an order whose Status is "发送成功" goes to WMS; any other gets a warning and nothing
         ' is sent.
         If Not item.Status.Equals("发送成功") Then
-            Me.ToastWarning("不符合转WMS条件.")
+            ToastWarning(Me, "不符合转WMS条件.")
             Exit Sub
         End If
         Dim r = Await dataService.单据转WMS(item, "WMS")
