@@ -72,5 +72,10 @@ Public NotInheritable Class ConfigLocalOld
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>Stores a setting's text (the customer screen's region fill).</summary>
+    Public Shared Sub save_configLocalStr(keyname As String, value As String, Descr As String, Optional table As String = "configLocal")
+        save_configLocal(keyname, value, Descr, table)
+    End Sub
 End Class
 End Namespace

@@ -181,7 +181,7 @@ Partial Class FormCustomerDetails
             ' Without that, the binding source would keep showing the old instance.
             CustomersBindingSource.DataSource = objOne
 
-            If Not Edit_CustomerID Is Nothing Then
+            If Edit_CustomerID <> 0 Then
                 objOne = _state.fsql.Select(Of DORVOLIO.Models.Entity.Customers) _
                  .Where(Function(a) a.CustomerID = Edit_CustomerID) _
                  .ToOne
@@ -822,11 +822,14 @@ Partial Class FormCustomerDetails
         MsgBox("ok")
     End Sub
 
+    Private Sub Label5_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
     ''' <summary>
     ''' 当选择列表项的方法发生变化时 同时设置国际化代码
     ''' </summary>
     Private Sub ComboBoxRegion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxRegion.SelectedIndexChanged
-    ComboBoxRegion.SelectedIndexChanged
         Try
             ' This relies on both combo boxes listing regions in the same order. An out-of-range
             ' index is swallowed and leaves the ISO selection unchanged.
