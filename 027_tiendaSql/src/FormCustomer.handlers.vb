@@ -227,5 +227,17 @@ Partial Public Class FormCustomer
         DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, My.Settings.F2_Txt, CustomersDataGridView, "客户列表- " & Now, 1, False, False, False, False, "", Nothing)
     End Sub
 
+    ' The two timers (200 ms, started by no code of this form) refresh the list once when they
+    ' fire: after the points (PUNTO) and after the automatic application of a change.
+    Private Sub TimerPunto_Tick(sender As Object, e As EventArgs) Handles TimerPunto.Tick
+        TimerPunto.Stop()
+        FillOrders(sqlOrg0)
+    End Sub
+
+    Private Sub TimerAutApp_Tick(sender As Object, e As EventArgs) Handles TimerAutApp.Tick
+        TimerAutApp.Stop()
+        FillOrders(sqlOrg0)
+    End Sub
+
 End Class
 End Namespace
