@@ -1,0 +1,161 @@
+Imports DORVOLIO.Models
+Imports DORVOLIO.Services
+Imports Microsoft.Extensions.DependencyInjection
+Imports Microsoft.Extensions.Logging
+
+Namespace tienda_Sql
+Partial Public Class FormPurchase
+
+    ''' <summary>Work handed back to the form's thread (the product picture and information).</summary>
+    Private Delegate Sub DelegateUpdateTime()
+
+    Public Sub New()
+        InitializeComponent()
+        _公共 = App.serviceProvider.GetService(Of GlobalValue)()
+        _state = App.serviceProvider.GetService(Of SessionState)()
+        _logger = App.serviceProvider.GetService(Of ILogger(Of FormPurchase))()
+        _dataService = App.serviceProvider.GetService(Of ExternalDatasService)()
+        _reportService = App.serviceProvider.GetService(Of ReportService)()
+        _log = App.serviceProvider.GetService(Of POSLogService)()
+        __log = _log
+        单据DGV = Order_DetailsDataGridView
+        商品DGV = ProductsDataGridView
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The steps that other menu items ask for before their own work; 12 saves the purchase first
+    ''' (the text says why, for the log).
+    ''' </summary>
+    Private Sub 执行Handler(步骤 As Integer, reason As String)
+        Select Case 步骤
+            Case 12
+                SavePucharseDetails(reason)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Saves the purchase on screen, its header and its lines, and shows its totals again. The
+    ''' text is written to the purchase's log.
+    ''' </summary>
+    Friend Sub SavePucharseDetails(reason As String)
+        If isSavingPucharse Then Return
+        isSavingPucharse = True
+        Try
+            Me.Validate()
+            PurchaseBindingSource.EndEdit()
+            Purchase_DetailsBindingSource.EndEdit()
+            PurchaseTableAdapter.Update(JalvitiaDataSet.Purchase)
+            Purchase_DetailsTableAdapter.Update(JalvitiaDataSet.Purchase_Details)
+            合计()
+            If reason <> "" AndAlso _log IsNot Nothing Then
+                Try
+                    _log.sale(OrderIDTextBox.Text, $"{PCNameAndUid()}[进货单] {reason}", total_price)
+                Catch ex As Exception
+                End Try
+            End If
+        Finally
+            isSavingPucharse = False
+        End Try
+    End Sub
+
+    ''' <summary>The purchase Load_Purcharse_ID names, with its lines, into the form.</summary>
+    Friend Sub Load_OrderII()
+        PurchaseTableAdapter.LoadByOID(JalvitiaDataSet.Purchase, Load_Purcharse_ID)
+        Purchase_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Purchase_Details, Load_Purcharse_ID)
+        合计()
+    End Sub
+
+    ''' <summary>Units and amount of the lines on screen (QuantityTotalLabel1, SubtotalLabel1).</summary>
+    Private Sub 合计()
+        total_Quantity = 0
+        total_price = 0
+        PriceFactoryTotal = 0
+        For Each r As DataRow In JalvitiaDataSet.Purchase_Details.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            Dim q = If(IsDBNull(r("Quantity")), 0, CDbl(r("Quantity")))
+            total_Quantity += CInt(q)
+            total_price += CSng(q * If(IsDBNull(r("UnitPrice")), 0, CDbl(r("UnitPrice"))))
+            PriceFactoryTotal += q * If(IsDBNull(r("PriceFactory")), 0, CDbl(r("PriceFactory")))
+        Next
+        QuantityTotalLabel1.Text = total_Quantity.ToString()
+        SubtotalLabel1.Text = FormatNumber_SaleDiamelBits(total_price)
+        LabelpuPriceFactoryTotal_1.Text = FormatNumber_SaleDiamelBits(PriceFactoryTotal)
+    End Sub
+
+    ''' <summary>
+    ''' The sale's margin over the purchase price of each line, in Discount2: what the sale price
+    ''' (PriceSale) leaves above the price paid, in percent of the sale price.
+    ''' </summary>
+    Private Sub Refresh_Discount2(saved As Boolean)
+        If Not 单据DGV.Columns.Contains("Discount2") Then Return
+        For Each row As DataGridViewRow In 单据DGV.Rows
+            If row.IsNewRow Then Continue For
+            Dim sale = Val(row.Cells(UnitPrice1_Orders.Index).Value)
+            Dim paid = Val(row.Cells(UnitPrice_Orders.Index).Value)
+            row.Cells("Discount2").Value = If(sale = 0, 0, Math.Round((sale - paid) / sale * 100, 2))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Selects the lines whose code or barcode is the text (a % matches any run of characters) and
+    ''' brings the first one into view.
+    ''' </summary>
+    Friend Sub 查找号码(code As String)
+        Dim pattern = code.Replace("*", "[*]").Replace("?", "[?]").Replace("#", "[#]").Replace("%", "*")
+        Dim first As DataGridViewRow = Nothing
+        单据DGV.ClearSelection()
+        For Each row As DataGridViewRow In 单据DGV.Rows
+            If row.IsNewRow OrElse Not row.Visible Then Continue For
+            If $"{row.Cells(UserCode_Orders.Index).Value}" Like pattern OrElse $"{row.Cells(puBarCode.Index).Value}" Like pattern Then
+                row.Selected = True
+                If first Is Nothing Then first = row
+            End If
+        Next
+        If first IsNot Nothing Then 单据DGV.FirstDisplayedScrollingRowIndex = first.Index
+    End Sub
+
+    ''' <summary>
+    ''' The selection of the lines (FormPurchaseOptionAtt): 1 all, 2 inverted, 3 none, 4 the selected
+    ''' hidden, 5 the others hidden, 6 all shown again.
+    ''' </summary>
+    Friend Sub Selectallitem(mode As Integer)
+        单据DGV.CurrentCell = Nothing
+        For Each row As DataGridViewRow In 单据DGV.Rows
+            If row.IsNewRow Then Continue For
+            Select Case mode
+                Case 1
+                    row.Selected = row.Visible
+                Case 2
+                    row.Selected = row.Visible AndAlso Not row.Selected
+                Case 3
+                    row.Selected = False
+                Case 4
+                    If row.Selected Then row.Selected = False : row.Visible = False
+                Case 5
+                    If Not row.Selected Then row.Visible = False
+                Case 6
+                    row.Visible = True
+            End Select
+        Next
+    End Sub
+
+    Private Sub SubtotalLabel_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub OrderDateLabel_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+End Class
+End Namespace
