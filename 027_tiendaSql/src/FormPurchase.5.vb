@@ -20,6 +20,7 @@ Partial Public Class FormPurchase
         __log = _log
         单据DGV = Order_DetailsDataGridView
         商品DGV = ProductsDataGridView
+        TimerNewTicket.Start()
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -75,7 +76,7 @@ Partial Public Class FormPurchase
         合计()
     End Sub
 
-    ''' <summary>Units and amount of the lines on screen (QuantityTotalLabel1, SubtotalLabel1).</summary>
+    ''' <summary>Units and amount of the lines on screen (QuantityTotalLabel1, SubtotalLabel1), the amount into the open purchase.</summary>
     Private Sub 合计()
         total_Quantity = 0
         total_price = 0
@@ -88,6 +89,8 @@ Partial Public Class FormPurchase
             PriceFactoryTotal += q * If(IsDBNull(r("PriceFactory")), 0, CDbl(r("PriceFactory")))
         Next
         QuantityTotalLabel1.Text = total_Quantity.ToString()
+        Dim cur = TryCast(PurchaseBindingSource.Current, DataRowView)
+        If cur IsNot Nothing AndAlso $"{cur("Status")}" <> "已结账" AndAlso (IsDBNull(cur("SubTotal")) OrElse CDec(cur("SubTotal")) <> CDec(total_price)) Then cur("SubTotal") = CDec(total_price)
         SubtotalLabel1.Text = FormatNumber_SaleDiamelBits(total_price)
         LabelpuPriceFactoryTotal_1.Text = FormatNumber_SaleDiamelBits(PriceFactoryTotal)
     End Sub
