@@ -278,5 +278,38 @@ Partial Class FormSyncApp
         System.Diagnostics.Process.Start(tempPath)
     End Sub
 
+    ''' <summary>The product list as shown (its filters applied) to an Excel file.</summary>
+    Private Sub ButtonExp_Click(sender As Object, e As EventArgs) Handles ButtonExp.Click
+        DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, My.Settings.F2_Txt, ProductsRemoteDataGridView, "Products", 1, False, False, False, False, "", Nothing)
+    End Sub
+
+    Private Sub ButtonUploadIPhoneBG_Click(sender As Object, e As EventArgs) Handles ButtonUploadIPhoneBG.Click, ButtonUploadIPadBG.Click
+        Me.syncCatalogPhoto()
+    End Sub
+
+    ''' <summary>While the sync folder is being sent: what went and what did not, until the send ends.</summary>
+    Private Sub TimerRefreshUpload_Tick(sender As Object, e As EventArgs) Handles TimerRefreshUpload.Tick
+        ToolStripStatusLabel1.Text = String.Format("上传 {0}  跳过 {1}", uploadsucess, upload_skip)
+        If 上传线程 Is Nothing OrElse Not 上传线程.IsAlive Then TimerRefreshUpload.Enabled = False
+    End Sub
+
+    Private Sub 上传数据文件ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 上传数据文件ToolStripMenuItem.Click
+        Me.Updatos()
+    End Sub
+
+    ''' <summary>The data file the app reads (dsorder2013.db3, zipped when dhZIP) into the sync folder.</summary>
+    Private Sub 导出数据文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出数据文件ToolStripMenuItem.Click
+        ResetUI()
+        Makefile()
+        watch.Stop()
+        ToolStripStatusLabel1.Text = "导出数据文件完成"
+    End Sub
+
+    ''' <summary>Builds the data file and shows its MD5, as the app compares it.</summary>
+    Private Sub 测试DBToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试DBToolStripMenuItem.Click
+        Makefile()
+        点货数据时间戳ToolStripMenuItem.PerformClick()
+    End Sub
+
 End Class
 End Namespace
