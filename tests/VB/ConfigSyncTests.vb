@@ -1,5 +1,9 @@
 Imports System.IO
 Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading.Tasks
+Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
@@ -53,6 +57,69 @@ Public Class ConfigSyncTests
                 End While
             End Using
             Assert.Equal({"S1=Sandía", "S2=Melón"}, rows.ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' An FTP server on this machine that takes one file (STOR, passive mode): gives its port and
+    ''' the task that yields the path and the bytes it received.
+    ''' </summary>
+    Private Shared Function FTP服务器(ByRef port As Integer) As Task(Of KeyValuePair(Of String, Byte()))
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        port = CType(l.LocalEndpoint, IPEndPoint).Port
+        Return Task.Run(Function()
+                            Using c = l.AcceptTcpClient(), s = c.GetStream(), r As New StreamReader(s), w As New StreamWriter(s) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                Dim data As TcpListener = Nothing
+                                w.WriteLine("220 ok")
+                                Do
+                                    Dim line = r.ReadLine()
+                                    If line Is Nothing Then Exit Do
+                                    Select Case line.Split(" "c)(0).ToUpperInvariant()
+                                        Case "USER" : w.WriteLine("331 pw")
+                                        Case "PASS" : w.WriteLine("230 in")
+                                        Case "PWD" : w.WriteLine("257 ""/""")
+                                        Case "PASV"
+                                            data = New TcpListener(IPAddress.Loopback, 0)
+                                            data.Start()
+                                            Dim p = CType(data.LocalEndpoint, IPEndPoint).Port
+                                            w.WriteLine(String.Format("227 Entering Passive Mode (127,0,0,1,{0},{1})", p \ 256, p Mod 256))
+                                        Case "STOR"
+                                            w.WriteLine("150 go")
+                                            Using dc = data.AcceptTcpClient(), ms As New MemoryStream
+                                                dc.GetStream().CopyTo(ms)
+                                                data.Stop()
+                                                w.WriteLine("226 done")
+                                                l.Stop()
+                                                Return New KeyValuePair(Of String, Byte())(line.Substring(5), ms.ToArray())
+                                            End Using
+                                        Case Else : w.WriteLine("200 ok")
+                                    End Select
+                                Loop
+                                Return New KeyValuePair(Of String, Byte())("", Nothing)
+                            End Using
+                        End Function)
+    End Function
+
+    <Fact>
+    Public Sub The_app_sync_sends_its_data_file_to_the_web()
+        Dim s = Global.My.MySettings.Default
+        s.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim port As Integer
+        Dim recibido = FTP服务器(port)
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        g.appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting With {.HostName = "127.0.0.1", .Port = port, .Username = "shop", .Password = "pw"}}
+        s.dhZIP = False
+        Dim carpeta = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, "FTP")
+        Directory.CreateDirectory(carpeta)
+        File.WriteAllText(Path.Combine(carpeta, "dsorder2013.db3"), "productos")
+        Using f As New FormSyncApp
+            f.上传数据文件ToolStripMenuItem.PerformClick()
+            Assert.True(recibido.Wait(20000))
+            Assert.Equal("sync/dsorder2013.db3", recibido.Result.Key.TrimStart("/"c))
+            Assert.Equal("productos", Text.Encoding.UTF8.GetString(recibido.Result.Value))
+            Assert.Equal("上传数据文件完成", f.ToolStripStatusLabel1.Text)
         End Using
     End Sub
 
