@@ -123,4 +123,34 @@ Public Class ConfigSyncTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
+        Global.My.MySettings.Default.DateFormat = 0
+        Using f As New FormConfigOld
+            f.Show()
+            f.ComboBoxDate.SelectedIndex = 2
+            f.TaxTypeComboBox.SelectedIndex = 1
+            Assert.Equal(2, Global.My.MySettings.Default.DateFormat)
+            Assert.Equal(1, Global.My.MySettings.Default.DefaultTaxType)
+            f.ButtonCancel.PerformClick()
+        End Using
+        Assert.Equal(0, Global.My.MySettings.Default.DateFormat)
+    End Sub
+
+    <Fact>
+    Public Sub The_old_settings_dialog_clears_the_sales_between_the_dates_only()
+        MsSQL.SQL_quiry1("DELETE FROM Orders")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, OrderDate) VALUES (1, '2020-03-10')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, OrderDate) VALUES (1, '2021-06-01')")
+        Using f As New FormConfigOld
+            f.Show()
+            f.RadioButtonCusTim.Checked = True
+            f.DateTimePickerStart.Value = New Date(2020, 1, 1)
+            f.DateTimePickerEnd.Value = New Date(2020, 12, 31)
+            f.清除数据(True, False, False, False, False)
+        End Using
+        Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders", True))
+        Assert.Equal("2021", MsSQL.SQL_quiry1("SELECT YEAR(OrderDate) FROM Orders", True))
+    End Sub
+
 End Class
