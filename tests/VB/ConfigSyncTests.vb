@@ -153,4 +153,17 @@ Public Class ConfigSyncTests
         Assert.Equal("2021", MsSQL.SQL_quiry1("SELECT YEAR(OrderDate) FROM Orders", True))
     End Sub
 
+    <Fact>
+    Public Sub The_settings_screen_keeps_the_date_format_and_shows_today_in_it()
+        Using f As New FormConfig
+            ' FormConfig's designer is not in the first commit: the two controls are given here.
+            f.B0012_DateShowFormatEfec_Label = New Label
+            f.B0011_DateShowFormat_ComboBox = New ComboBox
+            f.B0011_DateShowFormat_ComboBox.Items.AddRange({"d/M/yyyy  H:mm", "short", "long"})
+            f.B0011_DateShowFormat_ComboBox.SelectedIndex = 1
+            Assert.Equal(1, Global.My.MySettings.Default.DateFormat)
+            Assert.Equal(Now.ToShortDateString(), f.B0012_DateShowFormatEfec_Label.Text)
+        End Using
+    End Sub
+
 End Class
