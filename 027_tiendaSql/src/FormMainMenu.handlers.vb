@@ -217,5 +217,41 @@ Partial Public Class FormMainMenu
         FormPreBarcodeLog.Show()
     End Sub
 
+    ''' <summary>The registration info opens the settings on their registration page.</summary>
+    Private Sub Label_RegInfo_Click(sender As Object, e As EventArgs) Handles Label_RegInfo.Click
+        Dim f As New FormConfigOld
+        f.TabControl1.SelectedTab = f.TabPageREG
+        f.Show()
+    End Sub
+
+    ''' <summary>Beside 发送数据 (FormSyncApp): the older picture and data screen of the same app.</summary>
+    Private Sub TSMenuItem_MM_Config_高级_管理_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_高级_管理.Click
+        FormProductPhotoImp.Show()
+    End Sub
+
+    ''' <summary>The program's downloads (the address 升级Dev opens).</summary>
+    Private Sub TSMenuItem_MM_Help_下载_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_下载.Click
+        Try
+            Process.Start(CStr(TSMenuItem_MM_Help_升级Dev.Tag))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_组装单_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_组装单.Click
+        FormDensenPC.Show()
+    End Sub
+
+    ''' <summary>Remote help is the online support tool of the add-on programs.</summary>
+    Private Sub TSMenuItem_MM_Help_远程协助_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_远程协助.Click
+        在线客服ToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>The closing timers end the main window once started (nothing starts them now).</summary>
+    Private Sub Timer_close_Tick(sender As Object, e As EventArgs) Handles Timer_close.Tick, TimerAutoClose.Tick
+        CType(sender, Timer).Stop()
+        Close()
+    End Sub
+
 End Class
 End Namespace

@@ -166,4 +166,15 @@ Public Class ConfigSyncTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub The_main_menu_opens_the_assembly_order_from_its_help_menu()
+        Global.My.MySettings.Default.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Using m As New FormMainMenu
+            m.TSMenuItem_MM_Help_组装单.PerformClick()
+            Assert.True(Global.My.MyProject.Forms.FormDensenPC.Visible)
+            Global.My.MyProject.Forms.FormDensenPC.Close()
+        End Using
+    End Sub
+
 End Class
