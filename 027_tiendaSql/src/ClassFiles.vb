@@ -61,6 +61,33 @@ Public NotInheritable Class ClassFiles
         Return ExcelDataSource(fileName, sheets, 显示错误)
     End Function
 
+    ''' <summary>
+    ''' A text file of rows (an Amazon report: tab-separated, or split by 分隔符 when one is given), the
+    ''' first row giving the column names, as the file read (Session_tbOrderBatch) and the grid's rows;
+    ''' the box shows the file's folder. Gives the table; Nothing when it cannot be read.
+    ''' </summary>
+    Public Shared Function loadTxt2DGV(fileName As String, dgv As DataGridView, textBox As TextBox, 分隔符 As String) As DataTable
+        Session_lastErrMsg = ""
+        Try
+            Dim sep = If(String.IsNullOrEmpty(分隔符), ControlChars.Tab, 分隔符(0))
+            Dim lines = IO.File.ReadAllLines(fileName).Where(Function(l) l.Length > 0).ToList()
+            Dim table As New DataTable(IO.Path.GetFileNameWithoutExtension(fileName))
+            For Each name In lines(0).Split(sep)
+                table.Columns.Add(If(name = "" OrElse table.Columns.Contains(name), "Column" & table.Columns.Count, name))
+            Next
+            For Each line In lines.Skip(1)
+                table.Rows.Add(line.Split(sep).Take(table.Columns.Count).Cast(Of Object).ToArray())
+            Next
+            Session_tbOrderBatch = New DataSet
+            Session_tbOrderBatch.Tables.Add(table)
+            dgv.DataSource = table
+            textBox.Text = IO.Path.GetDirectoryName(fileName)
+            Return table
+        Catch ex As Exception
+            Return 错误(ex, False)
+        End Try
+    End Function
+
     Private Shared Function 错误(ex As Exception, 显示错误 As Boolean) As Object
         Session_lastErrMsg = ex.Message
         If 显示错误 Then MsgBox(ex.Message)
