@@ -73,5 +73,35 @@ Partial Module ModuleMain
         End Try
     End Function
 
+    ''' <summary>
+    ''' Sets each property of 新值 in a row's fjson (as Fjsonadd does for one key): the row's fjson is
+    ''' read with 查询, the properties are set, and 更新 writes it back with the JSON in the place of its
+    ''' N'fjsonnew'; on the database of 连接字符串 (the program's own when Nothing).
+    ''' </summary>
+    Friend Sub FjsonaddII(新值 As Newtonsoft.Json.Linq.JObject, 查询 As String, 更新 As String, 连接字符串 As String)
+        Try
+            Using con As New SqlConnection(If(String.IsNullOrEmpty(连接字符串), ConPublic.ConnectionString, 连接字符串))
+                con.Open()
+                Dim 原 As String
+                Using cmd As New SqlCommand(查询, con)
+                    原 = Convert.ToString(cmd.ExecuteScalar())
+                End Using
+                Dim j As Newtonsoft.Json.Linq.JObject
+                Try
+                    j = If(String.IsNullOrWhiteSpace(原), New Newtonsoft.Json.Linq.JObject(), Newtonsoft.Json.Linq.JObject.Parse(原))
+                Catch ex As Exception
+                    j = New Newtonsoft.Json.Linq.JObject()
+                End Try
+                j.Merge(新值)
+                Using cmd As New SqlCommand(更新.Replace("N'fjsonnew'", "@fjsonnew"), con)
+                    cmd.Parameters.AddWithValue("@fjsonnew", j.ToString(Newtonsoft.Json.Formatting.None))
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        Catch ex As Exception
+            Config_log(DsDebug("") & vbCrLf & ex.Message, True, 0)
+        End Try
+    End Sub
+
 End Module
 End Namespace

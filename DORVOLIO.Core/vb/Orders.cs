@@ -31,5 +31,13 @@ namespace DORVOLIO.vb
                 Debug.WriteLine($"Set_log_sale_local {OrderID} {ex.Message}");
             }
         }
+
+        /// <summary>
+        /// A line of an imported order, in the older form of OrdersOld.SaveDetailsII that FormCus01Main calls
+        /// (FormCusU8Main, its newer version, calls OrdersOld's with the five last arguments empty).
+        /// </summary>
+        public static void SaveDetailsII(string orderID, string code, int quantity, double a4, double a5, double a6, bool b7,
+            string unitPrice, string s9, string discount, string s11, string s12, string s13, bool b14) =>
+            OrdersOld.SaveDetailsII(orderID, code, quantity, a4, a5, a6, b7, unitPrice, s9, discount, s11, s12, s13, b14, false, false, "", "", "");
     }
 }
