@@ -36,11 +36,11 @@ Public Class FormSignalRClient
         公共.appSetting.ChatUserName = If(公共.appSetting.ChatUserName, Guid.NewGuid().ToString())
         公共.appSetting.GroupName = If(公共.appSetting.GroupName, "testdemo")
         signalRService = App.serviceProvider.GetRequiredService(Of SignalRService)
-        绑定设置项(Me, NameOf(Me.signalRService.NewMessage), propertyName绑定.propertyName绑定_all, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
-        绑定设置项(TextBoxSentMessage, NameOf(signalRService.UserMessage), propertyName绑定.propertyName绑定_all, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
-        绑定设置项(TextBoxUserName, NameOf(AppSetting.ChatUserName), propertyName绑定.propertyName绑定_all, signalRService.公共.appSetting, DataSourceUpdateMode.OnPropertyChanged, False)
-        绑定设置项(TextBoxGroupName, NameOf(AppSetting.GroupName), propertyName绑定.propertyName绑定_all, signalRService.公共.appSetting, DataSourceUpdateMode.OnPropertyChanged, False)
-        绑定设置项(DataGridView1, NameOf(SignalRService.MessagesListBL), propertyName绑定.propertyName绑定_DataSource, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
+        绑定设置项(Me, NameOf(Me.signalRService.NewMessage), propertyName绑定.Text, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
+        绑定设置项(TextBoxSentMessage, NameOf(signalRService.UserMessage), propertyName绑定.Text, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
+        绑定设置项(TextBoxUserName, NameOf(AppSetting.ChatUserName), propertyName绑定.Text, signalRService.公共.appSetting, DataSourceUpdateMode.OnPropertyChanged, False)
+        绑定设置项(TextBoxGroupName, NameOf(AppSetting.GroupName), propertyName绑定.Text, signalRService.公共.appSetting, DataSourceUpdateMode.OnPropertyChanged, False)
+        绑定设置项(DataGridView1, NameOf(SignalRService.MessagesListBL), propertyName绑定.DataSource, signalRService, DataSourceUpdateMode.OnPropertyChanged, False)
         PictureBox1.DataBindings.Add(New Binding(NameOf(PictureBox1.Image), signalRService, NameOf(signalRService.Bmp), True))
 
         Me.DataGridView1.MethodTransGridViewTitle(Nothing, New String() {"user", "message|400"}, Nothing, Nothing, 2, DataGridViewColumnSortMode.Automatic, Nothing, Nothing, "", DataGridViewAutoSizeColumnsMode.Fill, Nothing, 1, Nothing, Nothing, 0, False, Nothing, DataGridViewSelectionMode.FullRowSelect, True, False)
@@ -87,13 +87,13 @@ Public Class FormSignalRClient
     End Sub
 
     ''' <summary>
-    ''' This is the WPF dialog: ShowDialog returns a nullable Boolean, and cancelling or closing
-    ''' yields Nothing.
+    ''' The file chosen to send (the WinForms dialog: under Mono there is no WPF); Nothing when
+    ''' the dialog is cancelled.
     ''' </summary>
     Private Function openFileDialog() As String
-        Dim dlg = New Microsoft.Win32.OpenFileDialog()
+        Dim dlg = New OpenFileDialog()
         dlg.Filter = "All files (*.*)|*.*"
-        If dlg.ShowDialog() = True Then
+        If dlg.ShowDialog() = DialogResult.OK Then
             Return dlg.FileName
         End If
         Return Nothing
