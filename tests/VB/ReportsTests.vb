@@ -1,5 +1,6 @@
 Imports System.IO
 Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027's reports (FormAdvReport, FormEmployeeComisions3ed …), on the program's schema (Data/jalvitia.sql)
@@ -73,5 +74,31 @@ Public Class ReportsTests
             Assert.Equal(20D, Convert.ToDecimal(单据(1).Cells("NeedPay").Value))
             Assert.Equal(5D, Convert.ToDecimal(report.dgvOneEmployeeCommissionTotal.Rows(0).Cells("ECTotal").Value))
         End Using
+    End Sub
+    <Fact>
+    Public Sub The_Sage_import_makes_a_purchase_of_the_files_lines()
+        Dim dir = Path.Combine(Path.GetTempPath(), "sage027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        ' Column 0 the code, 6 the quantity, 11 the line's total.
+        File.WriteAllLines(Path.Combine(dir, "compra.csv"), {"code,b,c,d,e,f,qty,h,i,j,k,total", "A1,,,,,,8,,,,,24", "B2,,,,,,10,,,,,5"})
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.cus01Dir
+        Try
+            s.cus01Dir = dir
+            tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+            Using import = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSageMain)()
+                import.isSilent = True
+                import.Show()
+                import.全自动导入ToolStripMenuItem.PerformClick()
+            End Using
+        Finally
+            s.cus01Dir = before
+        End Try
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Purchase", True)
+        Assert.Equal("服务中", MsSQL.SQL_quiry1("SELECT Status FROM Purchase WHERE OrderID = " & id, True))
+        Assert.Equal(3D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT UnitPrice FROM [Purchase Details] WHERE UserCode = N'A1' AND OrderID = " & id, True)))
+        Assert.Equal(0.5D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT UnitPrice FROM [Purchase Details] WHERE UserCode = N'B2' AND OrderID = " & id, True)))
+        ' A file imported whole goes to DONE.
+        Assert.True(File.Exists(Path.Combine(dir, "DONE", "compra.csv")))
     End Sub
 End Class
