@@ -101,4 +101,16 @@ Public Class ReportsTests
         ' A file imported whole goes to DONE.
         Assert.True(File.Exists(Path.Combine(dir, "DONE", "compra.csv")))
     End Sub
+    <Fact>
+    Public Sub The_main_menus_advanced_report_opens_the_advanced_report()
+        Assert.True(FormLogin.登录("admin", ""))
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.Rights()
+        menu.btnFormReportAdvance.PerformClick()
+        Dim report = Application.OpenForms.OfType(Of FormAdvReport)().FirstOrDefault()
+        Assert.NotNull(report)
+        report.Close()
+        menu.Close()
+    End Sub
 End Class
