@@ -35,4 +35,22 @@ Public Class SalesTests
         Assert.Contains(ModuleMain.FormatNumber_SaleDiamelBits(18.9D), 小票)
         Assert.Contains(ModuleMain.FormatNumber_SaleDiamelBits(1.91D), 小票)
     End Sub
+
+    <Fact>
+    Public Sub The_two_discounts_on_top_come_off_the_sale_and_go_to_it_on_OK()
+        Dim 销售 As New 销售
+        Dim 合计 As New 单据合计处理(New 销售Optons With {.销售 = 销售, .静态 = 销售静态变量.Create()})
+        Dim d As New DORVOLIO.Models.Entity.OrderDiscount With {.Total = 200, .SubTotal = 180}
+        Using f As New FormOrderDiscountPlus
+            f.初始化(合计, d)
+            f.Show()
+            f.InputNumber折上折I.numericUpDown1.Value = 10
+            f.InputNumber折上折II.numericUpDown1.Value = 5
+            ' 180 less 10% is 162, less 5% is 153.90: 46.10 off the 200 of the lines.
+            Assert.Equal(153.9D, d.SubTotalII)
+            Assert.Equal(46.1D, d.DiscountValueFinal)
+            f.OK_Button.PerformClick()
+        End Using
+        Assert.Same(d, 销售._orders.OrderDiscounts)
+    End Sub
 End Class

@@ -15,10 +15,18 @@ namespace DORVOLIO.Models.Entity
         public event PropertyChangedEventHandler PropertyChanged;
 
         [JsonProperty] public int? OrderID { get; set; }
-        [JsonProperty] public decimal Total { get; set; }
-        [JsonProperty] public decimal SubTotal { get; set; }
-        [JsonProperty] public decimal DiscountI { get; set; }
-        [JsonProperty] public decimal DiscountII { get; set; }
+        decimal total, subTotal, discountI, discountII;
+        [JsonProperty] public decimal Total { get => total; set { total = value; Changed(); } }
+        [JsonProperty] public decimal SubTotal { get => subTotal; set { subTotal = value; Changed(); } }
+        [JsonProperty] public decimal DiscountI { get => discountI; set { discountI = value; Changed(); } }
+        [JsonProperty] public decimal DiscountII { get => discountII; set { discountII = value; Changed(); } }
+
+        /// <summary>Every amount follows from these four, so a change tells each of them.</summary>
+        void Changed()
+        {
+            foreach (var p in typeof(OrderDiscount).GetProperties())
+                PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(p.Name));
+        }
 
         /// <summary>The lines' own discount as a share of Total (per cent), worked back from the amounts.</summary>
         [Column(IsIgnore = true)] public decimal Discount => Total == 0 ? 0 : decimal.Round(DiscountValue * 100 / Total, 2);
