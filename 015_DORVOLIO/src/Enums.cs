@@ -919,6 +919,9 @@ namespace DORVOLIO
             KEY2_CANCEL = 按钮2_Cancel,
             KEY3 = 按钮3,
             KEY4 = 按钮4,
+            // The sale screen's names for the first two buttons.
+            OK = 按钮1_OK,
+            Cancel = 按钮2_Cancel,
         }
         public enum 对齐
         {

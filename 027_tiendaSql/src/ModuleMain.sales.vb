@@ -37,6 +37,16 @@ Partial Module ModuleMain
         End Get
     End Property
 
+    ''' <summary>How many stock lines 网站APP相关 gathers before it writes them in one go.</summary>
+    Friend Const StepSaveDates As Integer = 100
+
+    ''' <summary>The logged-in user as the logs name him ([EmployeeID]Username, 当前用户.UidPublic).</summary>
+    Friend ReadOnly Property UidPublic As String
+        Get
+            Return 当前用户.UidPublic
+        End Get
+    End Property
+
     ''' <summary>A line of the sales log (POSLogService.sale): the sale, what happened, the amount.</summary>
     Friend Sub Set_log(OrderID As Object, 内容 As String, 金额 As Decimal)
         App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)().sale(OrderID, 内容, 金额)

@@ -597,8 +597,8 @@ FROM      [Order Details] WHERE  OrderID = {0}", OrderID), False, False)
         ' stays 42.
         If debug.IndexOf(":") > 0 Then
             Dim eps As String() = debug.Split(":")
-            If (eps.Length > 2) AndAlso (eps.Item(2) IsNot Nothing) Then
-                charcount = eps.Item(2)
+            If (eps.Length > 2) AndAlso (eps(2) IsNot Nothing) Then
+                charcount = eps(2)
             Else
                 charcount = "42"
             End If

@@ -31,5 +31,13 @@ namespace DORVOLIO.vb
                 Debug.WriteLine($"Set_log_sale_local {OrderID} {ex.Message}");
             }
         }
+
+        /// <summary>
+        /// Adds a line to the order as the test sale (客制化功能) calls it: the product whose bar code or user code is
+        /// code, quantity of it at its own price (OrdersOld.SaveDetailsII).
+        /// </summary>
+        public static void SaveDetailsII(string orderID, string code, int quantity, double a4, double a5, double a6, bool b7,
+            string unitPrice, string s9, string discount, string s11, string s12, string s13, bool b14) =>
+            OrdersOld.SaveDetailsII(orderID, code, quantity, a4, a5, a6, b7, unitPrice, s9, discount, s11, s12, s13, b14, false, false, "", "", "");
     }
 }

@@ -119,8 +119,9 @@ namespace DORVOLIO.Models.Dto
         public int? OrderType { get; set; }
         [JsonProperty]
         public string SalesMan { get; set; }
-        [JsonProperty]
-        public string fjson { get; set; }
+        /// <summary>The order's extra data (reference UKEY, step STEP …), kept as JSON in the column.</summary>
+        [JsonProperty, JsonMap]
+        public DORVOLIO.Models.OrdersfJson fjson { get; set; }
         [JsonProperty]
         public decimal? ED { get; set; }
         [JsonProperty]
