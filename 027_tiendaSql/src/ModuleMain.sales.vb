@@ -37,6 +37,19 @@ Partial Module ModuleMain
         End Get
     End Property
 
+    ''' <summary>
+    ''' With a weighed product's own price (priceFruta) the sale keeps the tier price when this is
+    ''' set; off unless set.
+    ''' </summary>
+    Friend PublicProductFrutaKouCantidad As Boolean = False
+
+    ''' <summary>True while the product window (FormProduct) is open.</summary>
+    Friend ReadOnly Property Form_FormProduct As Boolean
+        Get
+            Return Application.OpenForms.OfType(Of FormProduct)().Any()
+        End Get
+    End Property
+
     ''' <summary>How many stock lines 网站APP相关 gathers before it writes them in one go.</summary>
     Friend Const StepSaveDates As Integer = 100
 

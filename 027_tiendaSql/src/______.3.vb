@@ -3,6 +3,7 @@ Imports DORVOLIO.Models
 Imports DORVOLIO.Models.Dto
 Imports DORVOLIO.Services
 Imports DORVOLIO.vb
+Imports DORVOLIO.vb.AuthoritysOld
 Imports DORVOLIO.win.Util
 Imports Microsoft.Extensions.DependencyInjection
 

@@ -37,7 +37,7 @@ Partial Public Class 单据输入处理
     Shared Sub ThreadProc(ByVal stateInfo As [Object])
 
 
-        Console.WriteLine("Hello from the thread pool.")
+        System.Console.WriteLine("Hello from the thread pool.")
     End Sub
 
     Friend Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean

@@ -23,3 +23,13 @@ namespace DORVOLIO.Models.Dto
         public OrderDiscount OrderDiscounts { get; set; }
     }
 }
+
+namespace DORVOLIO.Models.Entity
+{
+    /// <summary>A purchase line's purchase (its status), as the sale sums the product's paid purchases.</summary>
+    public partial class PurchaseDetails
+    {
+        [Navigate(nameof(OrderID), TempPrimary = nameof(Entity.Purchase.OrderID))]
+        public Purchase Purchase { get; set; }
+    }
+}
