@@ -17,10 +17,6 @@ namespace DORVOLIO.Models.Dto
 
         [Navigate(nameof(OrderID), TempPrimary = nameof(InvoiceSerial.OrderID))]
         public InvoiceSerial FacturaSeriels { get; set; }
-
-        /// <summary>The sale's two discounts on top (FormOrderDiscountPlus).</summary>
-        [Navigate(nameof(OrderID), TempPrimary = nameof(OrderDiscount.OrderID))]
-        public OrderDiscount OrderDiscounts { get; set; }
     }
 }
 
