@@ -88,8 +88,8 @@ Partial Public Class 单据输入处理
                     CInt(DORVOLIO.vb.MsSQL.GetSettings2("ParkingRate_F_NumericTicketNO", 2, "6")) Then
                     ' Convert.ToDecimal below needs a numeric total, so a non-numeric label is
                     ' reset to a formatted zero first.
-                    If Not IsNumeric(FormOrders.合计Label) Then FormOrders.合计Label = FormatNumber_SaleDiamelBits(0D)
-                    ClassParking.CheckParkingPay(sql_txt, Convert.ToDecimal(FormOrders.合计Label), Now())
+                    If Not IsNumeric(FormOrders.合计Label.Text) Then FormOrders.合计Label.Text = FormatNumber_SaleDiamelBits(0D)
+                    ClassParking.CheckParkingPay(sql_txt, Convert.ToDecimal(FormOrders.合计Label.Text), Now())
                     ' The code becomes "parking" only if the clerk confirms. Otherwise the ticket
                     ' text is looked up as an ordinary code.
                     If MsgBoxDS("停车票自动识别？  " & vbCrLf & "条码：" & sql_txt & vbCrLf & vbCrLf & ClassParking.ParkingInfo, "停车票自动识别", "使用停车票自动识别系统吗？  " & vbCrLf & "条码：" & sql_txt & vbCrLf & vbCrLf & ClassParking.ParkingInfoES, "停车票自动识别", False, "", "", "", "", 600, "", "确定", "取消", "", "", "OK", "Cancelar", "", "", "OK", "Cancel", "", False, "") = MsgBoxResult.Ok Then
