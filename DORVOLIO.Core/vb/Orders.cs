@@ -34,7 +34,7 @@ namespace DORVOLIO.vb
 
         /// <summary>
         /// A line of an imported order, in the older form of OrdersOld.SaveDetailsII that FormCus01Main calls
-        /// (FormCusU8Main, its newer version, calls OrdersOld's with the five last arguments empty).
+        /// (FormCusU8Main, its newer version, calls OrdersOld's with the five last arguments empty); the test sale (客制化功能) calls it too.
         /// </summary>
         public static void SaveDetailsII(string orderID, string code, int quantity, double a4, double a5, double a6, bool b7,
             string unitPrice, string s9, string discount, string s11, string s12, string s13, bool b14) =>

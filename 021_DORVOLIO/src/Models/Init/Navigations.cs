@@ -17,9 +17,15 @@ namespace DORVOLIO.Models.Dto
 
         [Navigate(nameof(OrderID), TempPrimary = nameof(InvoiceSerial.OrderID))]
         public InvoiceSerial FacturaSeriels { get; set; }
+    }
+}
 
-        /// <summary>The sale's two discounts on top (FormOrderDiscountPlus).</summary>
-        [Navigate(nameof(OrderID), TempPrimary = nameof(OrderDiscount.OrderID))]
-        public OrderDiscount OrderDiscounts { get; set; }
+namespace DORVOLIO.Models.Entity
+{
+    /// <summary>A purchase line's purchase (its status), as the sale sums the product's paid purchases.</summary>
+    public partial class PurchaseDetails
+    {
+        [Navigate(nameof(OrderID), TempPrimary = nameof(Entity.Purchase.OrderID))]
+        public Purchase Purchase { get; set; }
     }
 }
