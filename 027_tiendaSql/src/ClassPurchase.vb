@@ -46,7 +46,7 @@ Friend Class ClassPurchase
     ''' takes them off.
     ''' </summary>
     Friend Shared Sub Purchase_Stock_CalcNew(OrderID As Integer, 模式 As String)
-        Using con As New SqlConnection(ConPublic.ConnectionString), cmd As New SqlCommand("UPDATE p SET p.UnitsInStock = ISNULL(p.UnitsInStock, 0) + @Sign * t.Q FROM Products p INNER JOIN (SELECT ProductID, SUM(Quantity) AS Q FROM [Purchase Details] WHERE OrderID = @OrderID GROUP BY ProductID) t ON p.ProductID = t.ProductID", con)
+        Using con As New SqlConnection(ConPublic.ConnectionString), cmd As New SqlCommand("UPDATE Products SET UnitsInStock = ISNULL(UnitsInStock, 0) + @Sign * (SELECT SUM(Quantity) FROM [Purchase Details] WHERE OrderID = @OrderID AND ProductID = Products.ProductID) WHERE ProductID IN (SELECT ProductID FROM [Purchase Details] WHERE OrderID = @OrderID)", con)
             cmd.Parameters.AddWithValue("@Sign", If(模式 = "ADDDev", -1, 1))
             cmd.Parameters.AddWithValue("@OrderID", OrderID)
             con.Open()

@@ -11,6 +11,10 @@ Partial Public Class FormPurchase
 
     Public Sub New()
         InitializeComponent()
+        ' Only the purchase and its lines are loaded: the lines' products are not in this form's data set.
+        JalvitiaDataSet.EnforceConstraints = False
+        ' A new purchase is made and numbered by its handler (BindingNavigatorAddNewItem_Click), not as an empty row of the navigator.
+        OrdersBindingNavigator.AddNewItem = Nothing
         _公共 = App.serviceProvider.GetService(Of GlobalValue)()
         _state = App.serviceProvider.GetService(Of SessionState)()
         _logger = App.serviceProvider.GetService(Of ILogger(Of FormPurchase))()

@@ -278,10 +278,12 @@ Partial Public Class FormPurchase
         ProductsLiteTableAdapter.FillForOrders(JalvitiaDataSet.ProductsLite, code, code)
         If JalvitiaDataSet.ProductsLite.Rows.Count = 0 Then Return False
         Dim p As DataRow = JalvitiaDataSet.ProductsLite.Rows(0)
-        Dim line = TryCast(row.DataBoundItem, DataRowView)
-        If line Is Nothing Then
-            Purchase_DetailsBindingSource.AddNew()
-            line = CType(Purchase_DetailsBindingSource.Current, DataRowView)
+        Dim view = If(row Is Nothing, Nothing, TryCast(row.DataBoundItem, DataRowView))
+        Dim line As DataRow = If(view Is Nothing, Nothing, view.Row)
+        Dim nueva = line Is Nothing
+        If nueva Then
+            line = JalvitiaDataSet.Purchase_Details.NewRow()
+            line("OrderID") = 当前单据("OrderID")
         End If
         line("ProductID") = p("ProductID")
         line("UserCode") = p("UserCode")
@@ -299,7 +301,7 @@ Partial Public Class FormPurchase
         line("QuantityPerUnit2nd") = If(IsDBNull(p("QuantityPerUnit2nd")), 1, p("QuantityPerUnit2nd"))
         If IsDBNull(line("Quantity")) OrElse CDbl(line("Quantity")) = 0 Then line("Quantity") = quantity
         If IsDBNull(line("Discount")) Then line("Discount") = 0
-        line.EndEdit()
+        If nueva Then JalvitiaDataSet.Purchase_Details.Rows.Add(line)
         显示分店2库存($"{p("UserCode")}", $"{p("BarCode")}")
         Return True
     End Function
@@ -460,7 +462,7 @@ Partial Public Class FormPurchase
     Private Sub 刷新编号ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 刷新编号ToolStripMenuItem.Click
         If 当前单据 Is Nothing OrElse 已结账 Then Return
         SavePucharseDetails("")
-        MsSQL.GetDataSet("UPDATE d SET d.UserCode = p.UserCode, d.BarCode = p.BarCode, d.ProductName = p.ProductName FROM [Purchase Details] d INNER JOIN Products p ON d.ProductID = p.ProductID WHERE d.OrderID = @o", "", {New SqlParameter("@o", CInt(当前单据("OrderID")))})
+        MsSQL.GetDataSet("UPDATE [Purchase Details] SET UserCode = (SELECT UserCode FROM Products WHERE ProductID = [Purchase Details].ProductID), BarCode = (SELECT BarCode FROM Products WHERE ProductID = [Purchase Details].ProductID), ProductName = (SELECT ProductName FROM Products WHERE ProductID = [Purchase Details].ProductID) WHERE OrderID = @o AND ProductID IN (SELECT ProductID FROM Products)", "", {New SqlParameter("@o", CInt(当前单据("OrderID")))})
         刷新ToolStripMenuItem.PerformClick()
     End Sub
 
