@@ -133,6 +133,9 @@ public sealed partial class TSqlEngine
                 { cur.Add(x); r.Add(cur); cur = new List<Tok>(); continue; }
             }
             if (depth == 0 && block == 0 && (x.Text == ";" || u == "GO")) { r.Add(cur); cur = new List<Tok>(); continue; }
+            // a statement that follows INSERT ... VALUES (...) without a ';' (e.g. SELECT SCOPE_IDENTITY()) starts anew
+            if (depth == 0 && block == 0 && u == "SELECT" && Trim(cur) is { Count: > 0 } s0 && s0[0].Up == "INSERT" && cur.Any(c => c.Kind == K.Word && c.Up == "VALUES"))
+            { r.Add(cur); cur = new List<Tok>(); }
             cur.Add(x);
         }
         r.Add(cur);

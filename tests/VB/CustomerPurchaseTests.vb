@@ -1,4 +1,5 @@
 Imports System.IO
+Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
@@ -57,5 +58,51 @@ Public Class CustomerPurchaseTests
             f.ToolStripButtonToPay.PerformClick()
             Assert.Equal(7.0, 库存("P1"), 3)
         End Using
+    End Sub
+    ''' <summary>
+    ''' The program's store (FreeSql) on the same database, as the start opens it, with the columns the
+    ''' Connector's upgrade gives the order and payment tables.
+    ''' </summary>
+    Private Sub 打开数据()
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "custpur027"
+        state.connectionString = _cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
+        For Each ddl In {"ALTER TABLE Orders ADD DocType int NULL, DocID int NULL, EInvoiceUUID nvarchar(100) NULL, EInvoiceNumber nvarchar(100) NULL, NeedPay money NULL",
+                         "ALTER TABLE CustomerPay ADD Cash money NULL, VISA money NULL, PayOthers money NULL, Bank money NULL, EmployeeID int NULL, UserID nvarchar(50) NULL, fjson nvarchar(max) NULL",
+                         "ALTER TABLE Customers ADD Account_Status money NULL, app bit NOT NULL DEFAULT 0, username nvarchar(50) NULL, pw nvarchar(50) NULL",
+                         "ALTER TABLE Employees ADD IsDefault bit NOT NULL DEFAULT 0"}
+            MsSQL.SQL_quiry1(ddl)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_payment_pays_the_oldest_debts_and_lowers_what_is_owed()
+        打开数据()
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Prepaid) VALUES (N'Cliente Pago', 0)")
+        Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'Cliente Pago'", True)
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'服务中', 30, 0, 0, 0, 0, 0, '2024-01-02')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'服务中', 50, 10, 0, 0, 0, 0, '2024-02-03')")
+        Using f As New FormCustomerPay
+            f.Show()
+            f.CustomerIDComboBox.SelectedValue = CInt(cid)
+            Assert.Equal(70D, CDec(f.LabelTotalNoPay.Text))
+            f.ComboBoxPayMode.SelectedIndex = 0
+            f.ReceivdTextBox.Text = "45"
+            ' The payment asks whether to print its slip: No.
+            Dim 不打印 As New Timer With {.Interval = 100}
+            AddHandler 不打印.Tick, Sub()
+                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f AndAlso x.Modal).ToList()
+                                         box.DialogResult = DialogResult.No
+                                     Next
+                                 End Sub
+            不打印.Start()
+            f.付款操作()
+            不打印.Dispose()
+            Assert.Equal(25D, CDec(f.LabelTotalNoPay.Text))
+        End Using
+        Assert.Equal("30.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM Orders WHERE CustomerID = " & cid & " AND SubTotal = 30", True))
+        Assert.Equal("25.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM Orders WHERE CustomerID = " & cid & " AND SubTotal = 50", True))
+        Assert.Equal("45.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM CustomerPay WHERE CustomerID = " & cid, True))
     End Sub
 End Class
