@@ -1,5 +1,9 @@
 Imports System.IO
 Imports System.Data.SqlClient
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading.Tasks
+Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
@@ -53,6 +57,123 @@ Public Class ConfigSyncTests
                 End While
             End Using
             Assert.Equal({"S1=Sandía", "S2=Melón"}, rows.ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' An FTP server on this machine that takes one file (STOR, passive mode): gives its port and
+    ''' the task that yields the path and the bytes it received.
+    ''' </summary>
+    Private Shared Function FTP服务器(ByRef port As Integer) As Task(Of KeyValuePair(Of String, Byte()))
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        port = CType(l.LocalEndpoint, IPEndPoint).Port
+        Return Task.Run(Function()
+                            Using c = l.AcceptTcpClient(), s = c.GetStream(), r As New StreamReader(s), w As New StreamWriter(s) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                Dim data As TcpListener = Nothing
+                                w.WriteLine("220 ok")
+                                Do
+                                    Dim line = r.ReadLine()
+                                    If line Is Nothing Then Exit Do
+                                    Select Case line.Split(" "c)(0).ToUpperInvariant()
+                                        Case "USER" : w.WriteLine("331 pw")
+                                        Case "PASS" : w.WriteLine("230 in")
+                                        Case "PWD" : w.WriteLine("257 ""/""")
+                                        Case "PASV"
+                                            data = New TcpListener(IPAddress.Loopback, 0)
+                                            data.Start()
+                                            Dim p = CType(data.LocalEndpoint, IPEndPoint).Port
+                                            w.WriteLine(String.Format("227 Entering Passive Mode (127,0,0,1,{0},{1})", p \ 256, p Mod 256))
+                                        Case "STOR"
+                                            w.WriteLine("150 go")
+                                            Using dc = data.AcceptTcpClient(), ms As New MemoryStream
+                                                dc.GetStream().CopyTo(ms)
+                                                data.Stop()
+                                                w.WriteLine("226 done")
+                                                l.Stop()
+                                                Return New KeyValuePair(Of String, Byte())(line.Substring(5), ms.ToArray())
+                                            End Using
+                                        Case Else : w.WriteLine("200 ok")
+                                    End Select
+                                Loop
+                                Return New KeyValuePair(Of String, Byte())("", Nothing)
+                            End Using
+                        End Function)
+    End Function
+
+    <Fact>
+    Public Sub The_app_sync_sends_its_data_file_to_the_web()
+        Dim s = Global.My.MySettings.Default
+        s.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim port As Integer
+        Dim recibido = FTP服务器(port)
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        g.appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting With {.HostName = "127.0.0.1", .Port = port, .Username = "shop", .Password = "pw"}}
+        s.dhZIP = False
+        Dim carpeta = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, "FTP")
+        Directory.CreateDirectory(carpeta)
+        File.WriteAllText(Path.Combine(carpeta, "dsorder2013.db3"), "productos")
+        Using f As New FormSyncApp
+            f.上传数据文件ToolStripMenuItem.PerformClick()
+            Assert.True(recibido.Wait(20000))
+            Assert.Equal("sync/dsorder2013.db3", recibido.Result.Key.TrimStart("/"c))
+            Assert.Equal("productos", Text.Encoding.UTF8.GetString(recibido.Result.Value))
+            Assert.Equal("上传数据文件完成", f.ToolStripStatusLabel1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
+        Global.My.MySettings.Default.DateFormat = 0
+        Using f As New FormConfigOld
+            f.Show()
+            f.ComboBoxDate.SelectedIndex = 2
+            f.TaxTypeComboBox.SelectedIndex = 1
+            Assert.Equal(2, Global.My.MySettings.Default.DateFormat)
+            Assert.Equal(1, Global.My.MySettings.Default.DefaultTaxType)
+            f.ButtonCancel.PerformClick()
+        End Using
+        Assert.Equal(0, Global.My.MySettings.Default.DateFormat)
+    End Sub
+
+    <Fact>
+    Public Sub The_old_settings_dialog_clears_the_sales_between_the_dates_only()
+        MsSQL.SQL_quiry1("DELETE FROM Orders")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, OrderDate) VALUES (1, '2020-03-10')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, OrderDate) VALUES (1, '2021-06-01')")
+        Using f As New FormConfigOld
+            f.Show()
+            f.RadioButtonCusTim.Checked = True
+            f.DateTimePickerStart.Value = New Date(2020, 1, 1)
+            f.DateTimePickerEnd.Value = New Date(2020, 12, 31)
+            f.清除数据(True, False, False, False, False)
+        End Using
+        Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders", True))
+        Assert.Equal("2021", MsSQL.SQL_quiry1("SELECT YEAR(OrderDate) FROM Orders", True))
+    End Sub
+
+    <Fact>
+    Public Sub The_settings_screen_keeps_the_date_format_and_shows_today_in_it()
+        Using f As New FormConfig
+            ' FormConfig's designer is not in the first commit: the two controls are given here.
+            f.B0012_DateShowFormatEfec_Label = New Label
+            f.B0011_DateShowFormat_ComboBox = New ComboBox
+            f.B0011_DateShowFormat_ComboBox.Items.AddRange({"d/M/yyyy  H:mm", "short", "long"})
+            f.B0011_DateShowFormat_ComboBox.SelectedIndex = 1
+            Assert.Equal(1, Global.My.MySettings.Default.DateFormat)
+            Assert.Equal(Now.ToShortDateString(), f.B0012_DateShowFormatEfec_Label.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_main_menu_opens_the_assembly_order_from_its_help_menu()
+        Global.My.MySettings.Default.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Using m As New FormMainMenu
+            m.TSMenuItem_MM_Help_组装单.PerformClick()
+            Assert.True(Global.My.MyProject.Forms.FormDensenPC.Visible)
+            Global.My.MyProject.Forms.FormDensenPC.Close()
         End Using
     End Sub
 

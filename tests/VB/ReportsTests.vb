@@ -1,5 +1,6 @@
 Imports System.IO
 Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027's reports (FormAdvReport, FormEmployeeComisions3ed …), on the program's schema (Data/jalvitia.sql)
@@ -21,7 +22,7 @@ Public Class ReportsTests
             "INSERT INTO Categories (CategoryName) VALUES (N'Pan')",
             "INSERT INTO Products (UserCode, ProductName, CategoryID) SELECT N'A1', N'Piña', CategoryID FROM Categories WHERE CategoryName = N'Fruta'",
             "INSERT INTO Products (UserCode, ProductName, CategoryID) SELECT N'B2', N'Pan', CategoryID FROM Categories WHERE CategoryName = N'Pan'",
-            "INSERT INTO Config (UserID, UserPW) VALUES (N'eva', N'')",
+            "INSERT INTO Config (UserID, UserPW, fjson) VALUES (N'eva', N'', N'{}')",
             "INSERT INTO Config (UserID, UserPW) VALUES (N'luis', N'')",
             "INSERT INTO Orders (EmployeeID, OrderDate, Status, FacturaID, SubTotal, Receivd, ETotal, ECTotal) VALUES (2, '2026-03-10T10:00:00', N'已结账', 1, 20, 20, 20, 2)",
             "INSERT INTO Orders (EmployeeID, OrderDate, Status, FacturaID, SubTotal, Receivd, ETotal, ECTotal) VALUES (2, '2026-03-12T10:00:00', N'已结账', 2, 30, 10, 30, 3)",
@@ -48,5 +49,68 @@ Public Class ReportsTests
             Assert.Equal(70D, sales("Fruta"))
             Assert.Equal(30D, sales("Pan"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_commission_report_totals_each_employees_commissions_and_lists_his_orders()
+        ' A user with the month report right (without it the dates reach back seven days only).
+        AuthoritysOld.ReportMonth = True
+        Using report As New FormEmployeeComisions3ed
+            report.Show()
+            ' The report's licence is asked of the maker's server (this machine here): refused, the demo runs.
+            Assert.Contains("ver demo", report.Text)
+            report.UcSelectDatetime1.DateTimePickerMonthF.Value = New Date(2026, 3, 1)
+            report.UcSelectDatetime1.DateTimePickerMonthF_end.Value = New Date(2026, 3, 31)
+            report.ButtonOrderMonthF.PerformClick()
+            Dim 合计 = report._EmployeeCommissionTotalDataGridView.Rows.Cast(Of DataGridViewRow).ToDictionary(
+                Function(r) Convert.ToString(r.Cells("UserID").Value), Function(r) Convert.ToDecimal(r.Cells("ECTotal").Value))
+            Assert.Equal(5D, 合计("eva"))
+            Assert.Equal(5D, 合计("luis"))
+            Assert.Equal(10D, Convert.ToDecimal(report._EmployeeCommissionGranTotalDataGridView.Rows(0).Cells("ECTotal").Value))
+            ' The employee's tab: eva (the one with commission settings) and her March orders.
+            report.TabControl1.SelectedIndex = 1
+            Dim 单据 = report.EmployeeCommissionDataGridView.Rows.Cast(Of DataGridViewRow).ToList()
+            Assert.Equal({1, 2}, 单据.Select(Function(r) Convert.ToInt32(r.Cells("OrderID").Value)).ToArray())
+            Assert.Equal(20D, Convert.ToDecimal(单据(1).Cells("NeedPay").Value))
+            Assert.Equal(5D, Convert.ToDecimal(report.dgvOneEmployeeCommissionTotal.Rows(0).Cells("ECTotal").Value))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub The_Sage_import_makes_a_purchase_of_the_files_lines()
+        Dim dir = Path.Combine(Path.GetTempPath(), "sage027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        ' Column 0 the code, 6 the quantity, 11 the line's total.
+        File.WriteAllLines(Path.Combine(dir, "compra.csv"), {"code,b,c,d,e,f,qty,h,i,j,k,total", "A1,,,,,,8,,,,,24", "B2,,,,,,10,,,,,5"})
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.cus01Dir
+        Try
+            s.cus01Dir = dir
+            tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+            Using import = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSageMain)()
+                import.isSilent = True
+                import.Show()
+                import.全自动导入ToolStripMenuItem.PerformClick()
+            End Using
+        Finally
+            s.cus01Dir = before
+        End Try
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Purchase", True)
+        Assert.Equal("服务中", MsSQL.SQL_quiry1("SELECT Status FROM Purchase WHERE OrderID = " & id, True))
+        Assert.Equal(3D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT UnitPrice FROM [Purchase Details] WHERE UserCode = N'A1' AND OrderID = " & id, True)))
+        Assert.Equal(0.5D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT UnitPrice FROM [Purchase Details] WHERE UserCode = N'B2' AND OrderID = " & id, True)))
+        ' A file imported whole goes to DONE.
+        Assert.True(File.Exists(Path.Combine(dir, "DONE", "compra.csv")))
+    End Sub
+    <Fact>
+    Public Sub The_main_menus_advanced_report_opens_the_advanced_report()
+        Assert.True(FormLogin.登录("admin", ""))
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.Rights()
+        menu.btnFormReportAdvance.PerformClick()
+        Dim report = Application.OpenForms.OfType(Of FormAdvReport)().FirstOrDefault()
+        Assert.NotNull(report)
+        report.Close()
+        menu.Close()
     End Sub
 End Class
