@@ -169,9 +169,9 @@ Partial Class FormCustomerDetails
             ConsumerOnOrderTextBox.Width = DiscountTextBox.Width
         End If
         StringTableAdapter.Fill(JalvitiaDataSet._String)
-        ' The config value must convert to Boolean. When it is true, only ReportHide users may
+        ' The stored setting (False until it is set): when it is true, only ReportHide users may
         ' edit the discount.
-        If CBool(cfgs("ReportHideEditCusDto").ToString) Then
+        If load_configLocal("ReportHideEditCusDto", "只有ReportHide用户可以编辑客户折扣", False, "configLocal") Then
             If Not ReportHide Then
                 DiscountTextBox.Enabled = False
             End If

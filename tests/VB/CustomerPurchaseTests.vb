@@ -105,4 +105,20 @@ Public Class CustomerPurchaseTests
         Assert.Equal("25.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM Orders WHERE CustomerID = " & cid & " AND SubTotal = 50", True))
         Assert.Equal("45.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM CustomerPay WHERE CustomerID = " & cid, True))
     End Sub
+    <Fact>
+    Public Sub The_customer_screen_offers_the_provinces_of_the_region_fill_with_their_codes()
+        ConfigLocalOld.save_configLocal("RegionAutoFill", "意大利", "地区自动填充", "configLocal")
+        Using f As New FormCustomerDetails
+            f.Show()
+            Assert.Equal(107, f.ComboBoxRegion.Items.Count)
+            f.ComboBoxRegion.SelectedItem = "Roma"
+            Assert.Equal("RM", f.ComboBoxRegionISO.SelectedItem)
+        End Using
+        ConfigLocalOld.save_configLocal("RegionAutoFill", "西班牙", "地区自动填充", "configLocal")
+        Using f As New FormCustomerDetails
+            f.Show()
+            f.ComboBoxRegion.SelectedItem = "Madrid"
+            Assert.Equal("M", f.ComboBoxRegionISO.SelectedItem)
+        End Using
+    End Sub
 End Class
