@@ -121,4 +121,14 @@ Public Class CustomerPurchaseTests
             Assert.Equal("M", f.ComboBoxRegionISO.SelectedItem)
         End Using
     End Sub
+    <Fact>
+    Public Sub The_direct_entry_takes_the_Chinese_out_of_the_names_before_the_add()
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormPurchaseDirect20)()
+            f.Show()
+            Dim i = f.dgv录入.Rows.Add()
+            f.dgv录入.Item(2, i).Value = "Pera 梨 Conferencia"
+            f.buttonRemoveChn.PerformClick()
+            Assert.Equal("Pera  Conferencia", f.dgv录入.Item(2, i).Value)
+        End Using
+    End Sub
 End Class
