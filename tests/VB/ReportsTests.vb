@@ -113,4 +113,32 @@ Public Class ReportsTests
         report.Close()
         menu.Close()
     End Sub
+    <Fact>
+    Public Sub The_cus01_import_makes_an_order_of_the_shops_sale_with_its_customer_and_details()
+        Dim dir = Path.Combine(Path.GetTempPath(), "cus01027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.WriteAllLines(Path.Combine(dir, "ventas.csv"), {
+            "id,bill,name,phone,email,street,street2,city,state,zip,note,a,b,c,code,qty,model",
+            "7,W100,Ana Gil,600100200,ana@mail.example,Calle Mayor,1,Madrid,Madrid,28001,,,,desc,A1,2,M"})
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.cus01Dir
+        Try
+            s.cus01Dir = dir
+            Using import As New FormCus01Main
+                import.isSilent = True
+                import.Show()
+                import.全自动导入ToolStripMenuItem.PerformClick()
+            End Using
+        Finally
+            s.cus01Dir = before
+        End Try
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark LIKE N'%W100%'", True)
+        Assert.Equal("服务中", MsSQL.SQL_quiry1("SELECT Status FROM Orders WHERE OrderID = " & id, True))
+        Assert.Equal("Ana Gil", MsSQL.SQL_quiry1("SELECT Customers.CompanyName FROM Orders INNER JOIN Customers ON Orders.CustomerID = Customers.CustomerID WHERE OrderID = " & id, True))
+        ' The order's fjson keeps what the import set first (ExUKEY) beside the sale's details added after (Remark, row).
+        Dim fjson = Newtonsoft.Json.Linq.JObject.Parse(MsSQL.SQL_quiry1("SELECT fjson FROM Orders WHERE OrderID = " & id, True))
+        Assert.Equal("W100", fjson("ExUKEY").ToString())
+        Assert.Contains("Ana Gil", fjson("row").ToString())
+        Assert.Contains("Calle Mayor", fjson("Remark").ToString())
+    End Sub
 End Class
