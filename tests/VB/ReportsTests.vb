@@ -141,4 +141,33 @@ Public Class ReportsTests
         Assert.Contains("Ana Gil", fjson("row").ToString())
         Assert.Contains("Calle Mayor", fjson("Remark").ToString())
     End Sub
+    <Fact>
+    Public Sub The_Amazon_import_makes_an_order_of_each_shipped_sale()
+        Dim dir = Path.Combine(Path.GetTempPath(), "amazon027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim cols = Enumerable.Range(0, 29).Select(Function(i) "c" & i).ToArray()
+        cols(0) = "amazon-order-id"
+        ' 2 x A1 at 5 with 1 of postage: 3 each; 6 the sales channel (the customer), 14 the status.
+        Dim row = Enumerable.Repeat("", 29).ToArray()
+        row(0) = "402-7" : row(6) = "Amazon.es" : row(10) = "Piña" : row(11) = "A1" : row(14) = "Shipped"
+        row(15) = "2" : row(16) = "EUR" : row(17) = "5" : row(19) = "1" : row(25) = "Madrid"
+        File.WriteAllLines(Path.Combine(dir, "pedidos.csv"), {String.Join(",", cols), String.Join(",", row)})
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.AmazonDir
+        Try
+            s.AmazonDir = dir
+            Using import As New FormAmzonMain
+                import.isSilent = True
+                import.Show()
+                import.全自动导入ToolStripMenuItem.PerformClick()
+            End Using
+        Finally
+            s.AmazonDir = before
+        End Try
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark LIKE N'%402-7%'", True)
+        Assert.Equal("Amazon.es", MsSQL.SQL_quiry1("SELECT Customers.CompanyName FROM Orders INNER JOIN Customers ON Orders.CustomerID = Customers.CustomerID WHERE OrderID = " & id, True))
+        Assert.Equal(2D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT Quantity FROM [Order Details] WHERE OrderID = " & id, True)))
+        Assert.Equal(3D, Convert.ToDecimal(MsSQL.SQL_quiry1("SELECT UnitPrice FROM [Order Details] WHERE OrderID = " & id, True)))
+        Assert.True(File.Exists(Path.Combine(dir, "DONE", "pedidos.csv")))
+    End Sub
 End Class
