@@ -121,5 +121,337 @@ Partial Class FormOrders
         If IsNumeric(OrderIDTextBox.Text) Then ORM_保存详单(CInt(OrderIDTextBox.Text))
     End Sub
 
+    ''' <summary>A new ticket: a new sale row, shown empty and open for entry.</summary>
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        If 是否正在编辑单元格() Then Exit Sub
+        If StatusComboBox.SelectedIndex = 0 AndAlso Order_DetailsDataGridView.RowCount > 1 Then SaveOrders("新建单据,保存单据", False, Nothing)
+        Load_Order_ID = 0
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+        CheckBoxFac.Checked = False
+        TextBoxRemark.Visible = False
+    End Sub
+
+    ''' <summary>Only an open ticket (服务中) or an order (订货单) takes new lines.</summary>
+    Private Sub StatusComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StatusComboBox.SelectedIndexChanged
+        Dim 可编辑 = StatusComboBox.SelectedIndex = 0 OrElse StatusComboBox.SelectedIndex = 6
+        Order_DetailsDataGridView.ReadOnly = Not 可编辑
+        Order_DetailsDataGridView.SelectionMode = If(可编辑, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+        ToolStripButtonMenu.Enabled = 可编辑
+        ToolStripButtonDiscunt.Enabled = 可编辑
+        SaveToolStripMenuItem.Enabled = 可编辑
+        ClearToolStripMenuItem.Enabled = 可编辑
+        LabelPaid.Text = StatusComboBox.Text
+        LabelPaid.Visible = Not 可编辑
+    End Sub
+
+    Private Sub ToolStripButtonEdit_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
+        If Not Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        编辑单据()
+    End Sub
+
+    ''' <summary>An open ticket is cancelled: saved as 被注销.</summary>
+    Private Sub ClearToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearToolStripMenuItem.Click
+        If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
+        StatusComboBox.SelectedIndex = 3
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        SaveOrders("注销单据,保存单据", False, Nothing)
+        If MsgBox("建立新单据吗?", MsgBoxStyle.YesNo, "销售") = MsgBoxResult.Yes Then BindingNavigatorAddNewItem.PerformClick()
+    End Sub
+
+    ''' <summary>Opens a ticket by its number; none typed opens the order list.</summary>
+    Private Sub LoadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadToolStripMenuItem.Click, ToolStripMenuItemLoad.Click, 打开销售单ToolStripMenuItem.Click
+        If 是否正在编辑单元格() Then Exit Sub
+        SaveToolStripMenuItem.PerformClick()
+        Dim id As Integer
+        If Integer.TryParse(InputBox(If(My.Settings.Language = "es-ES", "entre codico de venta", "请输入流水号"), "POS"), id) AndAlso id > 0 AndAlso Not ClassOrders.IsLockOrder(id) Then
+            Load_Order_ID = id
+            打开单据(id)
+        Else
+            FormOrdersList.Show()
+        End If
+    End Sub
+
+    Private Sub 保存单据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存单据ToolStripMenuItem.Click, ToolStripMenuItemSave.Click
+        SaveOrders("保存单据", False, Nothing)
+    End Sub
+
+    Private Sub TimerAutoSave_Tick(sender As Object, e As EventArgs) Handles TimerAutoSave.Tick
+        If StatusComboBox.SelectedIndex = 0 AndAlso 界面可用 AndAlso Not _销售.EditIng Then SaveOrders("定时保存单据", False, Nothing)
+    End Sub
+
+    Private Sub 刷新ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 刷新ToolStripMenuItem.Click
+        打开单据(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click, BindingDetailsNavigatorDeleteItem.Click
+        If Order_DetailsDataGridView.ReadOnly OrElse Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Then Exit Sub
+        Order_DetailsDataGridView.Rows.Remove(Order_DetailsDataGridView.CurrentRow)
+        _单据合计处理.计算合计接口("删除一行", True)
+    End Sub
+
+    Private Sub 税率改变(sender As Object, e As EventArgs) Handles CheckBoxFac.CheckedChanged, CheckBoxAttachTax.CheckedChanged, CheckBoxAttachTaxInc.CheckedChanged, TaxTypeComboBox.SelectedIndexChanged
+        If _销售 Is Nothing OrElse Not _销售.loadok Then Exit Sub
+        _单据合计处理.计算税率接口(CType(sender, Control).Name)
+        _单据合计处理.计算合计接口(CType(sender, Control).Name, True)
+    End Sub
+
+    ''' <summary>The customer's name beside its number.</summary>
+    Private Sub Label_CID_TextChanged(sender As Object, e As EventArgs) Handles Label_CID.TextChanged
+        Dim cid As Integer
+        If Not Integer.TryParse(Label_CID.Text, cid) OrElse _销售 Is Nothing Then Exit Sub
+        LabelCustomer.Text = _销售._state.fsql.Select(Of DORVOLIO.Models.Dto.CustomersLite)().Where(Function(a) a.CustomerID = cid).First(Function(a) a.CompanyName)
+    End Sub
+
+    ''' <summary>Another customer for the ticket, chosen in the customer list.</summary>
+    Private Sub ToolStripButtonClient_Click(sender As Object, e As EventArgs) Handles ToolStripButtonClient.Click, LabelCustomer.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        If FormCustomer.ShowDialog = DialogResult.Yes AndAlso Convert.ToDecimal(FormCustomer.id_from_Customer_list) <> 0 Then
+            _静态.id_from_Customer = FormCustomer.id_from_Customer_list
+            _静态.AttcTax = FormCustomer.AttcTax
+            _静态.Tax_Type = FormCustomer.Tax_Type
+            VIPID = FormCustomer.VIPID
+            Label_CID.Text = _静态.id_from_Customer.ToString
+            _销售._orders.CustomerID = _静态.id_from_Customer
+        End If
+        FormCustomer.Dispose()
+    End Sub
+
+    ''' <summary>The product list, whose choice goes into the current row.</summary>
+    Private Sub ToolStripButtonMenu_Click(sender As Object, e As EventArgs) Handles ToolStripButtonMenu.Click
+        _销售.Rowid_from_nemu = If(Order_DetailsDataGridView.CurrentRow Is Nothing, 0, Order_DetailsDataGridView.CurrentRow.Index)
+        FormProduct_Orders_Format = "Orders"
+        FormProduct.ShowDialog()
+        FormProduct.Close()
+    End Sub
+
+    Private Sub menuInvoice_Click(sender As Object, e As EventArgs) Handles menuInvoiceA.Click, menuInvoiceB.Click, menuInvoiceC.Click
+        GodMode2(sender)
+    End Sub
+
+    Private Sub OrderDateDateTimePicker_ValueChanged(sender As Object, e As EventArgs) Handles OrderDateDateTimePicker.ValueChanged
+        If OrderDateDateTimePicker.Visible Then OrderDateLabel1.Text = OrderDateDateTimePicker.Value.ToString("yyyy-M-d")
+    End Sub
+
+    Private Sub ButtonChgDate_Click(sender As Object, e As EventArgs) Handles ButtonChgDate.Click
+        OrderDateLabel1.Text = OrderDateDateTimePicker.Value.ToString("yyyy-M-d")
+        编辑日期()
+        SaveOrders("修改日期,保存单据", False, Nothing)
+    End Sub
+
+    Private Sub 单据用邮件发送ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 单据用邮件发送ToolStripMenuItem.Click, 单据用邮件发送ToolStripMenuItem1.Click
+        SaveOrders("单据用邮件发送,保存单据", False, Nothing)
+        _开单工具.单据用邮件发送(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub 单据用邮件发送XMLToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 单据用邮件发送XMLToolStripMenuItem1.Click
+        _开单工具.单据用邮件发送XML()
+    End Sub
+
+    Private Sub 导出XML文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出XML文件ToolStripMenuItem.Click
+        _开单工具.导出XML文件()
+    End Sub
+
+    Private Sub 按供应商分单输出Excel文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 按供应商分单输出Excel文件ToolStripMenuItem.Click
+        _开单工具.按供应商分单输出(Convert.ToInt32(OrderIDTextBox.Text), StatusComboBox.SelectedIndex, AlbaranIDTextBox.Text, True)
+    End Sub
+
+    Private Sub 打印到服务器ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印到服务器ToolStripMenuItem.Click
+        SaveOrders("打印到服务器,保存单据", False, Nothing)
+        _开单工具.打印到服务器(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub Menu从单据备注JSON生成新客户_Click(sender As Object, e As EventArgs) Handles Menu从单据备注JSON生成新客户.Click
+        _开单工具.单据备注JSON生成新客户(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    Private Sub ToolStripMenuItem打印折扣II单据_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem打印折扣II单据.Click
+        打印折扣II单据()
+    End Sub
+
+    ''' <summary>The menu's options that are kept as checked or not.</summary>
+    Private Sub 选项_Click(sender As Object, e As EventArgs) Handles 出票使用条形码ToolStripMenuItem.Click, 出票类型为调货单进价售价为空ToolStripMenuItem.Click, 自由编辑ToolStripMenuItem.Click, 结账后提示供应商分单ToolStripMenuItem.Click, 结账后提示单据用邮件发送ToolStripMenuItem.Click, 显示折扣折扣I折扣IIToolStripMenuItem.Click, 扩展面板ToolStripMenuItem.Click, 临时设置为特殊商品ToolStripMenuItem.Click
+        Dim item = CType(sender, ToolStripMenuItem)
+        item.Checked = Not item.Checked
+        If sender Is 自由编辑ToolStripMenuItem Then My.Settings.OrdersFreeStyleEdit = item.Checked
+    End Sub
+
+    ''' <summary>A code handed over by another screen (id_from_nemu) goes into the current line, or a new one on the last.</summary>
+    Private Sub TimerUserCodeFromProduct_Tick(sender As Object, e As EventArgs) Handles TimerUserCodeFromProduct.Tick
+        TimerUserCodeFromProduct.Enabled = False
+        If String.IsNullOrEmpty(id_from_nemu) Then Exit Sub
+        Try
+            If Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Then ToolStripButtonOrder_DetailsAdd.PerformClick()
+            Order_DetailsDataGridView.CurrentRow.Cells("UserCode_Orders").Value = id_from_nemu
+        Catch ex As Exception
+            Order_DetailsDataGridView.Rows(0).Cells("UserCode_Orders").Value = id_from_nemu
+        End Try
+        id_from_nemu = Nothing
+    End Sub
+
+    ''' <summary>The assembly list's codes (获取订单) go into the ticket one tick at a time.</summary>
+    Private Sub TimerPIDSerial_Tick(sender As Object, e As EventArgs) Handles TimerPIDSerial.Tick
+        TimerPIDSerial.Enabled = False
+        OrderByDenssen()
+    End Sub
+
+    ''' <summary>The sale's price (价格1 … 价格5) for the lines entered next.</summary>
+    Private Sub MenuItem价格_Click(sender As Object, e As EventArgs) Handles MenuItem价格1.Click, MenuItem价格2.Click, MenuItem价格3.Click, MenuItem价格4.Click, MenuItem价格5.Click
+        Dim items = {MenuItem价格1, MenuItem价格2, MenuItem价格3, MenuItem价格4, MenuItem价格5}
+        _静态.PriceType = Array.IndexOf(items, sender) + 1
+        For Each item In items
+            item.Checked = item Is sender
+        Next
+    End Sub
+
+    Private Sub EspanolToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EspanolToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "es-ES", True)
+    End Sub
+
+    Private Sub 中文ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 中文ToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "zh", True)
+    End Sub
+
+    Private Sub Timer_NewTicket_Tick(sender As Object, e As EventArgs) Handles Timer_NewTicket.Tick
+        Timer_NewTicket.Enabled = False
+        BindingNavigatorAddNewItem.PerformClick()
+    End Sub
+
+    Private Sub TimerPriceTotal_Tick(sender As Object, e As EventArgs) Handles TimerPriceTotal.Tick
+        TimerPriceTotal.Enabled = False
+        _单据合计处理.计算合计接口("TimerPriceTotal", True)
+    End Sub
+
+    Private Sub ComboBoxAlmacen_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAlmacen.SelectedIndexChanged
+        If _销售 IsNot Nothing AndAlso IsNumeric(ComboBoxAlmacen.SelectedValue, False) Then _销售._orders.ShipVia = Convert.ToInt32(ComboBoxAlmacen.SelectedValue)
+    End Sub
+
+    ''' <summary>Today's sales on the ticket printer.</summary>
+    Private Sub InformeDeHoyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformeDeHoyToolStripMenuItem.Click
+        PrnDay()
+    End Sub
+
+    Private Sub Menu刷新库存列_Click(sender As Object, e As EventArgs) Handles Menu刷新库存列.Click
+        Call New 客制化功能(_销售, _静态).刷新库存列(Order_DetailsDataGridView)
+    End Sub
+
+    Private Sub 传送至上级主机ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 传送至上级主机ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).传送至上级主机(sender, e)
+    End Sub
+
+    Private Sub 库位查询ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 库位查询ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).库位查询(sender, e)
+    End Sub
+
+    Private Sub 打印推销员折扣单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印推销员折扣单ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).打印推销员折扣Base提成(sender, e)
+    End Sub
+
+    Private Sub 测试随机开单500行ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试随机开单500行ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).测试随机开单500行ToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    Private Sub 输出销售到ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).输出销售到(sender, e)
+    End Sub
+
+    Private Sub 输出销售到输出ExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到输出ExcelToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).输出销售到输出Excel表格(sender, e)
+    End Sub
+
+    Private Sub 选择成品条码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 选择成品条码ToolStripMenuItem.Click
+        Call New 客制化功能(_销售, _静态).选择成品条码(sender, e)
+    End Sub
+
+    ''' <summary>The ticket's lines (code, quantity, price, discount), one a line, to the clipboard.</summary>
+    Private Sub 复制ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 复制ToolStripMenuItem.Click
+        Dim sb As New System.Text.StringBuilder
+        For Each r As DataGridViewRow In Order_DetailsDataGridView.Rows
+            If r.IsNewRow Then Continue For
+            sb.AppendLine(String.Join(vbTab, r.Cells("UserCode_Orders").Value, r.Cells("Quantity_Orders").Value, r.Cells("UnitPrice_Orders").Value, r.Cells("Discount_Orders").Value))
+        Next
+        If sb.Length > 0 Then Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ''' <summary>Codes from the clipboard (one a line, a code first) become lines of the ticket, as the assembly list's are.</summary>
+    Private Sub 粘贴ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 粘贴ToolStripMenuItem.Click, 粘贴ToolStripMenuItem1.Click, 粘贴2ToolStripMenuItem.Click, TimerPaste.Tick
+        TimerPaste.Enabled = False
+        If Order_DetailsDataGridView.ReadOnly OrElse Not Clipboard.ContainsText Then Exit Sub
+        For Each linea In Clipboard.GetText.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            id_from_nemu = linea.Split(vbTab(0))(0).Trim
+            If id_from_nemu.Length = 0 Then Continue For
+            ToolStripButtonOrder_DetailsAdd.PerformClick()
+            Order_DetailsDataGridView.CurrentRow.Cells("UserCode_Orders").Value = id_from_nemu
+        Next
+        id_from_nemu = Nothing
+        _单据合计处理.计算合计接口("粘贴", True)
+    End Sub
+
+    Private Sub 查找号码CtrlF2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查找号码CtrlF2ToolStripMenuItem.Click
+        ToolStripButtonMenu.PerformClick()
+    End Sub
+
+    Private Sub TextBoxRemark_TextChanged(sender As Object, e As EventArgs) Handles TextBoxRemark.TextChanged
+        If _销售 IsNot Nothing Then _销售._orders.Remark = TextBoxRemark.Text
+    End Sub
+
+    Private Sub ReceivdTextBox_Click(sender As Object, e As EventArgs) Handles ReceivdTextBox.Click
+        ReceivdTextBox.SelectAll()
+    End Sub
+
+    ''' <summary>The ticket becomes an invoice (CheckBoxFac) with its invoice number.</summary>
+    Private Sub 正式发票ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 正式发票ToolStripMenuItem.Click
+        CheckBoxFac.Checked = True
+        生成发票序列3("", "正式发票")
+    End Sub
+
+    ''' <summary>A quotation or order becomes a sale ticket again (服务中).</summary>
+    Private Sub 销售单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 销售单ToolStripMenuItem.Click, 确认订单ToolStripMenuItem.Click
+        If StatusComboBox.SelectedIndex <> 5 AndAlso StatusComboBox.SelectedIndex <> 6 Then Exit Sub
+        StatusComboBox.SelectedIndex = 0
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        SaveOrders(CType(sender, ToolStripItem).Name & ",保存单据", False, Nothing)
+    End Sub
+
+    ''' <summary>The ticket is kept as a quotation (报价单) and printed on A4.</summary>
+    Private Sub ToolStripMenuItem打印报价单_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem打印报价单.Click
+        If StatusComboBox.SelectedIndex = 0 Then
+            StatusComboBox.SelectedIndex = 5
+            TextBoxStatus.Text = StatusComboBox.Text
+            _销售._orders.Status = StatusComboBox.Text
+            SaveOrders("打印报价单,保存单据", False, Nothing)
+        End If
+        FormOrderA4_3.Prn_OrderID = Convert.ToInt32(OrderIDTextBox.Text)
+        FormOrderA4_3.Show()
+    End Sub
+
+    ''' <summary>A new ticket with the lines of this one.</summary>
+    Private Sub CopyCreartNewOrderToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyCreartNewOrderToolStripMenuItem1.Click
+        If StatusComboBox.SelectedIndex = 0 Then SaveOrders("复制单据,保存单据", False, Nothing)
+        Dim 原单 = Convert.ToInt32(OrderIDTextBox.Text)
+        Dim 新单 = ClassOrders.NewOrder("复制 " & 原单, "服务中", Label_CID.Text, Nothing)
+        Using con As New SqlClient.SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            Using cmd As New SqlClient.SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, QuantityPerUnit, Quantity) SELECT @New, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, QuantityPerUnit, Quantity FROM [Order Details] WHERE OrderID = @Old", con)
+                cmd.Parameters.AddWithValue("@New", 新单)
+                cmd.Parameters.AddWithValue("@Old", 原单)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        打开单据(新单)
+    End Sub
+
+    ''' <summary>The ticket printed to the preview instead of the printer.</summary>
+    Private Sub 打印预览ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印预览ToolStripMenuItem.Click
+        Dim 预览 = My.Settings.PRINT_PREVIEW
+        My.Settings.PRINT_PREVIEW = True
+        Try
+            PrnTicket()
+        Finally
+            My.Settings.PRINT_PREVIEW = 预览
+        End Try
+    End Sub
+
 End Class
 End Namespace
