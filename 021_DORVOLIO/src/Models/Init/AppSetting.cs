@@ -28,8 +28,14 @@ namespace DORVOLIO.Models.Entity
         [JsonProperty] public bool AfterCheckoutExportAuto { get; set; }
         [JsonProperty, JsonMap] public List<string> InterfacePath { get; set; } = new List<string> { "" };
         [JsonProperty, JsonMap] public List<FtpSetting> FTPs { get; set; } = new List<FtpSetting> { new FtpSetting() };
-        [JsonProperty, JsonMap] public Dictionary<string, int> BarcodeExCfg { get; set; } = new Dictionary<string, int>();
-        [JsonProperty, JsonMap] public Dictionary<string, int> BarcodeExCfgII { get; set; } = new Dictionary<string, int>();
+        /// <summary>The price label printer's sizes (FormBarcodeExpressPro): title, second price, price, barcode height (0: none).</summary>
+        [JsonProperty, JsonMap] public Dictionary<string, int> BarcodeExCfg { get; set; } = BarcodeExCfgDefault;
+        /// <summary>The price label printer's texts: before and after each price, before the title, the second price and the price.</summary>
+        [JsonProperty, JsonMap] public Dictionary<string, string> BarcodeExCfgII { get; set; } = BarcodeExCfgIIDefault;
+        /// <summary>The label's sizes as FormBarcodeExpressPro's reset puts them back (normal text, a barcode 60 dots high).</summary>
+        public static Dictionary<string, int> BarcodeExCfgDefault => new Dictionary<string, int> { ["标题"] = 0, ["价格2"] = 0, ["价格"] = 0, ["条码高度"] = 60 };
+        /// <summary>The label's texts as the reset puts them back: the euro after each price, no other text.</summary>
+        public static Dictionary<string, string> BarcodeExCfgIIDefault => new Dictionary<string, string> { ["价格前"] = "", ["价格后"] = "€", ["标题前"] = "", ["价格2标签"] = "", ["价格标签"] = "" };
 
         [JsonProperty] public bool ExcelNoAutoFilter { get; set; }
         [JsonProperty] public bool ExcelTableStylesNone { get; set; }
