@@ -1,3 +1,4 @@
+Imports Microsoft.Extensions.DependencyInjection
 Imports System.Data.SqlClient
 
 Namespace tienda_Sql
@@ -37,19 +38,18 @@ Partial Module ModuleMain
     End Property
 
     ''' <summary>
-    ''' Opens the product editor (FormProductDetails) on the product with this code (UserCode) or,
-    ''' without one, this ProductID; 新建 opens it on a new product instead.
+    ''' Opens the product editor (FormProductEditor20, the editor that loads a product by these) on
+    ''' the product with this code (UserCode) or, without one, this ProductID; 新建 opens it on a new
+    ''' product instead. Returns when the editor closes.
     ''' </summary>
     Friend Sub 商品编辑(UserCode As String, ProductID As String, PID As String, 新建 As Boolean)
-        ' The form's own instance, which its dialogs (DialogProductCateforie2) read; a new one each time.
-        With FormProductDetails
-            .ProduceAdd_status = 新建
-            .Edit_Usercode = UserCode
-            .Edit_Pcode = ProductID
-            .Edit_PID = PID
-            .ShowDialog()
-            .Dispose()
-        End With
+        Using f = App.serviceProvider.GetRequiredService(Of FormProductEditor20)()
+            f.ProduceAdd_status = 新建
+            f.Edit_Usercode = UserCode
+            f.Edit_Pcode = ProductID
+            f.Edit_PID = PID
+            f.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
