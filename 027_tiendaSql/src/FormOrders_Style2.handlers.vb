@@ -59,7 +59,7 @@ Partial Class FormOrders_Style2
     ''' <summary>Deletes the current line and sums the order again.</summary>
     Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click
         If Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Then Exit Sub
-        Order_DetailsBindingSource.RemoveCurrent()
+        Order_DetailsDataGridView.Rows.Remove(Order_DetailsDataGridView.CurrentRow)
         Orders_Ptotal()
         tax_Ptotal()
     End Sub
