@@ -1,11 +1,21 @@
+Imports System.IO
 Imports DORVOLIO.Models.Dto
+Imports DORVOLIO.vb
 Imports tienda_Sql
 
 ' 027's sale (class 销售) and its totals (单据合计处理): the order's lines give its amounts.
 Public Class SalesTests
+    Implements IClassFixture(Of SqlServerStandIn)
 
-    Public Sub New()
+    Public Sub New(server As SqlServerStandIn)
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("sales027"))
+        MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
+        Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
     End Sub
 
     <Fact>
@@ -52,5 +62,21 @@ Public Class SalesTests
             f.OK_Button.PerformClick()
         End Using
         Assert.Same(d, 销售._orders.OrderDiscounts)
+    End Sub
+
+    <Fact>
+    Public Sub The_ticket_of_a_sale_lists_its_lines_and_its_total()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, EmployeeID, Status, SubTotal, OrderDate, RequiredDate, AlbaranID, FacturaID, Receivd, Cash, VISA, Bank, PayOthers, Vouchers, Discount, TaxType) VALUES (1, 1, N'已结账', 16, GETDATE(), GETDATE(), 1, 0, 20, 20, 0, 0, 0, 0, 0, 0)")
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
+        MsSQL.SQL_quiry1($"INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES ({id}, 1, N'A1', N'Pan', 2, 3, 0)")
+        MsSQL.SQL_quiry1($"INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES ({id}, 2, N'B2', N'Vino', 10, 1, 0)")
+        tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+        ' The shop's local settings: no gift ticket; a preview instead of the printer.
+        ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicket") = "False"
+        Global.My.MySettings.Default.PRINT_PREVIEW = True
+        Dim 小票 = New 打印处理().PrnDay(id, False, "", "", False, 16)
+        Assert.Contains("Pan", 小票)
+        Assert.Contains("Vino", 小票)
+        Assert.Contains(ModuleMain.FormatNumber_SaleDiamelBits(16), 小票)
     End Sub
 End Class

@@ -76,6 +76,7 @@ CREATE TABLE [Customers] (
     [LastPurchaseDate] datetime NULL,
     [PayDays] int NULL,
     [Prepaid] money NULL,
+    [Account_Status] AS ([Prepaid]-[ConsumerOnOrder]),
     [HomePage] nvarchar(max) NULL,
     [TaxNumber] nvarchar(max) NULL,
     [Order] bit NULL,
@@ -103,7 +104,10 @@ CREATE TABLE [Customers] (
     [field1] nvarchar(max) NULL,
     [field2] nvarchar(max) NULL,
     [field3] nvarchar(max) NULL,
-    [hide] bit NULL
+    [hide] bit NULL,
+    [app] bit NULL,
+    [username] nvarchar(100) NULL,
+    [pw] nvarchar(100) NULL
 );
 
 CREATE TABLE [Orders] (
