@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Namespace tienda_Sql
 Partial Public Class FormOrdersList
 
@@ -27,6 +28,64 @@ Partial Public Class FormOrdersList
         整合分发单据信息ToolStripMenuItem.Checked = Not My.Settings.OrderListShowDistributeInfo
         My.Settings.OrderListShowDistributeInfo = 整合分发单据信息ToolStripMenuItem.Checked
         My.Settings.Save()
+    End Sub
+
+    Private Sub FormOrdersList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        UcTwoDates1.Reload(ButtonOrderMonthF)
+        ButtonOrderMonthF.PerformClick()
+    End Sub
+
+    ''' <summary>The orders of the dates picked, of the status picked (all for 全部 or none), newest first.</summary>
+    Private Sub ButtonOrderMonthF_Click(sender As Object, e As EventArgs) Handles ButtonOrderMonthF.Click
+        Dim dates = UcTwoDates1.GetDates()
+        Dim where = "(OrderDate BETWEEN @Date1 AND @Date2)"
+        If StatusComboBox.SelectedIndex >= 0 AndAlso StatusComboBox.Text <> "全部" Then where &= " AND (Status = @Status)"
+        填充单据(where, New SqlParameter("@Date1", dates(0)), New SqlParameter("@Date2", dates(1)), New SqlParameter("@Status", StatusComboBox.Text))
+    End Sub
+
+    ''' <summary>All the orders of one customer (FormCustomerSum, FormCusTotalFix).</summary>
+    Friend Sub load_cid(CustomerID As Integer)
+        LabelCustomer.Text = CustomerID.ToString()
+        填充单据("(CustomerID = @CustomerID)", New SqlParameter("@CustomerID", CustomerID))
+    End Sub
+
+    ''' <summary>Fills the list with the orders that meet the condition, and their lines; LabelTotal shows their sum.</summary>
+    Private Sub 填充单据(where As String, ParamArray parameters As SqlParameter())
+        Try
+            JalvitiaDataSet.Order_Details.Clear()
+            JalvitiaDataSet.Orders.Clear()
+            For Each query In {"SELECT * FROM Orders WHERE " & where & " ORDER BY OrderID DESC",
+                             "SELECT * FROM [Order Details] WHERE OrderID IN (SELECT OrderID FROM Orders WHERE " & where & ")"}
+                Using da As New SqlDataAdapter(query, ConPublic.ConnectionString)
+                    For Each p In parameters
+                        If query.Contains(p.ParameterName) Then da.SelectCommand.Parameters.AddWithValue(p.ParameterName, p.Value)
+                    Next
+                    If query.StartsWith("SELECT * FROM Orders") Then da.Fill(JalvitiaDataSet.Orders) Else da.Fill(JalvitiaDataSet.Order_Details)
+                End Using
+            Next
+            LabelTotal.Text = FormatNumber_SaleDiamelBits(If(JalvitiaDataSet.Orders.Compute("SUM(SubTotal)", ""), 0))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Batch checkout (单据列表显示批量结帐按钮): the selected orders in 服务中 that no one holds
+    ''' locked become 已结账; the list is read again.
+    ''' </summary>
+    Private Sub ButtonBatchProc_Click(sender As Object, e As EventArgs) Handles ButtonBatchProc.Click
+        Dim ids = OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Selected OrElse r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) c.Selected)).Select(Function(r) r.Cells("OrderID").Value).ToList()
+        Using con As New SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            For Each id In ids
+                If ClassOrders.IsLockOrder(id) Then Continue For
+                Using cmd As New SqlCommand("UPDATE Orders SET Status = N'已结账' WHERE OrderID = @OrderID AND Status = N'服务中'", con)
+                    cmd.Parameters.AddWithValue("@OrderID", id)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        ButtonOrderMonthF.PerformClick()
     End Sub
 
 End Class

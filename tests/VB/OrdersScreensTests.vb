@@ -5,6 +5,47 @@ Imports tienda_Sql
 ' 027's order screens (the simple ticket, the order list, the invoice series …), driven through
 ' their own code.
 Public Class OrdersScreensTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("orders027"))
+        MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
+        Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_order_list_lists_the_saved_orders_of_the_dates_and_checks_out_the_selected_ones()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (GETDATE(), N'服务中', 10, N'hoy')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (GETDATE(), N'已结账', 5, N'hoy pagado')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -40, GETDATE()), N'服务中', 7, N'antes')")
+        ' The button shows only where the setting asks for it.
+        Dim shown = Global.My.MySettings.Default.OrderListShowBatchProc
+        Global.My.MySettings.Default.OrderListShowBatchProc = True
+        Using list As New FormOrdersList
+            list.Show()
+            list.StatusComboBox.Text = "全部"
+            list.ButtonOrderMonthF.PerformClick()
+            Assert.Equal({"hoy pagado", "hoy"}, list.JalvitiaDataSet.Orders.Select(Function(r) r("Remark").ToString()).ToArray())
+            Assert.Equal(FormatNumber_SaleDiamelBits(15), list.LabelTotal.Text)
+
+            ' Mono's grid shows none of the rows its binding source gets after it is bound: bound again.
+            list.OrdersDataGridView.DataSource = Nothing
+            list.OrdersDataGridView.DataSource = list.OrdersBindingSource
+            list.OrdersDataGridView.ClearSelection()
+            For Each row As DataGridViewRow In list.OrdersDataGridView.Rows
+                row.Selected = True
+            Next
+
+            list.ButtonBatchProc.PerformClick()
+            Assert.Equal("0", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders WHERE Remark LIKE N'hoy%' AND Status <> N'已结账'", True))
+            Assert.Equal("服务中", MsSQL.SQL_quiry1("SELECT Status FROM Orders WHERE Remark = N'antes'", True))
+        End Using
+        Global.My.MySettings.Default.OrderListShowBatchProc = shown
+    End Sub
 
     <Fact>
     Public Sub The_simple_ticket_adds_the_tax_of_its_lines_on_top_when_it_becomes_an_invoice()
