@@ -52,7 +52,7 @@ Public Class FormCashtor
         Try
             dataService.执行命令Command?.Execute(菜单用户权限)
         Catch ex As Exception
-            ToastError(Me, "出错：" & ex.Message)
+            ToastError("出错：" & ex.Message)
         End Try
     End Sub
 
@@ -150,7 +150,7 @@ Public Class FormCashtor
             ' Clears the previous result text before the new payment begins.
             dataService.MoneypayIILastinfo = "" : Await dataService.自动收钱II(Total)
         End If
-        If dataService.IsError Then ToastError(Me, If(IsES(), "Error al inicializar la caja registradora", "初始化收银机出错"))
+        If dataService.IsError Then ToastError(If(IsES(), "Error al inicializar la caja registradora", "初始化收银机出错"))
     End Sub
 
     Public Async Sub start()
@@ -165,7 +165,7 @@ Public Class FormCashtor
         If If(cts公用?.IsCancellationRequested, True) Then Exit Sub
         If dataService.IsError Then
             Dim emsg = If(IsES(), "Error al inicializar la caja registradora", "初始化收银机出错")
-            ToastError(Me, emsg)
+            ToastError(emsg)
             dataService.MoneypayIILastinfo = emsg
 
         End If

@@ -2,7 +2,7 @@ using System.Globalization;
 
 namespace CashlogyConnector
 {
-    internal static class StringExtensions
+    public static class StringExtensions
     {
         /// <summary>
         /// Whether the text reads as a number (current culture or invariant), as the amounts typed or read back are.
