@@ -86,4 +86,14 @@ Public Class OrdersScreensTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_search_box_hands_its_host_the_type_and_the_text_without_quotes()
+        Using box As New UcSerch With {.type = "ConfigSerch"}
+            Dim got As New List(Of String)
+            AddHandler box.BtnClick, Sub(msg) got.Add(msg)
+            box.Controls.Find("ProductName", True)(0).Text = "o'k"
+            Assert.Equal({"ConfigSerch:ok"}, got.ToArray())
+        End Using
+    End Sub
 End Class
