@@ -73,10 +73,12 @@ Partial Public Class FormPurchase
         End Try
     End Sub
 
-    ''' <summary>The purchase Load_Purcharse_ID names, with its lines, into the form.</summary>
+    ''' <summary>The purchase Load_Purcharse_ID names, with its lines, into the form (the status list shows whether it is closed).</summary>
     Friend Sub Load_OrderII()
         PurchaseTableAdapter.LoadByOID(JalvitiaDataSet.Purchase, Load_Purcharse_ID)
         Purchase_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Purchase_Details, Load_Purcharse_ID)
+        Dim status = If(JalvitiaDataSet.Purchase.Rows.Count = 0, "", $"{JalvitiaDataSet.Purchase.Rows(0)("Status")}")
+        StatusComboBox.SelectedIndex = If(status = "已结账", 2, If(status = "被注销", 3, 0))
         合计()
     End Sub
 
