@@ -60,8 +60,9 @@ Public Class CustomerPurchaseTests
         End Using
     End Sub
     ''' <summary>
-    ''' The program's store (FreeSql) on the same database, as the start opens it, with the columns the
-    ''' Connector's upgrade gives the order and payment tables.
+    ''' The program's store (FreeSql) on the same database, as the start opens it, with the entity
+    ''' columns its orders, payments, customers and employees are read and written with (on a shop's
+    ''' database the Connector's upgrade and CodeFirst add them; Data/jalvitia.sql has not all of them).
     ''' </summary>
     Private Sub 打开数据()
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
