@@ -60,16 +60,16 @@ Public Class CustomerPurchaseTests
         End Using
     End Sub
     ''' <summary>
-    ''' The program's store (FreeSql) on the same database, as the start opens it, with the columns the
-    ''' Connector's upgrade gives the order and payment tables.
+    ''' The program's store (FreeSql) on the same database, as the start opens it, with the entity
+    ''' columns its payments, customers and employees are read and written with (on a shop's database
+    ''' the Connector's upgrade and CodeFirst add them; Data/jalvitia.sql has not all of them).
     ''' </summary>
     Private Sub 打开数据()
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "custpur027"
         state.connectionString = _cs
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
-        For Each ddl In {"ALTER TABLE Orders ADD DocType int NULL, DocID int NULL, EInvoiceUUID nvarchar(100) NULL, EInvoiceNumber nvarchar(100) NULL, NeedPay money NULL",
-                         "ALTER TABLE CustomerPay ADD Cash money NULL, VISA money NULL, PayOthers money NULL, Bank money NULL, EmployeeID int NULL, UserID nvarchar(50) NULL, fjson nvarchar(max) NULL",
+        For Each ddl In {"ALTER TABLE CustomerPay ADD Cash money NULL, VISA money NULL, PayOthers money NULL, Bank money NULL, EmployeeID int NULL, UserID nvarchar(50) NULL, fjson nvarchar(max) NULL",
                          "ALTER TABLE Customers ADD Account_Status money NULL, app bit NOT NULL DEFAULT 0, username nvarchar(50) NULL, pw nvarchar(50) NULL",
                          "ALTER TABLE Employees ADD IsDefault bit NOT NULL DEFAULT 0"}
             MsSQL.SQL_quiry1(ddl)
@@ -129,6 +129,19 @@ Public Class CustomerPurchaseTests
             f.dgv录入.Item(2, i).Value = "Pera 梨 Conferencia"
             f.buttonRemoveChn.PerformClick()
             Assert.Equal("Pera  Conferencia", f.dgv录入.Item(2, i).Value)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub The_order_list_shows_the_documents_of_the_customer_the_customer_screens_pick()
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Con Pedidos')")
+        Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'Con Pedidos'", True)
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & ", N'已结账', 20, GETDATE())")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & ", N'服务中', 15, GETDATE())")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & " + 1000, N'已结账', 9, GETDATE())")
+        Using list As New FormOrdersList
+            list.Show()
+            list.load_cid(CInt(cid))
+            Assert.Equal({15D, 20D}, list.JalvitiaDataSet.Orders.Select(Function(o) o.SubTotal).ToArray())
         End Using
     End Sub
 End Class
