@@ -1,0 +1,49 @@
+Imports System.Drawing
+Imports System.IO
+Imports DORVOLIO.vb
+Imports tienda_Sql
+
+' 027 products: the product editor's save (FormProductDetails) and the photo import's pictures into
+' the products (ModuleMain.saveDB), on the program's schema.
+Public Class ProductsTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("products027"))
+        MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
+        Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_product_edited_on_the_editor_is_saved()
+        ' A tax that a real (single) holds exactly: the stand-in keeps real columns as doubles.
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax) VALUES (N'ED1', N'8400000000011', N'Vaso', 2, 0.5)")
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'ED1'", True))
+        Using editor As New FormProductDetails
+            editor.Show()
+            editor.ProductsTableAdapter.FillByProductID(editor.JalvitiaDataSet.Products, id)
+            ' The name typed in, as the box hands it to the row when it is left.
+            editor.ProductNameTextBox.Text = "Vaso grande"
+            editor.ProductNameTextBox.DataBindings("Text").WriteValue()
+            editor.Save()
+            Assert.True(editor.saveok)
+        End Using
+        Assert.Equal("Vaso grande", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE ProductID = " & id, True))
+    End Sub
+
+    <Fact>
+    Public Sub A_photo_imported_becomes_the_product_picture()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'PH1', N'Plato')")
+        Dim photo = Path.Combine(Path.GetTempPath(), "PH1-" & Guid.NewGuid().ToString("N") & ".jpg")
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(photo, Imaging.ImageFormat.Jpeg)
+        End Using
+        ModuleMain.saveDB(photo, "PH1", True)
+        Assert.Equal(ModuleMain.GetFileMd5Hash(photo), MsSQL.SQL_quiry1("SELECT Picture FROM Products WHERE UserCode = N'PH1'", True))
+        Assert.NotEqual("", MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'PH1' AND Image IS NOT NULL", True))
+    End Sub
+End Class
