@@ -278,5 +278,112 @@ Partial Class FormProductDetails
 
     End Sub
 
+    Private Sub ProductsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ProductsBindingNavigatorSaveItem.Click
+        ' Saving asks for the purchase right, as FormProductEditor20's save does.
+        If AuthoritysOld.Purchase_PricePurchase = False Then
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Usted no tiene permiso para operar en el menú!", vbInformation, "Control de Acceso")
+            Else
+                MsgBox("你没有权限操作本菜单！", MsgBoxStyle.Information, "权限控制")
+            End If
+            Exit Sub
+        End If
+        Save()
+    End Sub
+
+    Private Sub ButtonOK_Click(sender As System.Object, e As System.EventArgs) Handles ButtonOK.Click
+        ' The codes kept uppercase and without quotes and commas; a product without a barcode takes its code.
+        If BarCodeTextBox.Text.Length = 0 Then BarCodeTextBox.Text = UserCodeTextBox.Text
+        UserCodeTextBox.Text = UserCodeTextBox.Text.ToUpperInvariant().Replace("'", "").Replace(",", "")
+        BarCodeTextBox.Text = BarCodeTextBox.Text.ToUpperInvariant().Replace("'", "").Replace(",", "")
+        ProductsBindingNavigatorSaveItem.PerformClick()
+        Edit_Usercode = UserCodeTextBox.Text
+        If saveok Then Me.Close()
+    End Sub
+
+    Private Sub ButtonAddTAX_Click(sender As Object, e As EventArgs) Handles ButtonAddTAX.Click
+        ' The tax is entered as a percent and added to the purchase price; TaxTextBox keeps it as a fraction.
+        Try
+            Dim TAX As Single
+            If My.Settings.Language = "es-ES" Then
+                TAX = InputBox("Por favor, introduzca la frecuencia (expresada en porcentaje.) Si agrega un 7%, entre 7 ", " tasa", (My.Settings.DefaultTax * 100).ToString)
+            Else
+                TAX = InputBox("请输入税率(用百分比表示)．如果加上7％，请输入7", "税率", (My.Settings.DefaultTax * 100).ToString)
+            End If
+            PricePurchaseTextBox.Text = (Convert.ToDouble(PricePurchaseTextBox.Text) * (1 + TAX / 100)).ToString
+            TaxTextBox.Text = Convert.ToString((TAX / 100))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub 改变图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 改变图片ToolStripMenuItem.Click
+        ' The picture chosen goes into the product's Image (bound) and its MD5 into Picture; Save writes both.
+        If OpenFileDialogIMG.ShowDialog() = DialogResult.OK Then
+            PicturePictureBox.Image = FileToImage(OpenFileDialogIMG.FileName)
+            LabelTimeStampPicture.Text = GetFileMd5Hash(OpenFileDialogIMG.FileName)
+        End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ComboBox1.BackColor = System.Drawing.Color.FromName(ComboBox1.Text)
+    End Sub
+
+    Private Sub PriceFactoryTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriceFactoryTextBox.TextChanged, PriceTransportTextBox.TextChanged
+        ' Cost = factory price / exchange rate + transport: TextBox11 without the transport, TextBox9 with it.
+        Try
+            If PriceFactoryTextBox.Text.Length = 0 Then PriceFactoryTextBox.Text = "0"
+            Dim doubledollar As Double = Convert.ToDouble(PriceFactoryTextBox.Text)
+            Dim rate As Double = Convert.ToDouble(My.Settings.exchange_rate)
+            Dim biaoyunfei As Double = Convert.ToDouble(PriceTransportTextBox.Text)
+            TextBox11.Text = FormatNumber_SaleDiamelBits(Convert.ToString(doubledollar / rate))
+            TextBox9.Text = FormatNumber_SaleDiamelBits(((doubledollar / rate) + biaoyunfei).ToString)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        loadColor()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Once per start of the timer.
+        Timer1.Enabled = False
+        loadColor()
+    End Sub
+
+    Private Sub TextBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox3.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.SendWait("{TAB}")
+        ElseIf e.KeyCode = Keys.Up Then
+            SendKeys.SendWait("+{TAB}")
+        End If
+    End Sub
+
+    Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged, DiscountTextBox.TextChanged
+
+    End Sub
+
+    ''' <summary>
+    ''' The product's colours (RichTextBox1: "ARGB<tab>name<tab>quantity*" per colour, as
+    ''' FormProductEditor20 keeps them) into the colour grid, each swatch in its colour.
+    ''' </summary>
+    Private Sub loadColor()
+        Try
+            DataGridView1.Rows.Clear()
+            Dim s() As String = RichTextBox1.Text.Split("*"c)
+            For I = 0 To s.Length - 2
+                DataGridView1.Rows.Add()
+                Dim s2() As String = s(I).Split(ChrW(9))
+                DataGridView1.Rows(I).Cells("color").Value = s2(0)
+                DataGridView1.Rows(I).Cells("ColorName").Value = s2(1)
+                DataGridView1.Rows(I).Cells("Quanty").Value = s2(2)
+                DataGridView1.Rows(I).Cells(0).Style.BackColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+                DataGridView1.Rows(I).Cells(0).Style.SelectionBackColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+                DataGridView1.Rows(I).Cells(0).Style.ForeColor = System.Drawing.Color.FromArgb(DataGridView1.Rows(I).Cells("color").Value)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class
 End Namespace
