@@ -11,8 +11,8 @@ Namespace tienda_Sql
 Public Class 客制化功能
     Implements I销售流程
 
-    Public Property _静态 As 销售静态变量
-    Public Property _销售 As 销售
+    Public Property _静态 As 销售静态变量 Implements I销售流程._静态
+    Public Property _销售 As 销售 Implements I销售流程._销售
 
     Public Event Event执行 As I销售流程.Event执行EventHandler Implements I销售流程.Event执行
     Public Event Event执行Invoke As I销售流程.Event执行InvokeEventHandler Implements I销售流程.Event执行Invoke
@@ -597,8 +597,8 @@ FROM      [Order Details] WHERE  OrderID = {0}", OrderID), False, False)
         ' stays 42.
         If debug.IndexOf(":") > 0 Then
             Dim eps As String() = debug.Split(":")
-            If (eps.Length > 2) AndAlso (eps.Item(2) IsNot Nothing) Then
-                charcount = eps.Item(2)
+            If (eps.Length > 2) AndAlso (eps(2) IsNot Nothing) Then
+                charcount = eps(2)
             Else
                 charcount = "42"
             End If
