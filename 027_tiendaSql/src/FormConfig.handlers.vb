@@ -3,7 +3,8 @@ Partial Public Class FormConfig
 
     ' The handlers of the newer settings screen. Its InitializeComponent is not in the first
     ' commit, so the controls stay unmade until it is; each handler does what the same control
-    ' does on FormConfigOld and UcOrdersSettings, whose designers keep its setting and text.
+    ' does on FormConfigOld and UcOrdersSettings, whose designers keep its setting and text, or
+    ' where neither has it, what the link of that name and text does on the sync screens.
 
     ''' <summary>The values of ComboBoxLanguage's items, in order (Chinese, Spanish, English).</summary>
     Private Shared ReadOnly 语言 As String() = {"", "es-ES", "en"}
@@ -74,14 +75,14 @@ Partial Public Class FormConfig
         FormOrdersDiscuntRule.Show()
     End Sub
 
-    ''' <summary>The picture management of the products.</summary>
+    ''' <summary>On FormConfigOld this link sits with the ticket printer's settings: their page.</summary>
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        FormSyncApp.Show()
+        TabControl1.SelectedTab = TabPagePrinterTicket
     End Sub
 
-    ''' <summary>The prices of many products at once.</summary>
+    ''' <summary>On FormConfigOld this link sits with the registration: its page.</summary>
     Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        App.ShowForm(GetType(FormPriceBatchUpdate))
+        TabControl1.SelectedTab = TabPageREG
     End Sub
 
     ''' <summary>"测试": the test print of the ticket printer.</summary>
