@@ -201,5 +201,58 @@ Partial Class FormProductPhotoImp
         End Try
     End Sub
 
+    Private Sub ButtonSync_Click(sender As Object, e As EventArgs) Handles ButtonSync.Click
+        ' Scan, the settings file and the data file, then the pictures after the countdown
+        ' (TimerStartUpload). A click during the upload is a stop request, which scanfiles reads
+        ' from the caption.
+        Dim stopping As Boolean = ButtonSync.Text = "停止上传"
+        同步目录()
+        scanfiles()
+        If stopping Then Exit Sub
+        syncConfig()
+        updatos()
+        watch.Stop()
+        If Recores1 = 0 Then
+            isSyncingHomePic = False
+            ButtonSync.Text = "发送点货版数据"
+            ToolStripStatusLabel1.Text = "完成。图片无需同步。  " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟。 "
+        Else
+            Me.Text = "导出完成。成功导出" & Recores1 & "张图片。3秒后开始上传资料"
+            ButtonSync.Text = "停止上传"
+            ProgressBar1.Value = 0
+            remindSecounds = 0
+            TimerStartUpload.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>The product list as shown (its filters applied) to an Excel file.</summary>
+    Private Sub ButtonExp_Click(sender As Object, e As EventArgs) Handles ButtonExp.Click
+        DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, My.Settings.F2_Txt, ProductsRemoteDataGridView, "Products", 1, False, False, False, False, "", Nothing)
+    End Sub
+
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
+        ' The products with a picture in the database; QUnitPrice then shows the picture's size.
+        Try
+            ProductsRemoteTableAdapter.FillByIMGisNotNull(JalvitiaDataSet.ProductsRemote)
+            ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "图片大小 KB"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        ' The products without a picture in the database.
+        Try
+            ProductsRemoteTableAdapter.FillByIMGisNull(JalvitiaDataSet.ProductsRemote)
+            ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "售价"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        refresh_home()
+    End Sub
+
 End Class
 End Namespace

@@ -27,6 +27,16 @@ Partial Public Class FormProductPhotoImp
         TimerRefreshUpload.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' The folders of the sync where the form has none yet: the pictures (ProductsPicPath), the
+    ''' sync folder (AppTempPath\ftp, as FormSyncApp takes it) and the run's stopwatch.
+    ''' </summary>
+    Private Sub 同步目录()
+        If String.IsNullOrEmpty(picpath) AndAlso My.Settings.ProductsPicPath.Length > 0 Then picpath = My.Settings.ProductsPicPath & "\"
+        If String.IsNullOrEmpty(ftpPath) Then ftpPath = AppTempPath & "\ftp"
+        If watch Is Nothing Then watch = New Stopwatch
+    End Sub
+
     ''' <summary>The app's home page (table home) again into its grid.</summary>
     Private Sub refresh_home()
         Try
