@@ -38,6 +38,7 @@ Partial Public Class FormCustomer
 
     Friend isNoSelectCID As Boolean
     Private isExit As Boolean
-    Private sqlOrg0 As String = "SELECT * FROM Customers"
+    ' The list's own columns (those the data set works out itself, as Account_Status, are left to it).
+    Private sqlOrg0 As String = "SELECT " & String.Join(", ", New jalvitiaDataSet().Customers.Columns.Cast(Of DataColumn).Where(Function(c) c.Expression = "").Select(Function(c) "[" & c.ColumnName & "]")) & " FROM Customers"
 End Class
 End Namespace
