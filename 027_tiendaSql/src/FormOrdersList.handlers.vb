@@ -54,13 +54,16 @@ Partial Public Class FormOrdersList
         Try
             JalvitiaDataSet.Order_Details.Clear()
             JalvitiaDataSet.Orders.Clear()
-            For Each query In {"SELECT * FROM Orders WHERE " & where & " ORDER BY OrderID DESC",
-                             "SELECT * FROM [Order Details] WHERE OrderID IN (SELECT OrderID FROM Orders WHERE " & where & ")"}
+            ' Each list's own columns (those the data set works out itself, as NeedPay, are left to it).
+            For Each t As DataTable In {JalvitiaDataSet.Orders, JalvitiaDataSet.Order_Details}
+                Dim query = "SELECT " & String.Join(", ", t.Columns.Cast(Of DataColumn).Where(Function(c) c.Expression = "").Select(Function(c) "[" & c.ColumnName & "]")) &
+                    If(t Is JalvitiaDataSet.Orders, " FROM Orders WHERE " & where & " ORDER BY OrderID DESC",
+                       " FROM [Order Details] WHERE OrderID IN (SELECT OrderID FROM Orders WHERE " & where & ")")
                 Using da As New SqlDataAdapter(query, ConPublic.ConnectionString)
                     For Each p In parameters
                         If query.Contains(p.ParameterName) Then da.SelectCommand.Parameters.AddWithValue(p.ParameterName, p.Value)
                     Next
-                    If query.StartsWith("SELECT * FROM Orders") Then da.Fill(JalvitiaDataSet.Orders) Else da.Fill(JalvitiaDataSet.Order_Details)
+                    da.Fill(t)
                 End Using
             Next
             LabelTotal.Text = FormatNumber_SaleDiamelBits(If(JalvitiaDataSet.Orders.Compute("SUM(SubTotal)", ""), 0))
