@@ -55,7 +55,8 @@ namespace DORVOLIO.Models.Dto
         public int? TaxType { get; set; }
         [JsonProperty]
         public int? Discount { get; set; }
-        [JsonProperty]
+        /// <summary>Prepaid less ConsumerOnOrder, worked out by the customers' data set: no column of the table.</summary>
+        [JsonProperty, Column(IsIgnore = true)]
         public decimal? Account_Status { get; set; }
         [JsonProperty]
         public int? PriceType { get; set; }
