@@ -33,8 +33,8 @@ namespace DORVOLIO.vb
         }
 
         /// <summary>
-        /// Adds a line to the order as the test sale (客制化功能) calls it: the product whose bar code or user code is
-        /// code, quantity of it at its own price (OrdersOld.SaveDetailsII).
+        /// A line of an imported order, in the older form of OrdersOld.SaveDetailsII that FormCus01Main calls
+        /// (FormCusU8Main, its newer version, calls OrdersOld's with the five last arguments empty); the test sale (客制化功能) calls it too.
         /// </summary>
         public static void SaveDetailsII(string orderID, string code, int quantity, double a4, double a5, double a6, bool b7,
             string unitPrice, string s9, string discount, string s11, string s12, string s13, bool b14) =>
