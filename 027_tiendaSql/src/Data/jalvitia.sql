@@ -76,6 +76,7 @@ CREATE TABLE [Customers] (
     [LastPurchaseDate] datetime NULL,
     [PayDays] int NULL,
     [Prepaid] money NULL,
+    [Account_Status] AS ([Prepaid]-[ConsumerOnOrder]),
     [HomePage] nvarchar(max) NULL,
     [TaxNumber] nvarchar(max) NULL,
     [Order] bit NULL,

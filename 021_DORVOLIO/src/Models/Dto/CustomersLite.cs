@@ -55,8 +55,7 @@ namespace DORVOLIO.Models.Dto
         public int? TaxType { get; set; }
         [JsonProperty]
         public int? Discount { get; set; }
-        /// <summary>Prepaid less ConsumerOnOrder, worked out by the customers' data set: no column of the table.</summary>
-        [JsonProperty, Column(IsIgnore = true)]
+        [JsonProperty]
         public decimal? Account_Status { get; set; }
         [JsonProperty]
         public int? PriceType { get; set; }
