@@ -79,4 +79,21 @@ Public Class SalesTests
         Assert.Contains("Vino", 小票)
         Assert.Contains(ModuleMain.FormatNumber_SaleDiamelBits(16), 小票)
     End Sub
+
+    <Fact>
+    Public Sub The_older_sale_screen_adds_the_attach_tax_on_its_base()
+        ' The tax types the screen offers (table String).
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [String]", True) = "0" Then
+            For t = 0 To 4
+                MsSQL.SQL_quiry1($"INSERT INTO [String] (TaxTypeName, TaxType) VALUES (N'T{t}', {t})")
+            Next
+        End If
+        Using f As New FormOrders_Style2
+            f.Show()
+            f.CheckBoxAttachTax.Checked = True
+            f.TextBoxBase.Text = "250"
+            ' 4% of the base.
+            Assert.Equal(ModuleMain.FormatNumber_BuyDiamelBits(10), f.TextBoxAttachTax.Text)
+        End Using
+    End Sub
 End Class
