@@ -86,6 +86,19 @@ Partial Public Class FormOrders
         AllThreadLoadFinish = True
     End Sub
 
+    ''' <summary>
+    ''' The header's labels and text boxes show the order just read (their bindings to
+    ''' OrdersBindingSource), the texts the sale's code reads back.
+    ''' </summary>
+    Private Sub 显示单据头(容器 As Control)
+        For Each c As Control In 容器.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is OrdersBindingSource AndAlso (TypeOf c Is Label OrElse TypeOf c Is TextBox) Then b.ReadValue()
+            Next
+            显示单据头(c)
+        Next
+    End Sub
+
     ''' <summary>Hands the screen's controls to the sale, which works on them by these names.</summary>
     Private Sub 销售控件()
         With _销售
@@ -148,6 +161,16 @@ Partial Public Class FormOrders
         Order_DetailsTableAdapter.Connection = New SqlConnection(ConPublic.ConnectionString)
         OrdersTableAdapter.FillByOrderID(JalvitiaDataSet.Orders, OrderID)
         Order_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Order_Details, OrderID)
+        显示单据头(Me)
+        ' The grid shows the lines of the details' table (filled with this order's only), and a new
+        ' line gets its number: Mono's BindingSource does not follow the relation its designer
+        ' names (FK_Order_Details_Orders of OrdersBindingSource).
+        JalvitiaDataSet.Order_Details.OrderIDColumn.DefaultValue = OrderID
+        If Order_DetailsBindingSource.DataSource IsNot JalvitiaDataSet.Order_Details Then
+            Order_DetailsDataGridView.DataSource = Nothing
+            Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
+            Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
+        End If
         _销售._orders = _销售._state.fsql.Select(Of OrdersLite)().Where(Function(a) a.OrderID = OrderID).First()
         _销售.oid = OrderID
         _销售.IsEdit = True

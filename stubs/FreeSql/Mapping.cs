@@ -204,7 +204,7 @@ namespace FreeSql
             if (!(memberInfo is PropertyInfo p) || !IsEntity(type) || type.IsDefined(typeof(System.Runtime.CompilerServices.CompilerGeneratedAttribute), false))
                 return Array.Empty<MappingAttribute>();
             var map = Table(type);
-            if (map.Navigates.TryGetValue(p, out var assoc) || map.Navigates.TryGetValue(type.GetProperty(p.Name), out assoc))
+            if (map.Navigates.TryGetValue(p, out var assoc) || type.GetProperty(p.Name) is PropertyInfo tp && map.Navigates.TryGetValue(tp, out assoc))
                 return new MappingAttribute[] { assoc };
             var col = map.Columns.FirstOrDefault(c => c.Property.Name == p.Name);
             if (col == null) return new MappingAttribute[] { new NotColumnAttribute() };

@@ -42,14 +42,20 @@ Public Class FormOrdersTests
                 Dim sale = Global.My.MyProject.Forms.FormOrders
                 Assert.True(sale.Visible)
                 Assert.Equal(0, sale.StatusComboBox.SelectedIndex)
-                Dim line = CType(sale.Order_DetailsBindingSource.AddNew(), DataRowView)
+
+                ' A product line of the ticket (the grid's own new row is left out: Mono's grid
+                ' adds a second line under one being typed into it).
+                Dim g = sale.Order_DetailsDataGridView
+                g.AllowUserToAddRows = False
+                Dim line = sale.JalvitiaDataSet.Order_Details.NewRow()
                 line("ProductID") = pid
                 line("UserCode") = "A1"
                 line("BarCode") = "8400000000011"
                 line("ProductName") = "Piña"
                 line("UnitPrice") = 2.5D
                 line("Quantity") = 3D
-                sale.Order_DetailsBindingSource.EndEdit()
+                sale.JalvitiaDataSet.Order_Details.Rows.Add(line)
+                Assert.Equal("A1", g.Rows(0).Cells("UserCode_Orders").Value)
 
                 answer.Start()
                 sale.SaveToolStripMenuItem.PerformClick()
