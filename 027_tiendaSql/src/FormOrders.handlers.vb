@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports DORVOLIO.Model.Pay
+Imports Microsoft.Extensions.Logging
 Imports System.Drawing.Printing
 Imports System.Text
 Imports System
@@ -451,6 +453,80 @@ Partial Class FormOrders
         Finally
             My.Settings.PRINT_PREVIEW = 预览
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Checkout (F12): the payment is taken (FormPay), the ticket is saved as 已结账 with its
+    ''' number, then the customer's figures, coupons, purchase plan and stock follow and the
+    ''' ticket prints, in the order the quick edit's checkout keeps.
+    ''' </summary>
+    Private Sub ToolStripButtonToPay_Click(sender As Object, e As EventArgs) Handles ToolStripButtonToPay.Click
+        If 是否正在编辑单元格() OrElse StatusComboBox.SelectedIndex <> 0 OrElse Not _销售.付款打印完成 Then Exit Sub
+        _单据合计处理.计算合计接口("结账", True)
+        Dim 合计 As Decimal = If(IsNumeric(SubtotalLabel1.Text, False), Convert.ToDecimal(SubtotalLabel1.Text), 0D)
+        Dim pago As New FormPay
+        pago.TextBoxTTOTAL.Text = 合计.ToString("0.00")
+        pago.TextBoxPay.Text = 合计.ToString("0.00")
+        pago.CheckBoxFac.Checked = CheckBoxFac.Checked
+        _销售.Paying = True
+        Dim r = pago.ShowDialog(Me)
+        _销售.Paying = False
+        Dim pay_info As New Pay_Information With {
+            .单据金额 = 合计, .应收 = 合计, .OrderID = OrderIDTextBox.Text, .客户ID = Convert.ToInt32(Label_CID.Text),
+            .现金 = If(IsNumeric(pago.TextBoxPay.Text, False), Convert.ToDecimal(pago.TextBoxPay.Text), 0D),
+            .刷卡 = If(IsNumeric(pago.TextBoxVISA.Text, False), Convert.ToDecimal(pago.TextBoxVISA.Text), 0D),
+            .其他 = If(IsNumeric(pago.TextBoxOthers.Text, False), Convert.ToDecimal(pago.TextBoxOthers.Text), 0D),
+            .本单不付款 = pago.CheckBoxNopay.Checked, .勾选发票 = pago.CheckBoxFac.Checked, .礼品单 = pago.CheckBoxRegalo.Checked, .打印 = True}
+        pago.Dispose()
+        If r <> DialogResult.OK Then Exit Sub
+        pay_info.找钱 = Math.Max(0D, pay_info.现金 + pay_info.刷卡 + pay_info.其他 - 合计)
+        pay_info.实收 = If(pay_info.本单不付款, 0D, 合计)
+        CheckBoxFac.Checked = pay_info.勾选发票
+        TextBoxPay.Text = (pay_info.现金 - pay_info.找钱).ToString
+        TextBoxVISA.Text = pay_info.刷卡.ToString
+        TextBoxOthers.Text = pay_info.其他.ToString
+        ReceivdTextBox.Text = pay_info.实收.ToString
+        StatusComboBox.SelectedIndex = 2
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        _静态.paid = Not pay_info.本单不付款
+        _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()} 结账 ", 合计)
+
+        Me.Enabled = False
+        _销售.付款打印完成 = False
+        非管理员改变单子结账日期为当天()
+        Try
+            _销售.print_ok1 = True
+            设定发票号码(pay_info)
+            备注金额转换()
+            结账进度条()
+            SaveOrders("付款窗口关闭，设置票号,打印进程,保存单据", True, pay_info)
+            结账进度条()
+            ' The header and its lines are stored as checked out: the rest may follow.
+            _销售.print_ok = SQL_quiry1("SELECT Status FROM Orders WHERE OrderID = " & Convert.ToInt32(OrderIDTextBox.Text), True, False) = "已结账"
+            Application.DoEvents()
+            If _销售.print_ok AndAlso _销售.print_ok1 Then
+                客户消费数据处理(pay_info)
+                使用优惠券(CouponID, Convert.ToInt32(OrderIDTextBox.Text), pay_info.单据金额)
+                采购计划单()
+                库存处理()
+                打印票据(pay_info)
+            End If
+        Catch ex As Exception
+            _销售._logger.LogError("结账{0}", ex.Message)
+        End Try
+        单据用邮件发送()
+        结账后自动导出()
+        推销员折扣Base提成()
+        Order_DetailsDataGridView.ReadOnly = True
+        Me.Enabled = True
+        _销售.付款打印完成 = True
+        If My.Settings.AutoOpenSaleWindow Then Timer_NewTicket.Enabled = True
+    End Sub
+
+    Private Sub TimerButtonToPay_Tick(sender As Object, e As EventArgs) Handles TimerButtonToPay.Tick
+        TimerButtonToPay.Enabled = False
+        ToolStripButtonToPay.PerformClick()
     End Sub
 
 End Class
