@@ -529,5 +529,20 @@ Partial Class FormOrders
         ToolStripButtonToPay.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' 显示列: a column of the lines shown or hidden (提成 EC, 折扣II DiscountII, 合计II ETotal,
+    ''' 利润II ProfitsED, 不含税 PriceBase, 库存 Stock_Orders).
+    ''' </summary>
+    Private Sub Menu显示列_Click(sender As Object, e As EventArgs) Handles Menu提成.Click, Menu折扣II.Click, Menu合计II.Click, Menu利润II.Click, Menu不含税.Click, Menu库存.Click
+        Dim 列 = New Dictionary(Of Object, String) From {{Menu提成, "EC"}, {Menu折扣II, "DiscountII"}, {Menu合计II, "ETotal"}, {Menu利润II, "ProfitsED"}, {Menu不含税, "PriceBase"}, {Menu库存, "Stock_Orders"}}(sender)
+        Dim item = CType(sender, ToolStripMenuItem)
+        item.Checked = Not item.Checked
+        Order_DetailsDataGridView.Columns(列).Visible = item.Checked
+    End Sub
+
+    Private Sub ToolStripDropDownButton1_Click(sender As Object, e As EventArgs) Handles ToolStripDropDownButton1.Click
+        ToolStripDropDownButton1.ShowDropDown()
+    End Sub
+
 End Class
 End Namespace
