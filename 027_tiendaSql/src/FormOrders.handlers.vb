@@ -544,5 +544,14 @@ Partial Class FormOrders
         ToolStripDropDownButton1.ShowDropDown()
     End Sub
 
+    ''' <summary>The ticket's extra discounts (折上折 I/II) in their dialog; the totals follow.</summary>
+    Private Sub Button折上折_Click(sender As Object, e As EventArgs) Handles Button折上折.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        Using f As New FormOrderDiscountPlus
+            f.初始化(_单据合计处理, If(_销售._orders.OrderDiscounts, New DORVOLIO.Models.Entity.OrderDiscount))
+            If f.ShowDialog(Me) <> DialogResult.Cancel Then _单据合计处理.计算合计接口("折上折", True)
+        End Using
+    End Sub
+
 End Class
 End Namespace
