@@ -553,5 +553,16 @@ Partial Class FormOrders
         End Using
     End Sub
 
+    Private Sub TimerShowInfo_Tick(sender As Object, e As EventArgs) Handles TimerShowInfo.Tick
+        TimerShowInfo.Enabled = False
+        屏幕回显信息("", True)
+    End Sub
+
+    ''' <summary>The printed lines are locked (PrintedNoChgOrdersDetails), as the sale asks after a print.</summary>
+    Private Sub TimerSetReadOnlyLine_Tick(sender As Object, e As EventArgs) Handles TimerSetReadOnlyLine.Tick
+        TimerSetReadOnlyLine.Enabled = False
+        _单据输入处理.单行只读处理(Order_DetailsDataGridView)
+    End Sub
+
 End Class
 End Namespace

@@ -214,6 +214,18 @@ Partial Public Class FormOrders
                 _单据合计处理.计算合计接口(handler.ToString, True)
             Case "设置窗口标题"
                 设置窗口标题("")
+            Case "TimerPIDSerialEnabledTrue"
+                TimerPIDSerial.Enabled = True
+            Case "TimerSetReadOnlyLineEnabledTrue"
+                TimerSetReadOnlyLine.Enabled = True
+            Case "ToolStripButtonToPayEnabledFalse"
+                ToolStripButtonToPay.Enabled = False
+            Case "ToolStripButtonMenuEnabled"
+                ToolStripButtonMenu.Enabled = CBool(arg)
+            Case "ToolStripButtonDiscuntVisibleFalse"
+                ToolStripButtonDiscunt.Visible = False
+            Case "LabelPrintRowText"
+                LabelPrintRow.Text = If(arg, "").ToString
             Case "关闭销售窗口"
                 Close()
         End Select
