@@ -564,5 +564,25 @@ Partial Class FormOrders
         _单据输入处理.单行只读处理(Order_DetailsDataGridView)
     End Sub
 
+    ''' <summary>The invoice numbers' menu (on the number's label) shows the invoice series when they are used.</summary>
+    Private Sub ContextMenuStripF2F3modify_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripF2F3modify.Opening
+        刷新多发票序列()
+    End Sub
+
+    Private Sub 发票号码_MouseClick(sender As Object, e As EventArgs) Handles LabelFacOffice.Click, FacturaIDTextBox.MouseClick, FacturaID2TextBox.MouseClick, AlbaranIDTextBox.MouseClick
+        ContextMenuStripF2F3modify.Show(Cursor.Position)
+    End Sub
+
+    ''' <summary>A number of the ticket typed over (FacturaID, FacturaID2 or the F3 number), then saved.</summary>
+    Private Sub Factura_Click(sender As Object, e As EventArgs) Handles FacturaToolStripMenuItem.Click, Factura2ToolStripMenuItem.Click, Factura3ToolStripMenuItem.Click
+        Dim 框 As Control = If(sender Is FacturaToolStripMenuItem, FacturaIDTextBox, If(sender Is Factura2ToolStripMenuItem, CType(FacturaID2TextBox, Control), LabelFac3))
+        Dim 号码 = InputBox($"原:{框.Text}" & vbCrLf & "输入新号码:", "超级用户  ", 框.Text)
+        If Not IsNumeric(号码, False) Then Exit Sub
+        框.Text = 号码
+        _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()}修改号码 {CType(sender, ToolStripItem).Name} {号码}", 0)
+        SaveOrders("修改发票号码,保存单据", False, Nothing)
+        使用两套发票_标签展示()
+    End Sub
+
 End Class
 End Namespace
