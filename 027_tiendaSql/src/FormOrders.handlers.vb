@@ -584,5 +584,18 @@ Partial Class FormOrders
         使用两套发票_标签展示()
     End Sub
 
+    Private Sub 察看详细资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 察看详细资料ToolStripMenuItem.Click
+        Dim row = Order_DetailsDataGridView.CurrentRow
+        If row Is Nothing OrElse row.IsNewRow Then Exit Sub
+        商品编辑(Convert.ToString(row.Cells("UserCode_Orders").Value), Nothing, Nothing, False)
+    End Sub
+
+    ''' <summary>A right click makes the line under the mouse current, so the lines' menu works on it.</summary>
+    Private Sub Order_DetailsDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles Order_DetailsDataGridView.MouseDown
+        If e.Button <> MouseButtons.Right Then Exit Sub
+        Dim hit = Order_DetailsDataGridView.HitTest(e.X, e.Y)
+        If hit.RowIndex >= 0 AndAlso hit.ColumnIndex >= 0 Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(hit.ColumnIndex, hit.RowIndex)
+    End Sub
+
 End Class
 End Namespace
