@@ -22,6 +22,10 @@ namespace DORVOLIO.Models
         public string cAdress2 { get; set; }
         public string cAdressNo { get; set; }
         public string cPostcode { get; set; }
+        public string cAdder { get; set; }
+        /// <summary>The distribution (分发配货单据): the employee it is handed to and its number.</summary>
+        public string disEmployeeID { get; set; }
+        public string DIS_NO { get; set; }
         public string cCity { get; set; }
         public string cRegion { get; set; }
         public string cCountry { get; set; }

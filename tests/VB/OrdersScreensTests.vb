@@ -96,4 +96,24 @@ Public Class OrdersScreensTests
             Assert.Equal({"ConfigSerch:ok"}, got.ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_goods_check_counts_the_scanned_codes_against_the_lines_of_the_order()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -400, GETDATE()), N'服务中', 3, N'对货')")
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark = N'对货'", True)
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Quantity) VALUES (" & id & ", 1, N'8400000000011', N'A1', N'Piña', 1, 2)")
+        ' As FormOrdersList's 对货 opens it (its first step closes the sale screen, which needs the
+        ' whole program): shown, then filled with the order.
+        Using check As New OrdersCheckQty
+            check.Show()
+            check.Fill1(CInt(id))
+            Assert.Equal(1, check.DataGridView1.Rows.Count)
+            For Each code In {"8400000000011", "A1", "X9"}
+                check.TextBoxCode.Text = code
+                check.GetType().GetMethod("TextBoxCode_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(check, {check.TextBoxCode, New KeyEventArgs(Keys.Enter)})
+            Next
+            Assert.Equal(2.0, CDbl(check.对货表.Rows(0)("对货")))
+            Assert.Equal("对货 2 / 2", check.LabelTotal.Text)
+        End Using
+    End Sub
 End Class

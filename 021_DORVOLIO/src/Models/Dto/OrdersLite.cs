@@ -119,8 +119,12 @@ namespace DORVOLIO.Models.Dto
         public int? OrderType { get; set; }
         [JsonProperty]
         public string SalesMan { get; set; }
-        [JsonProperty]
-        public string fjson { get; set; }
+        /// <summary>The order's JSON (reference numbers, distribution, the outside order's customer).</summary>
+        [JsonMap, JsonProperty, Column(StringLength = -2)]
+        public OrdersfJson fjson { get; set; }
+        /// <summary>The login of the order's employee, as the order list shows it (no column of Orders).</summary>
+        [Column(IsIgnore = true)]
+        public string UserID { get; set; }
         [JsonProperty]
         public decimal? ED { get; set; }
         [JsonProperty]
