@@ -919,6 +919,9 @@ namespace DORVOLIO
             KEY2_CANCEL = 按钮2_Cancel,
             KEY3 = 按钮3,
             KEY4 = 按钮4,
+            // The sale screen's names for the first two buttons.
+            OK = 按钮1_OK,
+            Cancel = 按钮2_Cancel,
         }
         public enum 对齐
         {
@@ -1260,6 +1263,7 @@ namespace DORVOLIO
             EndEdit,
             I,
             更新,
+            修改,
         }
         public enum 保存类型
         {

@@ -76,6 +76,7 @@ CREATE TABLE [Customers] (
     [LastPurchaseDate] datetime NULL,
     [PayDays] int NULL,
     [Prepaid] money NULL,
+    [Account_Status] AS ([Prepaid]-[ConsumerOnOrder]),
     [HomePage] nvarchar(max) NULL,
     [TaxNumber] nvarchar(max) NULL,
     [Order] bit NULL,
@@ -103,7 +104,10 @@ CREATE TABLE [Customers] (
     [field1] nvarchar(max) NULL,
     [field2] nvarchar(max) NULL,
     [field3] nvarchar(max) NULL,
-    [hide] bit NULL
+    [hide] bit NULL,
+    [app] bit NULL,
+    [username] nvarchar(100) NULL,
+    [pw] nvarchar(100) NULL
 );
 
 CREATE TABLE [Orders] (
@@ -180,7 +184,12 @@ CREATE TABLE [Orders] (
     [ShipType] nvarchar(max) NULL,
     [PaymentType] nvarchar(max) NULL,
     [ticketInfo] nvarchar(max) NULL,
-    [Type19] int NULL
+    [Type19] int NULL,
+    [EInvoiceUUID] nvarchar(max) NULL,
+    [EInvoiceNumber] nvarchar(max) NULL,
+    [NeedPay] money NULL,
+    [DocType] int NULL,
+    [DocID] int NULL
 );
 
 CREATE TABLE [CustomerPay] (
@@ -258,7 +267,10 @@ CREATE TABLE [Order Details] (
     [DiscountII] float NULL DEFAULT (0),
     [DiscountI] float NULL DEFAULT (0),
     [DiscountO] float NULL DEFAULT (0),
-    [DGvip] int NULL
+    [DGvip] int NULL,
+    [DiscountedPrice] float NULL,
+    [Discounttotal] float NULL,
+    [Subtotal] nvarchar(50) NULL
 );
 
 CREATE TABLE [Purchase Details] (
@@ -482,7 +494,7 @@ CREATE TABLE [OrdersRemoteVIP] (
     [RequiredDate] datetime NULL,
     [ShipAddress] nvarchar(128) NULL,
     [Remark] nvarchar(max) NULL,
-    [Subtotal] money NULL
+    [Subtotal] nvarchar(50) NULL
 );
 
 CREATE TABLE [PuechasePreBarcode] (

@@ -119,9 +119,9 @@ namespace DORVOLIO.Models.Dto
         public int? OrderType { get; set; }
         [JsonProperty]
         public string SalesMan { get; set; }
-        /// <summary>The order's JSON (reference numbers, distribution, the outside order's customer).</summary>
-        [JsonMap, JsonProperty, Column(StringLength = -2)]
-        public OrdersfJson fjson { get; set; }
+        /// <summary>The order's extra data (reference UKEY, step STEP …), kept as JSON in the column.</summary>
+        [JsonProperty, JsonMap]
+        public DORVOLIO.Models.OrdersfJson fjson { get; set; }
         /// <summary>The login of the order's employee, as the order list shows it (no column of Orders).</summary>
         [Column(IsIgnore = true)]
         public string UserID { get; set; }
