@@ -49,19 +49,30 @@ Partial Public Class FormOrdersList
         填充单据("(CustomerID = @CustomerID)", New SqlParameter("@CustomerID", CustomerID))
     End Sub
 
-    ''' <summary>Fills the list with the orders that meet the condition, and their lines; LabelTotal shows their sum.</summary>
+    ''' <summary>
+    ''' Fills the list with the orders that meet the condition, and their lines (read by the form's
+    ''' own lines adapter); LabelTotal shows their sum.
+    ''' </summary>
     Private Sub 填充单据(where As String, ParamArray parameters As SqlParameter())
         Try
             JalvitiaDataSet.Order_Details.Clear()
             JalvitiaDataSet.Orders.Clear()
-            For Each query In {"SELECT * FROM Orders WHERE " & where & " ORDER BY OrderID DESC",
-                             "SELECT * FROM [Order Details] WHERE OrderID IN (SELECT OrderID FROM Orders WHERE " & where & ")"}
-                Using da As New SqlDataAdapter(query, ConPublic.ConnectionString)
-                    For Each p In parameters
-                        If query.Contains(p.ParameterName) Then da.SelectCommand.Parameters.AddWithValue(p.ParameterName, p.Value)
-                    Next
-                    If query.StartsWith("SELECT * FROM Orders") Then da.Fill(JalvitiaDataSet.Orders) Else da.Fill(JalvitiaDataSet.Order_Details)
-                End Using
+            ' The columns of Orders that the form's table holds as data (its computed ones, such as
+            ' NeedPay, it works out itself).
+            Dim dbColumns As New DataTable
+            Using da As New SqlDataAdapter("SELECT TOP 0 * FROM Orders", ConPublic.ConnectionString)
+                da.Fill(dbColumns)
+            End Using
+            Dim columns = String.Join(", ", JalvitiaDataSet.Orders.Columns.Cast(Of DataColumn)().Where(Function(c) c.Expression = "" AndAlso dbColumns.Columns.Contains(c.ColumnName)).Select(Function(c) "[" & c.ColumnName & "]"))
+            Using da As New SqlDataAdapter("SELECT " & columns & " FROM Orders WHERE " & where & " ORDER BY OrderID DESC", ConPublic.ConnectionString)
+                For Each p In parameters
+                    If where.Contains(p.ParameterName) Then da.SelectCommand.Parameters.AddWithValue(p.ParameterName, p.Value)
+                Next
+                da.Fill(JalvitiaDataSet.Orders)
+            End Using
+            Order_DetailsTableAdapter.ClearBeforeFill = False
+            For Each order In JalvitiaDataSet.Orders.ToList()
+                Order_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Order_Details, order.OrderID)
             Next
             LabelTotal.Text = FormatNumber_SaleDiamelBits(If(JalvitiaDataSet.Orders.Compute("SUM(SubTotal)", ""), 0))
         Catch ex As Exception

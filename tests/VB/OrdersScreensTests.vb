@@ -116,4 +116,22 @@ Public Class OrdersScreensTests
             Assert.Equal("对货 2 / 2", check.LabelTotal.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_sales_widget_shows_the_running_totals_of_the_sale()
+        Dim 静态 = 销售静态变量.Create()
+        静态.总合计 = 12.5D
+        静态.DG = "3"
+        Using widget As New FormWidgetOrders
+            widget.Show()
+            Dim until = Now.AddSeconds(5)
+            Do While Not widget.Label1.Text.Contains("单据合计") AndAlso Now < until
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Loop
+            Dim lines = widget.Label1.Text.Split({vbNewLine}, StringSplitOptions.None)
+            Assert.Equal(vbTab & CStr(12.5D), lines(1))
+            Assert.Equal(vbTab & "3", lines(4))
+        End Using
+    End Sub
 End Class
