@@ -60,20 +60,16 @@ Public Class CustomerPurchaseTests
         End Using
     End Sub
     ''' <summary>
-    ''' The program's store (FreeSql) on the same database, as the start opens it, with the entity
-    ''' columns its payments, customers and employees are read and written with (on a shop's database
-    ''' the Connector's upgrade and CodeFirst add them; Data/jalvitia.sql has not all of them).
+    ''' The program's store (FreeSql) on the same database, as the start opens it.
     ''' </summary>
     Private Sub 打开数据()
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "custpur027"
         state.connectionString = _cs
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
-        For Each ddl In {"ALTER TABLE CustomerPay ADD Cash money NULL, VISA money NULL, PayOthers money NULL, Bank money NULL, EmployeeID int NULL, UserID nvarchar(50) NULL, fjson nvarchar(max) NULL",
-                         "ALTER TABLE Customers ADD Account_Status money NULL, app bit NOT NULL DEFAULT 0, username nvarchar(50) NULL, pw nvarchar(50) NULL",
-                         "ALTER TABLE Employees ADD IsDefault bit NOT NULL DEFAULT 0"}
-            MsSQL.SQL_quiry1(ddl)
-        Next
+        ' The customer columns the store's customer (CustomersLite) reads and the schema leaves out
+        ' (the DataSet works Account_Status out itself, and the customer list fills it with SELECT *).
+        MsSQL.SQL_quiry1("ALTER TABLE Customers ADD Account_Status money NULL, app bit NOT NULL DEFAULT 0, username nvarchar(50) NULL, pw nvarchar(50) NULL")
     End Sub
 
     <Fact>

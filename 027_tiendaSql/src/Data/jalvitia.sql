@@ -196,7 +196,14 @@ CREATE TABLE [CustomerPay] (
     [Remark] nvarchar(max) NULL,
     [Status] int NULL,
     [Discount] real NULL,
-    [Amount] money NULL
+    [Amount] money NULL,
+    [Cash] money NULL,
+    [VISA] money NULL,
+    [PayOthers] money NULL,
+    [Bank] money NULL,
+    [EmployeeID] int NULL,
+    [UserID] nvarchar(50) NULL,
+    [fjson] nvarchar(max) NULL
 );
 
 CREATE TABLE [Customers_Adress] (
@@ -381,7 +388,8 @@ CREATE TABLE [Employees] (
     [Extension] nvarchar(4) NULL,
     [Photo] image NULL,
     [Notes] nvarchar(max) NULL,
-    [ReportsTo] int NULL
+    [ReportsTo] int NULL,
+    [IsDefault] bit NOT NULL DEFAULT (0)
 );
 
 CREATE TABLE [ExpenseIncome] (
