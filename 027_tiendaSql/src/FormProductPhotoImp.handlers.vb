@@ -254,5 +254,33 @@ Partial Class FormProductPhotoImp
         refresh_home()
     End Sub
 
+    Private Sub 主页图片_Click(sender As Object, e As EventArgs) Handles PictureBoxAD.Click, PictureBoxOf1.Click, PictureBoxOf2.Click, PictureBoxOf3.Click, PictureBoxOf4.Click,
+            PictureBoxh1.Click, PictureBoxh2.Click, PictureBoxh3.Click, PictureBoxh4.Click, PictureBoxh5.Click, PictureBoxh6.Click, PictureBoxh7.Click, PictureBoxh8.Click,
+            PictureBoxs1.Click, PictureBoxs2.Click, PictureBoxs3.Click, PictureBoxs4.Click, PictureBoxs5.Click, PictureBoxs6.Click
+        ' A picture of the app's home page: its Tag is the ID of its row of the home table.
+        更改主页(CInt(CType(sender, Control).Tag))
+    End Sub
+
+    Private Sub 主页链接_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link10.LinkClicked, Link11.LinkClicked, Link12.LinkClicked, Link13.LinkClicked, Link14.LinkClicked,
+            Link20.LinkClicked, Link21.LinkClicked, Link22.LinkClicked, Link23.LinkClicked, Link24.LinkClicked, Link25.LinkClicked, Link26.LinkClicked, Link27.LinkClicked, Link28.LinkClicked,
+            Link30.LinkClicked, Link31.LinkClicked, Link32.LinkClicked, Link33.LinkClicked, Link34.LinkClicked, Link35.LinkClicked, Link36.LinkClicked, LinkAD.LinkClicked, LinkLabel6.LinkClicked
+        ' A link of the app's home page: its Tag is its row in the home grid (the ID less one).
+        更改主页(CInt(CType(sender, Control).Tag) + 1)
+    End Sub
+
+    ''' <summary>
+    ''' Changes the home page's entry of this ID as the grid's action column does (a category, a
+    ''' picture, a product or a supplier, by the ID); an ID the grid does not hold does nothing.
+    ''' </summary>
+    Private Sub 更改主页(id As Integer)
+        For Each r As DataGridViewRow In DataGridView1.Rows
+            If Not r.IsNewRow AndAlso CStr(r.Cells("ColumnID").Value) = CStr(id) Then
+                DataGridView1.CurrentCell = r.Cells(5)
+                DataGridView1_CellContentClick(DataGridView1, New DataGridViewCellEventArgs(5, r.Index))
+                Exit For
+            End If
+        Next
+    End Sub
+
 End Class
 End Namespace
