@@ -1,6 +1,47 @@
 Namespace tienda_Sql
 Partial Class FormProductDetails
     ''' <summary>
+    ''' Fills the category and supplier lists and the product the caller names (Edit_Usercode, else
+    ''' Edit_Pcode as its ProductID; 商品编辑 and FormOrders_Style2 set them), or a new product when
+    ''' ProduceAdd_status, with the prices in the sale's format, as FormProductEditor20's Load does.
+    ''' </summary>
+    Private Sub FormProductDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            CategoriesTableAdapter.FillBy(JalvitiaDataSet.Categories)
+            SuppliersTableAdapter.FillByCN(JalvitiaDataSet.Suppliers)
+        Catch ex As Exception
+        End Try
+        Try
+            If ProduceAdd_status Then
+                ProductsBindingSource.AddNew()
+                TaxTextBox.Text = Convert.ToDouble(My.Settings.DefaultTax).ToString
+                Exit Sub
+            ElseIf Not String.IsNullOrEmpty(Edit_Usercode) Then
+                ProductsTableAdapter.FillByUserCode(JalvitiaDataSet.Products, Edit_Usercode)
+            ElseIf Not String.IsNullOrEmpty(Edit_Pcode) Then
+                ProductsTableAdapter.FillByProductID(JalvitiaDataSet.Products, CInt(Edit_Pcode))
+            End If
+        Catch ex As Exception
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Load producto de error." & vbCrLf & ex.Message)
+            Else
+                MsgBox("商品LOAD错误." & vbCrLf & ex.Message)
+            End If
+        End Try
+        ' A box its tab has not shown yet has no text: it keeps it.
+        Try
+            PricePurchaseTextBox.Text = FormatNumber_SaleDiamelBits(PricePurchaseTextBox.Text)
+        Catch ex As Exception
+        End Try
+        Try
+            UnitPriceTextBox.Text = FormatNumber_SaleDiamelBits(UnitPriceTextBox.Text)
+            If My.Settings.SavePtoP3 Then oldPrice = CDbl(UnitPriceTextBox.Text)
+        Catch ex As Exception
+        End Try
+        If My.Settings.ShiPinBaoZhiQi Then 保质期()
+    End Sub
+
+    ''' <summary>
     ''' Writes the product on the form to Products (ProductsTableAdapter), with the edit date, a new
     ''' timestamp and the status from its box, as FormProductEditor20 saves through its repository.
     ''' saveok tells whether it went.

@@ -24,8 +24,9 @@ Public Class ProductsTests
         MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax) VALUES (N'ED1', N'8400000000011', N'Vaso', 2, 0.5)")
         Dim id = CInt(MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'ED1'", True))
         Using editor As New FormProductDetails
+            ' As 商品编辑 opens it: the product named by its code.
+            editor.Edit_Usercode = "ED1"
             editor.Show()
-            editor.ProductsTableAdapter.FillByProductID(editor.JalvitiaDataSet.Products, id)
             ' The name typed in, as the box hands it to the row when it is left.
             editor.ProductNameTextBox.Text = "Vaso grande"
             editor.ProductNameTextBox.DataBindings("Text").WriteValue()
