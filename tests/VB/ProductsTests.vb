@@ -47,4 +47,28 @@ Public Class ProductsTests
         Assert.Equal(ModuleMain.GetFileMd5Hash(photo), MsSQL.SQL_quiry1("SELECT Picture FROM Products WHERE UserCode = N'PH1'", True))
         Assert.NotEqual("", MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'PH1' AND Image IS NOT NULL", True))
     End Sub
+
+    <Fact>
+    Public Sub The_names_of_the_products_selected_in_the_list_are_replaced()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'RP1', N'TAZA ROJA')")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'RP2', N'TAZA ROJA XL')")
+        ' The program's services (its log), as at the start.
+        Global.My.MySettings.Default.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim list = Global.My.MyProject.Forms.FormProduct
+        list.Show()
+        list.ProductsTableAdapter.FillByUserCode(list.JalvitiaDataSet.Products, "RP1")
+        list.ProductsDataGridView.Rows(0).Selected = True
+        Using f As New FormRepalceProductName
+            f.Show()
+            f.CheckBox已选择商品.Checked = True
+            f.RadioButtonProductName.Checked = True
+            f.TextBoxOrg.Text = "ROJA"
+            f.TextBoxNew.Text = "AZUL"
+            f.ButtonChange.PerformClick()
+        End Using
+        list.Close()
+        Assert.Equal("TAZA AZUL", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'RP1'", True))
+        Assert.Equal("TAZA ROJA XL", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'RP2'", True))
+    End Sub
 End Class
