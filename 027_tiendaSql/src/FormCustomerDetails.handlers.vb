@@ -169,9 +169,9 @@ Partial Class FormCustomerDetails
             ConsumerOnOrderTextBox.Width = DiscountTextBox.Width
         End If
         StringTableAdapter.Fill(JalvitiaDataSet._String)
-        ' The config value must convert to Boolean. When it is true, only ReportHide users may
+        ' The stored setting (False until it is set): when it is true, only ReportHide users may
         ' edit the discount.
-        If CBool(cfgs("ReportHideEditCusDto").ToString) Then
+        If load_configLocal("ReportHideEditCusDto", "只有ReportHide用户可以编辑客户折扣", False, "configLocal") Then
             If Not ReportHide Then
                 DiscountTextBox.Enabled = False
             End If
@@ -181,7 +181,7 @@ Partial Class FormCustomerDetails
             ' Without that, the binding source would keep showing the old instance.
             CustomersBindingSource.DataSource = objOne
 
-            If Not Edit_CustomerID Is Nothing Then
+            If Edit_CustomerID <> 0 Then
                 objOne = _state.fsql.Select(Of DORVOLIO.Models.Entity.Customers) _
                  .Where(Function(a) a.CustomerID = Edit_CustomerID) _
                  .ToOne
@@ -822,11 +822,14 @@ Partial Class FormCustomerDetails
         MsgBox("ok")
     End Sub
 
+    Private Sub Label5_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
     ''' <summary>
     ''' 当选择列表项的方法发生变化时 同时设置国际化代码
     ''' </summary>
     Private Sub ComboBoxRegion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxRegion.SelectedIndexChanged
-    ComboBoxRegion.SelectedIndexChanged
         Try
             ' This relies on both combo boxes listing regions in the same order. An out-of-range
             ' index is swallowed and leaves the ISO selection unchanged.

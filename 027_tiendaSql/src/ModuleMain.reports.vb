@@ -1,3 +1,4 @@
+Imports Microsoft.Extensions.DependencyInjection
 Imports System.Data.SqlClient
 
 Namespace tienda_Sql
@@ -37,19 +38,18 @@ Partial Module ModuleMain
     End Property
 
     ''' <summary>
-    ''' Opens the product editor (FormProductDetails) on the product with this code (UserCode) or,
-    ''' without one, this ProductID; 新建 opens it on a new product instead.
+    ''' Opens the product editor (FormProductEditor20, the editor that loads a product by these) on
+    ''' the product with this code (UserCode) or, without one, this ProductID; 新建 opens it on a new
+    ''' product instead. Returns when the editor closes.
     ''' </summary>
     Friend Sub 商品编辑(UserCode As String, ProductID As String, PID As String, 新建 As Boolean)
-        ' The form's own instance, which its dialogs (DialogProductCateforie2) read; a new one each time.
-        With FormProductDetails
-            .ProduceAdd_status = 新建
-            .Edit_Usercode = UserCode
-            .Edit_Pcode = ProductID
-            .Edit_PID = PID
-            .ShowDialog()
-            .Dispose()
-        End With
+        Using f = App.serviceProvider.GetRequiredService(Of FormProductEditor20)()
+            f.ProduceAdd_status = 新建
+            f.Edit_Usercode = UserCode
+            f.Edit_Pcode = ProductID
+            f.Edit_PID = PID
+            f.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
@@ -72,6 +72,36 @@ Partial Module ModuleMain
             Return " " & ex.Message
         End Try
     End Function
+
+    ''' <summary>
+    ''' Sets each property of 新值 in a row's fjson (as Fjsonadd does for one key): the row's fjson is
+    ''' read with 查询, the properties are set, and 更新 writes it back with the JSON in the place of its
+    ''' N'fjsonnew'; on the database of 连接字符串 (the program's own when Nothing).
+    ''' </summary>
+    Friend Sub FjsonaddII(新值 As Newtonsoft.Json.Linq.JObject, 查询 As String, 更新 As String, 连接字符串 As String)
+        Try
+            Using con As New SqlConnection(If(String.IsNullOrEmpty(连接字符串), ConPublic.ConnectionString, 连接字符串))
+                con.Open()
+                Dim 原 As String
+                Using cmd As New SqlCommand(查询, con)
+                    原 = Convert.ToString(cmd.ExecuteScalar())
+                End Using
+                Dim j As Newtonsoft.Json.Linq.JObject
+                Try
+                    j = If(String.IsNullOrWhiteSpace(原), New Newtonsoft.Json.Linq.JObject(), Newtonsoft.Json.Linq.JObject.Parse(原))
+                Catch ex As Exception
+                    j = New Newtonsoft.Json.Linq.JObject()
+                End Try
+                j.Merge(新值)
+                Using cmd As New SqlCommand(更新.Replace("N'fjsonnew'", "@fjsonnew"), con)
+                    cmd.Parameters.AddWithValue("@fjsonnew", j.ToString(Newtonsoft.Json.Formatting.None))
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        Catch ex As Exception
+            Config_log(DsDebug("") & vbCrLf & ex.Message, True, 0)
+        End Try
+    End Sub
 
 End Module
 End Namespace
