@@ -8,7 +8,7 @@ Imports tienda_Sql
 Public Class FormOrdersTests
     Implements IClassFixture(Of FormOrdersTests.Tienda)
 
-    ''' <summary>One database for the class: the program keeps its connection (its ORM's) once made.</summary>
+    ''' <summary>One database for the class: the program keeps its ORM's connection once made.</summary>
     Public Class Tienda
         Implements IDisposable
         Public ReadOnly Server As New SqlServerStandIn()
@@ -39,6 +39,9 @@ Public Class FormOrdersTests
     Private Sub 在销售界面(做 As Action(Of FormOrders, SqlConnection))
         Dim cs = _tienda.Server.ConnectionString("jalvitia")
         Dim pid = _tienda.ProductID
+        ' The program's other data access (DORVOLIO.vb.MsSQL) on this database too, as the other
+        ' tests set it.
+        DORVOLIO.vb.MsSQL.ConnectionString = cs
         Dim s = Global.My.MySettings.Default
         Dim before = {s.ConnectionString, s.SQLDB_name}
         Dim beforeShow = s.ShowSqlSelect
