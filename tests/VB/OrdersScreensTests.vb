@@ -134,4 +134,57 @@ Public Class OrdersScreensTests
             Assert.Equal(vbTab & "3", lines(4))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_main_menu_opens_the_simple_ticket_and_the_order_list()
+        Using sql As New SqlServerStandIn()
+            Dim cs = sql.ConnectionString("jalvitia")
+            Using cnn As New SqlClient.SqlConnection(cs)
+                cnn.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
+                Call New SqlClient.SqlCommand("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (GETDATE(), N'已结账', 4, N'menu')", cnn).ExecuteNonQuery()
+            End Using
+            Dim s = Global.My.MySettings.Default
+            Dim before = {s.ConnectionString, s.SQLDB_name}
+            Dim beforeShow = s.ShowSqlSelect
+            Dim popped As New List(Of String)
+            Dim answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                            popped.Add(f.GetType().Name & ":" & f.Text & ":" & String.Join("|", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                            f.Close()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Try
+                s.ConnectionString = cs
+                s.ShowSqlSelect = False
+                If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+                Call New FormSQLSelect().Show()
+                Dim login = Global.My.MyProject.Forms.FormLogin
+                login.ComboBoxUser.Text = "admin"
+                login.TextBoxPW.Text = ""
+                login.ButtonOK.PerformClick()
+                Dim menu = Global.My.MyProject.Forms.FormMainMenu
+
+                menu.ToolStripButton_SimpleSale.PerformClick()
+                Assert.True(Global.My.MyProject.Forms.FormOrdersSimple.Visible)
+                Global.My.MyProject.Forms.FormOrdersSimple.Close()
+
+                menu.TSMenuItem_MM_Client_查询发票.PerformClick()
+                Dim list = Global.My.MyProject.Forms.FormOrdersList
+                Assert.True(list.Visible)
+                Assert.Contains("menu", list.JalvitiaDataSet.Orders.Select(Function(r) r("Remark").ToString()))
+                list.Close()
+                menu.Close()
+                Assert.Equal("", String.Join(";", popped))
+            Finally
+                answer.Stop()
+                s.ConnectionString = before(0)
+                s.SQLDB_name = before(1)
+                s.ShowSqlSelect = beforeShow
+                s.Save()
+            End Try
+        End Using
+    End Sub
 End Class
