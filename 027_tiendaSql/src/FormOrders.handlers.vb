@@ -1,4 +1,6 @@
 Imports System.Data.SqlClient
+Imports DORVOLIO.Model.Pay
+Imports Microsoft.Extensions.Logging
 Imports System.Drawing.Printing
 Imports System.Text
 Imports System
@@ -451,6 +453,148 @@ Partial Class FormOrders
         Finally
             My.Settings.PRINT_PREVIEW = 预览
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Checkout (F12): the payment is taken (FormPay), the ticket is saved as 已结账 with its
+    ''' number, then the customer's figures, coupons, purchase plan and stock follow and the
+    ''' ticket prints, in the order the quick edit's checkout keeps.
+    ''' </summary>
+    Private Sub ToolStripButtonToPay_Click(sender As Object, e As EventArgs) Handles ToolStripButtonToPay.Click
+        If 是否正在编辑单元格() OrElse StatusComboBox.SelectedIndex <> 0 OrElse Not _销售.付款打印完成 Then Exit Sub
+        _单据合计处理.计算合计接口("结账", True)
+        Dim 合计 As Decimal = If(IsNumeric(SubtotalLabel1.Text, False), Convert.ToDecimal(SubtotalLabel1.Text), 0D)
+        Dim pago As New FormPay
+        pago.TextBoxTTOTAL.Text = 合计.ToString("0.00")
+        pago.TextBoxPay.Text = 合计.ToString("0.00")
+        pago.CheckBoxFac.Checked = CheckBoxFac.Checked
+        _销售.Paying = True
+        Dim r = pago.ShowDialog(Me)
+        _销售.Paying = False
+        Dim pay_info As New Pay_Information With {
+            .单据金额 = 合计, .应收 = 合计, .OrderID = OrderIDTextBox.Text, .客户ID = Convert.ToInt32(Label_CID.Text),
+            .现金 = If(IsNumeric(pago.TextBoxPay.Text, False), Convert.ToDecimal(pago.TextBoxPay.Text), 0D),
+            .刷卡 = If(IsNumeric(pago.TextBoxVISA.Text, False), Convert.ToDecimal(pago.TextBoxVISA.Text), 0D),
+            .其他 = If(IsNumeric(pago.TextBoxOthers.Text, False), Convert.ToDecimal(pago.TextBoxOthers.Text), 0D),
+            .本单不付款 = pago.CheckBoxNopay.Checked, .勾选发票 = pago.CheckBoxFac.Checked, .礼品单 = pago.CheckBoxRegalo.Checked, .打印 = True}
+        pago.Dispose()
+        If r <> DialogResult.OK Then Exit Sub
+        pay_info.找钱 = Math.Max(0D, pay_info.现金 + pay_info.刷卡 + pay_info.其他 - 合计)
+        pay_info.实收 = If(pay_info.本单不付款, 0D, 合计)
+        CheckBoxFac.Checked = pay_info.勾选发票
+        TextBoxPay.Text = (pay_info.现金 - pay_info.找钱).ToString
+        TextBoxVISA.Text = pay_info.刷卡.ToString
+        TextBoxOthers.Text = pay_info.其他.ToString
+        ReceivdTextBox.Text = pay_info.实收.ToString
+        StatusComboBox.SelectedIndex = 2
+        TextBoxStatus.Text = StatusComboBox.Text
+        _销售._orders.Status = StatusComboBox.Text
+        _静态.paid = Not pay_info.本单不付款
+        _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()} 结账 ", 合计)
+
+        Me.Enabled = False
+        _销售.付款打印完成 = False
+        非管理员改变单子结账日期为当天()
+        Try
+            _销售.print_ok1 = True
+            设定发票号码(pay_info)
+            备注金额转换()
+            结账进度条()
+            SaveOrders("付款窗口关闭，设置票号,打印进程,保存单据", True, pay_info)
+            结账进度条()
+            ' The header and its lines are stored as checked out: the rest may follow.
+            _销售.print_ok = SQL_quiry1("SELECT Status FROM Orders WHERE OrderID = " & Convert.ToInt32(OrderIDTextBox.Text), True, False) = "已结账"
+            Application.DoEvents()
+            If _销售.print_ok AndAlso _销售.print_ok1 Then
+                客户消费数据处理(pay_info)
+                使用优惠券(CouponID, Convert.ToInt32(OrderIDTextBox.Text), pay_info.单据金额)
+                采购计划单()
+                库存处理()
+                打印票据(pay_info)
+            End If
+        Catch ex As Exception
+            _销售._logger.LogError("结账{0}", ex.Message)
+        End Try
+        单据用邮件发送()
+        结账后自动导出()
+        推销员折扣Base提成()
+        Order_DetailsDataGridView.ReadOnly = True
+        Me.Enabled = True
+        _销售.付款打印完成 = True
+        If My.Settings.AutoOpenSaleWindow Then Timer_NewTicket.Enabled = True
+    End Sub
+
+    Private Sub TimerButtonToPay_Tick(sender As Object, e As EventArgs) Handles TimerButtonToPay.Tick
+        TimerButtonToPay.Enabled = False
+        ToolStripButtonToPay.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' 显示列: a column of the lines shown or hidden (提成 EC, 折扣II DiscountII, 合计II ETotal,
+    ''' 利润II ProfitsED, 不含税 PriceBase, 库存 Stock_Orders).
+    ''' </summary>
+    Private Sub Menu显示列_Click(sender As Object, e As EventArgs) Handles Menu提成.Click, Menu折扣II.Click, Menu合计II.Click, Menu利润II.Click, Menu不含税.Click, Menu库存.Click
+        Dim 列 = New Dictionary(Of Object, String) From {{Menu提成, "EC"}, {Menu折扣II, "DiscountII"}, {Menu合计II, "ETotal"}, {Menu利润II, "ProfitsED"}, {Menu不含税, "PriceBase"}, {Menu库存, "Stock_Orders"}}(sender)
+        Dim item = CType(sender, ToolStripMenuItem)
+        item.Checked = Not item.Checked
+        Order_DetailsDataGridView.Columns(列).Visible = item.Checked
+    End Sub
+
+    Private Sub ToolStripDropDownButton1_Click(sender As Object, e As EventArgs) Handles ToolStripDropDownButton1.Click
+        ToolStripDropDownButton1.ShowDropDown()
+    End Sub
+
+    ''' <summary>The ticket's extra discounts (折上折 I/II) in their dialog; the totals follow.</summary>
+    Private Sub Button折上折_Click(sender As Object, e As EventArgs) Handles Button折上折.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        Using f As New FormOrderDiscountPlus
+            f.初始化(_单据合计处理, If(_销售._orders.OrderDiscounts, New DORVOLIO.Models.Entity.OrderDiscount))
+            If f.ShowDialog(Me) <> DialogResult.Cancel Then _单据合计处理.计算合计接口("折上折", True)
+        End Using
+    End Sub
+
+    Private Sub TimerShowInfo_Tick(sender As Object, e As EventArgs) Handles TimerShowInfo.Tick
+        TimerShowInfo.Enabled = False
+        屏幕回显信息("", True)
+    End Sub
+
+    ''' <summary>The printed lines are locked (PrintedNoChgOrdersDetails), as the sale asks after a print.</summary>
+    Private Sub TimerSetReadOnlyLine_Tick(sender As Object, e As EventArgs) Handles TimerSetReadOnlyLine.Tick
+        TimerSetReadOnlyLine.Enabled = False
+        _单据输入处理.单行只读处理(Order_DetailsDataGridView)
+    End Sub
+
+    ''' <summary>The invoice numbers' menu (on the number's label) shows the invoice series when they are used.</summary>
+    Private Sub ContextMenuStripF2F3modify_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripF2F3modify.Opening
+        刷新多发票序列()
+    End Sub
+
+    Private Sub 发票号码_MouseClick(sender As Object, e As EventArgs) Handles LabelFacOffice.Click, FacturaIDTextBox.MouseClick, FacturaID2TextBox.MouseClick, AlbaranIDTextBox.MouseClick
+        ContextMenuStripF2F3modify.Show(Cursor.Position)
+    End Sub
+
+    ''' <summary>A number of the ticket typed over (FacturaID, FacturaID2 or the F3 number), then saved.</summary>
+    Private Sub Factura_Click(sender As Object, e As EventArgs) Handles FacturaToolStripMenuItem.Click, Factura2ToolStripMenuItem.Click, Factura3ToolStripMenuItem.Click
+        Dim 框 As Control = If(sender Is FacturaToolStripMenuItem, FacturaIDTextBox, If(sender Is Factura2ToolStripMenuItem, CType(FacturaID2TextBox, Control), LabelFac3))
+        Dim 号码 = InputBox($"原:{框.Text}" & vbCrLf & "输入新号码:", "超级用户  ", 框.Text)
+        If Not IsNumeric(号码, False) Then Exit Sub
+        框.Text = 号码
+        _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()}修改号码 {CType(sender, ToolStripItem).Name} {号码}", 0)
+        SaveOrders("修改发票号码,保存单据", False, Nothing)
+        使用两套发票_标签展示()
+    End Sub
+
+    Private Sub 察看详细资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 察看详细资料ToolStripMenuItem.Click
+        Dim row = Order_DetailsDataGridView.CurrentRow
+        If row Is Nothing OrElse row.IsNewRow Then Exit Sub
+        商品编辑(Convert.ToString(row.Cells("UserCode_Orders").Value), Nothing, Nothing, False)
+    End Sub
+
+    ''' <summary>A right click makes the line under the mouse current, so the lines' menu works on it.</summary>
+    Private Sub Order_DetailsDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles Order_DetailsDataGridView.MouseDown
+        If e.Button <> MouseButtons.Right Then Exit Sub
+        Dim hit = Order_DetailsDataGridView.HitTest(e.X, e.Y)
+        If hit.RowIndex >= 0 AndAlso hit.ColumnIndex >= 0 Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(hit.ColumnIndex, hit.RowIndex)
     End Sub
 
 End Class

@@ -201,5 +201,86 @@ Partial Class FormProductPhotoImp
         End Try
     End Sub
 
+    Private Sub ButtonSync_Click(sender As Object, e As EventArgs) Handles ButtonSync.Click
+        ' Scan, the settings file and the data file, then the pictures after the countdown
+        ' (TimerStartUpload). A click during the upload is a stop request, which scanfiles reads
+        ' from the caption.
+        Dim stopping As Boolean = ButtonSync.Text = "停止上传"
+        同步目录()
+        scanfiles()
+        If stopping Then Exit Sub
+        syncConfig()
+        updatos()
+        watch.Stop()
+        If Recores1 = 0 Then
+            isSyncingHomePic = False
+            ButtonSync.Text = "发送点货版数据"
+            ToolStripStatusLabel1.Text = "完成。图片无需同步。  " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟。 "
+        Else
+            Me.Text = "导出完成。成功导出" & Recores1 & "张图片。3秒后开始上传资料"
+            ButtonSync.Text = "停止上传"
+            ProgressBar1.Value = 0
+            remindSecounds = 0
+            TimerStartUpload.Enabled = True
+        End If
+    End Sub
+
+    ''' <summary>The product list as shown (its filters applied) to an Excel file.</summary>
+    Private Sub ButtonExp_Click(sender As Object, e As EventArgs) Handles ButtonExp.Click
+        DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, My.Settings.F2_Txt, ProductsRemoteDataGridView, "Products", 1, False, False, False, False, "", Nothing)
+    End Sub
+
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
+        ' The products with a picture in the database; QUnitPrice then shows the picture's size.
+        Try
+            ProductsRemoteTableAdapter.FillByIMGisNotNull(JalvitiaDataSet.ProductsRemote)
+            ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "图片大小 KB"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton4_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
+        ' The products without a picture in the database.
+        Try
+            ProductsRemoteTableAdapter.FillByIMGisNull(JalvitiaDataSet.ProductsRemote)
+            ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "售价"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        refresh_home()
+    End Sub
+
+    Private Sub 主页图片_Click(sender As Object, e As EventArgs) Handles PictureBoxAD.Click, PictureBoxOf1.Click, PictureBoxOf2.Click, PictureBoxOf3.Click, PictureBoxOf4.Click,
+            PictureBoxh1.Click, PictureBoxh2.Click, PictureBoxh3.Click, PictureBoxh4.Click, PictureBoxh5.Click, PictureBoxh6.Click, PictureBoxh7.Click, PictureBoxh8.Click,
+            PictureBoxs1.Click, PictureBoxs2.Click, PictureBoxs3.Click, PictureBoxs4.Click, PictureBoxs5.Click, PictureBoxs6.Click
+        ' A picture of the app's home page: its Tag is the ID of its row of the home table.
+        更改主页(CInt(CType(sender, Control).Tag))
+    End Sub
+
+    Private Sub 主页链接_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Link10.LinkClicked, Link11.LinkClicked, Link12.LinkClicked, Link13.LinkClicked, Link14.LinkClicked,
+            Link20.LinkClicked, Link21.LinkClicked, Link22.LinkClicked, Link23.LinkClicked, Link24.LinkClicked, Link25.LinkClicked, Link26.LinkClicked, Link27.LinkClicked, Link28.LinkClicked,
+            Link30.LinkClicked, Link31.LinkClicked, Link32.LinkClicked, Link33.LinkClicked, Link34.LinkClicked, Link35.LinkClicked, Link36.LinkClicked, LinkAD.LinkClicked, LinkLabel6.LinkClicked
+        ' A link of the app's home page: its Tag is its row in the home grid (the ID less one).
+        更改主页(CInt(CType(sender, Control).Tag) + 1)
+    End Sub
+
+    ''' <summary>
+    ''' Changes the home page's entry of this ID as the grid's action column does (a category, a
+    ''' picture, a product or a supplier, by the ID); an ID the grid does not hold does nothing.
+    ''' </summary>
+    Private Sub 更改主页(id As Integer)
+        For Each r As DataGridViewRow In DataGridView1.Rows
+            If Not r.IsNewRow AndAlso CStr(r.Cells("ColumnID").Value) = CStr(id) Then
+                DataGridView1.CurrentCell = r.Cells(5)
+                DataGridView1_CellContentClick(DataGridView1, New DataGridViewCellEventArgs(5, r.Index))
+                Exit For
+            End If
+        Next
+    End Sub
+
 End Class
 End Namespace
