@@ -136,7 +136,7 @@ Public Class OrdersScreensTests
     End Sub
 
     <Fact>
-    Public Sub The_main_menu_opens_the_simple_ticket_and_the_order_list()
+    Public Sub The_main_menu_opens_the_simple_ticket_the_order_list_the_invoice_series_and_the_app_import()
         Using sql As New SqlServerStandIn()
             Dim cs = sql.ConnectionString("jalvitia")
             Using cnn As New SqlClient.SqlConnection(cs)
@@ -176,6 +176,18 @@ Public Class OrdersScreensTests
                 Assert.True(list.Visible)
                 Assert.Contains("menu", list.JalvitiaDataSet.Orders.Select(Function(r) r("Remark").ToString()))
                 list.Close()
+
+                ' The invoice series and the app file's import, registered in the service container.
+                For Each item In {menu.btnFormInvoiceSerial, menu.btnFormAppSqlite}
+                    item.PerformClick()
+                Next
+                Dim opened = Application.OpenForms.Cast(Of Form)().ToList()
+                Dim series = opened.OfType(Of FormInvoiceSerial)().Single()
+                Assert.True(series.Visible)
+                Assert.True(opened.OfType(Of FormAppSqlite)().Single().Visible)
+                For Each f In opened.Where(Function(x) TypeOf x Is FormInvoiceSerial OrElse TypeOf x Is FormAppSqlite)
+                    f.Close()
+                Next
                 menu.Close()
                 Assert.Equal("", String.Join(";", popped))
             Finally
