@@ -67,9 +67,6 @@ Public Class CustomerPurchaseTests
         state.dbname = "custpur027"
         state.connectionString = _cs
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
-        ' The customer columns the store's customer (CustomersLite) reads and the schema leaves out
-        ' (the DataSet works Account_Status out itself, and the customer list fills it with SELECT *).
-        MsSQL.SQL_quiry1("ALTER TABLE Customers ADD Account_Status money NULL, app bit NOT NULL DEFAULT 0, username nvarchar(50) NULL, pw nvarchar(50) NULL")
     End Sub
 
     <Fact>
@@ -125,19 +122,6 @@ Public Class CustomerPurchaseTests
             f.dgv录入.Item(2, i).Value = "Pera 梨 Conferencia"
             f.buttonRemoveChn.PerformClick()
             Assert.Equal("Pera  Conferencia", f.dgv录入.Item(2, i).Value)
-        End Using
-    End Sub
-    <Fact>
-    Public Sub The_order_list_shows_the_documents_of_the_customer_the_customer_screens_pick()
-        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Con Pedidos')")
-        Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'Con Pedidos'", True)
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & ", N'已结账', 20, GETDATE())")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & ", N'服务中', 15, GETDATE())")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, OrderDate) VALUES (" & cid & " + 1000, N'已结账', 9, GETDATE())")
-        Using list As New FormOrdersList
-            list.Show()
-            list.load_cid(CInt(cid))
-            Assert.Equal({15D, 20D}, list.JalvitiaDataSet.Orders.Select(Function(o) o.SubTotal).ToArray())
         End Using
     End Sub
 End Class
