@@ -444,7 +444,8 @@ public sealed class TdsSession
                 case 0x26: { Byte(); int n = Byte(); if (n == 0) return DBNull.Value; var b = Take(n);
                         return n switch { 1 => (long)b[0], 2 => (long)BitConverter.ToInt16(b), 4 => (long)BitConverter.ToInt32(b), _ => BitConverter.ToInt64(b) }; }
                 case 0x68: { Byte(); int n = Byte(); return n == 0 ? DBNull.Value : (long)Take(1)[0]; }
-                case 0x6D: { Byte(); int n = Byte(); if (n == 0) return DBNull.Value; var b = Take(n); return n == 4 ? BitConverter.ToSingle(b) : BitConverter.ToDouble(b); }
+                // A real (4 bytes) is read back at its own 7 digits, as SQL Server compares it with the real it stored.
+                case 0x6D: { Byte(); int n = Byte(); if (n == 0) return DBNull.Value; var b = Take(n); return n == 4 ? (double)(decimal)BitConverter.ToSingle(b) : BitConverter.ToDouble(b); }
                 case 0x6E: { Byte(); int n = Byte(); if (n == 0) return DBNull.Value; var b = Take(n);
                         long raw = n == 4 ? BitConverter.ToInt32(b) : (long)BitConverter.ToInt32(b, 0) << 32 | BitConverter.ToUInt32(b, 4); return (double)(raw / 10000m); }
                 case 0x6A: case 0x6C:

@@ -20,8 +20,7 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub A_product_edited_on_the_editor_is_saved()
-        ' A tax that a real (single) holds exactly: the stand-in keeps real columns as doubles.
-        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax) VALUES (N'ED1', N'8400000000011', N'Vaso', 2, 0.5)")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax) VALUES (N'ED1', N'8400000000011', N'Vaso', 2, 0.21)")
         Dim id = CInt(MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'ED1'", True))
         Using editor As New FormProductDetails
             ' As 商品编辑 opens it: the product named by its code.
