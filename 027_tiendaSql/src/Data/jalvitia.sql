@@ -187,7 +187,6 @@ CREATE TABLE [Orders] (
     [Type19] int NULL,
     [EInvoiceUUID] nvarchar(max) NULL,
     [EInvoiceNumber] nvarchar(max) NULL,
-    [NeedPay] money NULL,
     [DocType] int NULL,
     [DocID] int NULL
 );
@@ -274,10 +273,7 @@ CREATE TABLE [Order Details] (
     [DiscountII] float NULL DEFAULT (0),
     [DiscountI] float NULL DEFAULT (0),
     [DiscountO] float NULL DEFAULT (0),
-    [DGvip] int NULL,
-    [DiscountedPrice] float NULL,
-    [Discounttotal] float NULL,
-    [Subtotal] nvarchar(50) NULL
+    [DGvip] int NULL
 );
 
 CREATE TABLE [Purchase Details] (

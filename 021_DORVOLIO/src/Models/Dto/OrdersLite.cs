@@ -109,7 +109,8 @@ namespace DORVOLIO.Models.Dto
         public decimal? PriceIncTax { get; set; }
         [JsonProperty]
         public decimal? AttachTax { get; set; }
-        [JsonProperty]
+        // What is left to pay is the data set's sum (SubTotal-Receivd), no column of Orders.
+        [JsonProperty, Column(IsIgnore = true)]
         public decimal? NeedPay { get; set; }
         [JsonProperty]
         public int? TaxType { get; set; }
