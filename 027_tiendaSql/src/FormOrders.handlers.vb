@@ -597,5 +597,34 @@ Partial Class FormOrders
         If hit.RowIndex >= 0 AndAlso hit.ColumnIndex >= 0 Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(hit.ColumnIndex, hit.RowIndex)
     End Sub
 
+    Private Sub menu邮编_Click(sender As Object, e As EventArgs) Handles menu邮编.Click
+        _开单工具.客户地址单(sender, e)
+    End Sub
+
+    ''' <summary>The lines' menu works on a line: none, no menu; a closed ticket's lines are not deleted.</summary>
+    Private Sub ContextMenuStripProduct_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStripProduct.Opening
+        e.Cancel = Order_DetailsDataGridView.CurrentRow Is Nothing
+        删除ToolStripMenuItem1.Enabled = Not Order_DetailsDataGridView.ReadOnly
+    End Sub
+
+    ''' <summary>Every line takes its product's price of the price chosen (价格1 … 价格5).</summary>
+    Private Sub 强制替换为选中价格方式ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 强制替换为选中价格方式ToolStripMenuItem.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        Dim 价格列 = If(_静态.PriceType > 1 AndAlso _静态.PriceType <= 5, "UnitPrice" & _静态.PriceType, "UnitPrice")
+        Using con As New SqlConnection(ConPublic.ConnectionString)
+            con.Open()
+            For Each r As DataGridViewRow In Order_DetailsDataGridView.Rows
+                Dim pid = 处理字段(Of Integer)(r.Cells("ProductID_Orders"), 0)
+                If r.IsNewRow OrElse pid = 0 Then Continue For
+                Using cmd As New SqlCommand($"SELECT [{价格列}] FROM Products WHERE ProductID = @ProductID", con)
+                    cmd.Parameters.AddWithValue("@ProductID", pid)
+                    Dim 价格 = cmd.ExecuteScalar()
+                    If 价格 IsNot Nothing AndAlso 价格 IsNot DBNull.Value Then r.Cells("UnitPrice_Orders").Value = 价格
+                End Using
+            Next
+        End Using
+        _单据合计处理.计算合计接口("强制替换为选中价格方式", True)
+    End Sub
+
 End Class
 End Namespace
