@@ -96,4 +96,107 @@ Public Class OrdersScreensTests
             Assert.Equal({"ConfigSerch:ok"}, got.ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_goods_check_counts_the_scanned_codes_against_the_lines_of_the_order()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -400, GETDATE()), N'服务中', 3, N'对货')")
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark = N'对货'", True)
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Quantity) VALUES (" & id & ", 1, N'8400000000011', N'A1', N'Piña', 1, 2)")
+        ' As FormOrdersList's 对货 opens it (its first step closes the sale screen, which needs the
+        ' whole program): shown, then filled with the order.
+        Using check As New OrdersCheckQty
+            check.Show()
+            check.Fill1(CInt(id))
+            Assert.Equal(1, check.DataGridView1.Rows.Count)
+            For Each code In {"8400000000011", "A1", "X9"}
+                check.TextBoxCode.Text = code
+                check.GetType().GetMethod("TextBoxCode_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(check, {check.TextBoxCode, New KeyEventArgs(Keys.Enter)})
+            Next
+            Assert.Equal(2.0, CDbl(check.对货表.Rows(0)("对货")))
+            Assert.Equal("对货 2 / 2", check.LabelTotal.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_sales_widget_shows_the_running_totals_of_the_sale()
+        Dim 静态 = 销售静态变量.Create()
+        静态.总合计 = 12.5D
+        静态.DG = "3"
+        Using widget As New FormWidgetOrders
+            widget.Show()
+            Dim until = Now.AddSeconds(5)
+            Do While Not widget.Label1.Text.Contains("单据合计") AndAlso Now < until
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Loop
+            Dim lines = widget.Label1.Text.Split({vbNewLine}, StringSplitOptions.None)
+            Assert.Equal(vbTab & CStr(12.5D), lines(1))
+            Assert.Equal(vbTab & "3", lines(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_main_menu_opens_the_simple_ticket_the_order_list_the_invoice_series_and_the_app_import()
+        Using sql As New SqlServerStandIn()
+            Dim cs = sql.ConnectionString("jalvitia")
+            Using cnn As New SqlClient.SqlConnection(cs)
+                cnn.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
+                Call New SqlClient.SqlCommand("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (GETDATE(), N'已结账', 4, N'menu')", cnn).ExecuteNonQuery()
+            End Using
+            Dim s = Global.My.MySettings.Default
+            Dim before = {s.ConnectionString, s.SQLDB_name}
+            Dim beforeShow = s.ShowSqlSelect
+            Dim popped As New List(Of String)
+            Dim answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                            popped.Add(f.GetType().Name & ":" & f.Text & ":" & String.Join("|", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                            f.Close()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Try
+                s.ConnectionString = cs
+                s.ShowSqlSelect = False
+                If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+                Call New FormSQLSelect().Show()
+                Dim login = Global.My.MyProject.Forms.FormLogin
+                login.ComboBoxUser.Text = "admin"
+                login.TextBoxPW.Text = ""
+                login.ButtonOK.PerformClick()
+                Dim menu = Global.My.MyProject.Forms.FormMainMenu
+
+                menu.ToolStripButton_SimpleSale.PerformClick()
+                Assert.True(Global.My.MyProject.Forms.FormOrdersSimple.Visible)
+                Global.My.MyProject.Forms.FormOrdersSimple.Close()
+
+                menu.TSMenuItem_MM_Client_查询发票.PerformClick()
+                Dim list = Global.My.MyProject.Forms.FormOrdersList
+                Assert.True(list.Visible)
+                Assert.Contains("menu", list.JalvitiaDataSet.Orders.Select(Function(r) r("Remark").ToString()))
+                list.Close()
+
+                ' The invoice series and the app file's import, registered in the service container.
+                For Each item In {menu.btnFormInvoiceSerial, menu.btnFormAppSqlite}
+                    item.PerformClick()
+                Next
+                Dim opened = Application.OpenForms.Cast(Of Form)().ToList()
+                Dim series = opened.OfType(Of FormInvoiceSerial)().Single()
+                Assert.True(series.Visible)
+                Assert.True(opened.OfType(Of FormAppSqlite)().Single().Visible)
+                For Each f In opened.Where(Function(x) TypeOf x Is FormInvoiceSerial OrElse TypeOf x Is FormAppSqlite)
+                    f.Close()
+                Next
+                menu.Close()
+                Assert.Equal("", String.Join(";", popped))
+            Finally
+                answer.Stop()
+                s.ConnectionString = before(0)
+                s.SQLDB_name = before(1)
+                s.ShowSqlSelect = beforeShow
+                s.Save()
+            End Try
+        End Using
+    End Sub
 End Class

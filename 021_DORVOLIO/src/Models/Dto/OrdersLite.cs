@@ -123,6 +123,9 @@ namespace DORVOLIO.Models.Dto
         /// <summary>The order's extra data (reference UKEY, step STEP …), kept as JSON in the column.</summary>
         [JsonProperty, JsonMap]
         public DORVOLIO.Models.OrdersfJson fjson { get; set; }
+        /// <summary>The login of the order's employee, as the order list shows it (no column of Orders).</summary>
+        [Column(IsIgnore = true)]
+        public string UserID { get; set; }
         [JsonProperty]
         public decimal? ED { get; set; }
         [JsonProperty]
