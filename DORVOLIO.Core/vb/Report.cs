@@ -7,7 +7,8 @@ namespace DORVOLIO.vb.Report
 {
     static class Sql
     {
-        internal static string Date(System.DateTime d) => "'" + d.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture) + "'";
+        /// <summary>The time as an ISO 8601 datetime (style 126), read the same whatever the server's date format.</summary>
+        internal static string Date(System.DateTime d) => "CONVERT(datetime, '" + d.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture) + "', 126)";
         internal static string Id(string id) => long.Parse(id.Trim(), NumberStyles.Integer, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture);
     }
 

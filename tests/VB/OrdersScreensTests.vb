@@ -199,4 +199,22 @@ Public Class OrdersScreensTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_tax_totals_sum_the_paid_sales_of_the_dates_by_rate()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -800, GETDATE()), N'已结账', 0, N'iva')")
+        Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark = N'iva'", True)
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Discount, Quantity, Tax, TaxC, PriceBase) VALUES (" & id & ", 1, N'a', 12.1, 0, 2, 0.21, 2.1, 10)")
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Discount, Quantity, Tax, TaxC, PriceBase) VALUES (" & id & ", 1, N'b', 11, 0, 1, 0.1, 1, 10)")
+        Using f As New FormTaxTotal With {.date1 = Today.AddDays(-800), .date2 = Today.AddDays(-800)}
+            f.Show()
+            Dim t = CType(f.DataGridView税率统计.DataSource, DataTable)
+            Dim byRate = t.Rows.Cast(Of DataRow)().ToDictionary(Function(r) Math.Round(CDbl(r("Tax")), 2), Function(r) r)
+            Assert.Equal(2, byRate.Count)
+            Assert.Equal(24.2, CDbl(byRate(0.21)("Subtotal")), 2)
+            Assert.Equal(4.2, CDbl(byRate(0.21)("TaxTotal")), 2)
+            Assert.Equal(20.0, CDbl(byRate(0.21)("Basetotal")), 2)
+            Assert.Equal(1.0, CDbl(byRate(0.1)("TaxTotal")), 2)
+        End Using
+    End Sub
 End Class
