@@ -126,6 +126,7 @@ Public Class ConfigSyncTests
     <Fact>
     Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
         Global.My.MySettings.Default.DateFormat = 0
+        Global.My.MySettings.Default.Save()
         Using f As New FormConfigOld
             f.Show()
             f.ComboBoxDate.SelectedIndex = 2
