@@ -99,6 +99,9 @@ Partial Public Class FormMainMenu
     End Sub
 
     Private Sub TSMenuItem_MM_Inquiry_Separator_IVA_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_Separator_IVA.Click
+        ' Its Load reads the dates it is given: today's taxes.
+        FormTaxTotal.date1 = Today
+        FormTaxTotal.date2 = Today
         FormTaxTotal.Show()
     End Sub
 
