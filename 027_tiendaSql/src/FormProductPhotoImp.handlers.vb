@@ -282,5 +282,215 @@ Partial Class FormProductPhotoImp
         Next
     End Sub
 
+    ''' <summary>The product list by the settings' filters (stock, barcode order), as FormSyncApp fills it.</summary>
+    Private Sub 按设置填充()
+        If My.Settings.ProductsPicPath.Length > 0 Then picpath = My.Settings.ProductsPicPath & "\"
+        If My.Settings.remoteStockFiter And My.Settings.FiterBarcode Then
+            ProductsRemoteTableAdapter.FillByStockOrderByBarcode(JalvitiaDataSet.ProductsRemote)
+        ElseIf My.Settings.remoteStockFiter Then
+            ProductsRemoteTableAdapter.FillByUnitsInStock(JalvitiaDataSet.ProductsRemote)
+        ElseIf My.Settings.FiterBarcode Then
+            ProductsRemoteTableAdapter.ORDERBYBarCode(JalvitiaDataSet.ProductsRemote)
+        Else
+            ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
+        End If
+        Application.DoEvents()
+        If IsNumeric(BindingNavigatorCountItem.Text) AndAlso CInt(BindingNavigatorCountItem.Text) > 50000 Then CheckBoxDoEvent.Checked = True
+    End Sub
+
+    ''' <summary>The local picture of the row (UserCode.jpg, else BarCode.jpg in picpath), "" when none.</summary>
+    Private Function 本地图片(row As DataGridViewRow) As String
+        For Each c In {"QUserCode", "QBarCode"}
+            Dim f As String = picpath & row.Cells(c).Value & ".jpg"
+            If File.Exists(f) Then Return f
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>Marks each row with its local picture (Column1); with 数据库 also whether the database holds one (ColumnDBPic).</summary>
+    Private Sub 扫描本地图片(数据库 As Boolean)
+        ProductsRemoteDataGridView.Columns("QUnitPrice").HeaderText = "售价"
+        Try
+            按设置填充()
+            Dim n As Integer = 0
+            For Each row As DataGridViewRow In ProductsRemoteDataGridView.Rows
+                If row.IsNewRow Then Continue For
+                Dim f = 本地图片(row)
+                row.Cells("Column1").Value = If(f.Length > 0, f, "False")
+                If f.Length > 0 Then n += 1
+                If 数据库 Then
+                    Using conn As New SqlConnection(ConPublic.ConnectionString),
+                          cmd As New SqlCommand("SELECT COUNT(*) FROM Products WHERE DATALENGTH([Image]) > 0 AND UserCode = @usercode", conn)
+                        cmd.Parameters.Add("@usercode", SqlDbType.NVarChar).Value = row.Cells("QUserCode").Value & ""
+                        conn.Open()
+                        row.Cells("ColumnDBPic").Value = If(CInt(cmd.ExecuteScalar()) > 0, "True", "False")
+                    End Using
+                End If
+                If CheckBoxDoEvent.Checked Then Application.DoEvents()
+            Next
+            ToolStripStatusLabel1.Text = "扫描完毕。本地图片" & n & "个。"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButtonScanLocalFile_Click(sender As Object, e As EventArgs) Handles ToolStripButtonScanLocalFile.Click
+        扫描本地图片(False)
+    End Sub
+
+    Private Sub ToolStripButtonScanLocalFileAndDB_Click(sender As Object, e As EventArgs) Handles ToolStripButtonScanLocalFileAndDB.Click
+        扫描本地图片(True)
+    End Sub
+
+    Private Sub 查询同步图片表ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查询同步图片表ToolStripMenuItem.Click
+        ProductsRemoteDataGridView.Columns("ColumnSync").Visible = True
+        Try
+            按设置填充()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>The pictures of the folder into the database, each under its product's UserCode (saveDB).</summary>
+    Private Sub ButtonIMP_Click(sender As Object, e As EventArgs) Handles ButtonIMP.Click
+        同步目录()
+        watch.Reset()
+        watch.Start()
+        Dim s As Integer = 0
+        Try
+            ScaleImageBatch()
+            For Each row As DataGridViewRow In ProductsRemoteDataGridView.Rows
+                If row.IsNewRow Then Continue For
+                Try
+                    Dim f = 本地图片(row)
+                    row.Cells("Column1").Value = If(f.Length > 0, f, "False")
+                    If f.Length = 0 Then Continue For
+                    ' With 跳过 checked a product that has a picture in the database keeps it.
+                    saveDB(f, row.Cells("QUserCode").Value & "", Not CheckBoxSkipDbexitpic.Checked)
+                    s += 1
+                Catch ex As Exception
+                End Try
+                If CheckBoxDoEvent.Checked Then Application.DoEvents()
+            Next
+            watch.Stop()
+            MsgBox("导入完成。" & vbCrLf & "成功导入" & s & "/" & ProductsRemoteDataGridView.Rows.Count & "条记录。   " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟", 0 + 64, "导入导出")
+        Catch ex As Exception
+            MsgBox(ex.Message & vbCrLf & "建议重启程序重试", 0 + 64, "导入导出")
+        End Try
+    End Sub
+
+    ''' <summary>The data file for the app (dsorder2013.db3 in the sync folder), made as 测试DB makes it.</summary>
+    Private Sub 导出数据文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出数据文件ToolStripMenuItem.Click
+        同步目录()
+        测试DBToolStripMenuItem_Click(sender, e)
+        ToolStripStatusLabel1.Text = "导出数据文件完成"
+    End Sub
+
+    Private Sub 升级图片时间戳ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 升级图片时间戳ToolStripMenuItem.Click
+        同步目录()
+        Try
+            Me.Text = "升级图片时间戳->下载远程MD5文件 "
+            If GetFtpInfo("") = "F" Then
+                ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Exit Sub
+            End If
+            md5listUpdateLocalFile = GetHttpFile(My.Settings.URL_upload_to_web_HttpPath & "/md5list.php", "") & ""
+            If md5listUpdateLocalFile.Length = 0 Then ToolStripStatusLabel1.Text = "时间戳下载失败或者不存在"
+            ProductsRemoteTableAdapter.FillBySYNC(JalvitiaDataSet.ProductsRemote)
+            watch.Reset()
+            watch.Start()
+            If Not Directory.Exists(ftpPath) Then Directory.CreateDirectory(ftpPath)
+            RecoresUpdateLocalFile = 0
+            For Each row As DataGridViewRow In ProductsRemoteDataGridView.Rows
+                If row.IsNewRow Then Continue For
+                If md5listUpdateLocalFile.IndexOf(row.Cells("QProductName").Value & "") = -1 Then
+                    SaveDBmd5local(row)
+                Else
+                    row.Cells("ColumnDBPic").Value = "MD5有"
+                    upload_skip += 1
+                End If
+                If CheckBoxDoEvent.Checked Then Application.DoEvents()
+            Next
+            watch.Stop()
+            Me.Text = "升级图片时间戳完毕"
+            SetSettings("LastUpdate", DateAndTime.Now.Ticks.ToString, "最后更新资料时间")
+            MsgBox("完成。升级时间戳" & RecoresUpdateLocalFile & vbCrLf & "个。  " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟。 ", MsgBoxStyle.Information, "导入导出")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The row's database picture to the sync folder (BarCode.jpg), its MD5 and a new Timestamp to the
+    ''' product, as FormSyncApp.SaveDBmd5local; a file whose MD5 the server lists gets .isOldFile.
+    ''' </summary>
+    Private Sub SaveDBmd5local(row As DataGridViewRow)
+        Dim pixel = SQL_quiryIMG(row.Cells("ProductID1").Value)
+        If pixel Is Nothing OrElse TypeOf pixel Is DBNull Then Exit Sub
+        row.Cells("ColumnDBPic").Value = "更新MD5"
+        Dim Picpath2 As String = ftpPath & "\" & (row.Cells("QBarCode").Value & "").Replace("/", "-").Replace("\", "-") & ".jpg"
+        Using fs As New MemoryStream(CType(pixel, Byte())), bm = Image.FromStream(fs)
+            bm.Save(Picpath2, ImageFormat.Jpeg)
+        End Using
+        Dim md5 = Tools.GetFileMd5Hash(Picpath2)
+        Using conn As New SqlConnection(ConPublic.ConnectionString),
+              cmd As New SqlCommand("UPDATE Products SET Picture = @picture, Timestamp = @timestamp WHERE BarCode = @barcode", conn)
+            cmd.Parameters.Add("@picture", SqlDbType.NVarChar).Value = md5
+            cmd.Parameters.Add("@timestamp", SqlDbType.VarChar).Value = CStr(DateAndTime.Now.Ticks)
+            cmd.Parameters.Add("@barcode", SqlDbType.NVarChar).Value = row.Cells("QBarCode").Value & ""
+            conn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        RecoresUpdateLocalFile += 1
+        If md5listUpdateLocalFile.IndexOf(md5) <> -1 Then My.Computer.FileSystem.MoveFile(Picpath2, Picpath2 & ".isOldFile", True)
+    End Sub
+
+    ''' <summary>The app's home page (home.txt from the home table, the pictures of the home folder) to the web on a worker thread, as FormSyncApp.SyncHome.</summary>
+    Private Sub ButtonUploadwithDBPic_Click(sender As Object, e As EventArgs) Handles ButtonUploadwithDBPic.Click
+        Dim t As New Thread(AddressOf 上传主页)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Private Sub 上传主页()
+        Try
+            If GetFtpInfo("") = "F" Then
+                ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Exit Sub
+            End If
+            Dim home As String = AppPath & "\Bakup\Photo\home\"
+            Directory.CreateDirectory(home)
+            Dim md5listhome As String = GetHttpFile(My.Settings.URL_upload_to_web_HttpPath & "/md5listhome.php", "") & ""
+            isSyncingHomePic = True
+            ' One "ID;Name;ProductID" line a row of the home table, as the app reads home.txt.
+            Dim txt As New StringBuilder
+            Using conn As New SqlConnection(ConPublic.ConnectionString),
+                  cmd As New SqlCommand("SELECT [ID],[Name],[Description],[Picture],[ProductID]  FROM [home]  order by id", conn)
+                conn.Open()
+                Using reader = cmd.ExecuteReader()
+                    Do While reader.Read()
+                        txt.Append(If(reader.IsDBNull(0), "", Convert.ToString(reader(0))) & ";" & If(reader.IsDBNull(1), "", Convert.ToString(reader(1))) & ";" & If(reader.IsDBNull(4), "", Convert.ToString(reader(4))) & vbCrLf)
+                    Loop
+                End Using
+            End Using
+            My.Computer.FileSystem.WriteAllText(home & "home.txt", txt.ToString, False)
+            If md5listhome.IndexOf(Tools.GetFileMd5Hash(home & "home.txt")) = -1 Then Upload("sync/home/home.txt", home & "home.txt", True)
+            For Each foundFile As String In Directory.GetFiles(home, "*.jpg")
+                Try
+                    ToolStripStatusLabel1.Text = "检查/上传" & Path.GetFileName(foundFile)
+                    If md5listhome.IndexOf(Tools.GetFileMd5Hash(foundFile)) = -1 Then Upload("sync/home/" & Path.GetFileName(foundFile), foundFile, True)
+                Catch ex As Exception
+                    Log("上传主页 " & foundFile & " " & ex.Message)
+                End Try
+            Next
+            isSyncingHomePic = False
+            ToolStripStatusLabel1.Text = "成功上传HOME资料"
+            MsgBox("成功上传HOME资料", MsgBoxStyle.Information, "提示")
+        Catch ex As Exception
+            isSyncingHomePic = False
+            Log("上传主页 " & ex.Message)
+        End Try
+    End Sub
+
 End Class
 End Namespace
