@@ -1,0 +1,52 @@
+Imports System.Drawing
+Imports System.IO
+Imports DORVOLIO.vb
+Imports tienda_Sql
+
+' 027's photo import (FormProductPhotoImp): its scan of the picture folder and of the database, on
+' the program's schema in the SQL Server stand-in.
+Public Class PhotoImpTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("photo027"))
+        MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
+        Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_scan_marks_the_local_pictures_and_those_the_database_holds()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'PI1', N'8400000000101', N'Jarra', 3)")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'PI2', N'8400000000102', N'Cuenco', 2)")
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Dim photo = Path.Combine(carpeta, "PI1.jpg")
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(photo, Imaging.ImageFormat.Jpeg)
+        End Using
+        With Global.My.MySettings.Default
+            .ProductsPicPath = carpeta
+            .remoteStockFiter = False
+            .FiterBarcode = False
+        End With
+        Using f As New FormProductPhotoImp
+            f.Show()
+            Dim fila = Function(code As String) f.ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("QUserCode").Value) = code)
+
+            f.ToolStripButtonScanLocalFileAndDB.PerformClick()
+            Assert.EndsWith("PI1.jpg", CStr(fila("PI1").Cells("Column1").Value))
+            Assert.Equal("False", CStr(fila("PI1").Cells("ColumnDBPic").Value))
+            Assert.Equal("False", CStr(fila("PI2").Cells("Column1").Value))
+
+            ' Once the picture is in the database the scan says so.
+            ModuleMain.saveDB(photo, "PI1", True)
+            f.ToolStripButtonScanLocalFileAndDB.PerformClick()
+            Assert.Equal("True", CStr(fila("PI1").Cells("ColumnDBPic").Value))
+            Assert.Equal("False", CStr(fila("PI2").Cells("ColumnDBPic").Value))
+        End Using
+    End Sub
+End Class
