@@ -626,5 +626,46 @@ Partial Class FormOrders
         _单据合计处理.计算合计接口("强制替换为选中价格方式", True)
     End Sub
 
+    ''' <summary>The pay button, a moment after it is asked for (TimerPay), as FormPurchase has it.</summary>
+    Private Sub TimerPay_Tick(sender As Object, e As EventArgs) Handles TimerPay.Tick
+        TimerPay.Stop()
+        ToolStripButtonToPay.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Checking the goods of this ticket (OrdersCheckQty), as FormOrdersList opens it: only a ticket
+    ''' in 服务中 that is not locked. The ticket is saved first, as the check reads the stored lines.
+    ''' </summary>
+    Private Sub 对货ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 对货ToolStripMenuItem.Click
+        Dim ID As Integer = CInt(Val(OrderIDTextBox.Text))
+        If ID = 0 Then Exit Sub
+        If StatusComboBox.SelectedIndex <> 0 Then
+            MsgBox("不能打开非服务中单据")
+            Exit Sub
+        End If
+        执行功能前检查并保存单据(NameOf(对货ToolStripMenuItem_Click))
+        If ClassOrders.IsLockOrder(ID) = False Then
+            OrdersCheckQty.Show()
+            OrdersCheckQty.Fill1(ID)
+        End If
+    End Sub
+
+    ''' <summary>This ticket to PDF and Excel now (开单工具.结账后自动导出, forced).</summary>
+    Private Sub 导出Excel和PDFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出Excel和PDFToolStripMenuItem.Click
+        执行功能前检查并保存单据(NameOf(导出Excel和PDFToolStripMenuItem_Click))
+        _开单工具.结账后自动导出(Convert.ToInt32(OrderIDTextBox.Text), True)
+    End Sub
+
+    ''' <summary>A parking ticket read (its number asked for) and its fee shown (ClassParking, FormParkingInfo).</summary>
+    Private Sub 读取停车小票信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 读取停车小票信息ToolStripMenuItem.Click
+        ClassParking.CheckParkingPay("", Convert.ToDecimal(Val(合计Label.Text)), Now)
+    End Sub
+
+    ''' <summary>The attached windows (客制化功能.附加窗口) opened from another thread through its delegate.</summary>
+    Private Sub Menu委托多线程打开_Click(sender As Object, e As EventArgs) Handles Menu委托多线程打开.Click
+        Dim 功能 = New 客制化功能(_销售, _静态)
+        Threading.ThreadPool.QueueUserWorkItem(AddressOf 功能.委托延时附加窗口)
+    End Sub
+
 End Class
 End Namespace
