@@ -667,5 +667,10 @@ Partial Class FormOrders
         Threading.ThreadPool.QueueUserWorkItem(AddressOf 功能.委托延时附加窗口)
     End Sub
 
+    ''' <summary>The ticket's discount label opens the discount, as the customer's label opens the customer (CustomerIDLabel_Click).</summary>
+    Private Sub LabelDTO_Click(sender As Object, e As EventArgs) Handles LabelDTO.Click
+        ToolStripButtonDiscunt.PerformClick()
+    End Sub
+
 End Class
 End Namespace
