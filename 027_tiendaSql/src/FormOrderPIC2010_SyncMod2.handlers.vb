@@ -1,5 +1,19 @@
+Imports Microsoft.Extensions.DependencyInjection
+
 Namespace tienda_Sql
 Partial Class FormOrderPIC2010_SyncMod2
+
+    ''' <summary>
+    ''' The sites to choose from (RemoteStrs) and what the syncs work with: the chosen site's
+    ''' connection, the stopwatch and the program's log.
+    ''' </summary>
+    Private Sub FormOrderPIC2010_SyncMod2_Load(sender As Object, e As EventArgs) Handles Me.Load
+        con = New SqlClient.SqlConnection()
+        con2 = New SqlClient.SqlConnection()
+        watch = New Stopwatch()
+        _log = App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)()
+        RemoteStrsTableAdapter.Fill(JalvitiaDataSet.RemoteStrs)
+    End Sub
 
     Private Sub 强制同步类别ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 强制同步类别ToolStripMenuItem1.Click
         强制同步类别()
