@@ -228,27 +228,6 @@ Partial Module ModuleMain
         Return DORVOLIO.Tools.GetFileMd5Hash(path)
     End Function
 
-    ''' <summary>
-    ''' Runs one statement on the database of the connection string given and returns the first field
-    ''' of the first row as text ("" when none, or the rows changed when it reads nothing), like
-    ''' SQL_quiry1 does on the program's own database; "" when it fails.
-    ''' </summary>
-    Friend Function SQL_quiry(ByVal connectionString As String, ByVal sql As String, Optional ByVal 读取 As Boolean = False) As String
-        Try
-            Using con As New SqlConnection(connectionString), cmd As New SqlCommand(sql, con)
-                con.Open()
-                Using rd = cmd.ExecuteReader()
-                    If rd.FieldCount > 0 AndAlso rd.Read() Then Return If(rd.IsDBNull(0), "", Convert.ToString(rd.GetValue(0)))
-                    rd.Close()
-                    Return If(读取, "", rd.RecordsAffected.ToString())
-                End Using
-            End Using
-        Catch ex As Exception
-            Log("SQL_quiry " & ex.Message)
-            Return ""
-        End Try
-    End Function
-
     ''' <summary>The rows of a query on the program's database (DORVOLIO.vb.MsSQL.GetData); Nothing when it fails.</summary>
     Friend Function GetData(ByVal sql As String, Optional ByVal 显示错误 As Boolean = False) As DataTable
         UseConPublicInMsSQL()

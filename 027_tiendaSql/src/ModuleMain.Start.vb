@@ -85,6 +85,7 @@ Partial Module ModuleMain
                 End Using
             End Using
         Catch ex As Exception
+            Log("SQL_quiry " & ex.Message)
             If 显示错误 Then MsgBox(ex.Message, MsgBoxStyle.OkOnly, "SQL")
             Return ""
         End Try
