@@ -19,5 +19,10 @@ Partial Class FormOrderPIC2010_SyncMod2
         强制同步类别()
     End Sub
 
+    ''' <summary>The site's 导入 button (Column3), as on FormRemoteSync: that site's categories and suppliers come in.</summary>
+    Private Sub RemoteStrsDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles RemoteStrsDataGridView.CellContentClick
+        If e.RowIndex >= 0 AndAlso RemoteStrsDataGridView.Columns(e.ColumnIndex) Is Column3 Then sync()
+    End Sub
+
 End Class
 End Namespace
