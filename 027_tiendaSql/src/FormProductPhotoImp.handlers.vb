@@ -492,5 +492,33 @@ Partial Class FormProductPhotoImp
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The pictures of the app's home page from the local home folder (where 路径 opens and 上传 sends
+    ''' from) into its picture boxes: a box's Tag is the ID of its home row, whose Description names the
+    ''' file; a box whose file is not there is emptied.
+    ''' </summary>
+    Private Sub ButtonLoadFromLocalPIC_Click(sender As Object, e As EventArgs) Handles ButtonLoadFromLocalPIC.Click
+        If JalvitiaDataSet.home.Rows.Count = 0 Then refresh_home()
+        Dim home As String = AppPath & "\Bakup\Photo\home\"
+        For Each r As DataRow In JalvitiaDataSet.home.Rows
+            Dim f As String = home & r("Description") & ""
+            For Each pic In SplitContainer1.Panel1.Controls.OfType(Of PictureBox)()
+                If CStr(pic.Tag) <> CStr(r("ID")) Then Continue For
+                ' Read into memory, so that the file stays free to be replaced while it is shown.
+                pic.Image = If(File.Exists(f), Image.FromStream(New MemoryStream(File.ReadAllBytes(f))), Nothing)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>The app's order site (the web address its data is sent to) in the browser.</summary>
+    Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        If My.Settings.URL_upload_to_web_HttpPath.Length = 0 Then ToolStripStatusLabel3.Text = "未正确设置" : Exit Sub
+        Try
+            System.Diagnostics.Process.Start(My.Settings.URL_upload_to_web_HttpPath)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
 End Class
 End Namespace
