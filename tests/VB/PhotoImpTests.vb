@@ -49,4 +49,28 @@ Public Class PhotoImpTests
             Assert.Equal("False", CStr(fila("PI2").Cells("ColumnDBPic").Value))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The_home_page_shows_the_pictures_of_the_local_home_folder()
+        MsSQL.SQL_quiry1("INSERT INTO home (Name, Description) VALUES (N'-广告-', N'')")
+        MsSQL.SQL_quiry1("INSERT INTO home (Name, Description) VALUES (N'广告1', N'banners1.jpg')")
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(carpeta, "Bakup", "Photo", "home"))
+        Using bmp As New Bitmap(6, 3)
+            bmp.Save(Path.Combine(carpeta, "Bakup", "Photo", "home", "banners1.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim antes = ModuleMain.AppPath
+        ModuleMain.AppPath = carpeta
+        Try
+            Using f As New FormProductPhotoImp
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage2
+                f.ButtonLoadFromLocalPIC.PerformClick()
+                ' The advert's box stands for home row 2, whose file is banners1.jpg.
+                Assert.Equal(New Size(6, 3), f.PictureBoxAD.Image.Size)
+            End Using
+        Finally
+            ModuleMain.AppPath = antes
+        End Try
+    End Sub
 End Class
