@@ -46,12 +46,21 @@ Partial Public Class FormConfig
         DateTimePickerEnd.Value = desde.AddMonths(1).AddDays(-1)
     End Sub
 
-    ''' <summary>The clean-up ("清理") between the dates.</summary>
+    ''' <summary>
+    ''' The clean-up of the kinds checked between the dates. This screen's ButtonClearDates has no
+    ''' handler, so the work is FormConfigOld's (清除数据), given these dates.
+    ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        ButtonClearDates.PerformClick()
+        If MsgBox(Button6.Text, MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation) <> MsgBoxResult.Ok Then Return
+        Using f As New FormConfigOld
+            f.RadioButtonCusTim.Checked = True
+            f.DateTimePickerStart.Value = DateTimePickerStart.Value
+            f.DateTimePickerEnd.Value = DateTimePickerEnd.Value
+            f.清除数据(CheckBoxXiaoshou.Checked, CheckBoxJinhuo.Checked, CheckBoxFeiyong.Checked, CheckBoxDaijinquan.Checked, CheckBoxKucun.Checked)
+        End Using
     End Sub
 
-    ''' <summary>The A4 invoice's format ("发票").</summary>
+    ''' <summary>The A4 invoice's format (FormConfigA4Factura).</summary>
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         FormConfigA4Factura.Show()
     End Sub
@@ -75,9 +84,13 @@ Partial Public Class FormConfig
         FormOrdersDiscuntRule.Show()
     End Sub
 
-    ''' <summary>On FormConfigOld this link sits with the ticket printer's settings: their page.</summary>
+    ''' <summary>
+    ''' On FormConfigOld this link sits with the ticket printer's settings: the ticket's page, a page
+    ''' of the sale settings (B00TabControlSale, on TabPageOrders, as UcOrdersSettings holds it).
+    ''' </summary>
     Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        TabControl1.SelectedTab = TabPagePrinterTicket
+        B00TabControlSale.SelectedTab = TabPagePrinterTicket
+        TabControl1.SelectedTab = TabPageOrders
     End Sub
 
     ''' <summary>On FormConfigOld this link sits with the registration: its page.</summary>
@@ -85,19 +98,20 @@ Partial Public Class FormConfig
         TabControl1.SelectedTab = TabPageREG
     End Sub
 
-    ''' <summary>"测试": the test print of the ticket printer.</summary>
+    ''' <summary>The test print of the ticket printer (btnPrnTest stands on another page, where PerformClick does nothing).</summary>
     Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
-        btnPrnTest.PerformClick()
+        btnPrnTest_Click(btnPrnTest, EventArgs.Empty)
     End Sub
 
-    ''' <summary>"嵌套类别图片管理".</summary>
+    ''' <summary>The pictures of the nested categories (FormProductCatalogPhotoAdmin).</summary>
     Private Sub LinkLabel8_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         FormProductCatalogPhotoAdmin.Show()
     End Sub
 
-    ''' <summary>The ticket printer's page of the settings.</summary>
+    ''' <summary>The ticket's page of the sale settings (as LinkLabel2).</summary>
     Private Sub LinkLabelConfigTicket_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelConfigTicket.LinkClicked
-        TabControl1.SelectedTab = TabPagePrinterTicket
+        B00TabControlSale.SelectedTab = TabPagePrinterTicket
+        TabControl1.SelectedTab = TabPageOrders
     End Sub
 
     ''' <summary>"NvLogo图片工具下载": the download the main menu's add-on of the same name opens.</summary>
