@@ -1,5 +1,5 @@
 Namespace tienda_Sql
-Partial Public NotInheritable Class SplashScreen1
+Partial Public Class SplashScreen1
 
     ''' <summary>
     ''' Version.Text must still hold its design-time format string when this runs, so version 1.5
