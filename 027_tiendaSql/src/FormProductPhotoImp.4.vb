@@ -173,7 +173,7 @@ Partial Public Class FormProductPhotoImp
     End Sub
 
 
-    Private Sub LinkLabel11_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+    Friend Shared Sub LinkLabel11_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
         Try
             Dim picExportPath As String
             picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
@@ -200,7 +200,7 @@ Partial Public Class FormProductPhotoImp
     End Sub
 
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Friend Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         Dim picExportPath As String
         picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"

@@ -64,61 +64,11 @@ Partial Class FormSyncApp
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
-        Try
-            Dim picExportPath As String
-            picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
-
-            Try
-                ' "And" evaluates both sides. If the setting is Nothing, .Length throws and the
-                ' catch falls back to the desktop folder.
-                If My.Settings.DianHuoExpCSVPath.Length > 0 And My.Computer.FileSystem.DirectoryExists(My.Settings.DianHuoExpCSVPath) Then
-                    picExportPath = My.Settings.DianHuoExpCSVPath
-                End If
-                If Not My.Computer.FileSystem.DirectoryExists(picExportPath) Then
-                    My.Computer.FileSystem.CreateDirectory(picExportPath)
-                End If
-            Catch ex As Exception
-                ' The fallback folder is not created here. If it does not exist, opening it fails
-                ' and the outer catch hides the error.
-                picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
-            End Try
-
-            System.Diagnostics.Process.Start(picExportPath)
-        Catch ex As Exception
-
-        End Try
+        FormProductPhotoImp.LinkLabel11_LinkClicked(sender, e)
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-
-        Dim picExportPath As String
-        picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
-
-        Try
-            If My.Settings.DianHuoExpCSVPath.Length > 0 And My.Computer.FileSystem.DirectoryExists(My.Settings.DianHuoExpCSVPath) Then
-                picExportPath = My.Settings.DianHuoExpCSVPath
-            End If
-            If Not My.Computer.FileSystem.DirectoryExists(picExportPath) Then
-                My.Computer.FileSystem.CreateDirectory(picExportPath)
-            End If
-        Catch ex As Exception
-            picExportPath = My.Computer.FileSystem.SpecialDirectories.Desktop & "\pedido"
-        End Try
-
-
-        FolderBrowserDialog1.SelectedPath = picExportPath
-        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            picExportPath = FolderBrowserDialog1.SelectedPath
-            Try
-                System.Diagnostics.Process.Start(picExportPath)
-                ' The choice is saved only after the folder opened without an exception.
-                My.Settings.DianHuoExpCSVPath = picExportPath
-                My.Settings.Save()
-            Catch ex As Exception
-
-            End Try
-        End If
-
+        My.Forms.FormProductPhotoImp.Button7_Click(sender, e)
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
