@@ -5,11 +5,10 @@ using Newtonsoft.Json;
 
 namespace DORVOLIO.Models.Entity
 {
+    /// <summary>An order's invoice numbers, with the issuer's details (InvoiceSerialInfo) the sale copies onto them.</summary>
     [JsonObject(MemberSerialization.OptIn)]
-    public partial class InvoiceSerial
+    public partial class InvoiceSerial : InvoiceSerialInfo
     {
-        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
         [JsonProperty]
         public int? OrderID { get; set; }
         [JsonProperty]
