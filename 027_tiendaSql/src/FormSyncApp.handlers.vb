@@ -89,6 +89,10 @@ Partial Class FormSyncApp
         End Try
     End Sub
 
+    Private Sub Label4_Click(sender As System.Object, e As System.EventArgs) Handles Label4.Click
+
+    End Sub
+
     Private Sub LinkLabel7_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Dim Clientips As String
         Clientips = "数据下载:写数据下载相关说明$" & vbCrLf &
@@ -171,6 +175,10 @@ Partial Class FormSyncApp
             End If
 
         End Try
+    End Sub
+
+    Private Sub RadioButton5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButtonDianHuoPublicShowStatus.CheckedChanged
+
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSetIPhoneBG.Click
