@@ -672,5 +672,88 @@ Partial Class FormOrders
         ToolStripButtonDiscunt.PerformClick()
     End Sub
 
+    ''' <summary>原生数据: rows as they are stored, in a plain read-only grid, as FormPurchase shows its own.</summary>
+    Private Sub 原生数据(标题 As String, 数据 As Object)
+        Dim f As New Form With {.Text = 标题, .Size = New Size(900, 500)}
+        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = 数据, .ReadOnly = True})
+        f.Show()
+    End Sub
+
+    ''' <summary>The rows of a table of this program that belong to one key (new SQL, the key as parameter).</summary>
+    Private Function 表行(表 As String, 键 As String, 值 As Integer) As DataTable
+        Dim ds = DORVOLIO.vb.MsSQL.GetDataSet($"SELECT * FROM [{表}] WHERE [{键}] = @v", ConPublic.ConnectionString, {New SqlParameter("@v", 值)})
+        Return If(ds Is Nothing, Nothing, ds.Tables(0))
+    End Function
+
+    Private Sub MenuTableOrders_Click(sender As Object, e As EventArgs) Handles MenuTableOrders.Click
+        原生数据(JalvitiaDataSet.Orders.TableName, JalvitiaDataSet.Orders)
+    End Sub
+
+    Private Sub MenuTableOrderDetalis_Click(sender As Object, e As EventArgs) Handles MenuTableOrderDetalis.Click
+        原生数据(JalvitiaDataSet.Order_Details.TableName, JalvitiaDataSet.Order_Details)
+    End Sub
+
+    ''' <summary>The ticket's discounts on top (折上折), stored in the table its Tag names (OrderDiscount).</summary>
+    Private Sub MenuTableOrderDiscount_Click(sender As Object, e As EventArgs) Handles MenuTableOrderDiscount.Click
+        Dim 表 = MenuTableOrderDiscount.Tag.ToString
+        原生数据(表, 表行(表, "OrderID", CInt(Val(OrderIDTextBox.Text))))
+    End Sub
+
+    ''' <summary>The barcodes kept for the line's product (ProductMultiBarcode, the product's Barcodes).</summary>
+    Private Sub 查看关联条码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查看关联条码ToolStripMenuItem.Click
+        Dim row = Order_DetailsDataGridView.CurrentRow
+        If row Is Nothing OrElse row.IsNewRow Then Exit Sub
+        原生数据(Convert.ToString(row.Cells("UserCode_Orders").Value), 表行("ProductMultiBarcode", "ProductID", 处理字段(Of Integer)(row.Cells("ProductID_Orders"), 0)))
+    End Sub
+
+    ''' <summary>
+    ''' The line's product is kept out of the discounts: its name takes the marker (ProductCanNotDto,
+    ''' "*" when empty) that the discount code passes over, and its discount goes to 0, as the sale
+    ''' sets a product on its fourth price (OrderProductUseP4Dto).
+    ''' </summary>
+    Private Sub Menu设置为不打折商品_Click(sender As Object, e As EventArgs) Handles Menu设置为不打折商品.Click
+        Dim row = Order_DetailsDataGridView.CurrentRow
+        If Order_DetailsDataGridView.ReadOnly OrElse row Is Nothing OrElse row.IsNewRow Then Exit Sub
+        If My.Settings.ProductCanNotDto.Length = 0 Then My.Settings.ProductCanNotDto = "*"
+        row.Cells("ProductName_Orders").Value = My.Settings.ProductCanNotDto & Convert.ToString(row.Cells("ProductName_Orders").Value).Replace(My.Settings.ProductCanNotDto, "")
+        row.Cells("Discount_Orders").Value = 0
+        _单据合计处理.计算合计接口("设置为不打折商品", True)
+    End Sub
+
+    ''' <summary>
+    ''' With the products' photos shown (PshowPic), the photo of the line under the mouse in
+    ''' PictureBoxInDB (Products1), as the other sale screen and the purchase show the line's photo.
+    ''' </summary>
+    Private Sub Order_DetailsDataGridView_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellMouseEnter
+        If Not My.Settings.PshowPic OrElse My.Settings.remote_noloadproductlist OrElse e.RowIndex < 0 Then Exit Sub
+        Dim pid = 处理字段(Of Integer)(Order_DetailsDataGridView.Rows(e.RowIndex).Cells("ProductID_Orders"), 0)
+        If pid = 0 OrElse pid.Equals(PictureBoxInDB.Tag) Then Exit Sub
+        Try
+            Products1TableAdapter.Fill(JalvitiaDataSet.Products1, pid)
+            PictureBoxInDB.Tag = pid
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>The photo shown, at full size with its note (FormOrdersImgPrice).</summary>
+    Private Sub PictureBoxInDB_Click(sender As Object, e As EventArgs) Handles PictureBoxInDB.Click
+        If PictureBoxInDB.Tag Is Nothing Then Exit Sub
+        FormOrdersImgPrice.pid = CInt(PictureBoxInDB.Tag)
+        FormOrdersImgPrice.Show()
+        FormOrdersImgPrice.loadpic()
+    End Sub
+
+    ''' <summary>Another salesperson for the ticket, chosen in the staff list (DialogSelEmp) as a customer's is.</summary>
+    Private Sub LabelEmployeeName_Click(sender As Object, e As EventArgs) Handles LabelEmployeeName.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        If DialogSelEmp.ShowDialog = DialogResult.OK AndAlso DialogSelEmp.ConfigDataGridView.CurrentRow IsNot Nothing Then
+            Dim r = DialogSelEmp.ConfigDataGridView.CurrentRow
+            LabelLabelEmployeeID.Text = Convert.ToString(r.Cells("EmployeeID").Value)
+            LabelEmployeeName.Text = Convert.ToString(r.Cells("DataGridViewTextBoxColumn2").Value)
+            _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), String.Format("{0}替换经手人 :  ", PCNameAndUid()) & LabelLabelEmployeeID.Text)
+        End If
+        DialogSelEmp.Dispose()
+    End Sub
+
 End Class
 End Namespace

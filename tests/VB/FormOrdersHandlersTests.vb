@@ -18,4 +18,22 @@ Partial Public Class FormOrdersTests
                    check.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub 设置为不打折商品_marks_the_line_out_of_the_discounts_with_no_discount()
+        在销售界面(Sub(sale, cnn)
+                   Dim g = sale.Order_DetailsDataGridView
+                   g.CurrentCell = g(g.Columns("UserCode_Orders").Index, 0)
+                   g.Rows(0).Cells("Discount_Orders").Value = 10
+                   sale.Menu设置为不打折商品.PerformClick()
+                   sale.保存单据ToolStripMenuItem.PerformClick()
+
+                   Dim 标记 = Global.My.MySettings.Default.ProductCanNotDto
+                   Using r = New SqlCommand("SELECT ProductName, Discount FROM [Order Details] WHERE OrderID = " & CInt(sale.OrderIDTextBox.Text), cnn).ExecuteReader()
+                       Assert.True(r.Read())
+                       Assert.Equal(标记 & "Piña", r.GetString(0))
+                       Assert.Equal(0D, Convert.ToDecimal(r(1)))
+                   End Using
+               End Sub)
+    End Sub
 End Class
