@@ -675,7 +675,7 @@ Partial Class FormOrders
     ''' <summary>原生数据: rows as they are stored, in a plain read-only grid, as FormPurchase shows its own.</summary>
     Private Sub 原生数据(标题 As String, 数据 As Object)
         Dim f As New Form With {.Text = 标题, .Size = New Size(900, 500)}
-        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = 数据, .ReadOnly = True})
+        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = 数据, .ReadOnly = True, .AllowUserToAddRows = False})
         f.Show()
     End Sub
 
