@@ -55,6 +55,7 @@ CREATE TABLE [Config] (
     [Authority1] bit NULL DEFAULT (0),
     [Authority2] bit NULL DEFAULT (0),
     [Authority3] bit NULL DEFAULT (0),
+    [Authority4] bit NULL DEFAULT (0),
     [Code1] nvarchar(200) NULL,
     [Code2] nvarchar(200) NULL,
     [Code3] nvarchar(200) NULL
@@ -487,7 +488,9 @@ CREATE TABLE [Products] (
     [weight] float NULL,
     [hide] bit NULL,
     [Units2InStock] float NULL,
-    [Units3InStock] float NULL
+    [Units3InStock] float NULL,
+    [UnitPriceAVG] decimal(19,3) NULL DEFAULT (0),
+    [UUID] uniqueidentifier NULL
 );
 
 CREATE TABLE [OrdersRemoteVIP] (

@@ -9,7 +9,7 @@ namespace DORVOLIO.Models.Entity
     public partial class CustomerPay
     {
         [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
+        public int PayID { get; set; }
         [JsonProperty]
         public decimal? Cash { get; set; }
         [JsonProperty]

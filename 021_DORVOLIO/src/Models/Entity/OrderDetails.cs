@@ -43,13 +43,14 @@ namespace DORVOLIO.Models.Entity
         public decimal? PriceIncTax { get; set; }
         [JsonProperty]
         public decimal? Quantity { get; set; }
-        [JsonProperty]
+        // The line's subtotal, discount and discounted price are the data set's sums, no columns of [Order Details].
+        [JsonProperty, Column(IsIgnore = true)]
         public string Subtotal { get; set; }
         [JsonProperty]
         public string Profits { get; set; }
-        [JsonProperty]
+        [JsonProperty, Column(IsIgnore = true)]
         public double? Discounttotal { get; set; }
-        [JsonProperty]
+        [JsonProperty, Column(IsIgnore = true)]
         public double? DiscountedPrice { get; set; }
         [JsonProperty]
         public string fjson { get; set; }

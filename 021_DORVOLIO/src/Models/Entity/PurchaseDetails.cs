@@ -31,9 +31,10 @@ namespace DORVOLIO.Models.Entity
         public int? Bultos { get; set; }
         [JsonProperty]
         public int? Discount { get; set; }
-        [JsonProperty]
+        // The line's subtotal and discount are the data set's sums, no columns of [Purchase Details].
+        [JsonProperty, Column(IsIgnore = true)]
         public string Subtotal { get; set; }
-        [JsonProperty]
+        [JsonProperty, Column(IsIgnore = true)]
         public string Discounttotal { get; set; }
         [JsonProperty]
         public int? Bultos2nd { get; set; }

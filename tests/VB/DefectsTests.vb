@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Microsoft.Extensions.DependencyInjection
+Imports DORVOLIO.vb
+Imports tienda_Sql
+
+' 027's jobs that read what the schema (Data/jalvitia.sql) and the store's entities must agree on,
+' and the shop's local settings, on the program's schema in the SQL Server stand-in.
+Public Class DefectsTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Private ReadOnly _cs As String
+
+    Public Sub New(server As SqlServerStandIn)
+        _cs = server.ConnectionString("defects027")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
+        MsSQL.ConnectionString = _cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
+            Using con As New SqlClient.SqlConnection(_cs)
+                con.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+            End Using
+        End If
+        ' The program's store (FreeSql) on the same database, as the start opens it.
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "defects027"
+        state.connectionString = _cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
+    End Sub
+
+    ''' <summary>Lets the form's awaited work run until done says so (5 s at most).</summary>
+    Private Shared Sub 等待(done As Func(Of Boolean))
+        Dim until = Now.AddSeconds(5)
+        Do While Not done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_payment_lists_the_customers_earlier_payments()
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Prepaid) VALUES (N'Cliente Lista', 0)")
+        Dim cid = CInt(MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'Cliente Lista'", True))
+        MsSQL.SQL_quiry1($"INSERT INTO CustomerPay (CustomerID, PayDate, Receivd, Status, Amount, EmployeeID, UserID) VALUES ({cid}, GETDATE(), 12, 1, 12, 0, N'')")
+        Dim payId = MsSQL.SQL_quiry1("SELECT MAX(PayID) FROM CustomerPay", True)
+        Using f As New FormCustomerPay
+            f.Show()
+            f.客户付款(cid)
+            等待(Function() f.CustomerPayDataGridView.Rows.Count > 0)
+            Dim g = f.CustomerPayDataGridView
+            Assert.Equal(1, g.Rows.Count)
+            Dim col = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "PayID")
+            Assert.Equal(payId, Convert.ToString(g.Rows(0).Cells(col.Index).Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_Ralletro_exports_write_the_products_the_last_purchase_and_the_last_order()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'R1', N'8400000000501', N'Ralletro Uno', 4)")
+        MsSQL.SQL_quiry1("INSERT INTO Purchase (Status, SubTotal) VALUES (N'已结账', 6)")
+        MsSQL.SQL_quiry1("INSERT INTO [Purchase Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) SELECT MAX(OrderID), 1, N'R1', N'Ralletro Uno', 2, 3, 0 FROM Purchase")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (Status, SubTotal) VALUES (N'已结账', 8)")
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) SELECT MAX(OrderID), 1, N'R1', N'Ralletro Uno', 4, 2, 0 FROM Orders")
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        g.appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting}
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormRalletro)()
+            f.Show()
+            For Each item In {f.导出商品ToolStripMenuItem, f.导出最后一张进货单ToolStripMenuItem, f.导出最后一张订单ToolStripMenuItem}
+                item.PerformClick()
+                ' Exported, not sent (no SFTP set): the log names the file.
+                Dim file = Regex.Match(f.ListBoxLog.Items(0).ToString(), "文件 (.+) 导出完成").Groups(1).Value
+                Assert.Contains("R1", IO.File.ReadAllText(file))
+            Next
+        End Using
+    End Sub
+End Class
