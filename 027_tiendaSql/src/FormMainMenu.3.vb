@@ -435,6 +435,8 @@ Partial Public Class FormMainMenu
         Else
             Class_ESC_POS.CFG_PrinterED = ConfigLocalOld.load_configLocalStr("PrinterED", "ED打印机", "", "configLocal")
         End If
+        ' The shop's setting that the sale's ticket reads from cfgs, stored with its default.
+        ConfigLocalOld.load_configLocal("OrdersAutoPrintGiftTicket", "自动出礼品兑换单", False, "configLocal")
 
         ' The log control is added hidden, so it exists on the form before anything needs to show
         ' it.

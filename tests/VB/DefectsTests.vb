@@ -74,4 +74,58 @@ Public Class DefectsTests
             Next
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Starts as the program does (the database's address, the login as admin, the main menu) and
+    ''' hands on to 做 while the main menu is open.
+    ''' </summary>
+    Private Sub 登录后(做 As Action)
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name}
+        Dim beforeShow = s.ShowSqlSelect
+        Try
+            s.ConnectionString = _cs
+            s.ShowSqlSelect = False
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            Assert.True(menu.Visible)
+            做()
+            menu.Close()
+        Finally
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ShowSqlSelect = beforeShow
+            s.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_product_editor_reads_the_rights_of_the_user_again()
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT EmployeeID FROM Config WHERE UserID = N'admin'", True))
+        当前用户 = New DORVOLIO.Models.Dto.ConfigLite With {.EmployeeID = id}
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormProductEditor20)()
+            f.ProduceAdd_status = True
+            f.Show()
+            Assert.Equal("admin", 当前用户.Username)
+            Assert.True(当前用户.EditProduct)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_ticket_of_a_sale_prints_with_the_shops_settings_as_the_start_stores_them()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, EmployeeID, Status, SubTotal, OrderDate, RequiredDate, AlbaranID, FacturaID, Receivd, Cash, VISA, Bank, PayOthers, Vouchers, Discount, TaxType) VALUES (1, 1, N'已结账', 6, GETDATE(), GETDATE(), 1, 0, 6, 6, 0, 0, 0, 0, 0, 0)")
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
+        MsSQL.SQL_quiry1($"INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES ({id}, 1, N'T1', N'Turrón', 3, 2, 0)")
+        ' Nothing stored yet: the start stores the setting with its default.
+        ConfigLocalOld.cfgs.Remove("OrdersAutoPrintGiftTicket")
+        登录后(Sub()
+                Global.My.MySettings.Default.PRINT_PREVIEW = True
+                Dim 小票 = New 打印处理().PrnDay(id, False, "", "", False, 6)
+                Assert.Contains("Turrón", 小票)
+            End Sub)
+    End Sub
 End Class

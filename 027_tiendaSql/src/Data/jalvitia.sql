@@ -58,7 +58,9 @@ CREATE TABLE [Config] (
     [Authority4] bit NULL DEFAULT (0),
     [Code1] nvarchar(200) NULL,
     [Code2] nvarchar(200) NULL,
-    [Code3] nvarchar(200) NULL
+    [Code3] nvarchar(200) NULL,
+    [Permissions] nvarchar(max) NULL,
+    [Color] nvarchar(128) NULL
 );
 
 CREATE TABLE [Customers] (
