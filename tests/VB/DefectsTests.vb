@@ -128,4 +128,41 @@ Public Class DefectsTests
                 Assert.Contains("Turrón", 小票)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub A_sale_with_the_two_discounts_on_top_is_saved_with_its_lines()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'D1', N'8400000000701', N'Dátil', 5, 10)")
+        Dim pid = CInt(MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'D1'", True))
+        ' A box would tell that the save failed: it is noted and closed.
+        Dim cajas As New List(Of String)
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        cajas.Add(m.GetType().Name)
+                                        m.Close()
+                                    Next
+                                End Sub
+        answer.Start()
+        登录后(Sub()
+                Global.My.MyProject.Forms.FormMainMenu.ToolStripButton_Sale.PerformClick()
+                Dim sale = Global.My.MyProject.Forms.FormOrders
+                sale.BindingNavigatorAddNewItem.PerformClick()
+                sale.Order_DetailsDataGridView.AllowUserToAddRows = False
+                Dim line = sale.JalvitiaDataSet.Order_Details.NewRow()
+                line("ProductID") = pid
+                line("UserCode") = "D1"
+                line("ProductName") = "Dátil"
+                line("UnitPrice") = 5D
+                line("Quantity") = 2D
+                sale.JalvitiaDataSet.Order_Details.Rows.Add(line)
+                ' 10 % on top, as the discounts' dialog (FormOrderDiscountPlus) hands it to the sale.
+                Dim 销售 = CType(GetType(FormOrders).GetProperty("_销售", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(sale), 销售)
+                销售._orders.OrderDiscounts = New DORVOLIO.Models.Entity.OrderDiscount With {.Total = 10, .SubTotal = 10, .DiscountI = 10}
+                sale.OrdersBindingNavigatorSaveItem.PerformClick()
+                Assert.Empty(cajas)
+                Assert.Equal("D1", MsSQL.SQL_quiry1("SELECT UserCode FROM [Order Details] WHERE OrderID = " & sale.OrderIDTextBox.Text, True))
+                sale.Close()
+            End Sub)
+        answer.Dispose()
+    End Sub
 End Class

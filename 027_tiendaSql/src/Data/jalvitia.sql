@@ -279,6 +279,16 @@ CREATE TABLE [Order Details] (
     [DGvip] int NULL
 );
 
+-- The sale's two discounts on top (折上折 I/II, FormOrderDiscountPlus), saved with the sale (FormOrders).
+CREATE TABLE [OrderDiscount] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [OrderID] int NULL,
+    [Total] money NOT NULL DEFAULT (0),
+    [SubTotal] money NOT NULL DEFAULT (0),
+    [DiscountI] float NOT NULL DEFAULT (0),
+    [DiscountII] float NOT NULL DEFAULT (0)
+);
+
 CREATE TABLE [Purchase Details] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [OrderID] int NULL,
