@@ -55,9 +55,12 @@ CREATE TABLE [Config] (
     [Authority1] bit NULL DEFAULT (0),
     [Authority2] bit NULL DEFAULT (0),
     [Authority3] bit NULL DEFAULT (0),
+    [Authority4] bit NULL DEFAULT (0),
     [Code1] nvarchar(200) NULL,
     [Code2] nvarchar(200) NULL,
-    [Code3] nvarchar(200) NULL
+    [Code3] nvarchar(200) NULL,
+    [Permissions] nvarchar(max) NULL,
+    [Color] nvarchar(128) NULL
 );
 
 CREATE TABLE [Customers] (
@@ -276,6 +279,16 @@ CREATE TABLE [Order Details] (
     [DGvip] int NULL
 );
 
+-- The sale's two discounts on top (折上折 I/II, FormOrderDiscountPlus), saved with the sale (FormOrders).
+CREATE TABLE [OrderDiscount] (
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [OrderID] int NULL,
+    [Total] money NOT NULL DEFAULT (0),
+    [SubTotal] money NOT NULL DEFAULT (0),
+    [DiscountI] float NOT NULL DEFAULT (0),
+    [DiscountII] float NOT NULL DEFAULT (0)
+);
+
 CREATE TABLE [Purchase Details] (
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [OrderID] int NULL,
@@ -487,7 +500,9 @@ CREATE TABLE [Products] (
     [weight] float NULL,
     [hide] bit NULL,
     [Units2InStock] float NULL,
-    [Units3InStock] float NULL
+    [Units3InStock] float NULL,
+    [UnitPriceAVG] decimal(19,3) NULL DEFAULT (0),
+    [UUID] uniqueidentifier NULL
 );
 
 CREATE TABLE [OrdersRemoteVIP] (
