@@ -29,8 +29,8 @@ namespace DORVOLIO.Services
         public double Syncprogress { get; set; }
         public string SyncInfo { get; set; }
 
-        public bool EnableDtoIWithStarProducts { get; set; }
-        public bool EnableDtoIIWithStarProducts { get; set; }
+        public bool EnableDtoIWithStarProducts { get => appSetting.EnableDtoIWithStarProducts; set => appSetting.EnableDtoIWithStarProducts = value; }
+        public bool EnableDtoIIWithStarProducts { get => appSetting.EnableDtoIIWithStarProducts; set => appSetting.EnableDtoIIWithStarProducts = value; }
 
         /// <summary>The other shops' servers that answered (entry 0 is this machine); App.多点数据预热 fills it.</summary>
         public List<RemoteStrs> 多点数据 { get; set; } = new List<RemoteStrs>();

@@ -37,6 +37,10 @@ namespace DORVOLIO.Models.Entity
         /// <summary>The label's texts as the reset puts them back: the euro after each price, no other text.</summary>
         public static Dictionary<string, string> BarcodeExCfgIIDefault => new Dictionary<string, string> { ["价格前"] = "", ["价格后"] = "€", ["标题前"] = "", ["价格2标签"] = "", ["价格标签"] = "" };
 
+        /// <summary>The discounts on top (折上折 I, II) also take the products marked out of the discounts (FormOrderDiscountPlus shows it).</summary>
+        [JsonProperty] public bool EnableDtoIWithStarProducts { get; set; }
+        [JsonProperty] public bool EnableDtoIIWithStarProducts { get; set; }
+
         [JsonProperty] public bool ExcelNoAutoFilter { get; set; }
         [JsonProperty] public bool ExcelTableStylesNone { get; set; }
         [JsonProperty] public bool CellReadonlyToGreen { get; set; }
