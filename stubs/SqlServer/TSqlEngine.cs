@@ -49,6 +49,7 @@ public sealed partial class TSqlEngine
                 CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'index' THEN 'K' ELSE 'TR' END AS type, 0 AS uid FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW syscolumns AS SELECT m.rowid AS id, p.name AS name, p.cid + 1 AS colid, 0 AS cdefault FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
               CREATE TEMP VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' ELSE 'K' END AS type, 1 AS schema_id FROM main.sqlite_master WHERE name NOT LIKE 'sqlite_%';
+              CREATE TEMP VIEW sys_indexes AS SELECT i.name, t.rowid AS object_id FROM main.sqlite_master i JOIN main.sqlite_master t ON t.name = i.tbl_name AND t.type = 'table' WHERE i.type = 'index';
               CREATE TEMP VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM main.sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%';
               CREATE TEMP VIEW sys_columns AS SELECT m.rowid AS object_id, p.name AS name, p.cid + 1 AS column_id, p.type AS type_name, 1 - p.""notnull"" AS is_nullable FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view');
               CREATE TEMP VIEW information_schema_tables AS SELECT '" + name.Replace("'", "''") + @"' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%';
@@ -191,7 +192,11 @@ public sealed partial class TSqlEngine
                 }
                 Exec(Rewrite(st), results, 0xC5);
                 return;
-            case "DELETE": Exec(Rewrite(st), results, 0xC4); return;
+            case "DELETE":
+                int alias = NextSig(st, 1), delFrom = NextSig(st, alias + 1), again = NextSig(st, NextSig(st, delFrom + 1) + 1);
+                if (again < st.Count && st[delFrom].Up == "FROM" && st[again].Up == st[alias].Up) // T-SQL's DELETE a FROM t a
+                { st.Insert(again, new Tok(K.Word, "AS ")); st.RemoveAt(alias); }
+                Exec(Rewrite(st), results, 0xC4); return;
             default: Exec(Rewrite(st), results, 0); return;
         }
     }

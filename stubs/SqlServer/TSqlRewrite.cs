@@ -207,7 +207,7 @@ public sealed partial class TSqlEngine
             else if (call && u is "OBJECT_ID" or "IDENT_CURRENT")
             {
                 int c = Matching(t, n);
-                var args = t.GetRange(n + 1, c - n - 1).Where(a => a.Kind == K.Str).Select(a => a.Value).ToList();
+                var args = t.GetRange(n + 1, c - n - 1).Where(a => a.Kind is K.Str or K.Var).Select(a => a.Kind == K.Var ? Convert.ToString(_vars.GetValueOrDefault(a.Text), Inv) : a.Value).ToList();
                 string name = args.Count > 0 ? Unquote(args[0].Split('.').Last()).Replace("'", "''") : "";
                 string sql = u == "IDENT_CURRENT" ? $"(SELECT seq FROM sqlite_sequence WHERE name = '{name}' COLLATE NOCASE)"
                     : args.Count > 1 && args[1].Trim().ToUpperInvariant() is not ("U" or "V") ? "NULL"

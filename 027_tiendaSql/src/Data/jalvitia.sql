@@ -293,7 +293,8 @@ CREATE TABLE [Purchase Details] (
     [PriceSale] money NULL,
     [BarCode] nvarchar(128) NULL,
     [PriceFactory] money NULL,
-    [fjson] nvarchar(max) NULL
+    [fjson] nvarchar(max) NULL,
+    [Option1] int NULL
 );
 
 CREATE TABLE [Purchase] (
@@ -549,7 +550,8 @@ CREATE TABLE [Stock] (
 
 CREATE TABLE [StockName] (
     [id] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [stock_ID] nvarchar(255) NULL
+    [stock_ID] nvarchar(255) NULL,
+    [StockZoneID] int NULL
 );
 
 CREATE TABLE [String] (
@@ -560,6 +562,14 @@ CREATE TABLE [String] (
 );
 
 CREATE TABLE [Sys_log_All] (
+    [Employye] nvarchar(max) NULL,
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [OrderDate] datetime NULL,
+    [OrderID] int NULL,
+    [SubTotal] money NULL
+);
+
+CREATE TABLE [Sys_log] (
     [Employye] nvarchar(max) NULL,
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [OrderDate] datetime NULL,
@@ -633,3 +643,6 @@ CREATE TABLE [configLocal] (
 -- The first login (FormLogin): user admin, no password, every right.
 INSERT INTO [Config] ([UserID], [UserPW], [OrderList], [Config], [ReportDay], [ReportMonth], [ReportHide], [DelDB], [EditProduct], [EditCustomer], [CustomerPay], [User_hide], [Authority_Vouchers])
 VALUES (N'admin', N'', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1);
+
+-- The version of this schema (String row 5), read by the start's upgrade (Connector.升级POS数据库).
+INSERT INTO [String] ([TaxType], [LanguageName]) VALUES (5, N'146');

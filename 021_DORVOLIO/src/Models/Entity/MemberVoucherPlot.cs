@@ -26,5 +26,7 @@ namespace DORVOLIO.Models.Entity
         public int MembersPrivilegeCardValue { get; set; }
         [JsonProperty]
         public int MembersDayUptoAmount { get; set; }
+        [JsonProperty]
+        public Enums.会员日活动方式 MembersDayType { get; set; }
     }
 }
