@@ -6,9 +6,7 @@ using Newtonsoft.Json;
 namespace DORVOLIO.Models.Entity
 {
     [JsonObject(MemberSerialization.OptIn)]
-    public partial class ConfigWeb
+    public partial class ConfigWeb : configWeb
     {
-        [JsonProperty, Column(IsIdentity = true, IsPrimary = true)]
-        public int ID { get; set; }
     }
 }
