@@ -569,6 +569,14 @@ CREATE TABLE [Sys_log_All] (
     [SubTotal] money NULL
 );
 
+CREATE TABLE [Sys_log_All_B] (
+    [Employye] nvarchar(max) NULL,
+    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [OrderDate] datetime NULL,
+    [OrderID] int NULL,
+    [SubTotal] money NULL
+);
+
 CREATE TABLE [Sys_log] (
     [Employye] nvarchar(max) NULL,
     [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
