@@ -70,6 +70,9 @@ Partial Public Class FormOrders
         _开单工具 = New 开单工具(销售Optons)
         _单据输入处理 = New 单据输入处理(销售Optons)
         _初始化 = New 初始化(销售Optons)
+        _推销员折扣ED = New 推销员折扣ED(销售Optons)
+        _折扣组DG = New 折扣组DG(销售Optons)
+        _网站APP相关 = New 网站APP相关(销售Optons)
         _初始化.设置DGV格式()
         _初始化.预设价格方式()
         ' The lines are typed in the grid and completed by the sale's input steps.
@@ -78,6 +81,13 @@ Partial Public Class FormOrders
         AddHandler Order_DetailsDataGridView.KeyPress, AddressOf _单据输入处理.DGV_KeyPress
         AddHandler Order_DetailsDataGridView.DataError, AddressOf _单据输入处理.DGV_DataError
         AddHandler Order_DetailsDataGridView.CellFormatting, AddressOf _单据输入处理.DGV_设置单元格内容的显示格式_CellFormatting
+        ' The warehouse menu's jobs and the stock cell of a line are the web part's (网站APP相关).
+        AddHandler Order_DetailsDataGridView.CellContentClick, AddressOf _网站APP相关.CellContentClick_StockCheck
+        AddHandler 单据类型ToolStripMenuItem.Click, AddressOf _网站APP相关.单据类型ToolStripMenuItem_Click
+        AddHandler 输出提货单ToolStripMenuItem.Click, AddressOf _网站APP相关.输出提货单ToolStripMenuItem_Click
+        AddHandler 生成新的库位提货单ToolStripMenuItem.Click, AddressOf _网站APP相关.生成新的库位提货单ToolStripMenuItem_Click
+        AddHandler Menu标签.MouseHover, AddressOf _网站APP相关.Menu标签_MouseHover
+        AddHandler 关联文件ToolStripMenuItem.Click, AddressOf _网站APP相关.关联文件ToolStripMenuItem_Click
         Form_Ordering = True
         ordersIsRun = True
         If My.Settings.Order_Width > 0 AndAlso My.Settings.Order_Height > 0 Then Size = New Size(My.Settings.Order_Width, My.Settings.Order_Height)
@@ -184,11 +194,12 @@ Partial Public Class FormOrders
 
 #Region "销售流程事件"
     ''' <summary>The sale's helpers ask the screen for a step by its 销售Handler.</summary>
-    Private Sub 销售流程_Event执行(obj As Object, arr2 As Object) Handles _开单工具.Event执行, _单据输入处理.Event执行, _初始化.Event执行
+    Private Sub 销售流程_Event执行(obj As Object, arr2 As Object) Handles _开单工具.Event执行, _单据输入处理.Event执行, _初始化.Event执行,
+            _推销员折扣ED.Event执行, _折扣组DG.Event执行, _网站APP相关.Event执行
         执行Handler(obj, arr2)
     End Sub
 
-    Private Sub 销售流程_Event屏幕回显信息(msg As String, reset As Boolean) Handles _开单工具.Event屏幕回显信息, _单据输入处理.Event屏幕回显信息
+    Private Sub 销售流程_Event屏幕回显信息(msg As String, reset As Boolean) Handles _开单工具.Event屏幕回显信息, _单据输入处理.Event屏幕回显信息, _网站APP相关.Event屏幕回显信息
         屏幕回显信息(msg, reset, "")
     End Sub
 

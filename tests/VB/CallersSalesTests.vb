@@ -164,8 +164,7 @@ Public Class CallersSalesTests
             a4.Close()
 
             ' 关联文件 (网站APP相关 of the sale): the order's files.
-            Dim 销售 = sale.GetType().GetProperty("_销售", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(sale)
-            Call New 网站APP相关(New 销售Optons With {.销售 = 销售, .静态 = 销售静态变量.Create()}).关联文件ToolStripMenuItem_Click(Nothing, EventArgs.Empty)
+            sale.关联文件ToolStripMenuItem.PerformClick()
             Dim files = Application.OpenForms.OfType(Of FormOrderFiles)().Single()
             Assert.Equal(CStr(oid), files.OrderID)
             files.Close()

@@ -20,6 +20,27 @@ Partial Public Class FormOrdersTests
     End Sub
 
     <Fact>
+    Public Sub 关联文件_on_an_open_ticket_lists_the_files_kept_with_it()
+        在销售界面(Sub(sale, cnn)
+                   Dim oid = sale.OrderIDTextBox.Text
+                   Dim dir = IO.Path.Combine(Application.StartupPath, "OrderFiles", oid)
+                   IO.Directory.CreateDirectory(dir)
+                   IO.File.WriteAllText(IO.Path.Combine(dir, "albaran.txt"), "x")
+                   Try
+                       sale.关联文件ToolStripMenuItem.PerformClick()
+
+                       Dim files = Global.My.MyProject.Forms.FormOrderFiles
+                       Assert.True(files.Visible)
+                       Assert.Equal(oid, files.OrderID)
+                       Assert.Equal({"albaran.txt"}, files.ListBox1.Items.Cast(Of String)().ToArray())
+                       files.Close()
+                   Finally
+                       IO.Directory.Delete(dir, True)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 设置为不打折商品_marks_the_line_out_of_the_discounts_with_no_discount()
         在销售界面(Sub(sale, cnn)
                    Dim g = sale.Order_DetailsDataGridView
