@@ -117,6 +117,7 @@ Friend Class App
         services.AddTransient(Of FormReportAdvance)()
         services.AddTransient(Of FormPriceComparison)()
         services.AddTransient(Of FormPriceComparisonFull)()
+        services.AddTransient(Of FormPurchaseDirect)()
         services.AddTransient(Of FormSignalRClient)()
         services.AddTransient(Of FormCashtorAdmin)()
         services.AddTransient(Of FormPurchaseFiter1)()

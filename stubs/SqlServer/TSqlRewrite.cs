@@ -249,6 +249,24 @@ public sealed partial class TSqlEngine
             while (at > k && (t[at - 1].Kind == K.WS || t[at - 1].Text == ";")) at--;
             t.Insert(at, new Tok(K.Word, " LIMIT " + limit));
         }
+        // ... OFFSET a ROWS [FETCH NEXT b ROWS ONLY] -> ... LIMIT b OFFSET a (the pages of FreeSql's Page)
+        for (int i = 0; i < t.Count; i++)
+        {
+            if (t[i].Up != "OFFSET") continue;
+            int a = NextSig(t, i + 1), end = NextSig(t, a + 1);
+            if (end >= t.Count || t[end].Up is not ("ROWS" or "ROW")) continue;
+            string limit = "-1";
+            int f = NextSig(t, end + 1);
+            if (f < t.Count && t[f].Up == "FETCH")
+            {
+                int b = NextSig(t, NextSig(t, f + 1) + 1);
+                limit = t[b].Text;
+                end = NextSig(t, NextSig(t, b + 1) + 1);
+            }
+            string offset = t[a].Text;
+            t.RemoveRange(i, end - i + 1);
+            t.Insert(i, new Tok(K.Word, "LIMIT " + limit + " OFFSET " + offset));
+        }
         // '+' next to a string is concatenation
         for (int i = 0; i < t.Count; i++)
         {
