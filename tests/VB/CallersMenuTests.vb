@@ -130,6 +130,14 @@ Public Class CallersMenuTests
 
     <Fact>
     Public Sub The_service_container_shows_the_registered_screens_no_menu_names()
+        ' The cash machine's service keeps looking for its machine (none here) in the background:
+        ' made off the test's thread, so that the test does not wait for it.
+        Threading.Tasks.Task.Run(Function() tienda_Sql.App.serviceProvider.GetRequiredService(Of CashlogyConnector.CashlogyConnectorService)()).Wait()
+        ' Without its code the cash machine's screen tells that it runs as a demonstration.
+        Dim popped = 模态(Sub() tienda_Sql.App.ShowForm(GetType(FormCashtorAdmin)))
+        Assert.Equal(1, popped.Count)
+        Assert.Contains("功能演示", popped(0))
+        关闭(已打开(Of FormCashtorAdmin)())
         tienda_Sql.App.ShowForm(GetType(FormRemoteCustomer2))
         关闭(已打开(Of FormRemoteCustomer2)())
         ' The lock stays until a user gives his password.
