@@ -42,7 +42,7 @@ Public Class CallersMenuTests
 
     ''' <summary>
     ''' Runs 做 while a timer answers the modal windows it opens: 应答 gets each one first and tells
-    ''' whether it answered it; any other is closed. Gives the type names of the modals seen.
+    ''' whether it answered it; any other is closed. Gives the modals seen (type:title:texts).
     ''' </summary>
     Private Shared Function 模态(做 As Action, Optional 应答 As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
@@ -67,7 +67,7 @@ Public Class CallersMenuTests
         Return seen
     End Function
 
-    ''' <summary>Asserts that a window of exactly type T is open and shown, and closes it.</summary>
+    ''' <summary>The open and shown window of exactly type T (the test fails when there is none).</summary>
     Private Shared Function 已打开(Of T As Form)() As T
         Dim f = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.GetType() Is GetType(T))
         Assert.True(f IsNot Nothing AndAlso f.Visible, GetType(T).Name & " is not open; open: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name)))
