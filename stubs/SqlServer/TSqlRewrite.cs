@@ -275,8 +275,7 @@ public sealed partial class TSqlEngine
             int n = NextSig(t, i + 1);
             if ((p >= 0 && IsStringy(t, p, false)) || (n < t.Count && IsStringy(t, n, true))) t[i] = new Tok(K.Punct, "||");
         }
-        // OFFSET n ROWS FETCH NEXT m ROWS ONLY -> LIMIT m OFFSET n
-        return System.Text.RegularExpressions.Regex.Replace(string.Concat(t.Select(z => z.Text)), @"\bOFFSET\s+(\S+)\s+ROWS?\s+FETCH\s+(?:NEXT|FIRST)\s+(\S+)\s+ROWS?\s+ONLY\b", "LIMIT $2 OFFSET $1", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+        return string.Concat(t.Select(z => z.Text));
     }
 
     static bool IsStringy(List<Tok> t, int i, bool forward)

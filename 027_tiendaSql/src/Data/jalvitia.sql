@@ -678,15 +678,6 @@ CREATE TABLE [ProductsDates] (
     [LastOperation] nvarchar(max) NULL
 );
 
--- The purchases' log beside the sales' Sys_log_All (FormSysLogAll_B_OID).
-CREATE TABLE [Sys_log_All_B] (
-    [Employye] nvarchar(max) NULL,
-    [ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    [OrderDate] datetime NULL,
-    [OrderID] int NULL,
-    [SubTotal] money NULL
-);
-
 -- The first login (FormLogin): user admin, no password, every right.
 INSERT INTO [Config] ([UserID], [UserPW], [OrderList], [Config], [ReportDay], [ReportMonth], [ReportHide], [DelDB], [EditProduct], [EditCustomer], [CustomerPay], [User_hide], [Authority_Vouchers])
 VALUES (N'admin', N'', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1);
