@@ -1,6 +1,8 @@
 // NO SQL SERVER. The SQL side of the stand-in: one SQLite file per catalog; the T-SQL of a batch is split into
 // statements, rewritten into SQLite's dialect (TOP, [dbo]., N'', ISNULL, GETDATE, CONVERT/CAST, SCOPE_IDENTITY,
-// IDENTITY columns, IF/DECLARE/SET, sys tables) and run. A working subset, not a T-SQL implementation.
+// IDENTITY columns, IF/DECLARE/SET, sys tables, JSON_VALUE) and run. A scalar function of one RETURN (CREATE FUNCTION)
+// is kept as a view that holds its text and is expanded in place where dbo.name(...) calls it. A working subset, not a
+// T-SQL implementation.
 using System.Globalization;
 using System.Text;
 using Microsoft.Data.Sqlite;
@@ -161,7 +163,8 @@ public sealed partial class TSqlEngine
                 if (w1 == "DATABASE") { new TSqlEngine(Sig(st, 2).Value)._db.Dispose(); return; }
                 if (w1 == "TABLE") { CreateTable(st, results); return; }
                 if (w1 == "STATISTICS") return;
-                if (w1 == "PROCEDURE" || w1 == "PROC" || w1 == "FUNCTION" || w1 == "TRIGGER")
+                if (w1 == "FUNCTION") { ParseFunction(st); Exec($"CREATE VIEW \"{FunctionName(st)}\" AS SELECT '{string.Concat(st.Select(x => x.Text)).Replace("'", "''")}' AS definition", results, 0); return; }
+                if (w1 == "PROCEDURE" || w1 == "PROC" || w1 == "TRIGGER")
                     throw new SqlError(50000, "CREATE " + w1 + " is not supported by the stand-in.");
                 Exec(Rewrite(StripIndexOptions(st)), results, 0);
                 return;
@@ -425,6 +428,47 @@ public sealed partial class TSqlEngine
             foreach (var part in SplitTop(st.Skip(NextSig(st, verb + 1) + 1).ToList(), ","))
                 Exec($"ALTER TABLE \"{table}\" DROP COLUMN \"{Unquote(Trim(part)[0].Text)}\"", results, 0);
         // ALTER COLUMN, DROP CONSTRAINT, CHECK/NOCHECK CONSTRAINT: SQLite keeps no such types or constraints to change
+    }
+
+    // CREATE FUNCTION dbo.name (@a type, ...) RETURNS type AS BEGIN RETURN expression END: its parameters, type and expression
+    static (List<string> Params, List<Tok> Returns, List<Tok> Body) ParseFunction(List<Tok> st)
+    {
+        int open = st.FindIndex(t => t.Text == "("), close = Matching(st, open);
+        var ps = SplitTop(st.GetRange(open + 1, close - open - 1), ",").Select(p => Sig(p, 0)).Where(p => p.Kind == K.Var).Select(p => p.Text).ToList();
+        int returns = st.FindIndex(close, t => t.Up == "RETURNS"), asAt = returns < 0 ? -1 : st.FindIndex(returns, t => t.Up == "AS");
+        int begin = asAt < 0 ? -1 : NextSig(st, asAt + 1), ret = NextSig(st, begin + 1), end = LastWord(st, "END");
+        if (begin >= st.Count || st[begin].Up != "BEGIN" || ret >= st.Count || st[ret].Up != "RETURN" || end < ret)
+            throw new SqlError(50000, "CREATE FUNCTION: only a scalar function of one RETURN is supported by the stand-in.");
+        return (ps, st.GetRange(returns + 1, asAt - returns - 1), Trim(st.GetRange(ret + 1, end - ret - 1)));
+    }
+
+    static string FunctionName(List<Tok> st) => st.Take(st.FindIndex(t => t.Text == "(")).Last(t => t.Kind is K.Word or K.Ident).Value;
+
+    // the function a view made by CREATE FUNCTION holds, or null
+    (List<string> Params, List<Tok> Returns, List<Tok> Body)? UserFunction(string name)
+    {
+        using var q = _db.CreateCommand();
+        q.CommandText = "SELECT sql FROM main.sqlite_master WHERE type = 'view' AND name = $name COLLATE NOCASE";
+        q.Parameters.AddWithValue("$name", name);
+        var sql = q.ExecuteScalar() as string;
+        if (sql == null || !sql.EndsWith(" AS definition", StringComparison.Ordinal)) return null;
+        return ParseFunction(Trim(Tokenize(Tokenize(sql).First(t => t.Kind == K.Str).Value)));
+    }
+
+    // a call of a user function: CAST((expression with the arguments in place of the parameters) AS type)
+    static List<Tok> Expand((List<string> Params, List<Tok> Returns, List<Tok> Body) f, List<Tok> args)
+    {
+        var a = Trim(args).Count == 0 ? new List<List<Tok>>() : SplitTop(args, ",");
+        if (a.Count != f.Params.Count) throw new SqlError(313, "An insufficient number of arguments were supplied for the procedure or function.");
+        var r = new List<Tok> { new Tok(K.Word, "CAST"), new Tok(K.Punct, "("), new Tok(K.Punct, "(") };
+        foreach (var x in f.Body)
+        {
+            int p = x.Kind == K.Var ? f.Params.FindIndex(n => n.Equals(x.Text, StringComparison.OrdinalIgnoreCase)) : -1;
+            if (p < 0) { r.Add(x); continue; }
+            r.Add(new Tok(K.Punct, "(")); r.AddRange(a[p]); r.Add(new Tok(K.Punct, ")"));
+        }
+        r.AddRange(new[] { new Tok(K.Punct, ")"), new Tok(K.WS, " "), new Tok(K.Word, "AS"), new Tok(K.WS, " ") }); r.AddRange(f.Returns); r.Add(new Tok(K.Punct, ")"));
+        return r;
     }
 
     // CLUSTERED, WITH (options), ON [PRIMARY] of indexes and keys

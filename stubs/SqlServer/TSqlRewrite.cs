@@ -144,7 +144,7 @@ public sealed partial class TSqlEngine
 
     // ---------- rewrite into SQLite ----------
     static readonly HashSet<string> StringFunctions = new(StringComparer.OrdinalIgnoreCase)
-    { "dsleft", "dsright", "substring", "ltrim", "rtrim", "upper", "lower", "replace", "str", "newid", "db_name", "dsconvert_text" };
+    { "dsleft", "dsright", "substring", "ltrim", "rtrim", "upper", "lower", "replace", "str", "newid", "db_name", "dsconvert_text", "json_value" };
     static readonly HashSet<string> Hints = new(StringComparer.OrdinalIgnoreCase)
     { "NOLOCK", "READPAST", "UPDLOCK", "ROWLOCK", "HOLDLOCK", "TABLOCK", "TABLOCKX", "READUNCOMMITTED", "PAGLOCK" };
 
@@ -157,6 +157,12 @@ public sealed partial class TSqlEngine
             if (t[i].Kind is K.Word or K.Ident && i + 1 < t.Count && t[i + 1].Text == ".")
             {
                 string u = t[i].Up;
+                int open = NextSig(t, i + 3);
+                if (u == "DBO" && open < t.Count && t[open].Text == "(" && UserFunction(t[i + 2].Value) is { } f) // dbo.name(args)
+                {
+                    var call = Expand(f, t.GetRange(open + 1, Matching(t, open) - open - 1));
+                    t.RemoveRange(i, Matching(t, open) - i + 1); t.InsertRange(i, call); i--; continue;
+                }
                 if (u == "DBO" || (i + 3 < t.Count && t[i + 2].Up == "DBO" && t[i + 3].Text == "."))
                 { t.RemoveRange(i, 2); i--; continue; }
                 if (i + 2 < t.Count && t[i + 2].Text == ".") { t.RemoveRange(i, 3); i--; continue; } // db..table
@@ -348,6 +354,7 @@ public sealed partial class TSqlEngine
         _db.CreateFunction("dsconvert", (string type, object v, long style) => ConvertTo(type, v, style));
         _db.CreateFunction("dsconvert_text", (string type, object v) => ConvertTo(type, v, -1));
         _db.CreateFunction("dsconvert_text", (string type, object v, long style) => ConvertTo(type, v, style));
+        _db.CreateFunction("json_value", (object json, object path) => JsonValue(json, path));
         _db.CreateFunction("object_name", (long id) =>
         {
             using var c = new SqliteConnection($"Data Source={_file};Mode=ReadOnly");
@@ -356,6 +363,40 @@ public sealed partial class TSqlEngine
             q.CommandText = "SELECT name FROM sqlite_master WHERE rowid = $id"; q.Parameters.AddWithValue("$id", id);
             return q.ExecuteScalar() as string;
         });
+    }
+
+    // JSON_VALUE(json, '$.key' or '$."key"' ...): a string, number, true or false as text; NULL for a missing key, an
+    // object or an array
+    static string JsonValue(object json, object path)
+    {
+        if (json is null or DBNull || path is null or DBNull || Text(json).Trim().Length == 0) return null;
+        string p = Text(path).Trim();
+        if (!p.StartsWith('$')) throw new SqlError(13607, "JSON path is not properly formatted.");
+        System.Text.Json.JsonDocument doc;
+        try { doc = System.Text.Json.JsonDocument.Parse(Text(json)); }
+        catch (System.Text.Json.JsonException) { throw new SqlError(13609, "JSON text is not properly formatted."); }
+        using (doc)
+        {
+            var e = doc.RootElement;
+            for (int i = 1; i < p.Length;)
+            {
+                if (p[i++] != '.' || i == p.Length) throw new SqlError(13607, "JSON path is not properly formatted.");
+                bool quoted = p[i] == '"';
+                int end = quoted ? p.IndexOf('"', i + 1) : p.IndexOfAny(new[] { '.', '[' }, i);
+                if (end < 0) end = quoted ? throw new SqlError(13607, "JSON path is not properly formatted.") : p.Length;
+                string key = quoted ? p[(i + 1)..end] : p[i..end];
+                i = quoted ? end + 1 : end;
+                if (e.ValueKind != System.Text.Json.JsonValueKind.Object || !e.TryGetProperty(key, out e)) return null;
+            }
+            return e.ValueKind switch
+            {
+                System.Text.Json.JsonValueKind.String => e.GetString(),
+                System.Text.Json.JsonValueKind.Number => e.GetRawText(),
+                System.Text.Json.JsonValueKind.True => "true",
+                System.Text.Json.JsonValueKind.False => "false",
+                _ => null,
+            };
+        }
     }
 
     static string Text(object v) => v switch { string s => s, double d => d.ToString(Inv), byte[] b => Encoding.UTF8.GetString(b), _ => Convert.ToString(v, Inv) };

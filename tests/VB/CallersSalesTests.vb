@@ -241,8 +241,8 @@ Public Class CallersSalesTests
             Assert.Equal(oid, a4.Prn_OrderID)
             a4.Close()
 
-            ' The stand-in has no dbo.fn_parsejson (a function of the shop's database): the list's
-            ' "SQL" box is closed.
+            ' The documents of the order's reference (its fjson's UKEY, read through the schema's
+            ' dbo.fn_parsejson) open in their list; a "SQL" box, if one shows, is closed.
             应答(Sub(box) box.Close(), Sub() list.查询相关单据ToolStripMenuItem.PerformClick())
             Dim same = Application.OpenForms.OfType(Of FormOrderCKHList)().Single()
             Assert.Contains("N'UKEY'", same.queryString)

@@ -1,5 +1,6 @@
 -- jalvitia: the tables of the program's typed DataSet (jalvitiaDataSet) and its TableAdapters.
--- Plain T-SQL for SQL Server; run it once on an empty database named jalvitia.
+-- Plain T-SQL for SQL Server; run it once on an empty database named jalvitia (with sqlcmd or SSMS, which run the
+-- batches between GO lines).
 -- Written from the DataSet's tables and columns and the SQL of the adapters.
 
 CREATE TABLE [Cart] (
@@ -661,3 +662,14 @@ VALUES (N'admin', N'', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1);
 
 -- The version of this schema (String row 5), read by the start's upgrade (Connector.升级POS数据库).
 INSERT INTO [String] ([TaxType], [LanguageName]) VALUES (5, N'146');
+GO
+
+-- The value of a key of the JSON object kept in an fjson column, as text; NULL when the key is missing:
+-- dbo.fn_parsejson(fjson, N'MU'). (JSON_VALUE with its path in a variable needs SQL Server 2017 or later.)
+CREATE FUNCTION [dbo].[fn_parsejson] (@json nvarchar(max), @key nvarchar(200))
+RETURNS nvarchar(max)
+AS
+BEGIN
+    RETURN JSON_VALUE(@json, N'$."' + @key + N'"')
+END
+GO
