@@ -38,11 +38,9 @@ Public Class CallersProductsTests
                 Call New SqlCommand("INSERT INTO Categories (CategoryName) VALUES (N'Fruta'); INSERT INTO Suppliers (CompanyName) VALUES (N'Huerta SL'); " &
                                     "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'1', N'8400000000011', N'Pera', 2, 5); " &
                                     "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'2', N'8400000000028', N'Kiwi', 3, 4); " &
-                                    "CREATE TABLE BarCode (ID int IDENTITY(1,1) PRIMARY KEY, UserCode nvarchar(128), BarCode nvarchar(128), Name nvarchar(255) NOT NULL, Price money, pic nvarchar(128), Stock float, PcName nvarchar(128)); " &
-                                    "ALTER TABLE Config ADD Authority4 bit NULL; ALTER TABLE Config ADD Permissions nvarchar(max) NULL; ALTER TABLE Config ADD Color nvarchar(128) NULL", con).ExecuteNonQuery()
-                ' (The three columns of Config that the program's upgrade (Connector_Ver) adds and its user
-                ' store reads; and the purchase's label table, which the purchase makes on SQL Server itself
-                ' through sysobjects and a CREATE TABLE … ON [PRIMARY] the stand-in does not take.)
+                                    "CREATE TABLE BarCode (ID int IDENTITY(1,1) PRIMARY KEY, UserCode nvarchar(128), BarCode nvarchar(128), Name nvarchar(255) NOT NULL, Price money, pic nvarchar(128), Stock float, PcName nvarchar(128))", con).ExecuteNonQuery()
+                ' (The purchase's label table, which the purchase makes on SQL Server itself through
+                ' sysobjects and a CREATE TABLE … ON [PRIMARY] the stand-in does not take.)
             End Using
         End If
         ' Logged in as the shop's admin, with the shop's setting the product editor reads.
