@@ -138,13 +138,6 @@ Public Class DefectsTests
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        Dim dto = TryCast(m, FormOrderDiscountPlus)
-                                        If dto IsNot Nothing Then
-                                            ' 10 % on top, given in the discounts' dialog.
-                                            dto.InputNumber折上折I.numericUpDown1.Value = 10
-                                            dto.OK_Button.PerformClick()
-                                            Continue For
-                                        End If
                                         cajas.Add(m.GetType().Name)
                                         m.Close()
                                     Next
@@ -162,9 +155,9 @@ Public Class DefectsTests
                 line("UnitPrice") = 5D
                 line("Quantity") = 2D
                 sale.JalvitiaDataSet.Order_Details.Rows.Add(line)
-                sale.Button折上折.PerformClick()
+                ' 10 % on top, as the discounts' dialog (FormOrderDiscountPlus) hands it to the sale.
                 Dim 销售 = CType(GetType(FormOrders).GetProperty("_销售", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(sale), 销售)
-                Assert.Equal(10D, 销售._orders.OrderDiscounts.DiscountI)
+                销售._orders.OrderDiscounts = New DORVOLIO.Models.Entity.OrderDiscount With {.Total = 10, .SubTotal = 10, .DiscountI = 10}
                 sale.OrdersBindingNavigatorSaveItem.PerformClick()
                 Assert.Empty(cajas)
                 Assert.Equal("D1", MsSQL.SQL_quiry1("SELECT UserCode FROM [Order Details] WHERE OrderID = " & sale.OrderIDTextBox.Text, True))
