@@ -7,6 +7,9 @@
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+# The program's company folder, where tienda_Sql.exe keeps its user.config and the main menu looks for it (the test
+# host keeps its own settings elsewhere): without it the menu's start shows an error box on a machine's first run.
+mkdir -p "${XDG_DATA_HOME:-$HOME/.local/share}/RennonoInformatica"
 run() { timeout 20m xvfb-run -a dotnet test "$@" --no-build --blame-hang-timeout 5m --blame-hang-dump-type none; }
 failed=""
 run tests/CS/Tests.CS.csproj || run tests/CS/Tests.CS.csproj || failed="$failed Tests.CS"
