@@ -672,13 +672,6 @@ Partial Class FormOrders
         ToolStripButtonDiscunt.PerformClick()
     End Sub
 
-    ''' <summary>原生数据: rows as they are stored, in a plain read-only grid, as FormPurchase shows its own.</summary>
-    Private Sub 原生数据(标题 As String, 数据 As Object)
-        Dim f As New Form With {.Text = 标题, .Size = New Size(900, 500)}
-        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = 数据, .ReadOnly = True, .AllowUserToAddRows = False})
-        f.Show()
-    End Sub
-
     ''' <summary>The rows of a table of this program that belong to one key (new SQL, the key as parameter).</summary>
     Private Function 表行(表 As String, 键 As String, 值 As Integer) As DataTable
         Dim ds = DORVOLIO.vb.MsSQL.GetDataSet($"SELECT * FROM [{表}] WHERE [{键}] = @v", ConPublic.ConnectionString, {New SqlParameter("@v", 值)})

@@ -504,8 +504,8 @@ Partial Class FormProductPhotoImp
             Dim f As String = home & r("Description") & ""
             For Each pic In SplitContainer1.Panel1.Controls.OfType(Of PictureBox)()
                 If CStr(pic.Tag) <> CStr(r("ID")) Then Continue For
-                ' Read into memory, so that the file stays free to be replaced while it is shown.
-                pic.Image = If(File.Exists(f), Image.FromStream(New MemoryStream(File.ReadAllBytes(f))), Nothing)
+                ' Read without holding the file, so that it stays free to be replaced while it is shown.
+                pic.Image = If(File.Exists(f), FileToImage(f), Nothing)
             Next
         Next
     End Sub

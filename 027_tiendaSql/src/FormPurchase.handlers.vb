@@ -711,19 +711,12 @@ Partial Public Class FormPurchase
         FormAdvPlanNewPucherse.Show()
     End Sub
 
-    ''' <summary>The purchase's own rows as they are stored (原生数据).</summary>
-    Private Sub 原生数据(table As DataTable)
-        Dim f As New Form With {.Text = table.TableName, .Size = New Size(900, 500)}
-        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = table, .ReadOnly = True})
-        f.Show()
-    End Sub
-
     Private Sub PurchaseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseToolStripMenuItem.Click
-        原生数据(JalvitiaDataSet.Purchase)
+        原生数据(JalvitiaDataSet.Purchase.TableName, JalvitiaDataSet.Purchase)
     End Sub
 
     Private Sub PurchaseDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseDetailsToolStripMenuItem.Click
-        原生数据(JalvitiaDataSet.Purchase_Details)
+        原生数据(JalvitiaDataSet.Purchase_Details.TableName, JalvitiaDataSet.Purchase_Details)
     End Sub
 
     ''' <summary>The navigator's own items: the purchase list, the number of lines.</summary>

@@ -218,6 +218,13 @@ Partial Module ModuleMain
         Return DORVOLIO.Tools.NowDate()
     End Function
 
+    ''' <summary>原生数据: rows as they are stored, in a plain read-only grid (the sale's and the purchase's menus).</summary>
+    Friend Sub 原生数据(标题 As String, 数据 As Object)
+        Dim f As New Form With {.Text = 标题, .Size = New Size(900, 500)}
+        f.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = 数据, .ReadOnly = True, .AllowUserToAddRows = False})
+        f.Show()
+    End Sub
+
     ''' <summary>The picture in the file, without holding the file (DORVOLIO.Tools.FileToImage).</summary>
     Friend Function FileToImage(ByVal path As String) As Image
         Return DORVOLIO.Tools.FileToImage(path)
