@@ -65,7 +65,7 @@ CREATE TABLE [Config] (
 );
 
 CREATE TABLE [Customers] (
-    [CompanyName] nvarchar(max) NULL,
+    [CompanyName] nvarchar(max) NOT NULL,
     [ContactName] nvarchar(max) NULL,
     [Address] nvarchar(max) NULL,
     [AddressNumber] nvarchar(max) NULL,
