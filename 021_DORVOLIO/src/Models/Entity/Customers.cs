@@ -52,7 +52,8 @@ namespace DORVOLIO.Models.Entity
         public int? TaxType { get; set; }
         [JsonProperty]
         public int? Discount { get; set; }
-        [JsonProperty]
+        // Computed by the database (Prepaid - ConsumerOnOrder): an insert or update may not name it.
+        [JsonProperty, Column(IsIgnore = true)]
         public decimal? Account_Status { get; set; }
         [JsonProperty]
         public int? PriceType { get; set; }
