@@ -43,6 +43,40 @@ Partial Public Class FormOrdersList
         填充单据(where, New SqlParameter("@Date1", dates(0)), New SqlParameter("@Date2", dates(1)), New SqlParameter("@Status", StatusComboBox.Text))
     End Sub
 
+    ''' <summary>
+    ''' The orders whose field picked in ToolStripLabelSQL (its Tag) matches the text of the find box,
+    ''' within the dates and of the status picked where 使用日期条件 / 使用状态条件 are checked.
+    ''' </summary>
+    Private Sub ToolStripButtonFind_Click(sender As Object, e As EventArgs) Handles ToolStripButtonFind.Click
+        Dim find = ToolStripTextBoxFind.Text.Trim()
+        Dim where As String
+        Select Case CStr(ToolStripLabelSQL.Tag)
+            Case "Remark" : where = "(Remark LIKE '%' + @Find + '%')"
+            Case "CustomerID" : where = "(CustomerID = @Number)"
+            Case "Subtotal" : where = "(SubTotal = @Number)"
+            Case "Employee" : where = "(EmployeeID = @Number)"
+            Case "Customer" : where = "(CustomerID IN (SELECT CustomerID FROM Customers WHERE CompanyName LIKE @Find + '%'))"
+            Case Else : where = "(OrderID = @Number)"
+        End Select
+        Dim dates = UcTwoDates1.GetDates()
+        If 使用日期条件ToolStripMenuItem.Checked Then where &= " AND (OrderDate BETWEEN @Date1 AND @Date2)"
+        If 使用状态条件ToolStripMenuItem.Checked AndAlso StatusComboBox.SelectedIndex >= 0 AndAlso StatusComboBox.Text <> "全部" Then where &= " AND (Status = @Status)"
+        填充单据(where, New SqlParameter("@Find", find), New SqlParameter("@Number", Val(find)), New SqlParameter("@Date1", dates(0)), New SqlParameter("@Date2", dates(1)), New SqlParameter("@Status", StatusComboBox.Text))
+    End Sub
+
+    ''' <summary>The order picked opens on the sale screen (an order someone holds locked does not).</summary>
+    Private Sub ToolStripButtonOrders_Click(sender As Object, e As EventArgs) Handles ToolStripButtonOrders.Click, 打开单据ToolStripMenuItem.Click
+        Try
+            If OrdersDataGridView.CurrentRow Is Nothing Then Exit Sub
+            FormOrders.Close()
+            Load_Order_ID = Convert.ToInt32(OrdersDataGridView.CurrentRow.Cells("OrderID").Value)
+            If Not ClassOrders.IsLockOrder(Load_Order_ID) Then FormOrders.Show()
+            Load_Order_ID = 0
+        Catch ex As Exception
+            MsgBox("打开单据失败 " & ex.Message)
+        End Try
+    End Sub
+
     ''' <summary>All the orders of one customer (FormCustomerSum, FormCusTotalFix).</summary>
     Friend Sub load_cid(CustomerID As Integer)
         LabelCustomer.Text = CustomerID.ToString()
@@ -74,7 +108,12 @@ Partial Public Class FormOrdersList
             For Each order In JalvitiaDataSet.Orders.ToList()
                 Order_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Order_Details, order.OrderID)
             Next
-            LabelTotal.Text = FormatNumber_SaleDiamelBits(If(JalvitiaDataSet.Orders.Compute("SUM(SubTotal)", ""), 0))
+            ' Mono's grid shows none of the rows its binding source gets after it is bound: bound again.
+            OrdersDataGridView.DataSource = Nothing
+            OrdersDataGridView.DataSource = OrdersBindingSource
+            ' With no orders the sum is DBNull.
+            Dim total = JalvitiaDataSet.Orders.Compute("SUM(SubTotal)", "")
+            LabelTotal.Text = FormatNumber_SaleDiamelBits(If(IsDBNull(total), 0, total))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
