@@ -130,11 +130,11 @@ Partial Public Class FormCustomer
 
     ''' <summary>
     ''' The customers with documents not fully paid (as FormCustomerPay counts them: SubTotal
-    ''' other than Receivd, not closed).
+    ''' other than Receivd, closed: a sale checked out unpaid is stored 已结账 with Receivd 0).
     ''' </summary>
     Private Sub 欠款客户ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 欠款客户ToolStripMenuItem.Click
         Try
-            FillOrders(sqlOrg0 & " WHERE CustomerID IN (SELECT CustomerID FROM Orders WHERE SubTotal <> ISNULL(Receivd, 0) AND Status <> N'已结账') ORDER BY CompanyName")
+            FillOrders(sqlOrg0 & " WHERE CustomerID IN (SELECT CustomerID FROM Orders WHERE SubTotal <> ISNULL(Receivd, 0) AND Status = N'已结账') ORDER BY CompanyName")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -197,11 +197,75 @@ Partial Public Class FormCustomer
     End Sub
 
     ' The grid shows the customers that sql selects (sqlOrg0 with a WHERE of its own, or alone).
-    Private Sub FillOrders(sql As String)
+    Private Sub FillOrders(sql As String, ParamArray parameters As SqlParameter())
         JalvitiaDataSet.Customers.Clear()
         Using da As New SqlDataAdapter(sql, ConPublic.ConnectionString)
+            da.SelectCommand.Parameters.AddRange(parameters)
             da.Fill(JalvitiaDataSet.Customers)
         End Using
+    End Sub
+
+    Private Sub FormCustomer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillOrders(sqlOrg0 & " ORDER BY CompanyName")
+    End Sub
+
+    ''' <summary>The customers whose name, phone, tax number or card holds the text of the find box.</summary>
+    Private Sub ButtonFind_Click(sender As Object, e As EventArgs) Handles ButtonFind.Click
+        FillOrders(sqlOrg0 & " WHERE CompanyName LIKE @Find OR Phone LIKE @Find OR TaxNumber LIKE @Find OR VIPID LIKE @Find ORDER BY CompanyName", New SqlParameter("@Find", "%" & TextBoxFind.Text.Trim() & "%"))
+    End Sub
+
+    ''' <summary>
+    ''' The details screen of a customer (Edit_CustomerID), or of a new one for 0; the list is read
+    ''' again when it closes.
+    ''' </summary>
+    Private Sub 客户资料(customerID As Integer)
+        Dim form As New FormCustomerDetails With {.Edit_CustomerID = customerID}
+        AddHandler form.FormClosed, Sub() FillOrders(sqlOrg0 & " ORDER BY CompanyName")
+        form.Show()
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        客户资料(0)
+    End Sub
+
+    Private Sub ToolStripButtonEdit_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
+        If CustomersDataGridView.CurrentRow IsNot Nothing Then 客户资料(CInt(CustomersDataGridView.CurrentRow.Cells("CustomerID").Value))
+    End Sub
+
+    ''' <summary>The VIP card of the customer picked, as the details screen shows it (FormCusVIP).</summary>
+    Private Sub ToolStripButtonVIP_Click(sender As Object, e As EventArgs) Handles ToolStripButtonVIP.Click
+        If CustomersDataGridView.CurrentRow Is Nothing Then Exit Sub
+        CustomerVIP = CustomersDataGridView.CurrentRow.Cells("VIPIDCol").Value & ""
+        FormCusVIP.Show()
+    End Sub
+
+    ''' <summary>
+    ''' A double-click or Enter on a customer: opened as a dialog (the sale, 客户消费趋势), the list
+    ''' hands the customer back with Yes; else the customer's details open.
+    ''' </summary>
+    Private Sub CustomersDataGridView_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles CustomersDataGridView.CellDoubleClick
+        If e.RowIndex >= 0 Then 选择客户()
+    End Sub
+
+    Private Sub CustomersDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles CustomersDataGridView.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        e.Handled = True
+        选择客户()
+    End Sub
+
+    Private Sub 选择客户()
+        Dim row = CustomersDataGridView.CurrentRow
+        If row Is Nothing Then Exit Sub
+        If Not Modal Then
+            ToolStripButtonEdit.PerformClick()
+            Exit Sub
+        End If
+        id_from_Customer_list = CInt(row.Cells("CustomerID").Value)
+        Name_from_Customer_list = row.Cells("CompanyName").Value & ""
+        AttcTax = (row.Cells("AttachTax").Value & "") = "True"
+        Tax_Type = CInt(Val(row.Cells("TaxType").Value & ""))
+        VIPID = row.Cells("VIPIDCol").Value & ""
+        DialogResult = DialogResult.Yes
     End Sub
 
     ' Batch settings: the value asked for goes to every selected customer.
