@@ -77,8 +77,8 @@ Partial Public Class FormCustomerPay
             处理欠款(list, stb, total, now_pay_group, index)
             '-----------------------------------------------------
             '---------------------------------------------------
-            If Me.Employee_ID > 0 Then
-                ' Salesperson mode adds each row's NowPay to that row's customer Prepaid, with one
+            If Me.Employee_ID > 0 OrElse 全部客户 Then
+                ' Salesperson mode (and the list of all customers) adds each row's NowPay to that row's customer Prepaid, with one
                 ' read and one update per row, so a customer on several rows gets every amount. A
                 ' null Prepaid counts as 0. A missing customer makes First throw to the outer
                 ' catch, leaving earlier rows already updated.
@@ -151,7 +151,7 @@ Partial Public Class FormCustomerPay
                 Dim json_str As String = JsonConvert.SerializeObject(list)
                 Try
                     '新增对象
-                    Dim cid As Integer = If(Employee_ID > 0, 0, CustomerIDComboBox.SelectedValue)
+                    Dim cid As Integer = If(Employee_ID > 0, 0, If(全部客户, OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(Column1.Index).Value = True).Select(Function(r) CInt(r.Cells(CustomerID.Index).Value)).FirstOrDefault(), CustomerIDComboBox.SelectedValue))
                     Dim eid As String = If(Employee_ID = 0, "", EmployeeName)
                     Dim customerPay_n As New DORVOLIO.Models.Entity.CustomerPay() With {
                        .CustomerID = cid,
@@ -249,13 +249,13 @@ Partial Public Class FormCustomerPay
     End Sub
     ''' <summary>
     ''' Owed amount for the selected customer: SubTotal minus Receivd over orders not fully received
-    ''' and not marked 已结账, with null Receivd as 0, e.g. 100 with 40 received adds 60. On any error
+    ''' and marked 已结账 (a sale checked out unpaid), with null Receivd as 0, e.g. 100 with 40 received adds 60. On any error
     ''' the label keeps its old text.
     ''' </summary>
     Private Sub 客户未付款合计()
         Try
             Dim customerid_n As Integer = Convert.ToInt32(CustomerIDComboBox.SelectedValue)
-            LabelTotalNoPay.Text = _state.fsql.Select(Of Dto.OrdersLite).Where(Function(a) a.SubTotal <> Convert.ToDecimal(If(a.Receivd, 0)) And a.CustomerID = customerid_n And a.Status = "已结账" = False).Sum(Function(a) CType(a.SubTotal, Decimal?) - a.Receivd)
+            LabelTotalNoPay.Text = _state.fsql.Select(Of Dto.OrdersLite).Where(Function(a) a.SubTotal <> Convert.ToDecimal(If(a.Receivd, 0)) And a.CustomerID = customerid_n And a.Status = "已结账").Sum(Function(a) CType(a.SubTotal, Decimal?) - a.Receivd)
         Catch ex As Exception
 
         End Try

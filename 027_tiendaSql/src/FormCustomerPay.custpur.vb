@@ -12,19 +12,26 @@ Partial Public Class FormCustomerPay
     Friend ReturnToXX_ctrl退至欠款单据 As Boolean
 
     ''' <summary>
-    ''' The selected customer's documents not fully paid (as 客户未付款合计 counts them), their
-    ''' total as the selection (Label4), the credit among them (totalNegativo) and the unpaid total.
+    ''' The selected customer's documents not fully paid (as 客户未付款合计 counts them: closed, as
+    ''' a sale checked out unpaid is stored), their total as the selection (Label4), the credit
+    ''' among them (totalNegativo) and the unpaid total.
     ''' </summary>
     Private Sub 刷新欠款列表()
         Dim customerid_n As Integer = Convert.ToInt32(CustomerIDComboBox.SelectedValue)
-        _itemList = _state.fsql.Select(Of OrdersLite).Include(Function(a) a.Customers1).Include(Function(a) a.Employes1).Where(Function(a) a.SubTotal <> Convert.ToDecimal(If(a.Receivd, 0)) And a.CustomerID = customerid_n And a.Status = "已结账" = False).ToList()
+        _itemList = _state.fsql.Select(Of OrdersLite).Include(Function(a) a.Customers1).Include(Function(a) a.Employes1).Where(Function(a) a.SubTotal <> Convert.ToDecimal(If(a.Receivd, 0)) And a.CustomerID = customerid_n And a.Status = "已结账").ToList()
         OrdersDataGridView.DataSource = _itemList
+        全部客户 = False
         For Each row As DataGridViewRow In OrdersDataGridView.Rows
             row.Cells(Column1.Index).Value = True
         Next
         totalNegativo = _itemList.Where(Function(a) a.SubTotal.GetValueOrDefault() - a.Receivd.GetValueOrDefault() < 0).Sum(Function(a) a.SubTotal.GetValueOrDefault() - a.Receivd.GetValueOrDefault())
-        Label4.Text = _itemList.Sum(Function(a) a.SubTotal.GetValueOrDefault() - a.Receivd.GetValueOrDefault()).ToString()
+        选择合计()
         客户未付款合计()
+    End Sub
+
+    ''' <summary>The debt of the ticked documents: the most a payment can take (Label4).</summary>
+    Private Sub 选择合计()
+        Label4.Text = OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Cells(Column1.Index).Value = True).Sum(Function(r) Convert.ToDecimal(r.Cells(SubTotal.Index).Value) - Convert.ToDecimal(r.Cells(Receivd.Index).Value)).ToString()
     End Sub
 
     ''' <summary>

@@ -34,12 +34,18 @@ Partial Public Class FormCustomerPay
         If CustomerIDComboBox.SelectedValue IsNot Nothing Then 客户付款(CInt(CustomerIDComboBox.SelectedValue))
     End Sub
 
+    ''' <summary>True while the list holds the documents of all customers: a payment then goes to
+    ''' the customer of each row, as in 推销员付款.</summary>
+    Private 全部客户 As Boolean
+
     ''' <summary>
     ''' The unpaid documents of all customers, as 推销员付款 lists those of one salesman.
     ''' </summary>
     Private Sub ToolStripButtonAllClient_Click(sender As Object, e As EventArgs) Handles ToolStripButtonAllClient.Click
         _itemList = _state.fsql.Select(Of OrdersLite).Include(Function(a) a.Customers1).Include(Function(a) a.Employes1).Where(Function(a) (a.SubTotal <> If(a.Receivd, 0)) AndAlso (a.Status = "已结账")).ToList()
         OrdersDataGridView.DataSource = _itemList
+        全部客户 = True
+        选择合计()
     End Sub
 
     ' The check column (Column1) picks the documents the payment goes to.
@@ -47,16 +53,20 @@ Partial Public Class FormCustomerPay
         For Each row As DataGridViewRow In OrdersDataGridView.Rows
             row.Cells(Column1.Index).Value = True
         Next
+        选择合计()
     End Sub
 
     Private Sub ButtonCheckNetive_Click(sender As Object, e As EventArgs) Handles ButtonCheckNetive.Click
         For Each row As DataGridViewRow In OrdersDataGridView.Rows
             row.Cells(Column1.Index).Value = Val(row.Cells(NoPayMoney.Index).Value) < 0
         Next
+        选择合计()
     End Sub
 
     Private Sub OrdersDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles OrdersDataGridView.CellContentClick
-        If e.RowIndex >= 0 AndAlso e.ColumnIndex = Column1.Index Then OrdersDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> Column1.Index Then Exit Sub
+        OrdersDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        选择合计()
     End Sub
 
     Private Sub ButtonDto_Click(sender As Object, e As EventArgs) Handles ButtonDto.Click
