@@ -7,9 +7,10 @@ Public Class FormCustomerPayHis
 
     Private Sub FormCustomerPayHis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        CustomerPayTableAdapter.Fill(JalvitiaDataSet.CustomerPay)
     End Sub
     ''' <summary>
-    ''' Load fills no rows, so callers must call this; each call replaces earlier rows.
+    ''' The payments of one customer only (Load lists them all); each call replaces earlier rows.
     ''' </summary>
     Friend Sub customerpay(cid As Integer)
 
