@@ -31,6 +31,8 @@ Partial Public Class FormOrdersList
     End Sub
 
     Private Sub FormOrdersList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' An order saved without TaxInclude shows the box undecided, as Windows' binding does (Mono's throws).
+        TaxIncludeCheckBox.DataBindings("CheckState").NullValue = CheckState.Indeterminate
         UcTwoDates1.Reload(ButtonOrderMonthF)
         ButtonOrderMonthF.PerformClick()
     End Sub
