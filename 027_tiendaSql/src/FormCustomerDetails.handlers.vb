@@ -177,10 +177,8 @@ Partial Class FormCustomerDetails
             End If
         End If
         Try
-            ' Binding is set again after the reload below, because Select returns a new object.
-            ' Without that, the binding source would keep showing the old instance.
-            CustomersBindingSource.DataSource = objOne
-
+            ' The binding source gets its object once, the customer read or the new one: Mono's
+            ' binding source keeps showing the first object it was given.
             If Edit_CustomerID <> 0 Then
                 objOne = _state.fsql.Select(Of DORVOLIO.Models.Entity.Customers) _
                  .Where(Function(a) a.CustomerID = Edit_CustomerID) _
@@ -188,14 +186,15 @@ Partial Class FormCustomerDetails
                 ' Edit_CustomerID is cleared so the next opening starts a new customer unless the
                 ' caller sets it again.
                 Edit_CustomerID = Nothing
+                CustomersBindingSource.DataSource = objOne
                 If CDbl(CustomerIDLabel1.Text) = 1 And My.Settings.EnableEditDefaultCustomer = False Then
                     BindingNavigatorDeleteItem.Enabled = False
                     ButtonOK.Enabled = False
                     CustomersBindingNavigator.Enabled = False
                     TabControl1.Enabled = False
                 End If
-                CustomersBindingSource.DataSource = objOne
             Else
+                CustomersBindingSource.DataSource = objOne
                 新加 = True
                 If My.Settings.OrdersPunto Then
                     Sync = True
