@@ -20,8 +20,11 @@ Public Class CustomerListTests
     Public Sub The_debtors_filter_lists_the_customers_with_unpaid_sales()
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Debe SL')")
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Paga SL')")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd) SELECT CustomerID, N'服务中', 10, 4 FROM Customers WHERE CompanyName = N'Debe SL'")
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Abierto SL')")
+        ' A sale checked out unpaid is stored 已结账 with what was received; an open ticket owes nothing yet.
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd) SELECT CustomerID, N'已结账', 10, 4 FROM Customers WHERE CompanyName = N'Debe SL'")
         MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd) SELECT CustomerID, N'已结账', 10, 10 FROM Customers WHERE CompanyName = N'Paga SL'")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd) SELECT CustomerID, N'服务中', 10, 0 FROM Customers WHERE CompanyName = N'Abierto SL'")
         Using list As New FormCustomer
             list.Show()
             list.欠款客户ToolStripMenuItem.PerformClick()

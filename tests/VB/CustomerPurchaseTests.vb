@@ -74,8 +74,8 @@ Public Class CustomerPurchaseTests
         打开数据()
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Prepaid) VALUES (N'Cliente Pago', 0)")
         Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'Cliente Pago'", True)
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'服务中', 30, 0, 0, 0, 0, 0, '2024-01-02')")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'服务中', 50, 10, 0, 0, 0, 0, '2024-02-03')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'已结账', 30, 0, 0, 0, 0, 0, '2024-01-02')")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'已结账', 50, 10, 0, 0, 0, 0, '2024-02-03')")
         Using f As New FormCustomerPay
             f.Show()
             f.CustomerIDComboBox.SelectedValue = CInt(cid)

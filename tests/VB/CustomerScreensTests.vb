@@ -1,0 +1,175 @@
+Imports System.IO
+Imports Microsoft.Extensions.DependencyInjection
+Imports DORVOLIO.vb
+Imports tienda_Sql
+
+' 027's order list and customer screens (FormOrdersList, FormCustomer, FormCustomerDetails,
+' FormCustomerPay, FormCustomerPayHis, FormCustometPayStatus) as their menu items open them, on the
+' program's schema in the SQL Server stand-in, with the program's services (App.Main).
+Public Class CustomerScreensTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        Dim cs = server.ConnectionString("custscreens027")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(cs)
+        MsSQL.ConnectionString = cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "custscreens027"
+        state.connectionString = cs
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
+            Using con As New SqlClient.SqlConnection(cs)
+                con.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+            End Using
+            ' Customer 1 is the counter sale's, which the details screen does not edit.
+            MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Contado')")
+        End If
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, cs, Nothing, True)
+    End Sub
+
+    Private Shared Function 客户(name As String, Optional payDays As Integer = 0) As Integer
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Prepaid, PayDays) VALUES (N'" & name & "', 0, " & payDays & ")")
+        Return CInt(MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE CompanyName = N'" & name & "'", True))
+    End Function
+
+    Private Shared Sub 单据(cid As Integer, status As String, subTotal As Decimal, receivd As Decimal, Optional daysAgo As Integer = 0)
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate) VALUES (" & cid & ", N'" & status & "', " & subTotal & ", " & receivd & ", 0, 0, 0, 0, DATEADD(day, -" & daysAgo & ", GETDATE()))")
+    End Sub
+
+    ''' <summary>Answers each message box that opens while 做 runs: No, or closed.</summary>
+    Private Shared Sub 回答对话框(做 As Action)
+        Using answer As New Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                            box.DialogResult = DialogResult.No
+                                        Next
+                                    End Sub
+            answer.Start()
+            做()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_order_list_shows_its_rows_finds_a_customers_orders_and_totals_an_empty_month_as_zero()
+        Dim cid = 客户("Lista SL")
+        单据(cid, "已结账", 6.2D, 6.2D)
+        单据(cid, "服务中", 1.2D, 0)
+        单据(客户("Otro SL"), "已结账", 10, 0)
+        Using list As New FormOrdersList
+            list.Show()
+            list.StatusComboBox.Text = "全部"
+            list.ButtonOrderMonthF.PerformClick()
+            ' The grid shows the orders the list read (the other tests' orders of today too).
+            Assert.True(list.JalvitiaDataSet.Orders.Count >= 3)
+            Assert.Equal(list.JalvitiaDataSet.Orders.Count, list.OrdersDataGridView.RowCount)
+
+            list.客户号ToolStripMenuItem.PerformClick()
+            list.ToolStripTextBoxFind.Text = cid.ToString()
+            list.ToolStripButtonFind.PerformClick()
+            Assert.Equal(2, list.OrdersDataGridView.RowCount)
+            Assert.Equal(FormatNumber_SaleDiamelBits(7.4), list.LabelTotal.Text)
+
+            ' A month with no orders (the next one): no sum, and no error box to stop the test.
+            list.UcTwoDates1.ComboBoxMes.SelectedIndex = Now.Month Mod 12
+            list.ButtonOrderMonthF.PerformClick()
+            Assert.Equal(0, list.OrdersDataGridView.RowCount)
+            Assert.Equal(FormatNumber_SaleDiamelBits(0), list.LabelTotal.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_customer_list_adds_and_edits_a_customer_through_the_details_screen()
+        Using list As New FormCustomer
+            list.Show()
+            list.BindingNavigatorAddNewItem.PerformClick()
+            Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            ' Typed into the box, then the click on OK takes the focus (which hands the text on).
+            details.CompanyNameTextBox.Focus()
+            details.CompanyNameTextBox.Text = "Nuevo SL"
+            details.ButtonOK.Focus()
+            details.ButtonOK.PerformClick()
+            Assert.False(details.Visible)
+            Assert.Contains("Nuevo SL", list.JalvitiaDataSet.Customers.Select(Function(r) r.CompanyName))
+
+            list.TextBoxFind.Text = "nuevo"
+            list.ButtonFind.PerformClick()
+            Assert.Equal(1, list.CustomersDataGridView.RowCount)
+            list.ToolStripButtonEdit.PerformClick()
+            details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            Assert.Equal("Nuevo SL", details.CompanyNameTextBox.Text)
+            details.PhoneTextBox.Focus()
+            details.PhoneTextBox.Text = "600100200"
+            details.ButtonOK.Focus()
+            details.ButtonOK.PerformClick()
+        End Using
+        Assert.Equal("600100200", MsSQL.SQL_quiry1("SELECT Phone FROM Customers WHERE CompanyName = N'Nuevo SL'", True))
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_without_a_name_is_not_stored_and_its_details_stay_open()
+        Dim before = MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True)
+        Using list As New FormCustomer
+            list.Show()
+            list.BindingNavigatorAddNewItem.PerformClick()
+            Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            回答对话框(Sub() details.ButtonOK.PerformClick())
+            Assert.True(details.Visible)
+            details.Close()
+        End Using
+        Assert.Equal(before, MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True))
+    End Sub
+
+    <Fact>
+    Public Sub A_payment_from_the_all_customers_list_pays_the_debts_ticked_and_the_rows_customer()
+        Dim uno = 客户("Pago Uno")
+        Dim dos = 客户("Pago Dos")
+        单据(uno, "已结账", 10, 0)
+        单据(dos, "已结账", 6, 0)
+        ' An open ticket owes nothing yet.
+        单据(dos, "服务中", 3, 0)
+        Using f As New FormCustomerPay
+            f.Show()
+            f.ToolStripButtonAllClient.PerformClick()
+            Assert.Equal(0, f.OrdersDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) CInt(r.Cells("CustomerID").Value) = dos AndAlso CDec(r.Cells("SubTotal").Value) = 3))
+            f.ButtonCheckAll.PerformClick()
+            Assert.Equal(16D, CDec(f.Label4.Text))
+            f.ComboBoxPayMode.SelectedIndex = 0
+            f.ReceivdTextBox.Text = "10"
+            回答对话框(Sub() f.付款操作())
+        End Using
+        Assert.Equal("10.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM Orders WHERE CustomerID = " & uno, True))
+        Assert.Equal("10.0000", MsSQL.SQL_quiry1("SELECT Prepaid FROM Customers WHERE CustomerID = " & uno, True))
+        Assert.Equal("10.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM CustomerPay WHERE CustomerID = " & uno, True))
+    End Sub
+
+    <Fact>
+    Public Sub The_payment_list_shows_the_stored_payments()
+        Dim cid = 客户("Historia SL")
+        MsSQL.SQL_quiry1("INSERT INTO CustomerPay (CustomerID, PayDate, Receivd, Status) VALUES (" & cid & ", GETDATE(), 5, 1)")
+        MsSQL.SQL_quiry1("INSERT INTO CustomerPay (CustomerID, PayDate, Receivd, Status) VALUES (" & cid & ", GETDATE(), 7, 1)")
+        Using f As New FormCustomerPayHis
+            f.Show()
+            Assert.Equal(CInt(MsSQL.SQL_quiry1("SELECT COUNT(*) FROM CustomerPay", True)), f.CustomerPayDataGridView.RowCount)
+            Assert.True(f.CustomerPayDataGridView.RowCount >= 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_debt_record_lists_the_unpaid_checked_out_sales_and_the_overdue_ones_past_the_pay_days()
+        Dim cid = 客户("Moroso SL", 30)
+        单据(cid, "已结账", 20, 5, 60)
+        单据(cid, "已结账", 8, 0)
+        单据(cid, "服务中", 4, 0)
+        Using f As New FormCustometPayStatus With {.Edit_CustomerID = cid}
+            f.Show()
+            Assert.Equal({15D, 8D}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDec(r.Cells("NoPay").Value)).ToArray())
+        End Using
+        ShowPassDateNeedPay = True
+        Using f As New FormCustometPayStatus With {.Edit_CustomerID = cid}
+            f.Show()
+            Assert.Equal({15D}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDec(r.Cells("NoPay").Value)).ToArray())
+        End Using
+        Assert.False(ShowPassDateNeedPay)
+    End Sub
+End Class
