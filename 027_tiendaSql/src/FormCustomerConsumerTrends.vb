@@ -16,18 +16,18 @@ Public Class FormCustomerConsumerTrends
         Try
             Dim str As New StringBuilder
             Dim dates = UcTwoDates1.GetDates
-            Dim M As Integer = dates(0).Month - dates(1).Month + 1
+            Dim M As Integer = dates(1).Month - dates(0).Month + 1
             str.Append("SELECT   Customers.CustomerID, Customers.CompanyName as 客户, Customers.ContactName as 联系人, ")
             str.Append(" Customers.TaxNumber, YEAR(Orders.OrderDate) AS 年份, ")
 
             Dim i1 As Integer
             Dim v1 As Integer
 
-            ' Month columns start two months before the month of dates(1) and run to the month of
-            ' dates(1)'s partner dates(0); zero or negative values wrap back into the prior year.
+            ' Month columns start two months before the month of the first date (dates(0)) and run to
+            ' the month of the last (dates(1)); zero or negative values wrap back into the prior year.
             ' With months 2 and 5, i1 runs 0..5, giving columns 12,1,2,3,4,5; with month 1 in
             ' both, i1 runs -1..1, giving 11,12,1.
-            For i1 = dates(1).Month - 2 To dates(0).Month
+            For i1 = dates(0).Month - 2 To dates(1).Month
                 If i1 > 0 Then
                     v1 = i1
                 Else
@@ -43,11 +43,11 @@ Public Class FormCustomerConsumerTrends
             str.Append("FROM      Orders LEFT OUTER JOIN ")
             str.Append("       Customers ON Orders.CustomerID = Customers.CustomerID ")
 
-            ' The lower date bound is dates(1) moved by this many months. With both dates in the
+            ' The lower date bound is dates(0) moved by this many months. With both dates in the
             ' same month it is -2, two months back, matching the first column; with months 2 and 5
             ' it is +1.
-            i1 = dates(0).Month - dates(1).Month - 2
-            str.Append("WHERE   (Orders.OrderDate BETWEEN '" & dates(1).AddMonths(i1) & "' AND '" & dates(0) & "') AND (Orders.Final = 1) AND (Orders.Status = N'已结账') ")
+            i1 = dates(1).Month - dates(0).Month - 2
+            str.Append("WHERE   (Orders.OrderDate BETWEEN '" & dates(0).AddMonths(i1) & "' AND '" & dates(1) & "') AND (Orders.Final = 1) AND (Orders.Status = N'已结账') ")
             ' The grouping includes the order year, so a customer with orders in two years gets
             ' one row per year.
             str.Append("GROUP BY YEAR(Orders.OrderDate), Customers.CustomerID, Customers.CompanyName, Customers.ContactName,  ")
@@ -117,14 +117,14 @@ Public Class FormCustomerConsumerTrends
                         Dim cid = Convert.ToInt32(My.Forms.FormCustomer.id_from_Customer_list)
                         Dim str As New StringBuilder
                         Dim dates = UcTwoDates1.GetDates
-                        Dim M As Integer = dates(0).Month - dates(1).Month + 1
+                        Dim M As Integer = dates(1).Month - dates(0).Month + 1
                         str.Append("SELECT   Customers.CustomerID, Customers.CompanyName as 客户, Customers.ContactName as 联系人, ")
                         str.Append(" Customers.TaxNumber, YEAR(Orders.OrderDate) AS 年份, ")
 
                         Dim i1 As Integer
                         Dim v1 As Integer
 
-                        For i1 = dates(1).Month - 2 To dates(0).Month
+                        For i1 = dates(0).Month - 2 To dates(1).Month
                             If i1 > 0 Then
                                 v1 = i1
                             Else
@@ -138,10 +138,10 @@ Public Class FormCustomerConsumerTrends
                         str.Append("FROM      Orders LEFT OUTER JOIN ")
                         str.Append("       Customers ON Orders.CustomerID = Customers.CustomerID ")
 
-                        i1 = dates(0).Month - dates(1).Month - 2
+                        i1 = dates(1).Month - dates(0).Month - 2
                         ' This mirrors the query in ButtonOrderMonthF_Click with a customer filter
                         ' added; changes to one need the same change in the other.
-                        str.Append("WHERE   (Orders.OrderDate BETWEEN '" & dates(1).AddMonths(i1) & "' AND '" & dates(0) & "') AND (Orders.Final = 1) AND (Orders.Status = N'已结账') " & "and Customers.CustomerID=" & cid)
+                        str.Append("WHERE   (Orders.OrderDate BETWEEN '" & dates(0).AddMonths(i1) & "' AND '" & dates(1) & "') AND (Orders.Final = 1) AND (Orders.Status = N'已结账') " & "and Customers.CustomerID=" & cid)
                         str.Append(" GROUP BY YEAR(Orders.OrderDate), Customers.CustomerID, Customers.CompanyName, Customers.ContactName,  ")
                         str.Append("            Customers.Phone, Customers.TaxNumber, Customers.Prepaid, Customers.ConsumerOnOrder ")
                         str.Append("ORDER BY Customers.CustomerID")
