@@ -172,4 +172,21 @@ Public Class CustomerScreensTests
         End Using
         Assert.False(ShowPassDateNeedPay)
     End Sub
+
+    <Fact>
+    Public Sub The_invoice_tax_detail_splits_an_order_by_its_tax_rates()
+        Dim cid = 客户("Iva SL")
+        单据(cid, "已结账", 12.1D, 12.1D)
+        Dim oid = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE CustomerID = " & cid, True)
+        ' The line as the sale stores it: unit base and unit tax beside the price with tax.
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Quantity, Discount, Tax, PriceBase, TaxC) VALUES (" & oid & ", 1, N'Uno', 12.1, 1, 0, 0.21, 10, 2.1)")
+        Using f As New FormIVA_detais
+            f.Show()
+            f.OrderIDToolStripTextBox.Text = oid
+            f.ButtonOrderMonthF.PerformClick()
+            Assert.Equal(1, f.OrderDetails_TaxDataGridView.RowCount)
+            Assert.Contains("21% :", f.Label2.Text)
+            Assert.EndsWith(FormatNumber_SaleDiamelBits(2.1).TrimEnd("0"c), f.Label2.Text.Trim())
+        End Using
+    End Sub
 End Class
