@@ -48,7 +48,19 @@ Partial Friend Class MyApplication
         tienda_Sql.App.Main()
     End Sub
 
+    ''' <summary>
+    ''' A click on a grid's new-row line makes Mono's DataGridView run AddNew twice, and the second
+    ''' one commits the first, untouched row; Mono's grid also commits the row when a cell's edit
+    ''' ends. A column the row still lacks fails that commit (NoNullAllowedException from the typed
+    ''' table), so the row stays uncommitted, as Windows leaves it (there the grid's DataError
+    ''' takes it): no reason to report or to end the program.
+    ''' </summary>
+    Private Function 新行未提交(ex As Exception) As Boolean
+        Return TypeOf ex Is System.Data.NoNullAllowedException AndAlso ex.StackTrace.Contains("System.Windows.Forms.DataGridView.")
+    End Function
+
     Private Sub app_ThreadException(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
+        If 新行未提交(e.Exception) Then Return
         ' If this runs off the main form's thread, it re-enters itself there through Invoke, which
         ' waits, so the report is always built on that thread.
         If MainForm.InvokeRequired Then
@@ -64,6 +76,7 @@ Partial Friend Class MyApplication
     End Sub
 
     Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+        If 新行未提交(e.Exception) Then e.ExitApplication = False : Return
         ShowDebugOutput(e.Exception)
         Dim Log As DORVOLIO.Services.POSLogService = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.POSLogService)()
         ' This runs after the report, so if ShowDebugOutput throws, no log entry is written.
