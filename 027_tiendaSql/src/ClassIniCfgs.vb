@@ -117,8 +117,8 @@ Class ClassIniCfgs
         Try
             Dim bakDir = orgDir
             Dim orgIniAddr = ""
-            If My.Computer.FileSystem.FileExists(AppTemp & "\" & AppName & ".net2.0.txt") Then
-                orgIniAddr = My.Computer.FileSystem.ReadAllText(AppTemp & "\" & AppName & ".net2.0.txt")
+            If My.Computer.FileSystem.FileExists(IO.Path.Combine(AppTemp, AppName & ".net2.0.txt")) Then
+                orgIniAddr = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(AppTemp, AppName & ".net2.0.txt"))
             End If
             ' A missing or empty pointer file stops here with a message.
             If orgIniAddr.Length = 0 Then
@@ -126,13 +126,11 @@ Class ClassIniCfgs
                 Exit Sub
             End If
             Dim fuzhi重置路径 As String = Application.LocalUserAppDataPath
-            Dim fuzhi重置路径上级 = fuzhi重置路径.Substring(0, fuzhi重置路径.LastIndexOf("\"))
-            fuzhi重置路径上级 = fuzhi重置路径上级.Substring(0, fuzhi重置路径上级.LastIndexOf("\"))
-            fuzhi重置路径上级 = fuzhi重置路径上级.Substring(0, fuzhi重置路径上级.LastIndexOf("\"))
-            Dim bakIniAddr = orgIniAddr.Replace(fuzhi重置路径上级 & "\RennonoInformatica", "")
-            Dim bakCfg = My.Computer.FileSystem.ReadAllText(bakDir & bakIniAddr & "\user.config")
+            Dim fuzhi重置路径上级 = IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(fuzhi重置路径)))
+            Dim bakIniAddr = orgIniAddr.Replace(IO.Path.Combine(fuzhi重置路径上级, "RennonoInformatica"), "")
+            Dim bakCfg = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(bakDir & bakIniAddr, "user.config"))
 
-            Dim orgCfg = My.Computer.FileSystem.ReadAllText(orgIniAddr & "\user.config")
+            Dim orgCfg = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(orgIniAddr, "user.config"))
             Dim TaxNoLem As Integer = "<setting name=""TaxNo"" serializeAs=""String"">".Length
             Dim bakTaxNoStart As Integer = bakCfg.IndexOf("<setting name=""TaxNo"" serializeAs=""String"">")
             Dim orgTaxNoStart As Integer = orgCfg.IndexOf("<setting name=""TaxNo"" serializeAs=""String"">")
@@ -169,7 +167,7 @@ Class ClassIniCfgs
     Friend Shared Sub Autobakini(AutobakNumber As Integer, Optional ByVal rebak As Boolean = False)
         Try
             ' Zero-padded month and day make the folder names sort in date order.
-            Dim BakDir = AppPath & "\bakup\ini.bak_" & Today.Year & (Today.Month.ToString).PadLeft(2, "0") & (Today.Day.ToString).PadLeft(2, "0")
+            Dim BakDir = IO.Path.Combine(AppPath, "Bakup", "ini.bak_" & Today.Year & (Today.Month.ToString).PadLeft(2, "0") & (Today.Day.ToString).PadLeft(2, "0"))
             If My.Computer.FileSystem.DirectoryExists(BakDir) Then
                 If rebak Then
                     My.Computer.FileSystem.DeleteDirectory(BakDir, FileIO.DeleteDirectoryOption.DeleteAllContents)
@@ -178,15 +176,12 @@ Class ClassIniCfgs
                 End If
             End If
             Dim fuzhi重置路径 As String = Application.LocalUserAppDataPath
-            Dim fuzhi重置路径上级 = fuzhi重置路径.Substring(0, fuzhi重置路径.LastIndexOf("\"))
-            fuzhi重置路径上级 = fuzhi重置路径上级.Substring(0, fuzhi重置路径上级.LastIndexOf("\"))
-            fuzhi重置路径上级 = fuzhi重置路径上级.Substring(0, fuzhi重置路径上级.LastIndexOf("\"))
-            My.Computer.FileSystem.CopyDirectory(fuzhi重置路径上级 & "\RennonoInformatica", BakDir)
-            ' Windows paths ignore case, so "Bakup" and "bakup" name the same folder.
-            If Not My.Computer.FileSystem.DirectoryExists(AppPath & "\Bakup\") Then
-                My.Computer.FileSystem.CreateDirectory(AppPath & "\Bakup\")
+            Dim fuzhi重置路径上级 = IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(IO.Path.GetDirectoryName(fuzhi重置路径)))
+            My.Computer.FileSystem.CopyDirectory(IO.Path.Combine(fuzhi重置路径上级, "RennonoInformatica"), BakDir)
+            If Not My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(AppPath, "Bakup")) Then
+                My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(AppPath, "Bakup"))
             Else
-                Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetDirectories(AppPath & "\Bakup\", FileIO.SearchOption.SearchTopLevelOnly, "ini.bak_*")
+                Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetDirectories(IO.Path.Combine(AppPath, "Bakup"), FileIO.SearchOption.SearchTopLevelOnly, "ini.bak_*")
                 ' The first Count minus AutobakNumber folders of the listing are deleted. For
                 ' example, 12 backups with a limit of 10 remove entries 0 and 1.
                 If files.Count > AutobakNumber Then
@@ -219,7 +214,7 @@ Class ClassIniCfgs
             ' Saving writes the active user.config, giving it a write time close to this stamp.
             My.Settings.LastIni = Now
             My.Settings.Save()
-            Dim allFiles As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(重置路径位置上级 & "\RennonoInformatica", FileIO.SearchOption.SearchAllSubDirectories, New String() {"user.config"})
+            Dim allFiles As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(IO.Path.Combine(重置路径位置上级, "RennonoInformatica"), FileIO.SearchOption.SearchAllSubDirectories, New String() {"user.config"})
             LastIni = ""
             For i = 0 To allFiles.Count - 1
                 Try
@@ -233,7 +228,7 @@ Class ClassIniCfgs
                         LastIni = allFiles(i).Replace("user.config", "")
                         My.Settings.iniName = LastIni
                         My.Settings.Save()
-                        My.Computer.FileSystem.WriteAllText(AppTemp & "\" & AppName & ".net2.0.txt", LastIni, False)
+                        My.Computer.FileSystem.WriteAllText(IO.Path.Combine(AppTemp, AppName & ".net2.0.txt"), LastIni, False)
                         Exit For
                     End If
                 Catch ex As Exception
@@ -246,12 +241,12 @@ Class ClassIniCfgs
             End If
             ' If no file matched, the whole RennonoInformatica root is opened instead.
             If LastIni = "" Then
-                Diagnostics.Process.Start(重置路径位置上级 & "\RennonoInformatica")
+                Diagnostics.Process.Start(IO.Path.Combine(重置路径位置上级, "RennonoInformatica"))
             Else
                 Diagnostics.Process.Start(LastIni)
             End If
 
-            Diagnostics.Process.Start(AppPath & "\bakup\")
+            Diagnostics.Process.Start(IO.Path.Combine(AppPath, "Bakup"))
         Catch ex As Exception
             MsgBox("Error:" & ex.Message)
         End Try

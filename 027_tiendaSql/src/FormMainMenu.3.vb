@@ -48,6 +48,17 @@ Partial Public Class FormMainMenu
         RichTextBoxNews.Visible = False
         RichTextBoxNews.Text = ""
 
+        设定背景()
+
+        If isdsds Then
+            BackColor = Color.LightBlue
+        End If
+        TSMenuItem_MM_Stock_保质期查询.Visible = My.Settings.ShiPinBaoZhiQi
+        延迟加载事件()
+    End Sub
+
+    ''' <summary>The background of the main screen (Help > 主界面 > 背景 / 设置背景).</summary>
+    Sub 设定背景()
         TSMenuItem_MM_Help_主界面_背景.Checked = My.Settings.BG
         If My.Settings.BG Then
             Try
@@ -84,13 +95,82 @@ Partial Public Class FormMainMenu
         Else
             BackgroundImage = Nothing
         End If
-
-        If isdsds Then
-            BackColor = Color.LightBlue
-        End If
-        TSMenuItem_MM_Stock_保质期查询.Visible = My.Settings.ShiPinBaoZhiQi
-        延迟加载事件()
     End Sub
+
+    ''' <summary>
+    ''' The backups of the settings (ClassIniCfgs.Autobakini, Bakup\ini.bak_*) in the ten slots of
+    ''' 恢复配置文件; a missing Bakup folder leaves them hidden.
+    ''' </summary>
+    Sub 列出配置备份()
+        Try
+            ' All ten backup slots are hidden first, so a slot with no backup folder behind it
+            ' never keeps stale text from an earlier run.
+            ToolStripMenuItem配置文件1.Visible = False
+            ToolStripMenuItem配置文件2.Visible = False
+            ToolStripMenuItem配置文件3.Visible = False
+            ToolStripMenuItem配置文件4.Visible = False
+            ToolStripMenuItem配置文件5.Visible = False
+            ToolStripMenuItem配置文件6.Visible = False
+            ToolStripMenuItem配置文件7.Visible = False
+            ToolStripMenuItem配置文件8.Visible = False
+            ToolStripMenuItem配置文件9.Visible = False
+            ToolStripMenuItem配置文件10.Visible = False
+            ' Only top-level folders whose names start with "ini.bak_" count as backups.
+            Dim bak = My.Computer.FileSystem.GetDirectories(Path.Combine(AppPath, "Bakup"), FileIO.SearchOption.SearchTopLevelOnly, "ini.bak_*")
+            ' Only the first ten backups are shown, because the Select has no branch past index 9.
+            ' Text keeps just the folder name and Tag keeps the full path.
+            For k1 = 0 To bak.Count - 1
+                Try
+                    Select Case k1
+                        Case 0
+                            ToolStripMenuItem配置文件1.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件1.Tag = bak(k1)
+                            ToolStripMenuItem配置文件1.Visible = True
+                        Case 1
+                            ToolStripMenuItem配置文件2.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件2.Tag = bak(k1)
+                            ToolStripMenuItem配置文件2.Visible = True
+                        Case 2
+                            ToolStripMenuItem配置文件3.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件3.Tag = bak(k1)
+                            ToolStripMenuItem配置文件3.Visible = True
+                        Case 3
+                            ToolStripMenuItem配置文件4.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件4.Tag = bak(k1)
+                            ToolStripMenuItem配置文件4.Visible = True
+                        Case 4
+                            ToolStripMenuItem配置文件5.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件5.Tag = bak(k1)
+                            ToolStripMenuItem配置文件5.Visible = True
+                        Case 5
+                            ToolStripMenuItem配置文件6.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件6.Tag = bak(k1)
+                            ToolStripMenuItem配置文件6.Visible = True
+                        Case 6
+                            ToolStripMenuItem配置文件7.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件7.Tag = bak(k1)
+                            ToolStripMenuItem配置文件7.Visible = True
+                        Case 7
+                            ToolStripMenuItem配置文件8.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件8.Tag = bak(k1)
+                            ToolStripMenuItem配置文件8.Visible = True
+                        Case 8
+                            ToolStripMenuItem配置文件9.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件9.Tag = bak(k1)
+                            ToolStripMenuItem配置文件9.Visible = True
+                        Case 9
+                            ToolStripMenuItem配置文件10.Text = Path.GetFileName(bak(k1))
+                            ToolStripMenuItem配置文件10.Tag = bak(k1)
+                            ToolStripMenuItem配置文件10.Visible = True
+                    End Select
+                Catch ex As Exception
+
+                End Try
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
     ''' <summary>
     ''' This fills the account name, the configuration-file menus and the backup list, then shows
     ''' the expiry warnings and may open the sales window. Each step has its own Try, so one failing
@@ -101,10 +181,8 @@ Partial Public Class FormMainMenu
 
         Try
             Dim strtmp = System.Windows.Forms.Application.LocalUserAppDataPath
-            Dim a = strtmp.Substring(0, strtmp.LastIndexOf("\"))
-            a = a.Substring(0, a.LastIndexOf("\"))
-            a = a.Substring(0, a.LastIndexOf("\"))
-            配置文件ToolStripMenuItem1.Enabled = Directory.Exists(a & "\quarelix_Rennono_Informatica,C")
+            Dim a = Path.GetDirectoryName(Path.GetDirectoryName(Path.GetDirectoryName(strtmp)))
+            配置文件ToolStripMenuItem1.Enabled = Directory.Exists(Path.Combine(a, "quarelix_Rennono_Informatica,C"))
             从2013升级配置文件ToolStripMenuItem1.Enabled = 配置文件ToolStripMenuItem1.Enabled
 
             Net46版本配置文件ToolStripMenuItem.Enabled = File.Exists(AppTemp & "\" & AppName & ".net46.txt")
@@ -121,70 +199,7 @@ Partial Public Class FormMainMenu
             Else
                 从老版本升级配置文件ToolStripMenuItem.Enabled = False
             End If
-            ' All ten backup slots are hidden first, so a slot with no backup folder behind it
-            ' never keeps stale text from an earlier run.
-            ToolStripMenuItem配置文件1.Visible = False
-            ToolStripMenuItem配置文件2.Visible = False
-            ToolStripMenuItem配置文件3.Visible = False
-            ToolStripMenuItem配置文件4.Visible = False
-            ToolStripMenuItem配置文件5.Visible = False
-            ToolStripMenuItem配置文件6.Visible = False
-            ToolStripMenuItem配置文件7.Visible = False
-            ToolStripMenuItem配置文件8.Visible = False
-            ToolStripMenuItem配置文件9.Visible = False
-            ToolStripMenuItem配置文件10.Visible = False
-            ' Only top-level folders whose names start with "ini.bak_" count as backups.
-            Dim bak = My.Computer.FileSystem.GetDirectories(AppPath & "\Bakup\", FileIO.SearchOption.SearchTopLevelOnly, "ini.bak_*")
-            ' Only the first ten backups are shown, because the Select has no branch past index 9.
-            ' Text keeps just the folder name and Tag keeps the full path.
-            For k1 = 0 To bak.Count - 1
-                Try
-                    Select Case k1
-                        Case 0
-                            ToolStripMenuItem配置文件1.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件1.Tag = bak(k1)
-                            ToolStripMenuItem配置文件1.Visible = True
-                        Case 1
-                            ToolStripMenuItem配置文件2.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件2.Tag = bak(k1)
-                            ToolStripMenuItem配置文件2.Visible = True
-                        Case 2
-                            ToolStripMenuItem配置文件3.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件3.Tag = bak(k1)
-                            ToolStripMenuItem配置文件3.Visible = True
-                        Case 3
-                            ToolStripMenuItem配置文件4.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件4.Tag = bak(k1)
-                            ToolStripMenuItem配置文件4.Visible = True
-                        Case 4
-                            ToolStripMenuItem配置文件5.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件5.Tag = bak(k1)
-                            ToolStripMenuItem配置文件5.Visible = True
-                        Case 5
-                            ToolStripMenuItem配置文件6.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件6.Tag = bak(k1)
-                            ToolStripMenuItem配置文件6.Visible = True
-                        Case 6
-                            ToolStripMenuItem配置文件7.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件7.Tag = bak(k1)
-                            ToolStripMenuItem配置文件7.Visible = True
-                        Case 7
-                            ToolStripMenuItem配置文件8.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件8.Tag = bak(k1)
-                            ToolStripMenuItem配置文件8.Visible = True
-                        Case 8
-                            ToolStripMenuItem配置文件9.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件9.Tag = bak(k1)
-                            ToolStripMenuItem配置文件9.Visible = True
-                        Case 9
-                            ToolStripMenuItem配置文件10.Text = bak(k1).Replace(AppPath & "\Bakup\", "")
-                            ToolStripMenuItem配置文件10.Tag = bak(k1)
-                            ToolStripMenuItem配置文件10.Visible = True
-                    End Select
-                Catch ex As Exception
-
-                End Try
-            Next
+            列出配置备份()
         Catch ex As Exception
 
         End Try

@@ -51,18 +51,21 @@ Partial Public Class FormMainMenu
     End Sub
 
     ''' <summary>
-    ''' Ends the other copies of this program that still run (same process name), not this one.
+    ''' Ends the other copies of this program that still run, not this one: a process whose main
+    ''' module, or under Mono (where every program is mono) a word of its command line, is this
+    ''' program's file.
     ''' </summary>
     Private Sub TSMenuItem_MM_Config_清除重复进程_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Config_清除重复进程.Click
         Dim current = Process.GetCurrentProcess()
-        For Each p In Process.GetProcessesByName(current.ProcessName)
-            If p.Id <> current.Id Then
-                Try
-                    p.Kill()
-                Catch ex As Exception
-                    ' A copy that has just ended, or one of another user, stays as it is.
-                End Try
-            End If
+        For Each p In Process.GetProcesses()
+            If p.Id = current.Id Then Continue For
+            Try
+                Dim cmdline = $"/proc/{p.Id}/cmdline"
+                Dim names = If(IO.File.Exists(cmdline), IO.File.ReadAllText(cmdline).Split(ChrW(0)), {p.MainModule.FileName})
+                If names.Any(Function(n) String.Equals(IO.Path.GetFileName(n), AppName, StringComparison.OrdinalIgnoreCase)) Then p.Kill()
+            Catch ex As Exception
+                ' A system process, a copy that has just ended, or one of another user, stays as it is.
+            End Try
         Next
     End Sub
 
@@ -71,7 +74,7 @@ Partial Public Class FormMainMenu
     End Sub
 
     Private Sub TSMenuItem_MM_Finacial_往来货款管理_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Finacial_往来货款管理.Click
-        FormBatchPay.Show()
+        FormPurchaseSupllierPay.Show()
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_保存最后位置_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_保存最后位置.Click
@@ -220,10 +223,11 @@ Partial Public Class FormMainMenu
         FormPreBarcodeLog.Show()
     End Sub
 
-    ''' <summary>The registration info opens the settings on their registration page.</summary>
+    ''' <summary>The registration info opens the registration page of the settings, alone.</summary>
     Private Sub Label_RegInfo_Click(sender As Object, e As EventArgs) Handles Label_RegInfo.Click
         Dim f As New FormConfigOld
-        f.TabControl1.SelectedTab = f.TabPageREG
+        f.TabControl1.TabPages.Clear()
+        f.TabControl1.TabPages.Add(f.TabPageREG)
         f.Show()
     End Sub
 
@@ -254,6 +258,158 @@ Partial Public Class FormMainMenu
     Private Sub Timer_close_Tick(sender As Object, e As EventArgs) Handles Timer_close.Tick, TimerAutoClose.Tick
         CType(sender, Timer).Stop()
         Close()
+    End Sub
+
+    ' ---------------------------------------------------------------- Orders
+
+    ''' <summary>The network orders (GetNewOrders) from the sources the settings name.</summary>
+    Private Sub 网络FTPToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 网络FTPToolStripMenuItem.Click, 剪贴板ToolStripMenuItem.Click, ToolStripButtonSync.Click
+        GetNewOrders()
+    End Sub
+
+    ' ---------------------------------------------------------------- Buy
+
+    ''' <summary>The purchase screen in the kind of document the item names (FormPurchase's kinds menu).</summary>
+    Private Sub TSMenuItem_MM_Buy_商品报废_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_商品报废.Click
+        Dim f As New FormPurchase
+        f.Show()
+        f.报损单ToolStripMenuItem.PerformClick()
+    End Sub
+
+    Private Sub 货运在途管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 货运在途管理ToolStripMenuItem.Click
+        Dim f As New FormPurchase
+        f.Show()
+        f.运输在途ToolStripMenuItem.PerformClick()
+    End Sub
+
+    ' ---------------------------------------------------------------- Language
+
+    ' The culture names of the language menu of the libraries (List多语言菜单); "zh" is Chinese.
+    Private Sub TSMenuItem_MM_Language_中文_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_中文.Click, ToolStripButton_langCHS.Click
+        MenuChangeLanguage(Me, "zh")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Language_Spainsh_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_Spainsh.Click, ToolStripButton_langES.Click
+        MenuChangeLanguage(Me, "es-ES")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Language_法语_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_法语.Click
+        MenuChangeLanguage(Me, "fr")
+    End Sub
+
+    Private Sub 意大利语ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 意大利语ToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "it")
+    End Sub
+
+    Private Sub 加泰罗尼亚语CatalàToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 加泰罗尼亚语CatalàToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "ca")
+    End Sub
+
+    Private Sub 德语DeutschToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 德语DeutschToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "de")
+    End Sub
+
+    Private Sub 葡萄牙语ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 葡萄牙语ToolStripMenuItem.Click
+        MenuChangeLanguage(Me, "pt")
+    End Sub
+
+    Private Sub TSMenuItem_MM_Language_退出_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_退出.Click
+        Close()
+    End Sub
+
+    ' ---------------------------------------------------------------- Help: the main screen
+
+    Private Sub TSMenuItem_MM_Help_主界面_快捷菜单_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单.Click
+        TSMenuItem_MM_Help_主界面_快捷菜单.Checked = Not TSMenuItem_MM_Help_主界面_快捷菜单.Checked
+        ToolStrip1.Visible = TSMenuItem_MM_Help_主界面_快捷菜单.Checked
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_背景_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_背景.Click
+        My.Settings.BG = Not My.Settings.BG
+        My.Settings.Save()
+        设定背景()
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_设置背景_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_设置背景.Click
+        If OpenFileDialogIMG.ShowDialog() <> DialogResult.OK Then Return
+        My.Settings.MainBG = OpenFileDialogIMG.FileName
+        My.Settings.BG = True
+        My.Settings.Save()
+        设定背景()
+    End Sub
+
+    ' The two tool strips follow MainToolStrip1Dock through their bindings.
+    Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_上_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_上.Click
+        My.Settings.MainToolStrip1Dock = DockStyle.Top
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_下_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_下.Click
+        My.Settings.MainToolStrip1Dock = DockStyle.Bottom
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_左_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_左.Click
+        My.Settings.MainToolStrip1Dock = DockStyle.Left
+    End Sub
+
+    Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_右_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_右.Click
+        My.Settings.MainToolStrip1Dock = DockStyle.Right
+    End Sub
+
+    ' ---------------------------------------------------------------- Help: add-on tools
+
+    Private Sub 修复时间格式博浩会自动修改注册表造成格式乱码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 修复时间格式博浩会自动修改注册表造成格式乱码ToolStripMenuItem.Click
+        DORVOLIO.ClassTools.修复时间格式()
+    End Sub
+
+    Private Sub ButtonTVQS_Click(sender As Object, e As EventArgs) Handles ButtonTVQS.Click
+        DORVOLIO.ClassTools.启动teamviewerQS(ToolStripProgressBar_UpdateNewV, ToolStripStatusLabel_UpdateInfo)
+    End Sub
+
+    ' ---------------------------------------------------------------- Help: the settings file (ClassIniCfgs)
+
+    ''' <summary>A backup slot (列出配置备份 keeps the backup's folder in its Tag) restores that backup.</summary>
+    Private Sub ToolStripMenuItem配置文件_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem配置文件1.Click, ToolStripMenuItem配置文件2.Click, ToolStripMenuItem配置文件3.Click, ToolStripMenuItem配置文件4.Click, ToolStripMenuItem配置文件5.Click, ToolStripMenuItem配置文件6.Click, ToolStripMenuItem配置文件7.Click, ToolStripMenuItem配置文件8.Click, ToolStripMenuItem配置文件9.Click, ToolStripMenuItem配置文件10.Click
+        ClassIniCfgs.replaceIni(CStr(CType(sender, ToolStripItem).Tag))
+    End Sub
+
+    Private Sub 重做今日备份ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 重做今日备份ToolStripMenuItem.Click
+        ClassIniCfgs.Autobakini(10, True)
+        列出配置备份()
+    End Sub
+
+    Private Sub 从2013升级配置文件ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 从2013升级配置文件ToolStripMenuItem1.Click
+        ClassIniCfgs.Fun从老版本2013升级配置文件()
+    End Sub
+
+    Private Sub 从老版本升级配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 从老版本升级配置文件ToolStripMenuItem.Click
+        ClassIniCfgs.Fun从老版本升级配置文件()
+    End Sub
+
+    Private Sub 打开备份文件夹ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打开备份文件夹ToolStripMenuItem.Click
+        ClassIniCfgs.OpenDirIni()
+    End Sub
+
+    Private Sub 当前配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 当前配置文件ToolStripMenuItem.Click
+        ClassIniCfgs.打开当前配置文件()
+    End Sub
+
+    Private Sub Net46版本配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Net46版本配置文件ToolStripMenuItem.Click
+        ClassIniCfgs.打开Net40版本配置文件()
+    End Sub
+
+    Private Sub Net20版本配置文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Net20版本配置文件ToolStripMenuItem.Click
+        ClassIniCfgs.打开Net20版本配置文件()
+    End Sub
+
+    ''' <summary>The settings folder of the older program (延迟加载事件 enables the item where it exists).</summary>
+    Private Sub 配置文件ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 配置文件ToolStripMenuItem1.Click
+        ClassIniCfgs.打开当前配置文件旧()
+    End Sub
+
+    ''' <summary>The log panel that init adds hidden to the form (ModuleMain.UcLog1).</summary>
+    Private Sub menu日志_Click(sender As Object, e As EventArgs) Handles menu日志.Click
+        UcLog1.Show()
+        UcLog1.BringToFront()
     End Sub
 
 End Class
