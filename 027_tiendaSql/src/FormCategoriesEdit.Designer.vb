@@ -25,7 +25,7 @@ Partial Class FormCategoriesEdit
     Private Sub InitializeComponent()
         Me.textBox_Search = New System.Windows.Forms.TextBox()
         Me.ButtonReload = New System.Windows.Forms.Button()
-        Me.dgv类别 = New System.Windows.Forms.DataGridView()
+        Me.dgv类别 = New tienda_Sql.新行DataGridView()
         Me.dgv父类 = New System.Windows.Forms.DataGridView()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonDelete = New System.Windows.Forms.Button()

@@ -215,7 +215,7 @@ Partial Class FormOrders
         Me.ToolStripButtonCHGPW = New System.Windows.Forms.ToolStripButton()
         Me.OrdersBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.Order_DetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Order_DetailsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Order_DetailsDataGridView = New tienda_Sql.新行DataGridView()
         Me.ProductID_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.UserCode_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Bultos2nd = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -42,7 +42,7 @@ Partial Class FormRopaColor
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ColorBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.ColorDataGridView = New System.Windows.Forms.DataGridView()
+        Me.ColorDataGridView = New tienda_Sql.新行DataGridView()
         Me.Color = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Color_Code = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColorVB = New System.Windows.Forms.DataGridViewTextBoxColumn()

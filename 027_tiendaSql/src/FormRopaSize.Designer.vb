@@ -24,7 +24,7 @@ Partial Class FormRopaSize
         Dim Label12 As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormRopaSize))
         Me.SizeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SizeDataGridView = New System.Windows.Forms.DataGridView()
+        Me.SizeDataGridView = New tienda_Sql.新行DataGridView()
         Me.Start_Size = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.End_Size = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColorBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
