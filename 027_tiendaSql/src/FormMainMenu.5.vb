@@ -49,9 +49,10 @@ Partial Public Class FormMainMenu
         init6定时器和商品同步()
     End Sub
 
-    Private Sub FormMainMenu_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FormMainMenu_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed, Me.Disposed
         ' Setting the tokens to Nothing ends every timer loop at its next turn, without an
-        ' exception from a cancelled delay.
+        ' exception from a cancelled delay. The program's exit after an unhandled exception
+        ' disposes the form without FormClosed, so Disposed ends them too.
         cts公用定时器 = Nothing
         cts自动更新商品v2 = Nothing
         ctsFontSizeGo = Nothing
