@@ -203,9 +203,10 @@ Partial Public Class FormOrders
         屏幕回显信息(msg, reset, "")
     End Sub
 
-    ''' <summary>A code typed in the code column is looked up and completes its line.</summary>
+    ''' <summary>A code typed in the code column is looked up and completes its line (a cell left
+    ''' with its value unchanged is not; Mono's grid never marks the current cell dirty).</summary>
     Private Sub Order_DetailsDataGridView_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Order_DetailsDataGridView.CellValidating
-        If _单据输入处理 Is Nothing OrElse Order_DetailsDataGridView.ReadOnly OrElse Not Order_DetailsDataGridView.IsCurrentCellDirty Then Exit Sub
+        If _单据输入处理 Is Nothing OrElse Order_DetailsDataGridView.ReadOnly OrElse Equals(e.FormattedValue, Order_DetailsDataGridView(e.ColumnIndex, e.RowIndex).FormattedValue) Then Exit Sub
         If Order_DetailsDataGridView.Columns(e.ColumnIndex).Name = "UserCode_Orders" Then _单据输入处理.验证号码UserCode(e)
     End Sub
 
