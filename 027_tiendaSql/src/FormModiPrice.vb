@@ -77,9 +77,7 @@ Public Class FormModiPrice
         Next
         LabelPC.Text = total5
         LabelPTotal.Text = FormatNumber_SaleDiamelBits(CType(totalager4, Decimal?))
-        ' With no purchase rows total5 is 0 and this Decimal division throws, so the sales labels
-        ' below are not refreshed and find shows the message.
-        Label8.Text = FormatNumber_SaleDiamelBits(CType(CType(totalager4, Decimal) / total5, Decimal?))
+        If total5 <> 0 Then Label8.Text = FormatNumber_SaleDiamelBits(CType(CType(totalager4, Decimal) / total5, Decimal?))
         Dim totalsalecantidad2 As Integer = 0
         Dim totalsaletotal2 As Decimal = 0
         For e As Integer = 0 To Me.D_OrdersHistoryDataGridView.RowCount - 1
@@ -94,9 +92,7 @@ Public Class FormModiPrice
         Next
         LabelOC.Text = totalsalecantidad2
         LabelOTotal.Text = FormatNumber_SaleDiamelBits(CType(totalsaletotal2, Decimal?))
-        ' The same applies when nothing was sold: a zero quantity throws here, after LabelOC and
-        ' LabelOTotal are already set.
-        Label9.Text = FormatNumber_SaleDiamelBits(CType(totalsaletotal2 / totalsalecantidad2, Decimal?))
+        If totalsalecantidad2 <> 0 Then Label9.Text = FormatNumber_SaleDiamelBits(CType(totalsaletotal2 / totalsalecantidad2, Decimal?))
         Try
             ' Expected stock is units purchased minus units sold, e.g. 120 - 85 = 35.
             ' Label20_Click offers to write this value into UnitsInStock.
