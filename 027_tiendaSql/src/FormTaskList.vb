@@ -12,6 +12,8 @@ Public Class FormTaskList
     Private 页码 As Integer
     Private 总页码 As Integer
     Private 分页数量 As Integer = 30
+    ' The clear that the menu's 清除打印列表 names.
+    Friend WithEvents Menu清除 As New ToolStripMenuItem("清除")
     ''' <summary>
     ''' Passing Nothing falls back to the session's connection.
     ''' </summary>
@@ -22,6 +24,7 @@ Public Class FormTaskList
 
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         fsql = If(_fsql, _state.fsql)
+        MenuStrip1.Items.Add(Menu清除)
 
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
 
@@ -76,6 +79,11 @@ Public Class FormTaskList
     End Sub
 
     Private Sub Menu刷新_Click(sender As Object, e As EventArgs) Handles Menu刷新.Click
+        显示表(Of TaskList)()
+    End Sub
+
+    Private Sub Menu清除_Click(sender As Object, e As EventArgs) Handles Menu清除.Click
+        fsql.Delete(Of TaskList)().Where("1=1").ExecuteAffrows()
         显示表(Of TaskList)()
     End Sub
 End Class

@@ -22,10 +22,13 @@ namespace DORVOLIO.EnumsRes
     }
 
     /// <summary>
-    /// Print queue of a task (TaskList.Format, stored as int).
+    /// Print queue of a task (TaskList.Format, stored as int): the A4 format 打印A4Async stores
+    /// (1 = invoice, 2 = address label).
     /// </summary>
     public enum PrintingQueue
     {
         无,
+        打印发票,
+        打印地址标签,
     }
 }
