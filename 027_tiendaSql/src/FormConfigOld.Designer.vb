@@ -1391,6 +1391,7 @@ Partial Class FormConfigOld
         Me.TextBoxPrnOneLineWordsN.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.TextBoxPrnOneLineWordsN.Name = "TextBoxPrnOneLineWordsN"
         Me.TextBoxPrnOneLineWordsN.Value = New Decimal(New Integer() {42, 0, 0, 0})
+        Me.TextBoxPrnOneLineWordsN.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "PrnOneLineWords", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'Label53
         '
