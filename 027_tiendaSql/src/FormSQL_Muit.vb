@@ -29,44 +29,22 @@ Public Class FormSQL_Muit
 
         Dim Pot As String = "1433"
         If My.Settings.RemotePort > 0 Then Pot = My.Settings.RemotePort
-        Dim banse As String = ";Initial Catalog=jalvitia;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
+        Dim banse As String = ""
         If ip.IndexOf(",") > 0 Then
             banse = ip.Substring(ip.IndexOf(",") + 1, ip.Length - ip.IndexOf(",") - 1)
             If banse.IndexOf(",") > 0 Then
                 Pot = banse.Substring(banse.IndexOf(",") + 1, banse.Length - banse.IndexOf(",") - 1)
                 banse = banse.Substring(0, banse.IndexOf(","))
             End If
-            banse = ";Initial Catalog=" & banse & ";Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
             ip = ip.Substring(0, ip.IndexOf(","))
         End If
-        If DDNS Then
-            Try
-                My.Computer.FileSystem.DeleteFile("ip1.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-            Catch ex As Exception
-
-            End Try
-            Dim path = "http://dvr.example/sql/?user=" & ip
-            If TextBoxRemoteCon1.Text.IndexOf(",") > 0 Then
-                Pot = TextBoxRemoteCon1.Text.Substring(TextBoxRemoteCon1.Text.IndexOf(",") + 1, TextBoxRemoteCon1.Text.Length - TextBoxRemoteCon1.Text.IndexOf(",") - 1)
-                path = "http://dvr.example/sql/?user=" & TextBoxRemoteCon1.Text.Substring(0, TextBoxRemoteCon1.Text.IndexOf(","))
-            End If
-            My.Computer.Network.DownloadFile(path, "ip1.txt")
-            Dim str As String = My.Computer.FileSystem.ReadAllText("ip1.txt")
-            If str.IndexOf(":") > 0 Then
-                str = str.Substring(0, str.IndexOf(":"))
-            End If
-            Dim csb As New SqlConnectionStringBuilder(banse.Substring(1))
-            csb.DataSource = str.Trim() & "\sqlexpress," & Pot
-            cnn.ConnectionString = csb.ConnectionString
-        Else
-
-            cnn.ConnectionString = "Data Source=" & ip & "\sqlexpress," & Pot & banse
-
-        End If
-
+        ' Built as the program's other connection strings are (server[\sqlexpress],port, the sa
+        ' password of the settings; a DDNS name is looked up first).
         Try
+            cnn.ConnectionString = Exp_sql_ConnectionString(DDNS, ip, banse, Val(Pot), True)
             cnn.Open()
             TextBoxMsg.Text = Now & " " & ip & "　成功连接"
+            ButtonSave.Enabled = True
             If save Then
                 My.Settings.ConnectionString = cnn.ConnectionString
                 My.Settings.SqlServer_Tpye = 0
@@ -77,7 +55,7 @@ Public Class FormSQL_Muit
         Catch ex As Exception
             TextBoxMsg.Text = Now & ex.Message & " 使用备用连接"
 
-            cnn.ConnectionString = "Data Source=" & ip & "\sqlexpress," & banse
+            cnn.ConnectionString = New SqlConnectionStringBuilder(cnn.ConnectionString) With {.DataSource = ip & "\sqlexpress"}.ConnectionString
             Try
                 cnn.Open()
                 TextBoxMsg.Text = Now & " " & ip & "　成功连接"
