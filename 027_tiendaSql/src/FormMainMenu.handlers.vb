@@ -114,7 +114,7 @@ Partial Public Class FormMainMenu
     End Sub
 
     Private Sub TSMenuItem_MM_Inquiry_按销售员查询_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_按销售员查询.Click
-        FormEmpOrderAnalytics.Show()
+        FormOrdersLstSelectByEmployee.Show()
     End Sub
 
     Private Sub TSMenuItem_MM_Inquiry_月报表带客户税号_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_月报表带客户税号.Click
