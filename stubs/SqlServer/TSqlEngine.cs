@@ -157,6 +157,7 @@ public sealed partial class TSqlEngine
                     Exec(old.Count > 1 ? $"ALTER TABLE \"{old[^2]}\" RENAME COLUMN \"{old[^1]}\" TO \"{names[1]}\"" : $"ALTER TABLE \"{old[0]}\" RENAME TO \"{names[1]}\"", results, 0);
                     return;
                 }
+                if (SpaceProcedure(st, w1, results)) return;
                 throw new SqlError(2812, $"Could not find stored procedure '{Sig(st, 1).Value}'.");
             case "TRUNCATE": Exec(Rewrite(Concat(new[] { new Tok(K.Word, "DELETE"), new Tok(K.WS, " "), new Tok(K.Word, "FROM") }, st.Skip(3))), results, 0xC4); return;
             case "CREATE":
@@ -184,7 +185,7 @@ public sealed partial class TSqlEngine
                 }
                 Exec(Rewrite(st), results, 0xC1);
                 return;
-            case "INSERT": Exec(Rewrite(st), results, 0xC3); return;
+            case "INSERT": if (!InsertExec(st, results)) Exec(Rewrite(st), results, 0xC3); return;
             case "UPDATE":
                 int fromAt = IndexOfTopWord(st, "FROM", 1), whereAt = IndexOfTopWord(st, "WHERE", 1);
                 if (fromAt > 0 && (whereAt < 0 || whereAt > fromAt))
