@@ -679,6 +679,7 @@ Partial Class FormModiPrice
         Me.D_PurchaseHistoryDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.D_PurchaseHistoryDataGridView.Name = "D_PurchaseHistoryDataGridView"
         Me.D_PurchaseHistoryDataGridView.ReadOnly = True
+        Me.D_PurchaseHistoryDataGridView.AllowUserToAddRows = False
         DataGridViewCellStyle53.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle53.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle53.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
@@ -858,6 +859,7 @@ Partial Class FormModiPrice
         Me.D_OrdersHistoryDataGridView.Location = New System.Drawing.Point(0, 0)
         Me.D_OrdersHistoryDataGridView.Name = "D_OrdersHistoryDataGridView"
         Me.D_OrdersHistoryDataGridView.ReadOnly = True
+        Me.D_OrdersHistoryDataGridView.AllowUserToAddRows = False
         DataGridViewCellStyle61.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle61.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle61.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
