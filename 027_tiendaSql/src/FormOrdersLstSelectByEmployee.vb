@@ -19,8 +19,10 @@ Public Class FormOrdersLstSelectByEmployee
     End Sub
 
     Private Sub ButtonFind_Click(sender As Object, e As EventArgs) Handles ButtonFind.Click
+        ' Whole days: the pickers hold the time they were opened at, the orders their day.
+        Dim lst = UcTwoDates1.GetDates
         查询("SELECT OrderID, OrderDate, CustomerID, Status, SubTotal, Cash, VISA, PayOthers FROM Orders WHERE EmployeeID = @e AND OrderDate BETWEEN @d1 AND @d2 ORDER BY OrderDate",
-            "@e", ComboBoxEmployee.SelectedValue, "@d1", UcTwoDates1.DateTimePickerMonthF.Value, "@d2", UcTwoDates1.DateTimePickerMonthF_end.Value)
+            "@e", ComboBoxEmployee.SelectedValue, "@d1", lst(0), "@d2", lst(1))
     End Sub
 End Class
 End Namespace

@@ -17,7 +17,7 @@ Public Class FormReportMounthIvaDetalles
         查询("SELECT YEAR(o.OrderDate) AS Año, MONTH(o.OrderDate) AS Mes, c.CustomerID, c.CompanyName, c.TaxNumber, COUNT(*) AS Facturas, SUM(o.PriceBase) AS Base, SUM(o.TaxC) AS IVA, SUM(o.SubTotal) AS Total " &
             "FROM Orders o INNER JOIN Customers c ON c.CustomerID = o.CustomerID WHERE o.FacturaID > 0 AND o.OrderDate BETWEEN @d1 AND @d2 " &
             "GROUP BY YEAR(o.OrderDate), MONTH(o.OrderDate), c.CustomerID, c.CompanyName, c.TaxNumber ORDER BY 1, 2, 3",
-            "@d1", lst(0).FirstSecond, "@d2", lst(1).LastSecond)
+            "@d1", lst(0), "@d2", lst(1))
     End Sub
 
     Public Sub report(cid As Integer)
