@@ -185,6 +185,7 @@ public sealed partial class TSqlEngine
                 t.Insert(from, new Tok(K.WS, " "));
             }
         }
+        for (int i = 0; i < t.Count; i++) if (t[i].Kind == K.Str) t[i] = DateLiteral(t, i);
         for (int i = 0; i < t.Count; i++)
         {
             var x = t[i];
