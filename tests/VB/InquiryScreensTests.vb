@@ -4,13 +4,16 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027's Inquiry screens ([S]) opened as their menu items open them, on three paid sales of today
-' (the program's own format: the lines' TaxC/PriceBase per unit), in the SQL Server stand-in:
+' (the program's own format: OrderDate the day, RequiredDate its time, the lines' TaxC/PriceBase per unit), in the SQL Server stand-in:
 ' 101 = 2 Manzana @2.50 (21%) + 1 Pan @1.20 (10%), cash, invoice 1 of customer 1; 102 = 3 Pan, card;
 ' 103 = 1 Manzana, cash. Manzana was never bought.
 Public Class InquiryScreensTests
     Implements IClassFixture(Of SqlServerStandIn)
 
+    Private ReadOnly _port As Integer
+
     Public Sub New(server As SqlServerStandIn)
+        _port = server.Port
         Dim cs = server.ConnectionString("inquiry027")
         ModuleMain.ConPublic = New SqlClient.SqlConnection(cs)
         MsSQL.ConnectionString = cs
@@ -21,12 +24,13 @@ Public Class InquiryScreensTests
                 Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
             End Using
             Dim d = Today.ToString("yyyy-MM-dd")
-            For Each stmt In {"INSERT INTO Customers (CompanyName, TaxNumber) VALUES (N'Cliente Uno', N'B12345678')",
-                              "INSERT INTO Products (BarCode, UserCode, ProductName, Tax, UnitPrice, UnitsInStock, PricePurchase) VALUES (N'8400000000011', N'P001', N'Manzana', 21, 2.5, 97, 1)",
-                              "INSERT INTO Products (BarCode, UserCode, ProductName, Tax, UnitPrice, UnitsInStock, PricePurchase) VALUES (N'8400000000028', N'P002', N'Pan', 10, 1.2, 96, 0.5)",
-                              $"INSERT INTO Orders (EmployeeID, OrderDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d}T10:00:00', N'已结账', 1, 1, 6.2, 6.2, 6.2, 0, 0.9587, 5.2413)",
-                              $"INSERT INTO Orders (EmployeeID, OrderDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d}T11:00:00', N'已结账', 0, 0, 3.6, 3.6, 0, 3.6, 0.3273, 3.2727)",
-                              $"INSERT INTO Orders (EmployeeID, OrderDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d}T12:00:00', N'已结账', 0, 0, 2.5, 2.5, 2.5, 0, 0.4339, 2.0661)",
+            For Each stmt In {"INSERT INTO Categories (CategoryName) VALUES (N'Fruta')",
+                              "INSERT INTO Customers (CompanyName, TaxNumber) VALUES (N'Cliente Uno', N'B12345678')",
+                              "INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, Tax, UnitPrice, UnitsInStock, PricePurchase) VALUES (1, N'8400000000011', N'P001', N'Manzana', 21, 2.5, 97, 1)",
+                              "INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, Tax, UnitPrice, UnitsInStock, PricePurchase) VALUES (1, N'8400000000028', N'P002', N'Pan', 10, 1.2, 96, 0.5)",
+                              $"INSERT INTO Orders (EmployeeID, OrderDate, RequiredDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d} 00:00:00.000', '{d} 10:00:00.000', N'已结账', 1, 1, 6.2, 6.2, 6.2, 0, 0.9587, 5.2413)",
+                              $"INSERT INTO Orders (EmployeeID, OrderDate, RequiredDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d} 00:00:00.000', '{d} 11:00:00.000', N'已结账', 0, 0, 3.6, 3.6, 0, 3.6, 0.3273, 3.2727)",
+                              $"INSERT INTO Orders (EmployeeID, OrderDate, RequiredDate, Status, FacturaID, CustomerID, SubTotal, Receivd, Cash, VISA, TaxC, PriceBase) VALUES (1, '{d} 00:00:00.000', '{d} 12:00:00.000', N'已结账', 0, 0, 2.5, 2.5, 2.5, 0, 0.4339, 2.0661)",
                               "INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, TaxC, PriceBase, Quantity, Discount) VALUES (1, 1, N'P001', N'Manzana', 21, 1, 2.5, 0.4339, 2.0661, 2, 0)",
                               "INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, TaxC, PriceBase, Quantity, Discount) VALUES (1, 2, N'P002', N'Pan', 10, 0.5, 1.2, 0.1091, 1.0909, 1, 0)",
                               "INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, TaxC, PriceBase, Quantity, Discount) VALUES (2, 2, N'P002', N'Pan', 10, 0.5, 1.2, 0.1091, 1.0909, 3, 0)",
@@ -85,5 +89,146 @@ Public Class InquiryScreensTests
         Finally
             f?.Close()
         End Try
+    End Sub
+    <Fact>
+    Public Sub The_daily_report_gives_todays_sales_by_payment_and_its_tickets()
+        Dim f = Global.My.MyProject.Forms.FormPDAReport
+        f.Show()
+        Try
+            Dim 合计 = CType(f.DataGridView1.Rows(0).DataBoundItem, DataRowView)
+            Assert.Equal(12.3D, CDec(合计("SubTotal")))
+            Assert.Equal(8.7D, CDec(合计("Cash")))
+            Assert.Equal(3.6D, CDec(合计("VISA")))
+            Assert.Equal(3, f.DataGridViewMounth.Rows.Count)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_advanced_report_with_all_sales_sums_every_ticket_by_category()
+        tienda_Sql.App.ShowForm(GetType(FormReportAdvance))
+        Dim f = 已打开(Of FormReportAdvance)()
+        Try
+            ' Invoices only at first (101); 全部 takes the tickets too. The box lies on the form.
+            Assert.Equal(6.2D, CDec(f.Sales_by_CategoryDataGridView.Rows(0).Cells("GTotal").Value))
+            Assert.True(f.CheckBoxAll.Visible AndAlso f.ClientRectangle.Contains(f.RectangleToClient(f.CheckBoxAll.RectangleToScreen(f.CheckBoxAll.ClientRectangle))))
+            f.CheckBoxAll.Checked = True
+            f.类别排行ToolStripMenuItem.PerformClick()
+            Assert.Equal(12.3D, CDec(CType(f.Sales_by_CategoryDataGridView.Rows(0).DataBoundItem, DataRowView)("ProductSales")))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_monthly_tax_report_lists_each_customers_invoices_with_his_tax_number()
+        Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Inquiry_月报表带客户税号.PerformClick()
+        Dim f = 已打开(Of FormReportMounthIvaDetalles)()
+        Try
+            f.ButtonFind.PerformClick()
+            Dim r = CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("B12345678", r("TaxNumber"))
+            Assert.Equal(5.2413D, CDec(r("Base")))
+            Assert.Equal(0.9587D, CDec(r("IVA")))
+            Assert.Equal(6.2D, CDec(r("Total")))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_query_by_salesperson_lists_his_documents()
+        Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Inquiry_按销售员查询.PerformClick()
+        Dim f = 已打开(Of FormOrdersLstSelectByEmployee)()
+        Try
+            f.ComboBoxEmployee.SelectedValue = 1
+            f.ButtonFind.PerformClick()
+            Assert.Equal({1, 2, 3}, CType(f.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("OrderID"))).OrderBy(Function(i) i).ToArray())
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Clearing_the_print_list_empties_the_queue_an_A4_task_stood_in()
+        Dim fsql = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)().fsql
+        ' The table the program's database upgrade makes.
+        fsql.CodeFirst.SyncStructure(Of DORVOLIO.Models.Entity.TaskList)()
+        fsql.Insert(Of DORVOLIO.Models.Entity.TaskList)().AppendData(New DORVOLIO.Models.Entity.TaskList With {.Task = "print=1", .Format = DORVOLIO.EnumsRes.PrintingQueue.打印发票}).ExecuteAffrows()
+        ' As 清除打印列表 opens it, on the session's store (the menu's _state is set by its Load).
+        Call New FormTaskList(fsql).Show()
+        Dim f = 已打开(Of FormTaskList)()
+        Try
+            f.Refresh()
+            Assert.Equal(1, f.dgv客户列表.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            f.Menu清除.PerformClick()
+            Assert.Equal(0L, fsql.Select(Of DORVOLIO.Models.Entity.TaskList)().Count())
+            Assert.Equal(0, f.dgv客户列表.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_connection_that_tests_well_can_be_applied()
+        Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Config_多点数据连接.PerformClick()
+        Dim f = 已打开(Of FormSQL_Muit)()
+        Try
+            f.RadioButton1.Checked = True
+            f.TextBoxRemoteCon1.Text = "127.0.0.1,inquiry027," & _port
+            f.ButtonTest.PerformClick()
+            Assert.Contains("成功连接", f.TextBoxMsg.Text)
+            Assert.True(f.ButtonSave.Enabled)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_data_screen_lists_the_size_of_each_table()
+        Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Help_数据管理入口.PerformClick()
+        Dim f = 已打开(Of FormSpaceInfo)()
+        Try
+            Dim orders = f.Tb_SpaceInfoTableDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView)).Single(Function(r) Convert.ToString(r("name")) = "Orders")
+            Assert.Equal("3", Convert.ToString(orders("rows")).Trim())
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_user_made_on_the_users_screen_logs_in_with_his_fewer_rights()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.TSMenuItem_MM_Config_身份管理.PerformClick()
+        Dim f = 已打开(Of FormUsers)()
+        Try
+            f.ButtonAdd.PerformClick()
+            Dim 新 = f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1)
+            新.Cells("UserID").Value = "cajero"
+            新.Cells("UserPW").Value = "123"
+            新.Cells("OrderList").Value = True
+            f.ButtonSave.PerformClick()
+        Finally
+            f.Close()
+        End Try
+        Assert.True(FormLogin.登录("cajero", "123"))
+        menu.Rights()
+        Assert.False(menu.TSMenuItem_MM_Config.Enabled)
+        Assert.True(menu.TSMenuItem_MM_Orders_OrderList.Enabled)
+        Assert.False(menu.TSMenuItem_MM_Inquiry_月报表.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub The_settings_line_width_box_shows_and_keeps_PrnOneLineWords()
+        Using f As New FormConfigOld
+            f.Show()
+            f.TabControl1.SelectedTab = f.TabPagePrint
+            Assert.Equal(CDec(Global.My.MySettings.Default.PrnOneLineWords), f.TextBoxPrnOneLineWordsN.Value)
+            Dim was = Global.My.MySettings.Default.PrnOneLineWords
+            f.TextBoxPrnOneLineWordsN.Value = 44
+            Assert.Equal("44", Global.My.MySettings.Default.PrnOneLineWords)
+            Global.My.MySettings.Default.PrnOneLineWords = was
+        End Using
     End Sub
 End Class
