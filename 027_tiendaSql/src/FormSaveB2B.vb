@@ -32,7 +32,7 @@ Public Class FormSaveB2B
         Me.TextBoxToken.DataBindings.Add("Text", _公共.appSetting.FTPs(1), "Token", False, DataSourceUpdateMode.OnPropertyChanged)
         ' A stored token longer than 200 characters is discarded, so the Token box starts empty
         ' and a new one must be fetched with the test link.
-        If _公共.appSetting.FTPs(1).Token.Length > 200 Then _公共.appSetting.FTPs(1).Token = ""
+        If Len(_公共.appSetting.FTPs(1).Token) > 200 Then _公共.appSetting.FTPs(1).Token = ""
 
 
     End Sub

@@ -31,7 +31,7 @@ namespace DORVOLIO.Services
             try
             {
                 if (!重置 && File.Exists(file))
-                    JsonConvert.PopulateObject(File.ReadAllText(file), 公共.appSetting);
+                    JsonConvert.PopulateObject(File.ReadAllText(file), 公共.appSetting, new JsonSerializerSettings { ObjectCreationHandling = ObjectCreationHandling.Replace });
                 公共.appSetting.SettingFile = file;
                 if (重置 || !File.Exists(file))
                     公共.appSetting.SaveAI("初始化设置项");

@@ -27,7 +27,7 @@ namespace DORVOLIO.Models.Entity
         [JsonProperty] public string AfterCheckoutExportPath { get; set; }
         [JsonProperty] public bool AfterCheckoutExportAuto { get; set; }
         [JsonProperty, JsonMap] public List<string> InterfacePath { get; set; } = new List<string> { "" };
-        [JsonProperty, JsonMap] public List<FtpSetting> FTPs { get; set; } = new List<FtpSetting> { new FtpSetting() };
+        [JsonProperty, JsonMap] public List<FtpSetting> FTPs { get; set; } = new List<FtpSetting> { new FtpSetting(), new FtpSetting() };
         /// <summary>The price label printer's sizes (FormBarcodeExpressPro): title, second price, price, barcode height (0: none).</summary>
         [JsonProperty, JsonMap] public Dictionary<string, int> BarcodeExCfg { get; set; } = BarcodeExCfgDefault;
         /// <summary>The price label printer's texts: before and after each price, before the title, the second price and the price.</summary>
