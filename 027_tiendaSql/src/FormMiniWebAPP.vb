@@ -77,8 +77,7 @@ Public Class FormMiniWebAPP
     End Sub
     Public Sub 编辑()
         If dataService.objOneItem2 Is Nothing Then Return
-        Dim frm = New FormMiniOrderEdit(dataService.objOneItem2)
-        frm.Show()
+        ' The order's customer screen (FormMiniOrderEdit) is not in the build yet (README).
     End Sub
     Private Sub 导出()
         Try

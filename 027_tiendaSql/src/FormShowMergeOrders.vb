@@ -12,7 +12,7 @@ Public Class FormShowMergeOrders
 
     Protected _restService As DORVOLIO.API.AppResService = App.serviceProvider.GetRequiredService(Of DORVOLIO.API.AppResService)
     Protected _公共 As GlobalValue = App.serviceProvider.GetRequiredService(Of GlobalValue)
-    Protected _logger As ILogger(Of FormMiniOrderEdit) = App.serviceProvider.GetRequiredService(Of ILogger(Of FormMiniOrderEdit))
+    Protected _logger As ILogger(Of FormShowMergeOrders) = App.serviceProvider.GetRequiredService(Of ILogger(Of FormShowMergeOrders))
     Protected _state As SessionState = App.serviceProvider.GetRequiredService(Of SessionState)
 
     Public Sub New(dataService As MiniProgramOrderDataService)
@@ -72,7 +72,7 @@ Public Class FormShowMergeOrders
         ' Only an order whose Status is "发送成功" goes to WMS; any other gets a warning and nothing
         ' is sent.
         If Not item.Status.Equals("发送成功") Then
-            ToastWarning(Me, "不符合转WMS条件.")
+            Me.ToastWarning("不符合转WMS条件.")
             Exit Sub
         End If
         Dim r = Await dataService.单据转WMS(item, "WMS")

@@ -61,7 +61,15 @@ Namespace tienda_Sql
                 End If
                 ' Any exception is swallowed, such as a misspelled dataMember or the same property
                 ' bound twice, and the control is left without this binding.
-                ctrl.DataBindings.Add(propertyName.ToString, dataSource, dataMember, formattingEnabled, updateMode)
+                Dim b = ctrl.DataBindings.Add(propertyName.ToString, dataSource, dataMember, formattingEnabled, updateMode)
+                ' Mono's bindings do not follow INotifyPropertyChanged (the data services raise it
+                ' through Fody): the control reads the member again when it changes.
+                Dim npc = TryCast(dataSource, System.ComponentModel.INotifyPropertyChanged)
+                If npc IsNot Nothing Then
+                    Dim h As System.ComponentModel.PropertyChangedEventHandler = Sub(s, e) If e.PropertyName = dataMember Then b.ReadValue()
+                    AddHandler npc.PropertyChanged, h
+                    AddHandler ctrl.Disposed, Sub() RemoveHandler npc.PropertyChanged, h
+                End If
             Catch ex As Exception
 
             End Try

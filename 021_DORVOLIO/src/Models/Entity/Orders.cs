@@ -96,7 +96,8 @@ namespace DORVOLIO.Models.Entity
         public decimal? PriceIncTax { get; set; }
         [JsonProperty]
         public decimal? AttachTax { get; set; }
-        [JsonProperty]
+        /// <summary>What is still to pay (SubTotal less Receivd): the lists compute it; the table has no such column.</summary>
+        [JsonProperty, Column(IsIgnore = true)]
         public decimal? NeedPay { get; set; }
         [JsonProperty]
         public int? FacturaID2 { get; set; }
