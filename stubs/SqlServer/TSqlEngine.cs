@@ -216,10 +216,13 @@ public sealed partial class TSqlEngine
         if (reader.FieldCount > 0)
         {
             r.Columns = new List<Column>(); r.Rows = new List<object[]>();
+            System.Data.DataTable schema = null;
             for (int i = 0; i < reader.FieldCount; i++)
             {
                 string decl = null;
                 try { decl = reader.GetDataTypeName(i); } catch (Exception) { }
+                // A table's real column is named as the storage class (REAL): its base table tells it from an expression.
+                try { if (decl == "REAL" && (schema ??= reader.GetSchemaTable()).Rows[i]["BaseTableName"] is string t && t != "") decl = "real"; } catch (Exception) { }
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
                 string name = reader.GetName(i);
                 if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name

@@ -258,7 +258,7 @@ public sealed class TdsSession
     }
 
     // ---------- result sets ----------
-    enum Kind { TinyInt, SmallInt, Int, BigInt, Bit, Float, Decimal, Money, DateTime, Guid, Text, Binary }
+    enum Kind { TinyInt, SmallInt, Int, BigInt, Bit, Float, Real, Decimal, Money, DateTime, Guid, Text, Binary }
 
     void WriteResultSet(StatementResult r)
     {
@@ -277,6 +277,7 @@ public sealed class TdsSession
                 case Kind.BigInt: B(0x26); B(8); break;
                 case Kind.Bit: B(0x68); B(1); break;
                 case Kind.Float: B(0x6D); B(8); break;
+                case Kind.Real: B(0x6D); B(4); break; // real is a 4-byte float, read as Single
                 case Kind.Decimal: B(0x6A); B(17); B(38); B(scales[c]); break;
                 case Kind.Money: B(0x6E); B(8); break;
                 case Kind.DateTime: B(0x6F); B(8); break;
@@ -306,7 +307,8 @@ public sealed class TdsSession
             case "int": case "integer": return (Kind.Int, 0);
             case "bigint": return (Kind.BigInt, 0);
             case "bit": return (Kind.Bit, 0);
-            case "float": case "real": case "double": return (Kind.Float, 0);
+            case "float": case "double": return (Kind.Float, 0);
+            case "real": return (Kind.Real, 0);
             case "decimal": case "numeric": return (Kind.Decimal, ScaleOf(rows, c));
             case "money": case "smallmoney": return (Kind.Money, 0);
             case "datetime": case "smalldatetime": case "datetime2": case "date": return (Kind.DateTime, 0);
@@ -365,6 +367,7 @@ public sealed class TdsSession
                     else { bool x = v is string s ? s.Equals("true", StringComparison.OrdinalIgnoreCase) || s == "1" : Convert.ToDouble(v, inv) != 0; B(1); B(x ? 1 : 0); }
                     return;
                 case Kind.Float: if (isNull) B(0); else { var x = Convert.ToDouble(v, inv); B(8); I64(BitConverter.DoubleToInt64Bits(x)); } return;
+                case Kind.Real: if (isNull) B(0); else { var x = Convert.ToSingle(v, inv); B(4); I32(BitConverter.SingleToInt32Bits(x)); } return;
                 case Kind.Money:
                     if (ToDecimal(v) is decimal m) { long x = (long)Math.Round(m * 10000m); B(8); I32((int)(x >> 32)); I32((int)x); } else B(0);
                     return;
