@@ -42,7 +42,8 @@ Partial Public Class FormSyncApp
         End Try
         ' FailIfMissing=false makes SQLite create the file if it is missing. The connection is
         ' opened only when the file was created above.
-        Using conn As SQLiteConnection = New SQLiteConnection("Data Source=" & ftpPath & "\dsorder2013.db3;Pooling=true;FailIfMissing=false")
+        ' The native SQLite takes the path as it is, so its separators are this system's.
+        Using conn As SQLiteConnection = New SQLiteConnection("Data Source=" & (ftpPath & "\dsorder2013.db3").Replace("\"c, IO.Path.DirectorySeparatorChar) & ";Pooling=true;FailIfMissing=false")
             Using cmd As SQLiteCommand = conn.CreateCommand
                 If boolSQLiteOK = True Then
                     Try
