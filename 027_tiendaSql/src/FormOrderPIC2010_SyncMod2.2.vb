@@ -385,13 +385,91 @@ Partial Public Class FormOrderPIC2010_SyncMod2
 
     End Sub
 
+    ''' <summary>
+    ''' The chosen site's products into the list; unless 只查看不下载数据, each goes into the local
+    ''' Products by UserCode (updated, or added). Stock stays each shop's own; category and supplier
+    ''' go by ID, as the forced syncs make them the same as the site's.
+    ''' </summary>
     Private Sub 下载商品列表ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 下载商品列表ToolStripMenuItem.Click
-
+        Try
+            If Not 连接选定点() Then Exit Sub
+            watch.Restart()
+            Dim remote As New DataTable
+            Using da As New SqlClient.SqlDataAdapter("SELECT Products.UserCode, Products.BarCode, Products.ProductName, Products.ProductName2, Products.ProductName3, Products.PricePurchase, Products.UnitPrice, Products.UnitPrice2, Products.UnitPrice3, Products.UnitPrice4, Products.Picture, Products.Discount, Products.Remark, Products.Tax, Products.UnitsInStock, Products.CategoryID, Products.SupplierID, Products.QuantityPerUnit, Products.QuantityPerUnit2nd, Products.MarketingNO, Categories.CategoryName AS ProductName5, Suppliers.CompanyName FROM Products LEFT OUTER JOIN Categories ON Products.CategoryID = Categories.CategoryID LEFT OUTER JOIN Suppliers ON Products.SupplierID = Suppliers.SupplierID ORDER BY Products.UserCode", con.ConnectionString)
+                da.Fill(remote)
+            End Using
+            ProductsBindingSource.DataMember = ""
+            ProductsBindingSource.DataSource = remote
+            productcount = 0
+            If Not CheckBoxOnlyView.Checked Then
+                Dim cols As String() = {"BarCode", "ProductName", "ProductName2", "ProductName3", "PricePurchase", "UnitPrice", "UnitPrice2", "UnitPrice3", "UnitPrice4", "Picture", "Discount", "Remark", "Tax", "CategoryID", "SupplierID", "QuantityPerUnit", "QuantityPerUnit2nd", "MarketingNO"}
+                Using local As New SqlClient.SqlConnection(Global.DORVOLIO.vb.MsSQL.ConnectionString)
+                    local.Open()
+                    For Each row As DataRow In remote.Rows
+                        Using cmd As New SqlClient.SqlCommand("UPDATE Products SET " & String.Join(", ", cols.Select(Function(c) "[" & c & "] = @" & c)) & " WHERE UserCode = @UserCode", local)
+                            cmd.Parameters.AddWithValue("@UserCode", row("UserCode"))
+                            For Each c As String In cols
+                                cmd.Parameters.AddWithValue("@" & c, row(c))
+                            Next
+                            If cmd.ExecuteNonQuery() = 0 Then
+                                cmd.CommandText = "INSERT INTO Products (UserCode, " & String.Join(", ", cols.Select(Function(c) "[" & c & "]")) & ") VALUES (@UserCode, " & String.Join(", ", cols.Select(Function(c) "@" & c)) & ")"
+                                cmd.ExecuteNonQuery()
+                            End If
+                        End Using
+                        productcount += 1
+                    Next
+                End Using
+            End If
+            info = (Now.ToString.Replace(Now.Date & " ", "") & "下载商品列表" & "[" & LabelRemoteIP.Text & "] " & remote.Rows.Count & "/" & productcount & " 耗时" & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds)
+            ListBoxLog.Items.Insert(0, info)
+            config_log(info, True)
+            _log.sale(0, "下载商品列表完成", 2)
+        Catch ex As Exception
+            MsgBox("下载商品列表 error" & ex.Message)
+            _log.sale(0, "下载商品列表ERR: " & ex.Message, 2.5)
+        End Try
     End Sub
 
     Private Sub 连接ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 连接ToolStripMenuItem.Click
-
+        Try
+            连接选定点()
+        Catch ex As Exception
+            MsgBox("连接 error" & ex.Message)
+        End Try
     End Sub
+
+    ''' <summary>
+    ''' Points con at the site chosen in the list, as the forced syncs do, and tries it; the result
+    ''' goes to the log lists.
+    ''' </summary>
+    Private Function 连接选定点() As Boolean
+        Dim useDdns As Boolean = False
+        Try
+            If RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").IsNotNullNotEmpty Then
+                useDdns = CType(RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").Value, Boolean)
+            End If
+        Catch ex As Exception
+        End Try
+        Dim SQLValue As String = RemoteStrsDataGridView.CurrentRow.Cells("SQL1").Value.ToString.Trim(" ")
+        Dim NameValue As String = RemoteStrsDataGridView.CurrentRow.Cells("Name1").Value.ToString.Trim(" ")
+        Dim confstr As String = ModuleMain.Exp_sql_ConnectionString(useDdns, SQLValue, NameValue, My.Settings.RemotePort, True)
+        If confstr = "ERROR" Then
+            ListBoxERR.Items.Insert(0, Now.ToString.Replace(Now.Date & " ", "") & "[" & NameValue & "]　出现故障 ")
+            Return False
+        End If
+        If con.State <> ConnectionState.Closed Then con.Close()
+        con.ConnectionString = confstr
+        Try
+            con.Open()
+            con.Close()
+            LabelRemoteIP.Text = SQLValue
+            ListBoxLog.Items.Insert(0, Now.ToString.Replace(Now.Date & " ", "") & "[" & NameValue & "]　成功连接 ")
+            Return True
+        Catch ex As Exception
+            ListBoxERR.Items.Insert(0, Now.ToString.Replace(Now.Date & " ", "") & "[" & NameValue & "]　连接错误 " & ex.Message)
+            Return False
+        End Try
+    End Function
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         FormOrderPIC2010_Sync.Show()

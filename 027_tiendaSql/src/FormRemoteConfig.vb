@@ -6,6 +6,8 @@ Public Class FormRemoteConfig
     Inherits FormQueryGrid
 
     Friend WithEvents ButtonSave As New Button With {.Text = "保存", .AutoSize = True}
+    ''' <summary>The port these shops' servers listen on (RemotePort), for every shop of the list.</summary>
+    Friend WithEvents NumericUpDownRemotePort As New NumericUpDown With {.Maximum = 65535, .Width = 70}
     Private _da As SqlDataAdapter
 
     Public Sub New()
@@ -13,6 +15,9 @@ Public Class FormRemoteConfig
         DataGridView1.ReadOnly = False
         DataGridView1.AllowUserToAddRows = True
         工具栏.Controls.Add(ButtonSave)
+        工具栏.Controls.Add(New Label With {.Text = "端口", .AutoSize = True, .Anchor = AnchorStyles.Left})
+        工具栏.Controls.Add(NumericUpDownRemotePort)
+        NumericUpDownRemotePort.DataBindings.Add("Value", My.MySettings.Default, "RemotePort", True, DataSourceUpdateMode.OnPropertyChanged)
     End Sub
 
     Private Sub FormRemoteConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -26,6 +31,7 @@ Public Class FormRemoteConfig
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         DataGridView1.EndEdit()
         _da.Update(CType(DataGridView1.DataSource, DataTable))
+        My.Settings.Save()
     End Sub
 End Class
 End Namespace
