@@ -1,0 +1,127 @@
+Imports System.IO
+Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
+Imports tienda_Sql
+
+' 027's sync screens and external interfaces ([T]) opened as the program opens them, on the program's
+' schema (Data/jalvitia.sql) in the SQL Server stand-in: this shop is sync027t, the other store sync027u.
+Public Class SyncInterfacesTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Private ReadOnly _server As SqlServerStandIn
+    Private ReadOnly _cs As String
+
+    Public Sub New(server As SqlServerStandIn)
+        _server = server
+        _cs = server.ConnectionString("sync027t")
+        For Each catalog In {"sync027u", "sync027t"}
+            ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString(catalog))
+            MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
+            If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Continue For
+            Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
+                con.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+            End Using
+        Next
+        Global.My.MySettings.Default.ConnectionString = _cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "sync027t"
+        state.connectionString = _cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
+    End Sub
+
+    ''' <summary>Runs 做 while a timer closes the modal windows it opens; gives their texts.</summary>
+    Private Shared Function 模态(做 As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                   seen.Add(f.Text & ":" & String.Join("|", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & ":" & Convert.ToString(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
+                                   Dim box = f
+                                   box.BeginInvoke(New MethodInvoker(Sub() box.Close()))
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            做()
+        Finally
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    Private Shared Sub 等待(ms As Integer)
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub The_mini_program_list_shows_the_sent_orders_and_forwarding_makes_the_sales()
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.fsql.CodeFirst.SyncStructure(GetType(DORVOLIO.Models.Entity.MiniOrders), GetType(DORVOLIO.Models.Entity.MiniOrderDetails))
+        For Each n In {"M1", "M2"}
+            state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrders With {.MiniOrderId = n, .Status = "发送成功", .OrderDate = Now, .CustomerName = "Ana", .LinkmanPhone = "600", .Amount = 3D}).ExecuteAffrows()
+            state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrderDetails With {.MiniOrderId = n, .UserCode = "P1", .ProductName = "Pan", .UnitPrice = 1.5D, .Quantity = 2D}).ExecuteAffrows()
+        Next
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormMiniWebAPP)()
+            f.Show()
+            等待(500)
+            Assert.Equal(2, f.dgv单据.RowCount)
+            Dim seen = 模态(Sub()
+                               f.Button转发.PerformClick()
+                               等待(1500)
+                           End Sub)
+            Assert.Contains(seen, Function(s) s.Contains("成功"))
+        End Using
+        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders WHERE Status = N'服务中' AND sn IN (N'M1', N'M2')", True))
+    End Sub
+
+    <Fact>
+    Public Sub The_v2_sync_downloads_the_other_stores_products_into_this_one()
+        Using remote As New SqlClient.SqlConnection(_server.ConnectionString("sync027u")), cmd As New SqlClient.SqlCommand("INSERT INTO Products (UserCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'R1', N'Remoto', 2.5, 9)", remote)
+            remote.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        MsSQL.SQL_quiry1("INSERT INTO RemoteStrs (Name, [SQL]) VALUES (N'sync027u', N'127.0.0.1')")
+        Global.My.MySettings.Default.RemotePort = _server.Port
+        Dim f = Global.My.MyProject.Forms.FormOrderPIC2010_SyncMod2
+        f.Show()
+        f.CheckBoxOnlyView.Checked = False
+        f.连接ToolStripMenuItem.PerformClick()
+        Assert.Contains("成功连接", f.ListBoxLog.Items(0).ToString())
+        f.下载商品列表ToolStripMenuItem.PerformClick()
+        f.Close()
+        Assert.Equal("Remoto|2.5|0", MsSQL.SQL_quiry1("SELECT ProductName + N'|' + CONVERT(nvarchar(20), UnitPrice) + N'|' + CONVERT(nvarchar(20), ISNULL(UnitsInStock, 0)) FROM Products WHERE UserCode = N'R1'", True))
+    End Sub
+
+    <Fact>
+    Public Sub The_app_data_file_holds_the_products()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'A1', N'Aceite', 4)")
+        Dim file As String
+        Using f As New FormSyncApp
+            f.Show()
+            f.导出数据文件ToolStripMenuItem.PerformClick()
+            file = GetType(FormSyncApp).GetField("ftpPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().Replace("\"c, "/"c) & "/dsorder2013.db3"
+        End Using
+        Using con As New System.Data.SQLite.SQLiteConnection("Data Source=" & file), cmd As New System.Data.SQLite.SQLiteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
+            con.Open()
+            Assert.Equal("Aceite", cmd.ExecuteScalar())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_b2b_screen_opens_on_the_second_ftp_setting()
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        g.appSetting.FTPs(1).HostName = "127.0.0.1"
+        Dim f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSaveB2B)()
+        f.Show()
+        Assert.Equal("127.0.0.1", f.TextBoxServer.Text)
+        Assert.Equal("", f.TextBoxToken.Text)
+        f.Close()
+    End Sub
+
+End Class
