@@ -43,7 +43,7 @@ namespace DORVOLIO.vb.Report
         const string NoChinese = "dbo.fun_del_chinese([Order Details].ProductName)";
 
         static string Lines(string OrderID, string orderBy, string productName = Name, string unitPrice = "[Order Details].UnitPrice",
-            string discount = "[Order Details].Discount", string priceEx = "[Order Details].DiscountedPrice", string join = "") =>
+            string discount = "[Order Details].Discount", string priceEx = "[Order Details].UnitPrice * ((100 - ISNULL([Order Details].Discount, 0)) / 100)", string join = "") =>
             "SELECT [Order Details].ProductID, " + unitPrice + " AS UnitPrice, [Order Details].UserCode, " + productName + " AS ProductName, " +
             "[Order Details].QuantityPerUnit2nd, [Order Details].QuantityPerUnit, " + discount + " AS Discount, [Order Details].Quantity AS QuantityTotal, " +
             "[Order Details].Tax, [Order Details].BarCode, [Order Details].PriceIncTax, [Order Details].PriceBase, [Order Details].TaxC, " + priceEx + " AS PriceEx " +
