@@ -22,7 +22,7 @@ namespace DORVOLIO.vb
 
         /// <summary>
         /// Runs one statement and returns the first field of the first row as text ("" for
-        /// NULL); a statement with no rows returns the rows it changed, or "" when 读取 is set.
+        /// NULL or no row); a statement that reads no rows returns the rows it changed, or "" when 读取 is set.
         /// An error returns "", and is shown when 显示错误 is set.
         /// </summary>
         public static string SQL_quiry1(string sql, bool 读取 = false, bool 显示错误 = false)
@@ -35,8 +35,8 @@ namespace DORVOLIO.vb
                     con.Open();
                     using (var rd = cmd.ExecuteReader())
                     {
-                        if (rd.FieldCount > 0 && rd.Read())
-                            return rd.IsDBNull(0) ? "" : Convert.ToString(rd.GetValue(0));
+                        if (rd.FieldCount > 0)
+                            return rd.Read() && !rd.IsDBNull(0) ? Convert.ToString(rd.GetValue(0)) : "";
                         rd.Close();
                         return 读取 ? "" : rd.RecordsAffected.ToString();
                     }
