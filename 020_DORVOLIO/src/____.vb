@@ -432,7 +432,7 @@ Partial Public Class 手撸控件
                         EmployeTextBox.DataBindings.Clear()
                         EmployeTextBox.DataBindings.Add(New Binding("Text", OrdersBindingSource, "EmployeeID", True))
                         DateTimePickerOrderDate.DataBindings.Add(New Binding("Value", OrdersBindingSource, "OrderDate", True))
-                        TaxIncludeCheckBox.DataBindings.Add(New Binding("CheckState", OrdersBindingSource, "TaxInclude", True))
+                        TaxIncludeCheckBox.DataBindings.Add(New Binding("Checked", OrdersBindingSource, "TaxInclude", True))
                         LabelRemark.DataBindings.Add(New Binding("Text", OrdersBindingSource, "Remark", True))
                         TextBoxCash.DataBindings.Add(New Binding("Text", OrdersBindingSource, "Cash", True))
                         TextBoxVISA.DataBindings.Add(New Binding("Text", OrdersBindingSource, "VISA", True))
