@@ -164,7 +164,31 @@ Public Class FormExtFuns
     End Sub
 
     Private Sub btnCajon2_Click(sender As Object, e As EventArgs) Handles btnCajon2.Click
+        ' The drawer hangs on the printer of the saved settings (PrinterCookName).
+        手撸控件.获取设置(If(My.Settings.cfgs <> "", My.Settings.cfgs, txtCFG.Text))
+        txtLog.Text += vbCrLf & DORVOLIO.Services.Printer.Prn_pulse(手撸控件.设置项.PrinterCookName)
+    End Sub
 
+    Private Sub btnCHN2_Click(sender As Object, e As EventArgs) Handles btnCHN2.Click
+        商品名语言("2")
+    End Sub
+
+    Private Sub btnES2_Click(sender As Object, e As EventArgs) Handles btnES2.Click
+        商品名语言("1")
+    End Sub
+
+    ''' <summary>
+    ''' The 22nd character of Facformat and Albformat picks the language of the lines' product names
+    ''' (1 the Spanish part, 2 the Chinese part); it is set in the saved settings the prints read.
+    ''' </summary>
+    Private Sub 商品名语言(ByVal lang As String)
+        Dim cfg As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.JsonConvert.DeserializeObject(If(My.Settings.cfgs <> "", My.Settings.cfgs, txtCFG.Text))
+        If cfg Is Nothing Then Return
+        For Each key In {"Facformat", "Albformat"}
+            Dim fmt As String = cfg(key)
+            If Len(fmt) > 21 Then cfg(key) = fmt.Remove(21, 1).Insert(21, lang)
+        Next
+        手撸控件.获取设置(cfg.ToString(Newtonsoft.Json.Formatting.None))
     End Sub
 
 
