@@ -33,11 +33,11 @@ Public Class Form1
 
         Try
             Dim path As String = Application.LocalUserAppDataPath
-            path = path.Substring(0, path.LastIndexOf("\"))
-            path = path.Substring(0, path.LastIndexOf("\"))
-            path = path.Substring(0, path.LastIndexOf("\"))
-            oldinipath = path + "\quarelix_Rennono_Informatica,C"
-            nowpath = path + "\RennonoInformatica"
+            path = IO.Path.GetDirectoryName(path)
+            path = IO.Path.GetDirectoryName(path)
+            path = IO.Path.GetDirectoryName(path)
+            oldinipath = IO.Path.Combine(path, "quarelix_Rennono_Informatica,C")
+            nowpath = IO.Path.Combine(path, "RennonoInformatica")
             ' The label keeps the folder path. The delete and backup-restore actions use it as a
             ' directory, while nowpath may be replaced by a file below.
             Me.LinkLabel1.Text = nowpath
