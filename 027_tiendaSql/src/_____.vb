@@ -148,9 +148,9 @@ Namespace tienda_Sql
             End Try
             Try
                 Dim Tmp1 As String = Application.LocalUserAppDataPath
-                Dim tmp2 = Tmp1.Substring(0, Tmp1.LastIndexOf("\"))
-                tmp2 = tmp2.Substring(0, tmp2.LastIndexOf("\"))
-                tmp2 = tmp2.Substring(0, tmp2.LastIndexOf("\"))
+                Dim tmp2 = IO.Path.GetDirectoryName(Tmp1)
+                tmp2 = IO.Path.GetDirectoryName(tmp2)
+                tmp2 = IO.Path.GetDirectoryName(tmp2)
                 ' Overwrite is True, so files already in the backup folder are replaced by the
                 ' current ones. Any failure is ignored.
                 My.Computer.FileSystem.CopyDirectory(tmp2 & "\RennonoInformatica", AppPath & "\bakup\ini.bak", True)
