@@ -10,7 +10,10 @@ Public Class Form4
     End Sub
 
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid shows none of the rows its binding source gets while it is bound: bound after the fill.
+        BtypeDataGridView.DataSource = Nothing
         Me.BtypeTableAdapter.Fill(Me.CaldarixDataSet.btype)
+        BtypeDataGridView.DataSource = BtypeBindingSource
 
     End Sub
 End Class
