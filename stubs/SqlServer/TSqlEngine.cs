@@ -1,8 +1,8 @@
 // NO SQL SERVER. The SQL side of the stand-in: one SQLite file per catalog; the T-SQL of a batch is split into
 // statements, rewritten into SQLite's dialect (TOP, [dbo]., N'', ISNULL, GETDATE, CONVERT/CAST, SCOPE_IDENTITY,
-// IDENTITY columns, IF/DECLARE/SET, sys tables, JSON_VALUE) and run. A scalar function of one RETURN (CREATE FUNCTION)
-// is kept as a view that holds its text and is expanded in place where dbo.name(...) calls it. A working subset, not a
-// T-SQL implementation.
+// IDENTITY columns, IF/WHILE/DECLARE/SET, sys tables, JSON_VALUE) and run. A scalar function (CREATE FUNCTION) is kept
+// as a view that holds its text; one of one RETURN is expanded in place where dbo.name(...) calls it, any other runs its
+// body as a function of SQLite. A working subset, not a T-SQL implementation.
 using System.Globalization;
 using System.Text;
 using Microsoft.Data.Sqlite;
@@ -83,7 +83,7 @@ public sealed partial class TSqlEngine
         return results;
     }
 
-    sealed class ReturnSignal : Exception { }
+    sealed class ReturnSignal : Exception { public object Value; }
 
     static SqlError Translate(SqliteException e)
     {
@@ -132,7 +132,7 @@ public sealed partial class TSqlEngine
         switch (w0)
         {
             case "GO": case "PRINT": return;
-            case "RETURN": throw new ReturnSignal();
+            case "RETURN": throw new ReturnSignal { Value = st.Count > 1 ? Scalar(st.Skip(1).ToList()) : null };
             case "RAISERROR": case "THROW":
                 throw new SqlError(50000, st.FirstOrDefault(t => t.Kind == K.Str)?.Value ?? "RAISERROR");
             case "SET":
@@ -141,6 +141,7 @@ public sealed partial class TSqlEngine
                 return;
             case "DECLARE": Declare(st.Skip(1).ToList()); return;
             case "IF": If(st.Skip(1).ToList(), results); return;
+            case "WHILE": while (If(st.Skip(1).ToList(), results)) { } return;
             case "BEGIN":
                 if (w1 == "TRAN" || w1 == "TRANSACTION") { Begin(); return; }
                 if (w1 == "TRY" || w1 == "CATCH") throw new SqlError(50000, "TRY/CATCH is not supported by the stand-in.");
@@ -303,8 +304,8 @@ public sealed partial class TSqlEngine
             for (int i = 0; i < names.Count; i++) _vars[names[i]] = r.IsDBNull(i) ? null : r.GetValue(i);
     }
 
-    // IF cond statement [ELSE statement]
-    void If(List<Tok> rest, List<StatementResult> results)
+    // IF cond statement [ELSE statement]; whether cond held
+    bool If(List<Tok> rest, List<StatementResult> results)
     {
         int depth = 0, start = -1;
         for (int i = 0; i < rest.Count && start < 0; i++)
@@ -322,6 +323,7 @@ public sealed partial class TSqlEngine
         bool yes = Convert.ToInt64(Scalar(cond) ?? 0L) == 1;
         if (yes) RunStatements(Split(els < 0 ? body : body.Take(els).ToList()), results);
         else if (els >= 0) RunStatements(Split(body.Skip(els + 1).ToList()), results);
+        return yes;
     }
 
     // ---------- DDL ----------
@@ -430,16 +432,17 @@ public sealed partial class TSqlEngine
         // ALTER COLUMN, DROP CONSTRAINT, CHECK/NOCHECK CONSTRAINT: SQLite keeps no such types or constraints to change
     }
 
-    // CREATE FUNCTION dbo.name (@a type, ...) RETURNS type AS BEGIN RETURN expression END: its parameters, type and expression
+    // CREATE FUNCTION dbo.name (@a type, ...) RETURNS type AS BEGIN RETURN expression END: its parameters, type and expression;
+    // of any other body, the body from BEGIN to END
     static (List<string> Params, List<Tok> Returns, List<Tok> Body) ParseFunction(List<Tok> st)
     {
         int open = st.FindIndex(t => t.Text == "("), close = Matching(st, open);
         var ps = SplitTop(st.GetRange(open + 1, close - open - 1), ",").Select(p => Sig(p, 0)).Where(p => p.Kind == K.Var).Select(p => p.Text).ToList();
         int returns = st.FindIndex(close, t => t.Up == "RETURNS"), asAt = returns < 0 ? -1 : st.FindIndex(returns, t => t.Up == "AS");
         int begin = asAt < 0 ? -1 : NextSig(st, asAt + 1), ret = NextSig(st, begin + 1), end = LastWord(st, "END");
-        if (begin >= st.Count || st[begin].Up != "BEGIN" || ret >= st.Count || st[ret].Up != "RETURN" || end < ret)
-            throw new SqlError(50000, "CREATE FUNCTION: only a scalar function of one RETURN is supported by the stand-in.");
-        return (ps, st.GetRange(returns + 1, asAt - returns - 1), Trim(st.GetRange(ret + 1, end - ret - 1)));
+        if (begin >= st.Count || st[begin].Up != "BEGIN" || ret >= st.Count || end < ret)
+            throw new SqlError(50000, "CREATE FUNCTION: only a scalar function is supported by the stand-in.");
+        return (ps, st.GetRange(returns + 1, asAt - returns - 1), st[ret].Up == "RETURN" ? Trim(st.GetRange(ret + 1, end - ret - 1)) : st.GetRange(begin, end - begin + 1));
     }
 
     static string FunctionName(List<Tok> st) => st.Take(st.FindIndex(t => t.Text == "(")).Last(t => t.Kind is K.Word or K.Ident).Value;
@@ -454,6 +457,18 @@ public sealed partial class TSqlEngine
         if (sql == null || !sql.EndsWith(" AS definition", StringComparison.Ordinal)) return null;
         return ParseFunction(Trim(Tokenize(Tokenize(sql).First(t => t.Kind == K.Str).Value)));
     }
+
+    // a function of SQLite by the name of a user function with a body of statements: the body runs with the arguments as its
+    // parameters and gives the value of its RETURN
+    void Define(string name, (List<string> Params, List<Tok> Returns, List<Tok> Body) f) => _db.CreateFunction(name, (object[] args) =>
+    {
+        var outer = _vars;
+        _vars = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
+        for (int p = 0; p < f.Params.Count && p < args.Length; p++) _vars[f.Params[p]] = args[p] is DBNull ? null : args[p];
+        try { RunStatement(f.Body, new List<StatementResult>()); return null; }
+        catch (ReturnSignal r) { return r.Value; }
+        finally { _vars = outer; }
+    });
 
     // a call of a user function: CAST((expression with the arguments in place of the parameters) AS type)
     static List<Tok> Expand((List<string> Params, List<Tok> Returns, List<Tok> Body) f, List<Tok> args)

@@ -129,7 +129,7 @@ public sealed partial class TSqlEngine
             else if (u == "END")
             {
                 block--;
-                if (block == 0 && depth == 0 && cur.Count > 0 && Trim(cur)[0].Up is "BEGIN" or "IF" && Word(t.Skip(i + 1).ToList(), 0) != "ELSE")
+                if (block == 0 && depth == 0 && cur.Count > 0 && Trim(cur)[0].Up is "BEGIN" or "IF" or "WHILE" && Word(t.Skip(i + 1).ToList(), 0) != "ELSE")
                 { cur.Add(x); r.Add(cur); cur = new List<Tok>(); continue; }
             }
             if (depth == 0 && block == 0 && (x.Text == ";" || u == "GO")) { r.Add(cur); cur = new List<Tok>(); continue; }
@@ -160,6 +160,7 @@ public sealed partial class TSqlEngine
                 int open = NextSig(t, i + 3);
                 if (u == "DBO" && open < t.Count && t[open].Text == "(" && UserFunction(t[i + 2].Value) is { } f) // dbo.name(args)
                 {
+                    if (f.Body[0].Up == "BEGIN") { Define(t[i + 2].Value, f); t.RemoveRange(i, 2); i--; continue; } // a body of statements: name(args)
                     var call = Expand(f, t.GetRange(open + 1, Matching(t, open) - open - 1));
                     t.RemoveRange(i, Matching(t, open) - i + 1); t.InsertRange(i, call); i--; continue;
                 }
