@@ -696,3 +696,19 @@ BEGIN
     RETURN JSON_VALUE(@json, N'$."' + @key + N'"')
 END
 GO
+
+-- A name without its Chinese characters (016 ClassExpToFile's and ReportServiceExtensions' e-invoice lines, 020's FillByESP/FillByRemoveChnBarcode).
+CREATE FUNCTION [dbo].[fun_del_chinese] (@str nvarchar(max))
+RETURNS nvarchar(max)
+AS
+BEGIN
+    DECLARE @r nvarchar(max) = N'', @i int = 1;
+    WHILE @i <= LEN(@str)
+    BEGIN
+        IF UNICODE(SUBSTRING(@str, @i, 1)) NOT BETWEEN 19968 AND 40959
+            SET @r = @r + SUBSTRING(@str, @i, 1);
+        SET @i = @i + 1;
+    END
+    RETURN LTRIM(RTRIM(@r));
+END
+GO
