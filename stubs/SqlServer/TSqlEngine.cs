@@ -406,6 +406,9 @@ public sealed partial class TSqlEngine
         if (name.Equals(identity, StringComparison.OrdinalIgnoreCase))
             return $"\"{name}\" INTEGER PRIMARY KEY AUTOINCREMENT {options}".TrimEnd();
         string collate = CharTypes.Contains(bare) ? " COLLATE NOCASE" : "";
+        // money and decimal keep a whole amount as REAL (not INTEGER, which SQLite's NUMERIC affinity makes of it), so that
+        // 9.00 / 2 is 4.5 as in T-SQL
+        if (bare.ToLowerInvariant() is "money" or "smallmoney" or "decimal" or "numeric") type = bare + " real" + type[bare.Length..];
         return $"\"{name}\" {type}{collate} {options}".TrimEnd();
     }
 

@@ -299,7 +299,7 @@ public sealed class TdsSession
     {
         string t = (decl ?? "").ToLowerInvariant();
         int p = t.IndexOf('('); if (p >= 0) t = t[..p];
-        switch (t.Trim())
+        switch (t.Trim().Split(' ')[0]) // money real: money
         {
             case "tinyint": return (Kind.TinyInt, 0);
             case "smallint": return (Kind.SmallInt, 0);
