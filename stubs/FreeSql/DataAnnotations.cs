@@ -21,6 +21,9 @@ namespace FreeSql.DataAnnotations
         public bool IsNullable { get => _isNullable ?? false; set => _isNullable = value; }
         internal bool? _isNullable;
         public bool IsIgnore { get; set; }
+        /// <summary>False for a column the database computes: inserts (updates) leave it out.</summary>
+        public bool CanInsert { get; set; } = true;
+        public bool CanUpdate { get; set; } = true;
         /// <summary>Length of a string column; -1 or -2 for an unbounded one.</summary>
         public int StringLength { get; set; }
         public string DbType { get; set; }

@@ -119,7 +119,8 @@ namespace FreeSql
                 var attr = new ColumnAttribute
                 {
                     Name = ca?.Name, IsIdentity = ca?.IsIdentity ?? false, IsPrimary = ca?.IsPrimary ?? false, _isNullable = ca?._isNullable,
-                    StringLength = ca?.StringLength ?? 0, DbType = ca?.DbType, InsertValueSql = ca?.InsertValueSql, MapType = ca?.MapType, Position = ca?.Position ?? 0
+                    StringLength = ca?.StringLength ?? 0, DbType = ca?.DbType, InsertValueSql = ca?.InsertValueSql, MapType = ca?.MapType, Position = ca?.Position ?? 0,
+                    CanInsert = ca?.CanInsert ?? true, CanUpdate = ca?.CanUpdate ?? true
                 };
                 _orm.AopImpl.Raise(new ConfigEntityPropertyEventArgs { EntityType = type, Property = p, ModifyResult = attr });
                 var col = new ColumnMap { Property = p, Name = Convert(attr.Name ?? p.Name), Attribute = attr, IsIdentity = attr.IsIdentity, IsPrimary = attr.IsPrimary };
@@ -213,6 +214,9 @@ namespace FreeSql
                 IsPrimaryKey = col.IsPrimary, IsIdentity = col.IsIdentity, CanBeNull = col.Attribute._isNullable ?? !(col.IsPrimary || (col.CsType.IsValueType && Nullable.GetUnderlyingType(col.CsType) == null)),
             };
             if (col.IsPrimary) a.PrimaryKeyOrder = map.Columns.IndexOf(col);
+            // set only when left out: an explicit value would also overrule an identity's own skip
+            if (!col.Attribute.CanInsert) a.SkipOnInsert = true;
+            if (!col.Attribute.CanUpdate) a.SkipOnUpdate = true;
             if (col.Attribute.DbType != null) a.DbType = col.Attribute.DbType;
             else if (col.Attribute.StringLength > 0 && (col.DbType ?? col.CsType) == typeof(string)) a.Length = col.Attribute.StringLength;
             else if (col.Attribute.StringLength < 0 || col.Converter != null && col.DbType == typeof(string)) a.DbType = _orm.TextType;

@@ -233,7 +233,7 @@ public class DataServicesTests : IDisposable
         try
         {
             var settings = Get<GlobalValue>().appSetting;
-            settings.FTPs.Add(new FtpSetting { HostName = url, Username = "shop", Password = "pw" });
+            settings.FTPs[1] = new FtpSetting { HostName = url, Username = "shop", Password = "pw" };   // the second entry is the Saveb2b shop
             var external = Get<ExternalDatasService>();
 
             settings.FTPs[1].Token = external.Saveb2b_getToken().Result;

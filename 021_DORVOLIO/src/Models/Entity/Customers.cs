@@ -53,7 +53,7 @@ namespace DORVOLIO.Models.Entity
         [JsonProperty]
         public int? Discount { get; set; }
         // Computed by the database (Prepaid - ConsumerOnOrder): an insert or update may not name it.
-        [JsonProperty, Column(IsIgnore = true)]
+        [JsonProperty, Column(CanInsert = false, CanUpdate = false)]
         public decimal? Account_Status { get; set; }
         [JsonProperty]
         public int? PriceType { get; set; }
