@@ -141,7 +141,8 @@ Public Class DataLayerTests
                         Try
                             command.ExecuteReader().Close()
                         Catch ex As SqlException
-                            failures.Add(type.Name & ": " & ex.Message)
+                            ' A NOT NULL column given the NULL of every parameter: the statement itself ran.
+                            If Not ex.Message.StartsWith("Cannot insert the value NULL") Then failures.Add(type.Name & ": " & ex.Message)
                         End Try
                         transaction.Rollback()
                     End Using
