@@ -1,6 +1,7 @@
-// NO SQL SERVER. sp_spaceused 'table' (its rows and sizes: the SQLite pages of the table and of its indexes, in KB as
-// SQL Server writes them), sp_MSforeachtable @command1 = N'… ? …' (the command once for each table, ? naming it) and
-// INSERT INTO t (…) EXEC … (the procedure's rows kept in t), as the data screen (FormSpaceInfo) calls them.
+// NO SQL SERVER. sp_spaceused 'table' (its rows and sizes: the SQLite pages of the table and of its indexes, or the
+// length of its values where SQLite has no dbstat, in KB as SQL Server writes them), sp_MSforeachtable
+// @command1 = N'… ? …' (the command once for each table, ? naming it) and INSERT INTO t (…) EXEC … (the procedure's
+// rows kept in t), as the data screen (FormSpaceInfo) calls them.
 using Microsoft.Data.Sqlite;
 
 namespace SqlServerStandIn;
@@ -23,7 +24,7 @@ public sealed partial class TSqlEngine
         if (proc != "SP_SPACEUSED") return false;
         string name = Unquote(arg);
         long rows = Convert.ToInt64(Value($"SELECT COUNT(*) FROM \"{name}\""));
-        long data = Pages($"name = '{name.Replace("'", "''")}'"), index = Pages($"name IN (SELECT name FROM main.sqlite_master WHERE type = 'index' AND tbl_name = '{name.Replace("'", "''")}')");
+        long data = Pages($"name = '{name.Replace("'", "''")}'") ?? RowBytes(name), index = Pages($"name IN (SELECT name FROM main.sqlite_master WHERE type = 'index' AND tbl_name = '{name.Replace("'", "''")}')") ?? 0;
         results.Add(new StatementResult
         {
             CurCmd = 0xC1,
@@ -33,11 +34,23 @@ public sealed partial class TSqlEngine
         return true;
     }
 
-    // KB of the pages that dbstat gives for the objects of the condition
-    long Pages(string where)
+    // KB of the pages that dbstat gives for the objects of the condition; null where SQLite is built without dbstat
+    long? Pages(string where)
     {
         try { return (Convert.ToInt64(Value($"SELECT IFNULL(SUM(pgsize), 0) FROM dbstat WHERE {where}")) + 1023) / 1024; }
-        catch (SqliteException) { return 0; }
+        catch (SqliteException) { return null; }
+    }
+
+    // KB of the table's stored values, without dbstat
+    long RowBytes(string name)
+    {
+        var columns = new List<string>();
+        using (var cmd = Command($"SELECT name FROM pragma_table_info('{name.Replace("'", "''")}')"))
+        using (var reader = cmd.ExecuteReader())
+            while (reader.Read()) columns.Add(reader.GetString(0));
+        if (columns.Count == 0) return 0;
+        string sum = string.Join(" + ", columns.Select(c => $"IFNULL(LENGTH(CAST(\"{c.Replace("\"", "\"\"")}\" AS BLOB)), 0)"));
+        return (Convert.ToInt64(Value($"SELECT IFNULL(SUM({sum}), 0) FROM \"{name}\"")) + 1023) / 1024;
     }
 
     object Value(string sql) { using var cmd = Command(sql); return cmd.ExecuteScalar(); }
