@@ -231,4 +231,30 @@ Public Class InquiryScreensTests
             Global.My.MySettings.Default.PrnOneLineWords = was
         End Using
     End Sub
+    <Fact>
+    Public Sub The_commission_report_2_totals_the_sales_and_writes_its_Excel_file()
+        Dim gv = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        Dim dir = Path.Combine(Path.GetTempPath(), "exp027-" & Guid.NewGuid().ToString("N"))
+        gv.appSetting.AfterCheckoutExportPath = dir
+        ' The setting that exports .xlsx to the export folder (without it a save dialog asks where).
+        Dim xlsx = Global.My.MySettings.Default.Exp2Excel2007Plus
+        Global.My.MySettings.Default.Exp2Excel2007Plus = True
+        Dim f = Global.My.MyProject.Forms.FormEmployeeComisions3ed
+        Try
+            Dim boxes = 模态(Sub()
+                               f.Show()
+                               f.ButtonOrderMonthF.PerformClick()
+                               Assert.Equal(12.3D, CDec(f._EmployeeCommissionGranTotalDataGridView.Rows(0).Cells("SubTotal").Value))
+                               f.ButtonExp.PerformClick()
+                               Application.DoEvents()
+                           End Sub)
+            Dim files = Directory.GetFiles(dir, "*.xlsx", SearchOption.AllDirectories)
+            Assert.True(files.Length = 1, String.Join("|", boxes))
+            Assert.Contains("总表", Path.GetFileName(files(0)))
+        Finally
+            f.Close()
+            Global.My.MySettings.Default.Exp2Excel2007Plus = xlsx
+            If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class
