@@ -179,14 +179,15 @@ Public Class FormExtFuns
 
     ''' <summary>
     ''' The 22nd character of Facformat and Albformat picks the language of the lines' product names
-    ''' (1 the Spanish part, 2 the Chinese part); it is set in the saved settings the prints read.
+    ''' (1 the Spanish part, 2 the Chinese part); it is set in the saved settings the prints read, the format padded
+    ''' with zeros as 027's format settings pad it.
     ''' </summary>
     Private Sub 商品名语言(ByVal lang As String)
         Dim cfg As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.JsonConvert.DeserializeObject(If(My.Settings.cfgs <> "", My.Settings.cfgs, txtCFG.Text))
         If cfg Is Nothing Then Return
         For Each key In {"Facformat", "Albformat"}
             Dim fmt As String = cfg(key)
-            If Len(fmt) > 21 Then cfg(key) = fmt.Remove(21, 1).Insert(21, lang)
+            cfg(key) = fmt.PadRight(22, "0"c).Remove(21, 1).Insert(21, lang)
         Next
         手撸控件.获取设置(cfg.ToString(Newtonsoft.Json.Formatting.None))
     End Sub
