@@ -11,6 +11,14 @@ Partial Public Class FormCustomerPay
         付款后关闭窗口ToolStripMenuItem.Checked = My.Settings.CloseCustomerPay
     End Sub
 
+    ''' <summary>
+    ''' The customer shown stays the one picked: Mono's binding of the box to the empty payment
+    ''' list clears its value on showing (the payment then found no customer), Windows' leaves it.
+    ''' </summary>
+    Private Sub FormCustomerPay_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If CustomerIDComboBox.SelectedIndex = -1 AndAlso CustomerPayBindingSource.Count = 0 AndAlso CustomerIDComboBox.Items.Count > 0 Then CustomerIDComboBox.SelectedIndex = 0
+    End Sub
+
     Private Sub ButtonPay_Click(sender As Object, e As EventArgs) Handles ButtonPay.Click
         付款操作()
     End Sub

@@ -144,6 +144,20 @@ Public Class CustomerScreensTests
     End Sub
 
     <Fact>
+    Public Sub A_payment_goes_to_the_customer_the_payment_screen_shows_when_it_opens()
+        Dim cid = CInt(MsSQL.SQL_quiry1("SELECT MIN(CustomerID) FROM Customers", True))
+        单据(cid, "已结账", 5, 0)
+        Using f As New FormCustomerPay
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal(cid, CInt(f.CustomerIDComboBox.SelectedValue))
+            f.ReceivdTextBox.Text = "5"
+            回答对话框(Sub() f.付款操作())
+        End Using
+        Assert.Equal("5.0000", MsSQL.SQL_quiry1("SELECT Receivd FROM CustomerPay WHERE CustomerID = " & cid, True))
+    End Sub
+
+    <Fact>
     Public Sub The_payment_list_shows_the_stored_payments()
         Dim cid = 客户("Historia SL")
         MsSQL.SQL_quiry1("INSERT INTO CustomerPay (CustomerID, PayDate, Receivd, Status) VALUES (" & cid & ", GETDATE(), 5, 1)")
