@@ -43,7 +43,7 @@ Partial Friend Class MyApplication
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf AppDomain_UnhandledException
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf app_ThreadException
         ' The program's folder (backups, photos, reports are kept under it).
-        AppPath = My.Application.Info.DirectoryPath
+        ModuleMain.AppPath = My.Application.Info.DirectoryPath
         ' The service container and connections, before the main form (FormSQLSelect) is made.
         tienda_Sql.App.Main()
     End Sub
