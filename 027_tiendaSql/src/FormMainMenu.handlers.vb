@@ -272,14 +272,20 @@ Partial Public Class FormMainMenu
     ''' <summary>The purchase screen in the kind of document the item names (FormPurchase's kinds menu).</summary>
     Private Sub TSMenuItem_MM_Buy_商品报废_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_商品报废.Click
         Dim f As New FormPurchase
-        f.Show()
-        f.报损单ToolStripMenuItem.PerformClick()
+        进货单据(f, f.报损单ToolStripMenuItem)
     End Sub
 
     Private Sub 货运在途管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 货运在途管理ToolStripMenuItem.Click
         Dim f As New FormPurchase
+        进货单据(f, f.运输在途ToolStripMenuItem)
+    End Sub
+
+    ' The new purchase that FormPurchase makes on its first timer tick is made at once, so its kind can be set.
+    Private Shared Sub 进货单据(f As FormPurchase, kind As ToolStripMenuItem)
         f.Show()
-        f.运输在途ToolStripMenuItem.PerformClick()
+        f.TimerNewTicket.Stop()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        kind.PerformClick()
     End Sub
 
     ' ---------------------------------------------------------------- Language
