@@ -40,8 +40,61 @@ Public Class MainMenuJoinsTests
     End Function
 
     <Fact>
-    Public Sub Orders_the_order_list()
-        点击(Of FormOrdersList)(Function(m) m.TSMenuItem_MM_Orders_OrderList).Close()
+    Public Sub Orders_the_export_of_documents()
+        点击(Of FormOrderA4_Exp)(Function(m) m.导出单据ToolStripMenuItem).Close()
+    End Sub
+
+    <Fact>
+    Public Sub Buy_the_write_off_opens_a_purchase_of_that_kind()
+        点击(Of FormPurchase)(Function(m) m.TSMenuItem_MM_Buy_商品报废).Close()
+        Assert.Equal("报损单", MsSQL.SQL_quiry1("SELECT TOP 1 Status FROM Purchase ORDER BY OrderID DESC", True))
+    End Sub
+
+    <Fact>
+    Public Sub Stock_the_category_list()
+        点击(Of FormCategories)(Function(m) m.TSMenuItem_MM_Stock_类别列表).Close()
+    End Sub
+
+    <Fact>
+    Public Sub Client_the_customer_list()
+        点击(Of FormCustomer)(Function(m) m.TSMenuItem_MM_Client_客户列表).Close()
+    End Sub
+
+    <Fact>
+    Public Sub Inquiry_the_daily_report()
+        点击(Of FormPDAReport)(Function(m) m.TSMenuItem_MM_Inquiry_日报表).Close()
+    End Sub
+
+    <Fact>
+    Public Sub Config_the_settings_and_the_registration_label_its_page_alone()
+        Dim all = 点击(Of FormConfigOld)(Function(m) m.TSMenuItem_MM_Config_设置)
+        Assert.True(all.TabControl1.TabPages.Count > 1)
+        all.Close()
+        Dim label = Global.My.MyProject.Forms.FormMainMenu.Label_RegInfo
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
+        Dim reg = Application.OpenForms.OfType(Of FormConfigOld)().Last()
+        Assert.Equal({reg.TabPageREG}, reg.TabControl1.TabPages.Cast(Of TabPage)().ToArray())
+        reg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Language_Spanish_then_Chinese_are_kept_in_the_settings()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.TSMenuItem_MM_Language_Spainsh.PerformClick()
+        Assert.Equal("es-ES", Global.My.MySettings.Default.Language)
+        menu.ToolStripButton_langCHS.PerformClick()
+        Assert.Equal("", Global.My.MySettings.Default.Language)
+    End Sub
+
+    <Fact>
+    Public Sub Help_contact_us_writes_a_mail()
+        点击(Of FormSentMail)(Function(m) m.TSMenuItem_MM_Help_联络我们).Close()
+    End Sub
+
+    <Fact>
+    Public Sub Toolbar_the_product_list()
+        点击(Of FormProduct)(Function(m) m.ToolStripButton_Product).Close()
     End Sub
 
 End Class
