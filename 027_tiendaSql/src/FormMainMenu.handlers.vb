@@ -344,21 +344,27 @@ Partial Public Class FormMainMenu
         设定背景()
     End Sub
 
-    ' The two tool strips follow MainToolStrip1Dock through their bindings.
+    ' The two tool strips are bound to MainToolStrip1Dock (read at the next start); both are moved now.
+    Private Sub 快捷菜单方位(dock As DockStyle)
+        My.Settings.MainToolStrip1Dock = dock
+        ToolStrip1.Dock = dock
+        ToolStripEx.Dock = dock
+    End Sub
+
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_上_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_上.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Top
+        快捷菜单方位(DockStyle.Top)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_下_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_下.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Bottom
+        快捷菜单方位(DockStyle.Bottom)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_左_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_左.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Left
+        快捷菜单方位(DockStyle.Left)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_右_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_右.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Right
+        快捷菜单方位(DockStyle.Right)
     End Sub
 
     ' ---------------------------------------------------------------- Help: add-on tools
