@@ -319,6 +319,12 @@ Partial Public Class FormMainMenu
         MenuChangeLanguage(Me, "pt")
     End Sub
 
+    ''' <summary>The app data's compression (FormSyncApp's 压缩数据文件: dsorder2013.db3 into db.zip).</summary>
+    Private Sub 测试压缩数据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试压缩数据ToolStripMenuItem.Click
+        FormSyncApp.Show()
+        FormSyncApp.压缩数据文件ToolStripMenuItem.PerformClick()
+    End Sub
+
     Private Sub TSMenuItem_MM_Language_退出_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_退出.Click
         Close()
     End Sub
