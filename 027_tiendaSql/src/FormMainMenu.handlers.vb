@@ -272,14 +272,20 @@ Partial Public Class FormMainMenu
     ''' <summary>The purchase screen in the kind of document the item names (FormPurchase's kinds menu).</summary>
     Private Sub TSMenuItem_MM_Buy_商品报废_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_商品报废.Click
         Dim f As New FormPurchase
-        f.Show()
-        f.报损单ToolStripMenuItem.PerformClick()
+        进货单据(f, f.报损单ToolStripMenuItem)
     End Sub
 
     Private Sub 货运在途管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 货运在途管理ToolStripMenuItem.Click
         Dim f As New FormPurchase
+        进货单据(f, f.运输在途ToolStripMenuItem)
+    End Sub
+
+    ' The new purchase that FormPurchase makes on its first timer tick is made at once, so its kind can be set.
+    Private Shared Sub 进货单据(f As FormPurchase, kind As ToolStripMenuItem)
         f.Show()
-        f.运输在途ToolStripMenuItem.PerformClick()
+        f.TimerNewTicket.Stop()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        kind.PerformClick()
     End Sub
 
     ' ---------------------------------------------------------------- Language
@@ -313,6 +319,12 @@ Partial Public Class FormMainMenu
         MenuChangeLanguage(Me, "pt")
     End Sub
 
+    ''' <summary>The app data's compression (FormSyncApp's 压缩数据文件: dsorder2013.db3 into db.zip).</summary>
+    Private Sub 测试压缩数据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试压缩数据ToolStripMenuItem.Click
+        FormSyncApp.Show()
+        FormSyncApp.压缩数据文件ToolStripMenuItem.PerformClick()
+    End Sub
+
     Private Sub TSMenuItem_MM_Language_退出_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Language_退出.Click
         Close()
     End Sub
@@ -338,21 +350,27 @@ Partial Public Class FormMainMenu
         设定背景()
     End Sub
 
-    ' The two tool strips follow MainToolStrip1Dock through their bindings.
+    ' The two tool strips are bound to MainToolStrip1Dock (read at the next start); both are moved now.
+    Private Sub 快捷菜单方位(dock As DockStyle)
+        My.Settings.MainToolStrip1Dock = dock
+        ToolStrip1.Dock = dock
+        ToolStripEx.Dock = dock
+    End Sub
+
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_上_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_上.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Top
+        快捷菜单方位(DockStyle.Top)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_下_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_下.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Bottom
+        快捷菜单方位(DockStyle.Bottom)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_左_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_左.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Left
+        快捷菜单方位(DockStyle.Left)
     End Sub
 
     Private Sub TSMenuItem_MM_Help_主界面_快捷菜单方位_右_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Help_主界面_快捷菜单方位_右.Click
-        My.Settings.MainToolStrip1Dock = DockStyle.Right
+        快捷菜单方位(DockStyle.Right)
     End Sub
 
     ' ---------------------------------------------------------------- Help: add-on tools
