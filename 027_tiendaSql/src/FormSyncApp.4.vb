@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Text
 Imports System.ComponentModel
-Imports System.Data.SQLite
+Imports Microsoft.Data.Sqlite
 Imports DORVOLIO
 Namespace tienda_Sql
 Partial Public Class FormSyncApp
@@ -29,7 +29,7 @@ Partial Public Class FormSyncApp
             If File.Exists(ftpPath & "\db.zip") Then
                 File.Delete(ftpPath & "\db.zip")
             End If
-            SQLiteConnection.CreateFile(ftpPath & "\dsorder2013.db3")
+            File.Create(ftpPath & "\dsorder2013.db3").Dispose()
             boolSQLiteOK = True
 
 
@@ -40,10 +40,10 @@ Partial Public Class FormSyncApp
                 MsgBox("SQLite文件不存在或者格式不能识别")
             End If
         End Try
-        ' FailIfMissing=false makes SQLite create the file if it is missing. The connection is
-        ' opened only when the file was created above.
-        ' The native SQLite takes the path as it is, so its separators are this system's.
-        Using conn As SQLiteConnection = New SQLiteConnection("Data Source=" & (ftpPath & "\dsorder2013.db3").Replace("\"c, IO.Path.DirectorySeparatorChar) & ";Pooling=true;FailIfMissing=false")
+        ' SQLite (the machine's, through Microsoft.Data.Sqlite) creates the file if it is missing. The
+        ' connection is opened only when the file was created above. The native SQLite takes the path
+        ' as it is, so its separators are this system's.
+        Using conn As SQLiteConnection = New SQLiteConnection("Data Source=" & (ftpPath & "\dsorder2013.db3").Replace("\"c, IO.Path.DirectorySeparatorChar) & ";Pooling=true")
             Using cmd As SQLiteCommand = conn.CreateCommand
                 If boolSQLiteOK = True Then
                     Try
@@ -339,6 +339,7 @@ Partial Public Class FormSyncApp
                                 ' timestamp both get the sanitized picture name, and Picture gets
                                 ' the image hash or the source timestamp. The app reads these
                                 ' columns as filled here.
+                                cmd.Parameters.Clear() ' each row binds its own values (Microsoft.Data.Sqlite takes no repeated names)
                                 cmd.Parameters.Add("@BarCode", DbType.String).Value = Picture.Replace("/", "-").Replace("\", "-")
                                 cmd.Parameters.Add("@UserCode", DbType.String).Value = UserCode
                                 cmd.Parameters.Add("@ProductName", DbType.String).Value = ProductName
@@ -467,6 +468,7 @@ ORDER BY CategoryID"
                         txt.Append(TX)
                         If boolSQLiteOK = True Then
                             Try
+                                cmd.Parameters.Clear() ' each row binds its own values (Microsoft.Data.Sqlite takes no repeated names)
                                 cmd.Parameters.Add("@CategoryID", DbType.Int32).Value = dataReader.GetInt32(1)
                                 cmd.Parameters.Add("@CategoryName", DbType.String).Value = CategoryName
                                 cmd.Parameters.Add("@Description", DbType.String).Value = Description

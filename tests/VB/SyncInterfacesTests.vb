@@ -107,7 +107,7 @@ Public Class SyncInterfacesTests
             f.导出数据文件ToolStripMenuItem.PerformClick()
             file = GetType(FormSyncApp).GetField("ftpPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().Replace("\"c, "/"c) & "/dsorder2013.db3"
         End Using
-        Using con As New System.Data.SQLite.SQLiteConnection("Data Source=" & file), cmd As New System.Data.SQLite.SQLiteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
+        Using con As New Microsoft.Data.Sqlite.SqliteConnection("Data Source=" & file), cmd As New Microsoft.Data.Sqlite.SqliteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
             con.Open()
             Assert.Equal("Aceite", cmd.ExecuteScalar())
         End Using
@@ -122,6 +122,27 @@ Public Class SyncInterfacesTests
         Assert.Equal("127.0.0.1", f.TextBoxServer.Text)
         Assert.Equal("", f.TextBoxToken.Text)
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub The_app_file_import_makes_a_purchase_of_its_lines()
+        Dim db = Path.Combine(Path.GetTempPath(), "app027t.db3")
+        IO.File.Delete(db)
+        Using con As New Microsoft.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd = con.CreateCommand()
+            con.Open()
+            cmd.CommandText = "CREATE TABLE Orders (ID integer PRIMARY KEY); INSERT INTO Orders VALUES (1);" &
+                "CREATE TABLE OrderDetails (ProductName, OrderID, Price, c3, c4, c5, Quantity, c7, c8, c9, c10, Total);" &
+                "INSERT INTO OrderDetails VALUES ('Pan', 1, 1.5, 0, 0, 0, 4, 0, 0, 0, 0, 6);"
+            cmd.ExecuteNonQuery()
+        End Using
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'Pan', N'Pan', 2)")
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormAppSqlite)()
+            f.Show()
+            f.uploadfile1(db)
+            Dim seen = 模态(Sub() f.Button生成单据.PerformClick())
+            Assert.Contains(seen, Function(x) x.Contains("成功导入数据1"))
+        End Using
+        Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CONVERT(int, d.Quantity) FROM [Purchase Details] d JOIN Purchase p ON p.OrderID = d.OrderID WHERE p.Status = N'服务中' AND d.ProductName = N'Pan'", True))
     End Sub
 
 End Class
