@@ -151,6 +151,10 @@ Public Class FormAppSqlite
 
                     ' Only the 20 newest orders, by descending ID, are loaded.
                     _itemList = fsql_appSqlite.Select(Of Orders)().Limit(20).OrderByDescending(Function(x) x.ID).ToList
+                    ' 导入 (ProcessStart) takes the file's order lines from the session's batch table, by the
+                    ' columns it reads: 0 the product, 2 the price, 6 the quantity, 11 the line's total.
+                    DORVOLIO.ClassFiles.Session_tbOrderBatch = New DataSet
+                    DORVOLIO.ClassFiles.Session_tbOrderBatch.Tables.Add(fsql_appSqlite.Ado.ExecuteDataTable("SELECT * FROM OrderDetails"))
                     Me.dgvLeft.DataSource = _itemList
                     ' The helper returns the grid, and the result is assigned back to the field.
                     Me.dgvLeft = DORVOLIO.winformCtrl.MethodTransGridViewTitle(Me.dgvLeft, Nothing, Nothing, Nothing, Nothing, 2, DataGridViewColumnSortMode.Programmatic, Nothing, Nothing, My.Settings.Language, DataGridViewAutoSizeColumnsMode.DisplayedCells, Nothing, 1.0, Nothing, Nothing, 0, False, Nothing, DataGridViewSelectionMode.FullRowSelect, True, False)
