@@ -29,6 +29,16 @@ Public Class FormFXmain
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
 
+    ''' <summary>
+    ''' Mono hides a minimized window (the main menu's timer runs this import minimized, then shows
+    ''' the form again on its next tick) and disposes it when it is shown again: it comes back in its
+    ''' normal state first.
+    ''' </summary>
+    Protected Overrides Sub SetVisibleCore(value As Boolean)
+        If value AndAlso Not Visible AndAlso IsHandleCreated AndAlso WindowState = FormWindowState.Minimized Then WindowState = FormWindowState.Normal
+        MyBase.SetVisibleCore(value)
+    End Sub
+
     Private Sub FormFXmain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Both boxes write straight to 全局设置 as they change. 生成一张单据fx reads 使用3列格式 at import time.
         CheckBox使用3列格式.DataBindings.Add("Checked", ModuleMain.全局设置, "使用3列格式", True, DataSourceUpdateMode.OnPropertyChanged)

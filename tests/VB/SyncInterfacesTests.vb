@@ -145,4 +145,24 @@ Public Class SyncInterfacesTests
         Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CONVERT(int, d.Quantity) FROM [Purchase Details] d JOIN Purchase p ON p.OrderID = d.OrderID WHERE p.Status = N'服务中' AND d.ProductName = N'Pan'", True))
     End Sub
 
+    <Fact>
+    Public Sub The_fx_folder_import_by_the_main_menu_timer_keeps_the_program_up()
+        Dim dir = Path.Combine(Path.GetTempPath(), "fx027t")
+        Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(Path.Combine(dir, "pedido.csv"), "a;b" & vbCrLf & "1;2" & vbCrLf)
+        Global.My.MySettings.Default.FxDir = dir
+        Global.My.MySettings.Default.DianHuoFTP = ""
+        Using m As New FormMainMenu
+            m.TimerRepeatChkNewOrder = New Timer
+            Dim tick = GetType(FormMainMenu).GetMethod("TimerRepeat_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            模态(Sub() tick.Invoke(m, {Nothing, EventArgs.Empty}))
+            等待(500)
+            模态(Sub() tick.Invoke(m, {Nothing, EventArgs.Empty}))
+            等待(500)
+            Assert.Contains(". 完成", Global.My.MyProject.Forms.FormFXmain.Text)
+            Global.My.MyProject.Forms.FormFXmain.Close()
+        End Using
+        Global.My.MySettings.Default.FxDir = ""
+    End Sub
+
 End Class
