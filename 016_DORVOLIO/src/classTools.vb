@@ -123,7 +123,7 @@ Public Class ClassTools
             RequestStr += "&to=" & mailRecipeter
             RequestStr += "&subject=" & SubjectStr
             RequestStr += "&emailBody=" & BodyStr
-            Services.Connector.DownloadString(String.Format("https://mailer.example/app/mail/mailwithfiles.php?{0}", RequestStr))
+            Services.Connector.DownloadString(String.Format("https://{0}/app/mail/mailwithfiles.php?{1}", Services.Connector.主机("mailservice.example"), RequestStr))
             SuccStr = True
         Catch ex As Exception
             SuccStr = False

@@ -165,4 +165,17 @@ Public Class SyncInterfacesTests
         Global.My.MySettings.Default.FxDir = ""
     End Sub
 
+    <Fact>
+    Public Sub The_crash_mail_goes_to_the_mail_server_the_hosts_setting_names()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim config = tienda_Sql.App.serviceProvider.GetRequiredService(Of Microsoft.Extensions.Configuration.IConfiguration)()
+        config("Hosts:mailservice.example") = "127.0.0.1:" & CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        ' The server takes the connection and closes it (no TLS here): the mail is not sent, but it came here.
+        Dim llegada = Threading.Tasks.Task.Run(Sub() l.AcceptTcpClient().Close())
+        Assert.False(DORVOLIO.ClassTools.SentMail("bug", "texto"))
+        Assert.True(llegada.Wait(5000))
+        l.Stop()
+    End Sub
+
 End Class
