@@ -178,4 +178,20 @@ Public Class SyncInterfacesTests
         l.Stop()
     End Sub
 
+    <Fact>
+    Public Sub The_transfer_screen_opens_the_sites_list_with_the_port_and_the_remote_product_sync()
+        Global.My.MySettings.Default.RemotePort = 1433
+        Dim f = Global.My.MyProject.Forms.FormRemoteSentDiaoBo
+        f.Show()
+        f.同步商品表ToolStripMenuItem.PerformClick()
+        Assert.True(Global.My.MyProject.Forms.FormRemoteSync.Visible)
+        Global.My.MyProject.Forms.FormRemoteSync.Close()
+        f.设置ToolStripMenuItem.PerformClick()
+        Dim sites = Application.OpenForms.OfType(Of FormRemoteConfig)().Last()
+        sites.NumericUpDownRemotePort.Value = _server.Port
+        sites.ButtonSave.PerformClick()
+        Assert.Equal(CDec(_server.Port), Global.My.MySettings.Default.RemotePort)
+        sites.Close()
+    End Sub
+
 End Class
