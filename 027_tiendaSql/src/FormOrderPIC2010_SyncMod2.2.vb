@@ -398,8 +398,11 @@ Partial Public Class FormOrderPIC2010_SyncMod2
             Using da As New SqlClient.SqlDataAdapter("SELECT Products.UserCode, Products.BarCode, Products.ProductName, Products.ProductName2, Products.ProductName3, Products.PricePurchase, Products.UnitPrice, Products.UnitPrice2, Products.UnitPrice3, Products.UnitPrice4, Products.Picture, Products.Discount, Products.Remark, Products.Tax, Products.UnitsInStock, Products.CategoryID, Products.SupplierID, Products.QuantityPerUnit, Products.QuantityPerUnit2nd, Products.MarketingNO, Categories.CategoryName AS ProductName5, Suppliers.CompanyName FROM Products LEFT OUTER JOIN Categories ON Products.CategoryID = Categories.CategoryID LEFT OUTER JOIN Suppliers ON Products.SupplierID = Suppliers.SupplierID ORDER BY Products.UserCode", con.ConnectionString)
                 da.Fill(remote)
             End Using
+            ' The grid is bound again to the list's new columns (Mono keeps the old ones' places).
+            ProductsDataGridView.DataSource = Nothing
             ProductsBindingSource.DataMember = ""
             ProductsBindingSource.DataSource = remote
+            ProductsDataGridView.DataSource = ProductsBindingSource
             productcount = 0
             If Not CheckBoxOnlyView.Checked Then
                 Dim cols As String() = {"BarCode", "ProductName", "ProductName2", "ProductName3", "PricePurchase", "UnitPrice", "UnitPrice2", "UnitPrice3", "UnitPrice4", "Picture", "Discount", "Remark", "Tax", "CategoryID", "SupplierID", "QuantityPerUnit", "QuantityPerUnit2nd", "MarketingNO"}

@@ -94,6 +94,9 @@ Public Class SyncInterfacesTests
         f.连接ToolStripMenuItem.PerformClick()
         Assert.Contains("成功连接", f.ListBoxLog.Items(0).ToString())
         f.下载商品列表ToolStripMenuItem.PerformClick()
+        ' The list is painted (a paint error would end the program).
+        Assert.Empty(模态(Sub() 等待(300)))
+        Assert.Equal(1, f.ProductsDataGridView.RowCount)
         f.Close()
         Assert.Equal("Remoto|2.5|0", MsSQL.SQL_quiry1("SELECT ProductName + N'|' + CONVERT(nvarchar(20), UnitPrice) + N'|' + CONVERT(nvarchar(20), ISNULL(UnitsInStock, 0)) FROM Products WHERE UserCode = N'R1'", True))
     End Sub
