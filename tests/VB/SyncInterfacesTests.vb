@@ -94,6 +94,9 @@ Public Class SyncInterfacesTests
         f.连接ToolStripMenuItem.PerformClick()
         Assert.Contains("成功连接", f.ListBoxLog.Items(0).ToString())
         f.下载商品列表ToolStripMenuItem.PerformClick()
+        ' The list is painted (a paint error would end the program).
+        Assert.Empty(模态(Sub() 等待(300)))
+        Assert.Equal(1, f.ProductsDataGridView.RowCount)
         f.Close()
         Assert.Equal("Remoto|2.5|0", MsSQL.SQL_quiry1("SELECT ProductName + N'|' + CONVERT(nvarchar(20), UnitPrice) + N'|' + CONVERT(nvarchar(20), ISNULL(UnitsInStock, 0)) FROM Products WHERE UserCode = N'R1'", True))
     End Sub
@@ -107,7 +110,7 @@ Public Class SyncInterfacesTests
             f.导出数据文件ToolStripMenuItem.PerformClick()
             file = GetType(FormSyncApp).GetField("ftpPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().Replace("\"c, "/"c) & "/dsorder2013.db3"
         End Using
-        Using con As New System.Data.SQLite.SQLiteConnection("Data Source=" & file), cmd As New System.Data.SQLite.SQLiteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
+        Using con As New Microsoft.Data.Sqlite.SqliteConnection("Data Source=" & file), cmd As New Microsoft.Data.Sqlite.SqliteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
             con.Open()
             Assert.Equal("Aceite", cmd.ExecuteScalar())
         End Using
@@ -122,6 +125,76 @@ Public Class SyncInterfacesTests
         Assert.Equal("127.0.0.1", f.TextBoxServer.Text)
         Assert.Equal("", f.TextBoxToken.Text)
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub The_app_file_import_makes_a_purchase_of_its_lines()
+        Dim db = Path.Combine(Path.GetTempPath(), "app027t.db3")
+        IO.File.Delete(db)
+        Using con As New Microsoft.Data.Sqlite.SqliteConnection("Data Source=" & db), cmd = con.CreateCommand()
+            con.Open()
+            cmd.CommandText = "CREATE TABLE Orders (ID integer PRIMARY KEY); INSERT INTO Orders VALUES (1);" &
+                "CREATE TABLE OrderDetails (ProductName, OrderID, Price, c3, c4, c5, Quantity, c7, c8, c9, c10, Total);" &
+                "INSERT INTO OrderDetails VALUES ('Pan', 1, 1.5, 0, 0, 0, 4, 0, 0, 0, 0, 6);"
+            cmd.ExecuteNonQuery()
+        End Using
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'Pan', N'Pan', 2)")
+        Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormAppSqlite)()
+            f.Show()
+            f.uploadfile1(db)
+            Dim seen = 模态(Sub() f.Button生成单据.PerformClick())
+            Assert.Contains(seen, Function(x) x.Contains("成功导入数据1"))
+        End Using
+        Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CONVERT(int, d.Quantity) FROM [Purchase Details] d JOIN Purchase p ON p.OrderID = d.OrderID WHERE p.Status = N'服务中' AND d.ProductName = N'Pan'", True))
+    End Sub
+
+    <Fact>
+    Public Sub The_fx_folder_import_by_the_main_menu_timer_keeps_the_program_up()
+        Dim dir = Path.Combine(Path.GetTempPath(), "fx027t")
+        Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(Path.Combine(dir, "pedido.csv"), "a;b" & vbCrLf & "1;2" & vbCrLf)
+        Global.My.MySettings.Default.FxDir = dir
+        Global.My.MySettings.Default.DianHuoFTP = ""
+        Using m As New FormMainMenu
+            m.TimerRepeatChkNewOrder = New Timer
+            Dim tick = GetType(FormMainMenu).GetMethod("TimerRepeat_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            模态(Sub() tick.Invoke(m, {Nothing, EventArgs.Empty}))
+            等待(500)
+            模态(Sub() tick.Invoke(m, {Nothing, EventArgs.Empty}))
+            等待(500)
+            Assert.Contains(". 完成", Global.My.MyProject.Forms.FormFXmain.Text)
+            Global.My.MyProject.Forms.FormFXmain.Close()
+        End Using
+        Global.My.MySettings.Default.FxDir = ""
+    End Sub
+
+    <Fact>
+    Public Sub The_crash_mail_goes_to_the_mail_server_the_hosts_setting_names()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim config = tienda_Sql.App.serviceProvider.GetRequiredService(Of Microsoft.Extensions.Configuration.IConfiguration)()
+        config("Hosts:mailservice.example") = "127.0.0.1:" & CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        ' The server takes the connection and closes it (no TLS here): the mail is not sent, but it came here.
+        Dim llegada = Threading.Tasks.Task.Run(Sub() l.AcceptTcpClient().Close())
+        Assert.False(DORVOLIO.ClassTools.SentMail("bug", "texto"))
+        Assert.True(llegada.Wait(5000))
+        l.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub The_transfer_screen_opens_the_sites_list_with_the_port_and_the_remote_product_sync()
+        Global.My.MySettings.Default.RemotePort = 1433
+        Dim f = Global.My.MyProject.Forms.FormRemoteSentDiaoBo
+        f.Show()
+        f.同步商品表ToolStripMenuItem.PerformClick()
+        Assert.True(Global.My.MyProject.Forms.FormRemoteSync.Visible)
+        Global.My.MyProject.Forms.FormRemoteSync.Close()
+        f.设置ToolStripMenuItem.PerformClick()
+        Dim sites = Application.OpenForms.OfType(Of FormRemoteConfig)().Last()
+        sites.NumericUpDownRemotePort.Value = _server.Port
+        sites.ButtonSave.PerformClick()
+        Assert.Equal(CDec(_server.Port), Global.My.MySettings.Default.RemotePort)
+        sites.Close()
     End Sub
 
 End Class
