@@ -208,6 +208,17 @@ Namespace tienda_Sql
         End Property
         Dim _接口数据导入后不转移到完成文件夹 As Boolean
 
+        Public Property 强制使用OLEDB12 As Boolean
+            Set(value As Boolean)
+                _强制使用OLEDB12 = value
+                OnPropertyChanged("强制使用OLEDB12")
+            End Set
+            Get
+                Return _强制使用OLEDB12
+            End Get
+        End Property
+        <OptionalField> Dim _强制使用OLEDB12 As Boolean
+
 
         ''' <summary>
         ''' Values are stored by backing field name. A new field without OptionalField makes older

@@ -42,6 +42,8 @@ Public Class MainMenuJoinsTests
     <Fact>
     Public Sub Orders_the_export_of_documents()
         点击(Of FormOrderA4_Exp)(Function(m) m.导出单据ToolStripMenuItem).Close()
+        ' The FX interface's Load binds its boxes to the program's settings (AppSettingVB).
+        点击(Of FormFXmain)(Function(m) m.FX接口ToolStripMenuItem).Close()
     End Sub
 
     <Fact>
