@@ -14,8 +14,11 @@ Namespace tienda_Sql
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If 取新行中 Then Return
             取新行中 = True
+            Dim 列 As Integer = CurrentCellAddress.X
             Try
                 MyBase.OnUserAddedRow(e)
+                ' Mono's AddNew leaves the first column current: the clicked cell stays current.
+                If 列 >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex <> 列 Then CurrentCell = Me(列, CurrentCell.RowIndex)
             Finally
                 取新行中 = False
             End Try

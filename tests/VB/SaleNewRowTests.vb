@@ -4,7 +4,7 @@ Imports tienda_Sql
 
 ' [O] point 1: the sale's lines grid (新行DataGridView), opened from the main menu's sale button:
 ' entering its new row, as a click on the code cell does, leaves that untouched row uncommitted
-' (Mono's grid used to commit it and the program closed).
+' (Mono's grid used to commit it and the program closed) and the code cell current.
 Public Class SaleNewRowTests
     Implements IDisposable
 
@@ -42,6 +42,7 @@ Public Class SaleNewRowTests
             g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
 
             Assert.True(sale.Visible)
+            Assert.Equal("UserCode_Orders", g.CurrentCell.OwningColumn.Name)
             Assert.Equal(0, sale.JalvitiaDataSet.Order_Details.Rows.Count)
             sale.Close()
             menu.Close()
