@@ -217,9 +217,13 @@ namespace DORVOLIO.Services
 
                 servsock.Connect(EP);
 
-                // The control codes are all below 128, so they pass through as single bytes. Other
-                // characters are encoded as GB2312 bytes.
-                servsock.Send(Encoding.GetEncoding("GB2312").GetBytes(msg));
+                // Each character below 256 (the control codes and their values, such as the
+                // drawer pulse's 250, and the code page's letters TransESpos puts in) goes as
+                // that one byte; the others (Chinese) as GB2312 bytes.
+                var bytes = new System.Collections.Generic.List<byte>();
+                foreach (char c in msg)
+                    if (c < 256) bytes.Add((byte)c); else bytes.AddRange(Encoding.GetEncoding("GB2312").GetBytes(c.ToString()));
+                servsock.Send(bytes.ToArray());
 
                 servsock.Close();
                 return "Send!";
