@@ -469,6 +469,7 @@ Partial Class FormOrders
         pago.TextBoxPay.Text = 合计.ToString("0.00")
         pago.CheckBoxFac.Checked = CheckBoxFac.Checked
         _销售.Paying = True
+        客户显示屏(DORVOLIO.Enums.客显信息.总计, FormatNumber_SaleDiamelBits(合计))
         Dim r = pago.ShowDialog(Me)
         _销售.Paying = False
         Dim pay_info As New Pay_Information With {
@@ -481,6 +482,7 @@ Partial Class FormOrders
         If r <> DialogResult.OK Then Exit Sub
         pay_info.找钱 = Math.Max(0D, pay_info.现金 + pay_info.刷卡 + pay_info.其他 - 合计)
         pay_info.实收 = If(pay_info.本单不付款, 0D, 合计)
+        _开单工具.屏幕和客显找钱信息(pay_info)
         CheckBoxFac.Checked = pay_info.勾选发票
         TextBoxPay.Text = (pay_info.现金 - pay_info.找钱).ToString
         TextBoxVISA.Text = pay_info.刷卡.ToString

@@ -166,7 +166,7 @@ Friend Class 开单工具
                 ' The amount is right-aligned to 30 characters and followed by the default
                 ' currency.
                 RaiseEvent Event屏幕回显信息(vbNewLine & 找钱的文字 & vbNewLine & FormatNumber_SaleDiamelBits(pay_info.找钱).ToString.PadLeft(30) & " " & My.Settings.Sys_Default_Currency, False)
-                外设.客户显示屏(客显信息.找钱, {FormatNumber_SaleDiamelBits(pay_info.找钱)})
+                外设.客户显示屏(DORVOLIO.Enums.客显信息.找零, {FormatNumber_SaleDiamelBits(pay_info.找钱)})
             End If
         Catch ex As Exception
         End Try
