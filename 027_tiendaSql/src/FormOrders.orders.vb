@@ -169,18 +169,18 @@ Partial Public Class FormOrders
     Private Sub 打开单据(OrderID As Integer)
         OrdersTableAdapter.Connection = New SqlConnection(ConPublic.ConnectionString)
         Order_DetailsTableAdapter.Connection = New SqlConnection(ConPublic.ConnectionString)
+        ' The grid shows the lines of the details' table (filled with this order's only), and a new
+        ' line gets its number: Mono's BindingSource does not follow the relation its designer
+        ' names (FK_Order_Details_Orders of OrdersBindingSource), and Mono's grid neither shows
+        ' rows filled into its table once bound nor takes the fill with its new row current, so
+        ' it is unbound for the fill and bound again.
+        Order_DetailsDataGridView.DataSource = Nothing
         OrdersTableAdapter.FillByOrderID(JalvitiaDataSet.Orders, OrderID)
         Order_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Order_Details, OrderID)
         显示单据头(Me)
-        ' The grid shows the lines of the details' table (filled with this order's only), and a new
-        ' line gets its number: Mono's BindingSource does not follow the relation its designer
-        ' names (FK_Order_Details_Orders of OrdersBindingSource).
         JalvitiaDataSet.Order_Details.OrderIDColumn.DefaultValue = OrderID
-        If Order_DetailsBindingSource.DataSource IsNot JalvitiaDataSet.Order_Details Then
-            Order_DetailsDataGridView.DataSource = Nothing
-            Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
-            Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
-        End If
+        Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
+        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
         _销售._orders = _销售._state.fsql.Select(Of OrdersLite)().Where(Function(a) a.OrderID = OrderID).First()
         _销售.oid = OrderID
         _销售.IsEdit = True
@@ -188,6 +188,7 @@ Partial Public Class FormOrders
         Order_DetailsDataGridView.ReadOnly = StatusComboBox.SelectedIndex <> 0 AndAlso StatusComboBox.SelectedIndex <> 6
         _销售.init_ok = True
         _销售.loadok = True
+        _单据合计处理.计算合计接口("打开单据", True)
         设置窗口标题("")
     End Sub
 #End Region
