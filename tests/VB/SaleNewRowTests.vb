@@ -1,5 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
 Imports tienda_Sql
 
 ' [O] the sale screen (FormOrders) opened from the main menu's sale button: its lines grid
@@ -47,6 +49,8 @@ Public Class SaleNewRowTests
             Dim menu = Global.My.MyProject.Forms.FormMainMenu
             menu.ToolStripButton_Sale.PerformClick()
             Dim sale = Global.My.MyProject.Forms.FormOrders
+            ' A new ticket (the screen may still show the last one).
+            sale.BindingNavigatorAddNewItem.PerformClick()
             Using cnn As New SqlConnection(cs)
                 cnn.Open()
                 做(sale, cnn)
@@ -89,5 +93,62 @@ Public Class SaleNewRowTests
                    Assert.Equal({"P001", "P002"}, {g(1, 0).Value, g(1, 1).Value})
                    Assert.Equal(8D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                End Sub)
+    End Sub
+    ' Point 5: the order opened again is paid (FormPay answered with its proposed cash): the order, its
+    ' total and the stock change are stored, and the ticket with the order's total reaches the ticket
+    ' printer set by ipPrinterIpAdress / ipPrinterPort (a listener here).
+    <Fact>
+    Public Sub An_order_paid_is_stored_and_its_ticket_with_the_total_reaches_the_printer()
+        Dim l As TcpListener = Nothing
+        For port = 21000 To 21999
+            Try
+                l = New TcpListener(IPAddress.Loopback, port)
+                l.Start()
+                Exit For
+            Catch ex As SocketException
+            End Try
+        Next
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ipPrinterIpAdress, s.ipPrinterPort}
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
+                                    Next
+                                End Sub
+        Try
+            s.ipPrinterIpAdress = "127.0.0.1"
+            s.ipPrinterPort = CType(l.LocalEndpoint, IPEndPoint).Port
+            Dim ticket = Threading.Tasks.Task.Run(Function()
+                                                      Using c = l.AcceptTcpClient(), ms As New MemoryStream()
+                                                          c.GetStream().CopyTo(ms)
+                                                          Return Text.Encoding.GetEncoding("GB2312").GetString(ms.ToArray())
+                                                      End Using
+                                                  End Function)
+            在销售界面(Sub(sale, cnn)
+                       Dim oid = CInt(sale.OrderIDTextBox.Text)
+                       Call New SqlCommand("INSERT INTO Products (UserCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'P009', N'Pan', 0.8, 30); INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount, Tax) SELECT " & oid & ", ProductID, UserCode, ProductName, UnitPrice, 5, 0, 0.04 FROM Products WHERE UserCode = N'P009'", cnn).ExecuteNonQuery()
+                       sale.刷新ToolStripMenuItem.PerformClick()
+                       answer.Start()
+
+                       sale.ToolStripButtonToPay.PerformClick()
+
+                       answer.Stop()
+                       Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                           Assert.True(r.Read())
+                           Assert.Equal("已结账", r.GetString(0))
+                           Assert.Equal(4D, r.GetDecimal(1))
+                       End Using
+                       Assert.Equal(25.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'P009'", cnn).ExecuteScalar()))
+                   End Sub)
+            Assert.True(ticket.Wait(20000))
+            Assert.Contains("Pan", ticket.Result)
+            Assert.Matches("Total\s+4[.,]00", ticket.Result)
+        Finally
+            answer.Dispose()
+            s.ipPrinterIpAdress = before(0)
+            s.ipPrinterPort = before(1)
+            l.Stop()
+        End Try
     End Sub
 End Class
