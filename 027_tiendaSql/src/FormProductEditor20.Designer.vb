@@ -793,6 +793,8 @@ Partial Class FormProductEditor20
         'NumericUpDown1
         '
         Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "MarketingNO", True))
+        ' (Mono's binding turns no Decimal into the Integer? it is bound to, and then holds the form open.)
+        AddHandler Me.NumericUpDown1.DataBindings("Value").Parse, Sub(o, e) e.Value = CInt(e.Value)
         resources.ApplyResources(Me.NumericUpDown1, "NumericUpDown1")
         Me.NumericUpDown1.Name = "NumericUpDown1"
         '
@@ -881,7 +883,7 @@ Partial Class FormProductEditor20
         'DateTimePicker1
         '
         resources.ApplyResources(Me.DateTimePicker1, "DateTimePicker1")
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "ProductName4", True))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "ProductName4", True, DataSourceUpdateMode.OnValidation, #1/1/2001#))
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Name = "DateTimePicker1"
         '
@@ -1344,13 +1346,13 @@ Partial Class FormProductEditor20
         'DateTimePickerDtoStartDate
         '
         resources.ApplyResources(Me.DateTimePickerDtoStartDate, "DateTimePickerDtoStartDate")
-        Me.DateTimePickerDtoStartDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "DtoStartDate", True))
+        Me.DateTimePickerDtoStartDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "DtoStartDate", True, DataSourceUpdateMode.OnValidation, #1/1/2001#))
         Me.DateTimePickerDtoStartDate.Name = "DateTimePickerDtoStartDate"
         '
         'DtoExipDateDateTimePicker
         '
         resources.ApplyResources(Me.DtoExipDateDateTimePicker, "DtoExipDateDateTimePicker")
-        Me.DtoExipDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "DtoExipDate", True))
+        Me.DtoExipDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ProductsBindingSource, "DtoExipDate", True, DataSourceUpdateMode.OnValidation, #1/1/2001#))
         Me.DtoExipDateDateTimePicker.Name = "DtoExipDateDateTimePicker"
         '
         'TextBox12
@@ -1718,7 +1720,7 @@ Partial Class FormProductEditor20
         'DiscontinuedCheckBox
         '
         Me.DiscontinuedCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.DiscontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProductsBindingSource, "Discontinued", True))
+        Me.DiscontinuedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProductsBindingSource, "Discontinued", True))
         resources.ApplyResources(Me.DiscontinuedCheckBox, "DiscontinuedCheckBox")
         Me.DiscontinuedCheckBox.Name = "DiscontinuedCheckBox"
         Me.DiscontinuedCheckBox.UseVisualStyleBackColor = False

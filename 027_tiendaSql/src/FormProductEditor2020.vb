@@ -72,9 +72,8 @@ Partial Class FormProductEditor20
         ButtonSupplierMore.Visible = AuthoritysOld.Purchase_PricePurchase
 
 
-        ' The setting's text must read as a Boolean. This only ever shows the item and never hides
-        ' it.
-        If ConfigLocalOld.cfgs("EnableForceUpdateProductNameToOrders").ToString Then
+        ' This only ever shows the item and never hides it.
+        If ConfigLocalOld.load_configLocal("EnableForceUpdateProductNameToOrders", "强制更新单据商品名称为当前名称", False, "configLocal") Then
             强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem.Visible = True
         End If
 
@@ -343,9 +342,10 @@ FormProduct.TextBoxFind.Text.Length > 0 Then
             Catch ex As Exception
             End Try
 
-            ' Validate and EndEdit push the control values into objOne. The defaults below fill
-            ' gaps left by binding, so they must come after this.
-            Me.Validate()
+            ' ValidateChildren and EndEdit push the control values (also those save() set, as the
+            ' barcode taken from the code) into objOne. The defaults below fill gaps left by
+            ' binding, so they must come after this.
+            Me.ValidateChildren()
 
             Me.ProductsBindingSource.EndEdit()
 
