@@ -17,6 +17,7 @@ public sealed class StatementResult
     public List<object[]> Rows;
     public int RowsAffected = -1;     // -1: no count
     public int CurCmd;
+    public int DecimalScale;          // the largest scale that a CAST/CONVERT to decimal in the statement asks for
 }
 
 public sealed class SqlError : Exception
@@ -213,7 +214,7 @@ public sealed partial class TSqlEngine
     {
         using var cmd = Command(sql);
         using var reader = cmd.ExecuteReader();
-        var r = new StatementResult { CurCmd = curCmd };
+        var r = new StatementResult { CurCmd = curCmd, DecimalScale = System.Text.RegularExpressions.Regex.Matches(sql, @"dsconvert\('(?:decimal|numeric)\(\d+,(\d+)\)'").Select(m => int.Parse(m.Groups[1].Value)).DefaultIfEmpty(0).Max() };
         if (reader.FieldCount > 0)
         {
             r.Columns = new List<Column>(); r.Rows = new List<object[]>();

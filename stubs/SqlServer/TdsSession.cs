@@ -264,7 +264,7 @@ public sealed class TdsSession
     {
         int n = r.Columns.Count;
         var kinds = new Kind[n]; var scales = new int[n];
-        for (int c = 0; c < n; c++) (kinds[c], scales[c]) = KindOf(r.Columns[c].DeclType, r.Rows, c);
+        for (int c = 0; c < n; c++) (kinds[c], scales[c]) = KindOf(r.Columns[c].DeclType, r.Rows, c, r.DecimalScale);
         B(0x81); U16(n);
         for (int c = 0; c < n; c++)
         {
@@ -295,7 +295,7 @@ public sealed class TdsSession
 
     static readonly System.Text.RegularExpressions.Regex DateText = new(@"^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$"); // as dates are stored
 
-    static (Kind, int) KindOf(string decl, List<object[]> rows, int c)
+    static (Kind, int) KindOf(string decl, List<object[]> rows, int c, int decimalScale)
     {
         string t = (decl ?? "").ToLowerInvariant();
         int p = t.IndexOf('('); if (p >= 0) t = t[..p];
@@ -330,7 +330,7 @@ public sealed class TdsSession
         if (!any) return (Kind.Text, 0);
         if (isBlob) return (Kind.Binary, 0);
         if (isText) return (allDate ? Kind.DateTime : Kind.Text, 0);
-        if (isReal) return (Kind.Decimal, ScaleOf(rows, c));
+        if (isReal) return (Kind.Decimal, Math.Max(ScaleOf(rows, c), decimalScale)); // CAST(x AS decimal(18,2)) of 4.5 is 4.50
         return (big ? Kind.BigInt : Kind.Int, 0);
     }
 
