@@ -1029,6 +1029,7 @@ Partial Class FormMainMenu
         '
         '打印日报表编码ToolStripMenuItem
         '
+        Me.打印日报表编码ToolStripMenuItem.Checked = My.MySettings.Default.Arqueo
         Me.打印日报表编码ToolStripMenuItem.Name = "打印日报表编码ToolStripMenuItem"
         resources.ApplyResources(Me.打印日报表编码ToolStripMenuItem, "打印日报表编码ToolStripMenuItem")
         '

@@ -288,6 +288,40 @@ Partial Public Class FormMainMenu
         kind.PerformClick()
     End Sub
 
+    ' ---------------------------------------------------------------- Inquiry: the charts (DORVOLIO.Winforms)
+
+    Private Sub TSMenuItem_MM_Inquiry_月报表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_月报表.Click
+        App.ShowForm(GetType(DORVOLIO.Winforms.FormOrdersCharts))
+    End Sub
+
+    ''' <summary>The business totals: the year's report, month by month.</summary>
+    Private Sub TSMenuItem_MM_Inquiry_经营总计_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_经营总计.Click
+        App.ShowForm(GetType(DORVOLIO.Winforms.FormOrdersYearsCharts))
+    End Sub
+
+    ''' <summary>The year's summary: each month's turnover against its target.</summary>
+    Private Sub TSMenuItem_MM_Inquiry_总表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_总表.Click
+        App.ShowForm(GetType(DORVOLIO.Winforms.FormTurnoverTask))
+    End Sub
+
+    ''' <summary>The daily report's number on its print: the setting of the settings' box 打印日报表编码 (Arqueo).</summary>
+    Private Sub 打印日报表编码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印日报表编码ToolStripMenuItem.Click
+        My.Settings.Arqueo = Not My.Settings.Arqueo
+        打印日报表编码ToolStripMenuItem.Checked = My.Settings.Arqueo
+        My.Settings.Save()
+    End Sub
+
+    ''' <summary>The customers' overdue debts, as the reminders (FormAlert) open them.</summary>
+    Private Sub TSMenuItem_MM_Client_过期应收款_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Client_过期应收款.Click
+        ShowPassDateNeedPay = True
+        FormCustometPayStatus.Show()
+    End Sub
+
+    ''' <summary>The server's product table copied into Products_Bak_(time), as 系统健康检查's 备份商品表 does.</summary>
+    Private Sub TSMenuItem_MM_Stock_备份远程商品表_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_备份远程商品表.Click
+        MsgBox(CType(App.serviceProvider.GetService(GetType(DORVOLIO.Services.Connector)), DORVOLIO.Services.Connector).备份商品表(_公共.appSetting.DSID))
+    End Sub
+
     ' ---------------------------------------------------------------- Language
 
     ' The culture names of the language menu of the libraries (List多语言菜单); "zh" is Chinese.
