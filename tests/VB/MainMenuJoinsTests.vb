@@ -63,8 +63,10 @@ Public Class MainMenuJoinsTests
     End Sub
 
     <Fact>
-    Public Sub Inquiry_the_daily_report()
+    Public Sub Inquiry_the_daily_and_the_monthly_report()
         点击(Of FormPDAReport)(Function(m) m.TSMenuItem_MM_Inquiry_日报表).Close()
+        ' The monthly report is a chart of the C# forms (DORVOLIO.Winforms), opened through the service container.
+        点击(Of DORVOLIO.Winforms.FormOrdersCharts)(Function(m) m.TSMenuItem_MM_Inquiry_月报表).Close()
     End Sub
 
     <Fact>
