@@ -5,7 +5,7 @@ Partial Public Class FormOrderPic2013
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
 
         Try
             ' Locking needs no code; only unlocking asks for one.
