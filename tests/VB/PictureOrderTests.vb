@@ -1,0 +1,57 @@
+Imports System.IO
+Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
+Imports tienda_Sql
+
+' The picture order (FormOrderPic2013) opened from the main menu (Orders > PicOrder) and used
+' through its controls: find, add, store as a sale.
+Public Class PictureOrderTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Private ReadOnly _cs As String
+
+    Public Sub New(server As SqlServerStandIn)
+        _cs = server.ConnectionString("picorder027t")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
+        MsSQL.ConnectionString = _cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
+            Using con As New SqlClient.SqlConnection(_cs)
+                con.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+            End Using
+            MsSQL.SQL_quiry1("INSERT INTO Products (BarCode, UserCode, ProductName, UnitPrice, PricePurchase) VALUES (N'8410001', N'P001', N'Higos', 3.5, 1), (N'8410002', N'P002', N'Pasas', 2, 1)")
+        End If
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "picorder027t"
+        state.connectionString = _cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
+        Assert.True(FormLogin.登录("admin", ""))
+    End Sub
+
+    <Fact>
+    Public Sub A_found_product_added_twice_is_stored_as_a_sale()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.TSMenuItem_MM_Orders_PicOrder.PerformClick()
+        Application.DoEvents()
+        Dim f = Application.OpenForms.OfType(Of FormOrderPic2013)().Single()
+        Assert.Equal("P001 Higos", f.Label1.Text)
+        f.TextBoxFind.Text = "8410002"
+        f.ButtonFind.PerformClick()
+        f.TextBoxCantidad.Text = "2"
+        f.ButtonADD.PerformClick()
+        f.ButtonADD.PerformClick()
+        Assert.Equal("1 / 8.00", f.LabelTOTAL.Text)
+        ' The order's number comes in a message box: closed as the user's OK.
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.BeginInvoke(New MethodInvoker(AddressOf x.Close)))
+        t.Start()
+        f.ButtonADDPerdido.PerformClick()
+        t.Dispose()
+        Assert.Equal(0, f.ProductsRemoteDataGridView.RowCount)
+        Assert.Equal("服务中|4", MsSQL.SQL_quiry1("SELECT o.Status + N'|' + CAST(CAST(d.Quantity AS int) AS nvarchar) FROM Orders o JOIN [Order Details] d ON d.OrderID = o.OrderID WHERE d.BarCode = N'8410002'", True))
+        f.Close()
+    End Sub
+
+End Class
