@@ -10,7 +10,12 @@ Partial Class FormOrderPic2013
     ''' </summary>
     Private Sub FormOrderPic2013_Load(sender As Object, e As EventArgs) Handles Me.Load
         CategoriesTableAdapter.Fill(JalvitiaDataSet.Categories)
+        ' The list is bound after the fill and the first product made current (Mono's grid shows no
+        ' rows filled after binding, and its position stays before the first).
+        ProductsRemoteDataGridViewInit.DataSource = Nothing
         ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
+        ProductsRemoteDataGridViewInit.DataSource = ProductsBindingSource
+        ProductsBindingSource.Position = 0
         ButtonReset.Enabled = Not My.Settings.isLock
         LinkLabelConfig.Enabled = Not My.Settings.isLock
         LinkLabelUpdate.Enabled = Not My.Settings.isLock
@@ -18,8 +23,8 @@ Partial Class FormOrderPic2013
     End Sub
 
     ''' <summary>
-    ''' Four products from 起 on (the page that holds it): each one's photo file (IsExistPhoto, under
-    ''' ProductsPicPath), code and name, and price; the first of them is chosen.
+    ''' The four products of the page that holds 起: each one's photo file (IsExistPhoto, under
+    ''' ProductsPicPath), code and name, and price.
     ''' </summary>
     Private Sub 显示图片(起 As Integer)
         Dim n = ProductsBindingSource.Count
@@ -33,9 +38,6 @@ Partial Class FormOrderPic2013
             names(i).Text = If(r Is Nothing, "", r("UserCode") & " " & r("ProductName"))
             prices(i).Text = If(r Is Nothing, "", String.Format("{0:N2}", r("UnitPrice")))
         Next
-        ToolStripTextBox1.Text = (首张 \ 4 + 1).ToString
-        ToolStripLabel1.Text = "/" & (n + 3) \ 4
-        If n > 0 Then ProductsBindingSource.Position = 首张
     End Sub
 
     ''' <summary>The product's photo file (UserCode.jpg or BarCode.jpg, also under its supplier's folder); Nothing without one.</summary>
@@ -44,13 +46,9 @@ Partial Class FormOrderPic2013
         Return If(f = "", Nothing, FileToImage(f))
     End Function
 
+    ''' <summary>The navigator's buttons go four products (a page of pictures) at a time.</summary>
     Private Sub ButtonPage_Click(sender As Object, e As EventArgs) Handles ButtonFirst.Click, ButtonPrevious.Click, ButtonNext.Click, ButtonLast.Click
-        显示图片(If(sender Is ButtonFirst, 0, If(sender Is ButtonPrevious, 首张 - 4, If(sender Is ButtonNext, 首张 + 4, ProductsBindingSource.Count - 1))))
-    End Sub
-
-    ''' <summary>The page typed (ToolStripTextBox1), on Enter.</summary>
-    Private Sub ToolStripTextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles ToolStripTextBox1.KeyDown
-        If e.KeyCode = Keys.Enter Then 显示图片((CInt(Val(ToolStripTextBox1.Text)) - 1) * 4)
+        ProductsBindingSource.Position = If(sender Is ButtonFirst, 0, If(sender Is ButtonPrevious, 首张 - 4, If(sender Is ButtonNext, 首张 + 4, ProductsBindingSource.Count - 1)))
     End Sub
 
     ''' <summary>A picture clicked chooses its product: its details above and in the list.</summary>
@@ -59,9 +57,14 @@ Partial Class FormOrderPic2013
         If i < ProductsBindingSource.Count Then ProductsBindingSource.Position = i
     End Sub
 
-    ''' <summary>The chosen product's picture in the database (Products1) for PicturePictureBox.</summary>
+    ''' <summary>
+    ''' The chosen product (navigator, list, find or picture): its page of pictures, and its picture
+    ''' in the database (Products1) for PicturePictureBox.
+    ''' </summary>
     Private Sub ProductsBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles ProductsBindingSource.PositionChanged
-        If ProductsBindingSource.Current IsNot Nothing Then Products1TableAdapter.Fill(JalvitiaDataSet.Products1, CInt(ProductsBindingSource.Current("ProductID")))
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        If ProductsBindingSource.Position \ 4 * 4 <> 首张 Then 显示图片(ProductsBindingSource.Position)
+        Products1TableAdapter.Fill(JalvitiaDataSet.Products1, CInt(ProductsBindingSource.Current("ProductID")))
     End Sub
 
     ''' <summary>The products of the category in CategoryIDComboBox, of the chosen product's supplier, or all.</summary>
@@ -73,10 +76,10 @@ Partial Class FormOrderPic2013
         ElseIf ProductsBindingSource.Current IsNot Nothing Then
             ProductsBindingSource.Filter = "SupplierID = " & Val(ProductsBindingSource.Current("SupplierID").ToString)
         End If
-        显示图片(0)
+        显示图片(ProductsBindingSource.Position)
     End Sub
 
-    ''' <summary>The product of the barcode or code typed (TextBoxFind): its page of pictures, and it chosen.</summary>
+    ''' <summary>The product of the barcode or code typed (TextBoxFind): it chosen.</summary>
     Private Sub ButtonFind_Click(sender As Object, e As EventArgs) Handles ButtonFind.Click
         Dim k = TextBoxFind.Text.Trim
         Dim i = ProductsBindingSource.List.Cast(Of DataRowView).ToList.FindIndex(Function(r) r("BarCode").ToString = k OrElse r("UserCode").ToString = k)
@@ -84,7 +87,6 @@ Partial Class FormOrderPic2013
             MsgBox(k & " ?", MsgBoxStyle.Exclamation, msg_1)
             Exit Sub
         End If
-        显示图片(i)
         ProductsBindingSource.Position = i
     End Sub
 

@@ -37,6 +37,8 @@ Public Class PictureOrderTests
         Application.DoEvents()
         Dim f = Application.OpenForms.OfType(Of FormOrderPic2013)().Single()
         Assert.Equal("P001 Higos", f.Label1.Text)
+        Assert.Equal(2, f.ProductsRemoteDataGridViewInit.RowCount)
+        Assert.Equal("P001", f.UserCodeTextBox.Text)
         f.TextBoxFind.Text = "8410002"
         f.ButtonFind.PerformClick()
         f.TextBoxCantidad.Text = "2"
