@@ -28,7 +28,7 @@ Partial Class FormOrderPic2013
     ''' </summary>
     Private Sub 显示图片(起 As Integer)
         Dim n = ProductsBindingSource.Count
-        首张 = Math.Max(0, Math.Min(起, n - 1)) \ 4 * 4
+        首张 = (Math.Max(0, Math.Min(起, n - 1)) \ 4) * 4
         Dim pics = {PictureBox1, PictureBox2, PictureBox3, PictureBox4}
         Dim names = {Label1, Label2, Label3, Label4}
         Dim prices = {LabelP1, LabelP2, LabelP3, LabelP4}
@@ -63,7 +63,7 @@ Partial Class FormOrderPic2013
     ''' </summary>
     Private Sub ProductsBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles ProductsBindingSource.PositionChanged
         If ProductsBindingSource.Current Is Nothing Then Exit Sub
-        If ProductsBindingSource.Position \ 4 * 4 <> 首张 Then 显示图片(ProductsBindingSource.Position)
+        If (ProductsBindingSource.Position \ 4) * 4 <> 首张 Then 显示图片(ProductsBindingSource.Position)
         Products1TableAdapter.Fill(JalvitiaDataSet.Products1, CInt(ProductsBindingSource.Current("ProductID")))
     End Sub
 

@@ -4,7 +4,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' The picture order (FormOrderPic2013) opened from the main menu (Orders > PicOrder) and used
-' through its controls: find, add, store as a sale.
+' through its controls: pages of four pictures, find, add, store as a sale.
 Public Class PictureOrderTests
     Implements IClassFixture(Of SqlServerStandIn)
 
@@ -20,7 +20,7 @@ Public Class PictureOrderTests
                 con.Open()
                 Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
             End Using
-            MsSQL.SQL_quiry1("INSERT INTO Products (BarCode, UserCode, ProductName, UnitPrice, PricePurchase) VALUES (N'8410001', N'P001', N'Higos', 3.5, 1), (N'8410002', N'P002', N'Pasas', 2, 1)")
+            MsSQL.SQL_quiry1("INSERT INTO Products (BarCode, UserCode, ProductName, UnitPrice, PricePurchase) VALUES (N'8410001', N'P001', N'Higos', 3.5, 1), (N'8410002', N'P002', N'Pasas', 2, 1), (N'8410003', N'P003', N'Nueces', 4, 2), (N'8410004', N'P004', N'Almendras', 5, 2), (N'8410005', N'P005', N'Dátiles', 6, 3)")
         End If
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "picorder027t"
@@ -37,8 +37,12 @@ Public Class PictureOrderTests
         Application.DoEvents()
         Dim f = Application.OpenForms.OfType(Of FormOrderPic2013)().Single()
         Assert.Equal("P001 Higos", f.Label1.Text)
-        Assert.Equal(2, f.ProductsRemoteDataGridViewInit.RowCount)
+        Assert.Equal(5, f.ProductsRemoteDataGridViewInit.RowCount)
         Assert.Equal("P001", f.UserCodeTextBox.Text)
+        ' Four pictures a page: the next page starts at the fifth product.
+        f.ButtonNext.PerformClick()
+        Assert.Equal("P005 Dátiles", f.Label1.Text)
+        Assert.Equal("", f.Label2.Text)
         f.TextBoxFind.Text = "8410002"
         f.ButtonFind.PerformClick()
         f.TextBoxCantidad.Text = "2"
