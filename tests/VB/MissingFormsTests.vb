@@ -43,7 +43,7 @@ Public Class MissingFormsTests
     End Sub
 
     ''' <summary>A printer on this machine: returns the port and the task that yields all it received.</summary>
-    Private Shared Function 打印机(ByRef port As Integer) As Task(Of String)
+    Private Shared Function 打印机(ByRef port As Integer, Optional encoding As String = "GB2312") As Task(Of String)
         ' The program's socket sender reads the port as a 16-bit number: one below 32768 is taken.
         Dim l As TcpListener = Nothing
         For p = 20000 + (Process.GetCurrentProcess().Id Mod 1000) * 10 To 32000
@@ -59,7 +59,7 @@ Public Class MissingFormsTests
                             Using c = l.AcceptTcpClient(), ms As New MemoryStream
                                 c.GetStream().CopyTo(ms)
                                 l.Stop()
-                                Return Text.Encoding.GetEncoding("GB2312").GetString(ms.ToArray())
+                                Return Text.Encoding.GetEncoding(encoding).GetString(ms.ToArray())
                             End Using
                         End Function)
     End Function
@@ -110,7 +110,7 @@ Public Class MissingFormsTests
         Assert.Contains("5/1/2026", data)
         Assert.Contains("2 Pi" & Chr(27) & "R" & Chr(7) & "|" & Chr(27) & "R" & Chr(0) & "a 5.00", data)
 
-        recibido = 打印机(port)
+        recibido = 打印机(port, "ISO-8859-1")   ' the drawer's bytes as they are
         Using f As New FormTicketLPT
             f.Open_CashDrawer()
         End Using
