@@ -9,7 +9,7 @@ Friend Class ClassPurchase
     ''' <summary>
     ''' A new purchase with the first PidCount lines of PidI/PidC at each product's purchase price.
     ''' With 打开 it becomes the purchase the purchase form loads next (Load_Purcharse_ID). Returns
-    ''' the new purchase number (0 when there is nothing to send).
+    ''' the new purchase number (0 when there is nothing to send). Its SubTotal is the lines' total.
     ''' </summary>
     Friend Shared Function NewExport2Pucherse(备注 As String, 状态 As String, 打开 As Boolean, 附加 As Object) As Integer
         If PidCount = 0 Then Return 0
@@ -34,6 +34,10 @@ Friend Class ClassPurchase
                         cmd.ExecuteNonQuery()
                     End Using
                 Next
+                Using cmd As New SqlCommand("UPDATE Purchase SET SubTotal = (SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = @OrderID) WHERE OrderID = @OrderID", con, tr)
+                    cmd.Parameters.AddWithValue("@OrderID", orderID)
+                    cmd.ExecuteNonQuery()
+                End Using
                 tr.Commit()
             End Using
         End Using

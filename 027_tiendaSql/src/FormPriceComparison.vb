@@ -100,11 +100,11 @@ Public Class FormPriceComparison
             ' holds a tab or line break still splits into extra fields.
             Dim quot As String = Chr(34)
 
-            text2 = My.Computer.Clipboard.GetText.ToString.Replace(quot, "")
+            ' Each line break (CR LF, or LF alone as an X11 clipboard gives) becomes a CR. A copied
+            ' spreadsheet row ends with one, so even one row gives two pieces; text with no line
+            ' break at all is rejected.
+            text2 = My.Computer.Clipboard.GetText.ToString.Replace(quot, "").Replace(vbCrLf, vbCr).Replace(vbLf, vbCr)
 
-            ' Splitting on CR alone leaves each LF at the start of the next piece. A copied
-            ' spreadsheet row ends with CRLF, so even one row gives two pieces; text with no CR at
-            ' all is rejected.
             Dim lines = text2.Split(ChrW(13))
             If lines.Length > 1 Then
                 Try

@@ -222,7 +222,8 @@ Partial Public Class FormPurchaseDirect20
             ProgressBar1.Visible = False
         End Try
         ProgressBar1.Visible = False
-        SupplierInfoID = SupplierIDComboBox.SelectedValue
+        ' The supplier chosen in the box, else the rows' (the last row's, as the add stored it).
+        SupplierInfoID = If(SupplierIDComboBox.SelectedValue, AddProduct_Suppelier)
         procceing = False
         ButtonStop.Visible = False
         buttonStop1.Enabled = False
@@ -264,7 +265,7 @@ Partial Public Class FormPurchaseDirect20
                             MsgBox("直接修改库存步骤有错误：" & Chr(13) & Chr(10) & ex.Message)
                         End Try
                     Else
-                        ClassPurchase.NewExport2Pucherse("快速录入-进货", "快速录入-进货", False, Nothing)
+                        ClassPurchase.Purchase_Stock_CalcNew(ClassPurchase.NewExport2Pucherse("快速录入-进货", "快速录入-进货", False, Nothing), "ADD")
                     End If
                 End If
             Catch ex As Exception

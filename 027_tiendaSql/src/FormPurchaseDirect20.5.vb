@@ -478,18 +478,19 @@ Partial Public Class FormPurchaseDirect20
                 Dim replace1 = """"
                 ButtonStop.Visible = True
                 buttonStop1.Enabled = True
-                text2 = My.Computer.Clipboard.GetText().ToString().Replace(replace1, "")
-                ' Splitting on CR alone leaves a trailing empty piece for text ending in a line
-                ' break, e.g. "a" CR LF "b" CR LF gives 3 pieces and 2 added rows.
+                ' Each line break (CR LF, or LF alone as an X11 clipboard gives) becomes a CR. Text
+                ' ending in a line break gives a trailing empty piece, e.g. "a" CR LF "b" CR LF
+                ' gives 3 pieces and 3 added rows.
+                text2 = My.Computer.Clipboard.GetText().ToString().Replace(replace1, "").Replace(vbCrLf, vbCr).Replace(vbLf, vbCr)
                 Dim span As String() = text2.Split(New [Char]() {vbCr})
 
 
                 If span.Length > 1 Then
 
                     Try
-                        ' Adds one copy of row 0 per piece after the first, so the rows exist
-                        ' before the loop fills them.
-                        dgv录入.Rows.AddCopies(0, span.Length - 1)
+                        ' Adds one row per piece, so the rows exist before the loop fills them
+                        ' (the last one too, not left in the uncommitted new row).
+                        dgv录入.Rows.Add(span.Length)
                         Application.DoEvents()
                     Catch
                         Exit Sub

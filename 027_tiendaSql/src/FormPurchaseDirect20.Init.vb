@@ -99,7 +99,7 @@ Partial Public Class FormPurchaseDirect20
             End If
             Dim t = ClassFiles.ExcelDataSource(f.FileName, New ArrayList From {names(0)}, False).Tables(0)
             text2 = String.Join(vbCr, t.Rows.Cast(Of DataRow).Select(Function(r) String.Join(CRLF2, r.ItemArray.Select(Function(v) If(IsDBNull(v), "", v.ToString())))))
-            If t.Rows.Count > 1 Then dgv录入.Rows.AddCopies(0, t.Rows.Count - 1)
+            If t.Rows.Count > 0 Then dgv录入.Rows.Add(t.Rows.Count)
             粘贴()
         End Using
     End Sub

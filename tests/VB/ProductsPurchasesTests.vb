@@ -134,4 +134,31 @@ Public Class ProductsPurchasesTests
         Assert.Equal("1", 查("SELECT COUNT(*) FROM Products WHERE BarCode = N'R1'"))
         Assert.StartsWith("添加商品错误", Assert.Single(_框))
     End Sub
+
+    <Fact>
+    Public Sub The_direct_entry_pastes_three_lines_and_stores_them_with_a_purchase_of_the_rows_supplier()
+        Dim f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormPurchaseDirect20)()
+        对话框(Of FormPurchaseDirect20)(Sub() f.Show())
+        ' Code, barcode, name, buy and sale price, units, units, quantity, … supplier (16th): lines
+        ' ending in LF, as an X11 clipboard gives them.
+        Dim 行 = Function(code As String, q As Integer) String.Join(vbTab, {code, "84" & code, "Art " & code, "2", "3", "1", "1", q.ToString(), "", "", "", "", "", "0.1", "", "Sur SL"})
+        My.Computer.Clipboard.SetText(行("D1", 4) & vbLf & 行("D2", 5) & vbLf & 行("D3", 6) & vbLf)
+        对话框(Of FormPurchaseDirect20)(Sub()
+                                          f.Button粘贴.PerformClick()
+                                          Dim t = Now
+                                          Do While Now < t.AddSeconds(20) AndAlso Not "D3".Equals(f.dgv录入.Rows(2).Cells(0).Value)
+                                              Application.DoEvents()
+                                          Loop
+                                          f.Button执行添加.PerformButtonClick()
+                                          Do While Now < t.AddSeconds(20) AndAlso 查("SELECT COUNT(*) FROM Purchase") = "0"
+                                              Application.DoEvents()
+                                          Loop
+                                      End Sub)
+        Assert.Equal("3", 查("SELECT COUNT(*) FROM Products WHERE UserCode LIKE N'D_'"))
+        Dim sid = 查("SELECT SupplierID FROM Suppliers WHERE CompanyName = N'Sur SL'")
+        Assert.Equal(sid, 查("SELECT SupplierID FROM Purchase"))
+        Assert.Equal(30D, CDec(查("SELECT SubTotal FROM Purchase")))
+        Assert.Equal(6D, CDec(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'D3'")))
+        f.Close()
+    End Sub
 End Class
