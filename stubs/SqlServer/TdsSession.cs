@@ -258,13 +258,13 @@ public sealed class TdsSession
     }
 
     // ---------- result sets ----------
-    enum Kind { TinyInt, SmallInt, Int, BigInt, Bit, Float, Decimal, Money, DateTime, Guid, Text, Binary }
+    enum Kind { TinyInt, SmallInt, Int, BigInt, Bit, Float, Real, Decimal, Money, DateTime, Guid, Text, Binary }
 
     void WriteResultSet(StatementResult r)
     {
         int n = r.Columns.Count;
         var kinds = new Kind[n]; var scales = new int[n];
-        for (int c = 0; c < n; c++) (kinds[c], scales[c]) = KindOf(r.Columns[c].DeclType, r.Rows, c);
+        for (int c = 0; c < n; c++) (kinds[c], scales[c]) = KindOf(r.Columns[c].DeclType, r.Rows, c, r.DecimalScale);
         B(0x81); U16(n);
         for (int c = 0; c < n; c++)
         {
@@ -277,6 +277,7 @@ public sealed class TdsSession
                 case Kind.BigInt: B(0x26); B(8); break;
                 case Kind.Bit: B(0x68); B(1); break;
                 case Kind.Float: B(0x6D); B(8); break;
+                case Kind.Real: B(0x6D); B(4); break; // real is a 4-byte float, read as Single
                 case Kind.Decimal: B(0x6A); B(17); B(38); B(scales[c]); break;
                 case Kind.Money: B(0x6E); B(8); break;
                 case Kind.DateTime: B(0x6F); B(8); break;
@@ -295,18 +296,19 @@ public sealed class TdsSession
 
     static readonly System.Text.RegularExpressions.Regex DateText = new(@"^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$"); // as dates are stored
 
-    static (Kind, int) KindOf(string decl, List<object[]> rows, int c)
+    static (Kind, int) KindOf(string decl, List<object[]> rows, int c, int decimalScale)
     {
         string t = (decl ?? "").ToLowerInvariant();
         int p = t.IndexOf('('); if (p >= 0) t = t[..p];
-        switch (t.Trim())
+        switch (t.Trim().Split(' ')[0]) // money real: money
         {
             case "tinyint": return (Kind.TinyInt, 0);
             case "smallint": return (Kind.SmallInt, 0);
             case "int": case "integer": return (Kind.Int, 0);
             case "bigint": return (Kind.BigInt, 0);
             case "bit": return (Kind.Bit, 0);
-            case "float": case "real": case "double": return (Kind.Float, 0);
+            case "float": case "double": return (Kind.Float, 0);
+            case "real": return (Kind.Real, 0);
             case "decimal": case "numeric": return (Kind.Decimal, ScaleOf(rows, c));
             case "money": case "smallmoney": return (Kind.Money, 0);
             case "datetime": case "smalldatetime": case "datetime2": case "date": return (Kind.DateTime, 0);
@@ -330,7 +332,7 @@ public sealed class TdsSession
         if (!any) return (Kind.Text, 0);
         if (isBlob) return (Kind.Binary, 0);
         if (isText) return (allDate ? Kind.DateTime : Kind.Text, 0);
-        if (isReal) return (Kind.Decimal, ScaleOf(rows, c));
+        if (isReal) return (Kind.Decimal, Math.Max(ScaleOf(rows, c), decimalScale)); // CAST(x AS decimal(18,2)) of 4.5 is 4.50
         return (big ? Kind.BigInt : Kind.Int, 0);
     }
 
@@ -365,6 +367,7 @@ public sealed class TdsSession
                     else { bool x = v is string s ? s.Equals("true", StringComparison.OrdinalIgnoreCase) || s == "1" : Convert.ToDouble(v, inv) != 0; B(1); B(x ? 1 : 0); }
                     return;
                 case Kind.Float: if (isNull) B(0); else { var x = Convert.ToDouble(v, inv); B(8); I64(BitConverter.DoubleToInt64Bits(x)); } return;
+                case Kind.Real: if (isNull) B(0); else { var x = Convert.ToSingle(v, inv); B(4); I32(BitConverter.SingleToInt32Bits(x)); } return;
                 case Kind.Money:
                     if (ToDecimal(v) is decimal m) { long x = (long)Math.Round(m * 10000m); B(8); I32((int)(x >> 32)); I32((int)x); } else B(0);
                     return;
