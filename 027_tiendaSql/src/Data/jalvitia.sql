@@ -712,3 +712,7 @@ BEGIN
     RETURN LTRIM(RTRIM(@r));
 END
 GO
+
+-- FormCategoriesEdit (CategoriesDto3): the categories' Spanish names and the quantity their discounts start at.
+ALTER TABLE [Categories] ADD [CategoryNameES] nvarchar(200) NULL, [CategoryName2ES] nvarchar(200) NULL, [DiscountsStart] int NULL;
+GO
