@@ -111,8 +111,8 @@ Public Class FormCategoriesEdit
 
 
     Private Async Sub FormMiniUsers_LoadAsync(sender As Object, e As EventArgs) Handles MyBase.Load
-        dgv类别.DataBindings.Add("DataSource", dataService, "_itemList", True, DataSourceUpdateMode.OnPropertyChanged)
         Await dataService.Init(_state.fsql, True, 加载全部:=True)
+        dgv类别.DataSource = dataService._itemList
         父类加载()
 
         Dim mgr = Await Me.dgv类别.自动生成列("Name,手工,CC英文名称,Shop1ID,UserCode,ImgUrlPath,Shop2ID,ImgUrlPathOld,ImgUrlPathLocal,Id",

@@ -161,4 +161,19 @@ Public Class ProductsPurchasesTests
         Assert.Equal(6D, CDec(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'D3'")))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub The_category_list_of_the_direct_entry_lists_the_categories_and_reloads()
+        Dim f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormPurchaseDirect20)()
+        对话框(Of FormPurchaseDirect20)(Sub() f.Show())
+        Dim names As String = Nothing
+        Assert.NotNull(对话框(Of FormCategories)(Sub() 引发(f.ButtonAddCategory, "OnClick", EventArgs.Empty),
+            Sub(c)
+                c.ButtonReload.PerformClick()
+                names = String.Join(",", c.dgv类别.Rows.Cast(Of DataGridViewRow).Select(Function(r) TryCast(r.DataBoundItem, DORVOLIO.Models.Dto.CategoriesDto3)?.CategoryName))
+                c.Close()
+            End Sub))
+        Assert.StartsWith("Fruta", names)
+        f.Close()
+    End Sub
 End Class
