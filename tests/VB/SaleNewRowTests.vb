@@ -148,6 +148,7 @@ Public Class SaleNewRowTests
             answer.Dispose()
             s.ipPrinterIpAdress = before(0)
             s.ipPrinterPort = before(1)
+            s.Save()
             l.Stop()
         End Try
     End Sub
