@@ -182,6 +182,7 @@ Partial Public Class FormMainMenu
     End Sub
 
     Private Sub TSMenuItem_MM_Stock_查询商品图片_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Stock_查询商品图片.Click
+        FormProductImage.Edit_Usercode = InputBox("请输入商品编号", "查询商品图片")
         FormProductImage.Show()
     End Sub
 
