@@ -4,7 +4,7 @@ Public Class FormPurchaseSupllierPay
     Public OrderID2 As Integer
     Public payNow As Double
     Private Sub FormPurchaseSupllierPay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        If OrderID2 = 0 Then OrderID2 = Val(InputBox("请输入进货单号", "还款管理"))
         load_Pur(OrderID2)
 
     End Sub
