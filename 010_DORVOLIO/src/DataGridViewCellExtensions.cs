@@ -710,6 +710,7 @@ namespace DORVOLIO
         {
             // 进入一列最后单元格后，按下回车，来到下一行首列，如无新行，添加新行并定位到首列。
             // 如不存在可编辑单元格，在窗口状态栏提示“当前无可用单元格”,并不动作
+            if (GridViewA.CurrentCell == null) { funcMessage("当前无可用单元格"); return; }
             int currentColumnIndex = GridViewA.CurrentCell.ColumnIndex;
             int 行号 = GridViewA.CurrentRow.Index;
             // The first editable visible column is worked out once and kept through the ref
