@@ -7,7 +7,7 @@ namespace DORVOLIO
 {
     /// <summary>
     /// A list grid set up from a list of column names (027's FormCategoriesEdit): the grid makes its columns from its
-    /// data, shows the named ones in that order and hides the rest, sorts through the caller on a header click, adds a
+    /// data and hides the named ones, sorts through the caller on a header click, adds a
     /// row through the caller on the Insert key and hands its data errors to the caller.
     /// </summary>
     public static class DataGridViewAutoColumns
@@ -22,9 +22,8 @@ namespace DORVOLIO
                 foreach (DataGridViewColumn c in dgv.Columns)
                 {
                     var i = names.IndexOf(string.IsNullOrEmpty(c.DataPropertyName) ? c.Name : c.DataPropertyName);
-                    c.Visible = i >= 0;
+                    c.Visible = i < 0;
                     c.SortMode = DataGridViewColumnSortMode.Programmatic;
-                    if (i >= 0 && i < dgv.Columns.Count) c.DisplayIndex = i;
                 }
             };
             if (customSort != null) dgv.DGV点击排序Handler(customSort);
