@@ -16,7 +16,9 @@ Public Class FormAddStock
         ' Lookup tables load before Stock so the combo boxes can match each entry's stored value.
         Me.StockNameTableAdapter.Fill(Me.WmsDataSet.StockName)
         Me.StockTableAdapter.Fill(Me.WmsDataSet.Stock)
-
+        ' The screen adds (添加): it opens on a new entry, which 保存 stores.
+        Me.StockBindingSource.AddNew()
+        DateDateTimePicker.DataBindings("Value").WriteValue()
     End Sub
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
@@ -32,7 +34,29 @@ Public Class FormAddStock
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
     End Sub
 
+    ''查找库位: picks the location typed in 库位编号; a new one is added to StockName first.
     Private Sub ButtonFindStockid_Click(sender As Object, e As EventArgs) Handles ButtonFindStockid.Click
+        Dim name As String = StockIdComboBox.Text.Trim()
+        If name = "" Then Exit Sub
+        Dim found = Me.WmsDataSet.StockName.Select("stock_ID = '" & name.Replace("'", "''") & "'")
+        Dim row As jalvitiaDataSet.StockNameRow
+        If found.Length > 0 Then
+            row = found(0)
+        Else
+            row = Me.WmsDataSet.StockName.AddStockNameRow(name)
+            Me.StockNameTableAdapter.Update(row)
+        End If
+        StockIdComboBox.SelectedValue = row.id
+        StockIdComboBox.DataBindings("SelectedValue").WriteValue()
+    End Sub
+
+    ''查找商品: picks the product whose code or name is typed in 商品.
+    Private Sub ButtonFindPro_Click(sender As Object, e As EventArgs) Handles ButtonFindPro.Click
+        Dim text As String = ProductIDComboBox.Text.Trim().Replace("'", "''")
+        Dim found = Me.WmsDataSet.Products.Select("UserCode = '" & text & "' OR ProductName = '" & text & "'")
+        If found.Length = 0 Then Exit Sub
+        ProductIDComboBox.SelectedValue = found(0)("ProductID")
+        ProductIDComboBox.DataBindings("SelectedValue").WriteValue()
     End Sub
 End Class
 End Namespace

@@ -40,7 +40,7 @@ Partial Class FormStockName
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.StockNameBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButtonImp = New System.Windows.Forms.ToolStripButton()
-        Me.StockNameDataGridView = New System.Windows.Forms.DataGridView()
+        Me.StockNameDataGridView = New tienda_Sql.新行DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ButtonMoveCancel = New System.Windows.Forms.Button()

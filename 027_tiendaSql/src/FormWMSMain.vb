@@ -29,6 +29,11 @@ Public Class FormWMSMain
     Private Sub 在库管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 在库管理ToolStripMenuItem.Click
     End Sub
 
+    ''库位: the locations (StockName) are made and named here.
+    Private Sub 库位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 库位ToolStripMenuItem.Click
+        FormStockName.Show()
+    End Sub
+
     Private Sub 商品ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         FormProduct.Show()
     End Sub

@@ -1,0 +1,69 @@
+Imports System.IO
+Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
+Imports tienda_Sql
+
+' 027's stock screens ([R] points: locations, labels, stock figures) opened as their menu items open them, in the
+' SQL Server stand-in: P001 Manzana (3 in stock, reorder level 10, expires 2099-12-31), P002 Pan (50 in stock, level 10).
+Public Class StockScreensTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        Dim cs = server.ConnectionString("stock027r")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(cs)
+        MsSQL.ConnectionString = cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
+            Using con As New SqlClient.SqlConnection(cs)
+                con.Open()
+                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+            End Using
+            For Each stmt In {"INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, UnitPrice, UnitsInStock, ReorderLevel, ProductName4) VALUES (1, N'8400000000011', N'P001', N'Manzana', 2.5, 3, 10, N'2099-12-31')",
+                              "INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, UnitPrice, UnitsInStock, ReorderLevel) VALUES (1, N'8400000000028', N'P002', N'Pan', 1.2, 50, 10)"}
+                MsSQL.SQL_quiry1(stmt)
+            Next
+        End If
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "stock027r"
+        state.connectionString = cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, cs, Nothing, True)
+        Assert.True(FormLogin.登录("admin", ""))
+    End Sub
+
+    ''' <summary>Clicks the item of the shown main menu and gives the window of type T it opened.</summary>
+    Private Shared Function 点击(Of T As Form)(item As Func(Of FormMainMenu, ToolStripItem)) As T
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        item(menu).PerformClick()
+        Application.DoEvents()
+        Return 已打开(Of T)()
+    End Function
+
+    ''' <summary>The open and shown window of exactly type T (the test fails when there is none).</summary>
+    Private Shared Function 已打开(Of T As Form)() As T
+        Dim f = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.GetType() Is GetType(T))
+        Assert.True(f IsNot Nothing AndAlso f.Visible, GetType(T).Name & " is not open")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub A_receipt_makes_the_location_typed_and_stores_its_units_there()
+        Dim wms = 点击(Of FormWMSMain)(Function(m) m.TSMenuItem_MM_Stock_库位商品存放管理)
+        Dim f As FormAddStock = Nothing
+        Try
+            wms.收货ToolStripMenuItem.PerformClick()
+            f = 已打开(Of FormAddStock)()
+            f.StockIdComboBox.Text = "A-01"
+            f.ButtonFindStockid.PerformClick()
+            f.ProductIDComboBox.Text = "P002"
+            f.ButtonFindPro.PerformClick()
+            f.UnitsTextBox.Text = "5"
+            f.ValidateChildren() ' as the user leaves the box
+            f.ButtonSave.PerformClick()
+            Assert.Equal("5", MsSQL.SQL_quiry1("SELECT s.Units FROM Stock s JOIN StockName n ON n.id = s.StockId WHERE n.stock_ID = N'A-01' AND s.ProductID = 2", True))
+        Finally
+            f?.Close()
+            wms.Close()
+        End Try
+    End Sub
+End Class
