@@ -299,7 +299,7 @@ Partial Class FormBarcode
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(96, 40)
         Me.Button1.TabIndex = 54
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "生成条码"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'RichTextBoxBarcode

@@ -66,4 +66,21 @@ Public Class StockScreensTests
             wms.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub The_barcode_screen_writes_the_label_of_the_product_chosen()
+        Dim labels = Path.GetTempFileName(), was = WindowsFormsPrint.TSCLIB_DLL.LabelFile
+        WindowsFormsPrint.TSCLIB_DLL.LabelFile = labels
+        Dim f = 点击(Of FormBarcode)(Function(m) m.TSMenuItem_MM_Stock_鞋类管理_生成条码)
+        Try
+            f.ComboBoxFind.SelectedValue = "P002"
+            f.Button1.PerformClick()
+            Assert.Equal("Pan" & vbTab & "8400000000028", String.Join(vbTab, File.ReadAllLines(labels).Single().Split(vbTab).Take(2)))
+            Assert.Equal("8400000000028", f.DataGridViewBarcode.Rows(0).Cells(0).Value)
+        Finally
+            f.Close()
+            File.Delete(labels)
+            WindowsFormsPrint.TSCLIB_DLL.LabelFile = was
+        End Try
+    End Sub
 End Class
