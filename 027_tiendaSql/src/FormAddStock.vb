@@ -16,9 +16,7 @@ Public Class FormAddStock
         ' Lookup tables load before Stock so the combo boxes can match each entry's stored value.
         Me.StockNameTableAdapter.Fill(Me.WmsDataSet.StockName)
         Me.StockTableAdapter.Fill(Me.WmsDataSet.Stock)
-        ' The screen adds (添加): it opens on a new entry, which 保存 stores.
-        Me.StockBindingSource.AddNew()
-        DateDateTimePicker.DataBindings("Value").WriteValue()
+
     End Sub
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
