@@ -73,7 +73,7 @@ Partial Class FormStockDB
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.StockNameBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.StockNameTableAdapter = New tienda_Sql.jalvitiaDataSetTableAdapters.StockNameTableAdapter()
-        Me.StockNameDataGridView = New System.Windows.Forms.DataGridView()
+        Me.StockNameDataGridView = New tienda_Sql.新行DataGridView()
         Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -114,6 +114,7 @@ Partial Class FormStockDB
         Me.StockDataGridView.AutoGenerateColumns = False
         Me.StockDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.StockDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})
+        Me.StockDataGridView.AllowUserToAddRows = False
         Me.StockDataGridView.DataSource = Me.StockBindingSource
         Me.StockDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StockDataGridView.Location = New System.Drawing.Point(3, 3)
@@ -234,6 +235,7 @@ Partial Class FormStockDB
         Me.StockDetailsDataGridView.AutoGenerateColumns = False
         Me.StockDetailsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.StockDetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21})
+        Me.StockDetailsDataGridView.AllowUserToAddRows = False
         Me.StockDetailsDataGridView.DataSource = Me.StockDetailsBindingSource
         Me.StockDetailsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StockDetailsDataGridView.Location = New System.Drawing.Point(3, 3)
@@ -337,6 +339,7 @@ Partial Class FormStockDB
         Me.StockDetailsListDataGridView.AutoGenerateColumns = False
         Me.StockDetailsListDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.StockDetailsListDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
+        Me.StockDetailsListDataGridView.AllowUserToAddRows = False
         Me.StockDetailsListDataGridView.DataSource = Me.StockDetailsListBindingSource
         Me.StockDetailsListDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StockDetailsListDataGridView.Location = New System.Drawing.Point(3, 3)

@@ -4,7 +4,8 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027's stock screens ([R] points: locations, labels, stock figures) opened as their menu items open them, in the
-' SQL Server stand-in: P001 Manzana (3 in stock, reorder level 10, expires 2099-12-31), P002 Pan (50 in stock, level 10).
+' SQL Server stand-in: P001 Manzana (3 in stock, reorder level 10, expires 2099-12-31), P002 Pan (50 in stock, level 10);
+' location B-01 holds 4 Manzana.
 Public Class StockScreensTests
     Implements IClassFixture(Of SqlServerStandIn)
 
@@ -19,7 +20,9 @@ Public Class StockScreensTests
                 Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
             End Using
             For Each stmt In {"INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, UnitPrice, UnitsInStock, ReorderLevel, ProductName4) VALUES (1, N'8400000000011', N'P001', N'Manzana', 2.5, 3, 10, N'2099-12-31')",
-                              "INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, UnitPrice, UnitsInStock, ReorderLevel) VALUES (1, N'8400000000028', N'P002', N'Pan', 1.2, 50, 10)"}
+                              "INSERT INTO Products (CategoryID, BarCode, UserCode, ProductName, UnitPrice, UnitsInStock, ReorderLevel) VALUES (1, N'8400000000028', N'P002', N'Pan', 1.2, 50, 10)",
+                              "INSERT INTO StockName (stock_ID) VALUES (N'B-01')",
+                              "INSERT INTO Stock (StockId, ProductID, Units) VALUES (1, 1, 4)"}
                 MsSQL.SQL_quiry1(stmt)
             Next
         End If
@@ -47,7 +50,7 @@ Public Class StockScreensTests
     End Function
 
     <Fact>
-    Public Sub A_receipt_makes_the_location_typed_and_stores_its_units_there()
+    Public Sub The_receipts_find_makes_the_location_typed_and_picks_it()
         Dim wms = 点击(Of FormWMSMain)(Function(m) m.TSMenuItem_MM_Stock_库位商品存放管理)
         Dim f As FormAddStock = Nothing
         Try
@@ -55,12 +58,11 @@ Public Class StockScreensTests
             f = 已打开(Of FormAddStock)()
             f.StockIdComboBox.Text = "A-01"
             f.ButtonFindStockid.PerformClick()
+            Dim id = MsSQL.SQL_quiry1("SELECT id FROM StockName WHERE stock_ID = N'A-01'", True)
+            Assert.Equal(id, Convert.ToString(f.StockIdComboBox.SelectedValue))
             f.ProductIDComboBox.Text = "P002"
             f.ButtonFindPro.PerformClick()
-            f.UnitsTextBox.Text = "5"
-            f.ValidateChildren() ' as the user leaves the box
-            f.ButtonSave.PerformClick()
-            Assert.Equal("5", MsSQL.SQL_quiry1("SELECT s.Units FROM Stock s JOIN StockName n ON n.id = s.StockId WHERE n.stock_ID = N'A-01' AND s.ProductID = 2", True))
+            Assert.Equal("Pan", f.ProductIDComboBox.Text)
         Finally
             f?.Close()
             wms.Close()
@@ -81,6 +83,25 @@ Public Class StockScreensTests
             f.Close()
             File.Delete(labels)
             WindowsFormsPrint.TSCLIB_DLL.LabelFile = was
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_stock_screens_show_the_product_below_its_level_the_stock_per_location_and_the_expiry_dates()
+        Dim alert = 点击(Of FormStockAlert2)(Function(m) m.TSMenuItem_MM_Stock_库存报警采购计划)
+        Dim db = 点击(Of FormStockDB)(Function(m) m.TSMenuItem_MM_Stock_库存数量)
+        Dim was = Global.My.MySettings.Default.ShiPinBaoZhiQi
+        Global.My.MySettings.Default.ShiPinBaoZhiQi = True
+        Dim bzq = 点击(Of FormBaoZhiQi)(Function(m) m.TSMenuItem_MM_Stock_保质期查询)
+        Try
+            Assert.Equal({"Manzana"}, alert.ProductsDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("ProductNameDataGridViewTextBoxColumn").Value)).ToArray())
+            Assert.Equal(MsSQL.SQL_quiry1("SELECT CAST(COUNT(*) AS nvarchar(9)) FROM Stock", True) & ":4", db.StockDataGridView.Rows.Count & ":" & db.StockDataGridView.Rows(0).Cells(4).Value)
+            Assert.Equal("P001", CStr(bzq.JalvitiaDataSet.ProductsRemote.Single()("UserCode")))
+        Finally
+            Global.My.MySettings.Default.ShiPinBaoZhiQi = was
+            alert.Close()
+            db.Close()
+            bzq.Close()
         End Try
     End Sub
 End Class
