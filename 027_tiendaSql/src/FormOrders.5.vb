@@ -200,6 +200,7 @@ Partial Public Class FormOrders
             If _销售.IsEdit Then
                 _销售._orders.OrderDate = Convert.ToDateTime(单据时间)
                 _销售._orders.RequiredDate = Convert.ToDateTime(交货时间)
+                RequiredDateLabel.Text = 交货时间
                 _销售._orders.CustomerID = Convert.ToInt32(Label_CID.Text)
                 _销售._orders.EmployeeID = Convert.ToInt32(LabelLabelEmployeeID.Text)
                 _销售._orders.ShipAddress = ShipAddressTextBox.Text
