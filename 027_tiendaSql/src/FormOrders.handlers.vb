@@ -480,6 +480,16 @@ Partial Class FormOrders
             .本单不付款 = pago.CheckBoxNopay.Checked, .勾选发票 = pago.CheckBoxFac.Checked, .礼品单 = pago.CheckBoxRegalo.Checked, .打印 = True}
         pago.Dispose()
         If r <> DialogResult.OK Then Exit Sub
+        结账(pay_info)
+    End Sub
+
+    ''' <summary>
+    ''' The checkout of the ticket on screen with the payment pay_info (单据金额 its total): the
+    ''' steps after FormPay, which the returns (OrdersOld.FinOrders) take too; the ticket prints
+    ''' when pay_info.打印.
+    ''' </summary>
+    Friend Sub 结账(pay_info As Pay_Information)
+        Dim 合计 As Decimal = pay_info.单据金额
         pay_info.找钱 = Math.Max(0D, pay_info.现金 + pay_info.刷卡 + pay_info.其他 - 合计)
         pay_info.实收 = If(pay_info.本单不付款, 0D, 合计)
         _开单工具.屏幕和客显找钱信息(pay_info)
@@ -512,7 +522,7 @@ Partial Class FormOrders
                 使用优惠券(CouponID, Convert.ToInt32(OrderIDTextBox.Text), pay_info.单据金额)
                 采购计划单()
                 库存处理()
-                打印票据(pay_info)
+                If pay_info.打印 Then 打印票据(pay_info)
             End If
         Catch ex As Exception
             _销售._logger.LogError("结账{0}", ex.Message)
