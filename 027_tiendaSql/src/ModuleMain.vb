@@ -24,7 +24,7 @@ Imports DORVOLIO.uc.nf.uc_input
 Namespace tienda_Sql
 Partial Module ModuleMain
 
-    Friend dpirate As Double
+    Friend dpirate As Double = 1
     Friend AppPath As String
     Friend OrderUsePayModeBank As Boolean
     Friend PublicPLDto As Boolean
@@ -203,8 +203,7 @@ Partial Module ModuleMain
 
         Try
             Dim MsgBoxDSwin As DialogBakup = New DialogBakup
-            ' Height is scaled by dpirate, e.g. 232 * 1.25 = 290 pixels. A dpirate of 0 gives a
-            ' zero height.
+            ' Height is scaled by dpirate, e.g. 232 * 1.25 = 290 pixels.
             MsgBoxDSwin.Height = Convert.ToInt32(height * dpirate)
             ' Language comes from My.Settings.Language, not the thread culture that IsES reads.
             ' "es-ES" and "en" pick the localized texts, and any other value shows the Chinese
