@@ -1,0 +1,72 @@
+Imports System.IO
+Imports System.Reflection
+Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
+Imports tienda_Sql
+
+' [O] the returns (退货, Form退货管理) opened from the main menu: a line of a stored sale returned
+' and paid back.
+Public Class SaleReturnsTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Private ReadOnly _cs As String
+
+    Public Sub New(server As SqlServerStandIn)
+        _cs = server.ConnectionString("returns027o")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
+        MsSQL.ConnectionString = _cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Using con As New SqlClient.SqlConnection(_cs)
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
+        End Using
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "returns027o"
+        state.connectionString = _cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
+        Assert.True(FormLogin.登录("admin", ""))
+        ' A sale T0001 of 2 × P001 at 10 (stock 8 left).
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Contado')")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'P001', N'8400001', N'Agua', 10, 8)")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, sn, SubTotal) VALUES (1, N'已结账', N'T0001', 20)")
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Quantity, Discount, PriceIncTax) SELECT MAX(OrderID), 1, N'8400001', N'P001', N'Agua', 10, 2, 0, 20 FROM Orders")
+    End Sub
+
+    <Fact>
+    Public Sub A_line_returned_from_the_menu_is_stored_and_its_stock_comes_back()
+        ' The ticket's code is typed into the screen's InputBox; the payment dialog is confirmed (cash).
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                   If TypeOf f Is FormBatchPay Then
+                                       CType(f, FormBatchPay).ButtonOK.PerformClick()
+                                   Else
+                                       f.Controls.OfType(Of TextBox)().First().Text = "T0001"
+                                       f.AcceptButton.PerformClick()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            menu.Show()
+            menu.退货ToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+            Dim returns = Application.OpenForms.OfType(Of Form退货管理)().Last()
+            Dim org = CType(returns.TlpMain.Controls("DgvOrg"), DataGridView)
+            Assert.Equal(2, CInt(org.Rows(0).Cells(2).Value))
+            ' A click on the line moves one unit to the returned list.
+            org.CurrentCell = org.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(org, {New DataGridViewCellEventArgs(1, 0)})
+            returns.btnPaydemo.PerformClick()
+            returns.Close()
+            Global.My.MyProject.Forms.FormOrders.Close()
+            menu.Close()
+        Finally
+            t.Dispose()
+        End Try
+        Assert.Equal("已结账", MsSQL.SQL_quiry1("SELECT TOP 1 Status FROM Orders ORDER BY OrderID DESC", True))
+        Assert.Equal("-1", MsSQL.SQL_quiry1("SELECT CAST(d.Quantity AS int) FROM [Order Details] d WHERE d.OrderID = (SELECT MAX(OrderID) FROM Orders)", True))
+        Assert.Equal("9", MsSQL.SQL_quiry1("SELECT CAST(UnitsInStock AS int) FROM Products WHERE UserCode = N'P001'", True))
+    End Sub
+End Class
