@@ -140,6 +140,11 @@ Partial Public Class FormConfigOld
         FormConfigA4Factura.Show()
     End Sub
 
+    ''' <summary>The network ticket printer (FormConfigPi: its IP and port), beside the direct-print port of the ticket.</summary>
+    Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        FormConfigPi.ShowDialog()
+    End Sub
+
 #End Region
 
 #Region "Ticket header, customer display and cash drawer"
