@@ -1,0 +1,135 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports tienda_Sql
+
+' [O] points 3, 5 and 8 (part): the sale's product list (FormProduct), the ticket printer's settings
+' (FormConfigPi from the settings screen) and the other sale screens, opened as their menus open them.
+Public Class SaleScreensTests
+    Implements IClassFixture(Of SaleScreensTests.Tienda)
+
+    ''' <summary>One database for the class: the program keeps its ORM's connection once made.</summary>
+    Public Class Tienda
+        Implements IDisposable
+        Public ReadOnly Server As New SqlServerStandIn()
+        Public Sub New()
+            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
+                cnn.Open()
+                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
+            End Using
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Server.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly _server As SqlServerStandIn
+
+    Public Sub New(tienda As Tienda)
+        _server = tienda.Server
+    End Sub
+
+    ''' <summary>Logs in as admin and hands the main menu to 做.</summary>
+    Private Sub 在主界面(做 As Action(Of FormMainMenu, SqlConnection))
+        Dim cs = _server.ConnectionString("jalvitia")
+        DORVOLIO.vb.MsSQL.ConnectionString = cs
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name, s.ipPrinterIpAdress}
+        Dim beforeShow = s.ShowSqlSelect
+        Dim beforePort = s.ipPrinterPort
+        Try
+            s.ConnectionString = cs
+            s.ShowSqlSelect = False
+            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            Using cnn As New SqlConnection(cs)
+                cnn.Open()
+                做(menu, cnn)
+            End Using
+            menu.Close()
+        Finally
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ipPrinterIpAdress = before(2)
+            s.ipPrinterPort = beforePort
+            s.ShowSqlSelect = beforeShow
+            s.Save()
+        End Try
+    End Sub
+
+    ''' <summary>Runs 做 on the first modal form of type T once it is open.</summary>
+    Private Shared Function 当对话框打开(Of T As Form)(做 As Action(Of T)) As Timer
+        Dim w As New Timer With {.Interval = 200}
+        AddHandler w.Tick, Sub()
+                               Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal)
+                               If f Is Nothing Then Exit Sub
+                               w.Stop()
+                               做(f)
+                           End Sub
+        w.Start()
+        Return w
+    End Function
+
+    ''' <summary>Pumps messages until 条件 holds or 10 s pass.</summary>
+    Private Shared Sub 等到(条件 As Func(Of Boolean))
+        Dim until = Now.AddSeconds(10)
+        Do Until 条件() OrElse Now > until
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    ' Point 3: the sale's product list (ToolStripButtonMenu): a product found by name and picked there
+    ' is handed to the sale's add-a-line step.
+    <Fact>
+    Public Sub A_product_picked_in_the_sales_product_list_is_handed_to_the_sale()
+        在主界面(Sub(menu, cnn)
+                  Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock, Tax) VALUES (N'P031', N'8400031', N'Galletas', 1.2, 10, 0.1)", cnn).ExecuteNonQuery()
+                  menu.ToolStripButton_Sale.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  sale.BindingNavigatorAddNewItem.PerformClick()
+                  Using 选 = 当对话框打开(Of FormProduct)(Sub(f)
+                                                          f.TextBoxFind.Text = "Galle"
+                                                          f.ButtonFind.PerformClick()
+                                                          f.ProductsDataGridView.CurrentCell = f.ProductsDataGridView(f.ProductName.Index, 0)
+                                                          f.使用ToolStripMenuItem.PerformClick()
+                                                      End Sub)
+                      sale.ToolStripButtonMenu.PerformClick()
+                  End Using
+
+                  ' The pick is handed to the sale's own add-a-line step (id_from_nemu, TimerUserCodeFromProduct).
+                  ' Its tick adds the line through the grid's AddNew, which Mono's grid still breaks (the
+                  ' new-row fault mended in 新行DataGridView by another job), so the tick is not let run here.
+                  Assert.Equal("P031", sale.id_from_nemu)
+                  Assert.True(sale.TimerUserCodeFromProduct.Enabled)
+                  sale.TimerUserCodeFromProduct.Enabled = False
+                  sale.id_from_nemu = Nothing
+                  sale.Close()
+              End Sub)
+    End Sub
+
+    ' Point 5: the settings screen's ticket group opens FormConfigPi (LinkLabel4, beside the direct-print
+    ' port); the printer's IP and port typed there are kept by the settings screen's save.
+    <Fact>
+    Public Sub The_ticket_printers_address_is_set_from_the_settings_screen()
+        在主界面(Sub(menu, cnn)
+                  menu.TSMenuItem_MM_Config_设置.PerformClick()
+                  Dim cfg = Application.OpenForms.OfType(Of FormConfigOld)().Single()
+                  Using 填 = 当对话框打开(Of FormConfigPi)(Sub(f)
+                                                           f.TextBoxIP.Text = "127.0.0.1"
+                                                           f.NumPort.Value = 9123
+                                                           f.Close()
+                                                       End Sub)
+                      GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cfg.LinkLabel4, {New LinkLabelLinkClickedEventArgs(cfg.LinkLabel4.Links(0))})
+                  End Using
+                  cfg.ButtonSave.PerformClick()
+
+                  Global.My.MySettings.Default.Reload()
+                  Assert.Equal("127.0.0.1", Global.My.MySettings.Default.ipPrinterIpAdress)
+                  Assert.Equal(9123, CInt(Global.My.MySettings.Default.ipPrinterPort))
+              End Sub)
+    End Sub
+End Class
