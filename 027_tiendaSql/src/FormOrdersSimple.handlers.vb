@@ -14,6 +14,13 @@ Partial Class FormOrdersSimple
 
     ' The handlers of this form, as its other version FormOrders_Style2 has them.
 
+    ''' <summary>商品F2: the product list; the product picked there goes on the ticket (TimerUserCodeFromProduct).</summary>
+    Private Sub ToolStripButtonMenu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButtonMenu.Click
+        FormProduct.Orders_Format = "FormOrdersSimple"
+        FormProduct.ShowDialog()
+        FormProduct.Close()
+    End Sub
+
     Private Sub ProductsDataGridView_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ProductsDataGridView.CellContentClick
 
     End Sub

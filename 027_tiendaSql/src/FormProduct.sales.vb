@@ -13,7 +13,7 @@ Partial Public Class FormProduct
         End Set
     End Property
 
-    ''' <summary>True when the caller handed a search in (FormProduct_TextBoxFind_Text) and reads the pick back itself.</summary>
+    ''' <summary>True when the caller handed a search in (FormProduct_TextBoxFind_Text): a modal caller then reads the pick back itself.</summary>
     Private 调用者读取选择 As Boolean
 
     ''' <summary>The caller's search (FormProduct_TextBoxFind_Text) is looked up on opening.</summary>
@@ -51,7 +51,7 @@ Partial Public Class FormProduct
     Private Sub 使用ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 使用ToolStripMenuItem.Click
         If ProductsDataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim code = ProductsDataGridView.CurrentRow.Cells("UserCode").Value.ToString
-        If Not 调用者读取选择 Then
+        If Not (Modal AndAlso 调用者读取选择) Then
             Select Case Orders_Format
                 Case "Orders"
                     FormOrders.id_from_nemu = code

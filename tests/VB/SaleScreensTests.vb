@@ -132,4 +132,27 @@ Public Class SaleScreensTests
                   Assert.Equal(9123, CInt(Global.My.MySettings.Default.ipPrinterPort))
               End Sub)
     End Sub
+
+    ' Point 8 (part): the simple sale (零售单, the main menu's ToolStripButton_SimpleSale): 商品F2 opens the
+    ' product list and the product picked there is handed to the ticket's TimerUserCodeFromProduct.
+    <Fact>
+    Public Sub The_simple_sales_product_button_hands_the_picked_product_to_the_ticket()
+        在主界面(Sub(menu, cnn)
+                  Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock, Tax) VALUES (N'P032', N'8400032', N'Queso', 3.5, 10, 0.1)", cnn).ExecuteNonQuery()
+                  menu.ToolStripButton_SimpleSale.PerformClick()
+                  Dim simple = Global.My.MyProject.Forms.FormOrdersSimple
+                  Using 选 = 当对话框打开(Of FormProduct)(Sub(f)
+                                                          f.TextBoxFind.Text = "Queso"
+                                                          f.ButtonFind.PerformClick()
+                                                          f.ProductsDataGridView.CurrentCell = f.ProductsDataGridView(f.ProductName.Index, 0)
+                                                          f.使用ToolStripMenuItem.PerformClick()
+                                                      End Sub)
+                      simple.ToolStripButtonMenu.PerformClick()
+                  End Using
+
+                  Assert.Equal("P032", simple.id_from_nemu)
+                  Assert.True(simple.TimerUserCodeFromProduct.Enabled)
+                  simple.Close()
+              End Sub)
+    End Sub
 End Class
