@@ -300,7 +300,8 @@ Partial Public Class 单据输入处理
                 ' An empty _listProduct makes FirstOrDefault return Nothing and this line throw.
                 ' The outer Catch then skips the rest of the fill, and PriceP is still 0 when it
                 ' is written to UnitPrice_Orders below.
-                Row("Weight").Value = _销售._listProduct.FirstOrDefault().weight
+                ' A product with no weight gives the bound line DBNull (a null cannot be set).
+                Row("Weight").Value = If(CObj(_销售._listProduct.FirstOrDefault().weight), DBNull.Value)
 
                 Try
                     If RowP("Discount").Value IsNot Nothing AndAlso RowP("Discount").Value <> 0 Then

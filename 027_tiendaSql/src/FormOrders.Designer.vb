@@ -2167,8 +2167,7 @@ Partial Class FormOrders
         '
         'ProductsLiteBindingSource
         '
-        Me.ProductsLiteBindingSource.DataMember = "ProductsLite"
-        Me.ProductsLiteBindingSource.DataSource = Me.JalvitiaDataSet
+        Me.ProductsLiteBindingSource.DataSource = GetType(DORVOLIO.Models.Dto.ProductsOrder)
         '
         'TimerUserCodeFromProduct
         '

@@ -211,6 +211,17 @@ Partial Public Class FormOrders
         If Order_DetailsDataGridView.Columns(e.ColumnIndex).Name = "UserCode_Orders" Then _单据输入处理.验证号码UserCode(e)
     End Sub
 
+    ''' <summary>A code committed into the code column of the line being typed fills that line from its
+    ''' product (the sale's product grid, then 从商品表格资料完善单行数据); the line's own writes are not
+    ''' taken again (Load_Product_Deatills).</summary>
+    Private Sub Order_DetailsDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
+        If _单据输入处理 Is Nothing OrElse _销售.Load_Product_Deatills OrElse e.RowIndex <> Order_DetailsDataGridView.CurrentCellAddress.Y OrElse Order_DetailsDataGridView.Columns(e.ColumnIndex).Name <> "UserCode_Orders" Then Exit Sub
+        Dim code = Convert.ToString(Order_DetailsDataGridView(e.ColumnIndex, e.RowIndex).Value)
+        If code = "" OrElse _销售.FindCount < 1 Then Exit Sub
+        _销售.查询并填充商品信息(量比折扣Tools.查找商品WherStr(code, _销售.CommandTextOrderFormSearchProductWhere))
+        _单据输入处理.从商品表格资料完善单行数据(code, e.RowIndex)
+    End Sub
+
     ''' <summary>
     ''' Runs one step of the sale named by its 销售Handler: the saves, the customer number, the new
     ''' ticket and the totals; the rest the helpers do themselves.

@@ -23,5 +23,29 @@ Namespace tienda_Sql
                 取新行中 = False
             End Try
         End Sub
+
+        ''' <summary>
+        ''' A code typed into the new row and Enter: the sale moves to the next line's code cell, which on
+        ''' Windows is the new row the typing put under the typed one. Mono's grid keeps the typed row its
+        ''' new row (its cells read empty) until its edit ends, so that move was to the very cell being
+        ''' edited and did nothing. Here, as on Windows, the typed row takes a new row under it, its edit
+        ''' ends (the screen's checks, the value, the line filled) and the row is committed (Mono's grid
+        ''' then shows the committed row twice, so it is shown again from its list), and the move goes to
+        ''' the new row.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            Dim 新行编辑 = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
+               columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
+                新行编辑.SetValue(Me, False)
+                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {True, False})
+                If Not EndEdit() Then Return False
+                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
+                数据.EndCurrentEdit()
+                数据.Refresh()
+                rowIndex = NewRowIndex
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
     End Class
 End Namespace

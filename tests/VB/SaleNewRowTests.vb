@@ -80,6 +80,31 @@ Public Class SaleNewRowTests
                End Sub)
     End Sub
 
+    ' Point 2: a code typed into the new row's code cell (its editing control) and Enter, as at the till, adds
+    ' that product's line; a second code adds the second line under it, and the totals follow.
+    <Fact>
+    Public Sub Codes_typed_into_the_code_cell_with_Enter_add_their_products_lines()
+        在销售界面(Sub(sale, cnn)
+                   Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P011', N'8400000000011', N'Agua 1L', 1, 0.21, 10), (N'P012', N'8400000000012', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                   Dim g = sale.Order_DetailsDataGridView
+                   Dim 回车 = Sub(code As String)
+                                g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                                g.BeginEdit(True)
+                                g.EditingControl.Text = code
+                                g.EditingControl.Focus()
+                                sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                            End Sub
+
+                   回车("8400000000011")
+                   回车("P012")
+
+                   Assert.Equal({"Agua 1L", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                   Assert.Equal({1D, 2.5D}, {CDec(g("UnitPrice_Orders", 0).Value), CDec(g("UnitPrice_Orders", 1).Value)})
+                   Assert.Equal(2, g.NewRowIndex)
+                   Assert.Equal(3.5D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+               End Sub)
+    End Sub
+
     ' Point 4: an order opened again on the sale screen (刷新, 打开单据) shows its stored lines and total.
     <Fact>
     Public Sub An_order_opened_again_shows_its_stored_lines_and_total()
