@@ -10,6 +10,8 @@ Namespace tienda_Sql
         Inherits DataGridView
 
         Private 取新行中 As Boolean
+        ''' <summary>Mono's mark of a new row taken and not yet committed (Nothing on Windows).</summary>
+        Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If 取新行中 Then Return
@@ -34,7 +36,6 @@ Namespace tienda_Sql
         ''' the new row.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-            Dim 新行编辑 = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
                columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
                 新行编辑.SetValue(Me, False)
@@ -45,7 +46,17 @@ Namespace tienda_Sql
                 数据.Refresh()
                 rowIndex = NewRowIndex
             End If
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            ' Leaving the new row untouched for another row: Mono's AddNew cleared its own mark of the row
+            ' taken, which would commit it (NoNullAllowedException); marked, the row is cancelled, as on Windows.
+            If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
+               TypeOf Rows(NewRowIndex).DataBoundItem Is DataRowView AndAlso CType(Rows(NewRowIndex).DataBoundItem, DataRowView).IsNew Then 新行编辑.SetValue(Me, True)
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Catch ex As NullReferenceException When CurrentCell Is Nothing
+                ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
+                ' that went with that row: the move is made again from no current cell.
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            End Try
         End Function
     End Class
 End Namespace
