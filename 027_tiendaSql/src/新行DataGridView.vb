@@ -10,6 +10,8 @@ Namespace tienda_Sql
         Inherits DataGridView
 
         Private 取新行中 As Boolean
+        ''' <summary>Mono's mark of a new row taken and not yet committed (Nothing on Windows).</summary>
+        Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If 取新行中 Then Return
@@ -23,5 +25,38 @@ Namespace tienda_Sql
                 取新行中 = False
             End Try
         End Sub
+
+        ''' <summary>
+        ''' A code typed into the new row and Enter: the sale moves to the next line's code cell, which on
+        ''' Windows is the new row the typing put under the typed one. Mono's grid keeps the typed row its
+        ''' new row (its cells read empty) until its edit ends, so that move was to the very cell being
+        ''' edited and did nothing. Here, as on Windows, the typed row takes a new row under it, its edit
+        ''' ends (the screen's checks, the value, the line filled) and the row is committed (Mono's grid
+        ''' then shows the committed row twice, so it is shown again from its list), and the move goes to
+        ''' the new row.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
+               columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
+                新行编辑.SetValue(Me, False)
+                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {True, False})
+                If Not EndEdit() Then Return False
+                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
+                数据.EndCurrentEdit()
+                数据.Refresh()
+                rowIndex = NewRowIndex
+            End If
+            ' Leaving the new row untouched for another row: Mono's AddNew cleared its own mark of the row
+            ' taken, which would commit it (NoNullAllowedException); marked, the row is cancelled, as on Windows.
+            If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
+               TypeOf Rows(NewRowIndex).DataBoundItem Is DataRowView AndAlso CType(Rows(NewRowIndex).DataBoundItem, DataRowView).IsNew Then 新行编辑.SetValue(Me, True)
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Catch ex As NullReferenceException When CurrentCell Is Nothing
+                ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
+                ' that went with that row: the move is made again from no current cell.
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            End Try
+        End Function
     End Class
 End Namespace
