@@ -49,7 +49,7 @@ Namespace tienda_Sql
             ' Leaving the new row untouched for another row: Mono's AddNew cleared its own mark of the row
             ' taken, which would commit it (NoNullAllowedException); marked, the row is cancelled, as on Windows.
             If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
-               TypeOf Rows(NewRowIndex).DataBoundItem Is DataRowView AndAlso CType(Rows(NewRowIndex).DataBoundItem, DataRowView).IsNew Then 新行编辑.SetValue(Me, True)
+               DataSource IsNot Nothing AndAlso 待提交新行() Then 新行编辑.SetValue(Me, True)
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             Catch ex As NullReferenceException When CurrentCell Is Nothing
@@ -57,6 +57,12 @@ Namespace tienda_Sql
                 ' that went with that row: the move is made again from no current cell.
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             End Try
+        End Function
+
+        ''' <summary>Whether the list's last item is a row taken (AddNew) and not yet committed.</summary>
+        Private Function 待提交新行() As Boolean
+            Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
+            Return 列表.Count > 0 AndAlso TypeOf 列表(列表.Count - 1) Is DataRowView AndAlso CType(列表(列表.Count - 1), DataRowView).IsNew
         End Function
     End Class
 End Namespace
