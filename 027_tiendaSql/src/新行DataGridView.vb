@@ -46,10 +46,15 @@ Namespace tienda_Sql
                 数据.Refresh()
                 rowIndex = NewRowIndex
             End If
-            ' Leaving the new row untouched for another row: Mono's AddNew cleared its own mark of the row
-            ' taken, which would commit it (NoNullAllowedException); marked, the row is cancelled, as on Windows.
+            ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
+            ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
             If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
-               DataSource IsNot Nothing AndAlso 待提交新行() Then 新行编辑.SetValue(Me, True)
+               DataSource IsNot Nothing AndAlso 待提交新行() Then
+                Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
+                CType(列表(列表.Count - 1), DataRowView).CancelEdit()
+                新行编辑.SetValue(Me, False)
+                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+            End If
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             Catch ex As NullReferenceException When CurrentCell Is Nothing
