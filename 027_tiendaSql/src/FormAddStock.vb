@@ -32,7 +32,29 @@ Public Class FormAddStock
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
     End Sub
 
+    ''查找库位: picks the location typed in 库位编号; a new one is added to StockName first.
     Private Sub ButtonFindStockid_Click(sender As Object, e As EventArgs) Handles ButtonFindStockid.Click
+        Dim name As String = StockIdComboBox.Text.Trim()
+        If name = "" Then Exit Sub
+        Dim found = Me.WmsDataSet.StockName.Select("stock_ID = '" & name.Replace("'", "''") & "'")
+        Dim row As jalvitiaDataSet.StockNameRow
+        If found.Length > 0 Then
+            row = found(0)
+        Else
+            row = Me.WmsDataSet.StockName.AddStockNameRow(name)
+            Me.StockNameTableAdapter.Update(row)
+        End If
+        StockIdComboBox.SelectedValue = row.id
+        StockIdComboBox.DataBindings("SelectedValue").WriteValue()
+    End Sub
+
+    ''查找商品: picks the product whose code or name is typed in 商品.
+    Private Sub ButtonFindPro_Click(sender As Object, e As EventArgs) Handles ButtonFindPro.Click
+        Dim text As String = ProductIDComboBox.Text.Trim().Replace("'", "''")
+        Dim found = Me.WmsDataSet.Products.Select("UserCode = '" & text & "' OR ProductName = '" & text & "'")
+        If found.Length = 0 Then Exit Sub
+        ProductIDComboBox.SelectedValue = found(0)("ProductID")
+        ProductIDComboBox.DataBindings("SelectedValue").WriteValue()
     End Sub
 End Class
 End Namespace
