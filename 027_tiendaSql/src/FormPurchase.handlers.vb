@@ -301,7 +301,12 @@ Partial Public Class FormPurchase
         line("QuantityPerUnit2nd") = If(IsDBNull(p("QuantityPerUnit2nd")), 1, p("QuantityPerUnit2nd"))
         If IsDBNull(line("Quantity")) OrElse CDbl(line("Quantity")) = 0 Then line("Quantity") = quantity
         If IsDBNull(line("Discount")) Then line("Discount") = 0
-        If nueva Then JalvitiaDataSet.Purchase_Details.Rows.Add(line)
+        If nueva Then
+            ' Mono's grid takes the first line of an empty purchase for its new row (the row it moves to) and adds a blank line: it has no new row while the line is added.
+            单据DGV.AllowUserToAddRows = False
+            JalvitiaDataSet.Purchase_Details.Rows.Add(line)
+            单据DGV.AllowUserToAddRows = True
+        End If
         显示分店2库存($"{p("UserCode")}", $"{p("BarCode")}")
         Return True
     End Function
