@@ -13,10 +13,6 @@ Partial Public Class FormPurchase
         InitializeComponent()
         ' Only the purchase and its lines are loaded: the lines' products are not in this form's data set.
         JalvitiaDataSet.EnforceConstraints = False
-        ' The lines' grid shows the lines' table, which holds the lines of the purchase on screen: Mono clears the
-        ' DataMember (the purchase's relation) that the designer sets before the DataSource, and follows no purchase.
-        Purchase_DetailsBindingSource.DataSource = JalvitiaDataSet
-        Purchase_DetailsBindingSource.DataMember = "Purchase Details"
         ' A new purchase is made and numbered by its handler (BindingNavigatorAddNewItem_Click), not as an empty row of the navigator.
         OrdersBindingNavigator.AddNewItem = Nothing
         _公共 = App.serviceProvider.GetService(Of GlobalValue)()
@@ -81,7 +77,6 @@ Partial Public Class FormPurchase
     Friend Sub Load_OrderII()
         PurchaseTableAdapter.LoadByOID(JalvitiaDataSet.Purchase, Load_Purcharse_ID)
         Purchase_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Purchase_Details, Load_Purcharse_ID)
-        JalvitiaDataSet.Purchase_Details.OrderIDColumn.DefaultValue = Load_Purcharse_ID
         Dim status = If(JalvitiaDataSet.Purchase.Rows.Count = 0, "", $"{JalvitiaDataSet.Purchase.Rows(0)("Status")}")
         StatusComboBox.SelectedIndex = If(status = "已结账", 2, If(status = "被注销", 3, 0))
         合计()
