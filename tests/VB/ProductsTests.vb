@@ -55,8 +55,9 @@ Public Class ProductsTests
         Global.My.MySettings.Default.ConnectionString = ModuleMain.ConPublic.ConnectionString
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         Dim list = Global.My.MyProject.Forms.FormProduct
+        ' The list opens on the search it is handed, as the sale hands it.
+        ModuleMain.FormProduct_TextBoxFind_Text = "RP1"
         list.Show()
-        list.ProductsTableAdapter.FillByUserCode(list.JalvitiaDataSet.Products, "RP1")
         list.ProductsDataGridView.Rows(0).Selected = True
         Using f As New FormRepalceProductName
             f.Show()
