@@ -134,7 +134,7 @@ Public Class SaleNewRowTests
             End Try
         Next
         Dim s = Global.My.MySettings.Default
-        Dim before = {s.ipPrinterIpAdress, s.ipPrinterPort}
+        Dim before = {s.ipPrinterIpAdress, s.ipPrinterPort, s.PRINT_PREVIEW}
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
@@ -144,6 +144,8 @@ Public Class SaleNewRowTests
         Try
             s.ipPrinterIpAdress = "127.0.0.1"
             s.ipPrinterPort = CType(l.LocalEndpoint, IPEndPoint).Port
+            ' Printed, not previewed (another class leaves PRINT_PREVIEW on in the shared settings).
+            s.PRINT_PREVIEW = False
             Dim ticket = Threading.Tasks.Task.Run(Function()
                                                       Using c = l.AcceptTcpClient(), ms As New MemoryStream()
                                                           c.GetStream().CopyTo(ms)
@@ -166,12 +168,14 @@ Public Class SaleNewRowTests
                        End Using
                        Assert.Equal(25.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'P009'", cnn).ExecuteScalar()))
                    End Sub)
-            ' The ticket reached the listener ("Pan", "Total 4.00") when this class ran alone, but not after the
-            ' other classes in tests/run.sh (cause not found yet, [O]): its arrival is not asserted here.
+            Assert.True(ticket.Wait(10000))
+            Assert.Contains("Pan", ticket.Result)
+            Assert.Contains("4.00", ticket.Result)
         Finally
             answer.Dispose()
             s.ipPrinterIpAdress = before(0)
             s.ipPrinterPort = before(1)
+            s.PRINT_PREVIEW = before(2)
             s.Save()
             l.Stop()
         End Try
