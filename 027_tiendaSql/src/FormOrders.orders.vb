@@ -269,6 +269,7 @@ Partial Public Class FormOrders
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
         If _单据输入处理 IsNot Nothing AndAlso _单据输入处理.ProcessCmdKey(msg, keyData) Then Return True
+        If keyData = Keys.F12 Then ToolStripButtonToPay.PerformClick() : Return True
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 #End Region
