@@ -22,6 +22,7 @@ Partial Public Class FormProduct
         If 调用者读取选择 Then TextBoxFind.Text = FormProduct_TextBoxFind_Text
         FormProduct_TextBoxFind_Text = ""
         ButtonFind.PerformClick()
+        ActiveControl = TextBoxFind
     End Sub
 
     ''' <summary>Lists the products whose barcode, code or name contain the text of TextBoxFind.</summary>
@@ -34,6 +35,11 @@ Partial Public Class FormProduct
 
     Private Sub TextBoxFind_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxFind.KeyDown
         If e.KeyCode = Keys.Enter Then ButtonFind.PerformClick() : e.Handled = True
+    End Sub
+
+    ''' <summary>Esc closes the list without a pick (KeyPreview): the sale gets its code cell back.</summary>
+    Private Sub FormProduct_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Close()
     End Sub
 
     Private Sub ProductsDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles ProductsDataGridView.KeyDown

@@ -338,6 +338,10 @@ Partial Public Class 单据输入处理
                             ' Set before the cell write so it is in place when that write is
                             ' processed.
                             _销售.NoNeedValidatingAgainCode = item1.ToString
+                            ' Found, as 验证号码II counts a code chosen from the list; the cell's editor shows it
+                            ' too, so that leaving the cell commits the pick, not the search typed.
+                            _销售.FindCount = 1
+                            If DGVX.EditingControl IsNot Nothing Then DGVX.EditingControl.Text = item1.ToString
                             DGVX(1, e.RowIndex).Value = item1
 
                             RaiseEvent Event执行(DORVOLIO.Enums.销售Handler.已经全部选择, True)
