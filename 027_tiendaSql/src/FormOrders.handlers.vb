@@ -559,9 +559,14 @@ Partial Class FormOrders
     ''' <summary>The ticket's extra discounts (折上折 I/II) in their dialog; the totals follow.</summary>
     Private Sub Button折上折_Click(sender As Object, e As EventArgs) Handles Button折上折.Click
         If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        ' The dialog shows this ticket's amounts (计算合计 fills them) and its 折上折 I (NumericUpDown折上折I).
+        If _销售._orders.OrderDiscounts Is Nothing Then _销售._orders.OrderDiscounts = New DORVOLIO.Models.Entity.OrderDiscount With {.OrderID = _销售.oid, .DiscountI = NumericUpDown折上折I.Value}
+        _单据合计处理.计算合计接口("折上折", True)
         Using f As New FormOrderDiscountPlus
-            f.初始化(_单据合计处理, If(_销售._orders.OrderDiscounts, New DORVOLIO.Models.Entity.OrderDiscount))
-            If f.ShowDialog(Me) <> DialogResult.Cancel Then _单据合计处理.计算合计接口("折上折", True)
+            f.初始化(_单据合计处理, _销售._orders.OrderDiscounts)
+            If f.ShowDialog(Me) = DialogResult.Cancel Then Exit Sub
+            NumericUpDown折上折I.Value = _销售._orders.OrderDiscounts.DiscountI
+            _单据合计处理.计算合计接口("折上折", True)
         End Using
     End Sub
 
