@@ -2658,7 +2658,7 @@ Partial Class FormOrders
         'NumericUpDown折上折I
         '
         resources.ApplyResources(Me.NumericUpDown折上折I, "NumericUpDown折上折I")
-        Me.NumericUpDown折上折I.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OrdersBindingSource, "Discount", True))
+        Me.NumericUpDown折上折I.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OrdersBindingSource, "Discount", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         Me.NumericUpDown折上折I.ForeColor = System.Drawing.Color.Red
         Me.NumericUpDown折上折I.Name = "NumericUpDown折上折I"
         '

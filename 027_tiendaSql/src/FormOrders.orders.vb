@@ -97,13 +97,13 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
-    ''' The header's labels and text boxes show the order just read (their bindings to
-    ''' OrdersBindingSource), the texts the sale's code reads back.
+    ''' The header's labels, text boxes and 折上折 I show the order just read (their bindings to
+    ''' OrdersBindingSource), the values the sale's code reads back.
     ''' </summary>
     Private Sub 显示单据头(容器 As Control)
         For Each c As Control In 容器.Controls
             For Each b As Binding In c.DataBindings
-                If b.DataSource Is OrdersBindingSource AndAlso (TypeOf c Is Label OrElse TypeOf c Is TextBox) Then b.ReadValue()
+                If b.DataSource Is OrdersBindingSource AndAlso (TypeOf c Is Label OrElse TypeOf c Is TextBox OrElse TypeOf c Is NumericUpDown) Then b.ReadValue()
             Next
             显示单据头(c)
         Next
