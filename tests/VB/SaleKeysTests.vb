@@ -1,0 +1,197 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports tienda_Sql
+
+' [O] the sale screen (FormOrders) as the till takes it: codes typed into the lines grid and Enter, the
+' product list for a code not found, a changed quantity and line discount, 折上折, F12 to pay.
+Public Class SaleKeysTests
+    Implements IClassFixture(Of SaleKeysTests.Tienda)
+
+    ''' <summary>One database for the class, with two products: P1 (1.00, 21 %) and P2 (2.50, 10 %).</summary>
+    Public Class Tienda
+        Implements IDisposable
+        Public ReadOnly Server As New SqlServerStandIn()
+        Public Sub New()
+            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
+                cnn.Open()
+                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
+                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P1', N'8400000000111', N'Agua', 1, 0.21, 10), (N'P2', N'8400000000222', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+            End Using
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Server.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly _server As SqlServerStandIn
+
+    Public Sub New(tienda As Tienda)
+        _server = tienda.Server
+    End Sub
+
+    ''' <summary>
+    ''' Opens a new ticket from the main menu's sale button and hands it to 做; 应答 answers each modal
+    ''' window that opens meanwhile.
+    ''' </summary>
+    Private Sub 在销售界面(应答 As Action(Of Form), 做 As Action(Of FormOrders, SqlConnection))
+        Dim cs = _server.ConnectionString("jalvitia")
+        DORVOLIO.vb.MsSQL.ConnectionString = cs
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name}
+        Dim beforeFlags = {s.ShowSqlSelect, s.PRINT_PREVIEW, s.ShowPListWhen2SameBarcode}
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        应答(f)
+                                    Next
+                                End Sub
+        Try
+            s.ConnectionString = cs
+            s.ShowSqlSelect = False
+            s.PRINT_PREVIEW = True
+            s.ShowPListWhen2SameBarcode = True
+            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            menu.ToolStripButton_Sale.PerformClick()
+            Dim sale = Global.My.MyProject.Forms.FormOrders
+            sale.BindingNavigatorAddNewItem.PerformClick()
+            answer.Start()
+            Using cnn As New SqlConnection(cs)
+                cnn.Open()
+                做(sale, cnn)
+            End Using
+            answer.Stop()
+            sale.Close()
+            menu.Close()
+        Finally
+            answer.Dispose()
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ShowSqlSelect = beforeFlags(0)
+            s.PRINT_PREVIEW = beforeFlags(1)
+            s.ShowPListWhen2SameBarcode = beforeFlags(2)
+            s.Save()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Types text into the cell (column, row; the new row for -1; the current cell for no column) of the
+    ''' lines grid and presses a key, as at the till.
+    ''' </summary>
+    Private Shared Sub 输入(sale As FormOrders, 列 As String, 行 As Integer, text As String, Optional key As Keys = Keys.Enter)
+        Dim g = sale.Order_DetailsDataGridView
+        If 列 IsNot Nothing Then g.CurrentCell = g(列, If(行 < 0, g.NewRowIndex, 行))
+        If text IsNot Nothing Then
+            If g.EditingControl Is Nothing Then g.BeginEdit(True)
+            g.EditingControl.Text = text
+            g.EditingControl.Focus()
+        End If
+        sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), key})
+    End Sub
+
+    ' Point 2: F12 on the sale pays it (ToolStripButtonToPay → FormPay), and the ticket is stored as paid.
+    <Fact>
+    Public Sub F12_pays_the_ticket()
+        在销售界面(Sub(f) If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close(),
+                 Sub(sale, cnn)
+                     输入(sale, "UserCode_Orders", -1, "P2")
+                     Dim oid = CInt(sale.OrderIDTextBox.Text)
+
+                     输入(sale, "UserCode_Orders", -1, Nothing, Keys.F12)
+
+                     Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                         Assert.True(r.Read())
+                         Assert.Equal("已结账", r.GetString(0))
+                         Assert.Equal(2.5D, r.GetDecimal(1))
+                     End Using
+                 End Sub)
+    End Sub
+
+    ' Point 1: a code not found opens the product list with it; a search typed there and the product
+    ' picked put that product's line on the ticket.
+    <Fact>
+    Public Sub A_code_not_found_opens_the_list_and_the_product_picked_there_goes_on_the_ticket()
+        Dim 查找 As String = Nothing
+        在销售界面(Sub(f)
+                   Dim p = TryCast(f, FormProduct)
+                   If p Is Nothing Then f.Close() : Return
+                   查找 = p.TextBoxFind.Text
+                   p.TextBoxFind.Text = "Lec"
+                   p.ButtonFind.PerformClick()
+                   p.使用ToolStripMenuItem.PerformClick()
+               End Sub,
+               Sub(sale, cnn)
+                   Dim g = sale.Order_DetailsDataGridView
+
+                   输入(sale, "UserCode_Orders", -1, "ZZZ")
+                   g.CurrentCell = g("Quantity_Orders", 0)
+
+                   Assert.Equal("ZZZ", 查找)
+                   Assert.Equal("P2", g("UserCode_Orders", 0).Value)
+                   Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
+                   Assert.Equal(2.5D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+               End Sub)
+    End Sub
+
+    ' Point 1: Esc closes the list without a pick; the ticket stays without a line and takes the next code.
+    <Fact>
+    Public Sub Esc_closes_the_list_and_the_ticket_takes_the_next_code()
+        在销售界面(Sub(f)
+                   If TypeOf f Is FormProduct Then f.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Escape)}) Else f.Close()
+               End Sub,
+               Sub(sale, cnn)
+                   输入(sale, "UserCode_Orders", -1, "ZZZ")
+                   Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(x) TypeOf x Is FormProduct AndAlso x.Visible))
+
+                   输入(sale, Nothing, 0, "P1")
+
+                   Assert.Equal("Agua", sale.Order_DetailsDataGridView("ProductName_Orders", 0).Value)
+                   Assert.Equal(1D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+               End Sub)
+    End Sub
+
+    ' Point 3: on a ticket of two products, a quantity typed over and a line discount recompute the
+    ' amount due and the tax.
+    <Fact>
+    Public Sub A_changed_quantity_and_a_line_discount_recompute_the_totals_and_the_tax()
+        在销售界面(Sub(f) f.Close(),
+                 Sub(sale, cnn)
+                     输入(sale, "UserCode_Orders", -1, "P1")
+                     输入(sale, "UserCode_Orders", -1, "P2")
+
+                     输入(sale, "Quantity_Orders", 0, "3")
+                     输入(sale, "Discount_Orders", 1, "10")
+
+                     ' 3 × 1.00 (21 % in it) + 2.50 less 10 % (10 % in it).
+                     Assert.Equal(5.25D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+                     Assert.Equal(0.73D, Convert.ToDecimal(sale.TextBoxTax.Text))
+                 End Sub)
+    End Sub
+
+    ' Point 4: the 折上折 dialog shows the ticket's amount, and its 折上折 I comes off the amount due.
+    <Fact>
+    Public Sub The_discount_on_top_dialog_shows_the_tickets_amount_and_its_discount_comes_off()
+        Dim 单据金额 As String = Nothing
+        在销售界面(Sub(f)
+                   Dim d = TryCast(f, FormOrderDiscountPlus)
+                   If d Is Nothing Then f.Close() : Return
+                   单据金额 = d.Label单据金额.Text
+                   d.InputNumber折上折I.numericUpDown1.Value = 10
+                   d.OK_Button.PerformClick()
+               End Sub,
+               Sub(sale, cnn)
+                   输入(sale, "UserCode_Orders", -1, "P1")
+                   输入(sale, "UserCode_Orders", -1, "P2")
+
+                   sale.Button折上折.PerformClick()
+
+                   Assert.Equal(3.5D, Convert.ToDecimal(单据金额))
+                   Assert.Equal(3.15D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+               End Sub)
+    End Sub
+End Class
