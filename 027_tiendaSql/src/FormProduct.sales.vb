@@ -44,6 +44,18 @@ Partial Public Class FormProduct
         If e.RowIndex >= 0 Then 使用ToolStripMenuItem.PerformClick()
     End Sub
 
+    ''' <summary>新添 opens the product editor on a new product, 编辑 on the current one; the list is read again after.</summary>
+    Private Sub 新添ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 新添ToolStripMenuItem.Click, BindingNavigatorAddNewItem.Click
+        商品编辑(Nothing, Nothing, Nothing, True)
+        ButtonFind.PerformClick()
+    End Sub
+
+    Private Sub 编辑ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 编辑ToolStripMenuItem.Click, ToolStripButtonEdit.Click
+        If ProductsDataGridView.CurrentRow Is Nothing Then Exit Sub
+        商品编辑(ProductsDataGridView.CurrentRow.Cells("UserCode").Value.ToString, Nothing, Nothing, False)
+        ButtonFind.PerformClick()
+    End Sub
+
     ''' <summary>
     ''' The current product is picked: the screen that opened the list (Orders_Format) gets its
     ''' code in id_from_nemu, and a sale's TimerUserCodeFromProduct puts it on the ticket.
