@@ -270,15 +270,21 @@ Partial Public Class FormMainMenu
 
     ' ---------------------------------------------------------------- Buy
 
-    ''' <summary>The purchase screen in the kind of document the item names (FormPurchase's kinds menu).</summary>
+    ''' <summary>
+    ''' The purchase screen (its default instance, the one the product list, FormPuSelectEmp and the
+    ''' stock screens fill) on a new purchase of the kind the item names (FormPurchase's kinds menu).
+    ''' A return (入仓退货) is a purchase whose quantities its 反转数量列 turns negative.
+    ''' </summary>
+    Private Sub TSMenuItem_MM_Buy_商品入仓_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_商品入仓.Click, ToolStripButton_Buy.Click, TSMenuItem_MM_Buy_入仓退货.Click
+        进货单据(FormPurchase, FormPurchase.进货单ToolStripMenuItem)
+    End Sub
+
     Private Sub TSMenuItem_MM_Buy_商品报废_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_商品报废.Click
-        Dim f As New FormPurchase
-        进货单据(f, f.报损单ToolStripMenuItem)
+        进货单据(FormPurchase, FormPurchase.报损单ToolStripMenuItem)
     End Sub
 
     Private Sub 货运在途管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 货运在途管理ToolStripMenuItem.Click
-        Dim f As New FormPurchase
-        进货单据(f, f.运输在途ToolStripMenuItem)
+        进货单据(FormPurchase, FormPurchase.运输在途ToolStripMenuItem)
     End Sub
 
     ' The new purchase that FormPurchase makes on its first timer tick is made at once, so its kind can be set.
