@@ -13,6 +13,10 @@ Partial Public Class FormPurchase
         InitializeComponent()
         ' Only the purchase and its lines are loaded: the lines' products are not in this form's data set.
         JalvitiaDataSet.EnforceConstraints = False
+        ' The lines' grid shows the lines' table, which holds the lines of the purchase on screen: Mono clears the
+        ' DataMember (the purchase's relation) that the designer sets before the DataSource, and follows no purchase.
+        Purchase_DetailsBindingSource.DataSource = JalvitiaDataSet
+        Purchase_DetailsBindingSource.DataMember = "Purchase Details"
         ' A new purchase is made and numbered by its handler (BindingNavigatorAddNewItem_Click), not as an empty row of the navigator.
         OrdersBindingNavigator.AddNewItem = Nothing
         _公共 = App.serviceProvider.GetService(Of GlobalValue)()

@@ -430,7 +430,7 @@ Partial Public Class FormPurchase
         商品编辑($"{r.Cells(UserCode_Orders.Index).Value}", $"{r.Cells(ProductID_Orders.Index).Value}", "", False)
     End Sub
 
-    ''' <summary>The product list; the product picked goes into the current line.</summary>
+    ''' <summary>The product list; the product picked goes into the current line while it has none, else into a new line.</summary>
     Private Sub ToolStripButtonMenu_Click(sender As Object, e As EventArgs) Handles ToolStripButtonMenu.Click
         Rowid_from_nemu = If(单据DGV.CurrentRow Is Nothing, 0, 单据DGV.CurrentRow.Index)
         id_from_nemu = ""
@@ -438,7 +438,7 @@ Partial Public Class FormPurchase
         FormProduct.ShowDialog()
         If Not String.IsNullOrEmpty(id_from_nemu) AndAlso Not 已结账 Then
             Dim row = If(Rowid_from_nemu < 单据DGV.RowCount, 单据DGV.Rows(Rowid_from_nemu), Nothing)
-            If row IsNot Nothing AndAlso row.IsNewRow Then row = Nothing
+            If row IsNot Nothing AndAlso (row.IsNewRow OrElse Not IsDBNull(CType(row.DataBoundItem, DataRowView)("ProductID"))) Then row = Nothing
             填充商品(row, id_from_nemu)
             合计()
         End If
