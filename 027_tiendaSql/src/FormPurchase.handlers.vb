@@ -153,9 +153,10 @@ Partial Public Class FormPurchase
         StatusComboBox.SelectedIndex = 0
     End Sub
 
-    ''' <summary>The lines can be edited while the purchase is not closed.</summary>
+    ''' <summary>The lines and the supplier's name can be edited while the purchase is not closed.</summary>
     Private Sub StatusComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StatusComboBox.SelectedIndexChanged
         单据DGV.ReadOnly = 已结账
+        CompanyNameTextBox.ReadOnly = 已结账
         ToolStripButtonEdit.Enabled = 已结账
     End Sub
 

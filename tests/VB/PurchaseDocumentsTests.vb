@@ -76,4 +76,23 @@ Public Class PurchaseDocumentsTests
         Assert.Equal(1.0, Convert.ToDouble(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'P3002'")))
     End Sub
 
+    <Fact>
+    Public Sub A_return_and_a_write_off_take_their_units_out_of_the_stock()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, UnitsInStock) VALUES (N'P3003', N'P3003', N'JABON', 1.1, 2.3, 9)")
+        ' 入仓退货: a purchase whose quantities 反转数量列 turns negative.
+        Dim f = 打开(Function(m) m.TSMenuItem_MM_Buy_入仓退货)
+        选商品(f, "P3003")
+        f.反转数量列ToolStripMenuItem.PerformClick()
+        f.ToolStripButtonToPay.PerformClick()
+        Assert.Equal(-1.1D, Convert.ToDecimal(查("SELECT SubTotal FROM Purchase WHERE OrderID = " & f.OrderIDTextBox.Text)))
+        Assert.Equal(8.0, Convert.ToDouble(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'P3003'")))
+        ' 商品报废: a 报损单, whose units leave the stock.
+        f = 打开(Function(m) m.TSMenuItem_MM_Buy_商品报废)
+        选商品(f, "P3003")
+        f.ToolStripButtonToPay.PerformClick()
+        Assert.Equal("报损单", 查("SELECT Final FROM Purchase WHERE OrderID = " & f.OrderIDTextBox.Text))
+        f.Close()
+        Assert.Equal(7.0, Convert.ToDouble(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'P3003'")))
+    End Sub
+
 End Class
