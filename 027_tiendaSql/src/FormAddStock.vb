@@ -29,7 +29,9 @@ Public Class FormAddStock
         Me.Close()
     End Sub
 
+    ''' <summary>The new entry, which the navigator adds after this, becomes the current one (Mono's AddNew leaves the first entry current).</summary>
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        BeginInvoke(New Action(AddressOf StockBindingSource.MoveLast))
     End Sub
 
     ''查找库位: picks the location typed in 库位编号; a new one is added to StockName first.
