@@ -26,19 +26,8 @@ Partial Public Class FormOrderPIC2010_SyncMod2
                 Label11.Visible = True
 
 
-                ' A missing or unreadable DDNS1 cell falls back to False rather than aborting the
-                ' sync.
-                Dim useDdns As Boolean = False
-                Try
-                    If RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").IsNotNullNotEmpty Then
-                        useDdns = CType(RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").Value, Boolean)
-                    End If
-
-                Catch ex As Exception
-                End Try
-                Dim SQLValue As String = RemoteStrsDataGridView.CurrentRow.Cells("SQL1").Value.ToString.Trim(" ")
-                Dim NameValue As String = RemoteStrsDataGridView.CurrentRow.Cells("Name1").Value.ToString.Trim(" ")
-                Dim confstr As String = ModuleMain.Exp_sql_ConnectionString(useDdns, SQLValue, NameValue, My.Settings.RemotePort, True)
+                Dim SQLValue As String = "", NameValue As String = ""
+                Dim confstr As String = 选定点连接串(SQLValue, NameValue)
 
                 ' "ERROR" is the value Exp_sql_ConnectionString returns when it cannot build a
                 ' string; the sync stops after logging.
@@ -171,17 +160,8 @@ Partial Public Class FormOrderPIC2010_SyncMod2
                 Label11.Visible = True
 
 
-                Dim useDdns As Boolean = False
-                Try
-                    If RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").IsNotNullNotEmpty Then
-                        useDdns = CType(RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").Value, Boolean)
-                    End If
-
-                Catch ex As Exception
-                End Try
-                Dim SQLValue As String = RemoteStrsDataGridView.CurrentRow.Cells("SQL1").Value.ToString.Trim(" ")
-                Dim NameValue As String = RemoteStrsDataGridView.CurrentRow.Cells("Name1").Value.ToString.Trim(" ")
-                Dim confstr As String = ModuleMain.Exp_sql_ConnectionString(useDdns, SQLValue, NameValue, My.Settings.RemotePort, True)
+                Dim SQLValue As String = "", NameValue As String = ""
+                Dim confstr As String = 选定点连接串(SQLValue, NameValue)
 
                 If confstr <> "ERROR" Then
 
@@ -446,16 +426,8 @@ Partial Public Class FormOrderPIC2010_SyncMod2
     ''' goes to the log lists.
     ''' </summary>
     Private Function 连接选定点() As Boolean
-        Dim useDdns As Boolean = False
-        Try
-            If RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").IsNotNullNotEmpty Then
-                useDdns = CType(RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").Value, Boolean)
-            End If
-        Catch ex As Exception
-        End Try
-        Dim SQLValue As String = RemoteStrsDataGridView.CurrentRow.Cells("SQL1").Value.ToString.Trim(" ")
-        Dim NameValue As String = RemoteStrsDataGridView.CurrentRow.Cells("Name1").Value.ToString.Trim(" ")
-        Dim confstr As String = ModuleMain.Exp_sql_ConnectionString(useDdns, SQLValue, NameValue, My.Settings.RemotePort, True)
+        Dim SQLValue As String = "", NameValue As String = ""
+        Dim confstr As String = 选定点连接串(SQLValue, NameValue)
         If confstr = "ERROR" Then
             ListBoxERR.Items.Insert(0, Now.ToString.Replace(Now.Date & " ", "") & "[" & NameValue & "]　出现故障 ")
             Return False
@@ -472,6 +444,24 @@ Partial Public Class FormOrderPIC2010_SyncMod2
             ListBoxERR.Items.Insert(0, Now.ToString.Replace(Now.Date & " ", "") & "[" & NameValue & "]　连接错误 " & ex.Message)
             Return False
         End Try
+    End Function
+
+    ''' <summary>
+    ''' The connection string of the site chosen in the list (its SQL1, Name1 and DDNS1 cells), for the
+    ''' forced syncs and 连接; "ERROR" when it cannot be built. A missing or unreadable DDNS1 cell falls
+    ''' back to False rather than aborting the sync.
+    ''' </summary>
+    Private Function 选定点连接串(ByRef SQLValue As String, ByRef NameValue As String) As String
+        Dim useDdns As Boolean = False
+        Try
+            If RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").IsNotNullNotEmpty Then
+                useDdns = CType(RemoteStrsDataGridView.CurrentRow.Cells("DDNS1").Value, Boolean)
+            End If
+        Catch ex As Exception
+        End Try
+        SQLValue = RemoteStrsDataGridView.CurrentRow.Cells("SQL1").Value.ToString.Trim(" ")
+        NameValue = RemoteStrsDataGridView.CurrentRow.Cells("Name1").Value.ToString.Trim(" ")
+        Return ModuleMain.Exp_sql_ConnectionString(useDdns, SQLValue, NameValue, My.Settings.RemotePort, True)
     End Function
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
