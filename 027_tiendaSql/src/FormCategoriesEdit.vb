@@ -105,6 +105,16 @@ Public Class FormCategoriesEdit
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid makes every column of a list that is no IBindingList read-only (Windows edits
+    ''' them): after each binding (Load, Insert, a sort) the columns are editable again.
+    ''' </summary>
+    Private Sub dgv类别_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgv类别.DataBindingComplete
+        For Each c As DataGridViewColumn In dgv类别.Columns
+            c.ReadOnly = False
+        Next
+    End Sub
+
     Private Sub dgv类别_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles dgv类别.RowsRemoved
         Me.Toast("删除", Rookie.Component.AlertType.Success)
     End Sub
