@@ -56,8 +56,9 @@ Public Class FormCategoriesEdit
     End Sub
 
     Private Sub ButtonReload_Click(sender As Object, e As EventArgs) Handles ButtonReload.Click
-        ' Reset runs before 父类加载 calls FillCategories2 again.
+        ' Reset runs before 父类加载 calls FillCategories2 again; the grid shows the list read again.
         dataService.Reset()
+        dgv类别.DataSource = dataService._itemList
         父类加载()
     End Sub
 
