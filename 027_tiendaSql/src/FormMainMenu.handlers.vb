@@ -220,6 +220,11 @@ Partial Public Class FormMainMenu
         End If
     End Sub
 
+    ''' <summary>开单 Beta: the older sale screen.</summary>
+    Private Sub 开单BetaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 开单BetaToolStripMenuItem.Click
+        FormOrders_Style2.Show()
+    End Sub
+
     Private Sub 成品条码经营历程ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 成品条码经营历程ToolStripMenuItem.Click
         FormPreBarcodeLog.Show()
     End Sub
