@@ -118,7 +118,7 @@ Partial Class FormOrdersSimple
         Me.UnitPrice_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Discount_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.QuantityPerUnit_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.Order_DetailsDataGridView = New System.Windows.Forms.DataGridView
+        Me.Order_DetailsDataGridView = New tienda_Sql.新行DataGridView
         Me.UserCode_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.bultos_orders = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ProductName_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -21,6 +21,42 @@ Partial Class FormOrdersSimple
         FormProduct.Close()
     End Sub
 
+    ''' <summary>
+    ''' 结账F12: the ticket is saved and its payment taken (FormPay); paid, the sale's checkout
+    ''' stores it as checked out with its total and stock and prints it, and a new ticket starts.
+    ''' </summary>
+    Private Sub ToolStripButtonPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButtonPrint.Click
+        保存单据()
+        Using pago As New FormPay
+            pago.TextBoxTTOTAL.Text = SubtotalLabel1.Text
+            pago.TextBoxPay.Text = SubtotalLabel1.Text
+            pago.CheckBoxFac.Checked = CheckBoxFac.Checked
+            If pago.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            结账(Convert.ToInt32(OrderIDTextBox.Text), pago)
+        End Using
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+    End Sub
+
+    Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
+        保存单据()
+    End Sub
+
+    ''' <summary>挂单: the ticket is saved as it is and a new one starts.</summary>
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem.Click
+        保存单据()
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+    End Sub
+
+    ''' <summary>The keys its buttons name: F2 products, F12 checkout.</summary>
+    Private Sub FormOrdersSimple_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F2
+                ToolStripButtonMenu.PerformClick()
+            Case Keys.F12
+                If ToolStripButtonPrint.Enabled Then ToolStripButtonPrint.PerformClick()
+        End Select
+    End Sub
+
     Private Sub ProductsDataGridView_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ProductsDataGridView.CellContentClick
 
     End Sub

@@ -52,9 +52,100 @@ Partial Class FormOrdersSimple
         InitializeComponent()
     End Sub
 
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then components.Dispose()
-        MyBase.Dispose(disposing)
+    ''' <summary>True while a product fills its line: the line's own writes are not looked up again.</summary>
+    Private 填充中 As Boolean
+
+    Private Sub FormOrdersSimple_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the ticket OrderID, its header and lines, and starts it (Timer1). As in FormOrders, the
+    ''' grid shows the details' table itself: Mono's BindingSource does not follow the relation its
+    ''' designer names, and its grid shows no rows filled once bound.
+    ''' </summary>
+    Private Sub 打开单据(ByVal OrderID As Integer)
+        Order_DetailsDataGridView.DataSource = Nothing
+        OrdersTableAdapter.FillByOrderID(JalvitiaDataSet.Orders, OrderID)
+        Order_DetailsTableAdapter.FillByOrderID(JalvitiaDataSet.Order_Details, OrderID)
+        JalvitiaDataSet.Order_Details.OrderIDColumn.DefaultValue = OrderID
+        Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
+        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>The ticket and its lines written (保存数据; 挂单 and 结账F12 save first).</summary>
+    Private Sub 保存单据()
+        Me.Validate()
+        Order_DetailsDataGridView.EndEdit()
+        Me.OrdersBindingSource.EndEdit()
+        Me.Order_DetailsBindingSource.EndEdit()
+        Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
+        Me.Order_DetailsTableAdapter.Update(Me.JalvitiaDataSet.Order_Details)
+    End Sub
+
+    ''' <summary>
+    ''' Enter in the line being typed into the grid's new row goes, as the sale's Enter does, to the
+    ''' new row under it (新行DataGridView ends the edit and commits the line); a code found nowhere
+    ''' keeps the line in edit, uncommitted (Mono's grid would commit it all the same). Elsewhere the
+    ''' grid's own Enter.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Dim g As DataGridView = Order_DetailsDataGridView
+        If keyData = Keys.Enter AndAlso g.IsCurrentCellInEditMode AndAlso g.CurrentCellAddress.Y = g.NewRowIndex Then
+            If g.CurrentCell.OwningColumn.Name = "UserCode_Orders" AndAlso Not 查找商品(g.EditingControl.Text, g.CurrentRow) Then Return True
+            g.CurrentCell = g(g.CurrentCellAddress.X, g.NewRowIndex)
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
+    ''' <summary>
+    ''' A code typed in the code column is looked up in the products (by barcode or code, as its
+    ''' other version FormOrders_Style2 does) and shown in the products grid; a code found nowhere
+    ''' marks the line and keeps it in edit.
+    ''' </summary>
+    Private Sub Order_DetailsDataGridView_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles Order_DetailsDataGridView.CellValidating
+        If Order_DetailsDataGridView.Columns(e.ColumnIndex).Name <> "UserCode_Orders" OrElse Equals(e.FormattedValue, Order_DetailsDataGridView(e.ColumnIndex, e.RowIndex).FormattedValue) Then Exit Sub
+        e.Cancel = Not 查找商品(e.FormattedValue.ToString, Order_DetailsDataGridView.Rows(e.RowIndex))
+    End Sub
+
+    Private Function 查找商品(ByVal code As String, ByVal row As DataGridViewRow) As Boolean
+        ProductsTableAdapter.FillOrderForm(JalvitiaDataSet.Products, code, code)
+        row.ErrorText = If(JalvitiaDataSet.Products.Count = 0, "号码不存在", "")
+        Return JalvitiaDataSet.Products.Count > 0
+    End Function
+
+    ''' <summary>
+    ''' The product found for the code typed completes its line (name, price, tax, one unit); a
+    ''' change of quantity, price or discount gives the line its subtotal; the totals follow.
+    ''' </summary>
+    Private Sub Order_DetailsDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
+        If 填充中 OrElse e.RowIndex < 0 Then Exit Sub
+        Dim row As DataGridViewRow = Order_DetailsDataGridView.Rows(e.RowIndex)
+        Select Case Order_DetailsDataGridView.Columns(e.ColumnIndex).Name
+            Case "UserCode_Orders"
+                If Convert.ToString(row.Cells("UserCode_Orders").Value) = "" OrElse JalvitiaDataSet.Products.Count = 0 Then Exit Sub
+                Dim p As DataRow = JalvitiaDataSet.Products(0)
+                填充中 = True
+                For Each c In {"ProductID", "UserCode", "ProductName", "UnitPrice", "PricePurchase", "Tax", "Discount"}
+                    row.Cells(If(c = "Tax", c, c & "_Orders")).Value = p(c)
+                Next
+                If Not IsNumeric(row.Cells("Quantity_Orders").Value) Then row.Cells("Quantity_Orders").Value = 1
+                填充中 = False
+            Case "Quantity_Orders", "UnitPrice_Orders", "Discount_Orders"
+            Case Else
+                Exit Sub
+        End Select
+        If IsNumeric(row.Cells("Quantity_Orders").Value) AndAlso IsNumeric(row.Cells("UnitPrice_Orders").Value) Then
+            row.Cells("Subtotal_Orders").Value = row.Cells("Quantity_Orders").Value * row.Cells("UnitPrice_Orders").Value * (1 - Val(row.Cells("Discount_Orders").Value) / 100)
+        End If
+        tax_Ptotal()
+    End Sub
+
+    ''' <summary>A line left (Mono's grid shows a line typed into its new row once it is left) counts in the totals.</summary>
+    Private Sub Order_DetailsDataGridView_RowValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.RowValidated
+        tax_Ptotal()
     End Sub
 
     ''' <summary>
@@ -136,7 +227,7 @@ Partial Class FormOrdersSimple
     Private Sub tax_Ptotal()
         Dim base As Double = 0, taxTotal As Double = 0, total As Double = 0
         For Each row As DataGridViewRow In Order_DetailsDataGridView.Rows
-            If row.IsNewRow OrElse Not IsNumeric(row.Cells("Subtotal_Orders").Value) Then Continue For
+            If Not IsNumeric(row.Cells("Subtotal_Orders").Value) Then Continue For
             Dim subtotal As Double = CDbl(row.Cells("Subtotal_Orders").Value)
             Dim rate As Double = If(IsNumeric(row.Cells("Tax").Value), CDbl(row.Cells("Tax").Value), 0)
             Select Case TaxTypeComboBox.SelectedIndex

@@ -43,7 +43,7 @@ Public Class FormPay
         CancelButton = Cancel_Button
     End Sub
 
-    Private Shared Function 金额(t As TextBox) As Decimal
+    Friend Shared Function 金额(t As TextBox) As Decimal
         Dim d As Decimal
         Decimal.TryParse(t.Text, d)
         Return d

@@ -29,5 +29,23 @@ Public Module OrdersOldFinOrders
         FormOrders.结账(pay_info)
         Return If(SQL_quiry1("SELECT Status FROM Orders WHERE OrderID = " & CInt(OrderID), True, False) = "已结账", "ok", "")
     End Function
+
+    ''' <summary>
+    ''' The checkout of the older sale screens (FormOrdersSimple, FormOrders_Style2), which store
+    ''' their ticket and take its payment on FormPay (pago) but keep no checkout of their own: the
+    ''' sale screen opens the stored ticket and takes the sale's own checkout (FormOrders.结账) with
+    ''' the amounts taken, which stores it as checked out with its total and stock and prints it.
+    ''' </summary>
+    Friend Sub 结账(OrderID As Integer, pago As FormPay)
+        FormOrders.Close()
+        Load_Order_ID = OrderID
+        FormOrders.Show()
+        Load_Order_ID = 0
+        Dim 合计 As Decimal = Convert.ToDecimal(FormOrders.SubtotalLabel1.Text)
+        FormOrders.结账(New DORVOLIO.Model.Pay.Pay_Information With {
+            .单据金额 = 合计, .应收 = 合计, .OrderID = OrderID, .客户ID = Convert.ToInt32(FormOrders.Label_CID.Text),
+            .现金 = FormPay.金额(pago.TextBoxPay), .刷卡 = FormPay.金额(pago.TextBoxVISA), .其他 = FormPay.金额(pago.TextBoxOthers),
+            .本单不付款 = pago.CheckBoxNopay.Checked, .勾选发票 = pago.CheckBoxFac.Checked, .礼品单 = pago.CheckBoxRegalo.Checked, .打印 = True})
+    End Sub
 End Module
 End Namespace
