@@ -79,7 +79,8 @@ Partial Class FormOrdersSimple
         Me.Validate()
         Order_DetailsDataGridView.EndEdit()
         Me.OrdersBindingSource.EndEdit()
-        Me.Order_DetailsBindingSource.EndEdit()
+        ' The grid's new row, taken and left empty, is no line.
+        If TryCast(Order_DetailsBindingSource.Current, DataRowView)?.IsNew Then Order_DetailsBindingSource.CancelEdit() Else Order_DetailsBindingSource.EndEdit()
         Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
         Me.Order_DetailsTableAdapter.Update(Me.JalvitiaDataSet.Order_Details)
     End Sub
