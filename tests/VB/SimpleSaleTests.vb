@@ -1,0 +1,77 @@
+Imports System.Data.SqlClient
+Imports tienda_Sql
+
+' [O] the simple sale (FormOrdersSimple, 零售单) opened from the main menu's simple-sale button.
+Public Class SimpleSaleTests
+    Implements IClassFixture(Of SaleNewRowTests.Tienda)
+
+    Private ReadOnly _server As SqlServerStandIn
+
+    Public Sub New(tienda As SaleNewRowTests.Tienda)
+        _server = tienda.Server
+    End Sub
+
+    ' Two codes typed with Enter fill their lines; 结账F12, paid on FormPay, stores the ticket checked
+    ' out with its lines, total and stock (the sale's own checkout).
+    <Fact>
+    Public Sub A_simple_sale_of_two_products_paid_is_stored_with_its_total_and_stock()
+        Dim cs = _server.ConnectionString("jalvitia")
+        DORVOLIO.vb.MsSQL.ConnectionString = cs
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name}
+        Dim beforeShow = s.ShowSqlSelect
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
+                                    Next
+                                End Sub
+        Try
+            s.ConnectionString = cs
+            s.ShowSqlSelect = False
+            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            Using cnn As New SqlConnection(cs)
+                cnn.Open()
+                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'S1', N'8400000000211', N'Agua', 1, 0.21, 10), (N'S2', N'8400000000212', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                menu.ToolStripButton_SimpleSale.PerformClick()
+                Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
+                Dim g = sale.Order_DetailsDataGridView
+                Dim oid = CInt(sale.OrderIDTextBox.Text)
+                For Each code In {"8400000000211", "S2"}
+                    g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                    g.BeginEdit(True)
+                    g.EditingControl.Text = code
+                    sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                Next
+                Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                answer.Start()
+
+                sale.ToolStripButtonPrint.PerformClick()
+
+                answer.Stop()
+                Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                    Assert.True(r.Read())
+                    Assert.Equal("已结账", r.GetString(0))
+                    Assert.Equal(3.5D, r.GetDecimal(1))
+                End Using
+                Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S2'", cnn).ExecuteScalar()))
+                Global.My.MyProject.Forms.FormOrders.Close()
+                sale.Close()
+            End Using
+            menu.Close()
+        Finally
+            answer.Dispose()
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ShowSqlSelect = beforeShow
+            s.Save()
+        End Try
+    End Sub
+End Class
