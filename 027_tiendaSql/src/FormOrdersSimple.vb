@@ -79,8 +79,10 @@ Partial Class FormOrdersSimple
         Me.Validate()
         Order_DetailsDataGridView.EndEdit()
         Me.OrdersBindingSource.EndEdit()
-        ' The grid's new row, taken and left empty, is no line.
-        If TryCast(Order_DetailsBindingSource.Current, DataRowView)?.IsNew Then Order_DetailsBindingSource.CancelEdit() Else Order_DetailsBindingSource.EndEdit()
+        ' The grid's new row, taken and left without a product, is no line.
+        Dim 行 = TryCast(Order_DetailsBindingSource.Current, DataRowView)
+        If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsBindingSource.CancelEdit() Else Order_DetailsBindingSource.EndEdit()
+        tax_Ptotal()
         Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
         Me.Order_DetailsTableAdapter.Update(Me.JalvitiaDataSet.Order_Details)
     End Sub
