@@ -52,6 +52,11 @@ Partial Class FormOrdersSimple
         InitializeComponent()
     End Sub
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>True while a product fills its line: the line's own writes are not looked up again.</summary>
     Private 填充中 As Boolean
 
