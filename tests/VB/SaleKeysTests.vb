@@ -173,7 +173,8 @@ Public Class SaleKeysTests
                  End Sub)
     End Sub
 
-    ' Point 4: the 折上折 dialog shows the ticket's amount, and its 折上折 I comes off the amount due.
+    ' Point 4: the 折上折 dialog shows the ticket's amount, and its 折上折 I comes off the amount due (of
+    ' this ticket only).
     <Fact>
     Public Sub The_discount_on_top_dialog_shows_the_tickets_amount_and_its_discount_comes_off()
         Dim 单据金额 As String = Nothing
@@ -192,6 +193,10 @@ Public Class SaleKeysTests
 
                    Assert.Equal(3.5D, Convert.ToDecimal(单据金额))
                    Assert.Equal(3.15D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+                   ' The next ticket starts without it.
+                   sale.BindingNavigatorAddNewItem.PerformClick()
+                   输入(sale, "UserCode_Orders", -1, "P1")
+                   Assert.Equal(1D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                End Sub)
     End Sub
 End Class
