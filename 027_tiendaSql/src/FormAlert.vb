@@ -25,7 +25,16 @@ Public Class FormAlert
         End Try
     End Sub
 
-    Friend sqlstr As String = ""
+    ''' <summary>
+    ''' The reminders: one row for each kind that has something to show, its first column the text
+    ''' a click picks the screen by (the overdue debts FormCustometPayStatus lists with
+    ''' ShowPassDateNeedPay, the customers whose birthday is within 7 days, the products FormStockAlert
+    ''' lists), then how many.
+    ''' </summary>
+    Friend sqlstr As String =
+        "SELECT N'客户到期欠款' AS 提醒, COUNT(*) AS 数量 FROM Orders o LEFT JOIN Customers c ON c.CustomerID = o.CustomerID WHERE o.SubTotal > ISNULL(o.Receivd, 0) AND o.Status = N'已结账' AND DATEADD(day, ISNULL(c.PayDays, 0), o.OrderDate) < GETDATE() HAVING COUNT(*) > 0 " &
+        "UNION ALL SELECT N'客户生日（+ -7天）', COUNT(*) FROM Customers WHERE ABS(DATEDIFF(day, DATEADD(year, DATEDIFF(year, Birthday, GETDATE()), Birthday), GETDATE())) <= 7 HAVING COUNT(*) > 0 " &
+        "UNION ALL SELECT N'库存报警', COUNT(*) FROM Products WHERE UnitsInStock <= ReorderLevel AND MarketingNO <> 2 AND ReorderLevel > 0 AND UnitsInStock - ReorderLevel <> 0 HAVING COUNT(*) > 0"
 
     Friend Sub downloadDatas()
         DataGridView1.Visible = True

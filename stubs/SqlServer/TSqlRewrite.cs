@@ -364,7 +364,7 @@ public sealed partial class TSqlEngine
         _db.CreateFunction("year", (object v) => TdsSession.ToDate(v) is DateTime d ? (object)(long)d.Year : null);
         _db.CreateFunction("month", (object v) => TdsSession.ToDate(v) is DateTime d ? (object)(long)d.Month : null);
         _db.CreateFunction("day", (object v) => TdsSession.ToDate(v) is DateTime d ? (object)(long)d.Day : null);
-        _db.CreateFunction("dateadd", (string part, double n, object v) => TdsSession.ToDate(v) is DateTime d ? DateString(AddPart(d, part, n)) : null);
+        _db.CreateFunction("dateadd", (string part, double? n, object v) => n is double k && TdsSession.ToDate(v) is DateTime d ? DateString(AddPart(d, part, k)) : null);
         _db.CreateFunction("datediff", (string part, object a, object b) =>
             TdsSession.ToDate(a) is DateTime x && TdsSession.ToDate(b) is DateTime y ? (object)DiffPart(part, x, y) : null);
         _db.CreateFunction("datepart", (string part, object v) => TdsSession.ToDate(v) is DateTime d ? (object)DatePart(part, d) : null);

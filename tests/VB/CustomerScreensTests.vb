@@ -185,6 +185,15 @@ Public Class CustomerScreensTests
             Assert.Equal({15D}, f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDec(r.Cells("NoPay").Value)).ToArray())
         End Using
         Assert.False(ShowPassDateNeedPay)
+        ' The reminders (FormMainMenu's 提醒中心 timer) name the overdue debts, and their row opens this list.
+        Global.My.MyProject.Forms.FormMainMenu.提醒中心检查()
+        Dim alert = Global.My.MyProject.Forms.FormAlert, t = Now.AddSeconds(10)
+        While alert.DataGridView1.RowCount = 0 AndAlso Now < t
+            Application.DoEvents()
+        End While
+        Assert.True(alert.DataGridView1.RowCount > 0, alert.TextBoxMsg.Text)
+        Assert.Equal("客户到期欠款", alert.DataGridView1(0, 0).Value)
+        alert.Close()
     End Sub
 
     <Fact>
