@@ -4,7 +4,8 @@ Namespace tienda_Sql
     ''' makes the new row current, Mono's grid runs AddNew, moves its current cell while it does,
     ''' and so takes the new row a second time: that second AddNew commits the first, untouched row
     ''' (NoNullAllowedException from the typed table). The row is taken once, as on Windows, and
-    ''' stays uncommitted until it is filled.
+    ''' stays uncommitted until it is filled; a click into another cell of the row taken (Mono has
+    ''' by then cleared its mark of it) takes it no second time.
     ''' </summary>
     Public Class 新行DataGridView
         Inherits DataGridView
@@ -14,7 +15,7 @@ Namespace tienda_Sql
         Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If 取新行中 Then Return
+            If 取新行中 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交新行()) Then Return
             取新行中 = True
             Dim 列 As Integer = CurrentCellAddress.X
             Try

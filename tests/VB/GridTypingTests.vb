@@ -1,0 +1,93 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports tienda_Sql
+
+' [O]/[R] lines typed into the grids' new rows (新行DataGridView) as a user types them: clicks on the cells
+' (the grid's own mouse handling), the code typed into the cell's editing control, Enter.
+Public Class GridTypingTests
+    Implements IClassFixture(Of GridTypingTests.Tienda)
+
+    ''' <summary>One database for the class, with two products: P001 Agua 1L (1.00), P002 Leche (2.50).</summary>
+    Public Class Tienda
+        Implements IDisposable
+        Public ReadOnly Server As New SqlServerStandIn()
+        Public Sub New()
+            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
+                cnn.Open()
+                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
+                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P001', N'8400000000001', N'Agua 1L', 1, 0.21, 10), (N'P002', N'8400000000002', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+            End Using
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Server.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly _cs As String
+
+    Public Sub New(tienda As Tienda)
+        _cs = tienda.Server.ConnectionString("jalvitia")
+    End Sub
+
+    ''' <summary>Logs in as admin on the class's database and hands the main menu to 做.</summary>
+    Private Sub 在主菜单(做 As Action(Of FormMainMenu))
+        DORVOLIO.vb.MsSQL.ConnectionString = _cs
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name}
+        Dim beforeShow = s.ShowSqlSelect
+        Try
+            s.ConnectionString = _cs
+            s.ShowSqlSelect = False
+            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            做(Global.My.MyProject.Forms.FormMainMenu)
+            Global.My.MyProject.Forms.FormMainMenu.Close()
+        Finally
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ShowSqlSelect = beforeShow
+            s.Save()
+        End Try
+    End Sub
+
+    ''' <summary>A left click on a cell, through the grid's own mouse handling.</summary>
+    Private Shared Sub 点击(g As DataGridView, 列 As String, 行 As Integer)
+        Dim r = g.GetCellDisplayRectangle(g.Columns(列).Index, 行, False)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(Control).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, r.X + 3, r.Y + 3, 0)})
+        Next
+    End Sub
+
+    ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter on the form.</summary>
+    Private Shared Sub 输入(f As Form, g As DataGridView, text As String)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EditingControl.Focus()
+        Dim m As New Message With {.HWnd = g.EditingControl.Handle}
+        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {m, Keys.Enter})
+    End Sub
+
+    ' [O] 1: the sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
+    <Fact>
+    Public Sub The_sales_new_row_clicked_twice_then_a_code_typed_fills_its_line()
+        在主菜单(Sub(menu)
+                  menu.ToolStripButton_Sale.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  sale.BindingNavigatorAddNewItem.PerformClick()
+                  Dim g = sale.Order_DetailsDataGridView
+
+                  点击(g, "ProductName_Orders", g.NewRowIndex)
+                  点击(g, "UserCode_Orders", g.NewRowIndex)
+                  输入(sale, g, "P002")
+
+                  Assert.True(sale.Visible)
+                  Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
+                  Assert.Equal(1, g.NewRowIndex)
+                  sale.Close()
+              End Sub)
+    End Sub
+End Class
