@@ -15,7 +15,7 @@ Namespace tienda_Sql
         Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If 取新行中 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交新行()) Then Return
+            If 取新行中 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
             取新行中 = True
             Dim 列 As Integer = CurrentCellAddress.X
             Try
@@ -46,15 +46,21 @@ Namespace tienda_Sql
                 数据.EndCurrentEdit()
                 数据.Refresh()
                 rowIndex = NewRowIndex
+            ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso
+                   Not IsCurrentCellInEditMode AndAlso 待提交行(rowIndex - 1) Then
+                ' Mono's own EndEdit of the typed new row (Enter on the grid's last row) has put a new row
+                ' under it and moves there: the typed row is committed first, as on Windows (taking the new
+                ' row cancelled it, and the move then fell outside the rows).
+                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
+                数据.EndCurrentEdit()
+                数据.Refresh()
+                rowIndex = NewRowIndex
             End If
             ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
             ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
             If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
-               DataSource IsNot Nothing AndAlso 待提交新行() Then
-                Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
-                CType(列表(列表.Count - 1), DataRowView).CancelEdit()
-                新行编辑.SetValue(Me, False)
-                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+               DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex) Then
+                放回新行()
             End If
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -65,10 +71,25 @@ Namespace tienda_Sql
             End Try
         End Function
 
-        ''' <summary>Whether the list's last item is a row taken (AddNew) and not yet committed.</summary>
-        Private Function 待提交新行() As Boolean
+        ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
+        ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso 待提交行(NewRowIndex) Then 放回新行()
+            MyBase.OnLeave(e)
+        End Sub
+
+        ''' <summary>Cancels the row taken and puts the grid's new row back.</summary>
+        Private Sub 放回新行()
             Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
-            Return 列表.Count > 0 AndAlso TypeOf 列表(列表.Count - 1) Is DataRowView AndAlso CType(列表(列表.Count - 1), DataRowView).IsNew
+            CType(列表(列表.Count - 1), DataRowView).CancelEdit()
+            新行编辑.SetValue(Me, False)
+            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+        End Sub
+
+        ''' <summary>Whether the grid's row 行 is the list's last item, taken (AddNew) and not yet committed.</summary>
+        Private Function 待提交行(行 As Integer) As Boolean
+            Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
+            Return 列表.Count > 0 AndAlso 列表.Count - 1 = 行 AndAlso TypeOf 列表(列表.Count - 1) Is DataRowView AndAlso CType(列表(列表.Count - 1), DataRowView).IsNew
         End Function
     End Class
 End Namespace

@@ -62,13 +62,12 @@ Public Class GridTypingTests
         Next
     End Sub
 
-    ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter on the form.</summary>
-    Private Shared Sub 输入(f As Form, g As DataGridView, text As String)
+    ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter as the control takes it.</summary>
+    Private Shared Sub 输入(g As DataGridView, text As String)
         g.BeginEdit(True)
         g.EditingControl.Text = text
         g.EditingControl.Focus()
-        Dim m As New Message With {.HWnd = g.EditingControl.Handle}
-        f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {m, Keys.Enter})
+        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
     End Sub
 
     ' [O] 1: the sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
@@ -82,12 +81,34 @@ Public Class GridTypingTests
 
                   点击(g, "ProductName_Orders", g.NewRowIndex)
                   点击(g, "UserCode_Orders", g.NewRowIndex)
-                  输入(sale, g, "P002")
+                  输入(g, "P002")
 
                   Assert.True(sale.Visible)
                   Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
                   Assert.Equal(1, g.NewRowIndex)
                   sale.Close()
+              End Sub)
+    End Sub
+
+    ' [R] locations: FormStockName (FormWMSMain's 库位) takes two locations typed into its new row + Enter, and 确定 stores them.
+    <Fact>
+    Public Sub A_location_typed_into_the_locations_grid_is_stored()
+        在主菜单(Sub(menu)
+                  menu.TSMenuItem_MM_Stock_库位商品存放管理.PerformClick()
+                  Dim wms = Application.OpenForms.OfType(Of FormWMSMain)().Last()
+                  wms.库位ToolStripMenuItem.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormStockName)().Last()
+                  Dim g = f.StockNameDataGridView
+
+                  For Each 库位 In {"A-07", "A-08"}
+                      点击(g, "DataGridViewTextBoxColumn2", g.NewRowIndex)
+                      输入(g, 库位)
+                  Next
+                  f.ButtonMove.Focus()
+                  f.ButtonMove.PerformClick()
+
+                  Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT CAST(COUNT(*) AS nvarchar(9)) FROM StockName WHERE stock_ID IN (N'A-07', N'A-08')", True))
+                  wms.Close()
               End Sub)
     End Sub
 End Class
