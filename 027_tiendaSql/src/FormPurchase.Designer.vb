@@ -165,7 +165,7 @@ Partial Class FormPurchase
         Me.粘贴ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
-        Me.Order_DetailsDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Order_DetailsDataGridView = New tienda_Sql.新行DataGridView()
         Me.UserCode_Orders = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.QuantityPerUnit2nd = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Bultos2nd = New System.Windows.Forms.DataGridViewTextBoxColumn()

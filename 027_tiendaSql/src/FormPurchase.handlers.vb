@@ -282,10 +282,8 @@ Partial Public Class FormPurchase
         Dim view = If(row Is Nothing, Nothing, TryCast(row.DataBoundItem, DataRowView))
         Dim line As DataRow = If(view Is Nothing, Nothing, view.Row)
         Dim nueva = line Is Nothing
-        If nueva Then
-            line = JalvitiaDataSet.Purchase_Details.NewRow()
-            line("OrderID") = 当前单据("OrderID")
-        End If
+        If nueva Then line = JalvitiaDataSet.Purchase_Details.NewRow()
+        line("OrderID") = 当前单据("OrderID")
         line("ProductID") = p("ProductID")
         line("UserCode") = p("UserCode")
         line("BarCode") = p("BarCode")

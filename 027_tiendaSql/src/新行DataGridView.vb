@@ -71,6 +71,14 @@ Namespace tienda_Sql
             End Try
         End Function
 
+        ''' <summary>Enter in the typed new row of a screen that does not move on Enter itself: the move to the
+        ''' next line's new row that the sale makes (Mono's own EndEdit left the typed row the new row,
+        ''' whose cells read empty, while the screen's CellEndEdit read it).</summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then Return SetCurrentCellAddressCore(CurrentCellAddress.X, CurrentCellAddress.Y, True, False, False) OrElse True
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
         ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
         ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)

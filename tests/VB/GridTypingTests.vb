@@ -111,4 +111,25 @@ Public Class GridTypingTests
                   wms.Close()
               End Sub)
     End Sub
+
+    ' [R] the purchase (Buy > 商品入仓): two codes typed into its lines grid + Enter give two lines, and 结账 stores them with the stock up.
+    <Fact>
+    Public Sub Two_codes_typed_into_the_purchases_lines_are_stored_with_the_stock_up()
+        在主菜单(Sub(menu)
+                  menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
+                  Dim g = f.Order_DetailsDataGridView
+
+                  For Each code In {"P001", "P002"}
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      输入(g, code)
+                  Next
+                  f.ToolStripButtonToPay.PerformClick()
+
+                  Dim id = f.OrderIDTextBox.Text
+                  f.Close()
+                  Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IN (1, 2) AND OrderID = " & id, True))
+                  Assert.Equal(22.0, CDbl(DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT SUM(UnitsInStock) FROM Products", True)))
+              End Sub)
+    End Sub
 End Class
