@@ -11,11 +11,13 @@ Namespace tienda_Sql
         Inherits DataGridView
 
         Private 取新行中 As Boolean
+        ''' <summary>While the move after a typed line goes to the new row, which is then taken only when its edit begins.</summary>
+        Private 不取新行 As Boolean
         ''' <summary>Mono's mark of a new row taken and not yet committed (Nothing on Windows).</summary>
         Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If 取新行中 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
+            If 取新行中 OrElse 不取新行 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
             取新行中 = True
             Dim 列 As Integer = CurrentCellAddress.X
             Try
@@ -46,15 +48,20 @@ Namespace tienda_Sql
                 数据.EndCurrentEdit()
                 数据.Refresh()
                 rowIndex = NewRowIndex
-            ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso
-                   Not IsCurrentCellInEditMode AndAlso 待提交行(rowIndex - 1) Then
-                ' Mono's own EndEdit of the typed new row (Enter on the grid's last row) has put a new row
-                ' under it and moves there: the typed row is committed first, as on Windows (taking the new
-                ' row cancelled it, and the move then fell outside the rows).
+                不取新行 = True
+            ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso 待提交行(rowIndex - 1) Then
+                ' Mono's own EndEdit of the typed new row (a Tab to its next cell) has put a new row under it
+                ' and moves there: the typed row stays current and uncommitted, as on Windows (taking the
+                ' new row committed it unfinished: NoNullAllowedException).
+                If Not throughMouseClick AndAlso Not IsCurrentCellInEditMode Then Return True
+                ' The move to the new row from that typed row (Enter in its last cell, a click): the row is
+                ' committed first, as the sale's Enter does (Mono's AddNew left the move outside the rows).
+                If Not EndEdit() Then Return False
                 Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
                 数据.EndCurrentEdit()
                 数据.Refresh()
                 rowIndex = NewRowIndex
+                不取新行 = True
             End If
             ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
             ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
@@ -68,7 +75,16 @@ Namespace tienda_Sql
                 ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
                 ' that went with that row: the move is made again from no current cell.
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                不取新行 = False
             End Try
+        End Function
+
+        ''' <summary>The new row that the move after a typed line left untaken is taken when its edit begins (a
+        ''' key, a click), as on Windows; a save meanwhile stores no empty row.</summary>
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso Not 待提交行(NewRowIndex) Then OnUserAddedRow(New DataGridViewRowEventArgs(Rows(NewRowIndex)))
+            Return MyBase.BeginEdit(selectAll)
         End Function
 
         ''' <summary>Enter in the typed new row of a screen that does not move on Enter itself: the move to the

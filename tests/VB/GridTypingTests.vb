@@ -62,12 +62,12 @@ Public Class GridTypingTests
         Next
     End Sub
 
-    ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter as the control takes it.</summary>
-    Private Shared Sub 输入(g As DataGridView, text As String)
+    ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter (or 键) as the control takes it.</summary>
+    Private Shared Sub 输入(g As DataGridView, text As String, Optional 键 As Keys = Keys.Enter)
         g.BeginEdit(True)
         g.EditingControl.Text = text
         g.EditingControl.Focus()
-        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(键)})
     End Sub
 
     ' [O] 1: the sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
@@ -86,6 +86,7 @@ Public Class GridTypingTests
                   Assert.True(sale.Visible)
                   Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
                   Assert.Equal(1, g.NewRowIndex)
+                  sale.JalvitiaDataSet.Order_Details.Clear() ' the sale screen stays for the next classes: no line of this ticket with it
                   sale.Close()
               End Sub)
     End Sub
@@ -127,9 +128,27 @@ Public Class GridTypingTests
                   f.ToolStripButtonToPay.PerformClick()
 
                   Dim id = f.OrderIDTextBox.Text
-                  f.Close()
+                  f.Dispose() ' with its timers: the next purchase it makes after 结账 is not made in the next classes
                   Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IN (1, 2) AND OrderID = " & id, True))
                   Assert.Equal(22.0, CDbl(DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT SUM(UnitsInStock) FROM Products", True)))
+              End Sub)
+    End Sub
+
+    ' [R] 鞋类管理 颜色: a colour typed into FormRopaColor's new row (its name, Tab, its code, Enter) is stored by its save.
+    <Fact>
+    Public Sub A_colour_typed_with_its_code_is_stored()
+        在主菜单(Sub(menu)
+                  menu.TSMenuItem_MM_Stock_鞋类管理_颜色.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormRopaColor)().Last()
+                  Dim g = f.ColorDataGridView
+
+                  点击(g, g.Columns(0).Name, g.NewRowIndex)
+                  输入(g, "Rojo", Keys.Tab)
+                  输入(g, "R01")
+                  f.ColorBindingNavigatorSaveItem.PerformClick()
+
+                  Assert.Equal("R01", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT Code FROM Color WHERE Color = N'Rojo'", True))
+                  f.Close()
               End Sub)
     End Sub
 End Class
