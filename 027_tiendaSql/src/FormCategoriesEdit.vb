@@ -56,8 +56,9 @@ Public Class FormCategoriesEdit
     End Sub
 
     Private Sub ButtonReload_Click(sender As Object, e As EventArgs) Handles ButtonReload.Click
-        ' Reset runs before 父类加载 calls FillCategories2 again.
+        ' Reset runs before 父类加载 calls FillCategories2 again; the grid shows the list read again.
         dataService.Reset()
+        dgv类别.DataSource = dataService._itemList
         父类加载()
     End Sub
 
@@ -103,6 +104,16 @@ Public Class FormCategoriesEdit
 
     Private Sub ButtonDelete_Click(sender As Object, e As EventArgs) Handles ButtonDelete.Click
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid makes every column of a list that is no IBindingList read-only (Windows edits
+    ''' them): after each binding (Load, Insert, a sort) the columns are editable again.
+    ''' </summary>
+    Private Sub dgv类别_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgv类别.DataBindingComplete
+        For Each c As DataGridViewColumn In dgv类别.Columns
+            c.ReadOnly = False
+        Next
     End Sub
 
     Private Sub dgv类别_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles dgv类别.RowsRemoved
