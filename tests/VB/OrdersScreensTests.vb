@@ -29,7 +29,8 @@ Public Class OrdersScreensTests
             list.Show()
             list.StatusComboBox.Text = "全部"
             list.ButtonOrderMonthF.PerformClick()
-            Assert.Equal({"hoy pagado", "hoy"}, list.JalvitiaDataSet.Orders.Select(Function(r) r("Remark").ToString()).ToArray())
+            ' (A ticket the simple sale opened, without a remark, may be listed too.)
+            Assert.Equal({"hoy pagado", "hoy"}, list.JalvitiaDataSet.Orders.Where(Function(r) r("Remark").ToString() <> "").Select(Function(r) r("Remark").ToString()).ToArray())
             Assert.Equal(FormatNumber_SaleDiamelBits(15), list.LabelTotal.Text)
 
             ' Mono's grid shows none of the rows its binding source gets after it is bound: bound again.
@@ -55,21 +56,14 @@ Public Class OrdersScreensTests
                 t("TaxTypeName") = name
                 f.JalvitiaDataSet.Tables(f.StringBindingSource.DataMember).Rows.Add(t)
             Next
-            Dim order = f.JalvitiaDataSet.Orders.NewOrdersRow()
-            f.JalvitiaDataSet.Orders.AddOrdersRow(order)
-            Dim line = f.JalvitiaDataSet.Order_Details.NewOrder_DetailsRow()
-            line.OrderID = order.OrderID
-            For Each c As DataColumn In line.Table.Columns
-                If Not c.AllowDBNull AndAlso line.IsNull(c) Then line(c) = If(c.DataType Is GetType(String), CObj(""), CObj(0))
-            Next
-            line("UnitPrice") = 50
-            line("Quantity") = 2
-            line("Discount") = 0
-            line("Tax") = 0.21
-            f.JalvitiaDataSet.Order_Details.AddOrder_DetailsRow(line)
-            ' Mono's BindingSource drops the relation its designer gives before the data source: given again.
-            f.Order_DetailsBindingSource.DataMember = "FK_Order_Details_Orders"
+            ' The screen opens a new ticket; a product's code typed + Enter gives it its line.
             f.Show()
+            MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice, Tax) VALUES (N'T100', N'Cien', 100, 0.21)")
+            Dim g = f.Order_DetailsDataGridView
+            g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+            g.BeginEdit(True)
+            g.EditingControl.Text = "T100"
+            f.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New Message(), Keys.Enter})
             Dim before = Global.My.MySettings.Default.DefaultTaxType
             Try
                 Global.My.MySettings.Default.DefaultTaxType = 1
