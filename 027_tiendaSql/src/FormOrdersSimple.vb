@@ -84,9 +84,11 @@ Partial Class FormOrdersSimple
         Me.Validate()
         Order_DetailsDataGridView.EndEdit()
         Me.OrdersBindingSource.EndEdit()
-        ' The grid's new row, taken and left without a product, is no line.
+        ' The grid's new row, taken and left without a product, is no line: it is left for the first
+        ' line, which drops it as the grid does (cancelled through the binding, Mono's grid dropped
+        ' the line typed last from its rows, and the totals with it).
         Dim 行 = TryCast(Order_DetailsBindingSource.Current, DataRowView)
-        If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsBindingSource.CancelEdit() Else Order_DetailsBindingSource.EndEdit()
+        If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(0, 0) Else Order_DetailsBindingSource.EndEdit()
         tax_Ptotal()
         Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
         Me.Order_DetailsTableAdapter.Update(Me.JalvitiaDataSet.Order_Details)

@@ -11,8 +11,8 @@ Public Class SimpleSaleTests
         _server = tienda.Server
     End Sub
 
-    ' Two codes typed with Enter fill their lines; 结账F12, paid on FormPay, stores the ticket checked
-    ' out with its lines, total and stock (the sale's own checkout).
+    ' Two codes typed with Enter fill their lines; 结账F12 shows their whole total on FormPay and, paid,
+    ' stores the ticket checked out with its lines, total and stock (the sale's own checkout).
     <Fact>
     Public Sub A_simple_sale_of_two_products_paid_is_stored_with_its_total_and_stock()
         Dim cs = _server.ConnectionString("jalvitia")
@@ -21,9 +21,10 @@ Public Class SimpleSaleTests
         Dim before = {s.ConnectionString, s.SQLDB_name}
         Dim beforeShow = s.ShowSqlSelect
         Dim answer As New Timer With {.Interval = 200}
+        Dim 付款合计 As String = ""
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
+                                        If TypeOf f Is FormPay Then 付款合计 = CType(f, FormPay).TextBoxTTOTAL.Text : CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
                                     Next
                                 End Sub
         Try
@@ -55,6 +56,7 @@ Public Class SimpleSaleTests
                 sale.ToolStripButtonPrint.PerformClick()
 
                 answer.Stop()
+                Assert.Equal(3.5D, CDec(付款合计))
                 Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
                     Assert.True(r.Read())
                     Assert.Equal("已结账", r.GetString(0))
