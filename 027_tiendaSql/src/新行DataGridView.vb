@@ -4,17 +4,20 @@ Namespace tienda_Sql
     ''' makes the new row current, Mono's grid runs AddNew, moves its current cell while it does,
     ''' and so takes the new row a second time: that second AddNew commits the first, untouched row
     ''' (NoNullAllowedException from the typed table). The row is taken once, as on Windows, and
-    ''' stays uncommitted until it is filled.
+    ''' stays uncommitted until it is filled; a click into another cell of the row taken (Mono has
+    ''' by then cleared its mark of it) takes it no second time.
     ''' </summary>
     Public Class 新行DataGridView
         Inherits DataGridView
 
         Private 取新行中 As Boolean
+        ''' <summary>While the move after a typed line goes to the new row, which is then taken only when its edit begins.</summary>
+        Private 不取新行 As Boolean
         ''' <summary>Mono's mark of a new row taken and not yet committed (Nothing on Windows).</summary>
         Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If 取新行中 Then Return
+            If 取新行中 OrElse 不取新行 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
             取新行中 = True
             Dim 列 As Integer = CurrentCellAddress.X
             Try
@@ -45,15 +48,26 @@ Namespace tienda_Sql
                 数据.EndCurrentEdit()
                 数据.Refresh()
                 rowIndex = NewRowIndex
+                不取新行 = True
+            ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso 待提交行(rowIndex - 1) Then
+                ' Mono's own EndEdit of the typed new row (a Tab to its next cell) has put a new row under it
+                ' and moves there: the typed row stays current and uncommitted, as on Windows (taking the
+                ' new row committed it unfinished: NoNullAllowedException).
+                If Not throughMouseClick AndAlso Not IsCurrentCellInEditMode Then Return True
+                ' The move to the new row from that typed row (Enter in its last cell, a click): the row is
+                ' committed first, as the sale's Enter does (Mono's AddNew left the move outside the rows).
+                If Not EndEdit() Then Return False
+                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
+                数据.EndCurrentEdit()
+                数据.Refresh()
+                rowIndex = NewRowIndex
+                不取新行 = True
             End If
             ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
             ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
             If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
-               DataSource IsNot Nothing AndAlso 待提交新行() Then
-                Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
-                CType(列表(列表.Count - 1), DataRowView).CancelEdit()
-                新行编辑.SetValue(Me, False)
-                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+               DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex) Then
+                放回新行()
             End If
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -61,13 +75,45 @@ Namespace tienda_Sql
                 ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
                 ' that went with that row: the move is made again from no current cell.
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                不取新行 = False
             End Try
         End Function
 
-        ''' <summary>Whether the list's last item is a row taken (AddNew) and not yet committed.</summary>
-        Private Function 待提交新行() As Boolean
+        ''' <summary>The new row that the move after a typed line left untaken is taken when its edit begins (a
+        ''' key, a click), as on Windows; a save meanwhile stores no empty row.</summary>
+        Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso Not 待提交行(NewRowIndex) Then OnUserAddedRow(New DataGridViewRowEventArgs(Rows(NewRowIndex)))
+            Return MyBase.BeginEdit(selectAll)
+        End Function
+
+        ''' <summary>Enter in the typed new row of a screen that does not move on Enter itself: the move to the
+        ''' next line's new row that the sale makes (Mono's own EndEdit left the typed row the new row,
+        ''' whose cells read empty, while the screen's CellEndEdit read it).</summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then Return SetCurrentCellAddressCore(CurrentCellAddress.X, CurrentCellAddress.Y, True, False, False) OrElse True
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
+        ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso 待提交行(NewRowIndex) Then 放回新行()
+            MyBase.OnLeave(e)
+        End Sub
+
+        ''' <summary>Cancels the row taken and puts the grid's new row back.</summary>
+        Private Sub 放回新行()
             Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
-            Return 列表.Count > 0 AndAlso TypeOf 列表(列表.Count - 1) Is DataRowView AndAlso CType(列表(列表.Count - 1), DataRowView).IsNew
+            CType(列表(列表.Count - 1), DataRowView).CancelEdit()
+            新行编辑.SetValue(Me, False)
+            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+        End Sub
+
+        ''' <summary>Whether the grid's row 行 is the list's last item, taken (AddNew) and not yet committed.</summary>
+        Private Function 待提交行(行 As Integer) As Boolean
+            Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
+            Return 列表.Count > 0 AndAlso 列表.Count - 1 = 行 AndAlso TypeOf 列表(列表.Count - 1) Is DataRowView AndAlso CType(列表(列表.Count - 1), DataRowView).IsNew
         End Function
     End Class
 End Namespace
