@@ -8,6 +8,7 @@ Partial Public Class FormOrders_Style2
     ''' StatusComboBox index 0 is selected, and never for the last grid row.
     ''' </summary>
     Private Sub Order_DetailsDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
+        If 填充中 Then Exit Sub
         PicturePictureBox.Visible = False
         '图片隐藏
 
@@ -88,7 +89,10 @@ Partial Public Class FormOrders_Style2
             End If
 
 
+            ' Mono's products grid shows no rows filled while bound: it is bound again after the fill.
+            ProductsDataGridView.DataSource = Nothing
             Me.ProductsTableAdapter.FillByQuareLia(Me.JalvitiaDataSet.Products, CodigoCode, CodigoCode, CodigoCode)
+            ProductsDataGridView.DataSource = ProductsBindingSource
 
 
             ' ToolStripLabelFindCount.Text is compared as a number. At least one match fills the
@@ -108,6 +112,7 @@ Partial Public Class FormOrders_Style2
                     FormProduct.Close()
                 Else
 
+                    填充中 = True
                     Try
 
                         ' Every value below is copied from ProductsDataGridView.Rows(0), the first
@@ -331,6 +336,10 @@ InputBox("商品: " & .Cells("ProductName_Orders").Value & " 销售价2为空，
 
                             End Try
 
+                            ' One unit and no discount unless given: the line's subtotal is taken from them.
+                            If Not IsNumeric(.Cells("Quantity_Orders").Value) Then .Cells("Quantity_Orders").Value = 1
+                            If Not IsNumeric(.Cells("Discount_Orders").Value) Then .Cells("Discount_Orders").Value = 0
+
                             ' Reached only when the whole fill succeeded, so the next change event
                             ' keeps this row.
                             cancel_row = False
@@ -344,6 +353,7 @@ InputBox("商品: " & .Cells("ProductName_Orders").Value & " 销售价2为空，
                         SendKeys.Send("{Down}") ' 这个是用户按回车键之后 奇怪禁止这样操作了之后 输如货号的时候3秒才能输入数量 很是麻烦
 
                     End Try
+                    填充中 = False
 
                     ' This warning appears after the line is filled with the first match. It shows
                     ' only when the product dialog was not opened.
@@ -412,7 +422,21 @@ InputBox("商品: " & .Cells("ProductName_Orders").Value & " 销售价2为空，
 
     End Sub
 
+    ''' <summary>True while a product fills its line: the line's own writes are not looked up again.</summary>
+    Private 填充中 As Boolean
 
+    ''' <summary>
+    ''' Enter in the line being typed into the grid's new row goes, as the sale's Enter does, to the
+    ''' new row under it (新行DataGridView ends the edit and commits the line). Elsewhere the grid's own Enter.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Dim g As DataGridView = Order_DetailsDataGridView
+        If keyData = Keys.Enter AndAlso g.IsCurrentCellInEditMode AndAlso g.CurrentCellAddress.Y = g.NewRowIndex Then
+            g.CurrentCell = g(g.CurrentCellAddress.X, g.NewRowIndex)
+            Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
 End Class
 End Namespace

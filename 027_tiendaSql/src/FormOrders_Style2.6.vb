@@ -403,6 +403,8 @@ Partial Public Class FormOrders_Style2
             If My.Settings.MultiUser = True Then
                 OrdersBindingNavigatorSaveItem.PerformClick()
             End If
+            Orders_Ptotal()
+            tax_Ptotal()
 
             ' Either a total other than "0.00" or at least one row besides the last lets payment
             ' go ahead.
@@ -451,7 +453,12 @@ Partial Public Class FormOrders_Style2
                     End Try
 
                     FormPay.TextBoxPay.Focus()
-                    FormPay.ShowDialog()
+                    ' Paid, the ticket is saved and checked out through the sale's own checkout, and a new one starts.
+                    If FormPay.ShowDialog() = DialogResult.OK Then
+                        OrdersBindingNavigatorSaveItem.PerformClick()
+                        结账(Convert.ToInt32(OrderIDTextBox.Text), FormPay)
+                        BindingNavigatorAddNewItem.PerformClick()
+                    End If
                 End If
 
             End If

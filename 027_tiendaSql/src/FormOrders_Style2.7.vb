@@ -221,8 +221,14 @@ Partial Public Class FormOrders_Style2
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         Try
-            Me.OrdersTableAdapter.FillTop1(Me.JalvitiaDataSet.Orders)
-            Me.Order_DetailsTableAdapter.FillByOrderID(Me.JalvitiaDataSet.Order_Details, Load_Order_ID)
+            ' The new ticket is opened stored, its grid showing the details' table itself (as FormOrdersSimple).
+            Dim OrderID As Integer = ClassOrders.NewOrder("", "服务中", "", Nothing)
+            Order_DetailsDataGridView.DataSource = Nothing
+            Me.OrdersTableAdapter.FillByOrderID(Me.JalvitiaDataSet.Orders, OrderID)
+            Me.Order_DetailsTableAdapter.FillByOrderID(Me.JalvitiaDataSet.Order_Details, OrderID)
+            JalvitiaDataSet.Order_Details.OrderIDColumn.DefaultValue = OrderID
+            Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
+            Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
         Catch ex As Exception
         End Try
 

@@ -76,7 +76,7 @@ Partial Class FormOrders_Style2
         Me.显示条码ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
         Me.Order_DetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.Order_DetailsDataGridView = New System.Windows.Forms.DataGridView
+        Me.Order_DetailsDataGridView = New tienda_Sql.新行DataGridView
         Me.ContextMenuStripProduct = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.删除ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.察看详细资料ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -272,7 +272,7 @@ Partial Class FormOrders_Style2
         '
         'OrdersBindingNavigator
         '
-        Me.OrdersBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.OrdersBindingNavigator.AddNewItem = Nothing
         Me.OrdersBindingNavigator.BackColor = System.Drawing.Color.Transparent
         Me.OrdersBindingNavigator.BindingSource = Me.OrdersBindingSource
         Me.OrdersBindingNavigator.CountItem = Nothing
