@@ -40,6 +40,10 @@ Partial Public Class FormOrders_Style2
             ' Update would not send the last typed values.
             Me.Validate()
             Me.OrdersBindingSource.EndEdit()
+            ' The grid's new row, taken and left without a product (tax_Ptotal writes its rate), is no
+            ' line: it is left for the first line, which drops it (as FormOrdersSimple's save).
+            Dim 行 = TryCast(Order_DetailsBindingSource.Current, DataRowView)
+            If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(0, 0)
             ' The order header is written before its lines. If the lines then fail, the header
             ' stays saved.
             Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
