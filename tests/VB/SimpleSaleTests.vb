@@ -76,4 +76,69 @@ Public Class SimpleSaleTests
             s.Save()
         End Try
     End Sub
+    ' [O] 开单Beta (FormOrders_Style2): two codes typed with Enter fill their lines; 结账F12 shows their whole
+    ' total on FormPay and, paid, stores the ticket checked out with its lines, total and stock.
+    <Fact>
+    Public Sub A_beta_sale_of_two_products_paid_is_stored_with_its_total_and_stock()
+        Dim cs = _server.ConnectionString("jalvitia")
+        DORVOLIO.vb.MsSQL.ConnectionString = cs
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.ConnectionString, s.SQLDB_name}
+        Dim beforeShow = s.ShowSqlSelect
+        Dim answer As New Timer With {.Interval = 200}
+        Dim 付款合计 As String = ""
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        If TypeOf f Is FormPay Then 付款合计 = CType(f, FormPay).TextBoxTTOTAL.Text : CType(f, FormPay).TextBoxPay.Text = "10" : CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
+                                    Next
+                                End Sub
+        Try
+            s.ConnectionString = cs
+            s.ShowSqlSelect = False
+            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+            Call New FormSQLSelect().Show()
+            Dim login = Global.My.MyProject.Forms.FormLogin
+            login.ComboBoxUser.Text = "admin"
+            login.TextBoxPW.Text = ""
+            login.ButtonOK.PerformClick()
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            Using cnn As New SqlConnection(cs)
+                cnn.Open()
+                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'B1', N'8400000000311', N'Pan', 1, 0.21, 10), (N'B2', N'8400000000312', N'Vino', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                menu.开单BetaToolStripMenuItem.PerformClick()
+                Dim sale = Global.My.MyProject.Forms.FormOrders_Style2
+                Dim g = sale.Order_DetailsDataGridView
+                Dim oid = CInt(sale.OrderIDTextBox.Text)
+                For Each code In {"8400000000311", "B2"}
+                    g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                    g.BeginEdit(True)
+                    g.EditingControl.Text = code
+                    sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                Next
+                Assert.Equal({"Pan", "Vino"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                answer.Start()
+
+                sale.ToolStripButtonPrint.PerformClick()
+
+                answer.Stop()
+                Assert.Equal(3.5D, CDec(付款合计))
+                Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                    Assert.True(r.Read())
+                    Assert.Equal("已结账", r.GetString(0))
+                    Assert.Equal(3.5D, r.GetDecimal(1))
+                End Using
+                Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'B2'", cnn).ExecuteScalar()))
+                Global.My.MyProject.Forms.FormOrders.Close()
+                sale.Close()
+            End Using
+            menu.Close()
+        Finally
+            answer.Dispose()
+            s.ConnectionString = before(0)
+            s.SQLDB_name = before(1)
+            s.ShowSqlSelect = beforeShow
+            s.Save()
+        End Try
+    End Sub
 End Class
