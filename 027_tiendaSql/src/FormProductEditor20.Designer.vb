@@ -1279,7 +1279,8 @@ Partial Class FormProductEditor20
         'CategoryIDComboBox
         '
         resources.ApplyResources(Me.CategoryIDComboBox, "CategoryIDComboBox")
-        Me.CategoryIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductsBindingSource, "CategoryID", True))
+        ' (Mono's binding hands an empty list's Nothing on as DBNull, which the Integer? refuses, and then holds the form open.)
+        Me.CategoryIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductsBindingSource, "CategoryID", True) With {.DataSourceNullValue = Nothing})
         Me.CategoryIDComboBox.DataSource = Me.CategoriesBindingSource
         Me.CategoryIDComboBox.DisplayMember = "CategoryName"
         Me.CategoryIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -1297,7 +1298,7 @@ Partial Class FormProductEditor20
         resources.ApplyResources(Me.SupplierIDComboBox, "SupplierIDComboBox")
         Me.SupplierIDComboBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
         Me.SupplierIDComboBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.SupplierIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductsBindingSource, "SupplierID", True))
+        Me.SupplierIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.ProductsBindingSource, "SupplierID", True) With {.DataSourceNullValue = Nothing})
         Me.SupplierIDComboBox.DataSource = Me.SuppliersBindingSource
         Me.SupplierIDComboBox.DisplayMember = "CompanyName"
         Me.SupplierIDComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

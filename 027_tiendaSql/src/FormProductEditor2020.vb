@@ -357,6 +357,8 @@ FormProduct.TextBoxFind.Text.Length > 0 Then
 
             If ProduceAdd_status Then
                 _state.fsql.GetRepository(Of Products).Insert(objOne)
+                ' Stored: a next save of this editor updates that product.
+                ProduceAdd_status = False
             Else
                 _state.fsql.GetRepository(Of Products).Update(objOne)
             End If
