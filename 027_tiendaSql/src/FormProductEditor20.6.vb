@@ -134,6 +134,10 @@ Partial Public Class FormProductEditor20
         ' Remark text is written back only on OK.
         If DialogMultiBarcodes.ShowDialog = DialogResult.OK Then
             RemarkRichTextBox.Text = DialogMultiBarcodes.RemarkRichTextBox.Text
+            ' Into the product, and shown again by every box bound to its Remark (the hidden RichTextBox1 too, which
+            ' the save's ValidateChildren would otherwise write back over it under Mono).
+            RemarkRichTextBox.DataBindings("Text").WriteValue()
+            RichTextBox1.Text = RemarkRichTextBox.Text
 
         End If
         DialogMultiBarcodes.Dispose()

@@ -29,7 +29,7 @@ Public Class ProductEditorTests
     End Sub
 
     ''' <summary>
-    ''' Code, name and prices typed, the 高级 tab (its empty supplier list) entered, a category made
+    ''' Code, name and prices typed, the 高级 tab (its empty supplier list) entered, a second barcode given (多条码), a category made
     ''' (类别编辑) and picked, OK: the product is stored with them and the editor closes.
     ''' </summary>
     <Fact>
@@ -42,7 +42,10 @@ Public Class ProductEditorTests
         AddHandler timer.Tick, Sub()
                                    ticks += 1
                                    Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso TypeOf x IsNot FormProductEditor20)
-                                   If TypeOf dialog Is FormCategories Then
+                                   If TypeOf dialog Is DialogMultiBarcodes Then
+                                       CType(dialog, DialogMultiBarcodes).RemarkRichTextBox.Text = "8400000000999"
+                                       CType(dialog, DialogMultiBarcodes).OK_Button.PerformClick()
+                                   ElseIf TypeOf dialog Is FormCategories Then
                                        ' The user's category, as its grid stores it.
                                        MsSQL.SQL_quiry1("INSERT INTO Categories (CategoryName) VALUES (N'Limpieza')", False)
                                        dialog.Close()
@@ -62,6 +65,7 @@ Public Class ProductEditorTests
                                                      f.ButtonAddCategory.PerformClick()
                                                      f.CategoryIDComboBox.Focus()
                                                      f.CategoryIDComboBox.SelectedIndex = 0
+                                                     f.GetType().GetMethod("Label28_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Label多条码助手, EventArgs.Empty})
                                                      f.ButtonOK.Focus()
                                                      f.ButtonOK.PerformClick()
                                                  End Sub)
@@ -71,6 +75,7 @@ Public Class ProductEditorTests
         timer.Dispose()
         Assert.True(ticks < 200, "the editor stayed open")
         Assert.Equal("LEJIA|1.2|2.5|Limpieza", MsSQL.SQL_quiry1("SELECT p.ProductName + '|' + CAST(CAST(p.PricePurchase AS float) AS nvarchar) + '|' + CAST(CAST(p.UnitPrice AS float) AS nvarchar) + '|' + c.CategoryName FROM Products p JOIN Categories c ON c.CategoryID = p.CategoryID WHERE p.UserCode = N'C100'", True))
+        Assert.Equal("8400000000999", MsSQL.SQL_quiry1("SELECT Remark FROM Products WHERE UserCode = N'C100'", True))
         list.Close()
     End Sub
 End Class
