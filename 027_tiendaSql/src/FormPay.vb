@@ -14,9 +14,9 @@ Public Class FormPay
     ''' <summary>Which order screen opened the dialog ("Style2" for FormOrders_Style2).</summary>
     Public mode As String = ""
     Friend WithEvents TextBoxTTOTAL As New TextBox With {.ReadOnly = True, .TextAlign = HorizontalAlignment.Right}
-    Friend WithEvents TextBoxPay As New TextBox With {.TextAlign = HorizontalAlignment.Right}
-    Friend WithEvents TextBoxVISA As New TextBox With {.TextAlign = HorizontalAlignment.Right}
-    Friend WithEvents TextBoxOthers As New TextBox With {.TextAlign = HorizontalAlignment.Right}
+    Friend WithEvents TextBoxPay As New TextBox With {.Name = "TextBoxPay", .TextAlign = HorizontalAlignment.Right}
+    Friend WithEvents TextBoxVISA As New TextBox With {.Name = "TextBoxVISA", .TextAlign = HorizontalAlignment.Right}
+    Friend WithEvents TextBoxOthers As New TextBox With {.Name = "TextBoxOthers", .TextAlign = HorizontalAlignment.Right}
     Friend WithEvents TextBoxChange As New TextBox With {.ReadOnly = True, .TextAlign = HorizontalAlignment.Right}
     Friend WithEvents CheckBoxFac As New CheckBox With {.Text = "Factura", .AutoSize = True}
     Friend WithEvents CheckBoxRegalo As New CheckBox With {.Text = "Ticket regalo", .AutoSize = True}
