@@ -15,6 +15,8 @@ Namespace tienda_Sql
         Private 不取新行 As Boolean
         ''' <summary>Mono's mark of a new row taken and not yet committed (Nothing on Windows).</summary>
         Private Shared ReadOnly 新行编辑 As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ''' <summary>Mono's step that takes (True) or puts back (False) the grid's new row.</summary>
+        Private Shared ReadOnly 准备编辑行 As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
             If 取新行中 OrElse 不取新行 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
@@ -42,13 +44,9 @@ Namespace tienda_Sql
             If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
                columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
                 新行编辑.SetValue(Me, False)
-                GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {True, False})
-                If Not EndEdit() Then Return False
-                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
-                数据.EndCurrentEdit()
-                数据.Refresh()
+                准备编辑行.Invoke(Me, {True, False})
+                If Not 提交行() Then Return False
                 rowIndex = NewRowIndex
-                不取新行 = True
             ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso 待提交行(rowIndex - 1) Then
                 ' Mono's own EndEdit of the typed new row (a Tab to its next cell) has put a new row under it
                 ' and moves there: the typed row stays current and uncommitted, as on Windows (taking the
@@ -56,12 +54,8 @@ Namespace tienda_Sql
                 If Not throughMouseClick AndAlso Not IsCurrentCellInEditMode Then Return True
                 ' The move to the new row from that typed row (Enter in its last cell, a click): the row is
                 ' committed first, as the sale's Enter does (Mono's AddNew left the move outside the rows).
-                If Not EndEdit() Then Return False
-                Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
-                数据.EndCurrentEdit()
-                数据.Refresh()
+                If Not 提交行() Then Return False
                 rowIndex = NewRowIndex
-                不取新行 = True
             End If
             ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
             ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
@@ -102,12 +96,23 @@ Namespace tienda_Sql
             MyBase.OnLeave(e)
         End Sub
 
+        ''' <summary>Ends the typed row's edit and commits it (Mono's grid then shows the committed row twice, so it
+        ''' is shown again from its list); False when its edit does not end.</summary>
+        Private Function 提交行() As Boolean
+            If Not EndEdit() Then Return False
+            Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
+            数据.EndCurrentEdit()
+            数据.Refresh()
+            不取新行 = True
+            Return True
+        End Function
+
         ''' <summary>Cancels the row taken and puts the grid's new row back.</summary>
         Private Sub 放回新行()
             Dim 列表 = CType(BindingContext(DataSource, DataMember), CurrencyManager).List
             CType(列表(列表.Count - 1), DataRowView).CancelEdit()
             新行编辑.SetValue(Me, False)
-            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Me, {False, False})
+            准备编辑行.Invoke(Me, {False, False})
         End Sub
 
         ''' <summary>Whether the grid's row 行 is the list's last item, taken (AddNew) and not yet committed.</summary>
