@@ -1025,6 +1025,7 @@ Partial Class FormOrders_Style2
         Me.ProductID_Orders.DataPropertyName = "ProductID"
         resources.ApplyResources(Me.ProductID_Orders, "ProductID_Orders")
         Me.ProductID_Orders.Name = "ProductID_Orders"
+        Me.ProductID_Orders.Visible = False
         '
         'UserCode_Orders
         '
