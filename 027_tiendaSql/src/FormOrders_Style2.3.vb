@@ -425,18 +425,6 @@ InputBox("商品: " & .Cells("ProductName_Orders").Value & " 销售价2为空，
     ''' <summary>True while a product fills its line: the line's own writes are not looked up again.</summary>
     Private 填充中 As Boolean
 
-    ''' <summary>
-    ''' Enter in the line being typed into the grid's new row goes, as the sale's Enter does, to the
-    ''' new row under it (新行DataGridView ends the edit and commits the line). Elsewhere the grid's own Enter.
-    ''' </summary>
-    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        Dim g As DataGridView = Order_DetailsDataGridView
-        If keyData = Keys.Enter AndAlso g.IsCurrentCellInEditMode AndAlso g.CurrentCellAddress.Y = g.NewRowIndex Then
-            g.CurrentCell = g(g.CurrentCellAddress.X, g.NewRowIndex)
-            Return True
-        End If
-        Return MyBase.ProcessCmdKey(msg, keyData)
-    End Function
 
 End Class
 End Namespace
