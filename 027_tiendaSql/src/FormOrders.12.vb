@@ -440,6 +440,9 @@ ORDER BY Orders.OrderID, Orders.OrderDate"
     End Sub
 
     Private Sub FormOrders_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's validation of the children refuses the close while a box bound to an amount of the
+        ' order that is NULL (Bank, Cash...) shows no text; the checks below decide.
+        e.Cancel = False
         ' Closing is refused while a cell is being edited, so the pending edit is not lost.
         If 是否正在编辑单元格() Then
             e.Cancel = True

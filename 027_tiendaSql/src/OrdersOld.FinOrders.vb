@@ -13,6 +13,7 @@ Public Module OrdersOldFinOrders
     ''' </summary>
     <Extension()>
     Public Function FinOrders(order As OrdersOld, OrderID As String, 结账 As Boolean, Albaran As Boolean, 付款方式 As String, 货币 As String, 税类型 As Integer, PK As String, OnExpVISA As Boolean) As String
+        FormOrders.Close()
         Load_Order_ID = CInt(OrderID)
         FormOrders.Show()
         Load_Order_ID = 0

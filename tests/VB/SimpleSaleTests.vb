@@ -44,12 +44,14 @@ Public Class SimpleSaleTests
                 Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
                 Dim g = sale.Order_DetailsDataGridView
                 Dim oid = CInt(sale.OrderIDTextBox.Text)
-                For Each code In {"8400000000211", "S2"}
-                    g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
-                    g.BeginEdit(True)
-                    g.EditingControl.Text = code
-                    sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
-                Next
+                Dim 输入 = Sub(code As String)
+                              g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                              g.BeginEdit(True)
+                              g.EditingControl.Text = code
+                              sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                          End Sub
+                输入("8400000000211")
+                输入("S2")
                 Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
                 answer.Start()
 
@@ -64,6 +66,16 @@ Public Class SimpleSaleTests
                 End Using
                 Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
                 Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S2'", cnn).ExecuteScalar()))
+
+                ' A second ticket in the same session is checked out too: the sale screen, left open on the
+                ' first (its empty Bank box failed Mono's validation and kept it open), closes and opens it.
+                Dim oid2 = CInt(sale.OrderIDTextBox.Text)
+                输入("S1")
+                answer.Start()
+                sale.ToolStripButtonPrint.PerformClick()
+                answer.Stop()
+                Assert.Equal("已结账", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
+                Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
                 Global.My.MyProject.Forms.FormOrders.Close()
                 sale.Close()
             End Using
