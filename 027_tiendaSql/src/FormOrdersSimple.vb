@@ -96,7 +96,7 @@ Partial Class FormOrdersSimple
 
     ''' <summary>
     ''' Enter in the line being typed into the grid's new row goes, as the sale's Enter does, to the
-    ''' new row under it (新行DataGridView ends the edit and commits the line); a code found nowhere
+    ''' new row under it (新行DataGridView ends the edit and commits the line), and the totals count it; a code found nowhere
     ''' keeps the line in edit, uncommitted (Mono's grid would commit it all the same). Elsewhere the
     ''' grid's own Enter.
     ''' </summary>
@@ -105,6 +105,7 @@ Partial Class FormOrdersSimple
         If keyData = Keys.Enter AndAlso g.IsCurrentCellInEditMode AndAlso g.CurrentCellAddress.Y = g.NewRowIndex Then
             If g.CurrentCell.OwningColumn.Name = "UserCode_Orders" AndAlso Not 查找商品(g.EditingControl.Text, g.CurrentRow) Then Return True
             g.CurrentCell = g(g.CurrentCellAddress.X, g.NewRowIndex)
+            tax_Ptotal()
             Return True
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)

@@ -53,6 +53,7 @@ Public Class SimpleSaleTests
                 输入("8400000000211")
                 输入("S2")
                 Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                Assert.Equal(3.5D, CDec(sale.SubtotalLabel1.Text))
                 answer.Start()
 
                 sale.ToolStripButtonPrint.PerformClick()
