@@ -317,8 +317,10 @@ Partial Public Class FormOrders_Style2
     Private Sub Order_DetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Order_DetailsDataGridView.DataError
         Try
             ' The failed value is dropped first (the removal's move committed it again: this event again, a stack
-            ' overflow under Mono), and the line is removed from its list (Mono's grid removed its row only).
+            ' overflow under Mono; the grid takes back the focus its editing control had), and the line is removed
+            ' from its list (Mono's grid removed its row only).
             Order_DetailsDataGridView.CancelEdit()
+            Order_DetailsDataGridView.Focus()
             Order_DetailsBindingSource.RemoveAt(e.RowIndex)
             Me.Text = e.Exception.Message
             SendKeys.Send("{Down}")
