@@ -181,6 +181,9 @@ Partial Public Class FormOrders_Style2
     End Sub
 
     Private Sub FormOrders_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's validation of the children refuses the close while a box bound to an amount of the
+        ' order that is NULL shows no text (as FormOrders).
+        e.Cancel = False
         Try
             ' Errors from sending to the serial port are ignored so the form can still close.
             SendSerialData2("       CERRADO      ")
