@@ -25,23 +25,24 @@ Public Class SaleReturnsTests
         state.connectionString = _cs
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, _cs, Nothing, True)
         Assert.True(FormLogin.登录("admin", ""))
-        ' A sale T0001 of 2 × P001 at 10 (stock 8 left).
+        ' A sale of 2 × P001 at 10 (stock 8 left); its code (sn), which the ticket carries, comes from the schema.
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Contado')")
         MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'P001', N'8400001', N'Agua', 10, 8)")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, sn, SubTotal) VALUES (1, N'已结账', N'T0001', 20)")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal) VALUES (1, N'已结账', 20)")
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Quantity, Discount, PriceIncTax) SELECT MAX(OrderID), 1, N'8400001', N'P001', N'Agua', 10, 2, 0, 20 FROM Orders")
     End Sub
 
     <Fact>
     Public Sub A_line_returned_from_the_menu_is_stored_and_its_stock_comes_back()
         ' The ticket's code is typed into the screen's InputBox; the payment dialog is confirmed (cash).
+        Dim code As String = MsSQL.SQL_quiry1("SELECT sn FROM Orders")
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
                                    If TypeOf f Is FormBatchPay Then
                                        CType(f, FormBatchPay).ButtonOK.PerformClick()
                                    Else
-                                       f.Controls.OfType(Of TextBox)().First().Text = "T0001"
+                                       f.Controls.OfType(Of TextBox)().First().Text = code
                                        f.AcceptButton.PerformClick()
                                    End If
                                Next

@@ -179,7 +179,7 @@ CREATE TABLE [Orders] (
     [FreePosRemark] nvarchar(max) NULL,
     [FreePosUserName] nvarchar(max) NULL,
     [UUID] nvarchar(max) NULL,
-    [sn] nvarchar(max) NULL,
+    [sn] nvarchar(max) NULL DEFAULT (newid()),
     [ReserveID] int NULL,
     [PickupManID] int NULL,
     [Employee2ID] int NULL,
