@@ -27,7 +27,7 @@ Public Class SaleReturnsTests
         Assert.True(FormLogin.登录("admin", ""))
         ' A sale of 2 × P001 at 10 (stock 8 left); its code (sn), which the ticket carries, comes from the schema.
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Contado')")
-        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock) VALUES (N'P001', N'8400001', N'Agua', 10, 8)")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P001', N'8400001', N'Agua', 10, 0.21, 8)")
         MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal) VALUES (1, N'已结账', 20)")
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Quantity, Discount, PriceIncTax) SELECT MAX(OrderID), 1, N'8400001', N'P001', N'Agua', 10, 2, 0, 20 FROM Orders")
     End Sub
@@ -68,6 +68,7 @@ Public Class SaleReturnsTests
         End Try
         Assert.Equal("已结账", MsSQL.SQL_quiry1("SELECT TOP 1 Status FROM Orders ORDER BY OrderID DESC", True))
         Assert.Equal("-1", MsSQL.SQL_quiry1("SELECT CAST(d.Quantity AS int) FROM [Order Details] d WHERE d.OrderID = (SELECT MAX(OrderID) FROM Orders)", True))
+        Assert.Equal(0.21, CDbl(MsSQL.SQL_quiry1("SELECT d.Tax FROM [Order Details] d WHERE d.OrderID = (SELECT MAX(OrderID) FROM Orders)", True)))
         Assert.Equal("9", MsSQL.SQL_quiry1("SELECT CAST(UnitsInStock AS int) FROM Products WHERE UserCode = N'P001'", True))
     End Sub
 End Class

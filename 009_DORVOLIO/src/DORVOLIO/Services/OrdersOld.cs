@@ -97,7 +97,7 @@ namespace DORVOLIO.vb
         public static void SaveDetailsII(string orderID, string barCode, int quantity, double unitPrice, string discount)
         {
             using (var connection = new SqlConnection(MsSQL.ConnectionString))
-            using (var command = new SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Discount, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, @UnitPrice, @Discount, @Quantity FROM Products WHERE BarCode = @BarCode", connection))
+            using (var command = new SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, Tax, PricePurchase, @UnitPrice, @Discount, @Quantity FROM Products WHERE BarCode = @BarCode", connection))
             {
                 command.Parameters.AddWithValue("@OrderID", int.Parse(orderID, CultureInfo.InvariantCulture));
                 command.Parameters.AddWithValue("@UnitPrice", unitPrice);
@@ -111,7 +111,8 @@ namespace DORVOLIO.vb
 
         /// <summary>
         /// Adds a line to the order, as the import screens call it: the product whose bar code or user code is
-        /// code, quantity of it, at unitPrice (the product's own price when empty) less discount (per cent).
+        /// code, quantity of it, at unitPrice (the product's own price when empty) less discount (per cent),
+        /// with the product's tax rate and purchase price.
         /// The other arguments are taken as the callers pass them and not used here.
         /// </summary>
         public static void SaveDetailsII(string orderID, string code, int quantity, double a4, double a5, double a6, bool b7,
@@ -119,7 +120,7 @@ namespace DORVOLIO.vb
             string s17, string s18, string s19)
         {
             using (var connection = new SqlConnection(MsSQL.ConnectionString))
-            using (var command = new SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, UnitPrice, Discount, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, ISNULL(@UnitPrice, UnitPrice), @Discount, @Quantity FROM Products WHERE BarCode = @Code OR UserCode = @Code ORDER BY CASE WHEN BarCode = @Code THEN 0 ELSE 1 END", connection))
+            using (var command = new SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, Discount, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, Tax, PricePurchase, ISNULL(@UnitPrice, UnitPrice), @Discount, @Quantity FROM Products WHERE BarCode = @Code OR UserCode = @Code ORDER BY CASE WHEN BarCode = @Code THEN 0 ELSE 1 END", connection))
             {
                 command.Parameters.AddWithValue("@OrderID", int.Parse(orderID, CultureInfo.InvariantCulture));
                 command.Parameters.AddWithValue("@UnitPrice", double.TryParse(unitPrice, NumberStyles.Float, CultureInfo.CurrentCulture, out var p) ? (object)p : DBNull.Value);
