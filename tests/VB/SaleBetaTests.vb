@@ -11,31 +11,14 @@ Public Class SaleBetaTests
         _server = tienda.Server
     End Sub
 
-    ''' <summary>Text typed into the current cell (a key starts its edit), then a key as the cell's editing control takes it.</summary>
-    Private Shared Sub 输入(g As DataGridView, text As String, Optional 键 As Keys = Keys.Enter)
-        g.BeginEdit(True)
-        g.EditingControl.Text = text
-        g.EditingControl.Focus()
-        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(键)})
-    End Sub
-
-    ' Two codes typed where the screen opens + Enter fill their lines; the first line's quantity typed
-    ' recomputes it; 结账F12 shows the whole total on FormPay and, paid, the ticket is stored checked out
-    ' with its lines, total and stock.
-    <Fact>
-    Public Sub A_beta_sale_typed_from_the_keyboard_and_paid_is_stored_with_its_total_and_stock()
+    ''' <summary>Logs in as admin, stores the products 商品 (SQL VALUES), opens 开单Beta from the main menu, lets it
+    ''' settle (its start timer places the cursor) and hands it to 做.</summary>
+    Private Sub 在开单Beta(商品 As String, 做 As Action(Of FormOrders_Style2, SqlConnection))
         Dim cs = _server.ConnectionString("jalvitia")
         DORVOLIO.vb.MsSQL.ConnectionString = cs
         Dim s = Global.My.MySettings.Default
         Dim before = {s.ConnectionString, s.SQLDB_name}
         Dim beforeShow = s.ShowSqlSelect
-        Dim answer As New Timer With {.Interval = 200}
-        Dim 付款合计 As String = ""
-        AddHandler answer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        If TypeOf f Is FormPay Then 付款合计 = CType(f, FormPay).TextBoxTTOTAL.Text : CType(f, FormPay).TextBoxPay.Text = "10" : CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
-                                    Next
-                                End Sub
         Try
             s.ConnectionString = cs
             s.ShowSqlSelect = False
@@ -48,42 +31,90 @@ Public Class SaleBetaTests
             Dim menu = Global.My.MyProject.Forms.FormMainMenu
             Using cnn As New SqlConnection(cs)
                 cnn.Open()
-                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'B1', N'8400000000311', N'Pan', 1, 0.21, 10), (N'B2', N'8400000000312', N'Vino', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES " & 商品, cnn).ExecuteNonQuery()
                 menu.开单BetaToolStripMenuItem.PerformClick()
-                Dim sale = Global.My.MyProject.Forms.FormOrders_Style2
-                Dim g = sale.Order_DetailsDataGridView
-                Dim oid = CInt(sale.OrderIDTextBox.Text)
-                Dim bis = Now.AddMilliseconds(500) ' the screen settles (its start timer places the cursor)
+                Dim bis = Now.AddMilliseconds(500)
                 Do While Now < bis : Application.DoEvents() : Loop
-                输入(g, "8400000000311")
-                输入(g, "B2")
-                Assert.Equal({"Pan", "Vino"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
-                g.CurrentCell = g("Quantity_Orders", 0)
-                输入(g, "3")
-                Assert.Equal(3.0, CDbl(g("Subtotal_Orders", 0).Value))
-                answer.Start()
-
-                sale.ToolStripButtonPrint.PerformClick()
-
-                answer.Stop()
-                Assert.Equal(5.5D, CDec(付款合计))
-                Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
-                    Assert.True(r.Read())
-                    Assert.Equal("已结账", r.GetString(0))
-                    Assert.Equal(5.5D, r.GetDecimal(1))
-                End Using
-                Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
-                Assert.Equal(7.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'B1'", cnn).ExecuteScalar()))
-                Global.My.MyProject.Forms.FormOrders.Close()
-                sale.Close()
+                做(Global.My.MyProject.Forms.FormOrders_Style2, cnn)
+                Global.My.MyProject.Forms.FormOrders_Style2.Close()
+                Assert.Empty(Application.OpenForms.OfType(Of FormOrders_Style2)())
             End Using
             menu.Close()
         Finally
-            answer.Dispose()
             s.ConnectionString = before(0)
             s.SQLDB_name = before(1)
             s.ShowSqlSelect = beforeShow
             s.Save()
         End Try
+    End Sub
+
+    ''' <summary>Text typed into the current cell (a key starts its edit), then a key as the cell's editing control takes it.</summary>
+    Private Shared Sub 输入(g As DataGridView, text As String, Optional 键 As Keys = Keys.Enter)
+        g.BeginEdit(True)
+        g.EditingControl.Text = text
+        g.EditingControl.Focus()
+        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(键)})
+    End Sub
+
+    ' Two codes typed where the screen leaves the cursor + Enter fill their lines; the first line's quantity
+    ' typed recomputes it; 结账F12 shows the whole total on FormPay and, paid, the ticket is stored checked
+    ' out with its lines, total and stock.
+    <Fact>
+    Public Sub A_beta_sale_typed_from_the_keyboard_and_paid_is_stored_with_its_total_and_stock()
+        Dim answer As New Timer With {.Interval = 200}
+        Dim 付款合计 As String = ""
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        If TypeOf f Is FormPay Then 付款合计 = CType(f, FormPay).TextBoxTTOTAL.Text : CType(f, FormPay).TextBoxPay.Text = "10" : CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
+                                    Next
+                                End Sub
+        Try
+            在开单Beta("(N'B1', N'8400000000311', N'Pan', 1, 0.21, 10), (N'B2', N'8400000000312', N'Vino', 2.5, 0.1, 10)",
+                     Sub(sale, cnn)
+                         Dim g = sale.Order_DetailsDataGridView
+                         Dim oid = CInt(sale.OrderIDTextBox.Text)
+                         输入(g, "8400000000311")
+                         输入(g, "B2")
+                         Assert.Equal({"Pan", "Vino"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                         g.CurrentCell = g("Quantity_Orders", 0)
+                         输入(g, "3")
+                         Assert.Equal(3.0, CDbl(g("Subtotal_Orders", 0).Value))
+                         answer.Start()
+
+                         sale.ToolStripButtonPrint.PerformClick()
+
+                         answer.Stop()
+                         Assert.Equal(5.5D, CDec(付款合计))
+                         Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                             Assert.True(r.Read())
+                             Assert.Equal("已结账", r.GetString(0))
+                             Assert.Equal(5.5D, r.GetDecimal(1))
+                         End Using
+                         Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                         Assert.Equal(7.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'B1'", cnn).ExecuteScalar()))
+                         Global.My.MyProject.Forms.FormOrders.Close()
+                     End Sub)
+        Finally
+            answer.Dispose()
+        End Try
+    End Sub
+
+    ' A quantity mistyped (".") + Enter drops its line, as the screen's DataError sets out to (under Mono it ended
+    ' the program: stack overflow); the next code typed fills the next line.
+    <Fact>
+    Public Sub A_quantity_mistyped_drops_its_line()
+        在开单Beta("(N'B3', N'8400000000313', N'Sal', 1, 0.21, 10), (N'B4', N'8400000000314', N'Te', 2, 0.21, 10)",
+                 Sub(sale, cnn)
+                     Dim g = sale.Order_DetailsDataGridView
+                     输入(g, "B3")
+                     输入(g, "B4")
+                     g.CurrentCell = g("Quantity_Orders", 0)
+                     输入(g, ".")
+                     Assert.Equal({"Te"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
+                     Assert.True(g.Focused)
+                     g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                     输入(g, "B3")
+                     Assert.Equal("Sal", g("ProductName_Orders", 1).Value)
+                 End Sub)
     End Sub
 End Class
