@@ -19,6 +19,8 @@ Public NotInheritable Class SqlServerStandIn
         Port = CType(listener.LocalEndpoint, IPEndPoint).Port
         listener.Stop()
         _data = Path.Combine(Path.GetTempPath(), "sqlserver-standin-vb-" & Port)
+        ' A host that crashed leaves its data behind; a later one on the same port starts empty all the same.
+        If Directory.Exists(_data) Then Directory.Delete(_data, True)
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until File.Exists(Path.Combine(root, "stubs", "SqlServer", "start.sh"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
