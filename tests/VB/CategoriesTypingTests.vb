@@ -1,4 +1,3 @@
-Imports System.IO
 Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
@@ -15,10 +14,7 @@ Public Class CategoriesTypingTests
         MsSQL.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            Using con As New SqlClient.SqlConnection(cs)
-                con.Open()
-                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
-            End Using
+            server.LoadSchema("categoriestyping027")
         End If
         ' The program's store (FreeSql) on the same database, as the start joins it.
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()

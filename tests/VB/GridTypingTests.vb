@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
 Imports tienda_Sql
 
 ' [O]/[R] lines typed into the grids' new rows (新行DataGridView) as a user types them: clicks on the cells
@@ -12,11 +10,7 @@ Public Class GridTypingTests
         Implements IDisposable
         Public ReadOnly Server As New SqlServerStandIn()
         Public Sub New()
-            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
-                cnn.Open()
-                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
-                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P001', N'8400000000001', N'Agua 1L', 1, 0.21, 10), (N'P002', N'8400000000002', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
-            End Using
+            Server.LoadSchema("jalvitia", "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P001', N'8400000000001', N'Agua 1L', 1, 0.21, 10), (N'P002', N'8400000000002', N'Leche', 2.5, 0.1, 10)")
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
@@ -27,31 +21,6 @@ Public Class GridTypingTests
 
     Public Sub New(tienda As Tienda)
         _cs = tienda.Server.ConnectionString("jalvitia")
-    End Sub
-
-    ''' <summary>Logs in as admin on the class's database and hands the main menu to 做.</summary>
-    Private Sub 在主菜单(做 As Action(Of FormMainMenu))
-        DORVOLIO.vb.MsSQL.ConnectionString = _cs
-        Dim s = Global.My.MySettings.Default
-        Dim before = {s.ConnectionString, s.SQLDB_name}
-        Dim beforeShow = s.ShowSqlSelect
-        Try
-            s.ConnectionString = _cs
-            s.ShowSqlSelect = False
-            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-            Call New FormSQLSelect().Show()
-            Dim login = Global.My.MyProject.Forms.FormLogin
-            login.ComboBoxUser.Text = "admin"
-            login.TextBoxPW.Text = ""
-            login.ButtonOK.PerformClick()
-            做(Global.My.MyProject.Forms.FormMainMenu)
-            Global.My.MyProject.Forms.FormMainMenu.Close()
-        Finally
-            s.ConnectionString = before(0)
-            s.SQLDB_name = before(1)
-            s.ShowSqlSelect = beforeShow
-            s.Save()
-        End Try
     End Sub
 
     ''' <summary>A left click on a cell, through the grid's own mouse handling.</summary>
@@ -73,7 +42,7 @@ Public Class GridTypingTests
     ' [O] 1: the sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
     <Fact>
     Public Sub The_sales_new_row_clicked_twice_then_a_code_typed_fills_its_line()
-        在主菜单(Sub(menu)
+        在主菜单(_cs, Sub(menu)
                   menu.ToolStripButton_Sale.PerformClick()
                   Dim sale = Global.My.MyProject.Forms.FormOrders
                   sale.BindingNavigatorAddNewItem.PerformClick()
@@ -94,7 +63,7 @@ Public Class GridTypingTests
     ' [R] locations: FormStockName (FormWMSMain's 库位) takes two locations typed into its new row + Enter, and 确定 stores them.
     <Fact>
     Public Sub A_location_typed_into_the_locations_grid_is_stored()
-        在主菜单(Sub(menu)
+        在主菜单(_cs, Sub(menu)
                   menu.TSMenuItem_MM_Stock_库位商品存放管理.PerformClick()
                   Dim wms = Application.OpenForms.OfType(Of FormWMSMain)().Last()
                   wms.库位ToolStripMenuItem.PerformClick()
@@ -116,7 +85,7 @@ Public Class GridTypingTests
     ' [R] the purchase (Buy > 商品入仓): two codes typed into its lines grid + Enter give two lines, and 结账 stores them with the stock up.
     <Fact>
     Public Sub Two_codes_typed_into_the_purchases_lines_are_stored_with_the_stock_up()
-        在主菜单(Sub(menu)
+        在主菜单(_cs, Sub(menu)
                   menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
                   Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
                   Dim g = f.Order_DetailsDataGridView
@@ -137,7 +106,7 @@ Public Class GridTypingTests
     ' [R] 鞋类管理 颜色: a colour typed into FormRopaColor's new row (its name, Tab, its code, Enter) is stored by its save.
     <Fact>
     Public Sub A_colour_typed_with_its_code_is_stored()
-        在主菜单(Sub(menu)
+        在主菜单(_cs, Sub(menu)
                   menu.TSMenuItem_MM_Stock_鞋类管理_颜色.PerformClick()
                   Dim f = Application.OpenForms.OfType(Of FormRopaColor)().Last()
                   Dim g = f.ColorDataGridView

@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.IO
 Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
@@ -16,10 +15,7 @@ Public Class ProductEditorTests
         Global.My.MySettings.Default.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            Using con As New SqlConnection(cs)
-                con.Open()
-                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
-            End Using
+            server.LoadSchema("producteditor027")
         End If
         Assert.True(FormLogin.登录("admin", ""))
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()

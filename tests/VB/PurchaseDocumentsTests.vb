@@ -1,4 +1,3 @@
-Imports System.IO
 Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
@@ -14,13 +13,9 @@ Public Class PurchaseDocumentsTests
         MsSQL.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            Using con As New SqlClient.SqlConnection(cs)
-                con.Open()
-                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
-                Call New SqlClient.SqlCommand("INSERT INTO Suppliers (CompanyName) VALUES (N'Huerta SL'); INSERT INTO Suppliers (CompanyName) VALUES (N'Distribuciones Sur SL'); " &
-                    "INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, UnitsInStock) VALUES (N'P3001', N'P3001', N'ACEITE', 4.2, 6.5, 0); " &
-                    "INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, UnitsInStock) VALUES (N'P3002', N'P3002', N'ARROZ', 0.9, 1.45, 0)", con).ExecuteNonQuery()
-            End Using
+            server.LoadSchema("purdocs027r", "INSERT INTO Suppliers (CompanyName) VALUES (N'Huerta SL'); INSERT INTO Suppliers (CompanyName) VALUES (N'Distribuciones Sur SL'); " &
+                "INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, UnitsInStock) VALUES (N'P3001', N'P3001', N'ACEITE', 4.2, 6.5, 0); " &
+                "INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, UnitsInStock) VALUES (N'P3002', N'P3002', N'ARROZ', 0.9, 1.45, 0)")
         End If
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "purdocs027r"

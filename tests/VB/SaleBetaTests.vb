@@ -15,37 +15,18 @@ Public Class SaleBetaTests
     ''' settle (its start timer places the cursor) and hands it to 做.</summary>
     Private Sub 在开单Beta(商品 As String, 做 As Action(Of FormOrders_Style2, SqlConnection))
         Dim cs = _server.ConnectionString("jalvitia")
-        DORVOLIO.vb.MsSQL.ConnectionString = cs
-        Dim s = Global.My.MySettings.Default
-        Dim before = {s.ConnectionString, s.SQLDB_name}
-        Dim beforeShow = s.ShowSqlSelect
-        Try
-            s.ConnectionString = cs
-            s.ShowSqlSelect = False
-            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-            Call New FormSQLSelect().Show()
-            Dim login = Global.My.MyProject.Forms.FormLogin
-            login.ComboBoxUser.Text = "admin"
-            login.TextBoxPW.Text = ""
-            login.ButtonOK.PerformClick()
-            Dim menu = Global.My.MyProject.Forms.FormMainMenu
-            Using cnn As New SqlConnection(cs)
-                cnn.Open()
-                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES " & 商品, cnn).ExecuteNonQuery()
-                menu.开单BetaToolStripMenuItem.PerformClick()
-                Dim bis = Now.AddMilliseconds(500)
-                Do While Now < bis : Application.DoEvents() : Loop
-                做(Global.My.MyProject.Forms.FormOrders_Style2, cnn)
-                Global.My.MyProject.Forms.FormOrders_Style2.Close()
-                Assert.Empty(Application.OpenForms.OfType(Of FormOrders_Style2)())
-            End Using
-            menu.Close()
-        Finally
-            s.ConnectionString = before(0)
-            s.SQLDB_name = before(1)
-            s.ShowSqlSelect = beforeShow
-            s.Save()
-        End Try
+        在主菜单(cs, Sub(menu)
+                      Using cnn As New SqlConnection(cs)
+                          cnn.Open()
+                          Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES " & 商品, cnn).ExecuteNonQuery()
+                          menu.开单BetaToolStripMenuItem.PerformClick()
+                          Dim bis = Now.AddMilliseconds(500)
+                          Do While Now < bis : Application.DoEvents() : Loop
+                          做(Global.My.MyProject.Forms.FormOrders_Style2, cnn)
+                          Global.My.MyProject.Forms.FormOrders_Style2.Close()
+                          Assert.Empty(Application.OpenForms.OfType(Of FormOrders_Style2)())
+                      End Using
+                  End Sub)
     End Sub
 
     ''' <summary>Text typed into the current cell (a key starts its edit), then a key as the cell's editing control takes it.</summary>

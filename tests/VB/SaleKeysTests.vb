@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.IO
 Imports tienda_Sql
 
 ' [O] the sale screen (FormOrders) as the till takes it: codes typed into the lines grid and Enter, the
@@ -12,11 +11,7 @@ Public Class SaleKeysTests
         Implements IDisposable
         Public ReadOnly Server As New SqlServerStandIn()
         Public Sub New()
-            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
-                cnn.Open()
-                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
-                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P1', N'8400000000111', N'Agua', 1, 0.21, 10), (N'P2', N'8400000000222', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
-            End Using
+            Server.LoadSchema("jalvitia", "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'P1', N'8400000000111', N'Agua', 1, 0.21, 10), (N'P2', N'8400000000222', N'Leche', 2.5, 0.1, 10)")
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
@@ -35,10 +30,8 @@ Public Class SaleKeysTests
     ''' </summary>
     Private Sub 在销售界面(应答 As Action(Of Form), 做 As Action(Of FormOrders, SqlConnection))
         Dim cs = _server.ConnectionString("jalvitia")
-        DORVOLIO.vb.MsSQL.ConnectionString = cs
         Dim s = Global.My.MySettings.Default
-        Dim before = {s.ConnectionString, s.SQLDB_name}
-        Dim beforeFlags = {s.ShowSqlSelect, s.PRINT_PREVIEW, s.ShowPListWhen2SameBarcode}
+        Dim beforeFlags = {s.PRINT_PREVIEW, s.ShowPListWhen2SameBarcode}
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
@@ -46,35 +39,24 @@ Public Class SaleKeysTests
                                     Next
                                 End Sub
         Try
-            s.ConnectionString = cs
-            s.ShowSqlSelect = False
             s.PRINT_PREVIEW = True
             s.ShowPListWhen2SameBarcode = True
-            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-            Call New FormSQLSelect().Show()
-            Dim login = Global.My.MyProject.Forms.FormLogin
-            login.ComboBoxUser.Text = "admin"
-            login.TextBoxPW.Text = ""
-            login.ButtonOK.PerformClick()
-            Dim menu = Global.My.MyProject.Forms.FormMainMenu
-            menu.ToolStripButton_Sale.PerformClick()
-            Dim sale = Global.My.MyProject.Forms.FormOrders
-            sale.BindingNavigatorAddNewItem.PerformClick()
-            answer.Start()
-            Using cnn As New SqlConnection(cs)
-                cnn.Open()
-                做(sale, cnn)
-            End Using
-            answer.Stop()
-            sale.Close()
-            menu.Close()
+            在主菜单(cs, Sub(menu)
+                          menu.ToolStripButton_Sale.PerformClick()
+                          Dim sale = Global.My.MyProject.Forms.FormOrders
+                          sale.BindingNavigatorAddNewItem.PerformClick()
+                          answer.Start()
+                          Using cnn As New SqlConnection(cs)
+                              cnn.Open()
+                              做(sale, cnn)
+                          End Using
+                          answer.Stop()
+                          sale.Close()
+                      End Sub)
         Finally
             answer.Dispose()
-            s.ConnectionString = before(0)
-            s.SQLDB_name = before(1)
-            s.ShowSqlSelect = beforeFlags(0)
-            s.PRINT_PREVIEW = beforeFlags(1)
-            s.ShowPListWhen2SameBarcode = beforeFlags(2)
+            s.PRINT_PREVIEW = beforeFlags(0)
+            s.ShowPListWhen2SameBarcode = beforeFlags(1)
             s.Save()
         End Try
     End Sub

@@ -14,10 +14,7 @@ Public Class SaleNewRowTests
         Implements IDisposable
         Public ReadOnly Server As New SqlServerStandIn()
         Public Sub New()
-            Using cnn As New SqlConnection(Server.ConnectionString("jalvitia"))
-                cnn.Open()
-                Call New SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), cnn).ExecuteNonQuery()
-            End Using
+            Server.LoadSchema("jalvitia")
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
@@ -33,36 +30,17 @@ Public Class SaleNewRowTests
     ''' <summary>Opens the sale screen from the main menu's sale button and hands it to 做.</summary>
     Private Sub 在销售界面(做 As Action(Of FormOrders, SqlConnection))
         Dim cs = _server.ConnectionString("jalvitia")
-        DORVOLIO.vb.MsSQL.ConnectionString = cs
-        Dim s = Global.My.MySettings.Default
-        Dim before = {s.ConnectionString, s.SQLDB_name}
-        Dim beforeShow = s.ShowSqlSelect
-        Try
-            s.ConnectionString = cs
-            s.ShowSqlSelect = False
-            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-            Call New FormSQLSelect().Show()
-            Dim login = Global.My.MyProject.Forms.FormLogin
-            login.ComboBoxUser.Text = "admin"
-            login.TextBoxPW.Text = ""
-            login.ButtonOK.PerformClick()
-            Dim menu = Global.My.MyProject.Forms.FormMainMenu
-            menu.ToolStripButton_Sale.PerformClick()
-            Dim sale = Global.My.MyProject.Forms.FormOrders
-            ' A new ticket (the screen may still show the last one).
-            sale.BindingNavigatorAddNewItem.PerformClick()
-            Using cnn As New SqlConnection(cs)
-                cnn.Open()
-                做(sale, cnn)
-            End Using
-            sale.Close()
-            menu.Close()
-        Finally
-            s.ConnectionString = before(0)
-            s.SQLDB_name = before(1)
-            s.ShowSqlSelect = beforeShow
-            s.Save()
-        End Try
+        在主菜单(cs, Sub(menu)
+                      menu.ToolStripButton_Sale.PerformClick()
+                      Dim sale = Global.My.MyProject.Forms.FormOrders
+                      ' A new ticket (the screen may still show the last one).
+                      sale.BindingNavigatorAddNewItem.PerformClick()
+                      Using cnn As New SqlConnection(cs)
+                          cnn.Open()
+                          做(sale, cnn)
+                      End Using
+                      sale.Close()
+                  End Sub)
     End Sub
 
     ' Point 1: entering the grid's new row, as a click on the code cell does, leaves that untouched

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
@@ -16,10 +15,7 @@ Public Class SaleReturnsTests
         ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
         MsSQL.ConnectionString = _cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-        Using con As New SqlClient.SqlConnection(_cs)
-            con.Open()
-            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
-        End Using
+        server.LoadSchema("returns027o")
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "returns027o"
         state.connectionString = _cs

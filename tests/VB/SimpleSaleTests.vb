@@ -16,10 +16,6 @@ Public Class SimpleSaleTests
     <Fact>
     Public Sub A_simple_sale_of_two_products_paid_is_stored_with_its_total_and_stock()
         Dim cs = _server.ConnectionString("jalvitia")
-        DORVOLIO.vb.MsSQL.ConnectionString = cs
-        Dim s = Global.My.MySettings.Default
-        Dim before = {s.ConnectionString, s.SQLDB_name}
-        Dim beforeShow = s.ShowSqlSelect
         Dim answer As New Timer With {.Interval = 200}
         Dim 付款合计 As String = ""
         AddHandler answer.Tick, Sub()
@@ -28,65 +24,53 @@ Public Class SimpleSaleTests
                                     Next
                                 End Sub
         Try
-            s.ConnectionString = cs
-            s.ShowSqlSelect = False
-            If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
-            Call New FormSQLSelect().Show()
-            Dim login = Global.My.MyProject.Forms.FormLogin
-            login.ComboBoxUser.Text = "admin"
-            login.TextBoxPW.Text = ""
-            login.ButtonOK.PerformClick()
-            Dim menu = Global.My.MyProject.Forms.FormMainMenu
-            Using cnn As New SqlConnection(cs)
-                cnn.Open()
-                Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'S1', N'8400000000211', N'Agua', 1, 0.21, 10), (N'S2', N'8400000000212', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
-                menu.ToolStripButton_SimpleSale.PerformClick()
-                Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
-                Dim g = sale.Order_DetailsDataGridView
-                Dim oid = CInt(sale.OrderIDTextBox.Text)
-                Dim 输入 = Sub(code As String)
-                              g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
-                              g.BeginEdit(True)
-                              g.EditingControl.Text = code
-                              sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
-                          End Sub
-                输入("8400000000211")
-                输入("S2")
-                Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
-                Assert.Equal(3.5D, CDec(sale.SubtotalLabel1.Text))
-                answer.Start()
+            在主菜单(cs, Sub(menu)
+                          Using cnn As New SqlConnection(cs)
+                              cnn.Open()
+                              Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'S1', N'8400000000211', N'Agua', 1, 0.21, 10), (N'S2', N'8400000000212', N'Leche', 2.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                              menu.ToolStripButton_SimpleSale.PerformClick()
+                              Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
+                              Dim g = sale.Order_DetailsDataGridView
+                              Dim oid = CInt(sale.OrderIDTextBox.Text)
+                              Dim 输入 = Sub(code As String)
+                                            g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                                            g.BeginEdit(True)
+                                            g.EditingControl.Text = code
+                                            sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                                        End Sub
+                              输入("8400000000211")
+                              输入("S2")
+                              Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                              Assert.Equal(3.5D, CDec(sale.SubtotalLabel1.Text))
+                              answer.Start()
 
-                sale.ToolStripButtonPrint.PerformClick()
+                              sale.ToolStripButtonPrint.PerformClick()
 
-                answer.Stop()
-                Assert.Equal(3.5D, CDec(付款合计))
-                Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
-                    Assert.True(r.Read())
-                    Assert.Equal("已结账", r.GetString(0))
-                    Assert.Equal(3.5D, r.GetDecimal(1))
-                End Using
-                Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
-                Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S2'", cnn).ExecuteScalar()))
+                              answer.Stop()
+                              Assert.Equal(3.5D, CDec(付款合计))
+                              Using r = New SqlCommand("SELECT Status, SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteReader()
+                                  Assert.True(r.Read())
+                                  Assert.Equal("已结账", r.GetString(0))
+                                  Assert.Equal(3.5D, r.GetDecimal(1))
+                              End Using
+                              Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                              Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S2'", cnn).ExecuteScalar()))
 
-                ' A second ticket in the same session is checked out too: the sale screen, left open on the
-                ' first (its empty Bank box failed Mono's validation and kept it open), closes and opens it.
-                Dim oid2 = CInt(sale.OrderIDTextBox.Text)
-                输入("S1")
-                answer.Start()
-                sale.ToolStripButtonPrint.PerformClick()
-                answer.Stop()
-                Assert.Equal("已结账", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
-                Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
-                Global.My.MyProject.Forms.FormOrders.Close()
-                sale.Close()
-            End Using
-            menu.Close()
+                              ' A second ticket in the same session is checked out too: the sale screen, left open on the
+                              ' first (its empty Bank box failed Mono's validation and kept it open), closes and opens it.
+                              Dim oid2 = CInt(sale.OrderIDTextBox.Text)
+                              输入("S1")
+                              answer.Start()
+                              sale.ToolStripButtonPrint.PerformClick()
+                              answer.Stop()
+                              Assert.Equal("已结账", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
+                              Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
+                              Global.My.MyProject.Forms.FormOrders.Close()
+                              sale.Close()
+                          End Using
+                      End Sub)
         Finally
             answer.Dispose()
-            s.ConnectionString = before(0)
-            s.SQLDB_name = before(1)
-            s.ShowSqlSelect = beforeShow
-            s.Save()
         End Try
     End Sub
 End Class

@@ -39,6 +39,14 @@ Public NotInheritable Class SqlServerStandIn
         Return String.Format("Data Source=127.0.0.1,{0};Initial Catalog={1};User ID=sa;Password=", Port, catalog)
     End Function
 
+    ''' <summary>The program's schema (Data/jalvitia.sql) made in catalog, then seed (SQL, none when empty).</summary>
+    Public Sub LoadSchema(ByVal catalog As String, Optional ByVal seed As String = "")
+        Using con As New SqlClient.SqlConnection(ConnectionString(catalog))
+            con.Open()
+            Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")) & If(seed = "", "", "; " & seed), con).ExecuteNonQuery()
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
             Process.GetProcessById(_pid).Kill()

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
@@ -14,11 +13,7 @@ Public Class StockReceiptsTests
         MsSQL.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            Using con As New SqlClient.SqlConnection(cs)
-                con.Open()
-                Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")) &
-                    "; INSERT INTO Products (UserCode, ProductName) VALUES (N'P001', N'Manzana'); INSERT INTO StockName (stock_ID) VALUES (N'B-01'); INSERT INTO Stock (StockId, ProductID, Units) VALUES (1, 1, 4)", con).ExecuteNonQuery()
-            End Using
+            server.LoadSchema("receipts027r", "INSERT INTO Products (UserCode, ProductName) VALUES (N'P001', N'Manzana'); INSERT INTO StockName (stock_ID) VALUES (N'B-01'); INSERT INTO Stock (StockId, ProductID, Units) VALUES (1, 1, 4)")
         End If
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "receipts027r"
