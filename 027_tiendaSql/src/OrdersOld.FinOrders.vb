@@ -13,19 +13,14 @@ Public Module OrdersOldFinOrders
     ''' </summary>
     <Extension()>
     Public Function FinOrders(order As OrdersOld, OrderID As String, 结账 As Boolean, Albaran As Boolean, 付款方式 As String, 货币 As String, 税类型 As Integer, PK As String, OnExpVISA As Boolean) As String
-        FormOrders.Close()
-        Load_Order_ID = CInt(OrderID)
-        FormOrders.Show()
-        Load_Order_ID = 0
-        FormOrders.SaveOrders("退单结账,保存单据")
-        Dim 合计 As Decimal = Convert.ToDecimal(FormOrders.SubtotalLabel1.Text)
-        Dim pay_info As New DORVOLIO.Model.Pay.Pay_Information With {
-            .单据金额 = 合计, .应收 = 合计, .OrderID = OrderID, .客户ID = Convert.ToInt32(FormOrders.Label_CID.Text),
-            .本单不付款 = 付款方式 = "", .勾选发票 = Not Albaran, .打印 = False}
+        Dim pay_info = 打开单据(CInt(OrderID), "退单结账,保存单据")
+        pay_info.本单不付款 = 付款方式 = ""
+        pay_info.勾选发票 = Not Albaran
+        pay_info.打印 = False
         Select Case 付款方式
-            Case "Cash" : pay_info.现金 = 合计
-            Case "VISA" : pay_info.刷卡 = 合计
-            Case "PayOthers", "Bank" : pay_info.其他 = 合计
+            Case "Cash" : pay_info.现金 = pay_info.单据金额
+            Case "VISA" : pay_info.刷卡 = pay_info.单据金额
+            Case "PayOthers", "Bank" : pay_info.其他 = pay_info.单据金额
         End Select
         FormOrders.结账(pay_info)
         Return If(SQL_quiry1("SELECT Status FROM Orders WHERE OrderID = " & CInt(OrderID), True, False) = "已结账", "ok", "")
@@ -38,15 +33,30 @@ Public Module OrdersOldFinOrders
     ''' the amounts taken, which stores it as checked out with its total and stock and prints it.
     ''' </summary>
     Friend Sub 结账(OrderID As Integer, pago As FormPay)
+        Dim pay_info = 打开单据(OrderID)
+        pay_info.现金 = FormPay.金额(pago.TextBoxPay)
+        pay_info.刷卡 = FormPay.金额(pago.TextBoxVISA)
+        pay_info.其他 = FormPay.金额(pago.TextBoxOthers)
+        pay_info.本单不付款 = pago.CheckBoxNopay.Checked
+        pay_info.勾选发票 = pago.CheckBoxFac.Checked
+        pay_info.礼品单 = pago.CheckBoxRegalo.Checked
+        pay_info.打印 = True
+        FormOrders.结账(pay_info)
+    End Sub
+
+    ''' <summary>
+    ''' The sale screen on the stored order OrderID (closed first: it loads the order it is shown with) and the
+    ''' payment of the order's total for its checkout, which the caller completes; 保存 names a save made before the
+    ''' total is read (none when empty).
+    ''' </summary>
+    Private Function 打开单据(OrderID As Integer, Optional 保存 As String = "") As DORVOLIO.Model.Pay.Pay_Information
         FormOrders.Close()
         Load_Order_ID = OrderID
         FormOrders.Show()
         Load_Order_ID = 0
+        If 保存 <> "" Then FormOrders.SaveOrders(保存)
         Dim 合计 As Decimal = Convert.ToDecimal(FormOrders.SubtotalLabel1.Text)
-        FormOrders.结账(New DORVOLIO.Model.Pay.Pay_Information With {
-            .单据金额 = 合计, .应收 = 合计, .OrderID = OrderID, .客户ID = Convert.ToInt32(FormOrders.Label_CID.Text),
-            .现金 = FormPay.金额(pago.TextBoxPay), .刷卡 = FormPay.金额(pago.TextBoxVISA), .其他 = FormPay.金额(pago.TextBoxOthers),
-            .本单不付款 = pago.CheckBoxNopay.Checked, .勾选发票 = pago.CheckBoxFac.Checked, .礼品单 = pago.CheckBoxRegalo.Checked, .打印 = True})
-    End Sub
+        Return New DORVOLIO.Model.Pay.Pay_Information With {.单据金额 = 合计, .应收 = 合计, .OrderID = OrderID, .客户ID = Convert.ToInt32(FormOrders.Label_CID.Text)}
+    End Function
 End Module
 End Namespace
