@@ -120,9 +120,6 @@ Public Class 单据合计处理
         _销售.isBusy_计算合计 = True
         Try
             Dim 类型 = 税类型()
-            Dim 折上折 As Decimal = If(_销售.NumericUpDown折上折I Is Nothing, 0D, _销售.NumericUpDown折上折I.Value)
-            Dim 星号折上折 As Boolean = _销售._公共 IsNot Nothing AndAlso _销售._公共.EnableDtoIWithStarProducts
-            Dim 折上折II As Decimal = If(_销售._orders?.OrderDiscounts?.DiscountII, 0D)
             Dim 原价合计 As Decimal = 0, 行折后合计 As Decimal = 0
             Dim 数量 As Decimal = 0, 合计 As Decimal = 0, 折扣 As Decimal = 0, 利润 As Decimal = 0, 进货 As Decimal = 0
             Dim 推销员合计 As Decimal = 0, 推销员利润 As Decimal = 0, 提成 As Decimal = 0
@@ -134,10 +131,7 @@ Public Class 单据合计处理
                 Dim 推销员小计 = 原价 * (100 - x.推销员折扣) / 100
                 Dim 星号 = x.名称.StartsWith("*")
                 原价合计 += 原价 : 行折后合计 += 小计
-                ' The order discount comes off the lines without a star (and off the starred ones
-                ' too when the setting lets it); 折上折 II off what is left.
-                If 折上折 <> 0 AndAlso (Not 星号 OrElse 星号折上折) Then 小计 = 小计 * (100 - 折上折) / 100
-                If 折上折II <> 0 AndAlso (Not 星号 OrElse _销售._公共.EnableDtoIIWithStarProducts) Then 小计 = 小计 * (100 - 折上折II) / 100
+                小计 = 折上折后(小计, x.名称)
                 Dim 税 = 拆分税额(小计, x.税率, 类型)
                 Dim 含税 = 税(0) + 税(1)
                 数量 += x.数量
@@ -209,6 +203,19 @@ Public Class 单据合计处理
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A line's subtotal less the order discount (折上折 I) and then 折上折 II, each off the lines without a star
+    ''' (名称 starting with "*"), and off the starred ones too when its setting lets it.
+    ''' </summary>
+    Private Function 折上折后(小计 As Decimal, 名称 As String) As Decimal
+        Dim 星号 = 名称.StartsWith("*")
+        Dim 折上折 As Decimal = If(_销售.NumericUpDown折上折I Is Nothing, 0D, _销售.NumericUpDown折上折I.Value)
+        Dim 折上折II As Decimal = If(_销售._orders?.OrderDiscounts?.DiscountII, 0D)
+        If 折上折 <> 0 AndAlso (Not 星号 OrElse (_销售._公共 IsNot Nothing AndAlso _销售._公共.EnableDtoIWithStarProducts)) Then 小计 = 小计 * (100 - 折上折) / 100
+        If 折上折II <> 0 AndAlso (Not 星号 OrElse _销售._公共.EnableDtoIIWithStarProducts) Then 小计 = 小计 * (100 - 折上折II) / 100
+        Return 小计
+    End Function
+
     Private Sub 显示合计(进货 As Decimal)
         With _销售
             If .QuantityTotalLabel1 IsNot Nothing Then .QuantityTotalLabel1.Text = .total_Quantity.ToString()
@@ -239,14 +246,10 @@ Public Class 单据合计处理
         _销售.isBusy_计算税率 = True
         Try
             Dim 类型 = 税类型()
-            Dim 折上折 As Decimal = If(_销售.NumericUpDown折上折I Is Nothing, 0D, _销售.NumericUpDown折上折I.Value)
-            Dim 星号折上折 As Boolean = _销售._公共 IsNot Nothing AndAlso _销售._公共.EnableDtoIWithStarProducts
-            Dim 折上折II As Decimal = If(_销售._orders?.OrderDiscounts?.DiscountII, 0D)
             税率合计.Clear()
             For Each x In 读取单据行()
                 Dim 小计 = x.单价 * x.数量 * (100 - x.折扣) / 100
-                If 折上折 <> 0 AndAlso (Not x.名称.StartsWith("*") OrElse 星号折上折) Then 小计 = 小计 * (100 - 折上折) / 100
-                If 折上折II <> 0 AndAlso (Not x.名称.StartsWith("*") OrElse _销售._公共.EnableDtoIIWithStarProducts) Then 小计 = 小计 * (100 - 折上折II) / 100
+                小计 = 折上折后(小计, x.名称)
                 Dim 税 = 拆分税额(小计, x.税率, 类型)
                 If Not 税率合计.ContainsKey(x.税率) Then 税率合计(x.税率) = {0D, 0D, 0D}
                 For i = 0 To 2 : 税率合计(x.税率)(i) += 税(i) : Next
