@@ -19,7 +19,7 @@ Namespace tienda_Sql
         Private Shared ReadOnly 准备编辑行 As Reflection.MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
         Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
-            If 取新行中 OrElse 不取新行 OrElse (新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex)) Then Return
+            If 取新行中 OrElse 不取新行 OrElse (Mono绑定 AndAlso 待提交行(NewRowIndex)) Then Return
             取新行中 = True
             Dim 列 As Integer = CurrentCellAddress.X
             Try
@@ -41,13 +41,13 @@ Namespace tienda_Sql
         ''' the new row.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
+            If Mono绑定 AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
                columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
                 新行编辑.SetValue(Me, False)
                 准备编辑行.Invoke(Me, {True, False})
                 If Not 提交行() Then Return False
                 rowIndex = NewRowIndex
-            ElseIf 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso 待提交行(rowIndex - 1) Then
+            ElseIf Mono绑定 AndAlso rowIndex = NewRowIndex AndAlso CurrentCellAddress.Y = rowIndex - 1 AndAlso 待提交行(rowIndex - 1) Then
                 ' Mono's own EndEdit of the typed new row (a Tab to its next cell) has put a new row under it
                 ' and moves there: the typed row stays current and uncommitted, as on Windows (taking the
                 ' new row committed it unfinished: NoNullAllowedException).
@@ -59,8 +59,7 @@ Namespace tienda_Sql
             End If
             ' Leaving the new row untouched for another row: Mono's grid would commit the row taken
             ' (NoNullAllowedException); it is cancelled and a new row put back, as on Windows.
-            If 新行编辑 IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso
-               DataSource IsNot Nothing AndAlso 待提交行(NewRowIndex) Then
+            If Mono绑定 AndAlso 在新行未编辑 AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso 待提交行(NewRowIndex) Then
                 放回新行()
             End If
             Try
@@ -77,7 +76,7 @@ Namespace tienda_Sql
         ''' <summary>The new row that the move after a typed line left untaken is taken when its edit begins (a
         ''' key, a click), as on Windows; a save meanwhile stores no empty row.</summary>
         Public Overrides Function BeginEdit(selectAll As Boolean) As Boolean
-            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso Not 待提交行(NewRowIndex) Then OnUserAddedRow(New DataGridViewRowEventArgs(Rows(NewRowIndex)))
+            If Mono绑定 AndAlso 在新行未编辑 AndAlso Not 待提交行(NewRowIndex) Then OnUserAddedRow(New DataGridViewRowEventArgs(Rows(NewRowIndex)))
             Return MyBase.BeginEdit(selectAll)
         End Function
 
@@ -92,9 +91,23 @@ Namespace tienda_Sql
         ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
         ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)
-            If 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode AndAlso 待提交行(NewRowIndex) Then 放回新行()
+            If Mono绑定 AndAlso 在新行未编辑 AndAlso 待提交行(NewRowIndex) Then 放回新行()
             MyBase.OnLeave(e)
         End Sub
+
+        ''' <summary>Mono's grid (新行编辑 is Nothing on Windows) bound to a list: where the steps of this class are needed.</summary>
+        Private ReadOnly Property Mono绑定 As Boolean
+            Get
+                Return 新行编辑 IsNot Nothing AndAlso DataSource IsNot Nothing
+            End Get
+        End Property
+
+        ''' <summary>The current cell is in the grid's new row, not in edit.</summary>
+        Private ReadOnly Property 在新行未编辑 As Boolean
+            Get
+                Return NewRowIndex >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not IsCurrentCellInEditMode
+            End Get
+        End Property
 
         ''' <summary>Ends the typed row's edit and commits it (Mono's grid then shows the committed row twice, so it
         ''' is shown again from its list); False when its edit does not end.</summary>
