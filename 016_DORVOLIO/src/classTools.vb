@@ -268,7 +268,12 @@ Public Class ClassTools
 
     Public Shared Function Getshortname(ByVal ByVallongname As String) As String
         Dim buffer As New Text.StringBuilder(256)
-        GetShortPathName(ByVallongname, buffer, buffer.Capacity)
+        Try
+            GetShortPathName(ByVallongname, buffer, buffer.Capacity)
+        Catch ex As TypeLoadException
+            ' No kernel32 (Mono): the path itself.
+            Return ByVallongname
+        End Try
         Return buffer.ToString
     End Function
     Shared Sub SevenZip(ByVal ZipFileName As String,
@@ -281,9 +286,9 @@ Public Class ClassTools
             FileName = AppPath & "\cmd\7za.exe"
             FileName = Getshortname(FileName)
             If ZipPassWord <> "" Then
-                Arguments = "a " & ZipFileName & " " & ZipSourcePath & " -p" & ZipPassWord
+                Arguments = "a """ & ZipFileName & """ """ & ZipSourcePath & """ -p" & ZipPassWord
             Else
-                Arguments = "a " & ZipFileName & " " & ZipSourcePath & ""
+                Arguments = "a """ & ZipFileName & """ """ & ZipSourcePath & """"
             End If
             MyProcess.StartInfo.FileName = FileName
             MyProcess.StartInfo.Arguments = Arguments

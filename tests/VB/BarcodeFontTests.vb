@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The barcode font installer (013): "*安装条码字体" starts SetupFonts.msi from the program's folder (the stand-in of
-''' stubs/SetupFonts), which installs the fonts of its Fonts folder for the user. The form is not shown: its Load runs
+''' stubs/SetupFonts), which installs the fonts of its Fonts folder (the two barcode families) for the user. The form is not shown: its Load runs
 ''' the font check, whose repair ends in a modal box and a restart.
 ''' </summary>
 Public Class BarcodeFontTests
@@ -14,8 +14,10 @@ Public Class BarcodeFontTests
         Dim home As String = Environment.GetEnvironmentVariable("HOME")
         Directory.CreateDirectory(Path.Combine(app, "Fonts"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SetupFonts.msi"), Path.Combine(app, "SetupFonts.msi"))
-        File.WriteAllBytes(Path.Combine(app, "Fonts", "C39HrP24DmTt.TTF"), {0, 1, 0, 0, 39})
-        File.WriteAllBytes(Path.Combine(app, "Fonts", "code128.ttf"), {0, 1, 0, 0, 128})
+        ' The fonts shipped beside the program.
+        For Each font In {"C39HrP24DmTt.TTF", "code128.ttf"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fonts", font), Path.Combine(app, "Fonts", font))
+        Next
         Try
             Environment.SetEnvironmentVariable("HOME", root)
             Using f As New barcodeFont.Form1()
@@ -28,8 +30,17 @@ Public Class BarcodeFontTests
                 If File.Exists(installed) AndAlso New FileInfo(installed).Length = 5 Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            Assert.Equal({0, 1, 0, 0, 128}, File.ReadAllBytes(installed))
-            Assert.Equal({0, 1, 0, 0, 39}, File.ReadAllBytes(Path.Combine(root, ".fonts", "C39HrP24DmTt.TTF")))
+            Assert.Equal(File.ReadAllBytes(Path.Combine(app, "Fonts", "code128.ttf")), File.ReadAllBytes(installed))
+            ' The families that the program's check looks for are then the user's (fontconfig, as the check reads them).
+            Dim list As New ProcessStartInfo("fc-list", ": family") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            list.EnvironmentVariables("HOME") = root
+            Dim families As String
+            Using fc = Process.Start(list)
+                families = fc.StandardOutput.ReadToEnd()
+                fc.WaitForExit()
+            End Using
+            Assert.Contains("C39HrP24DmTt", families)
+            Assert.Contains("Code 128", families)
         Finally
             Environment.SetEnvironmentVariable("HOME", home)
             Directory.Delete(root, True)

@@ -26,6 +26,7 @@ Public Class BrarovikTests
                 f.Show()
                 Assert.Equal(settings, f.LinkLabel1.Text)
                 Assert.True(f.Button2.Enabled)
+                Assert.Equal("删除设置", f.Button1.Text)
                 f.Button1.PerformClick()
                 Assert.False(Directory.Exists(settings))
                 Assert.Single(Directory.GetDirectories(data, "RennonoInformatica  FixBak_*"))

@@ -109,6 +109,12 @@ Public Class SyncInterfacesTests
             f.Show()
             f.导出数据文件ToolStripMenuItem.PerformClick()
             file = GetType(FormSyncApp).GetField("ftpPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().Replace("\"c, "/"c) & "/dsorder2013.db3"
+            ' 压缩数据文件 packs it into db.zip beside it, through cmd/7za.exe in the program's folder (the test host's
+            ' own folder is elsewhere).
+            IO.File.Delete(Path.Combine(Path.GetDirectoryName(file), "db.zip"))
+            DORVOLIO.ClassTools.AppPath = AppDomain.CurrentDomain.BaseDirectory
+            模态(Sub() f.压缩数据文件ToolStripMenuItem.PerformClick())
+            Assert.True(IO.File.Exists(Path.Combine(Path.GetDirectoryName(file), "db.zip")))
         End Using
         Using con As New Microsoft.Data.Sqlite.SqliteConnection("Data Source=" & file), cmd As New Microsoft.Data.Sqlite.SqliteCommand("SELECT ProductName FROM Products WHERE UserCode = 'A1'", con)
             con.Open()
