@@ -285,6 +285,9 @@ Public Class ClassTools
         Try
             FileName = AppPath & "\cmd\7za.exe"
             FileName = Getshortname(FileName)
+            ' 7-Zip takes the paths as they are, so their separators are this system's.
+            ZipFileName = ZipFileName.Replace("\"c, IO.Path.DirectorySeparatorChar)
+            ZipSourcePath = ZipSourcePath.Replace("\"c, IO.Path.DirectorySeparatorChar)
             If ZipPassWord <> "" Then
                 Arguments = "a """ & ZipFileName & """ """ & ZipSourcePath & """ -p" & ZipPassWord
             Else
