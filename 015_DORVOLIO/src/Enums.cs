@@ -1298,6 +1298,8 @@ namespace DORVOLIO
             Image,
             SelectedValue,
             FilterStock,
+            /// <summary>A check box bound to a yes/no setting (FormMiniOrderEdit): the binding is on its Checked.</summary>
+            CheckBox,
         }
         public enum SysLog类型
         {

@@ -24,5 +24,8 @@ namespace DORVOLIO
 
         /// <summary>The .NET Framework 4.6.1 installer (FormPos2017update).</summary>
         public static string Net461 => PosDownloadOld + "nf461.exe";
+
+        /// <summary>An address shown on Google Maps (FormMiniOrderEdit checks a customer's address there).</summary>
+        public static string Googlemaps(string 地址) => "https://www.google.com/maps/search/?api=1&query=" + System.Uri.EscapeDataString(地址 ?? "");
     }
 }

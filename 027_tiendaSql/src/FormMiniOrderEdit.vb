@@ -63,6 +63,8 @@ Public Class FormMiniOrderEdit
             If String.IsNullOrEmpty(objOne.UUID) Then
                 objOne.UUID = Guid.NewGuid.ToString
             End If
+            ' One stored without fjson (a customer made in the customer screen) gets an empty one: the group below fills it.
+            If objOne.fjson Is Nothing Then objOne.fjson = New DORVOLIO.Models.CustomersfJson
             Me.Toast("客户单据收货信息已导入.", Rookie.Component.AlertType.Info)
             ' A found customer already has a CustomerID, so copying is allowed at once.
             Button复制地址.Enabled = True

@@ -77,7 +77,8 @@ Public Class FormMiniWebAPP
     End Sub
     Public Sub 编辑()
         If dataService.objOneItem2 Is Nothing Then Return
-        ' The order's customer screen (FormMiniOrderEdit) is not in the build yet (README).
+        Dim frm = New FormMiniOrderEdit(dataService.objOneItem2)
+        frm.Show()
     End Sub
     Private Sub 导出()
         Try

@@ -61,7 +61,7 @@ Namespace tienda_Sql
                 End If
                 ' Any exception is swallowed, such as a misspelled dataMember or the same property
                 ' bound twice, and the control is left without this binding.
-                Dim b = ctrl.DataBindings.Add(propertyName.ToString, dataSource, dataMember, formattingEnabled, updateMode)
+                Dim b = ctrl.DataBindings.Add(If(propertyName = propertyName绑定.CheckBox, NameOf(CheckBox.Checked), propertyName.ToString), dataSource, dataMember, formattingEnabled, updateMode)
                 ' Mono's bindings do not follow INotifyPropertyChanged (the data services raise it
                 ' through Fody): the control reads the member again when it changes.
                 Dim npc = TryCast(dataSource, System.ComponentModel.INotifyPropertyChanged)

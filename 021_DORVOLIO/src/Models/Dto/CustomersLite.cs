@@ -55,7 +55,8 @@ namespace DORVOLIO.Models.Dto
         public int? TaxType { get; set; }
         [JsonProperty]
         public int? Discount { get; set; }
-        [JsonProperty]
+        // Computed by the database (Prepaid - ConsumerOnOrder): an insert or update may not name it.
+        [JsonProperty, Column(CanInsert = false, CanUpdate = false)]
         public decimal? Account_Status { get; set; }
         [JsonProperty]
         public int? PriceType { get; set; }
@@ -75,14 +76,38 @@ namespace DORVOLIO.Models.Dto
         public string Address3 { get; set; }
         [JsonProperty]
         public string Address4 { get; set; }
-        [JsonProperty]
-        public string fjson { get; set; }
+        /// <summary>The customer's group and discount group, kept as JSON in the column.</summary>
+        [JsonProperty, JsonMap]
+        public DORVOLIO.Models.CustomersfJson fjson { get; set; }
         [JsonProperty]
         public string emailAtt { get; set; }
         [JsonProperty]
         public string email2 { get; set; }
         [JsonProperty]
         public string Country { get; set; }
+        /// <summary>The customer's own code and second (delivery) address, as FormMiniOrderEdit fills them from a mini-program order.</summary>
+        [JsonProperty]
+        public string UUID { get; set; }
+        [JsonProperty]
+        public string CompanyNameII { get; set; }
+        [JsonProperty]
+        public string PhoneII { get; set; }
+        [JsonProperty]
+        public string AddressII { get; set; }
+        [JsonProperty]
+        public string AddressNumberII { get; set; }
+        [JsonProperty]
+        public string AddressFloorRoomII { get; set; }
+        [JsonProperty]
+        public string CityII { get; set; }
+        [JsonProperty]
+        public string RegionII { get; set; }
+        [JsonProperty]
+        public string PostalCodeII { get; set; }
+        [JsonProperty]
+        public string CountryII { get; set; }
+        [JsonProperty]
+        public string TaxNumberII { get; set; }
         [JsonProperty]
         public string TaxNumber2 { get; set; }
         [JsonProperty]

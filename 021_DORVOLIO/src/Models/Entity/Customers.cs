@@ -81,6 +81,29 @@ namespace DORVOLIO.Models.Entity
         public string email2 { get; set; }
         [JsonProperty]
         public string Country { get; set; }
+        /// <summary>The customer's own code and second (delivery) address (FormMiniOrderEdit).</summary>
+        [JsonProperty]
+        public string UUID { get; set; }
+        [JsonProperty]
+        public string CompanyNameII { get; set; }
+        [JsonProperty]
+        public string PhoneII { get; set; }
+        [JsonProperty]
+        public string AddressII { get; set; }
+        [JsonProperty]
+        public string AddressNumberII { get; set; }
+        [JsonProperty]
+        public string AddressFloorRoomII { get; set; }
+        [JsonProperty]
+        public string CityII { get; set; }
+        [JsonProperty]
+        public string RegionII { get; set; }
+        [JsonProperty]
+        public string PostalCodeII { get; set; }
+        [JsonProperty]
+        public string CountryII { get; set; }
+        [JsonProperty]
+        public string TaxNumberII { get; set; }
         [JsonProperty]
         public string TaxNumber2 { get; set; }
         [JsonProperty]
