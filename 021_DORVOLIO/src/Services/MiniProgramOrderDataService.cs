@@ -139,7 +139,12 @@ namespace DORVOLIO.Services
             {
                 order.OrderID = (int)store.Insert(order).ExecuteIdentity();
                 foreach (var l in lines)
-                    store.Insert(new OrderDetails { OrderID = order.OrderID, UserCode = l.UserCode, ProductName = l.ProductName, UnitPrice = l.UnitPrice, Quantity = l.Quantity }).ExecuteAffrows();
+                {
+                    // the line's product, found by its code as the sale finds a code typed into it (ID 0 and tax 0 when none)
+                    var code = l.UserCode;
+                    var p = store.Select<DORVOLIO.Models.Dto.ProductsLite>().Where(a => a.BarCode == code || a.UserCode == code).OrderBy(a => a.UserCode).First();
+                    store.Insert(new OrderDetails { OrderID = order.OrderID, ProductID = p?.ProductID ?? 0, BarCode = p?.BarCode, UserCode = l.UserCode, ProductName = l.ProductName, Tax = p?.Tax ?? 0, UnitPricePuchase = p?.PricePurchase, UnitPrice = l.UnitPrice, Quantity = l.Quantity }).ExecuteAffrows();
+                }
             });
             item.Status = 小程序状态;
             var id = item.ID;
