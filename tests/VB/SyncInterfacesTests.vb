@@ -63,6 +63,7 @@ Public Class SyncInterfacesTests
     Public Sub The_mini_program_list_shows_the_sent_orders_and_forwarding_makes_the_sales()
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.fsql.CodeFirst.SyncStructure(GetType(DORVOLIO.Models.Entity.MiniOrders), GetType(DORVOLIO.Models.Entity.MiniOrderDetails))
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax) VALUES (N'P1', N'8400000000991', N'Pan', 1.5, 0.1)")
         For Each n In {"M1", "M2"}
             state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrders With {.MiniOrderId = n, .Status = "发送成功", .OrderDate = Now, .CustomerName = "Ana", .LinkmanPhone = "600", .Amount = 3D}).ExecuteAffrows()
             state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrderDetails With {.MiniOrderId = n, .UserCode = "P1", .ProductName = "Pan", .UnitPrice = 1.5D, .Quantity = 2D}).ExecuteAffrows()
@@ -78,6 +79,46 @@ Public Class SyncInterfacesTests
             Assert.Contains(seen, Function(s) s.Contains("成功"))
         End Using
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders WHERE Status = N'服务中' AND sn IN (N'M1', N'M2')", True))
+        ' [Y] each line carries its product, found by its code, as a line typed into the sale does
+        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID JOIN Products p ON p.ProductID = d.ProductID WHERE o.sn IN (N'M1', N'M2') AND d.BarCode = N'8400000000991' AND d.Tax = p.Tax", True))
+    End Sub
+
+    ' [W] 编辑 on a mini order (its row's 编辑 cell): a phone that matches no customer opens FormMiniOrderEdit on a new
+    ' one with the order's name, phone and address split into the second address, and its save stores it; the phone
+    ' of a stored customer opens that customer, and its save updates it.
+    <Fact>
+    Public Sub The_mini_order_edit_stores_a_new_customer_or_updates_the_one_of_its_phone()
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.fsql.CodeFirst.SyncStructure(GetType(DORVOLIO.Models.Entity.MiniOrders), GetType(DORVOLIO.Models.Entity.MiniOrderDetails))
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Phone) VALUES (N'Bar Pepe', N'611333444')")
+        Dim pepe = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE Phone = N'611333444'", True)
+        state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrders With {.MiniOrderId = "E1", .Status = "发送成功", .OrderDate = Now, .CustomerName = "Ana Lopez", .LinkmanPhone = "611111222", .Adder = "Calle Mayor,12,3,B,Madrid,Madrid", .City = "Madrid", .Province = "Madrid", .Zip = "28013", .Country = "Spain"}).ExecuteAffrows()
+        state.fsql.Insert(New DORVOLIO.Models.Entity.MiniOrders With {.MiniOrderId = "E2", .Status = "发送成功", .OrderDate = Now, .CustomerName = "Pepe", .LinkmanPhone = "611333444", .Adder = "Avenida Sol,7", .Country = "ES"}).ExecuteAffrows()
+        Try
+            Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormMiniWebAPP)()
+                f.Show()
+                等待(500)
+                Dim 编辑 = Function(id As String) As FormMiniOrderEdit
+                              Dim row = f.dgv单据.Rows.Cast(Of DataGridViewRow)().First(Function(r) CType(r.DataBoundItem, DORVOLIO.Models.Entity.MiniOrders).MiniOrderId = id)
+                              GridTypingTests.点击(f.dgv单据, "btn编辑", row.Index)
+                              Return Application.OpenForms.OfType(Of FormMiniOrderEdit)().Single()
+                          End Function
+                Using ana = 编辑("E1")
+                    Assert.Equal({"0", "Ana Lopez", "611111222", "Calle Mayor", "12", "3B", "Madrid", "28013", "ES"},
+                                 {ana.CustomerIDLabel1.Text, ana.TextBoxCompanyNameII.Text, ana.TextBoxPhoneII.Text, ana.TextBoxAddressII.Text, ana.TextBoxAddressNumberII.Text, ana.TextBoxAddressFloorRoomII.Text, ana.TextBoxCityII.Text, ana.TextBoxPostalCodeII.Text, ana.TextBoxCountryII.Text})
+                    ana.ButtonSave.PerformClick()
+                    Assert.Equal(ana.CustomerIDLabel1.Text & "|Ana Lopez|Calle Mayor|12|3B|ES|miniApp", MsSQL.SQL_quiry1("SELECT CONVERT(nvarchar(20), CustomerID) + N'|' + CompanyNameII + N'|' + AddressII + N'|' + AddressNumberII + N'|' + AddressFloorRoomII + N'|' + CountryII + N'|' + dbo.fn_parsejson(fjson, N'Group') FROM Customers WHERE Phone = N'611111222'", True))
+                End Using
+                Using bar = 编辑("E2")
+                    Assert.Equal(pepe, bar.CustomerIDLabel1.Text)
+                    bar.TextBoxCompanyNameII.Text = "Bar Pepe SL"
+                    bar.ButtonSave.PerformClick()
+                End Using
+            End Using
+            Assert.Equal("1|Bar Pepe|Bar Pepe SL|Avenida Sol", MsSQL.SQL_quiry1("SELECT CONVERT(nvarchar(20), COUNT(*)) + N'|' + MAX(CompanyName) + N'|' + MAX(CompanyNameII) + N'|' + MAX(AddressII) FROM Customers WHERE Phone = N'611333444'", True))
+        Finally
+            MsSQL.SQL_quiry1("DELETE FROM MiniOrders WHERE MiniOrderId IN (N'E1', N'E2')")
+        End Try
     End Sub
 
     <Fact>
