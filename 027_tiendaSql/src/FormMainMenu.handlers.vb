@@ -124,6 +124,11 @@ Partial Public Class FormMainMenu
         FormReportMounthIvaDetalles.Show()
     End Sub
 
+    Private Sub TSMenuItem_MM_Inquiry_费用及收入_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_费用及收入.Click
+        ' The default instance: FinancialAddForm and FinancialNameForm read its Model and restart its TimerChk.
+        FinancialForm.Show()
+    End Sub
+
     Private Sub TSMenuItem_MM_Inquiry_调整中心_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Inquiry_调整中心.Click
         FormCusTotalFix.Show()
     End Sub

@@ -91,6 +91,48 @@ Public Class InquiryScreensTests
         End Try
     End Sub
     <Fact>
+    Public Sub Expenses_and_incomes_are_recorded_in_their_own_categories_and_listed_with_their_totals()
+        Dim 等 = Sub()
+                    For i = 1 To 30
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(10)
+                    Next
+                End Sub
+        Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Inquiry_费用及收入.PerformClick()
+        Dim f = 已打开(Of FinancialForm)()
+        Try
+            For Each entry In {(f.ButtonExpense, "Luz", "12.50", -12.5D), (f.ButtonIncome, "Alquiler", "30", 30D)}
+                entry.Item1.PerformClick()
+                Dim add = 已打开(Of FinancialAddForm)()
+                add.ButtonAddName.PerformClick()
+                Dim names = 已打开(Of FinancialNameForm)()
+                names.ProjectTextBox.Text = entry.Item2
+                names.ButtonAdd.PerformClick()
+                names.Close()
+                等()
+                Assert.Equal(entry.Item2, add.ProjectComboBox.Text)
+                add.ValueTextBox.Text = entry.Item3
+                add.RemarkTextBox.Text = entry.Item2
+                add.ButtonSave.PerformClick()
+                等()
+                Dim row = f.ExpenseIncomeDataGridView.Rows.Cast(Of DataGridViewRow)().Single()
+                Assert.Equal({entry.Item2, entry.Item2}, {row.Cells("ProjectColumn").FormattedValue, row.Cells("RemarkColumn").Value})
+                Assert.Equal(entry.Item4, CDec(row.Cells("ValueColumn").Value))
+                Assert.Equal("合计: " & Format(entry.Item4, "0.00"), f.LabelTotal.Text)
+            Next
+            ' An amount left empty is not stored.
+            f.ButtonIncome.PerformClick()
+            Dim boxes = 模态(Sub() 已打开(Of FinancialAddForm)().ButtonSave.PerformClick())
+            等()
+            Assert.Contains(boxes, Function(b) b.EndsWith(":添加出错。"))
+            Assert.Equal(1, f.ExpenseIncomeDataGridView.Rows.Count)
+            Assert.True(f.Enabled)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_daily_report_gives_todays_sales_by_payment_and_its_tickets()
         Dim f = Global.My.MyProject.Forms.FormPDAReport
         f.Show()
