@@ -33,6 +33,8 @@ Partial Public Class FormOrdersList
     Private Sub FormOrdersList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' An order saved without TaxInclude shows the box undecided, as Windows' binding does (Mono's throws).
         TaxIncludeCheckBox.DataBindings("CheckState").NullValue = CheckState.Indeterminate
+        ' A saved True / False shows the box checked or not, as Windows' binding turns a Boolean into a CheckState (Mono's throws).
+        AddHandler TaxIncludeCheckBox.DataBindings("CheckState").Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
         UcTwoDates1.Reload(ButtonOrderMonthF)
         ButtonOrderMonthF.PerformClick()
     End Sub
@@ -119,6 +121,17 @@ Partial Public Class FormOrdersList
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The lines grid shows the lines of the order picked (its rows of FK_Order_Details_Orders): Mono's BindingSource
+    ''' does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
+    ''' </summary>
+    Private Sub OrdersBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles OrdersBindingSource.CurrentChanged
+        Dim order = TryCast(OrdersBindingSource.Current, DataRowView)
+        Order_DetailsDataGridView.DataSource = Nothing
+        Order_DetailsBindingSource.DataSource = order?.CreateChildView("FK_Order_Details_Orders")
+        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
     End Sub
 
     ''' <summary>

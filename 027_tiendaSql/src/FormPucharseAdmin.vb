@@ -13,9 +13,23 @@ Public Class FormPucharseAdmin
     End Sub
 
     Private Sub FormPucharseAdmin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid shows none of the rows filled into its table once it is bound, and takes the fill with its new row
+        ' current as a new purchase: it is unbound for the fill and bound again.
+        PurchaseDataGridView.DataSource = Nothing
         Me.Purchase_DetailsTableAdapter.Fill(Me.JalvitiaDataSet.Purchase_Details)
         Me.PurchaseTableAdapter.Fill(Me.JalvitiaDataSet.Purchase)
+        PurchaseDataGridView.DataSource = PurchaseBindingSource
+    End Sub
 
+    ''' <summary>
+    ''' The lines grid shows the lines of the purchase picked (its rows of FK_Purchase Details_Purchase): Mono's
+    ''' BindingSource does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
+    ''' </summary>
+    Private Sub PurchaseBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles PurchaseBindingSource.CurrentChanged
+        Dim purchase = TryCast(PurchaseBindingSource.Current, DataRowView)
+        Purchase_DetailsDataGridView.DataSource = Nothing
+        Purchase_DetailsBindingSource.DataSource = purchase?.CreateChildView("FK_Purchase Details_Purchase")
+        Purchase_DetailsDataGridView.DataSource = Purchase_DetailsBindingSource
     End Sub
 
     ''' <summary>

@@ -78,6 +78,48 @@ Public Class CustomerScreensTests
         End Using
     End Sub
 
+    ''' <summary>A paid order of cid as the sale stores it (today's date, TaxInclude 0 or 1) with a line of the product named.</summary>
+    Private Shared Function 带行单据(cid As Integer, taxInclude As Integer, product As String) As Integer
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, Status, SubTotal, Receivd, Cash, VISA, PayOthers, Bank, OrderDate, TaxInclude) VALUES (" & cid & ", N'已结账', 2, 2, 2, 0, 0, 0, '" & Today.ToString("yyyy-MM-dd HH:mm:ss.fff") & "', " & taxInclude & ")")
+        Dim oid = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES (" & oid & ", 1, N'X', N'" & product & "', 1, 2, 0)")
+        Return oid
+    End Function
+
+    ' [X] 6 and [Z] 1: a click on another order of the list shows its tax box and its lines (the click ended the program).
+    <Fact>
+    Public Sub A_click_on_another_order_of_the_list_shows_its_tax_box_and_its_lines()
+        Dim cid = 客户("Clic SL")
+        带行单据(cid, 0, "Pan")
+        带行单据(cid, 1, "Sal")
+        Using list As New FormOrdersList
+            list.Show()
+            list.客户号ToolStripMenuItem.PerformClick()
+            list.ToolStripTextBoxFind.Text = cid.ToString()
+            list.ToolStripButtonFind.PerformClick()
+            For Each x In {(1, CheckState.Unchecked, "Pan"), (0, CheckState.Checked, "Sal")}
+                GridTypingTests.点击(list.OrdersDataGridView, "OrderID", x.Item1)
+                Assert.Equal(x.Item2, list.TaxIncludeCheckBox.CheckState)
+                Assert.Equal({x.Item3}, list.Order_DetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("DataGridViewTextBoxColumn8").Value))
+            Next
+        End Using
+    End Sub
+
+    ' [Z] 1: the order list by pay mode (OrderPList) shows the lines of the order clicked.
+    <Fact>
+    Public Sub The_paid_orders_list_shows_the_lines_of_the_order_clicked()
+        Dim cid = 客户("Lineas SL")
+        Dim oids = {带行单据(cid, 0, "Uva"), 带行单据(cid, 0, "Kiwi")}
+        Using list As New FormOrderList2
+            list.Show()
+            For Each x In {(oids(1), "Kiwi"), (oids(0), "Uva")}
+                Dim row = list.DataGridView2.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("OrderID").Value) = x.Item1)
+                GridTypingTests.点击(list.DataGridView2, "OrderID", row.Index)
+                Assert.Equal({x.Item2}, list.Order_DetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value))
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub The_customer_list_adds_and_edits_a_customer_through_the_details_screen()
         Using list As New FormCustomer

@@ -24,7 +24,7 @@ Public Class GridTypingTests
     End Sub
 
     ''' <summary>A left click on a cell, through the grid's own mouse handling.</summary>
-    Private Shared Sub 点击(g As DataGridView, 列 As String, 行 As Integer)
+    Friend Shared Sub 点击(g As DataGridView, 列 As String, 行 As Integer)
         Dim r = g.GetCellDisplayRectangle(g.Columns(列).Index, 行, False)
         For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
             GetType(Control).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, r.X + 3, r.Y + 3, 0)})
