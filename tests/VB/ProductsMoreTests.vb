@@ -18,9 +18,12 @@ Public Class ProductsMoreTests
                 con.Open()
                 Call New SqlClient.SqlCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "jalvitia.sql")), con).ExecuteNonQuery()
             End Using
-            For Each stmt In {"INSERT INTO Suppliers (CompanyName, Prepaid) VALUES (N'Frutas SL', 0)",
+            ' The supplier and the purchases as the program makes them (FormRecordEdit, FormPurchase): no Prepaid, no Paid.
+            For Each stmt In {"INSERT INTO Suppliers (CompanyName) VALUES (N'Frutas SL')",
                               "INSERT INTO Products (UserCode, ProductName, SupplierID) VALUES (N'H1', N'Higo', 1)",
-                              "INSERT INTO Purchase (OrderDate, SupplierID, SubTotal, Paid, Remark) VALUES (GETDATE(), 1, 10, 4, N'')"}
+                              "INSERT INTO Purchase (OrderDate, SupplierID, SubTotal, Remark) VALUES (GETDATE(), 1, 10, N'')",
+                              "INSERT INTO Purchase (OrderDate, SupplierID, SubTotal, Remark) VALUES (GETDATE(), 1, 3, N'')",
+                              "INSERT INTO [Purchase Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity) VALUES (1, 1, N'H1', N'Higo', 1, 10), (2, 1, N'H1', N'Higo', 1, 2), (2, 1, N'H2', N'Higo seco', 1, 1)"}
                 MsSQL.SQL_quiry1(stmt)
             Next
         End If
@@ -90,15 +93,32 @@ Public Class ProductsMoreTests
         f.Close()
     End Sub
 
+    ' [Z] 2: the purchase's amounts and supplier show (a purchase with nothing paid yet), and 4 paid of its 10 is stored.
     <Fact>
     Public Sub The_supplier_payment_asks_for_the_purchase_and_stores_the_payment()
         Dim menu = Global.My.MyProject.Forms.FormMainMenu
         模态(Sub() menu.TSMenuItem_MM_Finacial_往来货款管理.PerformClick(), "1")
         Dim f = 已打开(Of FormPurchaseSupllierPay)()
-        Assert.Equal(6D, f.NumPayNow.Value)
+        Assert.Equal("1", f.CompanyNameTextBox.Text)
+        Assert.Equal(10D, f.NumPayNow.Value)
+        f.NumPayNow.Value = 4
         模态(Sub() f.Button1.PerformClick(), "")
-        Assert.Equal("10", MsSQL.SQL_quiry1("SELECT CAST(Paid AS int) FROM Purchase WHERE OrderID = 1", True))
-        Assert.Equal("6", MsSQL.SQL_quiry1("SELECT CAST(Prepaid AS int) FROM Suppliers WHERE SupplierID = 1", True))
+        Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CAST(Paid AS int) FROM Purchase WHERE OrderID = 1", True))
+        Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CAST(Prepaid AS int) FROM Suppliers WHERE SupplierID = 1", True))
+    End Sub
+
+    ' [Z] 1: 进货记录 lists the purchases and shows the lines of the purchase clicked.
+    <Fact>
+    Public Sub The_purchase_records_list_the_purchases_and_show_the_lines_of_the_one_clicked()
+        ' As the menu item opens it (its Tag): a new window.
+        Dim f As New FormPucharseAdmin
+        f.Show()
+        Assert.Equal(f.JalvitiaDataSet.Purchase.Count, f.PurchaseDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        For Each x In {(1, {"Higo", "Higo seco"}), (0, {"Higo"})}
+            GridTypingTests.点击(f.PurchaseDataGridView, "DataGridViewTextBoxColumn1", x.Item1)
+            Assert.Equal(x.Item2, f.Purchase_DetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("DataGridViewTextBoxColumn40").Value))
+        Next
+        f.Close()
     End Sub
 
     <Fact>
