@@ -238,20 +238,22 @@ Public Class CustomerScreensTests
         alert.Close()
     End Sub
 
+    ' [Z] 3: the tax and base of a line of 2 are its own (the sale stores them as the line's totals), not twice them.
     <Fact>
     Public Sub The_invoice_tax_detail_splits_an_order_by_its_tax_rates()
         Dim cid = 客户("Iva SL")
-        单据(cid, "已结账", 12.1D, 12.1D)
+        单据(cid, "已结账", 24.2D, 24.2D)
         Dim oid = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE CustomerID = " & cid, True)
-        ' The line as the sale stores it: unit base and unit tax beside the price with tax.
-        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Quantity, Discount, Tax, PriceBase, TaxC) VALUES (" & oid & ", 1, N'Uno', 12.1, 1, 0, 0.21, 10, 2.1)")
+        ' The line as the sale stores it (单据合计处理): 2 × 12.10, the line's base 20 and tax 4.2 beside the price with tax.
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Quantity, Discount, Tax, PriceBase, TaxC) VALUES (" & oid & ", 1, N'Uno', 12.1, 2, 0, 0.21, 20, 4.2)")
         Using f As New FormIVA_detais
             f.Show()
             f.OrderIDToolStripTextBox.Text = oid
             f.ButtonOrderMonthF.PerformClick()
             Assert.Equal(1, f.OrderDetails_TaxDataGridView.RowCount)
+            Assert.Equal(20D, CDec(f.OrderDetails_TaxDataGridView.Rows(0).Cells("PriceBaseTotal").Value))
             Assert.Contains("21% :", f.Label2.Text)
-            Assert.EndsWith(FormatNumber_SaleDiamelBits(2.1).TrimEnd("0"c), f.Label2.Text.Trim())
+            Assert.EndsWith(FormatNumber_SaleDiamelBits(4.2).TrimEnd("0"c), f.Label2.Text.Trim())
         End Using
     End Sub
 End Class
