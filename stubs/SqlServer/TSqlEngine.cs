@@ -9,7 +9,11 @@ using Microsoft.Data.Sqlite;
 
 namespace SqlServerStandIn;
 
-public sealed class Column { public string Name; public string DeclType; }
+public sealed class Column
+{
+    public string Name; public string DeclType;
+    public string BaseTable, BaseColumn; public bool IsKey, IsIdentity; // in browse mode (SET NO_BROWSETABLE ON, a command builder's key-info query)
+}
 
 public sealed class StatementResult
 {
@@ -31,7 +35,7 @@ public sealed partial class TSqlEngine
     static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
     SqliteConnection _db;
     string _file;
-    bool _noCount, _inTransaction;
+    bool _noCount, _inTransaction, _browse;
     Dictionary<string, object> _vars;
     public string Database { get; private set; }
 
@@ -139,6 +143,7 @@ public sealed partial class TSqlEngine
             case "SET":
                 if (st.Count > 1 && Sig(st, 1).Kind == K.Var) { var (name, expr) = Assignment(st.Skip(1).ToList()); _vars[name] = Scalar(expr); }
                 else if (w1 == "NOCOUNT") _noCount = Word(st, 2) == "ON";
+                else if (w1 == "NO_BROWSETABLE") _browse = Word(st, 2) == "ON";
                 return;
             case "DECLARE": Declare(st.Skip(1).ToList()); return;
             case "IF": If(st.Skip(1).ToList(), results); return;
@@ -229,7 +234,13 @@ public sealed partial class TSqlEngine
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
                 string name = reader.GetName(i);
                 if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name
-                r.Columns.Add(new Column { Name = name, DeclType = decl });
+                var column = new Column { Name = name, DeclType = decl };
+                if (_browse && (schema ??= reader.GetSchemaTable()).Rows[i]["BaseTableName"] is string table && table != "")
+                {
+                    var info = schema.Rows[i];
+                    (column.BaseTable, column.BaseColumn, column.IsKey, column.IsIdentity) = (table, info["BaseColumnName"] as string ?? name, info["IsKey"] is true, info["IsAutoIncrement"] is true);
+                }
+                r.Columns.Add(column);
             }
             while (reader.Read())
             {

@@ -136,6 +136,9 @@ public sealed partial class TSqlEngine
             // a statement that follows INSERT ... VALUES (...) without a ';' (e.g. SELECT SCOPE_IDENTITY()) starts anew
             if (depth == 0 && block == 0 && u == "SELECT" && Trim(cur) is { Count: > 0 } s0 && s0[0].Up == "INSERT" && cur.Any(c => c.Kind == K.Word && c.Up == "VALUES"))
             { r.Add(cur); cur = new List<Tok>(); }
+            // a SET that follows a SELECT without a ';' (SqlClient's key-info batch ends in " SET NO_BROWSETABLE OFF") starts anew
+            if (depth == 0 && block == 0 && u == "SET" && Trim(cur) is { Count: > 0 } s1 && s1[0].Up == "SELECT")
+            { r.Add(cur); cur = new List<Tok>(); }
             cur.Add(x);
         }
         r.Add(cur);

@@ -268,7 +268,7 @@ public sealed class TdsSession
         B(0x81); U16(n);
         for (int c = 0; c < n; c++)
         {
-            I32(0); U16(0x09); // user type; flags: nullable, updatable
+            I32(0); U16(r.Columns[c].IsIdentity ? 0x19 : 0x09); // user type; flags: nullable, updatable (identity)
             switch (kinds[c])
             {
                 case Kind.TinyInt: B(0x26); B(1); break;
@@ -287,10 +287,29 @@ public sealed class TdsSession
             }
             BVarChar(r.Columns[c].Name);
         }
+        if (r.Columns.Any(x => x.BaseTable != null)) WriteBrowseInfo(r.Columns);
         foreach (var row in r.Rows)
         {
             B(0xD1);
             for (int c = 0; c < n; c++) WriteValue(kinds[c], scales[c], row[c]);
+        }
+    }
+
+    // browse mode: the base tables (TABNAME) and each column's table, key and base name (COLINFO), which a command
+    // builder's key-info query reads to write its UPDATE, INSERT and DELETE
+    void WriteBrowseInfo(List<Column> columns)
+    {
+        var tables = columns.Where(x => x.BaseTable != null).Select(x => x.BaseTable).Distinct().ToList();
+        B(0xA4); U16(tables.Sum(t => 3 + 2 * t.Length));
+        foreach (var t in tables) { B(1); U16(t.Length); Bytes(Encoding.Unicode.GetBytes(t)); }
+        B(0xA5); U16(columns.Sum(x => 3 + (x.BaseTable != null && x.BaseColumn != x.Name ? 1 + 2 * x.BaseColumn.Length : 0)));
+        for (int c = 0; c < columns.Count; c++)
+        {
+            var x = columns[c];
+            bool renamed = x.BaseTable != null && x.BaseColumn != x.Name;
+            B(c + 1); B(tables.IndexOf(x.BaseTable) + 1);
+            B(x.BaseTable == null ? 0x04 : (x.IsKey ? 0x08 : 0) | (renamed ? 0x20 : 0)); // expression; key, other name
+            if (renamed) BVarChar(x.BaseColumn);
         }
     }
 

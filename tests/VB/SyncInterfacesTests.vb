@@ -197,4 +197,24 @@ Public Class SyncInterfacesTests
         sites.Close()
     End Sub
 
+    ' [X] 10: 远程设置's 保存 stores a site's name edited in its grid (SqlCommandBuilder's key-info batch, ending in
+    ' " SET NO_BROWSETABLE OFF" with no ';', is taken as SQL Server takes it).
+    <Fact>
+    Public Sub The_sites_list_stores_a_site_edited_in_its_grid()
+        MsSQL.SQL_quiry1("INSERT INTO RemoteStrs (Name, SQL, DDNS) VALUES (N'shop2', N'127.0.0.1', 0), (N'shop3', N'127.0.0.3', 0)")
+        Dim f = Global.My.MyProject.Forms.FormRemoteSentDiaoBo
+        f.Show()
+        f.设置ToolStripMenuItem.PerformClick()
+        Dim sites = Application.OpenForms.OfType(Of FormRemoteConfig)().Last()
+        Dim g = sites.DataGridView1
+        g.CurrentCell = g("Name", 0)
+        g.BeginEdit(True)
+        g.EditingControl.Text = "tienda2"
+        g.EditingControl.Focus()
+        g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+        sites.ButtonSave.PerformClick()
+        Assert.Equal("tienda2", MsSQL.SQL_quiry1("SELECT Name FROM RemoteStrs WHERE SQL = N'127.0.0.1'", True))
+        sites.Close()
+    End Sub
+
 End Class
