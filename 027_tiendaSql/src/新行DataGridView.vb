@@ -41,6 +41,7 @@ Namespace tienda_Sql
         ''' the new row.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If Not 值可取() Then Return False
             If Mono绑定 AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
                columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
                 新行编辑.SetValue(Me, False)
@@ -118,6 +119,19 @@ Namespace tienda_Sql
             数据.Refresh()
             不取新行 = True
             Return True
+        End Function
+
+        ''' <summary>Whether the value typed into the cell in edit is one its column takes. One it refuses (letters in a
+        ''' number) raises the grid's DataError, and the cell stays in edit with it, as on Windows (Mono's EndEdit, its
+        ''' commit refused, ended the row's edit: a new row committed unfinished, NoNullAllowedException).</summary>
+        Private Function 值可取() As Boolean
+            If Not IsCurrentCellInEditMode Then Return True
+            Try
+                CurrentCell.ParseFormattedValue(CurrentCell.EditedFormattedValue, CurrentCell.InheritedStyle, Nothing, Nothing)
+                Return True
+            Catch ex As Exception
+                Return CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End Try
         End Function
 
         ''' <summary>Cancels the row taken and puts the grid's new row back.</summary>

@@ -120,4 +120,25 @@ Public Class GridTypingTests
                   f.Close()
               End Sub)
     End Sub
+
+    ' [X] 5 鞋类管理 尺寸: "abc" typed into a size (numeric, not null) + Tab is refused by the grid, as on Windows; the
+    ' program goes on and the sizes then typed in its place are stored by the save.
+    <Fact>
+    Public Sub Letters_typed_as_a_size_are_refused_and_the_sizes_then_typed_are_stored()
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Stock_鞋类管理_尺寸.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormRopaSize)().Last()
+                  Dim g = f.SizeDataGridView
+
+                  点击(g, g.Columns(0).Name, g.NewRowIndex)
+                  输入(g, "abc", Keys.Tab)
+                  Assert.Equal(0, g.CurrentCellAddress.X)
+                  输入(g, "36", Keys.Tab)
+                  输入(g, "46")
+                  f.ColorBindingNavigatorSaveItem.PerformClick()
+
+                  Assert.Equal("46", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT CAST(End_Size AS nvarchar(9)) FROM Size WHERE Start_Size = 36", True))
+                  f.Close()
+              End Sub)
+    End Sub
 End Class
