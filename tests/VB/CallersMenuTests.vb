@@ -364,4 +364,13 @@ Public Class CallersMenuTests
         Assert.Equal(Global.My.MySettings.Default.VersionDS, splash.Version.Text)
         关闭(splash)
     End Sub
+
+    ' [X] 11: the program ends when its main window closes: the framework's shutdown ends the Redis client's retries of
+    ' a server it cannot reach (a thread of its own, not a background one, which kept the process after Orders > Exit).
+    <Fact>
+    Public Sub The_application_frameworks_shutdown_ends_the_redis_clients_retries()
+        Dim app As New Global.My.MyApplication()
+        GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
+        Assert.Throws(Of ObjectDisposedException)(Function() RedisHelper.Get("pos_count"))
+    End Sub
 End Class

@@ -70,6 +70,15 @@ Partial Friend Class MyApplication
         Log.sale(0, String.Format("{0}[系统错误] :", PCNameAndUid()) & e.Exception.Message, 9999D)
     End Sub
 
+    Private Sub MyApplication_Shutdown(sender As Object, e As EventArgs) Handles Me.Shutdown
+        ' The Redis client retries a server it cannot reach on a thread of its own, not a background one:
+        ' the process would stay on after its last window closed.
+        Try
+            RedisHelper.Instance.Dispose()
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub MyApplication_NetworkAvailabilityChanged(sender As Object, e As Devices.NetworkAvailableEventArgs) Handles Me.NetworkAvailabilityChanged
         Try
             ' Testing the backing field avoids the default-instance property, which would create
