@@ -71,6 +71,8 @@ Partial Public Class FormMainMenu
         TSMenuItem_MM_Config.Enabled = AuthoritysOld.Config
         ToolStripButton_Config.Enabled = AuthoritysOld.Config
         TSMenuItem_MM_Orders_OrderList.Enabled = AuthoritysOld.OrderList
+        TSMenuItem_MM_Inquiry_日报表.Enabled = 当前用户.ReportDay
+        ToolStripButton_Report.Enabled = 当前用户.ReportDay
         TSMenuItem_MM_Inquiry_月报表.Enabled = AuthoritysOld.ReportMonth
         TSMenuItem_MM_Buy.Enabled = AuthoritysOld.Purchase_PricePurchase
         ToolStripButton_Buy.Enabled = AuthoritysOld.Purchase_PricePurchase
@@ -255,8 +257,9 @@ Partial Public Class FormMainMenu
     End Function
 
     ''' <summary>
-    ''' A form registered in the service container opens through App.ShowForm, another form as a
-    ''' new window; an address opens in the browser and an .exe starts from the program's folder.
+    ''' A form registered in the service container opens as it gives it, another as its default instance
+    ''' (the one the program uses elsewhere, e.g. the second screen the sale writes to) or a new window, a
+    ''' dialog as one; an address opens in the browser and an .exe starts from the program's folder.
     ''' </summary>
     Private Sub 打开功能(sender As Object, e As EventArgs)
         Dim target = 功能目标(CType(sender, ToolStripItem))
@@ -267,11 +270,8 @@ Partial Public Class FormMainMenu
                 Process.Start(IO.Path.Combine(AppPath, target))
             Else
                 Dim t = 窗体类型(target)
-                If App._services.Any(Function(d) d.ServiceType Is t) Then
-                    App.ShowForm(t)
-                Else
-                    CType(Activator.CreateInstance(t), Form).Show()
-                End If
+                Dim f = CType(If(App._services.Any(Function(d) d.ServiceType Is t), App.serviceProvider.GetRequiredService(t), If(My.Forms.GetType().GetProperty(t.Name)?.GetValue(My.Forms), Activator.CreateInstance(t))), Form)
+                If f.FormBorderStyle = FormBorderStyle.FixedDialog Then f.ShowDialog() Else f.Show()
             End If
         Catch ex As Exception
             MsgBox(target & vbCrLf & ex.Message)

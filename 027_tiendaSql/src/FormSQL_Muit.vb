@@ -40,8 +40,14 @@ Public Class FormSQL_Muit
         End If
         ' Built as the program's other connection strings are (server[\sqlexpress],port, the sa
         ' password of the settings; a DDNS name is looked up first).
+        Dim 连接 = Exp_sql_ConnectionString(DDNS, ip, banse, Val(Pot), True)
+        ' "ERROR": no address in the box (or a DDNS name that does not resolve), nothing to connect to.
+        If 连接 = "ERROR" Then
+            TextBoxMsg.Text = Now & " " & ip & "　连接错误"
+            Return
+        End If
         Try
-            cnn.ConnectionString = Exp_sql_ConnectionString(DDNS, ip, banse, Val(Pot), True)
+            cnn.ConnectionString = 连接
             cnn.Open()
             TextBoxMsg.Text = Now & " " & ip & "　成功连接"
             ButtonSave.Enabled = True

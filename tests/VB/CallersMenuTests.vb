@@ -151,6 +151,84 @@ Public Class CallersMenuTests
         Assert.True(lock.IsDisposed)
     End Sub
 
+    ' [Z] 4: 多点数据连接's 测试 with no address in 连接1 (a name typed beside it) says the connection failed, not the
+    ' format of a connection string "ERROR"; with the address it connects.
+    <Fact>
+    Public Sub The_multi_point_connection_test_tells_a_missing_address_and_connects_to_one()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.TSMenuItem_MM_Config_多点数据连接.PerformClick()
+        Dim f = 已打开(Of FormSQL_Muit)()
+        Dim b As New SqlClient.SqlConnectionStringBuilder(_cs)
+        Try
+            f.TextBoxRemoteCon1.Text = ""
+            f.ButtonTest.PerformClick()
+            Assert.EndsWith("连接错误", f.TextBoxMsg.Text)
+            f.TextBoxRemoteCon1.Text = b.DataSource.Replace(",", "," & b.InitialCatalog & ",")
+            f.ButtonTest.PerformClick()
+            Assert.EndsWith("成功连接", f.TextBoxMsg.Text)
+        Finally
+            f.TextBoxRemoteCon1.Text = ""
+            关闭(f)
+            menu.Close()
+        End Try
+    End Sub
+
+    ' [Z] 5: 锁定系统 and 供应商 open from the main menu as the dialogs they are: the lock holds the menu until a user of
+    ' Config unlocks it, the supplier's OK stores it and closes it.
+    <Fact>
+    Public Sub The_lock_and_the_supplier_open_as_dialogs_from_the_main_menu()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        Dim popped = 模态(Sub()
+                            menu.TSMenuItem_MM_Help_锁定系统.PerformClick()
+                            menu.TSMenuItem_MM_Buy_供应商.PerformClick()
+                        End Sub,
+                        Function(f)
+                            Dim lock = TryCast(f, FormLoginLock)
+                            If lock IsNot Nothing Then lock.TextBoxUser.Text = "admin" : lock.OK_Button.PerformClick()
+                            Dim supplier = TryCast(f, FormSupplierDetails)
+                            If supplier IsNot Nothing Then supplier.Controls.Find("CompanyName", True)(0).Text = "Proveedor Dialogo" : supplier.OK_Button.PerformClick()
+                            Return True
+                        End Function)
+        Assert.Equal({"FormLoginLock", "FormSupplierDetails"}, popped.Select(Function(x) x.Split(":"c)(0)))
+        Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Suppliers WHERE CompanyName = N'Proveedor Dialogo'", True))
+        menu.Close()
+    End Sub
+
+    ' [Z] 6: a user logged in without the ReportDay right finds 日报表 (menu and toolbar) closed to him; admin has it.
+    <Fact>
+    Public Sub The_daily_report_follows_the_users_ReportDay_right()
+        Dim 日报表 = Function(user As String, pw As String)
+                       Dim login = Global.My.MyProject.Forms.FormLogin
+                       login.Show()
+                       login.ComboBoxUser.Text = user
+                       login.TextBoxPW.Text = pw
+                       login.ButtonOK.PerformClick()
+                       Dim menu = Global.My.MyProject.Forms.FormMainMenu
+                       Return {menu.TSMenuItem_MM_Inquiry_日报表.Enabled, menu.ToolStripButton_Report.Enabled}
+                   End Function
+        Try
+            Assert.Equal({False, False}, 日报表("caja", "1234"))
+            Assert.Equal({True, True}, 日报表("admin", ""))
+        Finally
+            Global.My.MyProject.Forms.FormMainMenu.Close()
+        End Try
+    End Sub
+
+    ' [Y] 9: 广告副屏 from the main menu shows the customer display the sale writes to: a sale line appears on it.
+    <Fact>
+    Public Sub The_customer_display_from_the_menu_shows_the_sales_lines()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.广告副屏ToolStripMenuItem.PerformClick()
+        Dim display = 已打开(Of FormDSP2monitor)()
+        ModuleMain.客户显示屏(DORVOLIO.Enums.客显信息.销售商品信息, "Agua 1L", "1.00", "1")
+        Assert.StartsWith("Agua 1L", display.LabelMsg.Text)
+        关闭(display)
+        menu.Close()
+    End Sub
+
     <Fact>
     Public Sub The_sale_screens_password_button_opens_the_password_change()
         Using sale As New FormOrders_Style2
