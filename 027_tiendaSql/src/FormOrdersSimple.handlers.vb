@@ -57,6 +57,12 @@ Partial Class FormOrdersSimple
         End Select
     End Sub
 
+    Private Sub FormOrdersSimple_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's validation of the children refuses the close while a box bound to an amount of the
+        ' order that is NULL shows no text (as FormOrders).
+        e.Cancel = False
+    End Sub
+
     Private Sub ProductsDataGridView_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles ProductsDataGridView.CellContentClick
 
     End Sub

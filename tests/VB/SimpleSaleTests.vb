@@ -73,4 +73,15 @@ Public Class SimpleSaleTests
             answer.Dispose()
         End Try
     End Sub
+
+    ' [X] The ticket screen closes (the window's close), its new ticket's amount boxes still empty.
+    <Fact>
+    Public Sub A_new_ticket_screen_closes()
+        在主菜单(_server.ConnectionString("jalvitia"), Sub(menu)
+                                                       menu.ToolStripButton_SimpleSale.PerformClick()
+                                                       Application.DoEvents()
+                                                       Global.My.MyProject.Forms.FormOrdersSimple.Close()
+                                                       Assert.Empty(Application.OpenForms.OfType(Of FormOrdersSimple)())
+                                                   End Sub)
+    End Sub
 End Class
