@@ -47,11 +47,77 @@ Partial Class FormOrdersSimple
         打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
     End Sub
 
-    ''' <summary>The keys its buttons name: F2 products, F12 checkout.</summary>
+    ''' <summary>
+    ''' 调单: the ticket is saved and the one whose number is typed opens; none typed (or none such)
+    ''' opens the order list.
+    ''' </summary>
+    Private Sub LoadToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LoadToolStripMenuItem.Click
+        保存单据()
+        Dim id As Integer
+        If Integer.TryParse(InputBox(If(My.Settings.Language = "es-ES", "entre codico de venta", "请输入流水号"), "POS"), id) AndAlso id > 0 AndAlso Not ClassOrders.IsLockOrder(id) AndAlso OrdersTableAdapter.FillByOrderID(New jalvitiaDataSet.OrdersDataTable, id) > 0 Then
+            打开单据(id)
+        Else
+            FormOrdersList.Show()
+        End If
+    End Sub
+
+    ''' <summary>销单: an open ticket is cancelled (saved as 被注销) and a new one starts.</summary>
+    Private Sub ClearToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearToolStripMenuItem.Click
+        If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
+        JalvitiaDataSet.Orders(0).Status = StatusComboBox.Items(3)
+        保存单据()
+        打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
+    End Sub
+
+    ''' <summary>复位ESC: the ticket as it was last saved, the lines typed since dropped.</summary>
+    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1.Click
+        打开单据(Convert.ToInt32(OrderIDTextBox.Text))
+    End Sub
+
+    ''' <summary>客户F1: another customer for the open ticket, chosen in the customer list.</summary>
+    Private Sub ToolStripButtonClient_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButtonClient.Click
+        If Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        If FormCustomer.ShowDialog = DialogResult.Yes AndAlso Convert.ToDecimal(FormCustomer.id_from_Customer_list) <> 0 Then
+            JalvitiaDataSet.Orders(0).CustomerID = FormCustomer.id_from_Customer_list
+            CustomerIDLabel1.Text = FormCustomer.id_from_Customer_list
+        End If
+        FormCustomer.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' 编辑F10: a checked-out ticket opens for edit through the sale's own edit (FormOrders, which
+    ''' takes its stock and the customer's total back and stores it open) and shows here again.
+    ''' </summary>
+    Private Sub ToolStripButtonEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButtonEdit.Click
+        If Not Order_DetailsDataGridView.ReadOnly Then Exit Sub
+        Dim id As Integer = Convert.ToInt32(OrderIDTextBox.Text)
+        OrdersOldFinOrders.打开单据(id)
+        FormOrders.ToolStripButtonEdit.PerformClick()
+        FormOrders.Close()
+        打开单据(id)
+    End Sub
+
+    ''' <summary>钱箱F11: opens the cash drawer; any error is ignored.</summary>
+    Private Sub ToolStripButtonCash_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButtonCash.Click
+        Try
+            FormTicketHead.Open_CashDrawer()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>The keys its buttons name: F1 customer, F2 products, F10 edit, F11 cash drawer, F12 checkout, Esc reset.</summary>
     Private Sub FormOrdersSimple_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
+            Case Keys.F1
+                ToolStripButtonClient.PerformClick()
             Case Keys.F2
                 ToolStripButtonMenu.PerformClick()
+            Case Keys.F10
+                ToolStripButtonEdit.PerformClick()
+            Case Keys.F11
+                ToolStripButtonCash.PerformClick()
+            Case Keys.Escape
+                ToolStripButton1.PerformClick()
             Case Keys.F12
                 If ToolStripButtonPrint.Enabled Then ToolStripButtonPrint.PerformClick()
         End Select

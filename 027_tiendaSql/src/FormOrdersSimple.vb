@@ -65,9 +65,10 @@ Partial Class FormOrdersSimple
     End Sub
 
     ''' <summary>
-    ''' Shows the ticket OrderID, its header and lines, and starts it (Timer1). As in FormOrders, the
-    ''' grid shows the details' table itself: Mono's BindingSource does not follow the relation its
-    ''' designer names, and its grid shows no rows filled once bound.
+    ''' Shows the ticket OrderID, its header and lines, and starts it (Timer1) while it is open
+    ''' (服务中); a ticket checked out or cancelled stays as stored. As in FormOrders, the grid shows
+    ''' the details' table itself: Mono's BindingSource does not follow the relation its designer
+    ''' names, and its grid shows no rows filled once bound.
     ''' </summary>
     Private Sub 打开单据(ByVal OrderID As Integer)
         Order_DetailsDataGridView.DataSource = Nothing
@@ -76,7 +77,7 @@ Partial Class FormOrdersSimple
         JalvitiaDataSet.Order_Details.OrderIDColumn.DefaultValue = OrderID
         Order_DetailsBindingSource.DataSource = JalvitiaDataSet.Order_Details
         Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
-        Timer1.Enabled = True
+        Timer1.Enabled = JalvitiaDataSet.Orders.Select("Status = '服务中'").Any()
     End Sub
 
     ''' <summary>The ticket and its lines written (保存数据; 挂单 and 结账F12 save first).</summary>
@@ -90,6 +91,8 @@ Partial Class FormOrdersSimple
         Dim 行 = TryCast(Order_DetailsBindingSource.Current, DataRowView)
         If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(0, 0) Else Order_DetailsBindingSource.EndEdit()
         tax_Ptotal()
+        ' The total is shown in a label, whose binding does not write back.
+        JalvitiaDataSet.Orders(0).SubTotal = CDec(SubtotalLabel1.Text)
         Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
         Me.Order_DetailsTableAdapter.Update(Me.JalvitiaDataSet.Order_Details)
     End Sub

@@ -49,7 +49,7 @@ Public Module OrdersOldFinOrders
     ''' payment of the order's total for its checkout, which the caller completes; 保存 names a save made before the
     ''' total is read (none when empty).
     ''' </summary>
-    Private Function 打开单据(OrderID As Integer, Optional 保存 As String = "") As DORVOLIO.Model.Pay.Pay_Information
+    Friend Function 打开单据(OrderID As Integer, Optional 保存 As String = "") As DORVOLIO.Model.Pay.Pay_Information
         FormOrders.Close()
         Load_Order_ID = OrderID
         FormOrders.Show()

@@ -32,12 +32,7 @@ Public Class SimpleSaleTests
                               Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
                               Dim g = sale.Order_DetailsDataGridView
                               Dim oid = CInt(sale.OrderIDTextBox.Text)
-                              Dim 输入 = Sub(code As String)
-                                            g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
-                                            g.BeginEdit(True)
-                                            g.EditingControl.Text = code
-                                            sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
-                                        End Sub
+                              Dim 输入 = Sub(code As String) 输入代码(sale, code)
                               输入("8400000000211")
                               输入("S2")
                               Assert.Equal({"Agua", "Leche"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
@@ -66,6 +61,66 @@ Public Class SimpleSaleTests
                               Assert.Equal("已结账", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
                               Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
                               Global.My.MyProject.Forms.FormOrders.Close()
+                              sale.Close()
+                          End Using
+                      End Sub)
+        Finally
+            answer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>A code typed into the ticket's new row + Enter, as the keyboard gives it to the screen.</summary>
+    Private Shared Sub 输入代码(sale As FormOrdersSimple, code As String)
+        Dim g = sale.Order_DetailsDataGridView
+        g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+        g.BeginEdit(True)
+        g.EditingControl.Text = code
+        sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+    End Sub
+
+    ' [Y] A ticket held (挂单) is stored open with its total; 调单 with its number typed opens it again with its
+    ' lines, 复位ESC drops a line typed since, and 销单 stores it cancelled and starts a new ticket.
+    <Fact>
+    Public Sub A_held_ticket_keeps_its_total_and_is_recalled_reset_and_cancelled()
+        Dim cs = _server.ConnectionString("jalvitia")
+        Dim 流水号 As String = ""
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                        f.Controls.OfType(Of TextBox)().First().Text = 流水号
+                                        f.AcceptButton.PerformClick()
+                                    Next
+                                End Sub
+        Try
+            在主菜单(cs, Sub(menu)
+                          Using cnn As New SqlConnection(cs)
+                              cnn.Open()
+                              Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'H1', N'8400000000311', N'Pan', 0.8, 0.04, 10), (N'H2', N'8400000000312', N'Queso', 4, 0.1, 10)", cnn).ExecuteNonQuery()
+                              menu.ToolStripButton_SimpleSale.PerformClick()
+                              Dim sale = Global.My.MyProject.Forms.FormOrdersSimple
+                              Dim g = sale.Order_DetailsDataGridView
+                              Dim 单据 = Function(oid As Integer) New SqlCommand("SELECT Status + N'|' + CAST(SubTotal AS nvarchar) FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar()
+                              Dim held = CInt(sale.OrderIDTextBox.Text)
+                              输入代码(sale, "H1")
+                              输入代码(sale, "H2")
+                              sale.SaveToolStripMenuItem.PerformClick()
+                              Assert.Equal("服务中|4.8", 单据(held))
+                              Assert.NotEqual(held, CInt(sale.OrderIDTextBox.Text))
+
+                              流水号 = held.ToString()
+                              answer.Start()
+                              sale.LoadToolStripMenuItem.PerformClick()
+                              answer.Stop()
+                              Assert.Equal(held, CInt(sale.OrderIDTextBox.Text))
+                              Assert.Equal({"Pan", "Queso"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                              输入代码(sale, "H1")
+                              Assert.Equal(3, g.NewRowIndex)
+                              sale.ToolStripButton1.PerformClick()
+                              Assert.Equal(2, g.NewRowIndex)
+
+                              sale.ClearToolStripMenuItem.PerformClick()
+                              Assert.Equal("被注销|4.8", 单据(held))
+                              Assert.NotEqual(held, CInt(sale.OrderIDTextBox.Text))
                               sale.Close()
                           End Using
                       End Sub)
