@@ -7,9 +7,9 @@ Namespace tienda_Sql
 ''' </summary>
 Friend Class ClassOrders
     ''' <summary>
-    ''' A new sale of the customer with the first PidCount lines of PidI/PidC at each product's
-    ''' price. With 打开 the sale becomes the one FormOrders loads next (Load_Order_ID); with 提示
-    ''' its number is shown. Returns the new OrderID (0 when there is nothing to send).
+    ''' A new sale of the customer with the first PidCount lines of PidI/PidC (a product's barcode, or
+    ''' its code) at each product's price. With 打开 the sale becomes the one FormOrders loads next
+    ''' (Load_Order_ID); with 提示 its number is shown. Returns the new OrderID (0 when there is nothing to send).
     ''' </summary>
     Friend Shared Function NewExport2Orders(备注 As String, 状态 As String, 打开 As Boolean, 客户 As Object, 提示 As Boolean, 附加 As Object) As Integer
         If PidCount = 0 Then Return 0
@@ -27,7 +27,7 @@ Friend Class ClassOrders
                 End Using
                 For i = 0 To PidCount - 1
                     If PidI(i) Is Nothing Then Continue For
-                    Using cmd As New SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, QuantityPerUnit, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, Tax, PricePurchase, UnitPrice, QuantityPerUnit, @Quantity FROM Products WHERE BarCode = @BarCode", con, tr)
+                    Using cmd As New SqlCommand("INSERT INTO [Order Details] (OrderID, ProductID, BarCode, UserCode, ProductName, Tax, UnitPricePuchase, UnitPrice, QuantityPerUnit, Quantity) SELECT TOP 1 @OrderID, ProductID, BarCode, UserCode, ProductName, Tax, PricePurchase, UnitPrice, QuantityPerUnit, @Quantity FROM Products WHERE BarCode = @BarCode OR UserCode = @BarCode ORDER BY CASE WHEN BarCode = @BarCode THEN 0 ELSE 1 END", con, tr)
                         cmd.Parameters.AddWithValue("@OrderID", orderID)
                         cmd.Parameters.AddWithValue("@Quantity", CDec(PidC(i)))
                         cmd.Parameters.AddWithValue("@BarCode", PidI(i))

@@ -104,7 +104,7 @@ Partial Class FormOrderPic2013
         Dim cant = If(Val(TextBoxCantidad.Text) = 0, 1, Val(TextBoxCantidad.Text))
         Dim fila = ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) x.Cells(ProductID.Index).Value.Equals(r("ProductID")))
         If fila Is Nothing Then
-            ProductsRemoteDataGridView.Rows.Add(r("ProductID"), r("BarCode"), cant, Nothing, If(IsDBNull(r("UnitPrice")), 0D, r("UnitPrice")), 图片(r))
+            ProductsRemoteDataGridView.Rows.Add(r("ProductID"), If(r("BarCode").ToString = "", r("UserCode"), r("BarCode")), cant, Nothing, If(IsDBNull(r("UnitPrice")), 0D, r("UnitPrice")), 图片(r))
         Else
             fila.Cells(Cantidad.Index).Value = Val(fila.Cells(Cantidad.Index).Value) + cant
         End If
@@ -113,8 +113,8 @@ Partial Class FormOrderPic2013
 
     ''' <summary>
     ''' The order grid stored as a new sale (Orders and Order Details, 服务中 as a new ticket is
-    ''' kept), the way the direct entry sends its lines (PidI barcodes, PidC quantities); its number
-    ''' is shown and the grid emptied.
+    ''' kept), the way the direct entry sends its lines (PidI barcodes, or codes where a product has
+    ''' none; PidC quantities); its number is shown and the grid emptied.
     ''' </summary>
     Private Sub ButtonADDPerdido_Click(sender As Object, e As EventArgs) Handles ButtonADDPerdido.Click
         If ProductsRemoteDataGridView.RowCount = 0 Then Exit Sub
@@ -126,7 +126,9 @@ Partial Class FormOrderPic2013
             PidC(PidCount) = Val(fila.Cells(Cantidad.Index).Value)
             PidCount += 1
         Next
-        ClassOrders.NewExport2Orders("图片下单", "服务中", False, Nothing, True, Nothing)
+        ' The sale screen stores the order's total and its lines' amounts, as it does a returned ticket's.
+        OrdersOldFinOrders.打开单据(ClassOrders.NewExport2Orders("图片下单", "服务中", False, Nothing, True, Nothing), "图片下单,保存单据")
+        FormOrders.Close()
         ButtonReset_Click(sender, e)
     End Sub
 

@@ -60,4 +60,36 @@ Public Class PictureOrderTests
         f.Close()
     End Sub
 
+    ' [Y] A product with no barcode, found by its code, is stored on the order beside one found by its barcode, and
+    ' the order is stored with its total.
+    <Fact>
+    Public Sub A_product_without_barcode_is_stored_on_the_order_with_its_total()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice, PricePurchase) VALUES (N'P006', N'Pan', 0.8, 0.3)")
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.BeginInvoke(New MethodInvoker(AddressOf x.Close)))
+        Try
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            menu.Show()
+            menu.TSMenuItem_MM_Orders_PicOrder.PerformClick()
+            Application.DoEvents()
+            Dim f = Application.OpenForms.OfType(Of FormOrderPic2013)().Single()
+            For Each code In {"P006", "8410003"}
+                f.TextBoxFind.Text = code
+                f.ButtonFind.PerformClick()
+                f.TextBoxCantidad.Text = "2"
+                f.ButtonADD.PerformClick()
+            Next
+            Assert.Equal("2 / 9.60", f.LabelTOTAL.Text)
+            t.Start()
+            f.ButtonADDPerdido.PerformClick()
+            t.Stop()
+            Assert.Equal("P003|P006", MsSQL.SQL_quiry1("SELECT MIN(UserCode) + N'|' + MAX(UserCode) FROM [Order Details] WHERE OrderID = (SELECT MAX(OrderID) FROM Orders)", True))
+            Assert.Equal(9.6D, CDec(MsSQL.SQL_quiry1("SELECT SubTotal FROM Orders WHERE OrderID = (SELECT MAX(OrderID) FROM Orders)", True)))
+            f.Close()
+        Finally
+            t.Dispose()
+            MsSQL.SQL_quiry1("DELETE FROM Products WHERE UserCode = N'P006'")
+        End Try
+    End Sub
+
 End Class
