@@ -70,13 +70,14 @@ Partial Class FormProductPhotoImp
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         Dim str As String = ""
         Dim ex As String
+        同步目录()
 
         ' Only files directly in picpath are listed, not subfolders, with the .jpg, .jpeg and .png
         ' extensions.
         For Each file As String In My.Computer.FileSystem.GetFiles(
                 picpath, FileIO.SearchOption.SearchTopLevelOnly, "*.jpg", "*.jpeg", "*.png")
             Try
-                ex = file.Replace(".jpg", "").Replace(picpath, "")
+                ex = Path.GetFileName(file).Replace(".jpg", "")
 
                 ' One tab-separated line per file: the name three times, then 0 and 0. The result
                 ' is pasted into the purchase form below.
@@ -88,7 +89,8 @@ Partial Class FormProductPhotoImp
             End Try
 
         Next
-        ' With no matching files, str stays empty, and Clipboard.SetText throws on empty text.
+        ' With no matching files there is nothing to copy (Clipboard.SetText throws on empty text).
+        If str = "" Then Exit Sub
         My.Computer.Clipboard.SetText(str)
         MsgBox("数据已经复制,按确定打开期初商品录入窗口")
         Dim AddBatchFrmNew As New FormPurchaseDirect()

@@ -28,11 +28,12 @@ Partial Public Class FormProductPhotoImp
     End Sub
 
     ''' <summary>
-    ''' The folders of the sync where the form has none yet: the pictures (ProductsPicPath), the
-    ''' sync folder (AppTempPath\ftp, as FormSyncApp takes it) and the run's stopwatch.
+    ''' The folders of the sync where the form has none yet: the pictures (ProductsPicPath, else
+    ''' the program's Bakup\Photo, as FormSyncApp takes them), the sync folder (AppTempPath\ftp) and
+    ''' the run's stopwatch.
     ''' </summary>
     Private Sub 同步目录()
-        If String.IsNullOrEmpty(picpath) AndAlso My.Settings.ProductsPicPath.Length > 0 Then picpath = My.Settings.ProductsPicPath & "\"
+        If String.IsNullOrEmpty(picpath) Then picpath = If(My.Settings.ProductsPicPath.Length > 0, My.Settings.ProductsPicPath, AppPath & "\Bakup\Photo") & "\"
         If String.IsNullOrEmpty(ftpPath) Then ftpPath = AppTempPath & "\ftp"
         If watch Is Nothing Then watch = New Stopwatch
     End Sub

@@ -8,8 +8,11 @@ Imports tienda_Sql
 Public Class PhotoImpTests
     Implements IClassFixture(Of SqlServerStandIn)
 
+    Private ReadOnly _cs As String
+
     Public Sub New(server As SqlServerStandIn)
-        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("photo027"))
+        _cs = server.ConnectionString("photo027")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
         MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
         Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
@@ -70,6 +73,48 @@ Public Class PhotoImpTests
                 Assert.Equal(New Size(6, 3), f.PictureBoxAD.Image.Size)
             End Using
         Finally
+            ModuleMain.AppPath = antes
+        End Try
+    End Sub
+
+    ' [X] 7: the picture import with no folder chosen yet takes the program's picture folder, and each
+    ' picture's line starts with its file name.
+    <Fact>
+    Public Sub The_picture_import_with_no_folder_chosen_copies_the_lines_of_the_programs_pictures()
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(carpeta, "Bakup", "Photo"))
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(Path.Combine(carpeta, "Bakup", "Photo", "8410003000035.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Global.My.MySettings.Default.ProductsPicPath = ""
+        Dim antes = ModuleMain.AppPath
+        ModuleMain.AppPath = carpeta
+        Dim 框 As New List(Of String)
+        Dim 异常 As New List(Of Exception)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                       框.Add(box.Text & " " & Convert.ToString(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(box)))
+                                       box.Close()
+                                   Next
+                               End Sub
+        Dim 听 As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventHandler = Sub(o, e) 异常.Add(e.Exception)
+        AddHandler Global.My.MyProject.Application.UnhandledException, 听
+        Try
+            在主菜单(_cs, Sub(menu)
+                          menu.图片导入导出ToolStripMenuItem.PerformClick()
+                          Dim f = Application.OpenForms.OfType(Of FormProductPhotoImp)().Last()
+                          timer.Start()
+                          f.ToolStripButton6.PerformClick()
+                          timer.Stop()
+                          Assert.StartsWith("8410003000035" & vbTab & "8410003000035" & vbTab & "8410003000035" & vbTab & "0" & vbTab & "0", My.Computer.Clipboard.GetText())
+                          Assert.Empty(异常)
+                          Assert.Contains(框, Function(t) t.Contains("数据已经复制"))
+                          f.Close()
+                      End Sub)
+        Finally
+            timer.Dispose()
+            RemoveHandler Global.My.MyProject.Application.UnhandledException, 听
             ModuleMain.AppPath = antes
         End Try
     End Sub
