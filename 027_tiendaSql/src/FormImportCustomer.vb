@@ -4,8 +4,8 @@ Namespace tienda_Sql
 ''' <summary>
 ''' Imports customers from a copied table (FormU8main, FormPurchaseDirect20): Button3 pastes the
 ''' clipboard (tab-separated; a first row of column names picks the columns, else they are taken
-''' in the order of 列), Button1 marks the rows whose name already exists, ButtonAdd adds the
-''' others to the table.
+''' in the order of 列: FormU8main's customer columns, the customer's code last), Button1 marks the
+''' rows whose name already exists, ButtonAdd adds the others to the table.
 ''' </summary>
 Public Class FormImportCustomer
     Inherits FormQueryGrid
@@ -15,7 +15,7 @@ Public Class FormImportCustomer
     Friend WithEvents ButtonAdd As New Button With {.Text = "导入", .AutoSize = True}
     Friend WithEvents LabelMsg As New Label With {.AutoSize = True}
     Protected 表 As String = "Customers"
-    Protected 列 As String() = {"CompanyName", "ContactName", "TaxNumber", "Phone", "Address", "City", "PostalCode"}
+    Protected 列 As String() = {"CompanyName", "ContactName", "TaxNumber", "Address", "City", "Region", "PostalCode", "Phone", "Fax", "Discount", "VIPID"}
     Private Const 已有 As String = "已有"
 
     Public Sub New()

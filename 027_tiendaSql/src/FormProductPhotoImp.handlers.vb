@@ -93,7 +93,7 @@ Partial Class FormProductPhotoImp
         If str = "" Then Exit Sub
         My.Computer.Clipboard.SetText(str)
         MsgBox("数据已经复制,按确定打开期初商品录入窗口")
-        Dim AddBatchFrmNew As New FormPurchaseDirect()
+        Dim AddBatchFrmNew As FormPurchaseDirect20 = App.serviceProvider.GetService(GetType(FormPurchaseDirect20))
         AddBatchFrmNew.Show()
         AddBatchFrmNew.Activate()
         ' Clicking the paste button lets the new form take in the clipboard text prepared above.

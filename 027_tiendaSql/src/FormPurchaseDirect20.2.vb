@@ -26,7 +26,7 @@ Partial Public Class FormPurchaseDirect20
 
     Private WithEvents ProductName As DataGridViewTextBoxColumn
 
-    Dim CID As Integer = 1
+    Friend CID As Integer = 1
     Dim Save_to_local_Format As String = ""
 
     Dim conImp As New System.Data.SqlClient.SqlConnection

@@ -598,7 +598,7 @@ Partial Public Class FormSyncApp
         For Each file As String In My.Computer.FileSystem.GetFiles(
                 picpath, FileIO.SearchOption.SearchTopLevelOnly, "*.jpg", "*.jpeg", "*.png")
             Try
-                ex = file.Replace(".jpg", "").Replace(picpath, "")
+                ex = Path.GetFileName(file).Replace(".jpg", "")
 
                 ' One tab-separated line per file: the name three times, then 0 and 0. The result
                 ' is pasted into the purchase form below.
@@ -613,7 +613,7 @@ Partial Public Class FormSyncApp
         ' With no matching files, str stays empty, and Clipboard.SetText throws on empty text.
         My.Computer.Clipboard.SetText(str)
         MsgBox("数据已经复制,按确定打开期初商品录入窗口")
-        Dim AddBatchFrmNew As New FormPurchaseDirect()
+        Dim AddBatchFrmNew As FormPurchaseDirect20 = App.serviceProvider.GetService(GetType(FormPurchaseDirect20))
         AddBatchFrmNew.Show()
         AddBatchFrmNew.Activate()
         ' Clicking the paste button lets the new form take in the clipboard text prepared above.

@@ -125,7 +125,7 @@ ORDER BY DispatchLists.cInvCode"
             Dim ccusCode = Me.DataGridView客户资料.Rows(0).Cells("客户编号").Value.ToString()
             Dim s = SQL_quiry1(String.Format("SELECT [CustomerID]  FROM [Customers] where [VIPID]='{0}'", ccusCode.Replace("'", "''")), False, False)
 
-            Dim f = New FormPurchaseDirect
+            Dim f As FormPurchaseDirect20 = App.serviceProvider.GetService(GetType(FormPurchaseDirect20))
             f.Show()
             f.Activate()
             f.清空()

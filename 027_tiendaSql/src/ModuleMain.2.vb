@@ -57,12 +57,14 @@ Partial Module ModuleMain
     ''' The connection string of another shop's SQL Server: Data Source=address[\sqlexpress],port;
     ''' Initial Catalog=database (jalvitia when empty), with the sa login of My.Settings.sqlpw. With
     ''' ddns the address is a name that is looked up first; "ERROR" when there is no address or the
-    ''' name does not resolve.
+    ''' name does not resolve. An address that is already a connection string (as FormRemoteConStrAgente
+    ''' gives it, e.g. FormU8main's u8Server) is that string.
     ''' </summary>
     Friend Function Exp_sql_ConnectionString(ByVal ddns As Boolean, ByVal address As String, ByVal database As String, ByVal port As Decimal, Optional ByVal sqlexpress As Boolean = False) As String
         Try
             address = address.Trim()
             If address.Length = 0 Then Return "ERROR"
+            If address.Contains("=") Then Return address
             If ddns Then address = Net.Dns.GetHostAddresses(address)(0).ToString()
             Dim csb As New SqlConnectionStringBuilder With {
                 .DataSource = address & If(sqlexpress, "\sqlexpress", "") & "," & If(port > 0, port, 1433),

@@ -118,4 +118,40 @@ Public Class PhotoImpTests
             ModuleMain.AppPath = antes
         End Try
     End Sub
+
+    ' [W] 1: the picture import of a chosen folder's two pictures, named by barcode, makes two products through the
+    ' direct entry it opens (FormPurchaseDirect20, as the program makes it): its paste, then its add.
+    <Fact>
+    Public Sub The_picture_import_makes_a_product_of_each_picture_through_the_direct_entry()
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        For Each code In {"8410003000035", "8410004000042"}
+            Using bmp As New Bitmap(4, 4)
+                bmp.Save(Path.Combine(carpeta, code & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        Global.My.MySettings.Default.ProductsPicPath = carpeta
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(box) box.Close())
+        Try
+            在主菜单(_cs, Sub(menu)
+                          menu.图片导入导出ToolStripMenuItem.PerformClick()
+                          Dim f = Application.OpenForms.OfType(Of FormProductPhotoImp)().Last()
+                          timer.Start()
+                          f.ToolStripButton6.PerformClick()
+                          Dim entry = Application.OpenForms.OfType(Of FormPurchaseDirect20)().Last()
+                          Dim sw = Stopwatch.StartNew()
+                          Do While sw.ElapsedMilliseconds < 20000 AndAlso Not "8410004000042".Equals(entry.dgv录入.Rows(1).Cells(0).Value)
+                              Application.DoEvents()
+                          Loop
+                          entry.Button执行添加.PerformButtonClick()
+                          timer.Stop()
+                          entry.Close()
+                          f.Close()
+                      End Sub)
+        Finally
+            timer.Dispose()
+        End Try
+        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode IN (N'8410003000035', N'8410004000042') AND BarCode = UserCode", True))
+    End Sub
 End Class

@@ -197,4 +197,72 @@ Public Class SyncInterfacesTests
         sites.Close()
     End Sub
 
+    ' [W] 1: U8接口 (FormU8main, as the menu makes it) on a U8-shaped source: a second catalog reached through the
+    ' string its 链接助手 (FormRemoteConStrAgente) builds. The customer and its delivery notes fill, 合并 merges the
+    ' ticked notes, 导入 stores the customer and pastes the merged lines into FormPurchaseDirect20, whose add stores
+    ' the customer's sale.
+    <Fact>
+    Public Sub U8_imports_the_customer_and_its_merged_delivery_notes_as_a_sale()
+        Using u8 As New SqlClient.SqlConnection(_server.ConnectionString("u8027t"))
+            u8.Open()
+            Call New SqlClient.SqlCommand(
+                "CREATE TABLE Customer (cCusCode nvarchar(20), cCusName nvarchar(98), cCusRegCode nvarchar(50), cCusAddress nvarchar(255), cCusDefine9 nvarchar(60), cCusDefine10 nvarchar(60), cCusPostCode nvarchar(30), cCusPhone nvarchar(100));" &
+                "CREATE TABLE DispatchList (DLID int, cDLCode nvarchar(30), cSOCode nvarchar(30), dDate datetime, cMemo nvarchar(255), cCusCode nvarchar(20), cCusName nvarchar(98), cDefine14 nvarchar(120));" &
+                "CREATE TABLE DispatchLists (DLID int, cInvCode nvarchar(60), cInvName nvarchar(255), iTaxUnitPrice money, iQuantity float, iSum money);" &
+                "INSERT INTO Customer VALUES (N'C01', N'Bar Sol', N'B123', N'Calle 1', N'Sevilla', N'Andalucia', N'41001', N'954000');" &
+                "INSERT INTO DispatchList VALUES (1, N'DL1', N'SO1', '2026-12-01', N'', N'C01', N'Bar Sol', N'954000');" &
+                "INSERT INTO DispatchList VALUES (2, N'DL2', N'SO2', '2026-12-02', N'', N'C01', N'Bar Sol', N'954000');" &
+                "INSERT INTO DispatchList VALUES (3, N'DL3', N'SO3', '2026-12-03', N'', N'C01', N'Bar Sol', N'954000');" &
+                "INSERT INTO DispatchLists VALUES (1, N'U1', N'Agua', 1, 2, 2); INSERT INTO DispatchLists VALUES (2, N'U1', N'Agua', 1, 3, 3);" &
+                "INSERT INTO DispatchLists VALUES (2, N'U2', N'Vino', 5, 1, 5); INSERT INTO DispatchLists VALUES (3, N'U2', N'Vino', 5, 9, 45)", u8).ExecuteNonQuery()
+        End Using
+        ' The shop's own first customer (ID 1, the counter sale's) is there before.
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True) = "0" Then MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Contado')")
+        Dim f = CType(Activator.CreateInstance(GetType(FormU8main)), FormU8main)
+        f.Show()
+        ' 链接助手: the dialog takes the stand-in's server and the U8 catalog, OK.
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.OfType(Of FormRemoteConStrAgente)().FirstOrDefault()
+                               If d Is Nothing OrElse Not d.Visible Then Return
+                               d.TextBoxServer.Text = "127.0.0.1," & _server.Port
+                               d.TextBoxDB.Text = "u8027t"
+                               d.OK_Button.PerformClick()
+                           End Sub
+        t.Start()
+        f.TabControl1.SelectedTab = f.TabPage设置
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LinkLabel16, {New LinkLabelLinkClickedEventArgs(f.LinkLabel16.Links(0))})
+        t.Dispose()
+        Assert.Contains("Initial Catalog=u8027t", Global.My.MySettings.Default.u8Server)
+
+        f.TabControl1.SelectedTab = f.TabPage导入单据
+        f.TextBox客户编号.Text = "C01"
+        f.Button查找客户单据.PerformClick()
+        Assert.Equal("Bar Sol", f.DataGridView客户资料.Rows(0).Cells("客户名称").Value)
+        Assert.Equal(3, f.DataGridView客户单据列表.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        For Each r As DataGridViewRow In f.DataGridView客户单据列表.Rows
+            If {"DL1", "DL2"}.Contains(CStr(r.Cells("发货单号").Value)) Then r.Cells("选择").Value = True
+        Next
+        f.Button合并.PerformClick()
+        Dim 合并 = f.DataGridView合并单据内容.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & "x" & CDec(r.Cells("数量").Value)).ToList()
+        Assert.Equal({"U1x5", "U2x1"}, 合并)
+
+        Dim seen = 模态(Sub()
+                           f.Button导入.PerformClick()
+                           Dim sw = Stopwatch.StartNew()
+                           Do While sw.ElapsedMilliseconds < 30000 AndAlso MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode IN (N'U1', N'U2')", True) <> "2"
+                               等待(200)
+                           Loop
+                       End Sub)
+        Assert.Empty(seen)
+        Assert.Equal("Bar Sol|Sevilla|954000", MsSQL.SQL_quiry1("SELECT CompanyName + N'|' + City + N'|' + Phone FROM Customers WHERE VIPID = N'C01'", True))
+        ' The merged lines in the direct entry (code, code, name, price, price, quantity), added as products.
+        Dim pd = Application.OpenForms.OfType(Of FormPurchaseDirect20)().Single()
+        Assert.Equal({"U1|Agua|5", "U2|Vino|1"}, pd.dgv录入.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(0).Value) <> "").Select(Function(r) r.Cells(0).Value & "|" & r.Cells(2).Value & "|" & r.Cells(5).Value))
+        Assert.Equal("VINO", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'U2'", True))
+        Application.OpenForms.OfType(Of FormPurchaseDirect20)().ToList().ForEach(Sub(x) x.Close())
+        Global.My.MyProject.Forms.FormImportCustomer.Close()
+        f.Close()
+    End Sub
+
 End Class
