@@ -199,10 +199,10 @@ Public Class SyncInterfacesTests
 
     ' [W] 1: U8接口 (FormU8main, as the menu makes it) on a U8-shaped source: a second catalog reached through the
     ' string its 链接助手 (FormRemoteConStrAgente) builds. The customer and its delivery notes fill, 合并 merges the
-    ' ticked notes, 导入 stores the customer and pastes the merged lines into FormPurchaseDirect20, whose add stores
-    ' the customer's sale.
+    ' ticked notes, 导入 stores the customer and pastes the merged lines into FormPurchaseDirect20, whose add (run
+    ' by itself for the customer) stores their products.
     <Fact>
-    Public Sub U8_imports_the_customer_and_its_merged_delivery_notes_as_a_sale()
+    Public Sub U8_imports_the_customer_and_its_merged_delivery_notes_into_the_direct_entry()
         Using u8 As New SqlClient.SqlConnection(_server.ConnectionString("u8027t"))
             u8.Open()
             Call New SqlClient.SqlCommand(
