@@ -229,6 +229,8 @@ public sealed partial class TSqlEngine
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
                 string name = reader.GetName(i);
                 if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name
+                // CAST(x AS bit) AS name is a bit column, as SQL Server types it (a grid shows it as a check box).
+                if (decl == null && name != "" && System.Text.RegularExpressions.Regex.IsMatch(sql, @"dsconvert\('bit',[^()]*\)\s+AS\s+[\[""]?" + System.Text.RegularExpressions.Regex.Escape(name) + @"(?![\w])", System.Text.RegularExpressions.RegexOptions.IgnoreCase)) decl = "bit";
                 r.Columns.Add(new Column { Name = name, DeclType = decl });
             }
             while (reader.Read())
