@@ -234,6 +234,8 @@ public sealed partial class TSqlEngine
                 if (decl is "INTEGER" or "REAL" or "TEXT" or "BLOB" or "") decl = null;
                 string name = reader.GetName(i);
                 if (name.Contains('(') || name.StartsWith('\'') || char.IsDigit(name[0])) name = ""; // an expression with no alias has no name
+                // CAST(x AS bit) AS name is a bit column, as SQL Server types it (a grid shows it as a check box).
+                if (decl == null && name != "" && System.Text.RegularExpressions.Regex.IsMatch(sql, @"dsconvert\('bit',[^()]*\)\s+AS\s+[\[""]?" + System.Text.RegularExpressions.Regex.Escape(name) + @"(?![\w])", System.Text.RegularExpressions.RegexOptions.IgnoreCase)) decl = "bit";
                 var column = new Column { Name = name, DeclType = decl };
                 if (_browse && (schema ??= reader.GetSchemaTable()).Rows[i]["BaseTableName"] is string table && table != "")
                 {

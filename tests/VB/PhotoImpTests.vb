@@ -8,8 +8,11 @@ Imports tienda_Sql
 Public Class PhotoImpTests
     Implements IClassFixture(Of SqlServerStandIn)
 
+    Private ReadOnly _cs As String
+
     Public Sub New(server As SqlServerStandIn)
-        ModuleMain.ConPublic = New SqlClient.SqlConnection(server.ConnectionString("photo027"))
+        _cs = server.ConnectionString("photo027")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(_cs)
         MsSQL.ConnectionString = ModuleMain.ConPublic.ConnectionString
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) <> "" Then Return
         Using con As New SqlClient.SqlConnection(MsSQL.ConnectionString)
@@ -72,5 +75,83 @@ Public Class PhotoImpTests
         Finally
             ModuleMain.AppPath = antes
         End Try
+    End Sub
+
+    ' [X] 7: the picture import with no folder chosen yet takes the program's picture folder, and each
+    ' picture's line starts with its file name.
+    <Fact>
+    Public Sub The_picture_import_with_no_folder_chosen_copies_the_lines_of_the_programs_pictures()
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(carpeta, "Bakup", "Photo"))
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(Path.Combine(carpeta, "Bakup", "Photo", "8410003000035.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Global.My.MySettings.Default.ProductsPicPath = ""
+        Dim antes = ModuleMain.AppPath
+        ModuleMain.AppPath = carpeta
+        Dim 框 As New List(Of String)
+        Dim 异常 As New List(Of Exception)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                       框.Add(box.Text & " " & Convert.ToString(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(box)))
+                                       box.Close()
+                                   Next
+                               End Sub
+        Dim 听 As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventHandler = Sub(o, e) 异常.Add(e.Exception)
+        AddHandler Global.My.MyProject.Application.UnhandledException, 听
+        Try
+            在主菜单(_cs, Sub(menu)
+                          menu.图片导入导出ToolStripMenuItem.PerformClick()
+                          Dim f = Application.OpenForms.OfType(Of FormProductPhotoImp)().Last()
+                          timer.Start()
+                          f.ToolStripButton6.PerformClick()
+                          timer.Stop()
+                          Assert.StartsWith("8410003000035" & vbTab & "8410003000035" & vbTab & "8410003000035" & vbTab & "0" & vbTab & "0", My.Computer.Clipboard.GetText())
+                          Assert.Empty(异常)
+                          Assert.Contains(框, Function(t) t.Contains("数据已经复制"))
+                          f.Close()
+                      End Sub)
+        Finally
+            timer.Dispose()
+            RemoveHandler Global.My.MyProject.Application.UnhandledException, 听
+            ModuleMain.AppPath = antes
+        End Try
+    End Sub
+
+    ' [W] 1: the picture import of a chosen folder's two pictures, named by barcode, makes two products through the
+    ' direct entry it opens (FormPurchaseDirect20, as the program makes it): its paste, then its add.
+    <Fact>
+    Public Sub The_picture_import_makes_a_product_of_each_picture_through_the_direct_entry()
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        For Each code In {"8410003000035", "8410004000042"}
+            Using bmp As New Bitmap(4, 4)
+                bmp.Save(Path.Combine(carpeta, code & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        Global.My.MySettings.Default.ProductsPicPath = carpeta
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(box) box.Close())
+        Try
+            在主菜单(_cs, Sub(menu)
+                          menu.图片导入导出ToolStripMenuItem.PerformClick()
+                          Dim f = Application.OpenForms.OfType(Of FormProductPhotoImp)().Last()
+                          timer.Start()
+                          f.ToolStripButton6.PerformClick()
+                          Dim entry = Application.OpenForms.OfType(Of FormPurchaseDirect20)().Last()
+                          Dim sw = Stopwatch.StartNew()
+                          Do While sw.ElapsedMilliseconds < 20000 AndAlso Not "8410004000042".Equals(entry.dgv录入.Rows(1).Cells(0).Value)
+                              Application.DoEvents()
+                          Loop
+                          entry.Button执行添加.PerformButtonClick()
+                          timer.Stop()
+                          entry.Close()
+                          f.Close()
+                      End Sub)
+        Finally
+            timer.Dispose()
+        End Try
+        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode IN (N'8410003000035', N'8410004000042') AND BarCode = UserCode", True))
     End Sub
 End Class
