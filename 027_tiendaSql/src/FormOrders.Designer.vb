@@ -1374,6 +1374,7 @@ Partial Class FormOrders
         resources.ApplyResources(Me.ProductID_Orders, "ProductID_Orders")
         Me.ProductID_Orders.Name = "ProductID_Orders"
         Me.ProductID_Orders.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ProductID_Orders.Visible = False
         '
         'UserCode_Orders
         '
