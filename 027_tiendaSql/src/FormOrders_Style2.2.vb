@@ -41,9 +41,10 @@ Partial Public Class FormOrders_Style2
             Me.Validate()
             Me.OrdersBindingSource.EndEdit()
             ' The grid's new row, taken and left without a product (tax_Ptotal writes its rate), is no
-            ' line: it is left for the first line, which drops it (as FormOrdersSimple's save).
+            ' line: it is left for the first line's code cell, which drops it (as FormOrdersSimple's save);
+            ' with no line before it, the grid leaves its cells, which drops it too.
             Dim 行 = TryCast(Order_DetailsBindingSource.Current, DataRowView)
-            If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(0, 0)
+            If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then Order_DetailsDataGridView.CurrentCell = If(Order_DetailsDataGridView.RowCount > 1, Order_DetailsDataGridView(1, 0), Nothing)
             ' The order header is written before its lines. If the lines then fail, the header
             ' stays saved.
             Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)

@@ -318,10 +318,12 @@ Partial Public Class FormOrders_Style2
         Try
             ' The failed value is dropped first (the removal's move committed it again: this event again, a stack
             ' overflow under Mono; the grid takes back the focus its editing control had), and the line is removed
-            ' from its list (Mono's grid removed its row only).
+            ' from its list (Mono's grid removed its row only) once the key's move is over (removed during the
+            ' move, the move then took and committed the empty new row: NoNullAllowedException).
             Order_DetailsDataGridView.CancelEdit()
             Order_DetailsDataGridView.Focus()
-            Order_DetailsBindingSource.RemoveAt(e.RowIndex)
+            Dim 行 = e.RowIndex
+            BeginInvoke(Sub() Order_DetailsBindingSource.RemoveAt(行))
             Me.Text = e.Exception.Message
             SendKeys.Send("{Down}")
         Catch ex As Exception

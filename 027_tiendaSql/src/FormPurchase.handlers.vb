@@ -33,6 +33,12 @@ Partial Public Class FormPurchase
         End If
     End Sub
 
+    Private Sub FormPurchase_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's validation of the children refuses the close while a box bound to an amount of the
+        ' purchase that is NULL shows no text (as FormOrders).
+        e.Cancel = False
+    End Sub
+
     ''' <summary>
     ''' A new purchase (服务中, today, the user on duty, the first supplier), saved at once; the
     ''' lines other screens queued in PidI/PidC (the stock alert's purchase plan) go into it.

@@ -26,6 +26,10 @@ Namespace tienda_Sql
                 MyBase.OnUserAddedRow(e)
                 ' Mono's AddNew leaves the first column current: the clicked cell stays current.
                 If 列 >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex <> 列 Then CurrentCell = Me(列, CurrentCell.RowIndex)
+            Catch ex As ArgumentOutOfRangeException When Mono绑定
+                ' Mono's AddNew moved to the row taken before the grid showed it (Enter in the last line's cell
+                ' of the purchase): the rows are shown again from the list, the row taken among them.
+                CType(BindingContext(DataSource, DataMember), CurrencyManager).Refresh()
             Finally
                 取新行中 = False
             End Try
@@ -68,6 +72,14 @@ Namespace tienda_Sql
                 ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
                 ' that went with that row: the move is made again from no current cell.
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Catch ex As DataException When Mono绑定 AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso 待提交行(NewRowIndex)
+                ' The move to another line committed the new row taken and left without its line's values
+                ' (NoNullAllowedException, e.g. after clicks on the row headers): it is no line, and is
+                ' dropped as Windows drops the new row left untouched; the grid is on the line clicked.
+                放回新行()
+                If CurrentCellAddress.X <> columnIndex OrElse CurrentCellAddress.Y <> rowIndex Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                CType(BindingContext(DataSource, DataMember), CurrencyManager).Position = rowIndex
+                Return True
             Finally
                 不取新行 = False
             End Try
@@ -86,6 +98,19 @@ Namespace tienda_Sql
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If keyData = Keys.Enter AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then Return SetCurrentCellAddressCore(CurrentCellAddress.X, CurrentCellAddress.Y, True, False, False) OrElse True
             Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        ''' <summary>Esc in the new row taken: Mono's CancelEdit puts the new row back and then reads the current
+        ''' cell that went with the row taken (NullReferenceException); the cursor stays in that cell of the
+        ''' new row, as on Windows.</summary>
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            Dim 列 As Integer = CurrentCellAddress.X
+            Try
+                Return MyBase.ProcessDataGridViewKey(e)
+            Catch ex As NullReferenceException When e.KeyCode = Keys.Escape AndAlso CurrentCell Is Nothing AndAlso 列 >= 0 AndAlso NewRowIndex >= 0
+                CurrentCell = Me(列, NewRowIndex)
+                Return True
+            End Try
         End Function
 
         ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
