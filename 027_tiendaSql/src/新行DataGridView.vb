@@ -72,13 +72,15 @@ Namespace tienda_Sql
                 ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
                 ' that went with that row: the move is made again from no current cell.
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, Math.Min(rowIndex, RowCount - 1), setAnchorCellAddress, validateCurrentCell, throughMouseClick)
-            Catch ex As DataException When Mono绑定 AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso 待提交行(NewRowIndex)
-                ' The move to another line committed the new row taken and left without its line's values
-                ' (NoNullAllowedException, e.g. after clicks on the row headers): it is no line, and is
-                ' dropped as Windows drops the new row left untouched; the grid is on the line clicked.
+            Catch ex As DataException When Mono绑定 AndAlso rowIndex >= 0 AndAlso (rowIndex < NewRowIndex AndAlso 待提交行(NewRowIndex) OrElse rowIndex < NewRowIndex - 1 AndAlso 待提交行(NewRowIndex - 1))
+                ' The move to another line committed the row taken (the new row, or the row typed above it
+                ' whose code found no product) and left without its line's values (NoNullAllowedException,
+                ' e.g. after Esc on the product list): it is no line, and is dropped as Windows drops the
+                ' new row left untouched; the rows are shown again from the list (Mono's grid kept the dropped
+                ' row's line) and the grid is on the line clicked.
                 放回新行()
-                If CurrentCellAddress.X <> columnIndex OrElse CurrentCellAddress.Y <> rowIndex Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
-                CType(BindingContext(DataSource, DataMember), CurrencyManager).Position = rowIndex
+                CType(BindingContext(DataSource, DataMember), CurrencyManager).Refresh()
+                CurrentCell = Me(columnIndex, rowIndex)
                 Return True
             Finally
                 不取新行 = False
@@ -112,6 +114,17 @@ Namespace tienda_Sql
                 Return True
             End Try
         End Function
+
+        ''' <summary>A click while the value typed into the row taken is refused (a code with no product, after Esc
+        ''' on the product list): Mono's EndEdit then commits the row unfinished (NoNullAllowedException); the
+        ''' row stays, its cell in edit, as on Windows.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Try
+                MyBase.OnMouseDown(e)
+            Catch ex As DataException When Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso 待提交行(CurrentCellAddress.Y)
+                EditingControl.Focus()
+            End Try
+        End Sub
 
         ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
         ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>

@@ -60,6 +60,67 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
+    ' [X] 1: Esc in a new ticket's code cell, a wrong code whose product list is closed, Esc and a click on another
+    ' line: the sale goes on (Mono's grid ended the program: NullReferenceException, NoNullAllowedException) with
+    ' its one line, the new row untouched and dropped.
+    <Fact>
+    Public Sub Esc_and_a_click_on_another_line_after_a_wrong_code_keep_the_sale_with_its_lines()
+        在主菜单(_cs, Sub(menu)
+                  menu.ToolStripButton_Sale.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  sale.BindingNavigatorAddNewItem.PerformClick()
+                  Dim g = sale.Order_DetailsDataGridView
+                  Dim 列表 As New Timer With {.Interval = 200}
+                  AddHandler 列表.Tick, Sub()
+                                          For Each f In Application.OpenForms.OfType(Of FormProduct)().Where(Function(x) x.Modal).ToList()
+                                              f.Close()
+                                          Next
+                                      End Sub
+                  列表.Start()
+                  Try
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      输入(g, "Q", Keys.Escape)
+                      Assert.Equal(New Point(g.Columns("UserCode_Orders").Index, g.NewRowIndex), g.CurrentCellAddress)
+                      输入(g, "P001")
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      输入(g, "ZZZ")
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      g.PreProcessMessage(New Message With {.HWnd = g.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
+                      点击(g, "Quantity_Orders", 0)
+                  Finally
+                      列表.Dispose()
+                  End Try
+
+                  Assert.True(sale.Visible)
+                  Assert.Equal(0, g.CurrentCellAddress.Y)
+                  Assert.Equal({"Agua 1L"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
+                  Assert.Equal(1, g.NewRowIndex)
+                  sale.JalvitiaDataSet.Order_Details.Clear()
+                  sale.Close()
+              End Sub)
+    End Sub
+
+    ' [X] 2: the first column the sale's lines show is the code column (ProductID is hidden, as in 零售单 and
+    ' 开单Beta): a code typed there + Enter fills its line.
+    <Fact>
+    Public Sub A_code_typed_into_the_sales_first_column_fills_its_line()
+        在主菜单(_cs, Sub(menu)
+                  menu.ToolStripButton_Sale.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  sale.BindingNavigatorAddNewItem.PerformClick()
+                  Dim g = sale.Order_DetailsDataGridView
+
+                  Dim 第一列 = g.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First().Name
+                  点击(g, 第一列, g.NewRowIndex)
+                  输入(g, "P002")
+
+                  Assert.Equal("UserCode_Orders", 第一列)
+                  Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
+                  sale.JalvitiaDataSet.Order_Details.Clear()
+                  sale.Close()
+              End Sub)
+    End Sub
+
     ' [R] locations: FormStockName (FormWMSMain's 库位) takes two locations typed into its new row + Enter, and 确定 stores them.
     <Fact>
     Public Sub A_location_typed_into_the_locations_grid_is_stored()
@@ -100,6 +161,29 @@ Public Class GridTypingTests
                   f.Dispose() ' with its timers: the next purchase it makes after 结账 is not made in the next classes
                   Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IN (1, 2) AND OrderID = " & id, True))
                   Assert.Equal(22.0, CDbl(DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT SUM(UnitsInStock) FROM Products", True)))
+              End Sub)
+    End Sub
+
+    ' [X] 4: the purchase's last line's quantity typed + Enter (the move into the new row): the purchase goes on, the
+    ' quantity is the line's and the cursor is in the new row.
+    <Fact>
+    Public Sub A_quantity_typed_with_Enter_in_the_purchases_last_line_is_kept()
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
+                  Dim g = f.Order_DetailsDataGridView
+                  For Each code In {"P001", "P002"}
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      输入(g, code)
+                  Next
+
+                  点击(g, "Quantity_Orders", 1)
+                  输入(g, "20")
+
+                  Assert.True(f.Visible)
+                  Assert.Equal(20.0, CDbl(g("Quantity_Orders", 1).Value))
+                  Assert.Equal(g.NewRowIndex, g.CurrentCellAddress.Y)
+                  f.Dispose()
               End Sub)
     End Sub
 

@@ -90,4 +90,13 @@ Public Class PurchaseDocumentsTests
         Assert.Equal(7.0, Convert.ToDouble(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'P3003'")))
     End Sub
 
+    ' [X] 9: the purchase screen closes (Mono's validation of a box bound to the purchase's empty amount cancelled
+    ' the close: the screen stayed).
+    <Fact>
+    Public Sub The_purchase_screen_closes()
+        Dim f = 打开(Function(m) m.TSMenuItem_MM_Buy_商品入仓)
+        f.Close()
+        Assert.DoesNotContain(f, Application.OpenForms.OfType(Of FormPurchase)())
+    End Sub
+
 End Class

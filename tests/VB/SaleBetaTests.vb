@@ -91,11 +91,53 @@ Public Class SaleBetaTests
                      输入(g, "B4")
                      g.CurrentCell = g("Quantity_Orders", 0)
                      输入(g, ".")
+                     Application.DoEvents() ' the line is removed once the key's move is over
                      Assert.Equal({"Te"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
                      Assert.True(g.Focused)
                      g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
                      输入(g, "B3")
                      Assert.Equal("Sal", g("ProductName_Orders", 1).Value)
                  End Sub)
+    End Sub
+    ' [X] 3: a quantity mistyped (".") + Enter on the ticket's only line drops it once Enter's move is over (removed
+    ' during the move, the move committed the empty new row and the program ended); the ticket goes on.
+    <Fact>
+    Public Sub A_quantity_mistyped_on_the_only_line_drops_it_and_the_ticket_goes_on()
+        在开单Beta("(N'B5', N'8400000000315', N'Miel', 4, 0.1, 10)",
+                 Sub(sale, cnn)
+                     Dim g = sale.Order_DetailsDataGridView
+                     输入(g, "B5")
+                     g.CurrentCell = g("Quantity_Orders", 0)
+                     输入(g, ".")
+                     Application.DoEvents()
+                     Assert.True(sale.Visible)
+                     Assert.Empty(sale.JalvitiaDataSet.Order_Details.Where(Function(x) x.RowState <> DataRowState.Deleted AndAlso x.RowState <> DataRowState.Detached))
+                     g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                     输入(g, "B5")
+                     Assert.Equal("Miel", g("ProductName_Orders", 0).Value)
+                 End Sub)
+    End Sub
+
+    ' [X] 8: a ticket left untouched closes without an error box (its save on close committed the grid's empty new
+    ' row: 数据存储出现问题).
+    <Fact>
+    Public Sub An_untouched_ticket_closes_without_an_error()
+        Dim boxes As New List(Of String)
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        boxes.Add(f.Text)
+                                        f.Close()
+                                    Next
+                                End Sub
+        Try
+            在开单Beta("(N'B6', N'8400000000316', N'Sal', 1, 0.21, 10)",
+                     Sub(sale, cnn)
+                         answer.Start()
+                     End Sub)
+        Finally
+            answer.Dispose()
+        End Try
+        Assert.Empty(boxes)
     End Sub
 End Class
