@@ -319,11 +319,16 @@ Partial Public Class FormOrders_Style2
             ' The failed value is dropped first (the removal's move committed it again: this event again, a stack
             ' overflow under Mono; the grid takes back the focus its editing control had), and the line is removed
             ' from its list (Mono's grid removed its row only) once the key's move is over (removed during the
-            ' move, the move then took and committed the empty new row: NoNullAllowedException).
+            ' move, the move then took and committed the empty new row: NoNullAllowedException), with no current
+            ' cell on it (Mono's grid kept the removed row's cell current); the cursor goes to the new row's code.
             Order_DetailsDataGridView.CancelEdit()
             Order_DetailsDataGridView.Focus()
             Dim 行 = e.RowIndex
-            BeginInvoke(Sub() Order_DetailsBindingSource.RemoveAt(行))
+            BeginInvoke(Sub()
+                            Order_DetailsDataGridView.CurrentCell = Nothing
+                            Order_DetailsBindingSource.RemoveAt(行)
+                            Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(1, Order_DetailsDataGridView.RowCount - 1)
+                        End Sub)
             Me.Text = e.Exception.Message
             SendKeys.Send("{Down}")
         Catch ex As Exception

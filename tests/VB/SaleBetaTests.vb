@@ -100,7 +100,8 @@ Public Class SaleBetaTests
                  End Sub)
     End Sub
     ' [X] 3: a quantity mistyped (".") + Enter on the ticket's only line drops it once Enter's move is over (removed
-    ' during the move, the move committed the empty new row and the program ended); the ticket goes on.
+    ' during the move, the move committed the empty new row and the program ended); the cursor is in the new row's
+    ' code cell, where the next code typed fills its line.
     <Fact>
     Public Sub A_quantity_mistyped_on_the_only_line_drops_it_and_the_ticket_goes_on()
         在开单Beta("(N'B5', N'8400000000315', N'Miel', 4, 0.1, 10)",
@@ -112,7 +113,7 @@ Public Class SaleBetaTests
                      Application.DoEvents()
                      Assert.True(sale.Visible)
                      Assert.Empty(sale.JalvitiaDataSet.Order_Details.Where(Function(x) x.RowState <> DataRowState.Deleted AndAlso x.RowState <> DataRowState.Detached))
-                     g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                     Assert.Equal(New Point(g.Columns("UserCode_Orders").Index, g.NewRowIndex), g.CurrentCellAddress)
                      输入(g, "B5")
                      Assert.Equal("Miel", g("ProductName_Orders", 0).Value)
                  End Sub)
