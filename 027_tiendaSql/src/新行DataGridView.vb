@@ -104,13 +104,14 @@ Namespace tienda_Sql
 
         ''' <summary>Esc in the new row taken: Mono's CancelEdit puts the new row back and then reads the current
         ''' cell that went with the row taken (NullReferenceException); the cursor stays in that cell of the
-        ''' new row, as on Windows.</summary>
+        ''' new row and the grid keeps the keyboard its editing control had, as on Windows.</summary>
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
             Dim 列 As Integer = CurrentCellAddress.X
             Try
                 Return MyBase.ProcessDataGridViewKey(e)
             Catch ex As NullReferenceException When e.KeyCode = Keys.Escape AndAlso CurrentCell Is Nothing AndAlso 列 >= 0 AndAlso NewRowIndex >= 0
                 CurrentCell = Me(列, NewRowIndex)
+                Focus()
                 Return True
             End Try
         End Function
