@@ -416,10 +416,14 @@ Partial Public Class FormPurchase
 
     Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click
         If 已结账 Then Return
-        For Each row As DataGridViewRow In 单据DGV.SelectedRows
-            If Not row.IsNewRow Then 单据DGV.Rows.Remove(row)
+        ' The selected lines (else the current one) leave the lines' list, which the grid follows (Mono's Rows.Remove takes
+        ' out the grid's row alone); the current cell is let go first, or Mono's grid would move it off the line removed
+        ' into its new row and take that row amid the removal.
+        Dim 行 = If(单据DGV.SelectedRows.Count > 0, 单据DGV.SelectedRows.Cast(Of DataGridViewRow)(), {单据DGV.CurrentRow}).Where(Function(r) r IsNot Nothing AndAlso Not r.IsNewRow).ToArray()
+        If 行.Contains(单据DGV.CurrentRow) Then 单据DGV.CurrentCell = Nothing
+        For Each item In 行.Select(Function(r) r.DataBoundItem).ToArray()
+            Purchase_DetailsBindingSource.Remove(item)
         Next
-        If 单据DGV.SelectedRows.Count = 0 AndAlso 单据DGV.CurrentRow IsNot Nothing AndAlso Not 单据DGV.CurrentRow.IsNewRow Then 单据DGV.Rows.Remove(单据DGV.CurrentRow)
         合计()
     End Sub
 

@@ -32,7 +32,7 @@ Public Class GridTypingTests
     End Sub
 
     ''' <summary>Text typed into the current cell (its editing control, as a key starts it), then Enter (or 键) as the control takes it.</summary>
-    Private Shared Sub 输入(g As DataGridView, text As String, Optional 键 As Keys = Keys.Enter)
+    Friend Shared Sub 输入(g As DataGridView, text As String, Optional 键 As Keys = Keys.Enter)
         g.BeginEdit(True)
         g.EditingControl.Text = text
         g.EditingControl.Focus()
