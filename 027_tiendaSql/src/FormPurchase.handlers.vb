@@ -315,7 +315,8 @@ Partial Public Class FormPurchase
         If e.RowIndex < 0 Then Return
         Dim row = 单据DGV.Rows(e.RowIndex)
         If e.ColumnIndex = UserCode_Orders.Index OrElse e.ColumnIndex = puBarCode.Index Then
-            Dim code = $"{row.Cells(e.ColumnIndex).Value}".Trim()
+            ' A code typed into the new row and Tab: Mono's grid keeps the row its new row, whose cells read empty; the code is in its list item.
+            Dim code = $"{If(row.IsNewRow AndAlso TypeOf row.DataBoundItem Is DataRowView, CType(row.DataBoundItem, DataRowView)(单据DGV.Columns(e.ColumnIndex).DataPropertyName), row.Cells(e.ColumnIndex).Value)}".Trim()
             If code = "" Then Return
             If Not 填充商品(row, code) Then
                 LabelMSG.Text = "商品不存在: " & code

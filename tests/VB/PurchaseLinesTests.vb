@@ -55,6 +55,18 @@ Public Class PurchaseLinesTests
         Assert.Equal("2", 查("SELECT CAST(ProductID AS nvarchar(9)) FROM [Purchase Details] WHERE OrderID = " & id))
     End Sub
 
+    ' [X] 2: a code typed into the new row and Tab fills the line (Mono's grid kept the row its new row, whose cells read
+    ' empty: the line had no product and was stored outside the purchase).
+    <Fact>
+    Public Sub A_code_typed_into_the_new_row_and_Tab_fills_its_line()
+        Dim id = 进货(Sub(f, g)
+                           GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                           GridTypingTests.输入(g, "P001", Keys.Tab)
+                           Assert.Equal("Agua 1L", g("ProductName_Orders", 2).Value)
+                       End Sub)
+        Assert.Equal("3", 查("SELECT CAST(COUNT(ProductID) AS nvarchar(9)) FROM [Purchase Details] WHERE OrderID = " & id))
+    End Sub
+
     ' [X] 2: 10 typed into the first line's quantity, Tab, a click on the other line: 结账 stores 10.
     <Fact>
     Public Sub A_quantity_typed_then_Tab_and_a_click_on_another_line_is_stored()
