@@ -321,7 +321,8 @@ Partial Public Class FormPurchase
         If e.RowIndex < 0 Then Return
         Dim row = 单据DGV.Rows(e.RowIndex)
         If e.ColumnIndex = UserCode_Orders.Index OrElse e.ColumnIndex = puBarCode.Index Then
-            Dim code = $"{row.Cells(e.ColumnIndex).Value}".Trim()
+            ' A code typed into the new row and Tab: Mono's grid keeps the row its new row, whose cells read empty; the code is in its list item.
+            Dim code = $"{If(row.IsNewRow AndAlso TypeOf row.DataBoundItem Is DataRowView, CType(row.DataBoundItem, DataRowView)(单据DGV.Columns(e.ColumnIndex).DataPropertyName), row.Cells(e.ColumnIndex).Value)}".Trim()
             If code = "" Then Return
             If Not 填充商品(row, code) Then
                 LabelMSG.Text = "商品不存在: " & code
@@ -422,10 +423,14 @@ Partial Public Class FormPurchase
 
     Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click
         If 已结账 Then Return
-        For Each row As DataGridViewRow In 单据DGV.SelectedRows
-            If Not row.IsNewRow Then 单据DGV.Rows.Remove(row)
+        ' The selected lines (else the current one) leave the lines' list, which the grid follows (Mono's Rows.Remove takes
+        ' out the grid's row alone); the current cell is let go first, or Mono's grid would move it off the line removed
+        ' into its new row and take that row amid the removal.
+        Dim 行 = If(单据DGV.SelectedRows.Count > 0, 单据DGV.SelectedRows.Cast(Of DataGridViewRow)(), {单据DGV.CurrentRow}).Where(Function(r) r IsNot Nothing AndAlso Not r.IsNewRow).ToArray()
+        If 行.Contains(单据DGV.CurrentRow) Then 单据DGV.CurrentCell = Nothing
+        For Each item In 行.Select(Function(r) r.DataBoundItem).ToArray()
+            Purchase_DetailsBindingSource.Remove(item)
         Next
-        If 单据DGV.SelectedRows.Count = 0 AndAlso 单据DGV.CurrentRow IsNot Nothing AndAlso Not 单据DGV.CurrentRow.IsNewRow Then 单据DGV.Rows.Remove(单据DGV.CurrentRow)
         合计()
     End Sub
 
