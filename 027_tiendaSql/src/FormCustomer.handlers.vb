@@ -263,7 +263,8 @@ Partial Public Class FormCustomer
         id_from_Customer_list = CInt(row.Cells("CustomerID").Value)
         Name_from_Customer_list = row.Cells("CompanyName").Value & ""
         AttcTax = (row.Cells("AttachTax").Value & "") = "True"
-        Tax_Type = CInt(Val(row.Cells("TaxType").Value & ""))
+        ' A customer whose tax type was never set sells at the shop's (DefaultTaxType).
+        Tax_Type = If(row.Cells("TaxType").Value & "" = "", My.Settings.DefaultTaxType, CInt(Val(row.Cells("TaxType").Value & "")))
         VIPID = row.Cells("VIPIDCol").Value & ""
         DialogResult = DialogResult.Yes
     End Sub

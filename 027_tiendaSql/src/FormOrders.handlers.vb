@@ -490,6 +490,8 @@ Partial Class FormOrders
     ''' </summary>
     Friend Sub 结账(pay_info As Pay_Information)
         Dim 合计 As Decimal = pay_info.单据金额
+        ' An unpaid ticket (本单不付款) takes no cash.
+        If pay_info.本单不付款 Then pay_info.现金 = 0D
         pay_info.找钱 = Math.Max(0D, pay_info.现金 + pay_info.刷卡 + pay_info.其他 - 合计)
         pay_info.实收 = If(pay_info.本单不付款, 0D, 合计)
         _开单工具.屏幕和客显找钱信息(pay_info)
@@ -501,6 +503,8 @@ Partial Class FormOrders
         StatusComboBox.SelectedIndex = 2
         TextBoxStatus.Text = StatusComboBox.Text
         _销售._orders.Status = StatusComboBox.Text
+        ' A checked-out ticket is final (reopening it sets Final back to "0").
+        _销售._orders.Final = "1"
         _静态.paid = Not pay_info.本单不付款
         _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()} 结账 ", 合计)
 

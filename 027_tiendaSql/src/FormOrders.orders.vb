@@ -183,6 +183,9 @@ Partial Public Class FormOrders
         Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
         _销售._orders = _销售._state.fsql.Select(Of OrdersLite)().Where(Function(a) a.OrderID = OrderID).First()
         _销售.oid = OrderID
+        ' The ticket's own tax type as the save stores it (an invoice's); none on a new one.
+        Dim 税类型 = _销售._orders.TaxType.GetValueOrDefault(-1)
+        TaxTypeComboBox.SelectedIndex = If(税类型 >= 0 AndAlso 税类型 < TaxTypeComboBox.Items.Count, 税类型, -1)
         _销售.IsEdit = True
         StatusComboBox.SelectedIndex = Math.Max(0, StatusComboBox.Items.IndexOf(TextBoxStatus.Text))
         Order_DetailsDataGridView.ReadOnly = StatusComboBox.SelectedIndex <> 0 AndAlso StatusComboBox.SelectedIndex <> 6
@@ -465,9 +468,21 @@ Partial Public Class FormOrders
         OrderDateLabel1.Text = Format(Now, "yyyy-M-d")
     End Sub
 
-    ''' <summary>Gives the ticket its ticket number (AlbaranID), or its invoice number when it is an invoice.</summary>
+    ''' <summary>
+    ''' Gives the ticket its ticket number (AlbaranID); an invoice without a number takes the next
+    ''' invoice number (FacturaID, 1 for the first) and the shop's tax type, as FormOrders_Style2's
+    ''' PrintTicket gives them; the third series (F3_Txt) numbers it too.
+    ''' </summary>
     Private Sub 设定发票号码(pay_info As Pay_Information)
         生成订单号("")
+        If CheckBoxFac.Checked AndAlso (FacturaIDTextBox.Text = "" OrElse FacturaIDTextBox.Text = "0") Then
+            Try
+                TaxTypeComboBox.SelectedIndex = My.Settings.DefaultTaxType
+                FacturaIDTextBox.Text = CInt(If(OrdersTableAdapter.ScalarQueryFacturaID, 1))
+            Catch ex As Exception
+                FacturaIDTextBox.Text = 1
+            End Try
+        End If
         If CheckBoxFac.Checked AndAlso My.Settings.F3_Txt.Length > 0 Then 生成发票序列3("", "结账")
     End Sub
 
@@ -485,14 +500,14 @@ Partial Public Class FormOrders
         Cursor = If(Cursor Is Cursors.WaitCursor, Cursors.Default, Cursors.WaitCursor)
     End Sub
 
-    ''' <summary>The customer's spending and prepaid balance take in the ticket; its points too (OrdersPunto).</summary>
+    ''' <summary>The customer's spending and prepaid balance (0 while unset) take in the ticket; its points too (OrdersPunto).</summary>
     Private Sub 客户消费数据处理(pay_info As Pay_Information)
         Dim cid As Integer = Convert.ToInt32(Label_CID.Text)
         If My.Settings.FacturaNoStock = True AndAlso CheckBoxFac.Checked = True Then Return
         Try
             Dim subtotal As Decimal = pay_info.单据金额
             Dim received As Decimal = If(IsNumeric(ReceivdTextBox.Text, False), Convert.ToDecimal(ReceivdTextBox.Text), 0D)
-            _销售._state.fsql.Update(Of CustomersLite)().Set(Function(x) x.ConsumerOnOrder + subtotal).Set(Function(x) x.Prepaid + received).Set(Function(x) x.LastPurchaseDate = Now).Where(Function(a) a.CustomerID = cid).ExecuteAffrows()
+            _销售._state.fsql.Update(Of CustomersLite)().Set(Function(x) x.ConsumerOnOrder = If(x.ConsumerOnOrder, 0D) + subtotal).Set(Function(x) x.Prepaid = If(x.Prepaid, 0D) + received).Set(Function(x) x.LastPurchaseDate = Now).Where(Function(a) a.CustomerID = cid).ExecuteAffrows()
         Catch ex As Exception
             _销售._logger.LogError("客户消费数据处理{0}", ex.Message)
         End Try

@@ -21,7 +21,7 @@ Public Class FormPay
     Friend WithEvents CheckBoxFac As New CheckBox With {.Text = "Factura", .AutoSize = True}
     Friend WithEvents CheckBoxRegalo As New CheckBox With {.Text = "Ticket regalo", .AutoSize = True}
     Friend WithEvents CheckBoxNopay As New CheckBox With {.Text = "No pagado", .AutoSize = True}
-    Friend WithEvents OK_Button As New Button With {.Text = "OK", .DialogResult = DialogResult.OK}
+    Friend WithEvents OK_Button As New Button With {.Text = "OK"}
     Friend WithEvents Cancel_Button As New Button With {.Text = "Cancelar", .DialogResult = DialogResult.Cancel}
 
     Public Sub New()
@@ -54,9 +54,9 @@ Public Class FormPay
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        ' Without "not paid", the amounts taken must cover the total.
+        ' Without "not paid", the amounts taken must cover the total; the payment stays open.
         If Not CheckBoxNopay.Checked AndAlso 金额(TextBoxTTOTAL) > 0 AndAlso 金额(TextBoxChange) < 0 Then
-            DialogResult = DialogResult.None
+            MsgBox(If(My.Settings.Language = "es-ES", "El pago no cubre el total: faltan ", "付款不足，还差 ") & (-金额(TextBoxChange)).ToString("0.00"), MsgBoxStyle.Exclamation, Text)
             TextBoxPay.Focus()
             Return
         End If
@@ -71,6 +71,7 @@ Public Class FormPay
                 If fac.Length > 0 Then CType(fac(0), CheckBox).Checked = CheckBoxFac.Checked
             End If
         End If
+        DialogResult = DialogResult.OK
     End Sub
 End Class
 End Namespace

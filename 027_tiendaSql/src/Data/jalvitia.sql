@@ -683,6 +683,9 @@ CREATE TABLE [ProductsDates] (
 INSERT INTO [Config] ([UserID], [UserPW], [OrderList], [Config], [ReportDay], [ReportMonth], [ReportHide], [DelDB], [EditProduct], [EditCustomer], [CustomerPay], [User_hide], [Authority_Vouchers])
 VALUES (N'admin', N'', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 1);
 
+-- The default customer (CustomerID 1): a new sale is made on it (ClassOrders.NewOrder); its figures start at 0.
+INSERT INTO [Customers] ([CompanyName], [ConsumerOnOrder], [Prepaid]) VALUES (N'默认客户', 0, 0);
+
 -- The version of this schema (String row 5), read by the start's upgrade (Connector.升级POS数据库).
 INSERT INTO [String] ([TaxType], [LanguageName]) VALUES (5, N'146');
 GO
