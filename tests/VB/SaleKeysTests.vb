@@ -94,6 +94,140 @@ Public Class SaleKeysTests
                  End Sub)
     End Sub
 
+    ''' <summary>F12 on a ticket of one P2 (2.50, 10 % in it), FormPay answered by 付款; the ticket's number.</summary>
+    Private Function 结账P2(付款 As Action(Of FormPay), Optional 其他 As Action(Of Form) = Nothing, Optional 之前 As Action(Of FormOrders) = Nothing, Optional 之后 As Action(Of FormOrders, SqlConnection) = Nothing) As Integer
+        Dim oid As Integer
+        在销售界面(Sub(f)
+                   If TypeOf f Is FormPay Then
+                       付款(CType(f, FormPay))
+                   ElseIf 其他 IsNot Nothing Then
+                       其他(f)
+                   Else
+                       f.Close()
+                   End If
+               End Sub,
+               Sub(sale, cnn)
+                   输入(sale, "UserCode_Orders", -1, "P2")
+                   oid = CInt(sale.OrderIDTextBox.Text)
+                   If 之前 IsNot Nothing Then 之前(sale)
+                   输入(sale, "UserCode_Orders", -1, Nothing, Keys.F12)
+                   If 之后 IsNot Nothing Then 之后(sale, cnn)
+               End Sub)
+        Return oid
+    End Function
+
+    Private Function 读(sql As String) As Object
+        Using cnn As New SqlConnection(_server.ConnectionString("jalvitia"))
+            cnn.Open()
+            Return New SqlCommand(sql, cnn).ExecuteScalar()
+        End Using
+    End Function
+
+    ' [Y] Point 1: Factura ticked at the payment gives the ticket the next invoice number and the shop's tax type.
+    <Fact>
+    Public Sub An_invoice_ticked_at_the_payment_gets_the_next_invoice_number()
+        Dim 下一个 = CInt(读("SELECT ISNULL(MAX(FacturaID), 0) + 1 FROM Orders"))
+        Dim oid = 结账P2(Sub(pago)
+                           pago.CheckBoxFac.Checked = True
+                           pago.OK_Button.PerformClick()
+                       End Sub)
+
+        Assert.Equal(下一个, CInt(读("SELECT FacturaID FROM Orders WHERE OrderID = " & oid)))
+        Assert.Equal(Global.My.MySettings.Default.DefaultTaxType, CInt(读("SELECT TaxType FROM Orders WHERE OrderID = " & oid)))
+    End Sub
+
+    ' [Y] Point 2: a customer picked for the ticket whose tax type was never set sells at the shop's tax type.
+    <Fact>
+    Public Sub A_customer_picked_with_no_tax_type_sells_at_the_shops_tax()
+        Dim cid = CInt(读("INSERT INTO Customers (CompanyName) VALUES (N'Sin Tipo'); SELECT CAST(SCOPE_IDENTITY() AS int)"))
+        Dim oid = 结账P2(Sub(pago) pago.OK_Button.PerformClick(),
+                       Sub(f)
+                           Dim c = TryCast(f, FormCustomer)
+                           If c Is Nothing Then
+                               f.Close()
+                               Return
+                           End If
+                           Dim g = c.CustomersDataGridView
+                           g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("CustomerID").Value) = cid).Cells("CompanyName")
+                           g.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyEventArgs(Keys.Enter)})
+                       End Sub,
+                       Sub(sale) sale.ToolStripButtonClient.PerformClick())
+
+        Assert.Equal(cid, CInt(读("SELECT CustomerID FROM Orders WHERE OrderID = " & oid)))
+        ' 2.50 with 10 % in it.
+        Assert.Equal(0.23D, Math.Round(CDec(读("SELECT TaxC FROM Orders WHERE OrderID = " & oid)), 2))
+    End Sub
+
+    ' [Y] Point 3: a ticket with no customer picked is the schema's default customer's (1), whose spending
+    ' starts at 0 and takes in the ticket.
+    <Fact>
+    Public Sub A_ticket_with_no_customer_picked_is_the_default_customers_and_adds_to_its_spending()
+        Dim 之前 = CDec(读("SELECT ConsumerOnOrder FROM Customers WHERE CustomerID = 1"))
+        Dim oid = 结账P2(Sub(pago) pago.OK_Button.PerformClick())
+
+        Assert.Equal(1, CInt(读("SELECT CustomerID FROM Orders WHERE OrderID = " & oid)))
+        Assert.Equal(之前 + 2.5D, CDec(读("SELECT ConsumerOnOrder FROM Customers WHERE CustomerID = 1")))
+    End Sub
+
+    ' [Y] Point 4: a checked-out ticket is final, and 客户消费趋势 (from the main menu) lists its customer.
+    <Fact>
+    Public Sub A_checked_out_ticket_is_final_and_counts_in_the_customers_trends()
+        Dim 客户 As New List(Of String)
+        Dim oid = 结账P2(Sub(pago) pago.OK_Button.PerformClick(),
+                       Sub(f) If TypeOf f IsNot FormCustomerConsumerTrends Then f.Close(),
+                       之后:=Sub(sale, cnn)
+                                Application.OpenForms.OfType(Of FormMainMenu)().First().客户消费趋势ToolStripMenuItem.PerformClick()
+                                Dim 趋势 = Application.OpenForms.OfType(Of FormCustomerConsumerTrends)().First()
+                                趋势.ButtonOrderMonthF.PerformClick()
+                                客户.AddRange(趋势.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("客户").Value.ToString()))
+                                趋势.Close()
+                            End Sub)
+
+        Assert.Equal("1", 读("SELECT Final FROM Orders WHERE OrderID = " & oid).ToString())
+        Assert.Contains("默认客户", 客户)
+    End Sub
+
+    ' [Y] Point 5: a ticket checked out with "No pagado" is a debt with no cash taken.
+    <Fact>
+    Public Sub An_unpaid_ticket_stores_no_cash()
+        Dim oid = 结账P2(Sub(pago)
+                           pago.CheckBoxNopay.Checked = True
+                           pago.OK_Button.PerformClick()
+                       End Sub)
+
+        Assert.Equal("已结账", 读("SELECT Status FROM Orders WHERE OrderID = " & oid))
+        Assert.Equal(0D, CDec(读("SELECT Receivd FROM Orders WHERE OrderID = " & oid)))
+        Assert.Equal(0D, CDec(读("SELECT Cash FROM Orders WHERE OrderID = " & oid)))
+    End Sub
+
+    ' [Y] Point 6: cash below the amount due shows FormPay's message and keeps the payment open; the cash
+    ' then typed to cover it pays the ticket.
+    <Fact>
+    Public Sub Cash_below_the_amount_due_shows_a_message_and_keeps_the_payment_open()
+        Dim 步 = 0
+        Dim 消息 = 0
+        Dim oid = 结账P2(Sub(pago)
+                           If 步 = 0 Then
+                               步 = 1
+                               pago.TextBoxPay.Text = "1"
+                               ' Clicked after this tick: the message box it opens is answered by the next ones.
+                               pago.BeginInvoke(New MethodInvoker(AddressOf pago.OK_Button.PerformClick))
+                           ElseIf 步 = 1 AndAlso 消息 > 0 Then
+                               步 = 2
+                               pago.TextBoxPay.Text = "5"
+                               pago.OK_Button.PerformClick()
+                           End If
+                       End Sub,
+                       Sub(f)
+                           If f.GetType().Name = "MessageBoxForm" Then 消息 += 1
+                           f.Close()
+                       End Sub)
+
+        Assert.Equal(1, 消息)
+        Assert.Equal("已结账", 读("SELECT Status FROM Orders WHERE OrderID = " & oid))
+        Assert.Equal(2.5D, CDec(读("SELECT Cash FROM Orders WHERE OrderID = " & oid)))
+    End Sub
+
     ' Point 1: a code not found opens the product list with it; a search typed there and the product
     ' picked put that product's line on the ticket.
     <Fact>
