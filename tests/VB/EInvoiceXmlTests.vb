@@ -28,7 +28,7 @@ Public Class EInvoiceXmlTests
     <Fact>
     Public Sub ASaleOfTwoLinesForACustomerWithATaxNumberIsExportedWithItsLinesAndTotals()
         MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, Address, City, Region, PostalCode, TaxNumber, TaxNumberAtt, Country) VALUES (N'ROSSI SRL', N'VIA ROMA 1', N'MILANO', N'MI', N'20100', N'01234567890', N'ABC1234', N'IT')")
-        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, FacturaID, CustomerID, PayMode, SubTotal) VALUES ('2026-12-14', N'已结账', 1001, 1, N'Dinero.', 15.37)")
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, FacturaID, CustomerID, PayMode, SubTotal) VALUES ('2026-12-14', N'已结账', 1001, 2, N'Dinero.', 15.37)")
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductName, Tax, Quantity, PriceBase, Discount) VALUES (1, N'CAFFE 250G 咖啡', 0.22, 2, 9.00, 0), (1, N'LATTE 1L 牛奶', 0.22, 3, 3.60, 0)")
         Dim dir = Path.Combine(Path.GetTempPath(), "xml-" & Guid.NewGuid().ToString("N"))
         tienda_Sql.App.serviceProvider.GetRequiredService(Of GlobalValue)().appSetting.AfterCheckoutExportPath = dir

@@ -121,6 +121,16 @@ Public Class MissingFormsTests
 
     <Fact>
     Public Sub The_payment_gives_the_change_and_is_refused_while_short()
+        ' The short payment's message box is counted and closed.
+        Dim 消息 = 0
+        Dim close As New Timer With {.Interval = 200}
+        AddHandler close.Tick, Sub()
+                                   For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                       消息 += 1
+                                       m.Close()
+                                   Next
+                               End Sub
+        close.Start()
         Using f As New FormPay
             f.Show()
             f.TextBoxTTOTAL.Text = "12.50"
@@ -130,11 +140,13 @@ Public Class MissingFormsTests
             Assert.Equal((-2.5D).ToString("0.00"), f.TextBoxChange.Text)
             f.OK_Button.PerformClick()
             Assert.Equal(DialogResult.None, f.DialogResult)
+            Assert.Equal(1, 消息)
             f.TextBoxVISA.Text = "5"
             Assert.Equal((2.5D).ToString("0.00"), f.TextBoxChange.Text)
             f.OK_Button.PerformClick()
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
+        close.Dispose()
     End Sub
 
     <Fact>
