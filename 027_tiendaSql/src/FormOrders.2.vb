@@ -131,6 +131,7 @@ Partial Class FormOrders
                 ' These resets run even when the reversal block above threw, so the order is
                 ' always saved back as open.
                 StatusComboBox.SelectedIndex = 0
+                TextBoxStatus.Text = StatusComboBox.Text
                 _销售._orders.Final = "0"
                 TextBoxPayMode.Text = ""
 
@@ -352,6 +353,7 @@ Partial Class FormOrders
                 End Try
                 _销售.不验证重复 = True
                 StatusComboBox.SelectedIndex = 0
+                TextBoxStatus.Text = StatusComboBox.Text
                 _销售._orders.Final = "0"
                 ' Orders are saved back as open with no stock, commission or ledger reversal.
                 SaveOrders("编辑订货单,保存单据", False, Nothing)
@@ -516,6 +518,7 @@ Partial Class FormOrders
 
             _销售.不验证重复 = True
             StatusComboBox.SelectedIndex = 0
+            TextBoxStatus.Text = StatusComboBox.Text
             _销售._orders.Final = "0"
 
             Dim SubTotal1 As Decimal = 0

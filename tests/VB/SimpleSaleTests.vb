@@ -60,6 +60,22 @@ Public Class SimpleSaleTests
                               answer.Stop()
                               Assert.Equal("已结账", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
                               Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
+
+                              ' 编辑F10 on a checked-out ticket (the sale's own edit, its question answered Yes) stores it open
+                              ' again with its stock back.
+                              Dim yes As New Timer With {.Interval = 200}
+                              AddHandler yes.Tick, Sub()
+                                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso Not TypeOf x Is FormPay).ToList()
+                                                           box.DialogResult = DialogResult.Yes
+                                                       Next
+                                                   End Sub
+                              sale.Close()
+                              OrdersOldFinOrders.打开单据(oid2)
+                              yes.Start()
+                              Global.My.MyProject.Forms.FormOrders.ToolStripButtonEdit.PerformClick()
+                              yes.Dispose()
+                              Assert.Equal("服务中", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid2, cnn).ExecuteScalar())
+                              Assert.Equal(9.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'S1'", cnn).ExecuteScalar()))
                               Global.My.MyProject.Forms.FormOrders.Close()
                               sale.Close()
                           End Using
