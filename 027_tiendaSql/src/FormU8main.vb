@@ -52,9 +52,10 @@ ORDER BY 日期 DESC"
   FROM [Customer] where ccuscode like '{0}'"
     ''' <summary>
     ''' Grouping by code, price and name keeps one item sold at two prices as two rows, with
-    ''' quantities summed per row.
+    ''' quantities summed per row. The columns stand as FormPurchaseDirect20's entry grid takes a
+    ''' paste (code, barcode, name, cost, price, the two pack sizes F and G left empty, quantity).
     ''' </summary>
-    Dim sql多单据合并 As String = "SELECT     DispatchLists.cInvCode as 编号,DispatchLists.cInvCode as 编号, DispatchLists.cInvName as 商品,DispatchLists.iTaxUnitPrice as 单价,DispatchLists.iTaxUnitPrice as 单价, SUM( DispatchLists.iQuantity) as 数量
+    Dim sql多单据合并 As String = "SELECT     DispatchLists.cInvCode as 编号,DispatchLists.cInvCode as 编号, DispatchLists.cInvName as 商品,DispatchLists.iTaxUnitPrice as 单价,DispatchLists.iTaxUnitPrice as 单价,'' as F,'' as G, SUM( DispatchLists.iQuantity) as 数量
 FROM         DispatchLists INNER JOIN
                           (SELECT     DLID
                             FROM          DispatchList

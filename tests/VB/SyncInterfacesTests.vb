@@ -267,7 +267,7 @@ Public Class SyncInterfacesTests
     ' [W] 1: U8接口 (FormU8main, as the menu makes it) on a U8-shaped source: a second catalog reached through the
     ' string its 链接助手 (FormRemoteConStrAgente) builds. The customer and its delivery notes fill, 合并 merges the
     ' ticked notes, 导入 stores the customer and pastes the merged lines into FormPurchaseDirect20, whose add (run
-    ' by itself for the customer) stores their products, and adding them with their quantities stores the sale.
+    ' by itself for the customer) stores their products and the customer's sale of their quantities.
     <Fact>
     Public Sub U8_imports_the_customer_and_its_merged_delivery_notes_into_a_sale_through_the_direct_entry()
         Using u8 As New SqlClient.SqlConnection(_server.ConnectionString("u8027t"))
@@ -317,21 +317,18 @@ Public Class SyncInterfacesTests
         Dim seen = 模态(Sub()
                            f.Button导入.PerformClick()
                            Dim sw = Stopwatch.StartNew()
-                           Do While sw.ElapsedMilliseconds < 30000 AndAlso MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode IN (N'U1', N'U2')", True) <> "2"
+                           Do While sw.ElapsedMilliseconds < 30000 AndAlso MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID JOIN Customers c ON c.CustomerID = o.CustomerID WHERE c.VIPID = N'C01'", True) <> "2"
                                等待(200)
                            Loop
                        End Sub)
-        Assert.Empty(seen)
+        ' The sale's own notice (快速录入-销售 : its number) is the one box on the way.
+        Assert.Contains(":快速录入-销售 : ", Assert.Single(seen))
         Assert.Equal("Bar Sol|Sevilla|954000", MsSQL.SQL_quiry1("SELECT CompanyName + N'|' + City + N'|' + Phone FROM Customers WHERE VIPID = N'C01'", True))
-        ' The merged lines in the direct entry (code, code, name, price, price, quantity), added as products.
+        ' The merged lines in the direct entry (code, code, name, price, price, the pack sizes left empty, quantity),
+        ' added as products and as the customer's sale.
         Dim pd = Application.OpenForms.OfType(Of FormPurchaseDirect20)().Single()
-        Assert.Equal({"U1|Agua|5", "U2|Vino|1"}, pd.dgv录入.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(0).Value) <> "").Select(Function(r) r.Cells(0).Value & "|" & r.Cells(2).Value & "|" & r.Cells(5).Value))
+        Assert.Equal({"U1|Agua|5", "U2|Vino|1"}, pd.dgv录入.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(0).Value) <> "").Select(Function(r) r.Cells(0).Value & "|" & r.Cells(2).Value & "|" & r.Cells("Quantity").Value))
         Assert.Equal("VINO", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'U2'", True))
-        ' The merged quantity stands in the sixth column (QuantityPerUnit2nd); the sale takes the lines' Quantity,
-        ' typed there, and the add then stores the customer's sale.
-        pd.dgv录入.Rows(0).Cells("Quantity").Value = "5"
-        pd.dgv录入.Rows(1).Cells("Quantity").Value = "1"
-        seen = 模态(Sub() pd.Button执行添加.PerformButtonClick())
         Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE VIPID = N'C01'", True)
         Assert.Equal("2|10", MsSQL.SQL_quiry1("SELECT CONVERT(nvarchar(9), COUNT(*)) + N'|' + CONVERT(nvarchar(9), CONVERT(int, SUM(d.Quantity * d.UnitPrice))) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID WHERE o.CustomerID = " & cid, True))
         Application.OpenForms.OfType(Of FormPurchaseDirect20)().ToList().ForEach(Sub(x) x.Close())
