@@ -94,9 +94,10 @@ Public Class DataLayerTests
         customer.Prepaid = 0D
         ds.Customers.AddCustomersRow(customer)
         Assert.Equal(1, customers.Update(ds.Customers))
-        ' The adapter's insert reads nothing back: the program fills again to see the new number.
+        ' The adapter's insert reads nothing back: the program fills again to see the new number (beside
+        ' the schema's default customer 1).
         customers.Fill(ds.Customers)
-        customer = ds.Customers.Single()
+        customer = ds.Customers.Single(Function(c) c.CompanyName = "Bar Central")
         Dim cid As Integer = customer.CustomerID
 
         ' The payment: a CustomerPay row, and the amount added to the customer's Prepaid.
