@@ -188,7 +188,11 @@ Partial Class FormOrders
 
     Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click, BindingDetailsNavigatorDeleteItem.Click
         If Order_DetailsDataGridView.ReadOnly OrElse Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Then Exit Sub
-        Order_DetailsDataGridView.Rows.Remove(Order_DetailsDataGridView.CurrentRow)
+        ' The line leaves the lines' list, which the grid follows (Mono's Rows.Remove took out the grid's row alone); the
+        ' current cell is let go first, or Mono's grid would move it into its new row and take that row amid the removal.
+        Dim item = Order_DetailsDataGridView.CurrentRow.DataBoundItem
+        Order_DetailsDataGridView.CurrentCell = Nothing
+        Order_DetailsBindingSource.Remove(item)
         _单据合计处理.计算合计接口("删除一行", True)
     End Sub
 

@@ -59,7 +59,11 @@ Partial Class FormOrders_Style2
     ''' <summary>Deletes the current line and sums the order again.</summary>
     Private Sub 删除ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 删除ToolStripMenuItem1.Click
         If Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Then Exit Sub
-        Order_DetailsDataGridView.Rows.Remove(Order_DetailsDataGridView.CurrentRow)
+        ' The line leaves the lines' list, which the grid follows (Mono's Rows.Remove took out the grid's row alone); the
+        ' current cell is let go first, or Mono's grid would move it into its new row and take that row amid the removal.
+        Dim item = Order_DetailsDataGridView.CurrentRow.DataBoundItem
+        Order_DetailsDataGridView.CurrentCell = Nothing
+        Order_DetailsBindingSource.Remove(item)
         Orders_Ptotal()
         tax_Ptotal()
     End Sub

@@ -60,6 +60,29 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
+    ' [X] the sale's last line deleted by the lines' menu 删除: it leaves the ticket (Mono's Rows.Remove took the grid's row alone).
+    <Fact>
+    Public Sub The_sales_last_line_deleted_leaves_the_ticket()
+        在主菜单(_cs, Sub(menu)
+                  menu.ToolStripButton_Sale.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  sale.BindingNavigatorAddNewItem.PerformClick()
+                  Dim g = sale.Order_DetailsDataGridView
+                  For Each code In {"P001", "P002"}
+                      点击(g, "UserCode_Orders", g.NewRowIndex)
+                      输入(g, code)
+                  Next
+                  点击(g, "ProductName_Orders", 1)
+                  sale.删除ToolStripMenuItem1.PerformClick()
+                  点击(g, "ProductName_Orders", 0)
+
+                  Assert.True(sale.Visible)
+                  Assert.Equal(1, sale.JalvitiaDataSet.Order_Details.Select("", "", DataViewRowState.CurrentRows).Length)
+                  sale.JalvitiaDataSet.Order_Details.Clear()
+                  sale.Close()
+              End Sub)
+    End Sub
+
     ' [X] 1: Esc in a new ticket's code cell, a wrong code whose product list is closed, Esc and a click on another
     ' line: the sale goes on (Mono's grid ended the program: NullReferenceException, NoNullAllowedException) with
     ' its one line, the new row untouched and dropped.
