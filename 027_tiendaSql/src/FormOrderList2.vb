@@ -17,15 +17,9 @@ Public Class FormOrderList2
     End Sub
 
 
-    ''' <summary>
-    ''' The lines grid shows the lines of the order picked (its rows of FK_Order_Details_Orders1): Mono's BindingSource
-    ''' does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
-    ''' </summary>
+    ''' <summary>The lines grid shows the lines of the order picked (ModuleMain.显示子行).</summary>
     Private Sub PayMode2DatesDetailsBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles PayMode2DatesDetailsBindingSource.CurrentChanged
-        Dim order = TryCast(PayMode2DatesDetailsBindingSource.Current, DataRowView)
-        Order_DetailsDataGridView.DataSource = Nothing
-        Order_DetailsBindingSource.DataSource = order?.CreateChildView("FK_Order_Details_Orders1")
-        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
+        显示子行(Order_DetailsDataGridView, Order_DetailsBindingSource, PayMode2DatesDetailsBindingSource.Current, "FK_Order_Details_Orders1")
     End Sub
 
     Private Sub FormPayMode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -123,15 +123,9 @@ Partial Public Class FormOrdersList
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The lines grid shows the lines of the order picked (its rows of FK_Order_Details_Orders): Mono's BindingSource
-    ''' does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
-    ''' </summary>
+    ''' <summary>The lines grid shows the lines of the order picked (ModuleMain.显示子行).</summary>
     Private Sub OrdersBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles OrdersBindingSource.CurrentChanged
-        Dim order = TryCast(OrdersBindingSource.Current, DataRowView)
-        Order_DetailsDataGridView.DataSource = Nothing
-        Order_DetailsBindingSource.DataSource = order?.CreateChildView("FK_Order_Details_Orders")
-        Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
+        显示子行(Order_DetailsDataGridView, Order_DetailsBindingSource, OrdersBindingSource.Current, "FK_Order_Details_Orders")
     End Sub
 
     ''' <summary>

@@ -21,15 +21,9 @@ Public Class FormPucharseAdmin
         PurchaseDataGridView.DataSource = PurchaseBindingSource
     End Sub
 
-    ''' <summary>
-    ''' The lines grid shows the lines of the purchase picked (its rows of FK_Purchase Details_Purchase): Mono's
-    ''' BindingSource does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
-    ''' </summary>
+    ''' <summary>The lines grid shows the lines of the purchase picked (ModuleMain.显示子行).</summary>
     Private Sub PurchaseBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles PurchaseBindingSource.CurrentChanged
-        Dim purchase = TryCast(PurchaseBindingSource.Current, DataRowView)
-        Purchase_DetailsDataGridView.DataSource = Nothing
-        Purchase_DetailsBindingSource.DataSource = purchase?.CreateChildView("FK_Purchase Details_Purchase")
-        Purchase_DetailsDataGridView.DataSource = Purchase_DetailsBindingSource
+        显示子行(Purchase_DetailsDataGridView, Purchase_DetailsBindingSource, PurchaseBindingSource.Current, "FK_Purchase Details_Purchase")
     End Sub
 
     ''' <summary>

@@ -103,5 +103,15 @@ Partial Module ModuleMain
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A lines grid shows the child rows (over the designer's relation) of the document picked: Mono's BindingSource
+    ''' does not follow the relation its designer names, and Mono's grid shows no rows that change once it is bound.
+    ''' </summary>
+    Friend Sub 显示子行(grid As DataGridView, lines As BindingSource, document As Object, relation As String)
+        grid.DataSource = Nothing
+        lines.DataSource = TryCast(document, DataRowView)?.CreateChildView(relation)
+        grid.DataSource = lines
+    End Sub
+
 End Module
 End Namespace
