@@ -11,7 +11,7 @@ Imports MySql.Data.MySqlClient
 Public Class PartTests
 
     <Fact>
-    Public Sub ProductsMenuImportsTheArticlesInTheFixedColumnOrder()
+    Public Sub ProductsMenuImportsAndCopiesTheArticlesInTheFixedColumnOrderAtEachStart()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
@@ -45,16 +45,24 @@ Public Class PartTests
                 End Try
             Next
 
-            Using f As New 博浩导入助手.FormMysqlMode()
-                f.Show()
-                f.txtHost.Text = "127.0.0.1;port=" & port
-                f.bohao商品表ToolStripMenuItem.PerformClick()
-                Dim shown As DataTable = CType(f.Order_DetailsDataGridView.DataSource, DataTable)
-                Assert.Equal({"ArticuloID", "CodigoBarra", "名称", "进价", "卖价", "F", "G", "H", "Precio1", "折扣", "K", "Precio2", "Precio3"},
-                             shown.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
-                Assert.Equal({"Te verde 绿茶", "Arroz 大米"}, shown.Rows.Cast(Of DataRow).Select(Function(r) r("名称").ToString()).ToArray())
-                Assert.Equal(2.5D, CDec(shown.Rows(0)("卖价")))
-            End Using
+            ' Two starts: the program's exit saves its settings (SaveMySettingsOnExit), and the next start reads them again.
+            For start As Integer = 1 To 2
+                Using f As New 博浩导入助手.FormMysqlMode()
+                    f.Show()
+                    Assert.Equal("127.0.0.1", f.txtHost.Text)
+                    f.txtHost.Text = "127.0.0.1;port=" & port
+                    f.bohao商品表ToolStripMenuItem.PerformClick()
+                    Dim shown As DataTable = CType(f.Order_DetailsDataGridView.DataSource, DataTable)
+                    Assert.Equal({"ArticuloID", "CodigoBarra", "名称", "进价", "卖价", "F", "G", "H", "Precio1", "折扣", "K", "Precio2", "Precio3"},
+                                 shown.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
+                    Assert.Equal({"Te verde 绿茶", "Arroz 大米"}, shown.Rows.Cast(Of DataRow).Select(Function(r) r("名称").ToString()).ToArray())
+                    Assert.Equal(2.5D, CDec(shown.Rows(0)("卖价")))
+                    f.复制数据ToolStripMenuItem.PerformClick()
+                    Assert.StartsWith("7" & vbTab & "8412345678905" & vbTab & "Te verde 绿茶" & vbTab & "1.20" & vbTab & "2.50" & vbTab, Clipboard.GetText())
+                End Using
+                博浩导入助手.My.MySettings.Default.Save()
+                博浩导入助手.My.MySettings.Default.Reload()
+            Next
         Finally
             server.Kill()
             server.WaitForExit()

@@ -44,16 +44,13 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
-        Public Property host() As String
+        Public ReadOnly Property host() As String
             Get
                 Return CType(Me("host"),String)
             End Get
-            Set
-                Me("host") = value
-            End Set
         End Property
     End Class
 End Namespace
