@@ -114,7 +114,8 @@ namespace DORVOLIO.Services
         }
 
         /// <summary>
-        /// The sent order becomes an open order of the shop's store (目标, else this session's) with its lines: its
+        /// The sent order becomes an open order of the shop's store (目标, else this session's) with its lines, of the
+        /// customer with its phone (else the default customer 1), its amounts as the sale's totals give them: its
         /// status is 服务状态 and its remark says 单据备注 and the order's number; the mini program order gets 小程序状态.
         /// An order already sent (same number) is not sent again.
         /// </summary>
@@ -125,25 +126,36 @@ namespace DORVOLIO.Services
             if (store.Select<Orders>().Where(a => a.sn == sn).Any()) return Task.FromResult(false);
             var lines = fsql.Select<MiniOrderDetails>().Where(a => a.MiniOrderId == sn).ToList();
             var customerId = store.Select<Customers>().Where(a => a.Phone == item.LinkmanPhone).First()?.CustomerID;
+            // each line's product, found by its code as the sale finds a code typed into it (ID 0 and tax 0 when none),
+            // and its amounts as the sale's totals give a line whose price holds the tax (单据合计处理)
+            var details = lines.Select(l =>
+            {
+                var code = l.UserCode;
+                var p = store.Select<DORVOLIO.Models.Dto.ProductsLite>().Where(a => a.BarCode == code || a.UserCode == code).OrderBy(a => a.UserCode).First();
+                var 含税 = (l.UnitPrice ?? 0) * (l.Quantity ?? 0);
+                var 基数 = 含税 / (1 + (decimal)(p?.Tax ?? 0));
+                return new OrderDetails { ProductID = p?.ProductID ?? 0, BarCode = p?.BarCode, UserCode = l.UserCode, ProductName = l.ProductName, Tax = p?.Tax ?? 0, UnitPricePuchase = p?.PricePurchase, UnitPrice = l.UnitPrice, Quantity = l.Quantity, PriceIncTax = 含税, PriceBase = 基数, TaxC = 含税 - 基数 };
+            }).ToList();
             var order = new Orders
             {
                 sn = sn,
                 OrderDate = DateTime.Now,
                 Status = 服务状态,
                 Remark = $"{单据备注} {sn} {item.Remark}".Trim(),
-                CustomerID = customerId,
+                CustomerID = customerId ?? 1,
                 PayMode = item.PayMode,
                 SubTotal = item.Amount,
+                TaxC = details.Sum(a => a.TaxC),
+                PriceBase = details.Sum(a => a.PriceBase),
+                AttachTax = 0,
             };
             store.Transaction(() =>
             {
                 order.OrderID = (int)store.Insert(order).ExecuteIdentity();
-                foreach (var l in lines)
+                foreach (var d in details)
                 {
-                    // the line's product, found by its code as the sale finds a code typed into it (ID 0 and tax 0 when none)
-                    var code = l.UserCode;
-                    var p = store.Select<DORVOLIO.Models.Dto.ProductsLite>().Where(a => a.BarCode == code || a.UserCode == code).OrderBy(a => a.UserCode).First();
-                    store.Insert(new OrderDetails { OrderID = order.OrderID, ProductID = p?.ProductID ?? 0, BarCode = p?.BarCode, UserCode = l.UserCode, ProductName = l.ProductName, Tax = p?.Tax ?? 0, UnitPricePuchase = p?.PricePurchase, UnitPrice = l.UnitPrice, Quantity = l.Quantity }).ExecuteAffrows();
+                    d.OrderID = order.OrderID;
+                    store.Insert(d).ExecuteAffrows();
                 }
             });
             item.Status = 小程序状态;
