@@ -80,12 +80,12 @@ namespace DORVOLIO.vb.Report
         public static string ScalarQuery(string OrderID) => "SELECT COUNT(*) FROM [Order Details] WHERE (OrderID = " + Sql.Id(OrderID) + ") AND (Discount <> 0)";
     }
 
-    /// <summary>The paid sales of a period by tax rate (the data set Order_Tax): sale, tax and base totals.</summary>
+    /// <summary>The paid sales of a period by tax rate (the data set Order_Tax): sale, tax and base totals (the lines' TaxC and PriceBase are line totals, as the sale stores them).</summary>
     public static class Order_TaxTableAdapter
     {
         public static string FillBy2DateNew(System.DateTime Date1, System.DateTime Date2) =>
             "SELECT SUM([Order Details].UnitPrice * [Order Details].Quantity * (100 - [Order Details].Discount) / 100) AS Subtotal, [Order Details].Tax, " +
-            "SUM([Order Details].TaxC * [Order Details].Quantity) AS TaxTotal, SUM([Order Details].PriceBase * [Order Details].Quantity) AS Basetotal " +
+            "SUM([Order Details].TaxC) AS TaxTotal, SUM([Order Details].PriceBase) AS Basetotal " +
             "FROM [Order Details] INNER JOIN Orders ON [Order Details].OrderID = Orders.OrderID " +
             "WHERE (Orders.OrderDate BETWEEN " + Sql.Date(Date1) + " AND " + Sql.Date(Date2) + ") AND (Orders.Status = N'已结账') GROUP BY [Order Details].Tax ORDER BY [Order Details].Tax";
     }

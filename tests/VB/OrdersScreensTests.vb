@@ -194,11 +194,12 @@ Public Class OrdersScreensTests
         End Using
     End Sub
 
+    ' [AB] 2: a line of 2 as the sale stores it (单据合计处理): its TaxC and PriceBase are the line's, not each unit's.
     <Fact>
     Public Sub The_tax_totals_sum_the_paid_sales_of_the_dates_by_rate()
         MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -800, GETDATE()), N'已结账', 0, N'iva')")
         Dim id = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE Remark = N'iva'", True)
-        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Discount, Quantity, Tax, TaxC, PriceBase) VALUES (" & id & ", 1, N'a', 12.1, 0, 2, 0.21, 2.1, 10)")
+        MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Discount, Quantity, Tax, TaxC, PriceBase) VALUES (" & id & ", 1, N'a', 12.1, 0, 2, 0.21, 4.2, 20)")
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Discount, Quantity, Tax, TaxC, PriceBase) VALUES (" & id & ", 1, N'b', 11, 0, 1, 0.1, 1, 10)")
         Using f As New FormTaxTotal With {.date1 = Today.AddDays(-800), .date2 = Today.AddDays(-800)}
             f.Show()
