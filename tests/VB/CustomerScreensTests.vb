@@ -246,6 +246,8 @@ Public Class CustomerScreensTests
         Dim oid = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE CustomerID = " & cid, True)
         ' The line as the sale stores it (单据合计处理): 2 × 12.10, the line's base 20 and tax 4.2 beside the price with tax.
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Quantity, Discount, Tax, PriceBase, TaxC) VALUES (" & oid & ", 1, N'Uno', 12.1, 2, 0, 0.21, 20, 4.2)")
+        ' [AB] 3: the order's tax and base as the sale's checkout stores them (单据合计处理) show in the 税 and Base boxes
+        MsSQL.SQL_quiry1("UPDATE Orders SET TaxC = 4.2, PriceBase = 20, AttachTax = 0 WHERE OrderID = " & oid)
         Using f As New FormIVA_detais
             f.Show()
             f.OrderIDToolStripTextBox.Text = oid
@@ -254,6 +256,8 @@ Public Class CustomerScreensTests
             Assert.Equal(20D, CDec(f.OrderDetails_TaxDataGridView.Rows(0).Cells("PriceBaseTotal").Value))
             Assert.Contains("21% :", f.Label2.Text)
             Assert.EndsWith(FormatNumber_SaleDiamelBits(4.2).TrimEnd("0"c), f.Label2.Text.Trim())
+            Assert.Equal(4.2D, CDec(f.TextBoxTax.Text))
+            Assert.Equal(20D, CDec(f.TextBoxBase.Text))
         End Using
     End Sub
 End Class
