@@ -147,6 +147,7 @@ namespace DORVOLIO.Services
                 SubTotal = item.Amount,
                 TaxC = details.Sum(a => a.TaxC),
                 PriceBase = details.Sum(a => a.PriceBase),
+                PriceIncTax = details.Sum(a => a.PriceIncTax),
                 AttachTax = 0,
             };
             store.Transaction(() =>
