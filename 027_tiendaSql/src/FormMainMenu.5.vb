@@ -259,7 +259,8 @@ Partial Public Class FormMainMenu
     ''' <summary>
     ''' A form registered in the service container opens as it gives it, another as its default instance
     ''' (the one the program uses elsewhere, e.g. the second screen the sale writes to) or a new window, a
-    ''' dialog as one; an address opens in the browser and an .exe starts from the program's folder.
+    ''' dialog as one, disposed when it closes (opened again, it starts empty); an address opens in the browser and an
+    ''' .exe starts from the program's folder.
     ''' </summary>
     Private Sub 打开功能(sender As Object, e As EventArgs)
         Dim target = 功能目标(CType(sender, ToolStripItem))
@@ -271,7 +272,7 @@ Partial Public Class FormMainMenu
             Else
                 Dim t = 窗体类型(target)
                 Dim f = CType(If(App._services.Any(Function(d) d.ServiceType Is t), App.serviceProvider.GetRequiredService(t), If(My.Forms.GetType().GetProperty(t.Name)?.GetValue(My.Forms), Activator.CreateInstance(t))), Form)
-                If f.FormBorderStyle = FormBorderStyle.FixedDialog Then f.ShowDialog() Else f.Show()
+                If f.FormBorderStyle = FormBorderStyle.FixedDialog Then f.ShowDialog() : f.Dispose() Else f.Show()
             End If
         Catch ex As Exception
             MsgBox(target & vbCrLf & ex.Message)
