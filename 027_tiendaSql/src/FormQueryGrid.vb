@@ -9,7 +9,7 @@ Namespace tienda_Sql
 Public Class FormQueryGrid
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DataGridView1 As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
+    Friend WithEvents DataGridView1 As New 新行DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect}
     Friend WithEvents 工具栏 As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
     Protected 连接 As String = ""
 

@@ -26,11 +26,17 @@ Public Class FormRemoteConfig
         Dim dt As New DataTable
         _da.Fill(dt)
         DataGridView1.DataSource = dt
+        ' A rename in a list sorted by its header moved the row under Mono's grid while the edit ended (written into two sites).
+        For Each c As DataGridViewColumn In DataGridView1.Columns
+            c.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
     End Sub
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         DataGridView1.EndEdit()
         _da.Update(CType(DataGridView1.DataSource, DataTable))
+        ' Filled again: a site typed in gets its ID, which a later rename of it is stored by.
+        FormRemoteConfig_Load(sender, e)
         My.Settings.Save()
     End Sub
 End Class
