@@ -23,9 +23,13 @@ Public Class FormRopaColor
 
 
     Private Sub ColorBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ColorBindingNavigatorSaveItem.Click
-        ' Validate then EndEdit push any open cell edit into the table before Update writes it.
+        ' Validate then EndEdit push any open cell edit into the table before Update writes it (Mono's Validate does
+        ' nothing: the grid ends its edit itself); the grid then shows its rows again from the table (Mono's grid showed
+        ' the row committed here twice, and the next colour went into that copy, which no row of the table holds).
         Me.Validate()
+        ColorDataGridView.EndEdit()
         Me.ColorBindingSource.EndEdit()
+        Me.ColorBindingSource.ResetBindings(False)
         Me.ColorTableAdapter.Update(Me.JalvitiaDataSet.Color)
     End Sub
 
