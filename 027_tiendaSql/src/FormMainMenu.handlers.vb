@@ -401,9 +401,10 @@ Partial Public Class FormMainMenu
         设定背景()
     End Sub
 
-    ' The two tool strips are bound to MainToolStrip1Dock (read at the next start); both are moved now.
+    ' The two tool strips are bound to MainToolStrip1Dock (saved, and read at the next start); both are moved now.
     Private Sub 快捷菜单方位(dock As DockStyle)
         My.Settings.MainToolStrip1Dock = dock
+        My.Settings.Save()
         ToolStrip1.Dock = dock
         ToolStripEx.Dock = dock
     End Sub
