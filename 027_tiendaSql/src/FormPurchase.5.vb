@@ -63,9 +63,9 @@ Partial Public Class FormPurchase
             Me.Validate()
             PurchaseBindingSource.EndEdit()
             Purchase_DetailsBindingSource.EndEdit()
+            合计()
             PurchaseTableAdapter.Update(JalvitiaDataSet.Purchase)
             Purchase_DetailsTableAdapter.Update(JalvitiaDataSet.Purchase_Details)
-            合计()
             If reason <> "" AndAlso _log IsNot Nothing Then
                 Try
                     _log.sale(OrderIDTextBox.Text, $"{PCNameAndUid()}[进货单] {reason}", total_price)

@@ -100,6 +100,7 @@ Partial Public Class FormPurchase
     Private Sub ToolStripButtonToPay_Click(sender As Object, e As EventArgs) Handles ToolStripButtonToPay.Click
         If 当前单据 Is Nothing OrElse 已结账 Then Return
         Dim kind = $"{当前单据("Status")}"
+        SavePucharseDetails("")
         当前单据("CloseDate") = Now.Date
         当前单据("CloseTime") = Now
         当前单据("Status") = "已结账"

@@ -1,0 +1,60 @@
+Imports tienda_Sql
+
+' [AA] the purchase (Buy > 商品入仓) as a user types it, and the direct entry (Buy > 初期数据录入) that sends its lines on
+' as a purchase: the purchase's SubTotal, an untouched row, the direct entry's lines.
+Public Class PurchaseEntryTests
+    Implements IClassFixture(Of PurchaseEntryTests.Tienda)
+
+    ''' <summary>One database for the class, with three products bought at 0.40, 1.10 and 0.30.</summary>
+    Public Class Tienda
+        Implements IDisposable
+        Public ReadOnly Server As New SqlServerStandIn()
+        Public Sub New()
+            Server.LoadSchema("jalvitia", "INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, Tax, UnitsInStock) VALUES (N'P001', N'8400000000011', N'Agua 1L', 0.4, 1, 0.21, 10), (N'P002', N'8400000000028', N'Leche', 1.1, 2.5, 0.1, 10), (N'P003', N'8400000000035', N'Pan', 0.3, 0.8, 0.04, 10)")
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Server.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly _cs As String
+
+    Public Sub New(tienda As Tienda)
+        _cs = tienda.Server.ConnectionString("jalvitia")
+    End Sub
+
+    Private Shared Function 查(sql As String) As String
+        Return DORVOLIO.vb.MsSQL.SQL_quiry1(sql, True)
+    End Function
+
+    ''' <summary>Opens 商品入仓, does 做 to its lines grid, then 结账; gives the purchase's number.</summary>
+    Private Function 进货(做 As Action(Of FormPurchase, DataGridView)) As String
+        Dim id = ""
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
+                  做(f, f.Order_DetailsDataGridView)
+                  f.ToolStripButtonToPay.PerformClick()
+                  id = f.OrderIDTextBox.Text
+                  f.Dispose() ' with its timers: the next purchase it makes after 结账 is not made in the next tests
+              End Sub)
+        Return id
+    End Function
+
+    ' [AA] 1: P001 + Tab and its quantity 5 + Tab (the line is still the grid's new row), P003 + Enter: 结账 stores the
+    ' sum of the lines, 2.0 + 0.3 (it stored 2.0: the lines were summed before the line typed last was committed, and
+    ' not again once the purchase was closed).
+    <Fact>
+    Public Sub A_purchase_with_a_line_ended_by_Tab_stores_the_sum_of_its_lines()
+        Dim id = 进货(Sub(f, g)
+                           GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                           GridTypingTests.输入(g, "P001", Keys.Tab)
+                           GridTypingTests.点击(g, "Quantity_Orders", 0)
+                           GridTypingTests.输入(g, "5", Keys.Tab)
+                           GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                           GridTypingTests.输入(g, "P003")
+                       End Sub)
+        Assert.Equal(2.3, CDbl(查("SELECT SubTotal FROM Purchase WHERE OrderID = " & id)), 4)
+        Assert.Equal(2.3, CDbl(查("SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = " & id)), 4)
+    End Sub
+End Class
