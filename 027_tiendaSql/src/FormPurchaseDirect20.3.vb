@@ -268,6 +268,8 @@ Partial Public Class FormPurchaseDirect20
                         ClassPurchase.Purchase_Stock_CalcNew(ClassPurchase.NewExport2Pucherse("快速录入-进货", "快速录入-进货", False, Nothing), "ADD")
                     End If
                 End If
+                ' Sent on: the next purchase does not take the lines again.
+                PidCount = 0
             Catch ex As Exception
                 MsgBox("发送单据步骤有错误：" & Chr(13) & Chr(10) & ex.Message)
             End Try

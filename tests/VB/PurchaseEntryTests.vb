@@ -57,4 +57,45 @@ Public Class PurchaseEntryTests
         Assert.Equal(2.3, CDbl(查("SELECT SubTotal FROM Purchase WHERE OrderID = " & id)), 4)
         Assert.Equal(2.3, CDbl(查("SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = " & id)), 4)
     End Sub
+
+    ' [AA] 3: the direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
+    ' empty (it took the two lines again: they stayed queued in PidI/PidC).
+    <Fact>
+    Public Sub The_next_purchase_after_the_direct_entrys_add_opens_empty()
+        Dim 框 As New Timer With {.Interval = 100}
+        AddHandler 框.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(box) box.Close())
+        Try
+            在主菜单(_cs, Sub(menu)
+                          menu.TSMenuItem_MM_Buy_初期数据录入.PerformClick()
+                          Dim d = Application.OpenForms.OfType(Of FormPurchaseDirect20)().Last()
+                          ' Code, barcode, name, buy and sale price, units, units, quantity, … tax (14th), …, supplier (16th).
+                          Dim 行 = Function(code As String, q As Integer) String.Join(vbTab, {code, "84" & code, "Art " & code, "2", "3", "1", "1", q.ToString(), "", "", "", "", "", "0.1", "", "Sur SL"})
+                          My.Computer.Clipboard.SetText(行("D1", 12) & vbLf & 行("D2", 6) & vbLf)
+                          d.Button粘贴.PerformClick()
+                          Dim sw = Stopwatch.StartNew()
+                          Do While sw.ElapsedMilliseconds < 20000 AndAlso Not "D2".Equals(d.dgv录入.Rows(1).Cells(0).Value)
+                              Application.DoEvents()
+                          Loop
+                          框.Start()
+                          d.Button执行添加.PerformButtonClick()
+                          框.Stop()
+                          d.Close()
+                          Assert.Equal(36D, CDec(查("SELECT SubTotal FROM Purchase WHERE Remark = N'快速录入-进货'")))
+
+                          menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
+                          Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
+                          sw.Restart()
+                          Do While sw.ElapsedMilliseconds < 2500
+                              Application.DoEvents()
+                          Loop
+                          Dim 行数 = f.Order_DetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+                          Dim id = f.OrderIDTextBox.Text
+                          f.Dispose()
+                          Assert.Equal(0, 行数)
+                          Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE OrderID = " & id))
+                      End Sub)
+        Finally
+            框.Dispose()
+        End Try
+    End Sub
 End Class
