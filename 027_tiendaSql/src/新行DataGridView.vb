@@ -67,8 +67,17 @@ Namespace tienda_Sql
             If Mono绑定 AndAlso 在新行未编辑 AndAlso rowIndex >= 0 AndAlso rowIndex <> NewRowIndex AndAlso 待提交行(NewRowIndex) Then
                 放回新行()
             End If
+            ' A move from the row typed above the new row to a line above it, which commits the typed row: Mono's grid
+            ' then shows it twice, the second time as an empty row above the new row that takes no code (and was
+            ' stored as a line with no product); the rows are shown again from the list, as 提交行 does.
+            Dim 离开输入行 = Mono绑定 AndAlso rowIndex >= 0 AndAlso rowIndex < CurrentCellAddress.Y AndAlso 待提交行(CurrentCellAddress.Y)
             Try
-                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+                If Not MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick) Then Return False
+                If 离开输入行 AndAlso RowCount > CType(BindingContext(DataSource, DataMember), CurrencyManager).Count + 1 Then
+                    CType(BindingContext(DataSource, DataMember), CurrencyManager).Refresh()
+                    CurrentCell = Me(columnIndex, rowIndex)
+                End If
+                Return True
             Catch ex As NullReferenceException When CurrentCell Is Nothing
                 ' Mono's CancelEdit, once it has cancelled the row left untouched, reads the current cell
                 ' that went with that row: the move is made again from no current cell.

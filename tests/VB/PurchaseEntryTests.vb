@@ -58,6 +58,27 @@ Public Class PurchaseEntryTests
         Assert.Equal(2.3, CDbl(查("SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = " & id)), 4)
     End Sub
 
+    ' [AA] 2: three codes + Tab, the first line's quantity + Tab, the last line's quantity + Enter, a code typed into the
+    ' row the Enter moved to: 结账 stores the four lines (the click on the first line left an empty row above the new row,
+    ' which the Enter moved to and which took no code).
+    <Fact>
+    Public Sub A_code_typed_after_Enter_in_the_purchases_last_line_is_stored_and_no_empty_line()
+        Dim id = 进货(Sub(f, g)
+                           For Each code In {"P001", "8400000000028", "P003"}
+                               GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                               GridTypingTests.输入(g, code, Keys.Tab)
+                           Next
+                           GridTypingTests.点击(g, "Quantity_Orders", 0)
+                           GridTypingTests.输入(g, "10", Keys.Tab)
+                           GridTypingTests.点击(g, "Quantity_Orders", 2)
+                           GridTypingTests.输入(g, "20")
+                           GridTypingTests.点击(g, "UserCode_Orders", g.CurrentCellAddress.Y)
+                           GridTypingTests.输入(g, "P002", Keys.Tab)
+                       End Sub)
+        Assert.Equal("4", 查("SELECT COUNT(ProductID) FROM [Purchase Details] WHERE OrderID = " & id))
+        Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
+    End Sub
+
     ' [AA] 3: the direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
     ' empty (it took the two lines again: they stayed queued in PidI/PidC).
     <Fact>
