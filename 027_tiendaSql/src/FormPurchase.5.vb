@@ -62,7 +62,10 @@ Partial Public Class FormPurchase
         Try
             Me.Validate()
             PurchaseBindingSource.EndEdit()
-            Purchase_DetailsBindingSource.EndEdit()
+            ' The grid's new row, taken (Enter in the last line) and left without a product, is no line: it is left
+            ' for the first line, which drops it (as the sale's save); with no line before it, the grid leaves its cells.
+            Dim 行 = TryCast(Purchase_DetailsBindingSource.Current, DataRowView)
+            If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then 单据DGV.CurrentCell = If(单据DGV.RowCount > 1, 单据DGV(0, 0), Nothing) Else Purchase_DetailsBindingSource.EndEdit()
             合计()
             PurchaseTableAdapter.Update(JalvitiaDataSet.Purchase)
             Purchase_DetailsTableAdapter.Update(JalvitiaDataSet.Purchase_Details)

@@ -58,11 +58,12 @@ Public Class PurchaseEntryTests
         Assert.Equal(2.3, CDbl(查("SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = " & id)), 4)
     End Sub
 
-    ' [AA] 2: three codes + Tab, the first line's quantity + Tab, the last line's quantity + Enter, a code typed into the
-    ' row the Enter moved to: 结账 stores the four lines (the click on the first line left an empty row above the new row,
-    ' which the Enter moved to and which took no code).
+    ' [AA] 2: three codes + Tab, the first line's quantity + Tab, the last line's quantity + Enter, then a code + Enter into
+    ' the row the Enter moved to and its quantity + Enter: 结账 stores the four lines and no line without a product (the
+    ' click on the first line left an empty row above the new row, which the Enter moved to and which took no code; the
+    ' new row that the last Enter took was stored as a line with no product).
     <Fact>
-    Public Sub A_code_typed_after_Enter_in_the_purchases_last_line_is_stored_and_no_empty_line()
+    Public Sub Lines_ended_by_Enter_in_the_purchases_last_line_are_stored_and_no_empty_line()
         Dim id = 进货(Sub(f, g)
                            For Each code In {"P001", "8400000000028", "P003"}
                                GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
@@ -73,7 +74,9 @@ Public Class PurchaseEntryTests
                            GridTypingTests.点击(g, "Quantity_Orders", 2)
                            GridTypingTests.输入(g, "20")
                            GridTypingTests.点击(g, "UserCode_Orders", g.CurrentCellAddress.Y)
-                           GridTypingTests.输入(g, "P002", Keys.Tab)
+                           GridTypingTests.输入(g, "P002")
+                           GridTypingTests.点击(g, "Quantity_Orders", 3)
+                           GridTypingTests.输入(g, "5")
                        End Sub)
         Assert.Equal("4", 查("SELECT COUNT(ProductID) FROM [Purchase Details] WHERE OrderID = " & id))
         Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
