@@ -68,8 +68,8 @@ Namespace tienda_Sql
                 放回新行()
             End If
             ' A move from the row typed above the new row to a line above it, which commits the typed row: Mono's grid
-            ' then shows it twice, the second time as an empty row above the new row that takes no code (and was
-            ' stored as a line with no product); the rows are shown again from the list, as 提交行 does.
+            ' then shows it twice, the second time as an empty row above the new row, where Enter in the last line
+            ' went and a code typed was lost; the rows are shown again from the list, as 提交行 does.
             Dim 离开输入行 = Mono绑定 AndAlso rowIndex >= 0 AndAlso rowIndex < CurrentCellAddress.Y AndAlso 待提交行(CurrentCellAddress.Y)
             Try
                 If Not MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick) Then Return False
