@@ -128,6 +128,8 @@ Partial Class FormOrderPic2013
         Next
         ' The sale screen stores the order's total and its lines' amounts, as it does a returned ticket's.
         OrdersOldFinOrders.打开单据(ClassOrders.NewExport2Orders("图片下单", "服务中", False, Nothing, True, Nothing), "图片下单,保存单据")
+        ' Sent on: the next purchase does not take the lines again.
+        PidCount = 0
         FormOrders.Close()
         ButtonReset_Click(sender, e)
     End Sub
