@@ -81,8 +81,9 @@ Public Class SyncInterfacesTests
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders WHERE Status = N'服务中' AND sn IN (N'M1', N'M2')", True))
         ' [Y] each line carries its product, found by its code, as a line typed into the sale does
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID JOIN Products p ON p.ProductID = d.ProductID WHERE o.sn IN (N'M1', N'M2') AND d.BarCode = N'8400000000991' AND d.Tax = p.Tax", True))
-        ' [AB] 1: no customer has the phone: the sale's default customer 1; the line's amounts as the sale gives them (2 × 1.50 at 10 %), summed into the order
-        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID WHERE o.sn IN (N'M1', N'M2') AND o.CustomerID = 1 AND d.PriceIncTax = 3 AND ABS(d.PriceBase - 3 / 1.1) < 0.001 AND ABS(d.TaxC - (3 - 3 / 1.1)) < 0.001 AND o.TaxC = d.TaxC AND o.PriceBase = d.PriceBase AND o.PriceIncTax = 3", True))
+        ' [AB] 1: no customer has the phone: the sale's default customer 1; the line's amounts as the sale gives them (2 × 1.50 at 10 %), summed into the order;
+        ' [AD] 3 and Discount 0, as the sale's lines (发票IVA详单's Subtotal, (100 - Discount), was empty)
+        Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID WHERE o.sn IN (N'M1', N'M2') AND o.CustomerID = 1 AND d.Discount = 0 AND d.PriceIncTax = 3 AND ABS(d.PriceBase - 3 / 1.1) < 0.001 AND ABS(d.TaxC - (3 - 3 / 1.1)) < 0.001 AND o.TaxC = d.TaxC AND o.PriceBase = d.PriceBase AND o.PriceIncTax = 3", True))
     End Sub
 
     ' [W] 编辑 on a mini order (its row's 编辑 cell): a phone that matches no customer opens FormMiniOrderEdit on a new

@@ -127,14 +127,14 @@ namespace DORVOLIO.Services
             var lines = fsql.Select<MiniOrderDetails>().Where(a => a.MiniOrderId == sn).ToList();
             var customerId = store.Select<Customers>().Where(a => a.Phone == item.LinkmanPhone).First()?.CustomerID;
             // each line's product, found by its code as the sale finds a code typed into it (ID 0 and tax 0 when none),
-            // and its amounts as the sale's totals give a line whose price holds the tax (单据合计处理)
+            // and its amounts as the sale's totals give a line whose price holds the tax (单据合计处理), with no discount, as a sale's line
             var details = lines.Select(l =>
             {
                 var code = l.UserCode;
                 var p = store.Select<DORVOLIO.Models.Dto.ProductsLite>().Where(a => a.BarCode == code || a.UserCode == code).OrderBy(a => a.UserCode).First();
                 var 含税 = (l.UnitPrice ?? 0) * (l.Quantity ?? 0);
                 var 基数 = 含税 / (1 + (decimal)(p?.Tax ?? 0));
-                return new OrderDetails { ProductID = p?.ProductID ?? 0, BarCode = p?.BarCode, UserCode = l.UserCode, ProductName = l.ProductName, Tax = p?.Tax ?? 0, UnitPricePuchase = p?.PricePurchase, UnitPrice = l.UnitPrice, Quantity = l.Quantity, PriceIncTax = 含税, PriceBase = 基数, TaxC = 含税 - 基数 };
+                return new OrderDetails { ProductID = p?.ProductID ?? 0, BarCode = p?.BarCode, UserCode = l.UserCode, ProductName = l.ProductName, Tax = p?.Tax ?? 0, UnitPricePuchase = p?.PricePurchase, UnitPrice = l.UnitPrice, Quantity = l.Quantity, Discount = 0, PriceIncTax = 含税, PriceBase = 基数, TaxC = 含税 - 基数 };
             }).ToList();
             var order = new Orders
             {
