@@ -219,6 +219,17 @@ Partial Public Class FormOrders
     ''' taken again (Load_Product_Deatills).</summary>
     Private Sub Order_DetailsDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
         If _单据输入处理 Is Nothing OrElse _销售.Load_Product_Deatills OrElse e.RowIndex <> Order_DetailsDataGridView.CurrentCellAddress.Y OrElse Order_DetailsDataGridView.Columns(e.ColumnIndex).Name <> "UserCode_Orders" Then Exit Sub
+        ' A code typed into the new row and Tab: Mono's grid commits it while the row is still its new row, whose cells read
+        ' empty (the line got no product); the row is a line once the key's move is over, and is filled then, with the
+        ' totals, as with Enter.
+        If e.RowIndex = Order_DetailsDataGridView.NewRowIndex Then
+            BeginInvoke(Sub()
+                            If e.RowIndex >= Order_DetailsDataGridView.NewRowIndex Then Return
+                            Order_DetailsDataGridView_CellValueChanged(sender, e)
+                            _单据合计处理.计算合计接口("计算合计接口", True)
+                        End Sub)
+            Exit Sub
+        End If
         Dim code = Convert.ToString(Order_DetailsDataGridView(e.ColumnIndex, e.RowIndex).Value)
         If code = "" OrElse _销售.FindCount < 1 Then Exit Sub
         _销售.查询并填充商品信息(量比折扣Tools.查找商品WherStr(code, _销售.CommandTextOrderFormSearchProductWhere))

@@ -159,11 +159,17 @@ Namespace tienda_Sql
         End Property
 
         ''' <summary>Ends the typed row's edit and commits it (Mono's grid then shows the committed row twice, so it
-        ''' is shown again from its list); False when its edit does not end.</summary>
+        ''' is shown again from its list); False when its edit does not end, or when the row can't be committed (a line
+        ''' without its values, e.g. a code whose line was not filled: NoNullAllowedException ended the program): the row
+        ''' stays as typed and the move is not made, as on Windows.</summary>
         Private Function 提交行() As Boolean
             If Not EndEdit() Then Return False
             Dim 数据 = CType(BindingContext(DataSource, DataMember), CurrencyManager)
-            数据.EndCurrentEdit()
+            Try
+                数据.EndCurrentEdit()
+            Catch ex As DataException
+                Return False
+            End Try
             数据.Refresh()
             不取新行 = True
             Return True

@@ -315,4 +315,29 @@ Public Class SaleKeysTests
                    Assert.Equal(1D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                End Sub)
     End Sub
+
+    ' [AD] 1: a code typed into the new row and left with Tab fills its line, as with Enter, and the click on the new row
+    ' commits it (the line got no product, and the click ended the program: Column 'ProductID' does not allow nulls); a
+    ' quantity typed there before any code and left with Tab is no line to commit: the click on the new row is refused.
+    <Fact>
+    Public Sub A_code_left_with_Tab_fills_its_line_and_a_line_that_cant_be_committed_keeps_the_sale()
+        在销售界面(Sub(f) f.Close(),
+                 Sub(sale, cnn)
+                     Dim g = sale.Order_DetailsDataGridView
+                     GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                     GridTypingTests.输入(g, "P1")
+                     GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                     GridTypingTests.输入(g, "P2", Keys.Tab)
+                     Application.DoEvents() ' the key's move is over
+                     GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                     GridTypingTests.点击(g, "Quantity_Orders", g.NewRowIndex)
+                     GridTypingTests.输入(g, "3", Keys.Tab)
+
+                     GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+
+                     Assert.True(sale.Visible)
+                     Assert.Equal({"Agua", "Leche"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
+                     Assert.Equal(3.5D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
+                 End Sub)
+    End Sub
 End Class
