@@ -66,6 +66,11 @@ Partial Public Class FormPurchase
             ' for the first line, which drops it (as the sale's save); with no line before it, the grid leaves its cells.
             Dim 行 = TryCast(Purchase_DetailsBindingSource.Current, DataRowView)
             If 行 IsNot Nothing AndAlso 行.IsNew AndAlso IsDBNull(行("ProductID")) Then 单据DGV.CurrentCell = If(单据DGV.RowCount > 1, 单据DGV(0, 0), Nothing) Else Purchase_DetailsBindingSource.EndEdit()
+            ' A code that found no product (商品不存在, the box answered No) is no line either: nothing is stored for it (the
+            ' line stayed, and was stored with OrderID and ProductID NULL).
+            For Each 无商品 In JalvitiaDataSet.Purchase_Details.Select("ProductID IS NULL")
+                无商品.Delete()
+            Next
             合计()
             PurchaseTableAdapter.Update(JalvitiaDataSet.Purchase)
             Purchase_DetailsTableAdapter.Update(JalvitiaDataSet.Purchase_Details)

@@ -82,6 +82,32 @@ Public Class PurchaseEntryTests
         Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
     End Sub
 
+    ' [AD] 2: a code that found no product (ZZZ999 + Enter, the box 商品不存在，添加新商品吗? answered No) between two codes is
+    ' no line: 结账 stores the two lines, their SubTotal and stock, and nothing for it (it was stored as a line with
+    ' OrderID and ProductID NULL).
+    <Fact>
+    Public Sub A_code_that_found_no_product_is_stored_as_no_line()
+        Dim 框 As New Timer With {.Interval = 100}
+        AddHandler 框.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(box) box.Close())
+        Dim 库存 As Double
+        框.Start()
+        Try
+            Dim id = 进货(Sub(f, g)
+                               库存 = CDbl(查("SELECT SUM(UnitsInStock) FROM Products"))
+                               For Each code In {"P001", "ZZZ999", "P002"}
+                                   GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                                   GridTypingTests.输入(g, code)
+                               Next
+                           End Sub)
+            Assert.Equal(1.5, CDbl(查("SELECT SubTotal FROM Purchase WHERE OrderID = " & id)), 4)
+            Assert.Equal("2", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE OrderID = " & id))
+            Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
+            Assert.Equal(库存 + 2, CDbl(查("SELECT SUM(UnitsInStock) FROM Products")))
+        Finally
+            框.Dispose()
+        End Try
+    End Sub
+
     ' [AA] 3: the direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
     ' empty (it took the two lines again: they stayed queued in PidI/PidC).
     <Fact>
