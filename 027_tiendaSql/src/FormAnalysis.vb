@@ -21,6 +21,9 @@ Public Class FormAnalysis
         _dataService = reportService
 
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        ' Mono lays the menu's search box out as wide as its text, 1 px while empty (what was typed was not seen, and Home
+        ' or End in it hung the program): its text box keeps the designer's width.
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(100, 0)
     End Sub
 
     Private Sub FormAnalysis_Load(sender As Object, e As EventArgs) Handles MyBase.Load

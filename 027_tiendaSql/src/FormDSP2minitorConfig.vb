@@ -106,6 +106,9 @@ Public Class FormDSP2minitorConfig
     End Sub
 
     Private Sub FormDSP2minitorConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono lays the 授权码 box out as wide as its text, 1 px while empty (what was typed was not seen, and Home or End
+        ' in it hung the program): its text box keeps the designer's width.
+        tbAutCode.TextBox.MinimumSize = New Size(100, 0)
         ' The stored split must lie within 1 to 99999, or setting Value throws here and the form
         ' fails to load.
         NumericUpDown1.Value = My.Settings.DSP2minitorConfigSplit

@@ -36,6 +36,9 @@ Public Class FormIVA_detais
         ' This call is required by the designer.
         InitializeComponent()
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        ' Mono lays the id box out as wide as its text, 1 px while empty (an id typed was not seen, and Home or End in it
+        ' hung the program): its text box keeps the designer's width.
+        OrderIDToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         ' An order saved without TaxInclude shows the box undecided, and a saved True / False checked or not, as
         ' Windows' binding does (Mono's throws, and the order's other bound boxes, 税 / Base / 附加税, kept 0).
         TaxIncludeCheckBox.DataBindings("CheckState").NullValue = CheckState.Indeterminate

@@ -23,6 +23,9 @@ Public Class FormOrderList2
     End Sub
 
     Private Sub FormPayMode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono lays the 号码 box out as wide as its text, 1 px while empty (what was typed was not seen, and Home or End in
+        ' it hung the program): its text box keeps the designer's width.
+        ToolStripTextBoxFind.TextBox.MinimumSize = New Size(100, 0)
         ' The first load uses the pickers' default dates, so the grid opens with today's orders.
         Me.ButtonOrderMonthF.PerformClick()
     End Sub

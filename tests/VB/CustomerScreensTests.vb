@@ -260,4 +260,23 @@ Public Class CustomerScreensTests
             Assert.Equal(20D, CDec(f.TextBoxBase.Text))
         End Using
     End Sub
+
+    ' [AE] 4: the id box shows the designer's width (Mono laid it out 1 px wide: an id typed was not seen, and End hung
+    ' the program), and an id typed, Home, End and BackSpace work in it as the keyboard sends them.
+    <Fact>
+    Public Sub The_invoice_tax_details_id_box_shows_its_width_and_takes_End_and_BackSpace()
+        Using f As New FormIVA_detais
+            f.Show()
+            Dim box = f.OrderIDToolStripTextBox.TextBox
+            Assert.Equal(100, box.Width)
+            box.Focus()
+            Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim 按 = Sub(msg As Integer, key As Integer) wndProc.Invoke(box, {Message.Create(box.Handle, msg, New IntPtr(key), IntPtr.Zero)})
+            按(&H102, AscW("5"c)) : 按(&H102, AscW("7"c))
+            按(&H100, Keys.Home) : 按(&H100, Keys.End)
+            按(&H100, Keys.Back) : 按(&H102, 8)
+            按(&H102, AscW("9"c))
+            Assert.Equal("59", f.OrderIDToolStripTextBox.Text)
+        End Using
+    End Sub
 End Class
