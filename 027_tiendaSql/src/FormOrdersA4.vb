@@ -32,6 +32,9 @@ Public Class FormOrdersA4
     End Sub
 
     Private Sub FormOrdersA4Factura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono lays the id box out as wide as its text, 1 px while empty (an id typed was not seen, and Home or End in it
+        ' hung the program): its text box keeps the designer's width.
+        OrderIDToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         ' Customers, Orders and DataTableA4 are filled separately, each with only part of the
         ' data. With constraints off, missing related rows don't raise errors during the fills.
         Me.jalvitiaDataSet.EnforceConstraints = False

@@ -984,7 +984,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("400")>  _
         Public Property DSP2minitorConfigSplit() As Integer
             Get
                 Return CType(Me("DSP2minitorConfigSplit"),Integer)
