@@ -4,7 +4,11 @@ Namespace tienda_Sql
 Public Class FormRopaColor
     Private Sub FormRopaColor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
+        ' The grid is bound again after the fill (Mono's grid shows no rows filled after binding, and a click into it
+        ' took an empty row and ended the program), as FormOrderPic2013 does.
+        ColorDataGridView.DataSource = Nothing
         Me.ColorTableAdapter.Fill(Me.JalvitiaDataSet.Color)
+        ColorDataGridView.DataSource = ColorBindingSource
         Call filllistboxwithcolors()
         Dim iColorRgb As Integer
         For Each row As DataGridViewRow In ColorDataGridView.Rows
@@ -25,12 +29,18 @@ Public Class FormRopaColor
     Private Sub ColorBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ColorBindingNavigatorSaveItem.Click
         ' Validate then EndEdit push any open cell edit into the table before Update writes it (Mono's Validate does
         ' nothing: the grid ends its edit itself); the grid then shows its rows again from the table (Mono's grid showed
-        ' the row committed here twice, and the next colour went into that copy, which no row of the table holds).
-        Me.Validate()
-        ColorDataGridView.EndEdit()
-        Me.ColorBindingSource.EndEdit()
-        Me.ColorBindingSource.ResetBindings(False)
-        Me.ColorTableAdapter.Update(Me.JalvitiaDataSet.Color)
+        ' the row committed here twice, and the next colour went into that copy, which no row of the table holds). A row
+        ' the table refuses (the grid's new row taken and left empty: Column 'Color' does not allow nulls) is told, as
+        ' 尺寸's save does (it ended the program).
+        Try
+            Me.Validate()
+            ColorDataGridView.EndEdit()
+            Me.ColorBindingSource.EndEdit()
+            Me.ColorBindingSource.ResetBindings(False)
+            Me.ColorTableAdapter.Update(Me.JalvitiaDataSet.Color)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged

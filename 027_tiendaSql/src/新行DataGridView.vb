@@ -46,6 +46,18 @@ Namespace tienda_Sql
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             If Not 值可取() Then Return False
+            ' A move to another row from a row edited in a grid sorted by a header click (its item in edit, see
+            ' OnCellBeginEdit): the row's edit ends and the row takes its place in the sort first, and the move goes to
+            ' the row clicked where it then stands (ended inside Mono's move, the rows shown again left it on a lost cell).
+            Dim 编辑项 = If(Mono绑定 AndAlso SortedColumn IsNot Nothing AndAlso CurrentCellAddress.Y >= 0 AndAlso rowIndex >= 0 AndAlso rowIndex <> CurrentCellAddress.Y, TryCast(Rows(CurrentCellAddress.Y).DataBoundItem, DataRowView), Nothing)
+            If 编辑项 IsNot Nothing AndAlso 编辑项.IsEdit AndAlso Not 编辑项.IsNew Then
+                Dim 目标 = If(rowIndex = NewRowIndex, Nothing, Rows(rowIndex).DataBoundItem)
+                If Not EndEdit() Then Return False
+                编辑项.EndEdit()
+                rowIndex = If(目标 Is Nothing, NewRowIndex, CType(BindingContext(DataSource, DataMember), CurrencyManager).List.IndexOf(目标))
+                ' Mono's click or key then selects the row at the place clicked before the sort: the row moved to is selected.
+                BeginInvoke(New MethodInvoker(Sub() If CurrentCell IsNot Nothing Then CurrentCell = CurrentCell))
+            End If
             If Mono绑定 AndAlso Not throughMouseClick AndAlso rowIndex = NewRowIndex AndAlso rowIndex = CurrentCellAddress.Y AndAlso
                columnIndex = CurrentCellAddress.X AndAlso IsCurrentCellInEditMode AndAlso Not Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
                 新行编辑.SetValue(Me, False)
@@ -96,6 +108,16 @@ Namespace tienda_Sql
                 不取新行 = False
             End Try
         End Function
+
+        ''' <summary>A cell of a row in a grid sorted by a header click begins its edit: the row's item is put in edit, as
+        ''' Windows' grid does, so the value goes into the list only when the row is left. Mono's grid wrote it at once:
+        ''' the row moved to its new place in the sort under the cell still in edit, and Mono's grid, showing the rows
+        ''' again, wrote the same value into each row that took the edited row's place on its way.</summary>
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            Dim 项 = If(Mono绑定 AndAlso SortedColumn IsNot Nothing, TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView), Nothing)
+            If 项 IsNot Nothing AndAlso Not 项.IsNew Then 项.BeginEdit()
+            MyBase.OnCellBeginEdit(e)
+        End Sub
 
         ''' <summary>The new row that the move after a typed line left untaken is taken when its edit begins (a
         ''' key, a click), as on Windows; a save meanwhile stores no empty row.</summary>

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [AA] 4-7: what the main menu's dialog, the sites and colours grids and the tool strips' place store, as a user types it.
+' [AA] 4-7, [AE] 1-3: what the main menu's dialog, the sites, colours and sizes grids and the tool strips' place store, as a user types it.
 Public Class MenuStoresTests
     Implements IClassFixture(Of GridTypingTests.Tienda)
 
@@ -59,6 +59,85 @@ Public Class MenuStoresTests
                   Assert.Equal("A02", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT Code FROM Color WHERE Color = N'Azul'", True))
                   Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Color", True))
                   f.Close()
+              End Sub)
+    End Sub
+
+    ' [AE] 1 鞋类管理 尺寸: a size's end left in its cell when 保存数据 is clicked is stored (the save ended on "Column
+    ' 'End_Size' does not allow nulls." and stored nothing), and so is the next size typed after that save.
+    <Fact>
+    Public Sub Two_sizes_saved_with_the_last_number_in_its_cell_are_stored()
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Stock_鞋类管理_尺寸.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormRopaSize)().Last()
+                  Dim g = f.SizeDataGridView
+                  Dim 消息 As New List(Of String)
+                  Dim t As New Timer With {.Interval = 200}
+                  AddHandler t.Tick, Sub()
+                                         For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                             消息.Add(m.Text)
+                                             m.Close()
+                                         Next
+                                     End Sub
+                  t.Start()
+                  For Each s In {({"36", "46"}), ({"38", "44"})}
+                      GridTypingTests.点击(g, "Start_Size", g.NewRowIndex)
+                      GridTypingTests.输入(g, s(0), Keys.Tab)
+                      g.BeginEdit(True)
+                      g.EditingControl.Text = s(1)
+                      f.ColorBindingNavigatorSaveItem.PerformClick()
+                  Next
+                  t.Dispose()
+                  f.Close()
+
+                  Assert.Empty(消息)
+                  Assert.Equal("1", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Size WHERE Start_Size = 36 AND End_Size = 46", True))
+                  Assert.Equal("1", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Size WHERE Start_Size = 38 AND End_Size = 44", True))
+              End Sub)
+    End Sub
+
+    ' [AE] 2 尺寸 and 颜色 opened with rows stored show them, and a click into the grid goes on (they showed one empty row
+    ' only, and the click ended the program: NoNullAllowedException).
+    <Fact>
+    Public Sub Sizes_and_colours_stored_are_shown_and_a_click_into_the_grid_goes_on()
+        For Each 语句 In {"DELETE FROM Size", "INSERT INTO Size (Start_Size, End_Size) VALUES (36, 46), (20, 30)", "DELETE FROM Color", "INSERT INTO Color (Color, Code) VALUES (N'Rojo', N'R01'), (N'Azul', N'A02')"}
+            DORVOLIO.vb.MsSQL.SQL_quiry1(语句)
+        Next
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Stock_鞋类管理_尺寸.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormRopaSize)().Last()
+                  GridTypingTests.点击(f.SizeDataGridView, "End_Size", 0)
+                  Assert.Equal({20, 36}, f.SizeDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("Start_Size").Value)).OrderBy(Function(x) x))
+                  f.Close()
+                  menu.TSMenuItem_MM_Stock_鞋类管理_颜色.PerformClick()
+                  Dim c = Application.OpenForms.OfType(Of FormRopaColor)().Last()
+                  GridTypingTests.点击(c.ColorDataGridView, "Color_Code", 0)
+                  Assert.Equal({"R01", "A02"}, c.ColorDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Color_Code").Value)))
+                  c.Close()
+              End Sub)
+        DORVOLIO.vb.MsSQL.SQL_quiry1("DELETE FROM Color")
+    End Sub
+
+    ' [AE] 3 尺寸 sorted by a click on 尺码-始: 20 changed to 40 and a click on another row changes that size alone (the 40
+    ' was written into every row the edited one passed on its way to its new place, and 保存数据 stored it).
+    <Fact>
+    Public Sub An_edit_in_the_sizes_sorted_by_a_header_click_changes_that_size_alone()
+        For Each 语句 In {"DELETE FROM Size", "INSERT INTO Size (Start_Size, End_Size) VALUES (36, 46), (20, 30), (38, 44)"}
+            DORVOLIO.vb.MsSQL.SQL_quiry1(语句)
+        Next
+        在主菜单(_cs, Sub(menu)
+                  menu.TSMenuItem_MM_Stock_鞋类管理_尺寸.PerformClick()
+                  Dim f = Application.OpenForms.OfType(Of FormRopaSize)().Last()
+                  Dim g = f.SizeDataGridView
+                  GridTypingTests.点击(g, "Start_Size", -1)
+                  GridTypingTests.点击(g, "Start_Size", 0)
+                  g.BeginEdit(True)
+                  g.EditingControl.Text = "40"
+                  GridTypingTests.点击(g, "End_Size", 2)
+                  f.ColorBindingNavigatorSaveItem.PerformClick()
+                  f.Close()
+
+                  Assert.Equal("1", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Size WHERE Start_Size = 40 AND End_Size = 30", True))
+                  Assert.Equal("2", DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Size WHERE Start_Size IN (36, 38)", True))
               End Sub)
     End Sub
 
