@@ -24,6 +24,11 @@ Namespace tienda_Sql
             Dim 列 As Integer = CurrentCellAddress.X
             Try
                 MyBase.OnUserAddedRow(e)
+                ' A click on the new row from a line above the last: Mono's grid first moves to the last line and takes
+                ' the row from there, so its mark of the row taken stays set (a move from the new row clears it); the
+                ' next move out of the typed cell (the sale's jump to the code cell) then cancelled the row and read the
+                ' cell it left (ArgumentOutOfRangeException ended the program). The mark is cleared, as after any taking.
+                If Mono绑定 Then 新行编辑.SetValue(Me, False)
                 ' Mono's AddNew leaves the first column current: the clicked cell stays current.
                 If 列 >= 0 AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.ColumnIndex <> 列 Then CurrentCell = Me(列, CurrentCell.RowIndex)
             Catch ex As ArgumentOutOfRangeException When Mono绑定

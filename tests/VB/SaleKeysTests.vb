@@ -340,4 +340,24 @@ Public Class SaleKeysTests
                      Assert.Equal(3.5D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                  End Sub)
     End Sub
+
+    ' [AD] 1: two lines, a click on the first line's quantity and then on the new row's quantity, a quantity + Tab before any
+    ' code: the program ended on the Tab (ArgumentOutOfRangeException from the sale's move to the line's code cell).
+    <Fact>
+    Public Sub A_quantity_typed_into_the_new_row_clicked_from_the_first_line_keeps_the_sale()
+        在销售界面(Sub(f) f.Close(),
+                 Sub(sale, cnn)
+                     Dim g = sale.Order_DetailsDataGridView
+                     GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                     GridTypingTests.输入(g, "P1")
+                     GridTypingTests.输入(g, "P2")
+                     GridTypingTests.点击(g, "Quantity_Orders", 0)
+                     GridTypingTests.点击(g, "Quantity_Orders", g.NewRowIndex)
+
+                     GridTypingTests.输入(g, "2", Keys.Tab)
+
+                     Assert.True(sale.Visible)
+                     Assert.Equal({"Agua", "Leche"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
+                 End Sub)
+    End Sub
 End Class
