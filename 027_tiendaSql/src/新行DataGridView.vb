@@ -109,6 +109,12 @@ Namespace tienda_Sql
                 CType(BindingContext(DataSource, DataMember), CurrencyManager).Refresh()
                 CurrentCell = Me(columnIndex, rowIndex)
                 Return True
+            Catch ex As DataException When Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso 待提交行(CurrentCellAddress.Y)
+                ' A Tab from the typed new row while its value is refused (a code with no product, after Esc on the
+                ' product list): Mono's EndEdit commits the row unfinished (NoNullAllowedException ended the program);
+                ' the row stays, its cell in edit, as on Windows and as after a click (OnMouseDown).
+                EditingControl.Focus()
+                Return False
             Finally
                 不取新行 = False
             End Try

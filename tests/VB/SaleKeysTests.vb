@@ -360,4 +360,25 @@ Public Class SaleKeysTests
                      Assert.Equal({"Agua", "Leche"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
                  End Sub)
     End Sub
+
+    ' [AD] 1: a code with no product typed into the new row and left with Tab, Esc on the product list: the program ended
+    ' (Column 'ProductID' does not allow nulls, from the Tab's move); the sale goes on and a code typed then fills the line.
+    <Fact>
+    Public Sub A_code_with_no_product_left_with_Tab_and_Esc_on_the_list_keeps_the_sale()
+        在销售界面(Sub(f)
+                   If TypeOf f Is FormProduct Then f.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Escape)}) Else f.Close()
+               End Sub,
+               Sub(sale, cnn)
+                   Dim g = sale.Order_DetailsDataGridView
+                   GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                   GridTypingTests.输入(g, "ZZZ", Keys.Tab)
+                   Application.DoEvents()
+
+                   GridTypingTests.点击(g, "UserCode_Orders", 0)
+                   GridTypingTests.输入(g, "P1")
+
+                   Assert.True(sale.Visible)
+                   Assert.Equal({"Agua"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
+               End Sub)
+    End Sub
 End Class
