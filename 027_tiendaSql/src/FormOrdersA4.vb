@@ -16,6 +16,9 @@ Public Class FormOrdersA4
     Public OrderID As Integer = 0
     Dim delfilename As String
     Private Sub FormOrdersFactura_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono's validation of the children refuses the close while a box bound to an amount of the
+        ' order that is NULL (SubTotal) shows no text (as FormOrders): 关闭, Esc and 打印's close did nothing.
+        e.Cancel = False
 
     End Sub
 

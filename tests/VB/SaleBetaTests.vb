@@ -80,6 +80,29 @@ Public Class SaleBetaTests
         End Try
     End Sub
 
+    ' [AF] 3: 打印报价单 with 打印大票 on and OrderFormatNewA4 off opens the order's A4 preview (FormOrdersA4), and 关闭
+    ' closes it (Mono's validation of its box bound to the order's NULL SubTotal refused the close).
+    <Fact>
+    Public Sub The_A4_preview_of_a_quotation_closes()
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.PrnA4, s.OrderFormatNewA4}
+        Try
+            s.OrderFormatNewA4 = False
+            在开单Beta("(N'B7', N'8400000000317', N'Miel', 4, 0.1, 10)",
+                     Sub(sale, cnn)
+                         If Not s.PrnA4 Then sale.打印大票ToolStripMenuItem.PerformClick()
+                         输入(sale.Order_DetailsDataGridView, "B7")
+                         sale.打印报价单ToolStripMenuItem.PerformClick()
+                         Dim a4 = Application.OpenForms.OfType(Of FormOrdersA4)().Single()
+                         a4.ButtonClose.PerformClick()
+                         Assert.True(a4.IsDisposed)
+                     End Sub)
+        Finally
+            s.PrnA4 = before(0)
+            s.OrderFormatNewA4 = before(1)
+        End Try
+    End Sub
+
     ' A quantity mistyped (".") + Enter drops its line, as the screen's DataError sets out to (under Mono it ended
     ' the program: stack overflow); the next code typed fills the next line.
     <Fact>
