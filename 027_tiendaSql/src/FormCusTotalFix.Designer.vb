@@ -40,7 +40,7 @@ Partial Class FormCusTotalFix
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.CusTotalFixBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
-        Me.CusTotalFixDataGridView = New System.Windows.Forms.DataGridView()
+        Me.CusTotalFixDataGridView = New tienda_Sql.新行DataGridView()
         Me.CustomerID = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()

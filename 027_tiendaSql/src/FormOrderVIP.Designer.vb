@@ -41,7 +41,7 @@ Partial Class FormOrderVIP
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.OrdersRemoteVIPBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
-        Me.OrdersRemoteVIPDataGridView = New System.Windows.Forms.DataGridView()
+        Me.OrdersRemoteVIPDataGridView = New tienda_Sql.新行DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -51,6 +51,10 @@ Namespace tienda_Sql
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
             If Not 值可取() Then Return False
+            ' The list filled while the grid is bound (a screen's Load, a refresh): Mono's grid moves to the list's new
+            ' position before it shows the row added, that is onto its new row, and took that row as if clicked (the rows
+            ' filled were not shown, and a click ended the program). The move waits for the row, as on Windows.
+            If Mono绑定 AndAlso rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso rowIndex < CType(BindingContext(DataSource, DataMember), CurrencyManager).Count AndAlso Not 待提交行(rowIndex) Then Return False
             ' A move to another row from a row edited in a grid sorted by a header click (its item in edit, see
             ' OnCellBeginEdit): the row's edit ends and the row takes its place in the sort first, and the move goes to
             ' the row clicked where it then stands (ended inside Mono's move, the rows shown again left it on a lost cell).
