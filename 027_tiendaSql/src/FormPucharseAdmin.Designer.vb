@@ -41,7 +41,7 @@ Partial Class FormPucharseAdmin
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.PurchaseBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton
-        Me.PurchaseDataGridView = New System.Windows.Forms.DataGridView
+        Me.PurchaseDataGridView = New tienda_Sql.新行DataGridView
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -80,7 +80,7 @@ Partial Class FormPucharseAdmin
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.Purchase_DetailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Purchase_DetailsTableAdapter = New tienda_Sql.jalvitiaDataSetTableAdapters.Purchase_DetailsTableAdapter
-        Me.Purchase_DetailsDataGridView = New System.Windows.Forms.DataGridView
+        Me.Purchase_DetailsDataGridView = New tienda_Sql.新行DataGridView
         Me.DataGridViewTextBoxColumn36 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn37 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn38 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -27,7 +27,7 @@ Partial Class FormPurchaseImportGH
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormPurchaseImportGH))
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.TextBoxImporte = New System.Windows.Forms.TextBox()
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New tienda_Sql.新行DataGridView()
         Me.JalvitiaDataSet = New tienda_Sql.jalvitiaDataSet()
         Me.ProductsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ProductsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)

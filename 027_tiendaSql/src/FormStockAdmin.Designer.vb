@@ -58,7 +58,7 @@ Partial Class FormStockAdmin
         Me.TabPageProduct = New System.Windows.Forms.TabPage()
         Me.TabPageStockName = New System.Windows.Forms.TabPage()
         Me.ButtonSave = New System.Windows.Forms.Button()
-        Me.StockNameDataGridView = New System.Windows.Forms.DataGridView()
+        Me.StockNameDataGridView = New tienda_Sql.新行DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ProductsTableAdapter = New tienda_Sql.jalvitiaDataSetTableAdapters.ProductsTableAdapter()
