@@ -249,11 +249,8 @@ Public Class FormPurchaseImportGH
 
                 LabelMsg.Text = "导入到文件" & filename & "完成。" & CRLF & "成功导入" & Articulos_Importados & "条记录中的" & Articulos_Anadidos & "条。耗时" & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟." & "更新" & Articulos_Actualizados & " / 添加 " & Cantidad_Articulos
 
-                ' Reloads the grid so it shows the rows just inserted or updated. The grid is bound again after the fill (Mono's
-                ' grid showed none of the rows filled, and a click into its new row ended the program), as FormRopaColor does.
-                DataGridView1.DataSource = Nothing
+                ' Reloads the grid so it shows the rows just inserted or updated.
                 ProductsTableAdapter.FillBySimple(JalvitiaDataSet.Products)
-                DataGridView1.DataSource = ProductsBindingSource
                 ProgressBar1.Visible = False
                 watch.Reset()
                 editadd = False

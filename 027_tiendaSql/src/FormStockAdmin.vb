@@ -5,11 +5,8 @@ Public Class FormStockAdmin
     Private Sub FormStockAdmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call ClassLanguageHelper.HiDpiForeachPanelControls(Me)
         ' The combo columns show names looked up in StockName and Products, so both tables must be
-        ' filled for stock rows to show names. The bins' grid is bound again after the fill (Mono's grid took its new row
-        ' as a new bin when the rows came in, and a click on a bin ended the program), as FormRopaColor does.
-        StockNameDataGridView.DataSource = Nothing
+        ' filled for stock rows to show names.
         Me.StockNameTableAdapter.Fill(Me.wmsDataSet.StockName)
-        StockNameDataGridView.DataSource = StockNameBindingSource
 
         Me.StockTableAdapter.FillSumProduct(Me.wmsDataSet.Stock)
 
