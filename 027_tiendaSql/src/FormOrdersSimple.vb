@@ -136,6 +136,12 @@ Partial Class FormOrdersSimple
     ''' </summary>
     Private Sub Order_DetailsDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
         If 填充中 OrElse e.RowIndex < 0 Then Exit Sub
+        ' A value typed into the new row and Tab: Mono's grid commits it while the row is still its new row, whose cells
+        ' read empty (the line got no product); the row is a line once the key's move is over, and is filled then.
+        If e.RowIndex = Order_DetailsDataGridView.NewRowIndex Then
+            BeginInvoke(Sub() If e.RowIndex < Order_DetailsDataGridView.NewRowIndex Then Order_DetailsDataGridView_CellValueChanged(sender, e))
+            Exit Sub
+        End If
         Dim row As DataGridViewRow = Order_DetailsDataGridView.Rows(e.RowIndex)
         Select Case Order_DetailsDataGridView.Columns(e.ColumnIndex).Name
             Case "UserCode_Orders"

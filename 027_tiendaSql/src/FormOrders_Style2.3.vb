@@ -12,6 +12,12 @@ Partial Public Class FormOrders_Style2
         PicturePictureBox.Visible = False
         '图片隐藏
 
+        ' A code typed into the new row and Tab: Mono's grid commits it while the row is still its new row, the grid's
+        ' last (the line got no product); the row is a line once the key's move is over, and is filled then, as with Enter.
+        If e.RowIndex = Order_DetailsDataGridView.NewRowIndex AndAlso Order_DetailsDataGridView.Columns(e.ColumnIndex).Name = "UserCode_Orders" Then
+            BeginInvoke(Sub() If e.RowIndex < Order_DetailsDataGridView.NewRowIndex Then Order_DetailsDataGridView_CellValueChanged(sender, e))
+            Exit Sub
+        End If
         If e.RowIndex = Order_DetailsDataGridView.RowCount - 1 Then Exit Sub
         ' 开的单退货的时候 不弹出产品列表
         If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
