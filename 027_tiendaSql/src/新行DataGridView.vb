@@ -141,6 +141,16 @@ Namespace tienda_Sql
             Return MyBase.BeginEdit(selectAll)
         End Function
 
+        ''' <summary>A cell of the new row taken whose edit ends empty (only entered, or its text erased): Mono's commit
+        ''' stores the empty text "" where Windows' parse gives the column's null (the style's NullValue "" stands for it),
+        ''' so the row passed the table's NOT NULL and 推车管理's save on CellEndEdit stored it empty; the row takes the null,
+        ''' and the row left is dropped as Windows drops the new row left untouched.</summary>
+        Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
+            Dim 格 = If(Mono绑定 AndAlso e.ColumnIndex >= 0 AndAlso Columns(e.ColumnIndex).IsDataBound AndAlso 待提交行(e.RowIndex), Me(e.ColumnIndex, e.RowIndex), Nothing)
+            If 格 IsNot Nothing AndAlso 格.IsInEditMode AndAlso Equals(格.EditedFormattedValue, "") AndAlso Equals(格.InheritedStyle.NullValue, "") Then CType(Rows(e.RowIndex).DataBoundItem, DataRowView)(格.OwningColumn.DataPropertyName) = 格.InheritedStyle.DataSourceNullValue
+            MyBase.OnCellValueChanged(e)
+        End Sub
+
         ''' <summary>Enter in the typed new row of a screen that does not move on Enter itself: the move to the
         ''' next line's new row that the sale makes (Mono's own EndEdit left the typed row the new row,
         ''' whose cells read empty, while the screen's CellEndEdit read it).</summary>

@@ -11,20 +11,21 @@ Public Class NewRowGridsTests
         _cs = tienda.Server.ConnectionString("jalvitia")
     End Sub
 
-    ' 最近更新的商品列表, 调整中心 and VIP消费记录 with a row each show their rows; a click into the new row, Esc, a click into
-    ' it again and a click on the first row: the screen goes on with its rows, and nothing is stored.
+    ' 最近更新的商品列表, 调整中心, VIP消费记录 and 推车管理 with a row each show their rows; a click into the new row, Esc, a click
+    ' into it again (推车管理's cell begins its edit) and a click on the first row: the screen goes on with its rows, and nothing
+    ' is stored (推车管理 saves on CellEndEdit: Mono's commit of the empty edit stored an empty location).
     <Fact>
     Public Sub A_click_into_the_new_row_and_out_again_keeps_the_screen_and_stores_nothing()
         在主菜单(_cs, Sub(menu)
                   For Each 语句 In {"INSERT INTO ProductUpdateLog (ProductID, UpdateTimeStamp, ProductName) VALUES (1, N'1', N'Agua 1L')",
                                     "INSERT INTO Orders (Status, CustomerID, SubTotal, Receivd) VALUES (N'已结账', 1, 5, 5)",
-                                    "INSERT INTO OrdersRemoteVIP (CustomerID, Subtotal) VALUES (N'V1', N'5')"}
+                                    "INSERT INTO OrdersRemoteVIP (CustomerID, Subtotal) VALUES (N'V1', N'5')", "INSERT INTO StockName (stock_ID) VALUES (N'A01')"}
                       DORVOLIO.vb.MsSQL.SQL_quiry1(语句)
                   Next
-                  For Each 项 In {(menu.最近更新的商品列表ToolStripMenuItem, GetType(FormProductUpdateLog), "ProductUpdateLog"), (menu.TSMenuItem_MM_Inquiry_调整中心, GetType(FormCusTotalFix), "Customers"), (menu.TSMenuItem_MM_Config_高级_VIP消费记录, GetType(FormOrderVIP), "OrdersRemoteVIP")}
+                  For Each 项 In {(menu.最近更新的商品列表ToolStripMenuItem, GetType(FormProductUpdateLog), "ProductUpdateLog"), (menu.TSMenuItem_MM_Inquiry_调整中心, GetType(FormCusTotalFix), "Customers"), (menu.TSMenuItem_MM_Config_高级_VIP消费记录, GetType(FormOrderVIP), "OrdersRemoteVIP"), (menu.推车管理ToolStripMenuItem, GetType(FormCart), "StockName")}
                       项.Item1.PerformClick()
                       Dim f = Application.OpenForms.Cast(Of Form)().Last(Function(x) x.GetType() Is 项.Item2)
-                      Dim g = f.Controls.OfType(Of DataGridView)().Single()
+                      Dim g = If(f.Controls.OfType(Of DataGridView)().SingleOrDefault(), CType(f.Controls.Find("DataGridViewStockName", True).Single(), DataGridView))
                       Dim 列 = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Name
                       Dim 存有 = DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True)
                       Dim 行数 = g.NewRowIndex
