@@ -82,6 +82,9 @@ Partial Class FormOrdersSimple
 
     ''' <summary>The ticket and its lines written (保存数据; 挂单 and 结账F12 save first).</summary>
     Private Sub 保存单据()
+        ' A code that found no product, still in edit (its line marked 号码不存在), is no line: its edit is cancelled, as
+        ' Esc does, and the row taken is dropped below (Mono's EndEdit committed it unfinished: NoNullAllowedException).
+        If Order_DetailsDataGridView.IsCurrentCellInEditMode AndAlso Order_DetailsDataGridView.CurrentRow.ErrorText <> "" Then Order_DetailsDataGridView.CancelEdit()
         Me.Validate()
         Order_DetailsDataGridView.EndEdit()
         Me.OrdersBindingSource.EndEdit()
@@ -137,9 +140,16 @@ Partial Class FormOrdersSimple
     Private Sub Order_DetailsDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellValueChanged
         If 填充中 OrElse e.RowIndex < 0 Then Exit Sub
         ' A value typed into the new row and Tab: Mono's grid commits it while the row is still its new row, whose cells
-        ' read empty (the line got no product); the row is a line once the key's move is over, and is filled then.
+        ' read empty (the line got no product); the row is a line once the key's move is over, and is filled then and
+        ' committed (its subtotal, the table's expression, is empty until then), with the totals, as with Enter.
         If e.RowIndex = Order_DetailsDataGridView.NewRowIndex Then
-            BeginInvoke(Sub() If e.RowIndex < Order_DetailsDataGridView.NewRowIndex Then Order_DetailsDataGridView_CellValueChanged(sender, e))
+            BeginInvoke(Sub()
+                            If e.RowIndex >= Order_DetailsDataGridView.NewRowIndex Then Return
+                            Order_DetailsDataGridView_CellValueChanged(sender, e)
+                            Dim 格 = Order_DetailsDataGridView.CurrentCellAddress
+                            If IsNumeric(Order_DetailsDataGridView("ProductID_Orders", e.RowIndex).Value) Then Order_DetailsBindingSource.EndEdit() : Order_DetailsBindingSource.ResetBindings(False) : Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(格.X, 格.Y)
+                            tax_Ptotal()
+                        End Sub)
             Exit Sub
         End If
         Dim row As DataGridViewRow = Order_DetailsDataGridView.Rows(e.RowIndex)

@@ -273,8 +273,9 @@ Partial Public Class FormOrders_Style2
     End Sub
 
     Private Sub Order_DetailsDataGridView_CellValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles Order_DetailsDataGridView.CellValidating
-        ' The last grid row and tickets not at status index 0 are not validated.
-        If e.RowIndex = Order_DetailsDataGridView.RowCount - 1 Or Not StatusComboBox.SelectedIndex = 0 Then
+        ' The last grid row left as it was and tickets not at status index 0 are not validated (a code typed into the
+        ' new row and Tab: Mono's grid validates it while the row is still its last, where Windows' is under a new row).
+        If e.RowIndex = Order_DetailsDataGridView.RowCount - 1 AndAlso Equals(e.FormattedValue, Order_DetailsDataGridView(e.ColumnIndex, e.RowIndex).FormattedValue) Or Not StatusComboBox.SelectedIndex = 0 Then
             Exit Sub
         End If
         ' The column comes from the current cell, not from e.ColumnIndex.

@@ -13,9 +13,17 @@ Partial Public Class FormOrders_Style2
         '图片隐藏
 
         ' A code typed into the new row and Tab: Mono's grid commits it while the row is still its new row, the grid's
-        ' last (the line got no product); the row is a line once the key's move is over, and is filled then, as with Enter.
+        ' last (the line got no product); the row is a line once the key's move is over, and is filled then and committed
+        ' (its subtotal, the table's expression, is empty until then), with the totals the grid's KeyUp gives, as with Enter.
         If e.RowIndex = Order_DetailsDataGridView.NewRowIndex AndAlso Order_DetailsDataGridView.Columns(e.ColumnIndex).Name = "UserCode_Orders" Then
-            BeginInvoke(Sub() If e.RowIndex < Order_DetailsDataGridView.NewRowIndex Then Order_DetailsDataGridView_CellValueChanged(sender, e))
+            BeginInvoke(Sub()
+                            If e.RowIndex >= Order_DetailsDataGridView.NewRowIndex Then Return
+                            Order_DetailsDataGridView_CellValueChanged(sender, e)
+                            Dim 格 = Order_DetailsDataGridView.CurrentCellAddress
+                            If IsNumeric(Order_DetailsDataGridView("ProductID_Orders", e.RowIndex).Value) Then Order_DetailsBindingSource.EndEdit() : Order_DetailsBindingSource.ResetBindings(False) : Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(格.X, 格.Y)
+                            Orders_Ptotal()
+                            If TaxTypeComboBox.SelectedIndex = 1 Or TaxTypeComboBox.SelectedIndex = 2 Then tax_Ptotal()
+                        End Sub)
             Exit Sub
         End If
         If e.RowIndex = Order_DetailsDataGridView.RowCount - 1 Then Exit Sub
@@ -29,13 +37,21 @@ Partial Public Class FormOrders_Style2
         End Try
 
         ' cancel_row is set by a failed read above or by the not-found branch of an earlier event.
-        ' It is consumed here, and reset before RemoveAt, so one flag removes exactly one row and
+        ' It is consumed here, and reset before the removal, so one flag removes exactly one row and
         ' then moves the cursor down.
         Try
             If cancel_row Then
                 Try
                     cancel_row = False
-                    Order_DetailsDataGridView.Rows.RemoveAt(e.RowIndex)
+                    ' The line is removed from its list (Mono's grid removed its row only) once the key's move is over (removed
+                    ' inside Enter's commit, Mono's grid moved its current cell, committed the row again and came back here: a
+                    ' stack overflow ended the program), with no current cell on it, as DataError does.
+                    Dim 行 = e.RowIndex
+                    BeginInvoke(Sub()
+                                    Order_DetailsDataGridView.CurrentCell = Nothing
+                                    Order_DetailsBindingSource.RemoveAt(行)
+                                    Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(1, Order_DetailsDataGridView.RowCount - 1)
+                                End Sub)
                     SendKeys.Send("{Down}") '开单已经停止输入的时候
                 Catch ex As Exception
 

@@ -165,45 +165,58 @@ Public Class SaleBetaTests
         Assert.Empty(boxes)
     End Sub
 
-    ' [AF] 2: on 开单Beta and on 零售单 a code typed into the new row and left with Tab fills its line, as with Enter (Mono's
-    ' grid committed it while the row was still its new row: the line got no product); a code with no product and Tab is
-    ' refused (开单Beta: its message 没有这个号码, the line kept for the right code; 零售单: as with Enter, the line kept in
-    ' edit, marked 号码不存在), and the right code typed there fills it; paid, each ticket is stored with its two lines and total.
+    ' [AF] 2: on 开单Beta and on 零售单 a code typed into the new row and left with Tab fills its line, the total shown with
+    ' it, as with Enter (Mono's grid committed it while the row was still its new row: the line got no product, and the
+    ' total counted it only at a later key); a code with no product gives what Enter gives: 开单Beta drops its line and opens
+    ' the product list on the code (with Enter this ended the program: stack overflow), 零售单 keeps it in edit, marked
+    ' 号码不存在; paid then, each ticket is stored with its two good lines and total (零售单's save ended the program).
     <Fact>
     Public Sub A_code_left_with_Tab_fills_its_line_on_the_beta_and_the_simple_sale()
         Dim boxes As New List(Of String)
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                        If TypeOf f Is FormPay Then CType(f, FormPay).TextBoxPay.Text = "10" : CType(f, FormPay).OK_Button.PerformClick() Else boxes.Add(Convert.ToString(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))) : f.Close()
+                                        If TypeOf f Is FormPay Then
+                                            CType(f, FormPay).TextBoxPay.Text = "10" : CType(f, FormPay).OK_Button.PerformClick()
+                                        Else
+                                            boxes.Add(If(TypeOf f Is FormProduct, "FormProduct " & CType(f, FormProduct).TextBoxFind.Text, Convert.ToString(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))) : f.Close()
+                                        End If
                                     Next
                                 End Sub
         Try
-            在开单Beta("(N'B7', N'8400000000317', N'Pan', 1, 0.21, 10), (N'B8', N'8400000000318', N'Vino', 2.5, 0.1, 10)",
+            在开单Beta("(N'B9', N'8400000000319', N'Pan', 1, 0.21, 10), (N'B10', N'8400000000320', N'Vino', 2.5, 0.1, 10)",
                      Sub(beta, cnn)
                          answer.Start()
-                         Dim 卖 = Function(g As DataGridView, oid As Integer, 结账 As ToolStripButton) As String
-                                     Dim 标记 = ""
-                                     For Each code In {"ZZZ", "B7", "B8"}
-                                         GridTypingTests.点击(g, "UserCode_Orders", If(code = "B7", 0, g.NewRowIndex))
-                                         GridTypingTests.输入(g, code, Keys.Tab)
-                                         Application.DoEvents() ' the key's move is over
-                                         If code = "ZZZ" Then 标记 = g.Rows(0).ErrorText
-                                     Next
-                                     Assert.Equal({"Pan", "Vino"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
-                                     结账.PerformClick()
-                                     Assert.Equal("已结账|3.5|2", New SqlCommand("SELECT Status + N'|' + CAST(SubTotal AS nvarchar) + N'|' + CAST((SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid & ") AS nvarchar) FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar())
-                                     Return 标记
-                                 End Function
-                         Assert.Equal("", 卖(beta.Order_DetailsDataGridView, CInt(beta.OrderIDTextBox.Text), beta.ToolStripButtonPrint))
-                         Assert.Equal({"没有这个号码！CellValueChanged"}, boxes)
+                         ' Each code typed into the new row + Tab (+ Enter where marked ↵): the total shown once the key's move is over.
+                         Dim 键入 = Function(表 As DataGridView, 合计 As Label, codes As String()) As String()
+                                      Return codes.Select(Function(code)
+                                                              GridTypingTests.点击(表, "UserCode_Orders", 表.NewRowIndex)
+                                                              GridTypingTests.输入(表, code.TrimEnd("↵"c), If(code.EndsWith("↵"), Keys.Enter, Keys.Tab))
+                                                              Dim bis = Now.AddMilliseconds(500)
+                                                              Do While Now < bis : Application.DoEvents() : Loop
+                                                              Return 合计.Text
+                                                          End Function).ToArray()
+                                  End Function
+                         Dim 已存 = Function(单号 As String) New SqlCommand("SELECT Status + N'|' + CAST(SubTotal AS nvarchar) + N'|' + CAST((SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & 单号 & ") AS nvarchar) FROM Orders WHERE OrderID = " & 单号, cnn).ExecuteScalar()
+                         Dim g = beta.Order_DetailsDataGridView
+                         Dim oid = beta.OrderIDTextBox.Text
+                         Assert.Equal({"1.00", "1.00", "3.50", "3.50"}, 键入(g, beta.SubtotalLabel1, {"B9", "ZZZ", "B10", "ZZZ↵"}))
+                         Assert.Equal({"Pan", "Vino"}, {g("ProductName_Orders", 0).Value, g("ProductName_Orders", 1).Value})
+                         Assert.Equal({"FormProduct ZZZ", "FormProduct ZZZ"}, boxes)
+                         beta.ToolStripButtonPrint.PerformClick()
+                         Assert.Equal("已结账|3.5|2", 已存(oid))
                          Global.My.MyProject.Forms.FormOrders.Close()
 
                          Global.My.MyProject.Forms.FormMainMenu.ToolStripButton_SimpleSale.PerformClick()
                          Dim simple = Global.My.MyProject.Forms.FormOrdersSimple
-                         Assert.Equal("号码不存在", 卖(simple.Order_DetailsDataGridView, CInt(simple.OrderIDTextBox.Text), simple.ToolStripButtonPrint))
-                         Assert.Single(boxes)
-                         Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'B8'", cnn).ExecuteScalar()))
+                         g = simple.Order_DetailsDataGridView
+                         oid = simple.OrderIDTextBox.Text
+                         Assert.Equal({"1.00", "3.50", "3.50"}, 键入(g, simple.SubtotalLabel1, {"B9", "B10", "ZZZ"}))
+                         Assert.Equal("号码不存在", g.Rows(g.NewRowIndex).ErrorText)
+                         simple.ToolStripButtonPrint.PerformClick()
+                         Assert.Equal("已结账|3.5|2", 已存(oid))
+                         Assert.Equal(2, boxes.Count)
+                         Assert.Equal(8.0, CDbl(New SqlCommand("SELECT UnitsInStock FROM Products WHERE UserCode = N'B10'", cnn).ExecuteScalar()))
                          answer.Stop()
                          simple.Close()
                      End Sub)
