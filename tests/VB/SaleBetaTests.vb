@@ -88,10 +88,10 @@ Public Class SaleBetaTests
         Dim before = {s.PrnA4, s.OrderFormatNewA4}
         Try
             s.OrderFormatNewA4 = False
-            在开单Beta("(N'B9', N'8400000000319', N'Miel', 4, 0.1, 10)",
+            在开单Beta("(N'B11', N'8400000000321', N'Miel', 4, 0.1, 10)",
                      Sub(sale, cnn)
                          If Not s.PrnA4 Then sale.打印大票ToolStripMenuItem.PerformClick()
-                         输入(sale.Order_DetailsDataGridView, "B9")
+                         输入(sale.Order_DetailsDataGridView, "B11")
                          sale.打印报价单ToolStripMenuItem.PerformClick()
                          Dim a4 = Application.OpenForms.OfType(Of FormOrdersA4)().Single()
                          a4.ButtonClose.PerformClick()
