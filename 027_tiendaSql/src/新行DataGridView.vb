@@ -177,6 +177,11 @@ Namespace tienda_Sql
         ''' on the product list): Mono's EndEdit then commits the row unfinished (NoNullAllowedException); the
         ''' row stays, its cell in edit, as on Windows.</summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            ' A click while a cell of the new row taken is in edit with nothing typed (its edit begun by a click): Mono's EndEdit
+            ' of the click made the untouched row a row of the grid, which the move to another row committed (an empty '-1' row
+            ' shown, or, in a grid sorted by a header click, a row moved in the sort: ArgumentOutOfRangeException ended the
+            ' program). The edit is cancelled and the row put back first, as Windows drops the new row left untouched.
+            If Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso 待提交行(NewRowIndex) AndAlso Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then CancelEdit()
             Try
                 MyBase.OnMouseDown(e)
             Catch ex As DataException When Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso 待提交行(CurrentCellAddress.Y)

@@ -30,14 +30,19 @@ Public Class NewRowGridsTests
                       Dim 存有 = DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True)
                       Dim 行数 = g.NewRowIndex
                       Assert.True(行数 > 0)
-                      GridTypingTests.点击(g, 列, g.NewRowIndex)
-                      g.PreProcessMessage(New Message With {.HWnd = g.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
-                      GridTypingTests.点击(g, 列, g.NewRowIndex)
-                      GridTypingTests.点击(g, 列, 0)
+                      ' Then, the grid sorted by a click on a header, the same in a cell that begins its edit (Mono's EndEdit of the
+                      ' click on the first row made the untouched row a row: it was kept, or its sort ended the program).
+                      For Each 排序 In {False, True}
+                          If 排序 Then 列 = g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Name : GridTypingTests.点击(g, 列, -1)
+                          GridTypingTests.点击(g, 列, g.NewRowIndex)
+                          g.PreProcessMessage(New Message With {.HWnd = g.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
+                          GridTypingTests.点击(g, 列, g.NewRowIndex)
+                          GridTypingTests.点击(g, 列, 0)
 
-                      Assert.True(f.Visible)
-                      Assert.Equal(行数, g.NewRowIndex)
-                      Assert.Equal(存有, DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True))
+                          Assert.True(f.Visible)
+                          Assert.Equal(行数, g.NewRowIndex)
+                          Assert.Equal(存有, DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True))
+                      Next
                       f.Close()
                   Next
               End Sub)
