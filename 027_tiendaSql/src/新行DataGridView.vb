@@ -181,7 +181,15 @@ Namespace tienda_Sql
             ' of the click made the untouched row a row of the grid, which the move to another row committed (an empty '-1' row
             ' shown, or, in a grid sorted by a header click, a row moved in the sort: ArgumentOutOfRangeException ended the
             ' program). The edit is cancelled and the row put back first, as Windows drops the new row left untouched.
-            If Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso 待提交行(NewRowIndex) AndAlso Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then CancelEdit()
+            If Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y = NewRowIndex AndAlso 待提交行(NewRowIndex) AndAlso Equals(CurrentCell.EditedFormattedValue, CurrentCell.FormattedValue) Then
+                Dim 列 As Integer = CurrentCellAddress.X
+                Try
+                    CancelEdit()
+                Catch ex As NullReferenceException When CurrentCell Is Nothing
+                    ' A list with no other row: Mono's CancelEdit reads the current cell gone with the row taken, as after Esc.
+                    CurrentCell = Me(列, NewRowIndex)
+                End Try
+            End If
             Try
                 MyBase.OnMouseDown(e)
             Catch ex As DataException When Mono绑定 AndAlso IsCurrentCellInEditMode AndAlso 待提交行(CurrentCellAddress.Y)

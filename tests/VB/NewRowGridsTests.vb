@@ -17,6 +17,20 @@ Public Class NewRowGridsTests
     <Fact>
     Public Sub A_click_into_the_new_row_and_out_again_keeps_the_screen_and_stores_nothing()
         在主菜单(_cs, Sub(menu)
+                  ' VIP消费记录 with no record yet, the new row its list's only row: the same steps, then a click on another cell (Mono's
+                  ' CancelEdit read the current cell gone with the row taken: the program ended).
+                  menu.TSMenuItem_MM_Config_高级_VIP消费记录.PerformClick()
+                  Dim 空 = Application.OpenForms.OfType(Of FormOrderVIP)().Last()
+                  Dim g0 = 空.Controls.OfType(Of DataGridView)().Single()
+                  Dim 列0 = g0.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Name
+                  GridTypingTests.点击(g0, 列0, 0)
+                  g0.PreProcessMessage(New Message With {.HWnd = g0.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
+                  GridTypingTests.点击(g0, 列0, 0)
+                  GridTypingTests.点击(g0, 列0, 0)
+                  GridTypingTests.点击(g0, g0.Columns.Cast(Of DataGridViewColumn)().Last(Function(c) c.Visible).Name, 0)
+                  Assert.True(空.Visible)
+                  Assert.Equal(0, g0.NewRowIndex)
+                  空.Close()
                   For Each 语句 In {"INSERT INTO ProductUpdateLog (ProductID, UpdateTimeStamp, ProductName) VALUES (1, N'1', N'Agua 1L')",
                                     "INSERT INTO Orders (Status, CustomerID, SubTotal, Receivd) VALUES (N'已结账', 1, 5, 5)",
                                     "INSERT INTO OrdersRemoteVIP (CustomerID, Subtotal) VALUES (N'V1', N'5')", "INSERT INTO StockName (stock_ID) VALUES (N'A01')"}
