@@ -43,15 +43,9 @@ Partial Public Class FormOrders_Style2
             If cancel_row Then
                 Try
                     cancel_row = False
-                    ' The line is removed from its list (Mono's grid removed its row only) once the key's move is over (removed
-                    ' inside Enter's commit, Mono's grid moved its current cell, committed the row again and came back here: a
-                    ' stack overflow ended the program), with no current cell on it, as DataError does.
-                    Dim 行 = e.RowIndex
-                    BeginInvoke(Sub()
-                                    Order_DetailsDataGridView.CurrentCell = Nothing
-                                    Order_DetailsBindingSource.RemoveAt(行)
-                                    Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(1, Order_DetailsDataGridView.RowCount - 1)
-                                End Sub)
+                    ' The line is removed once the key's move is over, as DataError does (removed inside Enter's commit, Mono's
+                    ' grid moved its current cell, committed the row again and came back here: a stack overflow ended the program).
+                    稍后删除行(e.RowIndex)
                     SendKeys.Send("{Down}") '开单已经停止输入的时候
                 Catch ex As Exception
 

@@ -310,6 +310,16 @@ Partial Public Class FormOrders_Style2
         End If
     End Sub
 
+    ''' <summary>Removes line 行 from its list (Mono's grid removed its row only) once the key's move is over, with no
+    ''' current cell on it (Mono's grid kept the removed row's cell current); the cursor goes to the new row's code.</summary>
+    Private Sub 稍后删除行(行 As Integer)
+        BeginInvoke(Sub()
+                        Order_DetailsDataGridView.CurrentCell = Nothing
+                        Order_DetailsBindingSource.RemoveAt(行)
+                        Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(1, Order_DetailsDataGridView.RowCount - 1)
+                    End Sub)
+    End Sub
+
     ''' <summary>
     ''' Drops the row whose value failed, shows the error in the title bar and moves the cursor
     ''' down. Any failure here is ignored.
@@ -323,12 +333,7 @@ Partial Public Class FormOrders_Style2
             ' cell on it (Mono's grid kept the removed row's cell current); the cursor goes to the new row's code.
             Order_DetailsDataGridView.CancelEdit()
             Order_DetailsDataGridView.Focus()
-            Dim 行 = e.RowIndex
-            BeginInvoke(Sub()
-                            Order_DetailsDataGridView.CurrentCell = Nothing
-                            Order_DetailsBindingSource.RemoveAt(行)
-                            Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView(1, Order_DetailsDataGridView.RowCount - 1)
-                        End Sub)
+            稍后删除行(e.RowIndex)
             Me.Text = e.Exception.Message
             SendKeys.Send("{Down}")
         Catch ex As Exception
