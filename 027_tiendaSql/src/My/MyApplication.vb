@@ -41,6 +41,9 @@ Partial Friend Class MyApplication
     Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
         ' 设置系统全局异常处理函数
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf AppDomain_UnhandledException
+        ' Windows keeps only the ThreadException handler added last; Mono calls each one added, so the framework's own
+        ' (added with the UnhandledException handler, which ends the program) goes first: a screen's error is reported and the program goes on.
+        RemoveHandler System.Windows.Forms.Application.ThreadException, CType([Delegate].CreateDelegate(GetType(ThreadExceptionEventHandler), Me, "WhenThreadFails", False, False), ThreadExceptionEventHandler)
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf app_ThreadException
         ' The program's folder (backups, photos, reports are kept under it).
         ModuleMain.AppPath = My.Application.Info.DirectoryPath
