@@ -197,6 +197,14 @@ Namespace tienda_Sql
             End Try
         End Sub
 
+        ''' <summary>A header click with the new row taken and untouched: Mono's sort kept the row taken as a row of the list
+        ''' (a negative id shown, and the next click committed it or read a row gone); the row is put back before the sort,
+        ''' as Windows drops the new row left untouched.</summary>
+        Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
+            If Mono绑定 AndAlso 在新行未编辑 AndAlso 待提交行(NewRowIndex) Then 放回新行()
+            MyBase.OnColumnHeaderMouseClick(e)
+        End Sub
+
         ''' <summary>Leaving the grid (for the screen's save button) with the new row taken and untouched: the
         ''' row is cancelled, as on Windows, so the screen's EndEdit stores no empty row.</summary>
         Protected Overrides Sub OnLeave(e As EventArgs)

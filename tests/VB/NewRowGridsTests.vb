@@ -19,18 +19,26 @@ Public Class NewRowGridsTests
         在主菜单(_cs, Sub(menu)
                   ' VIP消费记录 with no record yet, the new row its list's only row: the same steps, then a click on another cell (Mono's
                   ' CancelEdit read the current cell gone with the row taken: the program ended).
-                  menu.TSMenuItem_MM_Config_高级_VIP消费记录.PerformClick()
-                  Dim 空 = Application.OpenForms.OfType(Of FormOrderVIP)().Last()
-                  Dim g0 = 空.Controls.OfType(Of DataGridView)().Single()
-                  Dim 列0 = g0.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Name
-                  GridTypingTests.点击(g0, 列0, 0)
-                  g0.PreProcessMessage(New Message With {.HWnd = g0.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
-                  GridTypingTests.点击(g0, 列0, 0)
-                  GridTypingTests.点击(g0, 列0, 0)
-                  GridTypingTests.点击(g0, g0.Columns.Cast(Of DataGridViewColumn)().Last(Function(c) c.Visible).Name, 0)
-                  Assert.True(空.Visible)
-                  Assert.Equal(0, g0.NewRowIndex)
-                  空.Close()
+                  ' [AG] 3: then, on it and on 调整中心 with no sale, a click into the new row and a click on a header (Mono's sort kept
+                  ' the row taken as a row with a negative id), then clicks on the new row (the next click ended the program).
+                  For Each 项 In {(menu.TSMenuItem_MM_Config_高级_VIP消费记录, GetType(FormOrderVIP)), (menu.TSMenuItem_MM_Inquiry_调整中心, GetType(FormCusTotalFix))}
+                      项.Item1.PerformClick()
+                      Dim 空 = Application.OpenForms.Cast(Of Form)().Last(Function(x) x.GetType() Is 项.Item2)
+                      Dim g0 = 空.Controls.OfType(Of DataGridView)().Single()
+                      Dim 列0 = g0.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso Not c.ReadOnly).Name
+                      GridTypingTests.点击(g0, 列0, 0)
+                      g0.PreProcessMessage(New Message With {.HWnd = g0.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Escape)})
+                      GridTypingTests.点击(g0, 列0, 0)
+                      GridTypingTests.点击(g0, 列0, 0)
+                      GridTypingTests.点击(g0, g0.Columns.Cast(Of DataGridViewColumn)().Last(Function(c) c.Visible).Name, 0)
+                      GridTypingTests.点击(g0, 列0, 0)
+                      GridTypingTests.点击(g0, 列0, -1)
+                      GridTypingTests.点击(g0, 列0, 0)
+                      GridTypingTests.点击(g0, g0.Columns.Cast(Of DataGridViewColumn)().Last(Function(c) c.Visible).Name, 0)
+                      Assert.True(空.Visible)
+                      Assert.Equal(0, g0.NewRowIndex)
+                      空.Close()
+                  Next
                   For Each 语句 In {"INSERT INTO ProductUpdateLog (ProductID, UpdateTimeStamp, ProductName) VALUES (1, N'1', N'Agua 1L')",
                                     "INSERT INTO Orders (Status, CustomerID, SubTotal, Receivd) VALUES (N'已结账', 1, 5, 5)",
                                     "INSERT INTO OrdersRemoteVIP (CustomerID, Subtotal) VALUES (N'V1', N'5')", "INSERT INTO StockName (stock_ID) VALUES (N'A01')"}
@@ -57,6 +65,14 @@ Public Class NewRowGridsTests
                           Assert.Equal(行数, g.NewRowIndex)
                           Assert.Equal(存有, DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True))
                       Next
+                      ' [AG] 3: a click into the new row, a click on a header, then clicks on the first row and on the new row.
+                      GridTypingTests.点击(g, 列, g.NewRowIndex)
+                      GridTypingTests.点击(g, 列, -1)
+                      GridTypingTests.点击(g, 列, 0)
+                      GridTypingTests.点击(g, 列, g.NewRowIndex)
+                      GridTypingTests.点击(g, 列, 0)
+                      Assert.Equal(行数, g.NewRowIndex)
+                      Assert.Equal(存有, DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True))
                       f.Close()
                   Next
               End Sub)
