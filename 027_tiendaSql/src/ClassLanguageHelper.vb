@@ -4,8 +4,9 @@ Imports System.Globalization
 Namespace tienda_Sql
     ''' <summary>
     ''' The forms' language and screen-scale helper: ChangeLanguage applies a form's own resources
-    ''' in another culture (MenuChangeLanguage calls it before the texts are translated), and
-    ''' HiDpiForeachPanelControls fits the grids of a form to the screen's DPI.
+    ''' in another culture (MenuChangeLanguage calls it before the texts are translated),
+    ''' HiDpiForeachPanelControls fits the grids of a form to the screen's DPI, and ValidateActiveControl
+    ''' is the Validate of the forms whose tool-strip saves call it.
     ''' </summary>
     Friend Module ClassLanguageHelper
 
@@ -60,5 +61,26 @@ Namespace tienda_Sql
                 ScaleGrids(c, rate)
             Next
         End Sub
+
+        ''' <summary>
+        ''' What Windows' Validate does for the form's active control, and Mono's does not (it only logs "not yet
+        ''' implemented"): a grid's cell still in edit is committed to its row, a bound box's text written to its
+        ''' source. A tool-strip save calls the form's Validate before its EndEdit, with the typed value still in its
+        ''' control (the item takes no focus); the forms of such saves shadow Validate with this.
+        ''' </summary>
+        Public Function ValidateActiveControl(formA As ContainerControl) As Boolean
+            Dim c = formA.ActiveControl
+            Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+                c = CType(c, ContainerControl).ActiveControl
+            Loop
+            Do Until c Is Nothing OrElse c Is formA
+                If TypeOf c Is DataGridView Then CType(c, DataGridView).EndEdit()
+                For Each b As Binding In c.DataBindings
+                    b.WriteValue()
+                Next
+                c = c.Parent
+            Loop
+            Return formA.Validate()
+        End Function
     End Module
 End Namespace

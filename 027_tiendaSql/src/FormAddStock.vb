@@ -1,5 +1,9 @@
 Namespace tienda_Sql
 Public Class FormAddStock
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ''保存
     Private Sub StockBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles StockBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the focused control's text and the row being edited into the

@@ -1,5 +1,9 @@
 Namespace tienda_Sql
 Public Class FormConfigDB
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub TransStringBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles TransStringBindingNavigatorSaveItem.Click
         Me.Validate()
         ' Commits the pending grid edit first, or Update misses the last typed change.

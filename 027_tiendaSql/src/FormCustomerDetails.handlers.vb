@@ -17,6 +17,10 @@ Imports Microsoft.Extensions.Logging
 Namespace tienda_Sql
 Partial Class FormCustomerDetails
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ' The handlers of this form, as its other version FormCustomerDetails20 has them.
 
     Private Sub CustomersBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles CustomersBindingNavigatorSaveItem.Click

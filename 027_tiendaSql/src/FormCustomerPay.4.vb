@@ -9,6 +9,10 @@ Namespace tienda_Sql
 Partial Public Class FormCustomerPay
     Inherits System.Windows.Forms.Form
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ''' <summary>
     ''' 优先处理负数欠款
     ''' </summary>

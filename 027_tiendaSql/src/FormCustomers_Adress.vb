@@ -1,6 +1,10 @@
 Namespace tienda_Sql
 Public Class FormCustomers_Adress
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ''' <summary>
     ''' Set before the form loads; Load fills only this customer's rows.
     ''' </summary>

@@ -1,6 +1,10 @@
 Namespace tienda_Sql
 Public Class FormOrderTopProduct2
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub FormOrderTopProduct2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loading runs the same fills as ToolStripButton3, so the screen opens with the Fill and
         ' FillByNoSame lists.

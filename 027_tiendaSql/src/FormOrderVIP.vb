@@ -1,5 +1,9 @@
 Namespace tienda_Sql
 Public Class FormOrderVIP
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub OrdersRemoteVIPBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles OrdersRemoteVIPBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the open cell and row edit first; otherwise Update misses
         ' the last change.

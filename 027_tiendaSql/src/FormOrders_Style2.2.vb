@@ -3,6 +3,10 @@ Namespace tienda_Sql
 Partial Public Class FormOrders_Style2
     Inherits System.Windows.Forms.Form
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
         ' This fallback path, with no "Log" folder and no order number, is used only if creating
         ' the per-order folder below fails.

@@ -1,6 +1,10 @@
 Namespace tienda_Sql
 Public Class FormPucharseAdmin
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ''' <summary>
     ''' Validate and EndEdit commit the grid's pending edit so Update sees it. This saves only order
     ''' rows; lines are saved with their own button.

@@ -1,6 +1,10 @@
 Namespace tienda_Sql
 Public Class FormPucharsePreBarcodeLoad
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub PuechasePreBarcodeBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles PuechasePreBarcodeBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the cell being edited into its row first; without them, Update
         ' misses that last change.

@@ -6,6 +6,10 @@ Imports Microsoft.Extensions.Logging
 Namespace tienda_Sql
 Partial Public Class FormPurchase
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     ''' <summary>Work handed back to the form's thread (the product picture and information).</summary>
     Private Delegate Sub DelegateUpdateTime()
 

@@ -24,9 +24,11 @@ Public Class FormStockDB
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' Commit the cell still being edited first, or Update misses it.
+        ' Commit the cell still being edited first, or Update misses it; the grid then shows its rows again from the
+        ' table (Mono's grid showed the row committed here twice, as 尺寸's save says).
         Me.Validate()
         Me.StockNameBindingSource.EndEdit()
+        Me.StockNameBindingSource.ResetBindings(False)
         Me.StockNameTableAdapter.Update(Me.JalvitiaDataSet.StockName)
 
     End Sub

@@ -4,10 +4,17 @@ Imports DORVOLIO.vb.MsSQL
 Namespace tienda_Sql
 Public Class FormStockName
 
+    Public Overloads Function Validate() As Boolean
+        Return ValidateActiveControl(Me)
+    End Function
+
     Private Sub StockNameBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles StockNameBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
             Me.StockNameBindingSource.EndEdit()
+            ' The grid shows its rows again from the table (Mono's grid showed the new row committed here twice, as
+            ' 尺寸's save says).
+            Me.StockNameBindingSource.ResetBindings(False)
             Me.StockNameTableAdapter.Update(Me.JalvitiaDataSet.StockName)
         Catch ex As Exception
             MsgBox("存入出现错误:" & ex.Message)
