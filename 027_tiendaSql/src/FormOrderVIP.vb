@@ -9,6 +9,8 @@ Public Class FormOrderVIP
         ' the last change.
         Me.Validate()
         Me.OrdersRemoteVIPBindingSource.EndEdit()
+        ' The grid shows its rows again from the table (Mono's grid showed the new row committed here twice).
+        Me.OrdersRemoteVIPBindingSource.ResetBindings(False)
         Me.OrdersRemoteVIPTableAdapter.Update(Me.JalvitiaDataSet.OrdersRemoteVIP)
 
     End Sub
