@@ -12,6 +12,9 @@ Partial Public Class FormOrders_Style2
     ''' cursor takes. Every error is swallowed, so a failed step only skips navigation.
     ''' </summary>
     Private Sub Order_DetailsDataGridView_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellEndEdit
+        ' Windows' grid raises its KeyUp for the Enter that ends a code typed into the new row, and the KeyUp gives the
+        ' totals; Mono's raises none for a key typed into a cell: the KeyUp runs once the key's move is over, the line committed.
+        BeginInvoke(Sub() Order_DetailsDataGridView_KeyUp(sender, New KeyEventArgs(Keys.Enter)))
         Try
             Select Case Order_DetailsDataGridView.Columns(Order_DetailsDataGridView.CurrentCell.ColumnIndex).Name
                 Case "UserCode_Orders"

@@ -224,4 +224,20 @@ Public Class SaleBetaTests
             answer.Dispose()
         End Try
     End Sub
+
+    ' [AG] 5: on 开单Beta each code typed into the new row + Enter fills its line and the total counts it (Mono's grid raised
+    ' no KeyUp for that Enter, whose KeyUp gives the totals: they kept the last value).
+    <Fact>
+    Public Sub Two_codes_typed_with_Enter_on_the_beta_each_show_the_total()
+        在开单Beta("(N'B12', N'8400000000322', N'Pan', 1, 0.21, 10), (N'B13', N'8400000000323', N'Vino', 2.5, 0.1, 10)",
+                 Sub(beta, cnn)
+                     Dim g = beta.Order_DetailsDataGridView
+                     Assert.Equal({"1.00", "3.50"}, {"B12", "B13"}.Select(Function(code)
+                                                                            GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                                                                            GridTypingTests.输入(g, code)
+                                                                            Application.DoEvents()
+                                                                            Return beta.SubtotalLabel1.Text
+                                                                        End Function).ToArray())
+                 End Sub)
+    End Sub
 End Class
