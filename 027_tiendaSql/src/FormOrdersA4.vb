@@ -12,7 +12,7 @@ Namespace tienda_Sql
 Public Class FormOrdersA4
     Dim parameters(10) As String
     Private m_streams As IList(Of Stream)
-    Private m_currentPageIndex As Integer
+    Friend m_currentPageIndex As Integer
     Public OrderID As Integer = 0
     Dim delfilename As String
     Private Sub FormOrdersFactura_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -315,7 +315,7 @@ Public Class FormOrdersA4
         Return stream
     End Function
     ' Export the given report as an EMF (Enhanced Metafile) file.
-    Private Sub Export(ByVal ReportViewer As Microsoft.Reporting.WinForms.ReportViewer)
+    Friend Sub Export(ByVal ReportViewer As Microsoft.Reporting.WinForms.ReportViewer)
         ' Page size and margins come from settings in centimetres and override the layout's own
         ' page setup when exporting.
         Dim deviceInfo As String = "<DeviceInfo>" & "  <OutputFormat>EMF</OutputFormat>" & "  <PageWidth>" & My.Settings.PageWidth & "cm</PageWidth>" & "  <PageHeight>" & My.Settings.PageHeight & "cm</PageHeight>" & "  <MarginTop>" & My.Settings.MarginTop & "cm</MarginTop>" & "  <MarginLeft>" & My.Settings.MarginLeft & "cm</MarginLeft>" & "  <MarginRight>" & My.Settings.MarginRight & "cm</MarginRight>" & "  <MarginBottom>" & My.Settings.MarginBottom & "cm</MarginBottom>" & "</DeviceInfo>"
@@ -346,7 +346,7 @@ Public Class FormOrdersA4
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
     End Sub
 
-    Private Sub Print()
+    Friend Sub Print()
         Dim printerName As String = My.Settings.PrinterCookName
         If m_streams Is Nothing Or m_streams.Count = 0 Then
             Return

@@ -1,0 +1,72 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Microsoft.Reporting.WinForms
+Imports tienda_Sql
+
+' [AG] 1: the A4 of an order in the new format (FormOrdersA4_2, OrderFormatNewA4 on).
+Public Class OrderA4Tests
+    Implements IClassFixture(Of SaleNewRowTests.Tienda)
+
+    Private ReadOnly _server As SqlServerStandIn
+
+    Public Sub New(tienda As SaleNewRowTests.Tienda)
+        _server = tienda.Server
+    End Sub
+
+    ' 开单Beta's 打印报价单 with 打印大票 and 打印预览 on: the preview shows the order, its line and its tax grid's total; ButtonClose
+    ' closes it; 打印A4_输出PDF saves the order's PDF and names its file.
+    <Fact>
+    Public Sub The_new_A4_of_a_quotation_previews_its_lines_closes_and_saves_its_PDF()
+        Dim s = Global.My.MySettings.Default
+        Dim before = {s.PrnA4, s.OrderFormatNewA4, s.PRINT_PREVIEW}
+        Dim cs = _server.ConnectionString("jalvitia")
+        Try
+            s.OrderFormatNewA4 = True
+            s.PRINT_PREVIEW = True
+            在主菜单(cs, Sub(menu)
+                          Using cnn As New SqlConnection(cs)
+                              cnn.Open()
+                              Call New SqlCommand("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, Tax, UnitsInStock) VALUES (N'G1', N'8400000000401', N'Queso', 6.5, 0.1, 10)", cnn).ExecuteNonQuery()
+                          End Using
+                          menu.开单BetaToolStripMenuItem.PerformClick()
+                          Dim bis = Now.AddMilliseconds(500)
+                          Do While Now < bis : Application.DoEvents() : Loop
+                          Dim sale = Global.My.MyProject.Forms.FormOrders_Style2
+                          If Not s.PrnA4 Then sale.打印大票ToolStripMenuItem.PerformClick()
+                          Dim g = sale.Order_DetailsDataGridView
+                          g.BeginEdit(True)
+                          g.EditingControl.Text = "G1"
+                          g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+                          Dim oid = CInt(sale.OrderIDTextBox.Text)
+                          sale.打印报价单ToolStripMenuItem.PerformClick()
+
+                          Dim a4 = Application.OpenForms.OfType(Of FormOrdersA4_2)().Single()
+                          Dim viewer = a4.Controls.OfType(Of ReportViewer)().Single()
+                          Assert.Contains("PedidoID: " & oid, viewer.Controls.OfType(Of TextBox)().Single().Text)
+                          Assert.Equal(6.5, CDbl(a4.OrderDetails_TaxDataGridView("Subtotal", 0).Value))
+                          Dim lines = CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "jalvitiaDataSet_Order_Details_Ticket").Value, BindingSource)
+                          Assert.Equal({"Queso"}, lines.List.Cast(Of DataRowView)().Select(Function(r) r("ProductName").ToString()))
+                          a4.ButtonClose.PerformClick()
+                          Assert.True(a4.IsDisposed)
+
+                          DORVOLIO.ClassExpToFile.AutoExpPDFFilename = ""
+                          打印功能.打印A4_输出PDF(New Object() {oid, True})
+                          Dim pdf = DORVOLIO.ClassExpToFile.AutoExpPDFFilename
+                          Try
+                              Assert.EndsWith("Order_" & oid & "_Factura_.pdf", pdf)
+                              Dim text = File.ReadAllText(pdf)
+                              Assert.Contains("PedidoID: " & oid, text)
+                              Assert.Contains("| Queso |", text)
+                          Finally
+                              If pdf <> "" Then File.Delete(pdf)
+                          End Try
+                          Assert.All(Application.OpenForms.OfType(Of FormOrdersA4_2)(), Sub(f) Assert.True(f.IsDisposed))
+                          sale.Close()
+                      End Sub)
+        Finally
+            s.PrnA4 = before(0)
+            s.OrderFormatNewA4 = before(1)
+            s.PRINT_PREVIEW = before(2)
+        End Try
+    End Sub
+End Class
