@@ -341,6 +341,12 @@ Partial Class FormOrdersA4_2
         WindowState = FormWindowState.Normal
     End Sub
 
+    ''' <summary>Mono's Show adds the form to Application.OpenForms after its Load, also when the Load closed it: it is taken off again.</summary>
+    Protected Overrides Sub SetVisibleCore(value As Boolean)
+        MyBase.SetVisibleCore(value)
+        If IsDisposed Then OnHandleDestroyed(EventArgs.Empty)
+    End Sub
+
     Private Sub ButtonClose_Click(sender As Object, e As EventArgs) Handles ButtonClose.Click
         Close()
     End Sub

@@ -157,11 +157,10 @@ Public Class CallersSalesTests
             Assert.Contains("Piña", Global.My.MyProject.Forms.FormTicketHead.RichTextBox1.Text)
             Assert.True(File.Exists(Path.Combine(dir, "head:0")))
 
-            ' 打印报价单: the A4 note of this order.
+            ' 打印报价单: the A4 note of this order, printed at once (打印预览 off) and closed.
             sale.ToolStripMenuItem打印报价单.PerformClick()
-            Dim a4 = Application.OpenForms.OfType(Of FormOrderA4_3)().Single()
-            Assert.Equal(oid, a4.Prn_OrderID)
-            a4.Close()
+            Assert.Empty(Application.OpenForms.OfType(Of FormOrderA4_3)())
+            Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Sys_log_All WHERE OrderID = " & oid & " AND Employye LIKE N'%打印A4结束'", True))
 
             ' 关联文件 (网站APP相关 of the sale): the order's files.
             sale.关联文件ToolStripMenuItem.PerformClick()

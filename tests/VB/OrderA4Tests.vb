@@ -60,7 +60,7 @@ Public Class OrderA4Tests
                           Finally
                               If pdf <> "" Then File.Delete(pdf)
                           End Try
-                          Assert.All(Application.OpenForms.OfType(Of FormOrdersA4_2)(), Sub(f) Assert.True(f.IsDisposed))
+                          Assert.Empty(Application.OpenForms.OfType(Of FormOrdersA4_2)())
                           sale.Close()
                       End Sub)
         Finally
