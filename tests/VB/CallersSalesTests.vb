@@ -234,10 +234,10 @@ Public Class CallersSalesTests
             Dim row = list.OrdersDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(r) oid.Equals(r.Cells("OrderID").Value))
             list.OrdersDataGridView.CurrentCell = row.Cells(2)
 
+            ' The A4 note of the order, printed at once (打印预览 off) and closed.
             list.打印出货单ToolStripMenuItem.PerformClick()
-            Dim a4 = Application.OpenForms.OfType(Of FormOrderA4_3)().Single()
-            Assert.Equal(oid, a4.Prn_OrderID)
-            a4.Close()
+            Assert.Empty(Application.OpenForms.OfType(Of FormOrderA4_3)())
+            Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Sys_log_All WHERE OrderID = " & oid & " AND Employye LIKE N'%打印A4结束'", True))
 
             ' The documents of the order's reference (its fjson's UKEY, read through the schema's
             ' dbo.fn_parsejson) open in their list; a "SQL" box, if one shows, is closed.
