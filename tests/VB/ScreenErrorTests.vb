@@ -35,12 +35,9 @@ Public Class ScreenErrorTests
         menu.TSMenuItem_MM_Stock_类别列表.PerformClick()
         Dim f = Application.OpenForms.OfType(Of FormCategoriesEdit)().Last()
         Dim g = f.dgv父类
-        Dim r = g.GetCellDisplayRectangle(0, g.RowCount - 1, False)
         Dim 报告 = If(IO.Directory.Exists("bug"), IO.Directory.GetFiles("bug").Length, 0)
         Try
-            For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-                GetType(Control).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, r.X + 3, r.Y + 3, 0)})
-            Next
+            GridTypingTests.点击(g, g.Columns(0).Name, g.RowCount - 1)
             Assert.Fail("the click did not fail")
         Catch ex As Reflection.TargetInvocationException
             Application.OnThreadException(ex.InnerException)
