@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.Globalization
+Imports System.Reflection
 
 Namespace tienda_Sql
     ''' <summary>
@@ -66,7 +67,9 @@ Namespace tienda_Sql
         ''' What Windows' Validate does for the form's active control, and Mono's does not (it only logs "not yet
         ''' implemented"): a grid's cell still in edit is committed to its row, a bound box's text written to its
         ''' source. A tool-strip save calls the form's Validate before its EndEdit, with the typed value still in its
-        ''' control (the item takes no focus); the forms of such saves shadow Validate with this.
+        ''' control (the item takes no focus); the forms of such saves shadow Validate with this. It also writes back
+        ''' what Windows' EndEdit writes first and Mono's does not: each bound control's value that changed since its
+        ''' binding showed it (a total the code put into its label, a note added to a box).
         ''' </summary>
         Public Function ValidateActiveControl(formA As ContainerControl) As Boolean
             Dim c = formA.ActiveControl
@@ -80,7 +83,31 @@ Namespace tienda_Sql
                 Next
                 c = c.Parent
             Loop
+            WriteChangedBindings(formA)
             Return formA.Validate()
         End Function
+
+        ''' <summary>Mono's Binding keeps the value it last showed in its control, or took from it, in its field data.</summary>
+        Private ReadOnly ShownValue As FieldInfo = GetType(Binding).GetField("data", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+        ''' <summary>
+        ''' Writes to its row each binding under parent whose control's value is no longer the one its binding showed;
+        ''' a value that does not parse stays out, as on Windows. Windows' Binding has no such field: its EndEdit does it.
+        ''' </summary>
+        Private Sub WriteChangedBindings(parent As Control)
+            If ShownValue Is Nothing Then Return
+            For Each c As Control In parent.Controls
+                For Each b As Binding In c.DataBindings
+                    Dim value = TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)
+                    If b.IsBinding AndAlso value IsNot Nothing AndAlso Not Equals(value, ShownValue.GetValue(b)) Then
+                        Try
+                            b.WriteValue()
+                        Catch ex As Exception
+                        End Try
+                    End If
+                Next
+                WriteChangedBindings(c)
+            Next
+        End Sub
     End Module
 End Namespace

@@ -309,8 +309,9 @@ Public Class FormOrdersA4
 
         ' The path is relative to the current directory, so the temp folder must exist there.
         ' FileMode.Create overwrites any existing file, and the ticks keep repeated copies from
-        ' sharing a name.
-        Dim stream As Stream = New FileStream("temp\" & name & "-" & OrderIDTextBox.Text & "-" & Today & "-" & Microsoft.VisualBasic.Now.Ticks & "." + fileNameExtension, FileMode.Create)
+        ' sharing a name. The date's digits are joined, as the print program's: its culture's
+        ' separators (a slash) would name folders that do not exist.
+        Dim stream As Stream = New FileStream("temp\" & name & "-" & OrderIDTextBox.Text & "-" & Today.Year & Today.Month & Today.Day & "-" & Microsoft.VisualBasic.Now.Ticks & "." + fileNameExtension, FileMode.Create)
         m_streams.Add(stream)
         Return stream
     End Function
