@@ -21,6 +21,8 @@ Public Class OrderA4Tests
                                         Dim a4 = Application.OpenForms.OfType(Of FormOrdersA4_2)().Single()
                                         Dim viewer = a4.Controls.OfType(Of ReportViewer)().Single()
                                         Assert.Contains("PedidoID: " & oid, viewer.Controls.OfType(Of TextBox)().Single().Text)
+                                        ' [AH] 1: the total that the save stored from the screen's label (it stored none: Total 0.00).
+                                        Assert.Contains("Total: 6.50", viewer.Controls.OfType(Of TextBox)().Single().Text)
                                         Assert.Equal(6.5, CDbl(a4.OrderDetails_TaxDataGridView("Subtotal", 0).Value))
                                         Dim lines = CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "jalvitiaDataSet_Order_Details_Ticket").Value, BindingSource)
                                         Assert.Equal({"Queso"}, lines.List.Cast(Of DataRowView)().Select(Function(r) r("ProductName").ToString()))
@@ -87,6 +89,8 @@ Public Class OrderA4Tests
                           g.BeginEdit(True)
                           g.EditingControl.Text = code
                           g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(Keys.Enter)})
+                          bis = Now.AddMilliseconds(500)
+                          Do While Now < bis : Application.DoEvents() : Loop
                           Dim oid = CInt(sale.OrderIDTextBox.Text)
                           sale.打印报价单ToolStripMenuItem.PerformClick()
                           看(oid)
