@@ -99,7 +99,10 @@ Namespace tienda_Sql
             For Each c As Control In parent.Controls
                 For Each b As Binding In c.DataBindings
                     Dim value = TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)
-                    If b.IsBinding AndAlso value IsNot Nothing AndAlso Not Equals(value, ShownValue.GetValue(b)) Then
+                    Dim shown = ShownValue.GetValue(b)
+                    ' A binding that showed Nothing left the control its own empty value (an empty text, a date of its own).
+                    If shown Is Nothing Then shown = If(TypeOf value Is String, "", value)
+                    If b.IsBinding AndAlso value IsNot Nothing AndAlso Not Equals(value, shown) Then
                         Try
                             b.WriteValue()
                         Catch ex As Exception
