@@ -37,7 +37,7 @@ Public Class ProductsMoreTests
 
     ''' <summary>Runs 做 while a timer types 答 into each modal window's box (InputBox) and presses its
     ''' OK, or closes it (MsgBox). Gives the titles of the modals seen.</summary>
-    Private Shared Function 模态(做 As Action, 答 As String) As List(Of String)
+    Friend Shared Function 模态(做 As Action, 答 As String) As List(Of String)
         Dim seen As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()

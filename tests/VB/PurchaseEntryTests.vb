@@ -112,30 +112,17 @@ Public Class PurchaseEntryTests
     ' the note (it stayed empty: Mono's EndEdit writes back no bound box that the code set).
     <Fact>
     Public Sub A_purchase_parked_with_a_note_stores_the_note()
-        Dim 框 As New Timer With {.Interval = 100}
-        AddHandler 框.Tick, Sub()
-                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                   box.Controls.OfType(Of TextBox)().First().Text = "PARK1"
-                                   box.AcceptButton.PerformClick()
-                               Next
-                           End Sub
-        Try
-            在主菜单(_cs, Sub(menu)
-                          menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
-                          Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
-                          Dim g = f.Order_DetailsDataGridView
-                          Dim id = f.OrderIDTextBox.Text
-                          GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
-                          GridTypingTests.输入(g, "P002", Keys.Tab)
-                          框.Start()
-                          f.SaveToolStripMenuItem.PerformClick()
-                          框.Stop()
-                          f.Dispose()
-                          Assert.Equal("PARK1", 查("SELECT Remark FROM Purchase WHERE OrderID = " & id))
-                      End Sub)
-        Finally
-            框.Dispose()
-        End Try
+        在主菜单(_cs, Sub(menu)
+                      menu.TSMenuItem_MM_Buy_商品入仓.PerformClick()
+                      Dim f = Application.OpenForms.OfType(Of FormPurchase)().Single(Function(x) x.Visible)
+                      Dim g = f.Order_DetailsDataGridView
+                      Dim id = f.OrderIDTextBox.Text
+                      GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                      GridTypingTests.输入(g, "P002", Keys.Tab)
+                      ProductsMoreTests.模态(Sub() f.SaveToolStripMenuItem.PerformClick(), "PARK1")
+                      f.Dispose()
+                      Assert.Equal("PARK1", 查("SELECT Remark FROM Purchase WHERE OrderID = " & id))
+                  End Sub)
     End Sub
 
     ' [AA] 3: the direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
