@@ -64,6 +64,33 @@ Namespace tienda_Sql
         End Sub
 
         ''' <summary>
+        ''' Mono's Binding drops the formattingEnabled of its constructor, which each designer binding passes as True: a
+        ''' value that its control can't show (a NULL date or number) then throws out of the push and stops the bindings
+        ''' after it, where Windows' binding leaves that control as it is. Sets it again on each binding of the control
+        ''' and of the controls in it.
+        ''' </summary>
+        Public Sub EnableFormatting(parent As Control)
+            For Each b As Binding In parent.DataBindings
+                b.FormattingEnabled = True
+            Next
+            For Each c As Control In parent.Controls
+                EnableFormatting(c)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' A CheckBox bound on CheckState to a Boolean shows NULL undecided and True / False checked or not, and writes
+        ''' back True / False (undecided: NULL), as Windows' binding does. Mono's converts neither way: a stored True
+        ''' showed unticked, and at closing the way back failed, so the form could not be closed.
+        ''' </summary>
+        Public Sub BindCheckState(box As CheckBox)
+            Dim b = box.DataBindings("CheckState")
+            b.NullValue = CheckState.Indeterminate
+            AddHandler b.Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
+            AddHandler b.Parse, Sub(s, ev) If TypeOf ev.Value Is CheckState Then ev.Value = If(CType(ev.Value, CheckState) = CheckState.Indeterminate, Nothing, CObj(CType(ev.Value, CheckState) = CheckState.Checked))
+        End Sub
+
+        ''' <summary>
         ''' What Windows' Validate does for the form's active control, and Mono's does not (it only logs "not yet
         ''' implemented"): a grid's cell still in edit is committed to its row, a bound box's text written to its
         ''' source. A tool-strip save calls the form's Validate before its EndEdit, with the typed value still in its

@@ -15,6 +15,8 @@ Public Class FormAddStock
 
     ''加载数据
     Private Sub FormAddStock_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' A new entry's empty date leaves the picker as it is and no longer stops the other boxes from showing the entry.
+        EnableFormatting(Me)
         '加载数据
         Me.ProductsTableAdapter.Fill(Me.WmsDataSet.Products)
         ' Lookup tables load before Stock so the combo boxes can match each entry's stored value.
@@ -33,9 +35,15 @@ Public Class FormAddStock
         Me.Close()
     End Sub
 
-    ''' <summary>The new entry, which the navigator adds after this, becomes the current one (Mono's AddNew leaves the first entry current).</summary>
+    ''' <summary>
+    ''' The new entry, which the navigator adds after this, becomes the current one (Mono's AddNew leaves the first entry
+    ''' current), and its date is now, not the one of the entry shown before.
+    ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
-        BeginInvoke(New Action(AddressOf StockBindingSource.MoveLast))
+        BeginInvoke(Sub()
+                        StockBindingSource.MoveLast()
+                        DateDateTimePicker.Value = Now
+                    End Sub)
     End Sub
 
     ''查找库位: picks the location typed in 库位编号; a new one is added to StockName first.

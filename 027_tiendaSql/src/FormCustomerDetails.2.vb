@@ -44,6 +44,12 @@ Partial Public Class FormCustomerDetails
 
     Public Sub New()
         InitializeComponent()
+        ' As on Windows: a NULL date or number leaves its box as it is, AttachTax (a Boolean) shows and is saved through
+        ' the box's CheckState, and PriceType (an Integer) takes the box's number (Mono's binding can't turn the number
+        ' into a nullable Integer, and so kept the window from closing).
+        EnableFormatting(Me)
+        BindCheckState(AttachTaxCheckBox)
+        AddHandler NumericUpDownPriceType.DataBindings("Value").Parse, Sub(s, ev) ev.Value = CInt(ev.Value)
     End Sub
 
     'Form 重写释放以清理组件列表。

@@ -41,8 +41,7 @@ Public Class FormIVA_detais
         OrderIDToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)
         ' An order saved without TaxInclude shows the box undecided, and a saved True / False checked or not, as
         ' Windows' binding does (Mono's throws, and the order's other bound boxes, 税 / Base / 附加税, kept 0).
-        TaxIncludeCheckBox.DataBindings("CheckState").NullValue = CheckState.Indeterminate
-        AddHandler TaxIncludeCheckBox.DataBindings("CheckState").Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
+        BindCheckState(TaxIncludeCheckBox)
 
     End Sub
 

@@ -34,10 +34,8 @@ Partial Public Class FormOrdersList
         ' Mono lays the 号码 box out as wide as its text, 1 px while empty (what was typed was not seen, and Home or End in
         ' it hung the program): its text box keeps its width.
         ToolStripTextBoxFind.TextBox.MinimumSize = New Size(100, 0)
-        ' An order saved without TaxInclude shows the box undecided, as Windows' binding does (Mono's throws).
-        TaxIncludeCheckBox.DataBindings("CheckState").NullValue = CheckState.Indeterminate
-        ' A saved True / False shows the box checked or not, as Windows' binding turns a Boolean into a CheckState (Mono's throws).
-        AddHandler TaxIncludeCheckBox.DataBindings("CheckState").Format, Sub(s, ev) If TypeOf ev.Value Is Boolean Then ev.Value = If(CBool(ev.Value), CheckState.Checked, CheckState.Unchecked)
+        ' An order saved without TaxInclude shows the box undecided, a saved True / False checked or not (Mono's binding throws).
+        BindCheckState(TaxIncludeCheckBox)
         UcTwoDates1.Reload(ButtonOrderMonthF)
         ButtonOrderMonthF.PerformClick()
     End Sub

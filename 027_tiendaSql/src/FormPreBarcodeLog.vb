@@ -9,7 +9,7 @@ Public Class FormPreBarcodeLog
     End Sub
 
     Private Sub FormPreBarcodeLog_Load(sender As Object, e As EventArgs) Handles Me.Load
-
+        BindCheckState(SaleCheckBox)
 
         ' pid must be set before the form is shown; Load reads it once to fill only that record.
         Me.PuechasePreBarcodeTableAdapter.FillByID(Me.JalvitiaDataSet.PuechasePreBarcode, pid)
