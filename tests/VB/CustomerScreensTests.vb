@@ -149,6 +149,29 @@ Public Class CustomerScreensTests
     End Sub
 
     <Fact>
+    Public Sub The_attached_tax_box_shows_the_customers_setting_saves_its_change_and_the_details_close()
+        Dim cid = 客户("Recargo SL")
+        MsSQL.SQL_quiry1("UPDATE Customers SET AttachTax = 1 WHERE CustomerID = " & cid)
+        Using list As New FormCustomer
+            list.Show()
+            list.TextBoxFind.Text = "recargo"
+            list.ButtonFind.PerformClick()
+            list.ToolStripButtonEdit.PerformClick()
+            Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            details.TabControl1.SelectedTab = details.TabPage2
+            Application.DoEvents()
+            Assert.True(details.AttachTaxCheckBox.Checked)
+            ' Cleared by a click, then OK takes the focus.
+            details.AttachTaxCheckBox.Focus()
+            details.AttachTaxCheckBox.Checked = False
+            details.ButtonOK.Focus()
+            details.ButtonOK.PerformClick()
+            Assert.False(details.Visible)
+        End Using
+        Assert.Equal("0|Recargo SL", MsSQL.SQL_quiry1("SELECT CAST(CAST(AttachTax AS int) AS nvarchar(9)) + N'|' + CompanyName FROM Customers WHERE CustomerID = " & cid, True))
+    End Sub
+
+    <Fact>
     Public Sub A_customer_without_a_name_is_not_stored_and_its_details_stay_open()
         Dim before = MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True)
         Using list As New FormCustomer

@@ -31,12 +31,13 @@ Public Class StockReceiptsTests
         Try
             f.BindingNavigatorAddNewItem.PerformClick()
             Application.DoEvents()
+            ' The boxes show the new entry, not the one of location B-01 shown before.
+            Assert.Equal("1|", f.StockBindingSource.Position & "|" & f.UnitsTextBox.Text)
             f.StockIdComboBox.Text = "A-02"
             f.ButtonFindStockid.PerformClick()
             f.ProductIDComboBox.Text = "P001"
             f.ButtonFindPro.PerformClick()
             f.UnitsTextBox.Text = "5"
-            f.UnitsTextBox.DataBindings("Text").WriteValue()
             f.ButtonSave.PerformClick()
         Finally
             f.Close()
