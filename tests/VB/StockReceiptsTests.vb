@@ -3,7 +3,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' [R] the receipt of goods into a location (FormWMSMain > 收货, FormAddStock), on the program's schema in the SQL
-' Server stand-in: location B-01 holds 4 of P001.
+' Server stand-in: location B-01 holds 4 of P001, received on 2026-12-01.
 Public Class StockReceiptsTests
     Implements IClassFixture(Of SqlServerStandIn)
 
@@ -13,7 +13,7 @@ Public Class StockReceiptsTests
         MsSQL.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            server.LoadSchema("receipts027r", "INSERT INTO Products (UserCode, ProductName) VALUES (N'P001', N'Manzana'); INSERT INTO StockName (stock_ID) VALUES (N'B-01'); INSERT INTO Stock (StockId, ProductID, Units) VALUES (1, 1, 4)")
+            server.LoadSchema("receipts027r", "INSERT INTO Products (UserCode, ProductName) VALUES (N'P001', N'Manzana'); INSERT INTO StockName (stock_ID) VALUES (N'B-01'); INSERT INTO Stock (StockId, ProductID, Units, [Date]) VALUES (1, 1, 4, '2026-12-01 10:00:00')")
         End If
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "receipts027r"
