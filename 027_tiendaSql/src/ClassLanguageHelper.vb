@@ -67,11 +67,13 @@ Namespace tienda_Sql
         ''' Mono's Binding drops the formattingEnabled of its constructor, which each designer binding passes as True: a
         ''' value that its control can't show (a NULL date or number) then throws out of the push and stops the bindings
         ''' after it, where Windows' binding leaves that control as it is. Sets it again on each binding of the control
-        ''' and of the controls in it.
+        ''' and of the controls in it, with Windows' way back of an empty text into a number or a date: NULL (Mono's
+        ''' could not parse it, and the form could not be closed).
         ''' </summary>
         Public Sub EnableFormatting(parent As Control)
             For Each b As Binding In parent.DataBindings
                 b.FormattingEnabled = True
+                AddHandler b.Parse, Sub(s, ev) If Equals(ev.Value, "") AndAlso ev.DesiredType IsNot GetType(String) Then ev.Value = Nothing
             Next
             For Each c As Control In parent.Controls
                 EnableFormatting(c)

@@ -254,7 +254,8 @@ Partial Public Class FormOrders_Style2
         End If
     End Sub
 
-    Private Sub Order_DetailsDataGridView_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellContentDoubleClick
+    ' A double-click on a line opens its product: Mono's grid raises no CellContentDoubleClick, only CellDoubleClick.
+    Private Sub Order_DetailsDataGridView_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellDoubleClick
         Try
             Dim FormProductDetails1 As New FormProductDetails
             ' The code is read from the current cell's row, not from the clicked row in e. A

@@ -9,6 +9,7 @@ Public Class FormPreBarcodeLog
     End Sub
 
     Private Sub FormPreBarcodeLog_Load(sender As Object, e As EventArgs) Handles Me.Load
+        EnableFormatting(Me)
         BindCheckState(SaleCheckBox)
 
         ' pid must be set before the form is shown; Load reads it once to fill only that record.

@@ -6,6 +6,7 @@ Partial Class FormProductDetails
     ''' ProduceAdd_status, with the prices in the sale's format, as FormProductEditor20's Load does.
     ''' </summary>
     Private Sub FormProductDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        EnableFormatting(Me)
         BindCheckState(DiscontinuedCheckBox)
         Try
             CategoriesTableAdapter.FillBy(JalvitiaDataSet.Categories)
