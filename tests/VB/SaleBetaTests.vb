@@ -142,6 +142,35 @@ Public Class SaleBetaTests
                  End Sub)
     End Sub
 
+    ' [AI] 1: a double-click on a line opens its product's editor (FormProductDetails), which shows a discontinued
+    ' product's box ticked and closes (Mono's grid raises no CellContentDoubleClick, and its binding showed the box unticked).
+    <Fact>
+    Public Sub A_double_click_on_a_line_opens_its_product_with_its_discontinued_box_and_the_editor_closes()
+        Dim ticked As Boolean?
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of FormProductDetails)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                        ticked = f.DiscontinuedCheckBox.Checked
+                                        f.Close()
+                                    Next
+                                End Sub
+        Try
+            在开单Beta("(N'B7', N'8400000000317', N'Cava', 6, 0.21, 10)",
+                     Sub(sale, cnn)
+                         Call New SqlCommand("UPDATE Products SET Discontinued = 1 WHERE UserCode = N'B7'", cnn).ExecuteNonQuery()
+                         Dim g = sale.Order_DetailsDataGridView
+                         输入(g, "B7")
+                         g.CurrentCell = g("UserCode_Orders", 0)
+                         answer.Start()
+                         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+                         Assert.Empty(Application.OpenForms.OfType(Of FormProductDetails)())
+                     End Sub)
+        Finally
+            answer.Dispose()
+        End Try
+        Assert.True(ticked)
+    End Sub
+
     ' [X] 8: a ticket left untouched closes without an error box (its save on close committed the grid's empty new
     ' row: 数据存储出现问题).
     <Fact>

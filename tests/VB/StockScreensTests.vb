@@ -69,6 +69,20 @@ Public Class StockScreensTests
         End Try
     End Sub
 
+    ' [AI] 1: 成品条码经营历程 shows a ready barcode's Sale ticked, and a box cleared is saved by OK, which closes it.
+    <Fact>
+    Public Sub The_ready_barcode_log_shows_and_saves_its_sale_box()
+        MsSQL.SQL_quiry1("INSERT INTO PuechasePreBarcode (ProductID, Barcode, Sale) VALUES (0, N'PB1', 1)")
+        Dim f = 点击(Of FormPreBarcodeLog)(Function(m) m.成品条码经营历程ToolStripMenuItem)
+        Assert.True(f.SaleCheckBox.Checked)
+        f.SaleCheckBox.Focus()
+        f.SaleCheckBox.Checked = False
+        f.ButtonOK.Focus()
+        f.ButtonOK.PerformClick()
+        Assert.False(f.Visible)
+        Assert.Equal("0", MsSQL.SQL_quiry1("SELECT CAST(CAST(Sale AS int) AS nvarchar(9)) FROM PuechasePreBarcode WHERE Barcode = N'PB1'", True))
+    End Sub
+
     <Fact>
     Public Sub The_barcode_screen_writes_the_label_of_the_product_chosen()
         Dim labels = Path.GetTempFileName(), was = WindowsFormsPrint.TSCLIB_DLL.LabelFile
