@@ -6,8 +6,9 @@ Namespace tienda_Sql
     ''' <summary>
     ''' The forms' language and screen-scale helper: ChangeLanguage applies a form's own resources
     ''' in another culture (MenuChangeLanguage calls it before the texts are translated),
-    ''' HiDpiForeachPanelControls fits the grids of a form to the screen's DPI, and ValidateActiveControl
-    ''' is the Validate of the forms whose tool-strip saves call it.
+    ''' HiDpiForeachPanelControls fits the grids of a form to the screen's DPI, EnableFormatting and
+    ''' BindCheckState give a form's bindings what Windows' binding does and Mono's does not, and
+    ''' ValidateActiveControl is the Validate of the forms whose tool-strip saves call it.
     ''' </summary>
     Friend Module ClassLanguageHelper
 
