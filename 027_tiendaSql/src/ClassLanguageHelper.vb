@@ -69,12 +69,19 @@ Namespace tienda_Sql
         ''' value that its control can't show (a NULL date or number) then throws out of the push and stops the bindings
         ''' after it, where Windows' binding leaves that control as it is. Sets it again on each binding of the control
         ''' and of the controls in it, with Windows' way back of an empty text into a number or a date: NULL (Mono's
-        ''' could not parse it, and the form could not be closed).
+        ''' could not parse it, and the form could not be closed). An empty text that a NULL text field showed stays
+        ''' NULL: Mono's binding writes back each box it validates, Windows' only the boxes changed since they showed.
         ''' </summary>
         Public Sub EnableFormatting(parent As Control)
             For Each b As Binding In parent.DataBindings
                 b.FormattingEnabled = True
-                AddHandler b.Parse, Sub(s, ev) If Equals(ev.Value, "") AndAlso ev.DesiredType IsNot GetType(String) Then ev.Value = Nothing
+                AddHandler b.Parse, Sub(s, ev)
+                                        If Not Equals(ev.Value, "") Then Return
+                                        If ev.DesiredType IsNot GetType(String) Then ev.Value = Nothing : Return
+                                        Dim row = b.BindingManagerBase.Current
+                                        Dim held = TypeDescriptor.GetProperties(row)(b.BindingMemberInfo.BindingField).GetValue(row)
+                                        If held Is Nothing OrElse IsDBNull(held) Then ev.Value = held
+                                    End Sub
             Next
             For Each c As Control In parent.Controls
                 EnableFormatting(c)

@@ -171,6 +171,7 @@ Public Class CustomerScreensTests
         Assert.Equal("0|Recargo SL", MsSQL.SQL_quiry1("SELECT CAST(CAST(AttachTax AS int) AS nvarchar(9)) + N'|' + CompanyName FROM Customers WHERE CustomerID = " & cid, True))
     End Sub
 
+    ' [AJ]: the empty name box has the focus that the screen's TimerFocus gives it, and the click on OK takes it.
     <Fact>
     Public Sub A_customer_without_a_name_is_not_stored_and_its_details_stay_open()
         Dim before = MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True)
@@ -178,6 +179,8 @@ Public Class CustomerScreensTests
             list.Show()
             list.BindingNavigatorAddNewItem.PerformClick()
             Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            ProductsMoreTests.等(Function() details.ActiveControl Is details.CompanyNameTextBox)
+            details.ButtonOK.Focus()
             回答对话框(Sub() details.ButtonOK.PerformClick())
             Assert.True(details.Visible)
             details.Close()

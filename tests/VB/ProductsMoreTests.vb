@@ -76,7 +76,7 @@ Public Class ProductsMoreTests
         Return f
     End Function
 
-    Private Shared Sub 等(条件 As Func(Of Boolean))
+    Friend Shared Sub 等(条件 As Func(Of Boolean))
         Dim until = Now.AddSeconds(10)
         Do Until 条件() OrElse Now > until
             Application.DoEvents()
