@@ -180,6 +180,7 @@ Public Class CustomerScreensTests
             list.BindingNavigatorAddNewItem.PerformClick()
             Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
             ProductsMoreTests.等(Function() details.ActiveControl Is details.CompanyNameTextBox)
+            Assert.Same(details.CompanyNameTextBox, details.ActiveControl)
             details.ButtonOK.Focus()
             回答对话框(Sub() details.ButtonOK.PerformClick())
             Assert.True(details.Visible)
