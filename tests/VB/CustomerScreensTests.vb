@@ -171,6 +171,36 @@ Public Class CustomerScreensTests
         Assert.Equal("0|Recargo SL", MsSQL.SQL_quiry1("SELECT CAST(CAST(AttachTax AS int) AS nvarchar(9)) + N'|' + CompanyName FROM Customers WHERE CustomerID = " & cid, True))
     End Sub
 
+    ''' <summary>The control that stands directly right of c, in c's row, as the screen shows it.</summary>
+    Private Shared Function 右边的(c As Control) As Control
+        Return c.Parent.Controls.Cast(Of Control)().
+            Where(Function(x) x IsNot c AndAlso x.Left >= c.Right AndAlso x.Top < c.Bottom AndAlso x.Bottom > c.Top).
+            OrderBy(Function(x) x.Left).FirstOrDefault()
+    End Function
+
+    ' [AK]: each field's label stands directly left of its own box, so what is typed beside PhoneLabel and
+    ' TaxNumberLabel is stored as the phone and the tax number.
+    <Fact>
+    Public Sub The_boxes_beside_the_phone_and_tax_number_labels_store_the_phone_and_the_tax_number()
+        Using list As New FormCustomer
+            list.Show()
+            list.BindingNavigatorAddNewItem.PerformClick()
+            Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            Dim phone = 右边的(details.TabPage1.Controls("PhoneLabel"))
+            Dim taxNumber = 右边的(details.TabPage1.Controls("TaxNumberLabel"))
+            Assert.Same(details.PhoneTextBox, phone)
+            Assert.Same(details.TaxNumberTextBox, taxNumber)
+            For Each typed In {(右边的(details.TabPage1.Controls("CompanyNameLabel")), "Junto SL"), (phone, "600222333"), (taxNumber, "B12345678")}
+                typed.Item1.Focus()
+                typed.Item1.Text = typed.Item2
+            Next
+            details.ButtonOK.Focus()
+            details.ButtonOK.PerformClick()
+            Assert.False(details.Visible)
+        End Using
+        Assert.Equal("600222333|B12345678", MsSQL.SQL_quiry1("SELECT Phone + N'|' + TaxNumber FROM Customers WHERE CompanyName = N'Junto SL'", True))
+    End Sub
+
     ' [AJ]: the empty name box has the focus that the screen's TimerFocus gives it, and the click on OK takes it.
     <Fact>
     Public Sub A_customer_without_a_name_is_not_stored_and_its_details_stay_open()
