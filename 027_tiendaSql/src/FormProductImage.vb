@@ -7,6 +7,8 @@ Public Class FormProductImage
     ''' </summary>
     Public Edit_Usercode As String
     Private Sub FormProductImage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' A product with no Image leaves the picture as it is and no longer stops the barcode from showing.
+        EnableFormatting(Me)
         Try
             If Edit_Usercode IsNot Nothing Then
                 Me.ProductsTableAdapter.FillByUserCode(Me.JalvitiaDataSet.Products, Edit_Usercode)

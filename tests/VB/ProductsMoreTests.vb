@@ -21,6 +21,7 @@ Public Class ProductsMoreTests
             ' The supplier and the purchases as the program makes them (FormRecordEdit, FormPurchase): no Prepaid, no Paid.
             For Each stmt In {"INSERT INTO Suppliers (CompanyName) VALUES (N'Frutas SL')",
                               "INSERT INTO Products (UserCode, ProductName, SupplierID) VALUES (N'H1', N'Higo', 1)",
+                              "INSERT INTO Products (UserCode, BarCode, ProductName) VALUES (N'A101', N'8400000000101', N'ACEITE OLIVA 1L')",
                               "INSERT INTO Purchase (OrderDate, SupplierID, SubTotal, Remark) VALUES (GETDATE(), 1, 10, N'')",
                               "INSERT INTO Purchase (OrderDate, SupplierID, SubTotal, Remark) VALUES (GETDATE(), 1, 3, N'')",
                               "INSERT INTO [Purchase Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity) VALUES (1, 1, N'H1', N'Higo', 1, 10), (2, 1, N'H1', N'Higo', 1, 2), (2, 1, N'H2', N'Higo seco', 1, 1)"}
@@ -91,6 +92,31 @@ Public Class ProductsMoreTests
         Dim f = 已打开(Of FormProductImage)()
         Assert.Equal("Higo", f.JalvitiaDataSet.Products.Single().ProductName)
         f.Close()
+    End Sub
+
+    ' [AL] 3: a product with no Image (and QuantityPerUnit 1, Discount 0, as the program stores it) shows its barcode, and
+    ' the photo lookup finds the picture named by it.
+    <Fact>
+    Public Sub The_picture_item_shows_the_barcode_of_a_product_with_no_image_and_finds_its_picture_by_it()
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "photo027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(Path.Combine(carpeta, "8400000000101.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim settings = Global.My.MySettings.Default
+        Dim antes = (settings.ProductNoInportImage, settings.ProductsPicPath)
+        settings.ProductNoInportImage = True
+        settings.ProductsPicPath = carpeta
+        Try
+            模态(Sub() Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Stock_查询商品图片.PerformClick(), "A101")
+            Dim f = 已打开(Of FormProductImage)()
+            Assert.Equal("8400000000101", f.LabelBarCode.Text)
+            Assert.EndsWith("8400000000101.jpg", CStr(f.btn定位.Tag))
+        Finally
+            Application.OpenForms.OfType(Of FormProductImage)().ToList().ForEach(Sub(x) x.Close())
+            settings.ProductNoInportImage = antes.Item1
+            settings.ProductsPicPath = antes.Item2
+        End Try
     End Sub
 
     ' [Z] 2: the purchase's amounts and supplier show (a purchase with nothing paid yet), and 4 paid of its 10 is stored.
