@@ -155,4 +155,65 @@ Public Class SaleScreensTests
                   simple.Close()
               End Sub)
     End Sub
+
+    ' [AL] point 4: the sale (Orders > Order) lists the warehouses in its box; with ALMACEN 2 chosen, a line's
+    ' 库位查询 > ButtonMove (FormStockMoveOrders) moves 3 of A101 from ALMACEN 1 to it.
+    <Fact>
+    Public Sub A_lines_stock_moves_from_another_warehouse_to_the_sales_one()
+        在主界面(Sub(menu, cnn)
+                  Call New SqlCommand("INSERT INTO StockName (stock_ID) VALUES (N'ALMACEN 1'), (N'ALMACEN 2'); " &
+                                      "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, UnitsInStock, Tax) VALUES (N'A101', N'8400000000101', N'ACEITE OLIVA 1L', 5.95, 20, 0.1); " &
+                                      "INSERT INTO Stock (StockId, ProductID, Units) SELECT s.id, p.ProductID, CASE s.id WHEN 1 THEN 15 ELSE 5 END FROM StockName s, Products p WHERE p.UserCode = N'A101'", cnn).ExecuteNonQuery()
+                  menu.TSMenuItem_MM_Orders_Order.PerformClick()
+                  Dim sale = Global.My.MyProject.Forms.FormOrders
+                  Dim box = sale.ComboBoxAlmacen
+                  Assert.Equal({"ALMACEN 1", "ALMACEN 2"}, box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)))
+                  box.SelectedIndex = box.FindStringExact("ALMACEN 2")
+                  Dim g = sale.Order_DetailsDataGridView
+                  g.CurrentCell = g("UserCode_Orders", g.NewRowIndex)
+                  g.BeginEdit(True)
+                  g.EditingControl.Text = "A101"
+                  sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
+                  g.CurrentCell = g("UserCode_Orders", 0)
+
+                  Dim 来源 As String = "", 目标 As String = "", 提示 As New List(Of String)
+                  Using 答 As New Timer With {.Interval = 200}
+                      AddHandler 答.Tick, Sub()
+                                             For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.GetType().Namespace = "System.Windows.Forms").ToList()
+                                                 提示.Add(String.Join(" ", m.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                                 m.Close()
+                                             Next
+                                         End Sub
+                      答.Start()
+                      Using 查 = 当对话框打开(Of FormStockCheck)(Sub(check)
+                                                                Using 移 = 当对话框打开(Of FormStockMoveOrders)(Sub(move)
+                                                                                                                   等到(Function() Not move.Timer1.Enabled)
+                                                                                                                   来源 = String.Join(";", move.SourceGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("StockName").Value & " " & r.Cells("Units").Value))
+                                                                                                                   目标 = move.LabelDestAlmacen.Text
+                                                                                                                   move.NumericUpDownMove1.Value = 3
+                                                                                                                   move.ButtonAdd.PerformClick()
+                                                                                                                   move.Close()
+                                                                                                               End Sub)
+                                                                    check.ButtonMove.PerformClick()
+                                                                End Using
+                                                                check.Close()
+                                                            End Sub)
+                          sale.库位查询ToolStripMenuItem.PerformClick()
+                      End Using
+                  End Using
+                  sale.Close()
+
+                  Assert.Equal("ALMACEN 1 15", 来源)
+                  Assert.Equal("ALMACEN 2", 目标)
+                  Assert.DoesNotContain(提示, Function(t) t.Contains("库位调拨出错"))
+                  Using r = New SqlCommand("SELECT StockId, Units, Remark FROM Stock WHERE Remark LIKE N'MOVE%' ORDER BY id", cnn).ExecuteReader()
+                      Assert.True(r.Read())
+                      Assert.Equal({1, -3}, {r.GetInt32(0), r.GetInt32(1)})
+                      Assert.Equal("MOVE_ORG", r.GetString(2))
+                      Assert.True(r.Read())
+                      Assert.Equal({2, 3}, {r.GetInt32(0), r.GetInt32(1)})
+                      Assert.Equal("MOVE_TAR", r.GetString(2))
+                  End Using
+              End Sub)
+    End Sub
 End Class
