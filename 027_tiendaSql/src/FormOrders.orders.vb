@@ -91,6 +91,12 @@ Partial Public Class FormOrders
         Form_Ordering = True
         ordersIsRun = True
         If My.Settings.Order_Width > 0 AndAlso My.Settings.Order_Height > 0 Then Size = New Size(My.Settings.Order_Width, My.Settings.Order_Height)
+        ' The warehouse box lists StockName; if it cannot be loaded, the box is hidden.
+        Try
+            StockNameTableAdapter.Fill(JalvitiaDataSet.StockName)
+        Catch ex As Exception
+            ComboBoxAlmacen.Visible = False
+        End Try
         打开单据(If(Load_Order_ID <> 0, Load_Order_ID, ClassOrders.NewOrder("", "服务中", "", Nothing)))
         自动保存单据定时器启动()
         AllThreadLoadFinish = True
