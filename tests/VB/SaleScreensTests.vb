@@ -190,7 +190,10 @@ Public Class SaleScreensTests
                                                                                                                    等到(Function() Not move.Timer1.Enabled)
                                                                                                                    来源 = String.Join(";", move.SourceGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("StockName").Value & " " & r.Cells("Units").Value))
                                                                                                                    目标 = move.LabelDestAlmacen.Text
-                                                                                                                   move.NumericUpDownMove1.Value = 3
+                                                                                                                   ' `3` typed over the box's 0, then the click on ButtonAdd, which takes the focus.
+                                                                                                                   move.NumericUpDownMove1.Select()
+                                                                                                                   move.NumericUpDownMove1.Controls.OfType(Of TextBox)().Single().Text = "3"
+                                                                                                                   move.ButtonAdd.Select()
                                                                                                                    move.ButtonAdd.PerformClick()
                                                                                                                    move.Close()
                                                                                                                End Sub)
