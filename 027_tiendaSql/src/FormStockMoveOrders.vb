@@ -103,6 +103,15 @@ Public Class FormStockMoveOrders
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The number typed into the move box is its value once the focus leaves it, as Windows' box takes it: Mono's
+    ''' box drops a first edit of one keystroke (`3` over its 0), and ButtonAdd moved 0.
+    ''' </summary>
+    Private Sub NumericUpDownMove1_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles NumericUpDownMove1.Validating
+        Dim n As Decimal
+        If Decimal.TryParse(NumericUpDownMove1.Text, n) Then NumericUpDownMove1.Value = Math.Min(Math.Max(n, NumericUpDownMove1.Minimum), NumericUpDownMove1.Maximum)
+    End Sub
+
     Private Sub StockDetailsDataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles SourceGridView.CellClick
         Try
 
