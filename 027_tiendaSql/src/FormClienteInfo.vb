@@ -2,6 +2,9 @@ Namespace tienda_Sql
 Public Class FormClienteInfo
 
     Private Sub FormClienteInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' As on Windows, a NULL number (默认折扣) leaves its box empty and NULL: Mono's binding could not parse the empty text
+        ' back, and so refused the form's close.
+        EnableFormatting(Me)
         ' CustomerInfoID carries the customer number in; it must be read here, because the lines
         ' below overwrite it with the text block.
         Me.CustomersTableAdapter.FillByCustomerID(Me.JalvitiaDataSet.Customers, Convert.ToInt32(CustomerInfoID))
@@ -16,10 +19,14 @@ Public Class FormClienteInfo
         CustomerInfoID = CustomerInfoID + "邮编   :  " + TextBoxPostalCode.Text + vbNewLine
         CustomerInfoID = CustomerInfoID + "VIPID  :  " + TextBoxVIP.Text + vbNewLine
         CustomerInfoID = CustomerInfoID + vbNewLine + "备注   : " + TextBoxRemark.Text
+    End Sub
 
-        ' Closing inside Load ends the form before it is shown; the caller reads the result from
-        ' CustomerInfoID.
-        Me.Close()
+    ''' <summary>
+    ''' The caller reads the result from CustomerInfoID; the form closes once shown (Mono's Show, after a Load that closed
+    ''' the minimized form, asked it for its window again: ObjectDisposedException to the caller).
+    ''' </summary>
+    Private Sub FormClienteInfo_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Close()
     End Sub
 End Class
 End Namespace

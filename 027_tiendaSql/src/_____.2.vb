@@ -286,7 +286,7 @@ FROM      [Order Details] WHERE  OrderID = {0}", OrderID), False, False)
         If Status <> "已结账" And Status <> "被注销" And Status <> "未开单" Then
             RaiseEvent Event执行(调试常量.销售Handler.保存主单, "输出销售单,保存单据")
         End If
-        Dim choice = MsgBoxDS("请选择输出格式：", "输出销售单", "selecion [Si] exporte a TXT  , selecion [No] exporte a Excel ", "Exporte a archivo", "", "", "", "", "", 232, "", "输出文本文件", "输出Excel表格", "", "", "OK", "Cancelar", "", "", "OK", "Cancel", "", False, "")
+        Dim choice = MsgBoxDS("请选择输出格式：", "输出销售单", "selecion [Si] exporte a TXT  , selecion [No] exporte a Excel ", "Exporte a archivo", False, "", "", "", "", 232, "", "输出文本文件", "输出Excel表格", "", "", "OK", "Cancelar", "", "", "OK", "Cancel", "", False, "")
 
         Dim strChrTab As String
         ' Choice 0 is the spreadsheet export; any other choice produces the text file.

@@ -1,7 +1,9 @@
 Imports System.Data.SqlClient
+Imports System.IO
 Imports tienda_Sql
 
-' 027 FormOrders: a handler of the owner's list ([M]) on the sale screen that FormOrdersTests drives.
+' 027 FormOrders: a handler of the owner's list ([M]) and the exports of its menus ([AL]) on the sale screen that
+' FormOrdersTests drives.
 Partial Public Class FormOrdersTests
 
     <Fact>
@@ -57,4 +59,90 @@ Partial Public Class FormOrdersTests
                    End Using
                End Sub)
     End Sub
+
+    ' [AL] 5: ToolStripDropDownButton1 > 输出销售到 asks for the format (输出文本文件) and the file, and writes the ticket's lines,
+    ' its total and its customer's text there ("" for MsgBoxDS's Boolean CheckBoxVisible ended it before it asked).
+    <Fact>
+    Public Sub 输出销售到_writes_the_tickets_lines_total_and_customer_to_a_text_file()
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        在销售界面(Sub(sale, cnn)
+                   两行有客户(sale, cnn)
+                   sale.输出销售到ToolStripMenuItem.PerformClick()
+
+                   Dim text = IO.File.ReadAllText(file)
+                   IO.File.Delete(file)
+                   Assert.StartsWith("A1" & vbTab & "3" & vbTab & "A1" & vbTab & "Piña" & vbTab, text)
+                   Assert.Contains(vbLf & "A2" & vbTab & "2" & vbTab & "A2" & vbTab & "Pan" & vbTab, text)
+                   Assert.Contains("合计:" & sale.SubtotalLabel1.Text & vbCrLf & "公司名称:  默认客户", text)
+                   Assert.Contains("联系人 :  ANA PEREZ", text)
+               End Sub, 答输出(file))
+    End Sub
+
+    ' [AL] 6: 单据类型 > Menu打印输出 > 传送至上级主机 with the head office (uplevelServer, RemotePort) on this stand-in stores the
+    ' ticket with its customer's text in ExtOrders, and FormClienteInfo, which makes that text, is gone after it and after
+    ' 输出销售到, whose file gets the customer's text again (Mono refused its close over the empty 默认折扣, so it stayed up and
+    ' its next Show ran no Load: the text was the customer's number). The head office's ExtOrders holds the INSERT's columns
+    ' (the program's upgrade makes it with its ID only).
+    <Fact>
+    Public Sub 传送至上级主机_then_输出销售到_carry_the_customers_text_and_leave_no_FormClienteInfo()
+        Dim s = Global.My.MySettings.Default
+        Dim server = s.uplevelServer, port = s.RemotePort
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Try
+            s.uplevelServer = "127.0.0.1"
+            s.RemotePort = _tienda.Server.Port
+            在销售界面(Sub(sale, cnn)
+                       两行有客户(sale, cnn)
+                       Call New SqlCommand("DROP TABLE IF EXISTS [ExtOrders]; CREATE TABLE [ExtOrders] ([ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [ExtOrderTxt] nvarchar(max) NULL, [ClientPhone] nvarchar(max) NULL, [ClientInfo] nvarchar(max) NULL, [Total] money NULL, [ExtDate] datetime NULL)", cnn).ExecuteNonQuery()
+                       sale.传送至上级主机ToolStripMenuItem.PerformClick()
+                       Application.DoEvents()
+                       Assert.DoesNotContain(Application.OpenForms.OfType(Of FormClienteInfo)(), Function(f) f.Visible)
+                       Using r = New SqlCommand("SELECT ExtOrderTxt, ClientPhone, ClientInfo FROM ExtOrders", cnn).ExecuteReader()
+                           Assert.True(r.Read())
+                           Assert.Contains(vbLf & "A2" & vbTab & "2" & vbTab & "A2" & vbTab & "Pan" & vbTab, r.GetString(0))
+                           Assert.Equal("600111222", r.GetString(1))
+                           Assert.Contains("联系人 :  ANA PEREZ", r.GetString(2))
+                       End Using
+
+                       sale.输出销售到ToolStripMenuItem.PerformClick()
+                       Application.DoEvents()
+                       Assert.DoesNotContain(Application.OpenForms.OfType(Of FormClienteInfo)(), Function(f) f.Visible)
+                       Assert.Contains("联系人 :  ANA PEREZ", IO.File.ReadAllText(file))
+                       IO.File.Delete(file)
+                   End Sub, 答输出(file))
+        Finally
+            s.uplevelServer = server
+            s.RemotePort = port
+            s.Save()
+        End Try
+    End Sub
+
+    ''' <summary>A second line, 2 × Pan at 1.20, under the ticket's Piña, with the grid's new row below them as the sale shows it;
+    ''' the ticket's customer (默认客户) gets a contact and a phone.</summary>
+    Private Sub 两行有客户(sale As FormOrders, cnn As SqlConnection)
+        Dim line = sale.JalvitiaDataSet.Order_Details.NewRow()
+        line("ProductID") = _tienda.ProductID
+        line("UserCode") = "A2"
+        line("ProductName") = "Pan"
+        line("UnitPrice") = 1.2D
+        line("Quantity") = 2D
+        sale.JalvitiaDataSet.Order_Details.Rows.Add(line)
+        sale.Order_DetailsDataGridView.AllowUserToAddRows = True
+        Call New SqlCommand("UPDATE Customers SET ContactName = N'ANA PEREZ', Phone = N'600111222' WHERE CustomerID = " & CInt(sale.Label_CID.Text), cnn).ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>Answers 输出销售到's format question with 输出文本文件, and its file dialog with file.</summary>
+    Private Shared Function 答输出(file As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If TypeOf f Is DialogBakup Then
+                       CType(f, DialogBakup).OK_Button.PerformClick()
+                   ElseIf TypeOf f.AcceptButton Is Button AndAlso f.Controls.OfType(Of ComboBox)().Any(Function(c) c.Text.EndsWith(".txt")) Then
+                       f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".txt")).Text = file
+                       f.AcceptButton.PerformClick()
+                   Else
+                       Return False
+                   End If
+                   Return True
+               End Function
+    End Function
 End Class

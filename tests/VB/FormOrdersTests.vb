@@ -33,10 +33,10 @@ Public Class FormOrdersTests
 
     ''' <summary>
     ''' Opens the sale screen from the main menu, puts 3 × Piña at 2.50 on a new ticket and hands it
-    ''' to 做 with the database's connection. Its dialogs are answered: the payment with its
-    ''' proposed cash, every other one by closing it.
+    ''' to 做 with the database's connection. Its dialogs are answered: by 答 where it answers them, the payment with
+    ''' its proposed cash, every other one by closing it.
     ''' </summary>
-    Private Sub 在销售界面(做 As Action(Of FormOrders, SqlConnection))
+    Private Sub 在销售界面(做 As Action(Of FormOrders, SqlConnection), Optional 答 As Func(Of Form, Boolean) = Nothing)
         Dim cs = _tienda.Server.ConnectionString("jalvitia")
         Dim pid = _tienda.ProductID
         ' The program's other data access (DORVOLIO.vb.MsSQL) on this database too, as the other
@@ -48,6 +48,7 @@ Public Class FormOrdersTests
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        If 答 IsNot Nothing AndAlso 答(f) Then Continue For
                                         If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close()
                                     Next
                                 End Sub
