@@ -81,8 +81,7 @@ Partial Public Class FormOrdersTests
     ' [AL] 6: 单据类型 > Menu打印输出 > 传送至上级主机 with the head office (uplevelServer, RemotePort) on this stand-in stores the
     ' ticket with its customer's text in ExtOrders, and FormClienteInfo, which makes that text, is gone after it and after
     ' 输出销售到, whose file gets the customer's text again (Mono refused its close over the empty 默认折扣, so it stayed up and
-    ' its next Show ran no Load: the text was the customer's number). The head office's ExtOrders holds the INSERT's columns
-    ' (the program's upgrade makes it with its ID only).
+    ' its next Show ran no Load: the text was the customer's number); the program's upgrade made ExtOrders with its ID only.
     <Fact>
     Public Sub 传送至上级主机_then_输出销售到_carry_the_customers_text_and_leave_no_FormClienteInfo()
         Dim s = Global.My.MySettings.Default
@@ -93,7 +92,6 @@ Partial Public Class FormOrdersTests
             s.RemotePort = _tienda.Server.Port
             在销售界面(Sub(sale, cnn)
                        两行有客户(sale, cnn)
-                       Call New SqlCommand("DROP TABLE IF EXISTS [ExtOrders]; CREATE TABLE [ExtOrders] ([ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [ExtOrderTxt] nvarchar(max) NULL, [ClientPhone] nvarchar(max) NULL, [ClientInfo] nvarchar(max) NULL, [Total] money NULL, [ExtDate] datetime NULL)", cnn).ExecuteNonQuery()
                        sale.传送至上级主机ToolStripMenuItem.PerformClick()
                        Application.DoEvents()
                        Assert.DoesNotContain(Application.OpenForms.OfType(Of FormClienteInfo)(), Function(f) f.Visible)
