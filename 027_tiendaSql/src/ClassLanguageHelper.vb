@@ -68,14 +68,17 @@ Namespace tienda_Sql
         ''' Mono's Binding drops the formattingEnabled of its constructor, which each designer binding passes as True: a
         ''' value that its control can't show (a NULL date or number) then throws out of the push and stops the bindings
         ''' after it, where Windows' binding leaves that control as it is. Sets it again on each binding of the control
-        ''' and of the controls in it, with Windows' way back of an empty text into a number or a date: NULL (Mono's
-        ''' could not parse it, and the form could not be closed). An empty text that a NULL text field showed stays
-        ''' NULL: Mono's binding writes back each box it validates, Windows' only the boxes changed since they showed.
+        ''' and of the controls in it, with Windows' way back of an empty text into a number or a date: NULL, and of a
+        ''' spinner's Decimal into a nullable number: that number (Mono's could convert neither, and the form could not be
+        ''' closed). An empty text that a NULL text field showed stays NULL: Mono's binding writes back each box it
+        ''' validates, Windows' only the boxes changed since they showed.
         ''' </summary>
         Public Sub EnableFormatting(parent As Control)
             For Each b As Binding In parent.DataBindings
                 b.FormattingEnabled = True
                 AddHandler b.Parse, Sub(s, ev)
+                                        Dim number = Nullable.GetUnderlyingType(ev.DesiredType)
+                                        If TypeOf ev.Value Is Decimal AndAlso number IsNot Nothing Then ev.Value = Convert.ChangeType(ev.Value, number) : Return
                                         If Not Equals(ev.Value, "") Then Return
                                         If ev.DesiredType IsNot GetType(String) Then ev.Value = Nothing : Return
                                         Dim row = b.BindingManagerBase.Current

@@ -17,6 +17,7 @@ Public Class FormProductDetailsMore
     End Sub
 
     Private Sub FormProductDetailsMore_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        EnableFormatting(Me)
         ' Loads only the row for PID, so PID must be set before the form is shown.
         ProductsTableAdapter.FillByProductID(JalvitiaDataSet.Products, PID)  '表格适配器
         Try

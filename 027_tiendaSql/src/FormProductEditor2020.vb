@@ -16,6 +16,7 @@ Partial Class FormProductEditor20
 #Region "FormProduceAdd_Load"
 
     Private Sub FormProduceAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        EnableFormatting(Me)
         Try
             ButtonAddTAX.Text = "+" & My.Settings.Sys_Default_TaxName
         Catch ex As Exception

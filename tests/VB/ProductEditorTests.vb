@@ -3,8 +3,8 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' [R]: the product editor (FormProductEditor20) as Stock > 商品列表 > 新添 opens it, on the program's
-' schema in the SQL Server stand-in (no supplier yet), after the program's start (App.Main).
+' [R]: the product editor (FormProductEditor20) as Stock > 商品列表 > 新添 and ToolStripButtonEdit open it, and its
+' 商品附加资料, on the program's schema in the SQL Server stand-in (no supplier yet), after the program's start (App.Main).
 Public Class ProductEditorTests
     Implements IClassFixture(Of SqlServerStandIn)
 
@@ -22,6 +22,110 @@ Public Class ProductEditorTests
         state.dbname = "producteditor027"
         state.connectionString = cs
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, cs)
+        ' Products as the program stores them (QuantityPerUnit 1, Discount 0).
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode = N'A101'", True) = "0" Then
+            MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, PricePurchase, QuantityPerUnit, Discount) VALUES " &
+                             "(N'A101', N'8400000000101', N'ACEITE OLIVA 1L', 5.95, 3.5, 1, 0), (N'A102', N'8400000000102', N'PAN MOLDE', 2.1, 1.2, 1, 0), " &
+                             "(N'A103', N'8400000000103', N'DETERGENTE 2L', 4.75, 2.8, 1, 0)")
+        End If
+    End Sub
+
+    ''' <summary>The whole row of the product as text.</summary>
+    Private Shared Function 商品行(id As String) As String
+        Dim row As New DataTable
+        Using da As New SqlDataAdapter("SELECT * FROM Products WHERE ProductID = " & id, ModuleMain.ConPublic.ConnectionString)
+            da.Fill(row)
+        End Using
+        Return String.Join("|", row.Rows(0).ItemArray)
+    End Function
+
+    ''' <summary>
+    ''' Stock > 商品列表 > the product's row > ToolStripButtonEdit; 做 runs on the editor once it shows, 对话框 on each
+    ''' other modal dialog it opens. False when the editor stayed open (it is then disposed, the dialogs over it cancelled).
+    ''' </summary>
+    Private Shared Function 编辑(code As String, 做 As Action(Of FormProductEditor20), Optional 对话框 As Action(Of Form) = Nothing) As Boolean
+        Dim list = Global.My.MyProject.Forms.FormProduct
+        list.Show()
+        list.TextBoxFind.Text = code
+        list.ButtonFind.PerformClick()
+        Dim handled As New List(Of Form)
+        Dim ticks = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       ticks += 1
+                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).Reverse().ToList()
+                                           If ticks > 200 AndAlso TypeOf f Is FormProductEditor20 Then
+                                               f.Dispose()
+                                           ElseIf ticks > 200 Then
+                                               f.DialogResult = DialogResult.Cancel
+                                           ElseIf Not handled.Contains(f) Then
+                                               handled.Add(f)
+                                               If TypeOf f Is FormProductEditor20 Then
+                                                   f.BeginInvoke(Sub() 做(CType(f, FormProductEditor20)))
+                                               ElseIf 对话框 IsNot Nothing Then
+                                                   f.BeginInvoke(Sub() 对话框(f))
+                                               End If
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            list.ToolStripButtonEdit.PerformClick()
+        End Using
+        list.Close()
+        Return ticks <= 200
+    End Function
+
+    ' [AL] 1: a tab whose spinners are bound to the product's double? width, length, height and weight locked the editor.
+    <Fact>
+    Public Sub The_weight_typed_on_the_third_tab_is_stored_by_OK_and_an_editor_that_showed_that_tab_closes_with_X()
+        Assert.True(编辑("A101", Sub(f)
+                                     f.TabControlP.SelectedTab = f.TabPage3
+                                     f.NumericUpDownWeight.Focus()
+                                     f.NumericUpDownWeight.Text = "1.25"
+                                     f.ButtonOK.Focus()
+                                     f.ButtonOK.PerformClick()
+                                 End Sub), "A101's editor stayed open")
+        Assert.Equal("1.25", MsSQL.SQL_quiry1("SELECT CAST(weight AS nvarchar) FROM Products WHERE UserCode = N'A101'", True))
+        Dim id = MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'A103'", True)
+        Dim before = 商品行(id)
+        Assert.True(编辑("A103", Sub(f)
+                                     f.TabControlP.SelectedTab = f.TabPage3
+                                     f.NumericUpDown9.Focus()
+                                     f.Close()
+                                 End Sub), "A103's editor stayed open")
+        Assert.Equal(before, 商品行(id))
+    End Sub
+
+    ' [AL] 2: 商品附加资料 showed every bound box empty and wrote the empty code back.
+    <Fact>
+    Public Sub The_more_details_show_the_product_store_its_length_with_its_code_and_cancel_changes_nothing()
+        Dim id = MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'A102'", True)
+        Dim shown = ""
+        Dim atOpen = ""
+        Assert.True(编辑("A102", Sub(f)
+                                     f.ButtonMore.PerformClick()
+                                     f.ButtonMore.PerformClick()
+                                     f.ButtonCancel.PerformClick()
+                                 End Sub,
+                         Sub(d)
+                             Dim more = TryCast(d, FormProductDetailsMore)
+                             If more Is Nothing Then d.DialogResult = DialogResult.OK : Return
+                             more.NumericUpDown9.Focus()
+                             If shown = "" Then
+                                 shown = more.UserCodeTextBox.Text & "|" & more.BarCodeTextBox.Text & "|" & more.ProductNameTextBox.Text
+                                 more.NumericUpDown9.Text = "2.5"
+                                 more.ButtonOK.Focus()
+                                 more.ButtonOK.PerformClick()
+                             Else
+                                 atOpen = 商品行(id)
+                                 more.NumericUpDown9.Text = "9"
+                                 more.ButtonCancel.Focus()
+                                 more.ButtonCancel.PerformClick()
+                             End If
+                         End Sub), "A102's editor stayed open")
+        Assert.Equal("A102|8400000000102|PAN MOLDE", shown)
+        Assert.Equal("2.5|A102|8400000000102|PAN MOLDE", MsSQL.SQL_quiry1("SELECT CAST(length AS nvarchar) + N'|' + UserCode + N'|' + BarCode + N'|' + ProductName FROM Products WHERE ProductID = " & id, True))
+        Assert.Equal(atOpen, 商品行(id))
     End Sub
 
     ''' <summary>
