@@ -338,35 +338,35 @@ Partial Class FormOrders
     End Sub
 
     Private Sub Menu刷新库存列_Click(sender As Object, e As EventArgs) Handles Menu刷新库存列.Click
-        Call New 客制化功能(_销售, _静态).刷新库存列(Order_DetailsDataGridView)
+        _客制化功能.刷新库存列(Order_DetailsDataGridView)
     End Sub
 
     Private Sub 传送至上级主机ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 传送至上级主机ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).传送至上级主机(sender, e)
+        _客制化功能.传送至上级主机(sender, e)
     End Sub
 
     Private Sub 库位查询ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 库位查询ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).库位查询(sender, e)
+        _客制化功能.库位查询(sender, e)
     End Sub
 
     Private Sub 打印推销员折扣单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打印推销员折扣单ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).打印推销员折扣Base提成(sender, e)
+        _客制化功能.打印推销员折扣Base提成(sender, e)
     End Sub
 
     Private Sub 测试随机开单500行ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 测试随机开单500行ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).测试随机开单500行ToolStripMenuItem_Click(sender, e)
+        _客制化功能.测试随机开单500行ToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub 输出销售到ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).输出销售到(sender, e)
+        _客制化功能.输出销售到(sender, e)
     End Sub
 
     Private Sub 输出销售到输出ExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 输出销售到输出ExcelToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).输出销售到输出Excel表格(sender, e)
+        _客制化功能.输出销售到输出Excel表格(sender, e)
     End Sub
 
     Private Sub 选择成品条码ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 选择成品条码ToolStripMenuItem.Click
-        Call New 客制化功能(_销售, _静态).选择成品条码(sender, e)
+        _客制化功能.选择成品条码(sender, e)
     End Sub
 
     ''' <summary>The ticket's lines (code, quantity, price, discount), one a line, to the clipboard.</summary>
@@ -688,8 +688,7 @@ Partial Class FormOrders
 
     ''' <summary>The attached windows (客制化功能.附加窗口) opened from another thread through its delegate.</summary>
     Private Sub Menu委托多线程打开_Click(sender As Object, e As EventArgs) Handles Menu委托多线程打开.Click
-        Dim 功能 = New 客制化功能(_销售, _静态)
-        Threading.ThreadPool.QueueUserWorkItem(AddressOf 功能.委托延时附加窗口)
+        Threading.ThreadPool.QueueUserWorkItem(AddressOf _客制化功能.委托延时附加窗口)
     End Sub
 
     ''' <summary>The ticket's discount label opens the discount, as the customer's label opens the customer (CustomerIDLabel_Click).</summary>

@@ -73,6 +73,7 @@ Partial Public Class FormOrders
         _推销员折扣ED = New 推销员折扣ED(销售Optons)
         _折扣组DG = New 折扣组DG(销售Optons)
         _网站APP相关 = New 网站APP相关(销售Optons)
+        _客制化功能 = New 客制化功能(_销售, _静态)
         _初始化.设置DGV格式()
         _初始化.预设价格方式()
         ' The lines are typed in the grid and completed by the sale's input steps.
@@ -205,11 +206,12 @@ Partial Public Class FormOrders
 #Region "销售流程事件"
     ''' <summary>The sale's helpers ask the screen for a step by its 销售Handler.</summary>
     Private Sub 销售流程_Event执行(obj As Object, arr2 As Object) Handles _开单工具.Event执行, _单据输入处理.Event执行, _初始化.Event执行,
-            _推销员折扣ED.Event执行, _折扣组DG.Event执行, _网站APP相关.Event执行
+            _推销员折扣ED.Event执行, _折扣组DG.Event执行, _网站APP相关.Event执行, _客制化功能.Event执行
         执行Handler(obj, arr2)
     End Sub
 
-    Private Sub 销售流程_Event屏幕回显信息(msg As String, reset As Boolean) Handles _开单工具.Event屏幕回显信息, _单据输入处理.Event屏幕回显信息, _网站APP相关.Event屏幕回显信息
+    Private Sub 销售流程_Event屏幕回显信息(msg As String, reset As Boolean) Handles _开单工具.Event屏幕回显信息, _单据输入处理.Event屏幕回显信息, _网站APP相关.Event屏幕回显信息,
+            _客制化功能.Event屏幕回显信息
         屏幕回显信息(msg, reset, "")
     End Sub
 

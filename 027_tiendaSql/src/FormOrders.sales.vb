@@ -40,7 +40,7 @@ Partial Public Class FormOrders
 
     ''' <summary>The finished-goods barcode of the current line (客制化功能.输入成品条码).</summary>
     Friend Sub 输入成品条码(sender As Object, e As EventArgs)
-        Call New 客制化功能(_销售, _静态).输入成品条码(sender, e)
+        _客制化功能.输入成品条码(sender, e)
     End Sub
 
 End Class

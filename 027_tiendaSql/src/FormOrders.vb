@@ -94,6 +94,7 @@ Partial Public Class FormOrders
     Friend WithEvents _推销员折扣ED As 推销员折扣ED
     Friend WithEvents _折扣组DG As 折扣组DG
     Friend WithEvents _网站APP相关 As 网站APP相关
+    Friend WithEvents _客制化功能 As 客制化功能
     ''' <summary>
     ''' Same WithEvents rule as the helpers above: Handles methods for AppSettingVB run only once an
     ''' instance is assigned.

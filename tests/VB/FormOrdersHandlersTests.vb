@@ -75,7 +75,30 @@ Partial Public Class FormOrdersTests
                    Assert.Contains(vbLf & "A2" & vbTab & "2" & vbTab & "A2" & vbTab & "Pan" & vbTab, text)
                    Assert.Contains("合计:" & sale.SubtotalLabel1.Text & vbCrLf & "公司名称:  默认客户", text)
                    Assert.Contains("联系人 :  ANA PEREZ", text)
+                   ' [AM]: the open ticket was saved before the export, which showed its progress on the sale's echo line.
+                   Dim oid = CInt(sale.OrderIDTextBox.Text)
+                   Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                   Assert.Equal(Val(sale.SubtotalLabel1.Text), Val(Convert.ToString(New SqlCommand("SELECT SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar())))
+                   Assert.StartsWith("导出:处理总记录", sale.LabelMSG.Text)
                End Sub, 答输出(file))
+    End Sub
+
+    ' [AM]: 打印推销员折扣单 saves an open ticket before it reads its stored salesperson discount, and leaves a paid one as it
+    ' is stored (nothing listened to the 保存主单 that the sale's 客制化功能 raises).
+    <Fact>
+    Public Sub 打印推销员折扣单_saves_an_open_ticket_and_not_a_paid_one()
+        在销售界面(Sub(sale, cnn)
+                   Dim oid = CInt(sale.OrderIDTextBox.Text)
+                   Dim 存 = Function() Val(Convert.ToString(New SqlCommand("SELECT SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+                   sale.打印推销员折扣单ToolStripMenuItem.PerformClick()
+                   Assert.Equal(7.5, 存())
+                   Assert.Equal(1, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
+
+                   sale.ToolStripButtonToPay.PerformClick()
+                   Call New SqlCommand("UPDATE Orders SET SubTotal = 1 WHERE OrderID = " & oid, cnn).ExecuteNonQuery()
+                   sale.打印推销员折扣单ToolStripMenuItem.PerformClick()
+                   Assert.Equal(1.0, 存())
+               End Sub)
     End Sub
 
     ' [AL] 6: 单据类型 > Menu打印输出 > 传送至上级主机 with the head office (uplevelServer, RemotePort) on this stand-in stores the
