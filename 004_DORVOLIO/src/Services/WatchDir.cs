@@ -100,7 +100,7 @@ namespace DORVOLIO.Services
                 // This is the file's folder relative to the watched root, in remote form. For
                 // example, Name "Product\img\a.jpg" gives "Product/img", and a file at the root
                 // gives "".
-                var rest = e.Name.Replace(name, "").TrimEnd(new char[] { '\\' }).Replace("\\", "/");
+                var rest = e.Name.Substring(0, e.Name.Length - name.Length).TrimEnd(new char[] { '\\' }).Replace("\\", "/");
 
                 SyncDropBox db = new SyncDropBox();
                 db.StartSyncOne(e.FullPath, this.FolderPath, this.DSIDsin, rest);
@@ -127,6 +127,7 @@ namespace DORVOLIO.Services
             {
                 var subDir = DSIDsin + "/" + e.OldName.Replace("\\", "/");
                 await new SyncDropBox().Deleted(subDir, "/APP");
+                OnChanged(source, e);
             }
         }
         public void Dispose()
