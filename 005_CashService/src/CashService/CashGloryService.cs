@@ -634,7 +634,7 @@ namespace CashService
             }
             else if (response.result == 10086)
             {
-                CancelChangeOperation(true, response.Cash);
+                CancelChangeOperation(true);
                 str = printer.PrintCancelCashin(response.Cash);
                 ChangeOperationCompleted?.Invoke(ChangeOperationResultCode.TIMEOUT, str);
             }
