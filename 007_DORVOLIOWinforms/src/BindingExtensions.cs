@@ -64,21 +64,26 @@ namespace DORVOLIO.Winforms
             // getDisplayName is false here because the caption comes from the surrounding
             // GroupBox.
             绑定设置项(ctrl, dataMember, Enums.propertyName绑定.SelectedItem, dataSource, updateMode, false, false);
-            // Moving focus to a sibling ends editing right after a pick. If there is no sibling or
-            // no parent, the handler does nothing.
+            // Moving focus to a sibling ends editing right after a pick. If there is no sibling,
+            // focus moves to the next control in the form's tab order. With no parent, the handler
+            // does nothing.
             if (autoLostFocus)
                 ctrl.SelectedIndexChanged += (s, e) =>
                 {
                     try
                     {
+                        bool moved = false;
                         foreach (Control item in ctrl.Parent.Controls)
                         {
                             if (item != ctrl)
                             {
                                 item.Focus();
+                                moved = true;
                                 break;
                             }
                         }
+                        if (!moved)
+                            ctrl.FindForm()?.SelectNextControl(ctrl, true, true, true, true);
                     }
                     catch
                     {
@@ -183,8 +188,8 @@ namespace DORVOLIO.Winforms
         }
 
         /// <summary>
-        /// The label text always comes from the application settings, even when dataSource is
-        /// another object. ServiceProvider must be set, because this lookup is not inside a try.
+        /// The label text comes from dataSource when one is given with getDisplayName, else from the
+        /// application settings. ServiceProvider must be set, because this lookup is not inside a try.
         /// </summary>
         public static Panel 添加文本框(this Control flp, string dataMember, object dataSource = null, bool getDisplayName = true)
         {
@@ -208,7 +213,7 @@ namespace DORVOLIO.Winforms
                 Name = "Label_" + dataMember,
                 AutoSize = true,
                 Margin = new Padding(10),
-                Text = g.appSetting.GetDisplayNameI(dataMember, dataMember),
+                Text = (dataSource != null && getDisplayName ? dataSource : g.appSetting).GetDisplayNameI(dataMember, dataMember),
                 Dock = DockStyle.Top,
             };
             // With both children docked Top, the one added last goes on top. So the label shows
