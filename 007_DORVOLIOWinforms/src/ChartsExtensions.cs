@@ -109,9 +109,8 @@ namespace DORVOLIO.Winforms
         public class ChartColumnOptions
         {
             /// <summary>
-            /// Each key becomes a series title, except in the stacked cases, which set no title.
-            /// Each value becomes that series' points. Enumeration order decides series, axis and
-            /// color order.
+            /// Each key becomes a series title and each value becomes that series' points.
+            /// Enumeration order decides series, axis and color order.
             /// </summary>
             public Dictionary<string, IChartValues> ColumnsValues { get; set; }
             public string AxisX_Title { get; set; }
@@ -221,6 +220,7 @@ namespace DORVOLIO.Winforms
                     {
                         cartesianChart1.Series.Add(new StackedColumnSeries
                         {
+                            Title = item.Key,
                             Values =   item.Value,
                             DataLabels = options.DataLabels,
                             StackMode = StackMode.Values
@@ -245,6 +245,7 @@ namespace DORVOLIO.Winforms
                     {
                         cartesianChart1.Series.Add(new RowSeries
                         {
+                            Title = item.Key,
                             Values =   item.Value,
                             DataLabels = options.DataLabels,
                             LabelPoint = p => p.X.ToString()
@@ -270,6 +271,7 @@ namespace DORVOLIO.Winforms
                     {
                         cartesianChart1.Series.Add(new StackedRowSeries
                         {
+                            Title = item.Key,
                             Values =   item.Value,
                             StackMode = StackMode.Percentage,
                             DataLabels = options.DataLabels,
@@ -306,7 +308,7 @@ namespace DORVOLIO.Winforms
                             Title = item.Key,
                             DataLabels = options.DataLabels
                         };
-                        if (options.MultipleAxes)
+                        if (options.MultipleAxes && options.AxisY_Labels != null)
                             line.ScalesYAt = i;
                         if (options.GradientBrushZooming)
                         {
@@ -332,7 +334,7 @@ namespace DORVOLIO.Winforms
                                 axY.LabelFormatter = val => val.ToString(options.AxisY_Formatter);
                             cartesianChart1.AxisY.Add(axY);
                         }
-                        if (options.AxisX != null)
+                        if (options.AxisX != null && i == 0)
                             cartesianChart1.AxisX.Add(options.AxisX);
 
                     }
