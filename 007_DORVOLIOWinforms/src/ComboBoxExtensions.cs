@@ -48,6 +48,7 @@ namespace DORVOLIO.Winforms
         public static void ComboBox选择(this ComboBox ComboBoxMes, DateTimePicker DateTimePickerMonthF, DateTimePicker DateTimePickerMonthF_end)
         {
             int index = ComboBoxMes.SelectedIndex;
+            int year;
             if (index >= 0 && index <= 11)
             {
                 // Month number is index + 1 and the year is null.
@@ -66,11 +67,11 @@ namespace DORVOLIO.Winforms
                 DateTimePickerExtensions.FirstDayMin(DateTimePickerMonthF, 1, DateTime.Now.Year);
                 DateTimePickerExtensions.LastDayMax(DateTimePickerMonthF_end, 12, DateTime.Now.Year);
             }
-            else
+            else if (int.TryParse(ComboBoxMes.Text, out year))
             {
                 // The selected text is parsed as a year, so these entries must stay numeric.
-                DateTimePickerExtensions.FirstDayMin(DateTimePickerMonthF, 1, Convert.ToInt32(ComboBoxMes.Text));
-                DateTimePickerExtensions.LastDayMax(DateTimePickerMonthF_end, 12, Convert.ToInt32(ComboBoxMes.Text));
+                DateTimePickerExtensions.FirstDayMin(DateTimePickerMonthF, 1, year);
+                DateTimePickerExtensions.LastDayMax(DateTimePickerMonthF_end, 12, year);
             }
         }
     }
