@@ -220,9 +220,9 @@ namespace DORVOLIO.Winforms
                 };
                 if (!newLine)
                 {
-                    // In compact mode the whole row panel, not the field, is narrowed to the short
+                    // In compact mode the field, not the whole row panel, is narrowed to the short
                     // width.
-                    ctrl.Width = Convert.ToInt32(twoLineTextBoxWidth);
+                    paddedNumericUpDown.Width = Convert.ToInt32(twoLineTextBoxWidth);
                 }
                 paddedNumericUpDown.绑定设置项(item.Name, propertyName绑定.Value, ds);
                 ctrlBasePanel.Controls.Add(paddedNumericUpDown);
@@ -353,7 +353,7 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public static void GenCtrls(ref List<Control> tabPageTarget, object ds, 设置类 item, ref int topY, ref int topX, int colW = 350, int TextBoxColW = 320, int colT = 24, int? itemYLimit = 20, bool newLine = true)
         {
-            int itemH = BaseHeight;
+            int itemH = BaseHeight.ToRealDpi();
             int twoLineTextBoxWidth = 68.ToRealDpi();
             Control ctrl = null;
             int ColWidth = colW.ToRealDpi();
@@ -489,13 +489,13 @@ namespace DORVOLIO.Winforms
             }
             else if (item.控件 is 控件.Label)//标签
             {
-                // A separator always restarts at row 1. It moves to a new column only when the
-                // cursor is not already in the first one.
-                topY = 1;
-                if (topX > 0)
+                // A separator always restarts at row 1. It moves to a new column unless the
+                // cursor is still at the start of the first one.
+                if (topX > 0 || topY > 1)
                 {
                     topX += 1;
                 }
+                topY = 1;
                 Font font = new("Arial", 11F, FontStyle.Italic);
                 Label label = new()
                 {
