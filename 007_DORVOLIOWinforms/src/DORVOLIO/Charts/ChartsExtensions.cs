@@ -166,6 +166,7 @@ namespace DORVOLIO.Charts
                     {
                         cartesianChart1.Series.Add(new StackedColumnSeries
                         {
+                            Title = column.Key,
                             Values = column.Value,
                             DataLabels = options.DataLabels,
                             StackMode = StackMode.Values
@@ -191,6 +192,7 @@ namespace DORVOLIO.Charts
                     foreach (var column in options.ColumnsValues)
                         cartesianChart1.Series.Add(new RowSeries
                         {
+                            Title = column.Key,
                             Values = column.Value,
                             DataLabels = options.DataLabels,
                             LabelPoint = p => p.X.ToString()
@@ -208,6 +210,7 @@ namespace DORVOLIO.Charts
                     foreach (var column in options.ColumnsValues)
                         cartesianChart1.Series.Add(new StackedRowSeries
                         {
+                            Title = column.Key,
                             Values = column.Value,
                             StackMode = StackMode.Percentage,
                             DataLabels = options.DataLabels,
@@ -236,11 +239,10 @@ namespace DORVOLIO.Charts
                             DataLabels = options.DataLabels
                         };
 
-                        if (options.MultipleAxes  )
+                        if (options.MultipleAxes && options.AxisY_Labels != null)
                         {
                             // The series is drawn against Y axis number i. Those axes are built
-                            // further down only when AxisY_Labels is set, so MultipleAxes needs
-                            // AxisY_Labels with one entry per series.
+                            // further down only when AxisY_Labels is set, one entry per series.
                             lineSeries.ScalesYAt = i;
                         }
 
@@ -271,7 +273,7 @@ namespace DORVOLIO.Charts
                             cartesianChart1.AxisY.Add(ax);
                         }
 
-                        if (options.AxisX != null)
+                        if (options.AxisX != null && i == 0)
                             cartesianChart1.AxisX.Add(options.AxisX);
                     }
 
