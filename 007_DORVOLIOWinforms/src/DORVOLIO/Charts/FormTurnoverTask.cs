@@ -146,7 +146,9 @@ namespace DORVOLIO.Charts
             // series count, so the tab page is removed and rebuilt rather than updated.
             options = null;
             chart1 = null;
+            var page = tabControlTemp.Controls[0];
             tabControlTemp.Controls.RemoveAt(0);
+            page.Dispose();
             ShowTotal = !ShowTotal;
             GetData();
         }
