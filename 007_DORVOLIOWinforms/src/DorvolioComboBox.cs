@@ -74,7 +74,7 @@ public class DorvolioComboBox : ComboBox
         }
     }
 
-    [DefaultValue(false)]
+    [DefaultValue(true)]
     [Category("圆角外观")]
     public bool AutoAdjustDropDownWidth { get; set; } = true;
 
@@ -104,9 +104,8 @@ public class DorvolioComboBox : ComboBox
 
     protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
     {
-        // The requested height is discarded. The control keeps the larger of CustomHeight and its
-        // current Height.
-        height = Math.Max(_customHeight, Height); // 修改后的高度计算
+        // The requested height is discarded. The control always uses CustomHeight.
+        height = _customHeight; // 修改后的高度计算
         base.SetBoundsCore(x, y, width, height, specified);
     }
 
