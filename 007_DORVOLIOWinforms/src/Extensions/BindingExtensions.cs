@@ -131,13 +131,21 @@ namespace DORVOLIO.Winforms.Extensions
                         // Focus moves to the first sibling in the parent's control order. Parent
                         // is null until the combo box has been added to a container; the resulting
                         // exception is swallowed and nothing happens.
+                        bool moved = false;
                         foreach (Control item in ctrl.Parent.Controls)
                         {
                             if (item != ctrl)
                             {
                                 item.Focus();
+                                moved = true;
                                 break;
                             }
+                        }
+                        // With no sibling in the parent, the next control in the form's tab
+                        // order takes focus instead.
+                        if (!moved)
+                        {
+                            ctrl.FindForm()?.SelectNextControl(ctrl, true, true, true, true);
                         }
                     }
                     catch (Exception)
@@ -288,7 +296,7 @@ namespace DORVOLIO.Winforms.Extensions
         public static System.Windows.Forms.Panel 添加文本框(this System.Windows.Forms.Control flp, string dataMember, object dataSource = null, bool getDisplayName = true)
         {
             // Resolves the settings even when dataSource is supplied, because the label text
-            // always comes from the application settings. This needs ServiceProvider to be set;
+            // comes from the application settings unless a caller source with getDisplayName is given. This needs ServiceProvider to be set;
             // unlike the binding routine, a null provider is not caught here.
             GlobalValue globalValue = ServiceProvider.GetRequiredService<GlobalValue>();
             var panel = new Panel
@@ -312,7 +320,7 @@ namespace DORVOLIO.Winforms.Extensions
                 Name = "Label_" + dataMember,
                 AutoSize = true,
                 Margin = new System.Windows.Forms.Padding(10),
-                Text = globalValue.appSetting.GetDisplayNameI(dataMember, dataMember.ToString()),
+                Text = (dataSource != null && getDisplayName ? dataSource : globalValue.appSetting).GetDisplayNameI(dataMember, dataMember.ToString()),
                 Dock = System.Windows.Forms.DockStyle.Top,
             });
             // With no dataSource, this also overwrites the text box's Tag with the display name,
