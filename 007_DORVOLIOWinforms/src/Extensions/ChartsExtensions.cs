@@ -172,6 +172,7 @@ namespace DORVOLIO.Winforms.Extensions
                         cartesianChart1.Series.Add(
                         new StackedColumnSeries()
                         {
+                            Title = item.Key,
                             Values = item.Value,
                             DataLabels = options.DataLabels,
                             StackMode = StackMode.Values
@@ -193,6 +194,7 @@ namespace DORVOLIO.Winforms.Extensions
                     {
                         cartesianChart1.Series.Add(new RowSeries
                         {
+                            Title = item.Key,
                             Values = item.Value,
                             DataLabels = options.DataLabels,
                             LabelPoint = p => p.X.ToString()
@@ -216,6 +218,7 @@ namespace DORVOLIO.Winforms.Extensions
                     {
                         cartesianChart1.Series.Add(new StackedRowSeries()
                         {
+                            Title = item.Key,
                             Values = item.Value,
                             StackMode = StackMode.Percentage,
                             DataLabels = options.DataLabels,
@@ -255,7 +258,7 @@ namespace DORVOLIO.Winforms.Extensions
                         // ScalesYAt = i points series i at Y axis i. That axis only exists when
                         // AxisY_Labels supplies one entry per series, which adds one axis per loop
                         // pass.
-                        if (options.MultipleAxes)
+                        if (options.MultipleAxes && options.AxisY_Labels is not null)
                             lineSeries.ScalesYAt = i;
                         //设定渐蓝色
                         if (options.GradientBrushZooming)
@@ -283,9 +286,9 @@ namespace DORVOLIO.Winforms.Extensions
                                 axY.LabelFormatter = val => val.ToString(options.AxisY_Formatter);
                             cartesianChart1.AxisY.Add(axY);
                         }
-                        // This runs inside the loop, so the supplied AxisX is added once for every
-                        // series.
-                        if (!(options.AxisX is null))
+                        // This runs inside the loop, so the supplied AxisX is added only on the
+                        // first pass.
+                        if (i == 0 && !(options.AxisX is null))
                             cartesianChart1.AxisX.Add(options.AxisX);
                     }
                     // A single shared Y axis is created only when no per-series labels are given
