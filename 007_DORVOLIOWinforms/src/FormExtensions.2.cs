@@ -103,12 +103,14 @@ public static class FormExtensions
     {
         dateTimePicker.Format = DateTimePickerFormat.Short;
     }
+    private static readonly HttpClient SharedHttpClient = new HttpClient();
+
     public static async Task<Image> GetImageFromUrl(string url)
     {
         // Returns null on any platform other than Windows.
         if (!RuntimeInformation.IsOSPlatform(OSPlatform.Windows))
             return null;
-        HttpClient httpClient = new HttpClient();
+        HttpClient httpClient = SharedHttpClient;
 
         using (HttpResponseMessage response = await httpClient.GetAsync(url).ConfigureAwait(false))
         {
@@ -402,9 +404,10 @@ public static class FormExtensions
 
         if (AdditionalColumn != null)
         {
-            // Blocks the calling thread until the download ends. A failed download throws here,
-            // outside the per-column catch.
-            Image image = GetImageFromUrl("https://images.example/uploads/default.png").Result;
+            // Blocks the calling thread until the download ends. A failed download leaves the
+            // image null.
+            Image image = null;
+            try { image = GetImageFromUrl("https://images.example/uploads/default.png").Result; } catch { }
             foreach (string a in AdditionalColumn)
             {
                 string b = a;
