@@ -120,10 +120,9 @@ public static partial class FormExtensions
             // 1920 and a form width of 800 gives Left = 1920 + 560 = 2480.
             f.Location = new Point(screenA.WorkingArea.X + (screenA.WorkingArea.Width - f.Width) / 2,
                 screenA.WorkingArea.Y + (screenA.WorkingArea.Height - f.Height) / 2);
-            // CenterScreen is assigned after Location. When the form is shown, CenterScreen
-            // recentres it on the screen Windows picks, so the computed Location only survives if
-            // the form is already visible, where StartPosition has no effect.
-            f.StartPosition = FormStartPosition.CenterScreen;  //Startposition在显示之前可以这样搞、窗口显示之后无效
+            // Manual is assigned so the computed Location is kept when the form is shown, placing it
+            // on screenA. If the form is already visible, StartPosition has no effect.
+            f.StartPosition = FormStartPosition.Manual;  //Startposition在显示之前可以这样搞、窗口显示之后无效
         }
 
         f.Activate();
