@@ -80,6 +80,7 @@ namespace DORVOLIO.Winforms
             }
             else
             {
+                chart1.AxisX[0].Labels = options.AxisX_Labels;
                 chart1.Series[0].Values = values0;
                 chart1.Series[1].Values = values1;
             }
