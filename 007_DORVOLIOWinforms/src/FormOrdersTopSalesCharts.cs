@@ -73,6 +73,7 @@ namespace DORVOLIO.Winforms
             }
             else
             {
+                chart1.AxisX[0].Labels = data.Select(a => a.ProductName).ToList();
                 chart1.Series[0].Values = values0;
             }
             #endregion
