@@ -29,7 +29,6 @@ namespace DORVOLIO.Winforms
         public FormSalvador电子发票()
         {
             InitializeComponent();
-            btn确定.Click += ((s, e) => btn确定_Click(s, e));
             dgvProducts.CellClick += new DataGridViewCellEventHandler(this.dgvProducts_cell_click);
             textBox查找.TextChanged += new EventHandler(textBox1_TextChanged);
             btn查找.Click += new EventHandler(btn查找_Click);
@@ -85,6 +84,14 @@ namespace DORVOLIO.Winforms
             this.getData(false, false, resetOrderby: true);
         }
         private string CacheOrderby { get; set; }
+        private static IEnumerable<SelectedItem> OrderQuery(IEnumerable<SelectedItem> query, string orderby)
+        {
+            var parts = orderby.Split(' ');
+            var property = typeof(SelectedItem).GetProperty(parts[0]);
+            if (property == null) return query;
+            Func<SelectedItem, object?> key = a => property.GetValue(a);
+            return parts.Length < 2 || parts[1] == "asc" ? query.OrderBy(key) : query.OrderByDescending(key);
+        }
         private void getData(bool more = false, bool all = false, string? orderby = null, bool resetOrderby = false)
         {
 
@@ -93,13 +100,6 @@ namespace DORVOLIO.Winforms
                 return;
             }
             this.IsBusy = true;
-            // Releases IsBusy after 3 seconds even when a call below returns early without
-            // clearing it. Calls made in that window, including keystrokes, are dropped.
-            _ = Task.Run(async () =>
-            {
-                await Task.Delay(3000);
-                IsBusy = false;
-            });
 
             if (resetOrderby) { this.CacheOrderby = null; }
 
@@ -115,6 +115,7 @@ namespace DORVOLIO.Winforms
                 // Every counted row is already shown, so no further page is fetched.
                 if (this.ItemList.Count >= this.Count)
                 {
+                    IsBusy = false;
                     return;
                 }
                 this.Page++;
@@ -125,6 +126,12 @@ namespace DORVOLIO.Winforms
                 _ItemList :
                 _ItemList.Where(a => a.Text.ContainsPlus(this.textBox查找.Text, StringComparison.OrdinalIgnoreCase) || a.Value.ContainsPlus(this.textBox查找.Text, StringComparison.OrdinalIgnoreCase));
             this.CacheOrderby = orderby ?? this.CacheOrderby;
+            if (!string.IsNullOrEmpty(this.CacheOrderby))
+            {
+                query = OrderQuery(query, this.CacheOrderby);
+            }
+            // Count covers all matching rows, before paging.
+            Count = query.Count();
 
             if (all == false)
             {
@@ -132,8 +139,6 @@ namespace DORVOLIO.Winforms
                 // 3000.
                 query = query.Skip((Page - 1) * 1000).Take(1000);
             }
-            // When paged, Count covers only the current page, so it is at most 1000.
-            Count = query.Count();
             var items = query.ToList();
             // An empty page leaves the rows already shown in place. The label is cleared only when
             // nothing is shown.
@@ -143,6 +148,7 @@ namespace DORVOLIO.Winforms
                 {
                     this.label1.Text = string.Empty;
                 }
+                IsBusy = false;
                 return;
             }
             items.ForEach(ItemList.Add);
