@@ -35,7 +35,6 @@ namespace DORVOLIO.Winforms
         public FormSelectSalvadorPais()
         {
             InitializeComponent();
-            btn确定.Click += btn确定_Click;
             dgvProducts.CellClick += dgvProducts_cell_click;
             textBox查找.TextChanged += textBox1_TextChanged;
             btn查找.Click += btn查找_Click;
@@ -86,11 +85,9 @@ namespace DORVOLIO.Winforms
         string CacheOrderby { get; set; }
         private void getData(bool more = false, bool all = false, string orderby = null, bool resetOrderby = false)
         {
-            // A call made while IsBusy is set is dropped. The flag clears after 3 seconds, or at
-            // once when a call adds rows.
+            // A call made while IsBusy is set is dropped. The flag clears when the call ends.
             if (IsBusy) return;
             IsBusy = true;
-            Task.Run(async () => { await Task.Delay(3000); IsBusy = false; });
 
             if (resetOrderby)
                 CacheOrderby = null;
@@ -104,7 +101,7 @@ namespace DORVOLIO.Winforms
             else
             {
                 // Stops paging once the loaded rows reach Count.
-                if (ItemList.Count >= Count) return;
+                if (ItemList.Count >= Count) { IsBusy = false; return; }
                 Page += 1;
             }
 
@@ -114,11 +111,12 @@ namespace DORVOLIO.Winforms
                 _ItemList.Where(a => (a.Text).ContainsPlus(textBox查找.Text, StringComparison.OrdinalIgnoreCase) || (a.Value).ContainsPlus(textBox查找.Text, StringComparison.OrdinalIgnoreCase)) ;
             
             CacheOrderby = orderby ?? CacheOrderby;
+            if (!string.IsNullOrEmpty(CacheOrderby))
+                ies = ies.AsQueryable().OrderBy(CacheOrderby.Split(' ')[0], CacheOrderby.EndsWith(" desc"));
+            // Count is taken before paging, so it is the number of matching rows.
+            Count = ies.Count();
             if (!all)
                 ies = ies.Skip((Page - 1) * 1000).Take(1000);
-            // Count is taken after paging, so it is the size of the page just read, at most 1000
-            // unless "all".
-            Count = ies.Count();
             list = ies.ToList();
 
             if (list.Count == 0)
@@ -127,6 +125,7 @@ namespace DORVOLIO.Winforms
                 // when the grid holds nothing.
                 if (ItemList.Count == 0)
                     label1.Text = string.Empty;
+                IsBusy = false;
             }
             else
             {
