@@ -95,7 +95,7 @@ namespace DORVOLIO.Winforms
             }
             else
             {
-                chart1.Series[0].Values = values;
+                chart1.Series[0].Values = ShowTotal ? (IChartValues)values0 : values;
                 if (ShowTotal)
                 {
                     if (chart1.Series.Count == 1)
@@ -126,7 +126,9 @@ namespace DORVOLIO.Winforms
             // the other series set and formatter.
             options = null;
             chart1 = null;
+            var page = tabControlTemp.Controls[0];
             tabControlTemp.Controls.RemoveAt(0);
+            page.Dispose();
             ShowTotal = !ShowTotal;
             GetData();
         }
