@@ -132,7 +132,10 @@ namespace DORVOLIO.Winforms
             // stops the picture loop, because its condition and its delay both treat null as
             // stopped.
             GalaSoft.MvvmLight.Messaging.Messenger.Default.Unregister(this);
+            var cts = AutoRefreshCancelTokenSource;
             AutoRefreshCancelTokenSource = null;
+            cts?.Cancel();
+            cts?.Dispose();
         }
 
         /// <summary>
@@ -188,7 +191,7 @@ namespace DORVOLIO.Winforms
                         // source makes the condition false.
                         while (!AutoRefreshCancelTokenSource?.IsCancellationRequested ?? false)
                         {
-                            设置图片显示();
+                            this.BeginInvoke(new Action(设置图片显示));
                             // The setting is in seconds: 5 gives a 5000 ms wait. A null source
                             // passes an already-cancelled token, which throws
                             // TaskCanceledException and ends the loop.
@@ -255,10 +258,9 @@ namespace DORVOLIO.Winforms
                 {
                     // 清理资源，防止文件占用或生成问题
                     int c = 0;
-                    // EndsWith compares case-sensitively, so a file named "A.JPG" is not picked
-                    // up.
+                    // EndsWith ignores case, so a file named "A.JPG" is picked up too.
                     var ImageFileNames = Directory.GetFiles(公共.appSetting.DSP2minitorConfigPicDir + "\\", "*.*", SearchOption.TopDirectoryOnly)
-                        .Where(s => s.EndsWith(".bmp") || s.EndsWith(".png") || s.EndsWith(".jpg") || s.EndsWith(".gif"));
+                        .Where(s => s.EndsWith(".bmp", StringComparison.OrdinalIgnoreCase) || s.EndsWith(".png", StringComparison.OrdinalIgnoreCase) || s.EndsWith(".jpg", StringComparison.OrdinalIgnoreCase) || s.EndsWith(".gif", StringComparison.OrdinalIgnoreCase));
 
                     // A new list, so reloading replaces the pictures instead of adding to them.
                     ImageList = new ArrayList();
@@ -266,17 +268,29 @@ namespace DORVOLIO.Winforms
                     foreach (var imageFilePath in ImageFileNames)
                     {
                         // 打开文件里面的数据
-                        FileStream fs = new FileStream(imageFilePath, FileMode.Open, FileAccess.Read);
+                        FileStream fs;
+                        try
+                        {
+                            fs = new FileStream(imageFilePath, FileMode.Open, FileAccess.Read);
+                        }
+                        catch
+                        {
+                            continue;
+                        }
                         // 存储图片
                         try
                         {
                             // A file that is not a readable image is skipped by the empty catch.
-                            ImageList.Add(Image.FromStream(fs));
+                            using (Image img = Image.FromStream(fs))
+                            {
+                                ImageList.Add(new Bitmap(img));
+                            }
                             c++;
                             // The check comes after the increment, so at most 101 images are
                             // loaded.
                             if (c > 100)
                             {
+                                fs.Dispose();
                                 break;
                             }
                         }
@@ -355,6 +369,11 @@ namespace DORVOLIO.Winforms
             if (disposing && (components != null))
             {
                 components.Dispose();
+            }
+            if (disposing)
+            {
+                pictureBox1.Image = null;
+                foreach (Image img in ImageList) img.Dispose();
             }
             base.Dispose(disposing);
         }

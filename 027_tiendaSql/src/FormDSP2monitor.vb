@@ -99,15 +99,22 @@ Public Class FormDSP2monitor
 
                 For Each item In filescollection
 
-                    ' A file that opens but fails to decode is logged and skipped; a failure to
-                    ' open it ends loading of the remaining files.
-                    Filesystemstream = New System.IO.FileStream(item, IO.FileMode.Open, IO.FileAccess.Read)
+                    ' A file that fails to open or to decode is logged and skipped.
+                    Try
+                        Filesystemstream = New System.IO.FileStream(item, IO.FileMode.Open, IO.FileAccess.Read)
+                    Catch ex As Exception
+                        ModuleMain.Config_log(ModuleMain.DsDebug("") + vbCrLf + ex.Message, True, 0)
+                        Continue For
+                    End Try
                     Try
 
                         Dim str As String
 
                         str = item
-                        ImageList.Add(Image.FromStream(Filesystemstream))
+                        ' A copy, since an image read from a stream needs that stream open.
+                        Using img As Image = Image.FromStream(Filesystemstream)
+                            ImageList.Add(New Bitmap(img))
+                        End Using
                         i = i + 1
                         ModuleMain.Config_log(ModuleMain.DsDebug("") + vbCrLf + "初始化图片" + CStr(i), True, 0)
                     Catch ex As Exception
