@@ -48,8 +48,8 @@ namespace DORVOLIO.Winforms
         private string CacheOrderby { get; set; }
         private void getData(bool more = false, bool all = false, string orderby = null, bool resetOrderby = false)
         {
-            // The flag is also cleared by a delayed task 3 seconds later, so the early returns
-            // below, which skip the reset at the end, block new loads only briefly.
+            // The flag is also cleared by a delayed task 3 seconds later, so a call that throws
+            // blocks new loads only briefly.
             if (IsBusy) return;
             IsBusy = true;
             Task.Run(async () =>
@@ -72,7 +72,7 @@ namespace DORVOLIO.Winforms
             {
                 // Count is the total found by the previous query; once every row is loaded,
                 // scrolling loads nothing more.
-                if (ItemList.Count >= Count) return;
+                if (ItemList.Count >= Count) { IsBusy = false; return; }
                 Page++;
             }
             var rlist = State.fsql.Select<Sys_log_All_B>()
@@ -101,6 +101,7 @@ namespace DORVOLIO.Winforms
             {
                 // An empty extra page keeps the existing counter; only an empty list clears it.
                 if (ItemList.Count == 0) label1.Text = string.Empty;
+                IsBusy = false;
                 return;
             }
             q.ForEach(ItemList.Add);

@@ -94,8 +94,8 @@ namespace DORVOLIO.Winforms
         /// <param name="resetOrderby">查询前重置已缓存的排序</param>
         private void getData(bool more = false, bool all = false, string orderby = null, bool resetOrderby = false)
         {
-            // Calls made while busy are dropped. The delayed task clears the flag after 3 s even
-            // if the query returns nothing, so loading can never stay locked.
+            // Calls made while busy are dropped. Every return below clears the flag; the delayed
+            // task clears it after 3 s should the query fail, so loading can never stay locked.
             if (IsBusy) return;
             IsBusy = true;
             Task.Run(async () => { await Task.Delay(3000); IsBusy = false; });
@@ -110,7 +110,7 @@ namespace DORVOLIO.Winforms
             else
             {
                 // Stop paging once everything has been loaded.
-                if (ItemList.Count >= Count) return;
+                if (ItemList.Count >= Count) { IsBusy = false; return; }
                 Page++;
             }
             string 查找关键字 = textBox查找.Text; // 需要从UI线程中获取
@@ -136,6 +136,7 @@ namespace DORVOLIO.Winforms
             if (res.Count == 0)
             {
                 if (ItemList.Count == 0) label1.Text = string.Empty;
+                IsBusy = false;
             }
             else
             {

@@ -120,9 +120,8 @@ namespace DORVOLIO.Winforms
 		{
 			if(IsBusy) return;
 			IsBusy=true;
-			// Clears IsBusy after 3 seconds whatever happens. A call that adds rows clears it at
-			// once, but one that returns early or finds nothing leaves further calls ignored until
-			// then.
+			// Clears IsBusy after 3 seconds should the query fail. Every return below clears it
+			// at once.
 			Task.Run(async () =>
 			{
 				await Task.Delay(3000);
@@ -145,7 +144,10 @@ namespace DORVOLIO.Winforms
 			{
 				// Paging stops once every counted row is loaded.
 				if (ItemList.Count >= Count)
+				{
+					IsBusy = false;
 					return;
+				}
 				Page++;
 			}
 
@@ -188,6 +190,7 @@ namespace DORVOLIO.Winforms
 			{
 				if (ItemList.Count == 0)
 					label1.Text = string.Empty;
+				IsBusy = false;
 			}
 			else
 			{

@@ -98,8 +98,8 @@ namespace DORVOLIO.Winforms
         {
             if (IsBusy) return;
             IsBusy= true;
-            // Clears IsBusy after 3 seconds even if the query fails or returns no rows. After an
-            // empty result, calls made in that window return at once.
+            // Clears IsBusy after 3 seconds should the query fail. Every return below clears it at
+            // once.
             _ = Task.Run(async () => { await Task.Delay(3000);IsBusy = false; });
             if (resetOrderby)
             {
@@ -116,7 +116,10 @@ namespace DORVOLIO.Winforms
             {
                 // All matching rows are already loaded, so scrolling further does nothing.
                 if (ItemList.Count >= Count)
+                {
+                    IsBusy = false;
                     return; //已到上限, 下5并不刷新
+                }
                 Page++;
             }
             var 类别供应商 = !SplitContainer1.Panel1Collapsed && dgvCategories.CurrentRow != null ? (int)dgvCategories.CurrentRow.Cells[2].Value : 0;
@@ -163,6 +166,7 @@ namespace DORVOLIO.Winforms
             {
                 if (ItemList.Count == 0)
                     label1.Text = string.Empty;
+                IsBusy = false;
             }
             else
             {
