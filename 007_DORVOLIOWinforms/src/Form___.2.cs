@@ -86,6 +86,7 @@ namespace DORVOLIO.Winforms
             // radioButton1. After the first load this fires radioButton1_CheckedChanged and writes
             // the value back, so a null Forma_de_pago becomes radioButton1's text.
             radioButton1.Checked = Order.Forma_de_pago != radioButton2.Text;
+            radioButton2.Checked = !radioButton1.Checked;
             ucInputBox12.InputValue.DataBindings.Clear();
             ucInputBox12.InputLabel.Text = Order.GetDisplayNameI(nameof(Order.Fecha_vencimiento), null);
             ucInputBox12.InputValue.DataBindings.Add("Text", Order, nameof(Order.Fecha_vencimiento), true, DataSourceUpdateMode.OnPropertyChanged);
@@ -150,9 +151,10 @@ namespace DORVOLIO.Winforms
 
         private async void btn新单_Click(object sender, EventArgs e)
         {
-            Order = ReportService.新建清关单(OrderID);
-            if (Order is not null)
+            var order = ReportService.新建清关单(OrderID);
+            if (order is not null)
             {
+                Order = order;
                 Item.Clear();
                 Item.Add(Order);
                 绑定();
@@ -178,13 +180,14 @@ namespace DORVOLIO.Winforms
             {
                 // First() yields null when the sales order has no document yet. A new one is then
                 // created.
-                Order = State.fsql.Select<TransportDocs2>().Where(c => c.OrderID == OrderID).First();
-                if (Order is null)
+                var order = State.fsql.Select<TransportDocs2>().Where(c => c.OrderID == OrderID).First();
+                if (order is null)
                 {
                     btn新单_Click(null, null);
                 }
                 else
                 {
+                    Order = order;
                     Item.Add(Order);
                 }
 
@@ -199,6 +202,7 @@ namespace DORVOLIO.Winforms
 
             // New documents can only be created for a sales order.
             btn新单.Enabled = OrderID.HasValue;
+            if (!IsFirstLoad) 绑定();
         }
 
         private void radioButton1_CheckedChanged(object sender, EventArgs e)
