@@ -24,12 +24,14 @@ public partial class Form附加设置 :FormBase, ServiceCollectionExtension.ITra
         Init();
         InitializeComponent();
         this.Title = title;
+        this.Text = title;
     }
     public Form附加设置(GlobalValue 公共,SessionState state, AppSettingDataService appSetting461,  string title) : base(公共, state, appSetting461)
     {
         Init();
         InitializeComponent();
         this.Title = title;
+        this.Text = title;
 
         
     }
