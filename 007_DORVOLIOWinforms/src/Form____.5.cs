@@ -57,6 +57,7 @@ namespace DORVOLIO.Winforms {
             // The staff grid is bound to a plain List, so clicking a header sorts through
             // CustomSort and rebinds the result. ItemDetalisList itself keeps the database order.
             this.dgv.DGV点击排序Handler((columnBindingName, sortMode, dgv) => dgv.DataSource = ReportService.CustomSort(columnBindingName, sortMode == "asc", ItemDetalisList));
+            this.dgv.CellEndEdit -= SaveData;
             this.dgv.CellEndEdit += SaveData;
             绑定();
         }
@@ -109,7 +110,9 @@ namespace DORVOLIO.Winforms {
             var mainitem = State.fsql.Select<EmployeeTitle>().ToList();
             MainItemList.Clear();
             mainitem.ForEach(MainItemList.Add);
-            this.getData();
+            if (this.SelectItem != null) {
+                this.getData();
+            }
         }
         private void CellDblClick(object sender, DataGridViewCellEventArgs e) {
             btn选择批次_Click(sender, e);
@@ -228,6 +231,11 @@ namespace DORVOLIO.Winforms {
                 .ExecuteAffrows();
 
             this.MainItemList.Remove(cust);
+            if (this.SelectItem == cust) {
+                this.SelectItem = null;
+                this.ItemDetalisList = new List<EmployeesLite>();
+                this.dgv.DataSource = this.ItemDetalisList;
+            }
 
             if (MessageBox.Show($"是否删除职称({cust?.Title})关联职员?", "询问", MessageBoxButtons.YesNo) == DialogResult.No) {
                 return;
