@@ -216,7 +216,7 @@ namespace DORVOLIO.Winforms
         {
             if (dgvMain.CurrentRow == null) return;
             ProductGroup cust = dgvMain.CurrentRow.DataBoundItem as ProductGroup;
-            if (MessageBox.Show("是否删除组合条目(" + SelectItem.GroupName + ")?", "询问", MessageBoxButtons.YesNo) == DialogResult.No)
+            if (MessageBox.Show("是否删除组合条目(" + cust.GroupName + ")?", "询问", MessageBoxButtons.YesNo) == DialogResult.No)
             {
                 return;
             }
