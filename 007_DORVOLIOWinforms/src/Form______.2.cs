@@ -112,6 +112,11 @@ public class Form商品销售模板 : FormBase, ServiceCollectionExtension.ITran
             if(dgv.RowCount == 0) return;
             decimal sumZZ = default;
             var listss = new List<DirectDto>();
+            if (numericUpDown1.Value > 0 && !(CheckBox过滤库存.Checked ? _list.Where(a => a.UnitsInStock > 0) : _list).Any(a => a.UnitPrice > 0))
+            {
+                MessageBox.Show("没有单价大于零的商品", "Error");
+                return;
+            }
             // A do-while always adds at least one item, even when the amount is 0. The loop stops
             // once the total reaches the amount, and the last item may overshoot it. Example: for
             // 500 with picks of 200, 200 and 150, the total is 550.
