@@ -166,9 +166,8 @@ namespace DORVOLIO.Winforms
         {
             if (IsBusyExt) return;
             IsBusyExt = true;
-            // A call made while this flag is set is dropped, not queued. The timer clears the flag
-            // after 3 seconds even when this load returns early, and a completed load clears it
-            // sooner.
+            // A call made while this flag is set is dropped, not queued. Every return below clears
+            // the flag; the timer clears it after 3 seconds should a load fail.
             _ = Task.Run(async () => { await Task.Delay(3000); IsBusyExt = false; }); //3秒内再次调用直接返回
 
             if (resetOrderby)
@@ -187,7 +186,7 @@ namespace DORVOLIO.Winforms
             {
                 // Count still holds the total from the previous query, so appending stops once
                 // every matching row is loaded.
-                if (ItemList.Count >= Count) return;
+                if (ItemList.Count >= Count) { IsBusyExt = false; return; }
                 Page++;
             }
 
@@ -229,6 +228,7 @@ namespace DORVOLIO.Winforms
             {
                 // An empty page keeps the count label while earlier rows are still shown.
                 if (ItemList.Count == 0) label1.Text = string.Empty;
+                IsBusyExt = false;
                 return;
             }
 
@@ -323,9 +323,8 @@ namespace DORVOLIO.Winforms
         {
             if (IsBusy) return;
             IsBusy = true;
-            // A call made while this flag is set is dropped, not queued. The timer clears the flag
-            // after 3 seconds even when this load returns early, and a completed load clears it
-            // sooner.
+            // A call made while this flag is set is dropped, not queued. Every return below clears
+            // the flag; the timer clears it after 3 seconds should a load fail.
             _ = Task.Run(async () => { await Task.Delay(3000); IsBusy = false; }); //3秒内再次调用直接返回
 
             label2.Text = !SelectProductID.HasValue ? "" : $"选定商品ID {SelectProductID}";
@@ -344,7 +343,7 @@ namespace DORVOLIO.Winforms
             {
                 // CountII still holds the total from the previous query, so appending stops once
                 // every matching row is loaded.
-                if (HisItemList.Count >= CountII) return;
+                if (HisItemList.Count >= CountII) { IsBusy = false; return; }
                 PageII++;
             }
 
@@ -371,6 +370,7 @@ namespace DORVOLIO.Winforms
             if (list.Count == 0)
             {
                 if (HisItemList.Count == 0) label3.Text = string.Empty;
+                IsBusy = false;
                 return;
             }
 
@@ -455,9 +455,11 @@ namespace DORVOLIO.Winforms
             // searching the same text.
             if (msg != "无异常")
             {
-                var t = new Form商品批次管理(State, ReportService);
-                t.textBox查找.Text = textBox查找历史.Text;
-                t.ShowDialog();
+                using (var t = new Form商品批次管理(State, ReportService))
+                {
+                    t.textBox查找.Text = textBox查找历史.Text;
+                    t.ShowDialog();
+                }
             }
         }
 
@@ -485,11 +487,13 @@ namespace DORVOLIO.Winforms
                 var r = dgvHis.CurrentRow.DataBoundItem as ProductBatchList;
                 if (r == null) return;
 
-                var t = new Form批次历史查询(State, ReportService, null, 公共);
-                // Setting the text runs the new form's TextChanged handler, which starts the
-                // search for this barcode and batch.
-                t.textBox查找历史.Text = r.BarCode + " " + r.BatchCode;
-                t.ShowDialog();
+                using (var t = new Form批次历史查询(State, ReportService, null, 公共))
+                {
+                    // Setting the text runs the new form's TextChanged handler, which starts the
+                    // search for this barcode and batch.
+                    t.textBox查找历史.Text = r.BarCode + " " + r.BatchCode;
+                    t.ShowDialog();
+                }
             }
             catch (Exception ex) { MessageBox.Show(ex.Message, "Error"); }
         }
