@@ -36,6 +36,7 @@ namespace DORVOLIO.Winforms
         private bool isWaitingClean = false;
         private static Color? defaultCellBackColor = null;
         private static Font defaultCellFont = null;
+        private readonly Font highlightFont = new System.Drawing.Font("黑体", 15);
 
         internal System.Windows.Forms.DataGridView dgv;
         internal System.Windows.Forms.CheckBox checkBox过滤库存;
@@ -512,10 +513,10 @@ namespace DORVOLIO.Winforms
             }
             foreach (var item in productInTransitTemplates)
             {
-                // The row takes the first loaded product that matches by ContainsPlus on UserCode
-                // or BarCode, ignoring case.
-                var product = ds.FirstOrDefault(a => a.UserCode.ContainsPlus(item.UserCode, StringComparison.OrdinalIgnoreCase) ||
-                                                       a.BarCode.ContainsPlus(item.UserCode, StringComparison.OrdinalIgnoreCase));
+                // The row takes the first loaded product whose UserCode or BarCode equals the
+                // trimmed code, ignoring case.
+                var product = ds.FirstOrDefault(a => !string.IsNullOrWhiteSpace(item.UserCode) && (string.Equals(a.UserCode, item.UserCode.Trim(), StringComparison.OrdinalIgnoreCase) ||
+                                                       string.Equals(a.BarCode, item.UserCode.Trim(), StringComparison.OrdinalIgnoreCase)));
                 if (product == null)
                 {
                     // This exact text marks the row as unmatched, and the double-click handler
@@ -622,6 +623,8 @@ namespace DORVOLIO.Winforms
             // Inserts the batches built by the last matching pass; unmatched rows are not among
             // them.
             State.fsql.Insert<ProductsInTransit>().AppendData(productInTransitAdd).ExecuteAffrows();
+            productInTransitAdd = new List<ProductsInTransit>();
+            btn导入执行.Enabled = false;
             getData();
             MessageBox.Show($"导入完成");
             isImport = false;
@@ -649,6 +652,8 @@ namespace DORVOLIO.Winforms
         private void btn导入清空_Click(object sender, EventArgs e)
         {
             productInTransitTemplates.Clear();
+            productInTransitAdd = new List<ProductsInTransit>();
+            btn导入执行.Enabled = false;
         }
 
         private void dgvFinal_ColumnHeaderMouseClick(object sender, DataGridViewCellMouseEventArgs e)
@@ -697,7 +702,7 @@ namespace DORVOLIO.Winforms
                         {
                             current.ForEach(_listSelect.Add);
                             row.Cells[e.ColumnIndex].Style.BackColor = Color.LightGreen;
-                            row.Cells[e.ColumnIndex].Style.Font = new System.Drawing.Font("黑体", 15);
+                            row.Cells[e.ColumnIndex].Style.Font = highlightFont;
                             row.Cells[e.ColumnIndex].Selected = true;
                         }
                     }
@@ -737,7 +742,7 @@ namespace DORVOLIO.Winforms
                         // removed and the style is reset; otherwise all of them are added.
                         var 是否全部选择 = _listSelect.Any(current.Contains) || dgvFinal.CurrentCell.Style.BackColor == Color.LightGreen;
                         dgvFinal.CurrentCell.Style.BackColor = 是否全部选择 ? defaultCellBackColor.Value : Color.LightGreen;
-                        dgvFinal.CurrentCell.Style.Font = 是否全部选择 ? defaultCellFont : new System.Drawing.Font("黑体", 15);
+                        dgvFinal.CurrentCell.Style.Font = 是否全部选择 ? defaultCellFont : highlightFont;
                         if (是否全部选择)
                         {
                             current.ForEach(a => _listSelect.Remove(a));
@@ -794,7 +799,9 @@ namespace DORVOLIO.Winforms
                 // Deletes all selected batches and reloads; with nothing selected, nothing
                 // happens.
                 State.fsql.Delete<ProductsInTransit>().Where(_listSelect).ExecuteAffrows();
+                _listSelect.Clear();
                 getData();
+                refreshUI();
             }
         }
 
@@ -833,6 +840,10 @@ namespace DORVOLIO.Winforms
             if (disposing && (components != null))
             {
                 components.Dispose();
+            }
+            if (disposing)
+            {
+                highlightFont.Dispose();
             }
             base.Dispose(disposing);
         }
