@@ -82,7 +82,7 @@ public partial class Form销售单职员列表 :FormBase, ServiceCollectionExten
                 // A null or 0 EmployeeID means no one is assigned, so an empty employee is shown.
                 if (item.EmployeeID!=null&&item.EmployeeID!=0)
                 {
-                    item.Employee=item.Details.FirstOrDefault(a=>a.EmployeeID== item.EmployeeID);
+                    item.Employee=item.Details?.FirstOrDefault(a=>a.EmployeeID== item.EmployeeID);
                 }
                 else
                 {
@@ -149,9 +149,14 @@ public partial class Form销售单职员列表 :FormBase, ServiceCollectionExten
         cb.CheckStateChanged += (sender, e) =>
         {
             if (isBusy) return;
+            var oldControls = flpOptions.Controls.Cast<Control>().ToArray();
             flpOptions.Controls.Clear();
             // Rebuilds every combo in the new style by rereading the order from the database.
             this.Init();
+            BeginInvoke(new Action(() =>
+            {
+                foreach (var c in oldControls) c.Dispose();
+            }));
         };
         // 添加 FlowLayoutPanel 到窗体
         this.Controls.Add(flpOptions);
