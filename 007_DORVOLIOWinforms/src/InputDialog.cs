@@ -15,7 +15,7 @@ namespace DORVOLIO.Winforms
         // 数字选择框
         public (int Value, bool Success) ShowNumberInputDialog(int defaultValue, string prom = null, string prom1 = null)
         {
-            Form inputForm = new Form
+            using Form inputForm = new Form
             {
                 Width = 300.ToRealDpi(),
                 Height = 170.ToRealDpi(),
@@ -54,12 +54,13 @@ namespace DORVOLIO.Winforms
             }; //创建一个关闭按钮 当点击的时候就关闭对话框
             cancelButton.Click += (sender, e) => { inputForm.Close(); };
             inputForm.Controls.Add(cancelButton);
+            using Font textFont = new Font("黑体", 15);
             TextBox textBox = new TextBox
             {
                 Left = 10.ToRealDpi(),
                 Top = 50.ToRealDpi(),
                 Width = 260.ToRealDpi(),
-                Font = new Font("黑体", 15),
+                Font = textFont,
                 TextAlign = HorizontalAlignment.Center,
                 Text = defaultValue.ToString(),
             }; //创建文本框来接收用户的输入
