@@ -74,9 +74,10 @@ namespace DORVOLIO.Winforms
 
                 // Each pass of the loop captures its own item and flp, so every background task
                 // builds only its own group.
+                var first = isFrist;
                 async Task ShowData()
                 {
-                    if (!isFrist)
+                    if (!first)
                         await Task.Delay(200);
 
                     await Task.Delay(100);
@@ -141,9 +142,10 @@ namespace DORVOLIO.Winforms
                 var catName = item.设置分组.ToString().ToI18nText();
                 var cacheKey = $"Get漫游设置_{catName}_{Thread.CurrentThread.CurrentUICulture.Name}";
 
+                var first = isFrist;
                 async Task ShowData()
                 {
-                    if (!isFrist)
+                    if (!first)
                         await Task.Delay(200);
 
                     await Task.Delay(100);
