@@ -38,9 +38,9 @@ namespace DORVOLIO.Winforms
                 try
                 {
                     this.Text = message.ProductName;
-                    // Any existing date row for the product blocks adding it again, so a product
+                    // Any existing group for the product blocks adding it again, so a product
                     // gets at most one new group from here.
-                    if (State.fsql.Select<ProductsDates>().Where(a => a.ProductID == message.ProductID).Any())
+                    if (State.fsql.Select<ProductsDatesGroup>().Where(a => a.ProductID == message.ProductID).Any())
                     {
                         MessageBox.Show("已经存在");
                         return;
@@ -81,7 +81,7 @@ namespace DORVOLIO.Winforms
             var ds = State.fsql.Select<ProductsDatesGroup>().ToList();
             MainItemList.Clear();
             ds.ForEach(MainItemList.Add);
-            getData();
+            if (SelectItem != null) getData();
         }
         private void CellDblClick(object sender, DataGridViewCellEventArgs e)
         {
@@ -127,7 +127,7 @@ namespace DORVOLIO.Winforms
         {
             if (dgv.CurrentRow == null) return;
             ProductsDates cust = dgv.CurrentRow.DataBoundItem as ProductsDates;
-            State.fsql.Delete<ProductsDates>().Where(a => a.ProductID == cust.ProductID && a.GroupID == SelectItem.ID).ExecuteAffrows();
+            State.fsql.Delete<ProductsDates>().Where(cust).ExecuteAffrows();
             getData();
         }
         private void btn选择批次_Click(object sender, EventArgs e)
@@ -249,6 +249,7 @@ namespace DORVOLIO.Winforms
                 dgv.DataSource = ReportService.CustomSort(columnBindingName, sortMode == "asc", ItemDetalisList);
 
             });
+            dgv.CellEndEdit -= SaveData;
             dgv.CellEndEdit += SaveData;
 
             绑定();
