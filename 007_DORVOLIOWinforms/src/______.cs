@@ -491,7 +491,10 @@ namespace DORVOLIO.Winforms
                     SupplierName = product.CompanyName,
                 }).ExecuteAffrows();
                 getData();
-                dgv.FirstDisplayedScrollingRowIndex = dgv.RowCount - 1;
+                if (dgv.RowCount > 0)
+                {
+                    dgv.FirstDisplayedScrollingRowIndex = dgv.RowCount - 1;
+                }
             }
             catch (Exception e)
             {
