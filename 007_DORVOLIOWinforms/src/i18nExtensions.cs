@@ -269,6 +269,7 @@ namespace DORVOLIO.Winforms {
             // The DataTable variant keeps only a single-character prefix such as "3.". A two-digit
             // prefix like "12." is not split off and goes into the lookup as it stands.
             var num = (ctrl.GetType().GetProperty("Caption") != null) ? (((ctrl.Caption.ToString().Length > 2 && ctrl.Caption.ToString().Substring(1, 1) == ".") ? (ctrl.Caption.ToString().Substring(0, 2)) : "")) : "";
+            if (!string.IsNullOrEmpty(num)) str = str.Substring(num.Length);
             var res = Leng.GetOne(str, true);
             // DataColumn has no HeaderText property, so this fallback never runs. Only the
             // tag-style lookup of the caption is used.
@@ -429,10 +430,10 @@ namespace DORVOLIO.Winforms {
                             existRes.Add(resources.BaseName, false);
                         }
                     }
-                    // Because the two tests are joined with "||", this condition is true for every
-                    // tag, so only a non-empty resource string and the fallback decide what
+                    // A control tagged "noTrans" or "不翻译" is not reset to the designer text.
+                    // Otherwise only a non-empty resource string and the fallback decide what
                     // happens.
-                    if (!string.IsNullOrEmpty(tds) && (Tag != "noTrans" || Tag != "不翻译")) {
+                    if (!string.IsNullOrEmpty(tds) && (Tag != "noTrans" && Tag != "不翻译")) {
                         try {
                             ctrl.FieldSetValue<object>("Text", resources.GetString(ctrl.GetValue<object>("Name")?.ToString() + ".Text"));
                         } catch { }
@@ -563,11 +564,11 @@ namespace DORVOLIO.Winforms {
                         items.ForEach(x => itemsStr.Add(翻译标签(x.ToString(), Language)));
                         if (cb.DataSource == null) {
                             cb.Items.Clear();
-                            cb.Items.AddRange(itemsStr.ToArray());
+                            cb.Items.AddRange(items.Select((x, i) => x is string ? (object)itemsStr[i] : x).ToArray());
                         } else {
                             cb.DataSource = itemsStr;
                         }
-                        // The selection is restored by index, since the item objects have been
+                        // The selection is restored by index, since string items have been
                         // replaced by new strings. A previous -1 stays unselected.
                         cb.SelectedIndex = selectedIndex;
                     }
@@ -609,30 +610,32 @@ namespace DORVOLIO.Winforms {
                 }
                 case "CheckedListBox":
                     foreach (var childctrl in ((CheckedListBox)Controls1).Items) {
+                        if (childctrl is string) continue;
                         翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                     }
                     break;
                 case "SplitContainer":
                     foreach (var childctrl in ((SplitContainer)Controls1).Panel1.Controls) {
-                        // Unlike the TabControl case, ignoreTags is not passed here, so panel
-                        // children are translated without the caller's ignore list.
-                        翻译替换相应语言标签(Language, childctrl, resources);
+                        // As in the TabControl case, ignoreTags is passed here, so panel
+                        // children are translated with the caller's ignore list.
+                        翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                         TransTitleForeachPanelControls((Control)childctrl, Language, resources, checktitle, TransDgv, TransDgvHideCols, ignoreTags, TransDataSource);
                     }
                     foreach (var childctrl in ((SplitContainer)Controls1).Panel2.Controls) {
-                        翻译替换相应语言标签(Language, childctrl, resources);
+                        翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                         TransTitleForeachPanelControls((Control)childctrl, Language, resources, checktitle, TransDgv, TransDgvHideCols, ignoreTags, TransDataSource);
                     }
                     break;
                 case "Panel":
                     foreach (var childctrl in ((Panel)Controls1).Controls) {
-                        翻译替换相应语言标签(Language, childctrl, resources);
+                        if (!(childctrl is TextBoxBase)) 翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                         TransTitleForeachPanelControls((Control)childctrl, Language, resources, checktitle, TransDgv, TransDgvHideCols, ignoreTags, TransDataSource);
                     }
                     break;
                 case "TableLayoutPanel":
                     foreach (var childctrl in ((TableLayoutPanel)Controls1).Controls) {
                         递归翻译(Language, resources, childctrl, ignoreTags);
+                        TransTitleForeachPanelControls((Control)childctrl, Language, resources, checktitle, TransDgv, TransDgvHideCols, ignoreTags, TransDataSource);
                     }
                     break;
                 default:
@@ -691,7 +694,8 @@ namespace DORVOLIO.Winforms {
                 ToastUlti.ShowToast("切换语言" + (gstrAppCulture == "" ? "中文" : Thread.CurrentThread.CurrentUICulture.DisplayName), AlertType.Success, formA);
 
                 return true;
-            } catch {
+            } catch (Exception ex) {
+                MessageBox.Show(formA, ex.Message);
                 return false;
             }
         }

@@ -289,6 +289,7 @@ public static class i18nExtensions
         // Captions only count a single character followed by "." as an order prefix, so "1.X"
         // keeps "1." but "12.X" has no prefix here.
         string 序号 = ctrl.GetType().GetProperty("Caption") != null && (ctrl.Caption.ToString().Length > 2 && ctrl.Caption.ToString().Substring(1, 1) == ".") ? ctrl.Caption.ToString().Substring(0, 2) : "";//特殊标识为了排序的标签，如"1.XXXX"，"2.XXXX"
+        if (!string.IsNullOrEmpty(序号)) Name = Name.Substring(序号.Length);
         DORVOLIO.i18n.Di18n res = DORVOLIO.i18n.Leng.GetOne(Name, true);
         if (res == null && ctrl.GetType().GetProperty("HeaderText") != null)
         {
@@ -497,7 +498,7 @@ public static class i18nExtensions
                 textCtrls = resources.GetString(ctrl.GetValue("Name")?.ToString() + ".Text");
             }
             catch { }//存在没有 $this.Text
-            if (!string.IsNullOrEmpty(textCtrls) && (Tag != "noTrans" || Tag != "不翻译"))
+            if (!string.IsNullOrEmpty(textCtrls) && (Tag != "noTrans" && Tag != "不翻译"))
             {
                 ctrl.FieldSetValue("Text", resources.GetString(ctrl.GetValue("Name")?.ToString() + ".Text"));
             }
@@ -656,7 +657,7 @@ public static class i18nExtensions
                     if (comboBox.DataSource == null)
                     {
                         comboBox.Items.Clear();
-                        comboBox.Items.AddRange(items.ToArray());
+                        comboBox.Items.AddRange(source.Select((x, i) => x is string ? (object)items[i] : x).ToArray());
                     }
                     else
                     {
@@ -688,27 +689,28 @@ public static class i18nExtensions
             case nameof(CheckedListBox):
                 foreach (var childctrl in ((CheckedListBox)Controls1).Items)
                 {
+                    if (childctrl is string) continue;
                     翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                 }
                 break;
             case nameof(SplitContainer):
                 foreach (Control childctrl in ((SplitContainer)Controls1).Panel1.Controls)
                 {
-                    // Children of split and panel containers are translated without ignoreTags, so
-                    // only the "不翻译" Tag opts them out.
-                    翻译替换相应语言标签(Language, childctrl, resources);
+                    // As in the TabControl case, ignoreTags is passed to children of split and
+                    // panel containers.
+                    翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                     TransTitleForeachPanelControls(childctrl, Language, resources, checktitle: checktitle, TransDgv: TransDgv, TransDgvHideCols: TransDgvHideCols, ignoreTags: ignoreTags, TransDataSource: TransDataSource);
                 }
                 foreach (Control childctrl in ((SplitContainer)Controls1).Panel2.Controls)
                 {
-                    翻译替换相应语言标签(Language, childctrl, resources);
+                    翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                     TransTitleForeachPanelControls(childctrl, Language, resources, checktitle: checktitle, TransDgv: TransDgv, TransDgvHideCols: TransDgvHideCols, ignoreTags: ignoreTags, TransDataSource: TransDataSource);
                 }
                 break;
             case nameof(Panel):
                 foreach (Control childctrl in ((Panel)Controls1).Controls)
                 {
-                    翻译替换相应语言标签(Language, childctrl, resources);
+                    if (!(childctrl is TextBoxBase)) 翻译替换相应语言标签(Language, childctrl, resources, ignoreTags: ignoreTags);
                     TransTitleForeachPanelControls(childctrl, Language, resources, checktitle: checktitle, TransDgv: TransDgv, TransDgvHideCols: TransDgvHideCols, ignoreTags: ignoreTags, TransDataSource: TransDataSource);
                 }
                 break;
@@ -716,6 +718,7 @@ public static class i18nExtensions
                 foreach (var childctrl in ((TableLayoutPanel)Controls1).Controls)
                 {
                     递归翻译(Language, resources, childctrl, ignoreTags);
+                    TransTitleForeachPanelControls((Control)childctrl, Language, resources, checktitle: checktitle, TransDgv: TransDgv, TransDgvHideCols: TransDgvHideCols, ignoreTags: ignoreTags, TransDataSource: TransDataSource);
                 }
                 break;
             default:
@@ -793,8 +796,9 @@ public static class i18nExtensions
             DORVOLIO.Ultis.ToastUlti.ShowToast("切换语言" + (gstrAppCulture == "" ? "中文" : System.Threading.Thread.CurrentThread.CurrentUICulture.DisplayName), default(Rookie.Component.AlertType), formA, default(Rookie.Component.AlertDuration));
             return true;
         }
-        catch
+        catch (Exception ex)
         {
+            MessageBox.Show(formA, ex.Message);
             return false;
         }
 
