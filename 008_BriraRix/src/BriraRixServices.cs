@@ -267,7 +267,7 @@ namespace BriraRix
                 if (RuntimeInformation.IsOSPlatform(OSPlatform.Windows))
                 {
                     // hack because of this: https://github.com/dotnet/corefx/issues/10361  
-                    Process.Start(new ProcessStartInfo("cmd", $"/c start {url}") { CreateNoWindow = true });
+                    Process.Start(new ProcessStartInfo("cmd", $"/c start {url.Replace("&", "^&")}") { CreateNoWindow = true });
                 }
 
                 else if (RuntimeInformation.IsOSPlatform(OSPlatform.Linux))
@@ -334,13 +334,19 @@ namespace BriraRix
 
         private static string HidePassword(string url) => Regex.Replace(url ?? string.Empty, "(password=)[^&]*", "$1***");
 
-        private static async Task<string> BriraRixHttpGet(string url)
+        private static readonly HttpClient sharedHttpClient = CreateHttpClient();
+
+        private static HttpClient CreateHttpClient()
         {
             var httpclientHandler = new HttpClientHandler();
             httpclientHandler.ServerCertificateCustomValidationCallback = (HttpRequestMessage message, X509Certificate2 cert, X509Chain chain,
                 System.Net.Security.SslPolicyErrors error) => true;
-            HttpClient client = new HttpClient(httpclientHandler);
-            var response = await client.GetAsync(url);
+            return new HttpClient(httpclientHandler);
+        }
+
+        private static async Task<string> BriraRixHttpGet(string url)
+        {
+            var response = await sharedHttpClient.GetAsync(url);
             response.EnsureSuccessStatusCode();
             var httpresponse = await response.Content.ReadAsStringAsync();
             return httpresponse;
@@ -472,6 +478,7 @@ namespace BriraRix
             string urlbase = "https://" + ip + "/Brirarix3WS/index3.php?";
             string text2 = string.Format("{0}operation={1}&{2}&type={3}&posid={4}&posuser={5}",
                 urlbase, Operation.startOperation, keys, (int)type, posid, posuser);
+            if (cents > 0) text2 += $"&parameters={{\"amount\":\"{cents}\"}}";
             switch (type)
             {
                 case OperationType.retirar:
@@ -498,6 +505,7 @@ namespace BriraRix
                         Console.WriteLine(MoneypayIILastinfo);
                         status1 = await BriraRixTransaction(text2);
                         status = status1;
+                        OperationId = status1?.response?.operation?.operationId;
                         if (retry > 10)
                         {
                             return res;
@@ -548,16 +556,26 @@ namespace BriraRix
                     status1 = new TransactionStatus();
                 }
             }
-            while (status1?.code != 1);
+            while (status1?.code != 1 || !OperationId.HasValue);
 
             var text3 = string.Format("{0}operation={1}&{2}&operationId={3}", urlbase,
                 Operation.acknowledgeOperationId, keys, OperationId);
 
+            int retry3 = 0;
             do
             {
                 status1 = await BriraRixTransaction(text3);
+                if (status1?.code != 1) await Task.Delay(1000);
             }
-            while (status1?.code != 1);
+            while (status1?.code != 1 && retry3++ <= 10);
+            if (status1?.code != 1)
+            {
+                await 放弃交易(keys, OperationId, ip);
+                res.Code = Code;
+                res.MoneypayIILastinfo = MoneypayIILastinfo;
+                OnPayEvent(false);
+                return res;
+            }
 
             MoneypayIILastinfo = isES("Procesando...", "处理中...");
             Console.WriteLine(MoneypayIILastinfo);
@@ -685,11 +703,13 @@ namespace BriraRix
                         Operation.setOperationImported, keys, OperationId);
 
             TransactionStatus status1;
+            var counter = 0;
             do
             {
                 status1 = await BriraRixTransaction(text6);
+                if (status1?.code != 1) await Task.Delay(200);
             }
-            while (status1?.code != 1);
+            while (status1?.code != 1 && counter++ <= 30);
             Console.WriteLine("完成操作");
             OrderPaid = transactionStatus?.TotalPaid ?? default;
             return status1;
