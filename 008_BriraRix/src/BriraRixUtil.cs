@@ -10,11 +10,10 @@ namespace BriraRix
         public static string GenRennonoBriraRixCode(int code, string message)
         {
             // Parses the number's text as a name or value of the enum. Enum.TryParse also succeeds
-            // for a number that matches no named member, and then the description comes from that
-            // unnamed value.
+            // for a number that matches no named member, so such a number is treated as unparsed.
             var err_code_obj = System.Enum.TryParse(code.ToString(), out RennonoBriraRixCode codeDescr);
 
-            if (err_code_obj)
+            if (err_code_obj && System.Enum.IsDefined(typeof(RennonoBriraRixCode), codeDescr))
             {
                 return codeDescr.GetDescription();
             }
