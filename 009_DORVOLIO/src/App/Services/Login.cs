@@ -108,6 +108,10 @@ namespace App.Services
             catch (Exception ex)
             {
                 DebugLog.Log($"查询商品错误 : {ex.Message}", "");
+                if (格式 is 指定格式)
+                {
+                    throw;
+                }
                 return new DataTable();
             }
 
