@@ -11,10 +11,12 @@ namespace App.Services
         {
             try
             {
-                HttpClient _http = new HttpClient();
-
+                using (HttpClient _http = new HttpClient())
                 using (var response = await _http.GetAsync(url))
                 {
+                    if (!response.IsSuccessStatusCode)
+                        return false;
+
                     using (var fs = new FileStream(Path.Combine(folder, Path.GetFileName(url)), FileMode.CreateNew))
                     {
                         await response.Content.CopyToAsync(fs);
