@@ -203,7 +203,7 @@ FROM      [Order Details]
             return dt;
         }
         
-        private static string Q销售排行表 = "SELECT  Products.BarCode as 条码 ,Products.ProductName as 商品, cast(SUM([Order Details].Quantity) as int) AS 销售量 , SUM(Orders.Subtotal) AS 金额\r\n" +
+        private static string Q销售排行表 = "SELECT  Products.BarCode as 条码 ,Products.ProductName as 商品, cast(SUM([Order Details].Quantity) as int) AS 销售量 , SUM([Order Details].UnitPrice * [Order Details].Quantity * (100 - [Order Details].Discount) / 100) AS 金额\r\n" +
 "            FROM Orders INNER JOIN \r\n" +
 "                     [Order Details] ON Orders.OrderID = [Order Details].OrderID LEFT OUTER JOIN\r\n" +
 "                     Products ON[Order Details].ProductID = Products.ProductID \r\n" +
@@ -278,9 +278,9 @@ FROM Orders
                         FacturaID = row["FacturaID"].ToString(),
                         AlbaranID = row["AlbaranID"].ToString(),
                         状态 = row["状态"].ToString(),
-                        合计 = (row["合计"] == null ? 0 : Convert.ToDouble(row["合计"].ToString())),
-                        已收 = (row["已收"] == null ? 0 : Convert.ToDouble(row["已收"].ToString())),
-                        未收 = (row["未收"] == null ? 0 : Convert.ToDouble(row["未收"].ToString())),
+                        合计 = (row["合计"] == DBNull.Value ? 0 : Convert.ToDouble(row["合计"].ToString())),
+                        已收 = (row["已收"] == DBNull.Value ? 0 : Convert.ToDouble(row["已收"].ToString())),
+                        未收 = (row["未收"] == DBNull.Value ? 0 : Convert.ToDouble(row["未收"].ToString())),
                         备注 = row["备注"].ToString(),
                         开单机器 = row["开单机器"].ToString(),
                         销售员ID = row["销售员ID"].ToString(),
@@ -487,13 +487,14 @@ ORDER BY DATALENGTH(Products.BarCode),Products.BarCode", 可编辑, New_OrderID,
         {
             string orderID = SqlNumber(SQL_OrderID);
             string barCode = SqlText(SQL_BarCode);
-            string SQL = string.Format("Select  sum(Quantity) As QuantityTotal  FROM [Order Details] where OrderID={0} And  BarCode = N'{1}' and UnitPrice={2}", orderID, barCode, SQL_UnitPrice);
+            string unitPrice = SQL_UnitPrice.ToString("R", CultureInfo.InvariantCulture);
+            string SQL = string.Format("Select  sum(Quantity) As QuantityTotal  FROM [Order Details] where OrderID={0} And  BarCode = N'{1}' and UnitPrice={2}", orderID, barCode, unitPrice);
             string k = MsSQL.SQL_quiry1(SQL, true); //查询OrderID:= {0}有没有BarCode:= {1}这个商品
             if (k.Length > 0)
             {
                 if (SQL_Quantity == 0)
                 {
-                    SQL = string.Format("delete from [Order Details] where OrderID={0} and BarCode=N'{1}' and UnitPrice={2}", orderID, barCode, SQL_UnitPrice);
+                    SQL = string.Format("delete from [Order Details] where OrderID={0} and BarCode=N'{1}' and UnitPrice={2}", orderID, barCode, unitPrice);
                     MsSQL.SQL_quiry1(SQL);  //删除OrderID:= {0}中BarCode:= {1}的商品项目
                 }
                 else
@@ -505,7 +506,7 @@ ORDER BY DATALENGTH(Products.BarCode),Products.BarCode", 可编辑, New_OrderID,
 
                     SQL = string.Format(@"UPDATE [Order Details] SET Quantity={0} {1} WHERE BarCode=N'{2}' and OrderID={3} and UnitPrice={4};DELETE FROM [Order Details] where ID not in ( 
                         select max(ID) from[Order Details] where OrderID = {5} And BarCode = N'{6}' and UnitPrice = {7}
-                        ) and OrderID = {8} And BarCode = N'{9}' and UnitPrice = {10}", SQL_Quantity, SQL_Discount, barCode, orderID, SQL_UnitPrice, orderID, barCode, SQL_UnitPrice, orderID, barCode, SQL_UnitPrice);
+                        ) and OrderID = {8} And BarCode = N'{9}' and UnitPrice = {10}", SQL_Quantity, SQL_Discount, barCode, orderID, unitPrice, orderID, barCode, unitPrice, orderID, barCode, unitPrice);
                     MsSQL.SQL_quiry1(SQL); //修改 OrderID:= {0}中BarCode:= {1}的商品数量 
                 }
             }
