@@ -256,14 +256,14 @@ namespace DORVOLIO
         #region 将指定的Handler添加到DataGridView的CellClick事件
         public static void DGV点击Handler(this DataGridView dgv, string columnName, Action<Object> CustomSort)
         {
-            // Header clicks give RowIndex -1 and throw inside the handler. The handlers are added,
+            // Header clicks give RowIndex -1 and are ignored. The handlers are added,
             // never removed, so calling this twice runs CustomSort twice.
-            dgv.CellClick += (s1, e1) =>
+            dgv.CellClick += (s1, e1) => { if (e1.RowIndex >= 0)
                     CustomSort(
                         dgv.Rows[e1.RowIndex]
                         .Cells[columnName]
                         .Value
-                        );
+                        ); };
         }
         #endregion
 
@@ -727,9 +727,8 @@ namespace DORVOLIO
             {
                 try
                 {
-                    // A null Value throws here, and the catch reports the message through
-                    // funcMessage.
-                    if (string.IsNullOrEmpty(GridViewA[第一个可见列, GridViewA.CurrentRow.Index].Value.ToString()))
+                    // A null Value counts as empty here.
+                    if (string.IsNullOrEmpty(GridViewA[第一个可见列, GridViewA.CurrentRow.Index].Value?.ToString()))
                     {
                         GridViewA.CurrentCell = GridViewA[第一个可见列, GridViewA.CurrentRow.Index];
                         funcMessage("本行第一单元格为空,继续编辑第一个单元格");
@@ -836,7 +835,7 @@ namespace DORVOLIO
 
             }
             // Build the rows.
-            foreach (var row in dgv.Rows.Cast<DataGridViewRow>().Where(r => !r.IsNewRow))
+            foreach (var row in dgv.Rows.Cast<DataGridViewRow>().Where(r => !r.IsNewRow && (!OnlyVisible || r.Visible)))
             {
                 // The row values are taken in cell order and filtered by the same OnlyVisible rule
                 // as the columns, so the value count matches the column count. The values are
@@ -976,11 +975,11 @@ namespace DORVOLIO
                 //千万不要放到一起做 visible = XX 顺序问题 rowheight 是什么导致了显示不完全,跟行高度有关,这个是行头的高度,所以调用此代码的话尽量别用修改行高的方法了,如果用一样的设置修改行高和设置列可见性,那么显示是正常的
                 foreach (var col in cols)
                 {
-                    // A column is made visible only when its header text ends with "#" or equals
-                    // "Separator"; every other column is hidden. This loop must stay separate from
+                    // A column is hidden only when its header text ends with "#"; every other
+                    // column, including "Separator", is visible. This loop must stay separate from
                     // the add loop above, because setting visibility while the columns are still
                     // being added gives incomplete display tied to the header row height.
-                    dgv.Columns[col.Key].Visible = col.Value.EndsWith("#") || col.Value == "Separator";
+                    dgv.Columns[col.Key].Visible = !col.Value.EndsWith("#") || col.Value == "Separator";
                 }
             }
             catch (Exception e)
