@@ -24,7 +24,7 @@ public static class DataGridViewExtension
         {
             if (s.RowHeadersVisible)
             {
-                var brush = new SolidBrush(Color.Gray);
+                using var brush = new SolidBrush(Color.Gray);
                 // Draws the 1-based row number, so row index 0 shows "1"; the 10-pixel offset
                 // moves the text down from the top edge of the row.
                 e.Graphics.DrawString((e.RowIndex + 1).ToString(), e.InheritedRowStyle.Font, brush, e.RowBounds.Location.X,
@@ -45,7 +45,7 @@ public static class DataGridViewExtension
             {
                 // A null cell counts as 0, so a row with a new price and an empty old price shows
                 // as a rise.
-                var price = Convert.ToDecimal(s.Rows[e.RowIndex].Cells[原价格列].Value ?? 0);
+                var price = s.Rows[e.RowIndex].Cells[原价格列].Value is { } oldValue and not DBNull ? Convert.ToDecimal(oldValue) : 0m;
                 var newPrice = Convert.ToDecimal(s.Rows[e.RowIndex].Cells[新价格列].Value ?? 0);
                 // Equal prices fall into the else branch and show green, the same as a fall.
                 s.Rows[e.RowIndex].Cells[渲染列 ?? 新价格列].Style.BackColor = newPrice > price ? Color.Red : Color.LightGreen;
