@@ -11,7 +11,7 @@ public static class DateTimePickerExtensions
         // The year defaults to the picker's current year; the result is raised to MinDate when it
         // falls before it.
         var value = new DateTime(year ?? t.Value.Year, mounth, 1).FirstDay();
-        t.Value = value <= t.MinDate ? t.MinDate : value;
+        t.Value = value <= t.MinDate ? t.MinDate : value > t.MaxDate ? t.MaxDate : value;
         return t;
     }
 
