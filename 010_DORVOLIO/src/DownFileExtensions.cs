@@ -13,8 +13,9 @@ public class DownFileExtensions
     public async Task DownFileAsync(string url, string Filename)
     {
         var file = new FileInfo(Filename);
-        var httpClient = new HttpClient();
-        var response = await httpClient.GetAsync(url);
+        using var httpClient = new HttpClient();
+        using var response = await httpClient.GetAsync(url);
+        response.EnsureSuccessStatusCode();
         double percent = 0;
         try
         {
@@ -56,11 +57,13 @@ public class DownFileExtensions
                 }
             }
 
-            // With no handler, awaiting the null task throws, and the empty catch swallows it.
-            await OnStatus?.Invoke(new DownFileEventArgs(totalBytes.Value, readLength, true, "下载完成"));
+            // Completion is reported only when a handler is set.
+            if (OnStatus != null)
+                await OnStatus(new DownFileEventArgs(totalBytes.Value, readLength, true, "下载完成"));
         }
         catch
         {
+            throw;
         }
     }
 }
