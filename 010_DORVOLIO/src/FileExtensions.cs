@@ -72,8 +72,9 @@ public static class FileExtensions
         {
             // Get PIDL from file path
             pidl = ILCreateFromPathW(filePath);
+            if (pidl == IntPtr.Zero) throw new FileNotFoundException(null, filePath);
             // Open parent folder and select file                                    
-            SHOpenFolderAndSelectItems(pidl, 0, IntPtr.Zero, 0);
+            Marshal.ThrowExceptionForHR(SHOpenFolderAndSelectItems(pidl, 0, IntPtr.Zero, 0));
         }
         finally
         {
