@@ -17,7 +17,7 @@ public static class FormExtensions
         // A disposed form reports 100% scaling, which is 1.
         if (f.IsDisposed) return 1;
         // 获取当前显示器的 DPI
-        var graphics = f.CreateGraphics();
+        using var graphics = f.CreateGraphics();
         float dpiX = graphics.DpiX;
         float dpiY = graphics.DpiY;
 
@@ -52,21 +52,20 @@ public static class FormExtensions
         if (maximized)
         {
             f.StartPosition = FormStartPosition.Manual;
-            // Placement uses allMonitors[showOnMonitor], not destinationMonitor, so for index 0 it
-            // goes to the first listed screen.
-            f.Location = new Point(allMonitors[showOnMonitor].WorkingArea.X, allMonitors[showOnMonitor].WorkingArea.Y);
+            // Placement uses destinationMonitor, so for index 0 it goes to the primary monitor.
+            f.Location = new Point(destinationMonitor.WorkingArea.X, destinationMonitor.WorkingArea.Y);
             f.WindowState = FormWindowState.Maximized;
         }
         else
         {
-            // Each coordinate is (area start + area size - form size) / 2; for example, X 1920,
-            // width 1920 and form 800 gives 1520.
+            // Each coordinate is area start + (area size - form size) / 2; for example, X 1920,
+            // width 1920 and form 800 gives 2480.
             f.Location = new Point(
-                (allMonitors[showOnMonitor].WorkingArea.X + allMonitors[showOnMonitor].WorkingArea.Width -
+                destinationMonitor.WorkingArea.X + (destinationMonitor.WorkingArea.Width -
                  f.Width) / 2,
-                (allMonitors[showOnMonitor].WorkingArea.Y + allMonitors[showOnMonitor].WorkingArea.Height -
+                destinationMonitor.WorkingArea.Y + (destinationMonitor.WorkingArea.Height -
                  f.Height) / 2);
-            f.StartPosition = FormStartPosition.CenterScreen;
+            f.StartPosition = FormStartPosition.Manual;
         }
 
         f.Activate();
