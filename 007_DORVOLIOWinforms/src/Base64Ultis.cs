@@ -47,6 +47,7 @@ public class Base64Ultis
 
             MemoryStream ms = new MemoryStream();
             bmp.Save(ms, ImageFormat.Jpeg);
+            bmp.Dispose();
             var arr = new byte[ms.Length];
             ms.Position = 0;
             ms.Read(arr, 0, (int)ms.Length);
@@ -103,7 +104,9 @@ public class Base64Ultis
             ReciveFile = new FileInfo(filename);
 
             var ms = new MemoryStream(arr);
-            var bmp = new Bitmap(ms);
+            var src = new Bitmap(ms);
+            var bmp = new Bitmap(src);
+            src.Dispose();
             ms.Close();
             return bmp;
         }

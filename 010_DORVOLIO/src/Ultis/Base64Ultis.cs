@@ -56,6 +56,7 @@ namespace DORVOLIO.Ultis
 
                 MemoryStream ms = new MemoryStream();
                 bmp.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg);
+                bmp.Dispose();
                 byte[] arr = new byte[ms.Length];
                 // The stream is rewound after Save; otherwise Read would start at the end and copy
                 // nothing.
@@ -86,7 +87,7 @@ namespace DORVOLIO.Ultis
                 // Text that is not Base64 throws here, before any file is opened, and the method
                 // returns null.
                 byte[] arr = Convert.FromBase64String(strbase64);
-                FileStream savefile = new FileStream(filename, FileMode.OpenOrCreate);
+                FileStream savefile = new FileStream(filename, FileMode.Create);
                 await savefile.WriteAsync(arr, 0, arr.Length);
                 savefile.Close();
                 newMessages(filename, "文件保存");
@@ -112,7 +113,7 @@ namespace DORVOLIO.Ultis
                 if (!Directory.Exists(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")))) Directory.CreateDirectory(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")));
                 filename = Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd"), filename);
                 byte[] arr = Convert.FromBase64String(strbase64);
-                FileStream savefile = new FileStream(filename, FileMode.OpenOrCreate);
+                FileStream savefile = new FileStream(filename, FileMode.Create);
                 await savefile.WriteAsync(arr, 0, arr.Length);
                 savefile.Close();
                 newMessages(filename, "文件保存");
@@ -121,7 +122,9 @@ namespace DORVOLIO.Ultis
                 ReciveFile = new FileInfo(filename);
                 MemoryStream ms = new MemoryStream(arr);
                 // The bitmap is decoded from the bytes in memory, not read back from disk.
-                var bmp = new Bitmap(ms);
+                var src = new Bitmap(ms);
+                var bmp = new Bitmap(src);
+                src.Dispose();
                 ms.Close();
                 return bmp;
             }
