@@ -26,11 +26,22 @@ public class FetchApi
     /// </summary>
     public async void Delete(Uri url)
     {
-        var client = new HttpClient();
-        var response = await client.DeleteAsync(url);
-        if (response.IsSuccessStatusCode)
-            MessageBox.Show("删除成功");
-        else
+        using var client = new HttpClient();
+        try
+        {
+            using var response = await client.DeleteAsync(url);
+            if (response.IsSuccessStatusCode)
+                MessageBox.Show("删除成功");
+            else
+                MessageBox.Show("删除失败");
+        }
+        catch (HttpRequestException)
+        {
             MessageBox.Show("删除失败");
+        }
+        catch (System.Threading.Tasks.TaskCanceledException)
+        {
+            MessageBox.Show("删除失败");
+        }
     }
 }

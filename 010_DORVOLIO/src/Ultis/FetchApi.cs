@@ -4,6 +4,7 @@ using System;
 using System.Collections.Generic;
 using System.Net.Http;
 using System.Net.Http.Headers;
+using System.Threading.Tasks;
 using System.Windows.Forms;
 
 namespace DORVOLIO.Ultis
@@ -37,17 +38,32 @@ namespace DORVOLIO.Ultis
         /// <param name="url"></param>
         public async void Delete(Uri url)
         {
-            HttpClient client = new HttpClient();
-            // Because this is async void, callers cannot await it and do not receive its
-            // exceptions. The outcome is shown only in a message box.
-            HttpResponseMessage response = await client.DeleteAsync(url);
-            if (response.IsSuccessStatusCode)
+            using (HttpClient client = new HttpClient())
             {
-                MessageBox.Show("删除成功");
-            }
-            else
-            {
-                MessageBox.Show("删除失败");
+                // Because this is async void, callers cannot await it and do not receive its
+                // exceptions. The outcome is shown only in a message box.
+                try
+                {
+                    using (HttpResponseMessage response = await client.DeleteAsync(url))
+                    {
+                        if (response.IsSuccessStatusCode)
+                        {
+                            MessageBox.Show("删除成功");
+                        }
+                        else
+                        {
+                            MessageBox.Show("删除失败");
+                        }
+                    }
+                }
+                catch (HttpRequestException)
+                {
+                    MessageBox.Show("删除失败");
+                }
+                catch (TaskCanceledException)
+                {
+                    MessageBox.Show("删除失败");
+                }
             }
         }
     }
