@@ -19,10 +19,10 @@ namespace DORVOLIO.Ultis
             try
             {
 
-                // The hh format is 12-hour, so 09:05:09 and 21:05:09 on the same day both give
-                // "09#05#09" and share one file name. A null tag makes the name start with
+                // The HH format is 24-hour, so 09:05:09 and 21:05:09 on the same day give
+                // "09#05#09" and "21#05#09". A null tag makes the name start with
                 // "_Capture".
-                string images = Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd"), $"{tag}_Capture_{DateTime.Now:_yyyy-MM-dd_hh#mm#ss}.jpg");
+                string images = Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd"), $"{tag}_Capture_{DateTime.Now:_yyyy-MM-dd_HH#mm#ss}.jpg");
                 //获取屏幕模型
                 Rectangle tScreenRect = Screen.AllScreens[0].Bounds;
 
@@ -34,9 +34,11 @@ namespace DORVOLIO.Ultis
 
                 //将屏幕图像拷贝到内存位图里 进行后续的截图操作
                 tMemoryGrahics.CopyFromScreen(tScreenRect.Left, tScreenRect.Top, 0, 0, tScreenRect.Size);
+                tMemoryGrahics.Dispose();
                 //以下代码保存整个图象
                 if (!Directory.Exists(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")))) Directory.CreateDirectory(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")));
                 tSrcBitmap.Save(images, System.Drawing.Imaging.ImageFormat.Jpeg);
+                tSrcBitmap.Dispose();
 
                 return new FileInfo(images);
             }
@@ -59,6 +61,7 @@ namespace DORVOLIO.Ultis
             Graphics g = Graphics.FromImage(bmp);
             //把屏幕绘图
             g.CopyFromScreen(new Point(0, 0), new Point(0, 0), new Size(Screen.AllScreens[0].Bounds.Width, Screen.AllScreens[0].Bounds.Height));
+            g.Dispose();
 
             FormScreenCapture formScreenCapture = new FormScreenCapture();
 
@@ -78,6 +81,10 @@ namespace DORVOLIO.Ultis
             }
 
             formScreenCapture.Dispose();
+            if (result == null)
+            {
+                bmp.Dispose();
+            }
             return result;
         }
     }

@@ -20,9 +20,9 @@ namespace DORVOLIO.win.Util
         {
             try
             {
-                // The hh format is 12-hour, so captures taken at the same morning and evening time
-                // share one file name.
-                string images = Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd"), $"{UserName}_Capture_{DateTime.Now:_yyyy-MM-dd_hh#mm#ss}.jpg");
+                // The HH format is 24-hour, so captures taken at the same morning and evening time
+                // get different file names.
+                string images = Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd"), $"{UserName}_Capture_{DateTime.Now:_yyyy-MM-dd_HH#mm#ss}.jpg");
                 //获取屏幕模型
                 Rectangle tScreenRect = Screen.AllScreens[0].Bounds;
 
@@ -34,9 +34,11 @@ namespace DORVOLIO.win.Util
 
                 //将屏幕图像拷贝到内存位图里 进行后续的截图操作
                 tMemoryGrahics.CopyFromScreen(tScreenRect.Left, tScreenRect.Top, 0, 0, tScreenRect.Size);
+                tMemoryGrahics.Dispose();
                 //以下代码保存整个图象
                 if (!Directory.Exists(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")))) Directory.CreateDirectory(Path.Combine("files", DateTime.Now.ToString("yyyy-MM-dd")));
                 tSrcBitmap.Save(images, System.Drawing.Imaging.ImageFormat.Jpeg);
+                tSrcBitmap.Dispose();
                 return images;
             }
             catch
