@@ -13,6 +13,9 @@ public class DrawingUtils
     private static extern nint GetDCEx(nint hWnd, nint hrgnClip, int flags);
 
     [DllImport("user32.dll", ExactSpelling = true, CharSet = CharSet.Auto)]
+    private static extern int ReleaseDC(nint hWnd, nint hDC);
+
+    [DllImport("user32.dll", ExactSpelling = true, CharSet = CharSet.Auto)]
     internal static extern bool GetWindowRect(nint hWnd, ref Rectangle rect);
 
     [DllImport("user32.dll", ExactSpelling = true, CharSet = CharSet.Auto)]
@@ -40,7 +43,9 @@ public class DrawingUtils
         g.FillRectangle(mybsh, wRect);
         // Painting goes straight onto the desktop, so the white layer (80 of 255, about 31%
         // opaque) stays until ClearFullScreen or another repaint.
+        mybsh.Dispose();
         g.Dispose();
+        ReleaseDC(hwnd, Hdc);
     }
 
     /// <summary>

@@ -26,6 +26,9 @@ namespace DORVOLIO.win.Util
         [DllImport("User32.dll", ExactSpelling = true, CharSet = CharSet.Auto)]
         static extern IntPtr GetDCEx(IntPtr hWnd, IntPtr hrgnClip, int flags);
 
+        [DllImport("User32.dll", ExactSpelling = true, CharSet = CharSet.Auto)]
+        private static extern int ReleaseDC(IntPtr hWnd, IntPtr hDC);
+
         /// <summary>
         /// 获取窗口矩形区域
         /// </summary>
@@ -67,7 +70,9 @@ namespace DORVOLIO.win.Util
             // White at alpha 80 of 255, about 31%, lightens the whole screen.
             SolidBrush drawBrush = new SolidBrush(Color.FromArgb(80, 255, 255, 255));
             g.FillRectangle(drawBrush, screen_rect);//对全桌面进行覆盖绘制一个窗体
+            drawBrush.Dispose();
             g.Dispose();
+            ReleaseDC(hWnd, hDc);
         }
 
         /// <summary>
