@@ -46,6 +46,7 @@ namespace DORVOLIO
             放弃重试 = 999,
         }
         private CancellationTokenSource AutoRefreshCancelTokenSource { get; set; }
+        private Action UnsubscribeFrame;
         public bool Debug = false;
         public ScaleService(int scaleType = 0, Action<ScaleResult> onScaleSuccessfulEvent = null, Action<string> onScaleFail = null, Action<string> onScaleStatus = null, string ScaleKey = null)
         {
@@ -68,7 +69,7 @@ namespace DORVOLIO
                 // This handler is added to a static event, so every ScaleService built with
                 // scaleType 1 adds its own handler, and each one receives every frame. Frames are
                 // dropped until OnScaleReady has reported true.
-                SerialPortUtils.OnFrame += (string str) =>
+                void FrameHandler(string str)
                 {
                     if (!ScaleReady)
                         return;
@@ -83,10 +84,8 @@ namespace DORVOLIO
                     {
                         var words = str.Split(';');
                         var w = words[2].Trim(' ');
-                        Weight = new ScaleResult() { Unit = "G" };
                         var cweight = int.Parse(w);
-                        Weight.Weight = cweight;
-                        Weight.Status = isStable ? ScaleStatus.稳定 : ScaleStatus.不稳定;
+                        Weight = new ScaleResult() { Unit = "G", Weight = cweight, Status = isStable ? ScaleStatus.稳定 : ScaleStatus.不稳定 };
                         HWLog.Log($"{Weight.Status} {Weight.Weight} unit:{Weight.Unit}");
                         OnScaleSuccessfulEvent?.Invoke(Weight);
                     }
@@ -94,13 +93,17 @@ namespace DORVOLIO
                     {
                         Weight = null;
                     }
-                };
+                }
+                SerialPortUtils.OnFrame += FrameHandler;
+                UnsubscribeFrame = () => SerialPortUtils.OnFrame -= FrameHandler;
             }
         }
         public void Dispose()
         {
             if (ScaleType == 1)
             {
+                UnsubscribeFrame?.Invoke();
+                UnsubscribeFrame = null;
                 ScaleADC200Service?.Dispose();
             }
             // Setting the source to null stops the Worker loop on its next check. The ScaleType 0
@@ -188,13 +191,14 @@ namespace DORVOLIO
                     // up one retry, so inv 100 with retry 10 gives up after about one second.
                     while (!(AutoRefreshCancelTokenSource?.IsCancellationRequested ?? true))
                     {
-                        if (Weight != null && Weight.Status == ScaleStatus.稳定 && Weight.Weight > 0)
+                        var current = Weight;
+                        if (current != null && current.Status == ScaleStatus.稳定 && current.Weight > 0)
                         {
                             // Divides the frame value by 1000, so a frame value of 2500 returns
                             // 2.5. The ScaleType 0 branch returns the parsed value unchanged.
-                            return Weight.Weight/1000;
+                            return current.Weight/1000;
                         }
-                        if (Weight?.Status == ScaleStatus.放弃重试)
+                        if (current?.Status == ScaleStatus.放弃重试)
                         {
                             AutoRefreshCancelTokenSource.Cancel();
                             return null;
