@@ -1023,6 +1023,7 @@ namespace DORVOLIO.Services
                     File.WriteAllText(configfilename, contents);
                 }
             }
+            OnPropertyChanged(propertyName);
         }
     }
     public partial class Config
