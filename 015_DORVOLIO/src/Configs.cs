@@ -107,12 +107,12 @@ namespace DORVOLIO
         {
             Dictionary<string, int> d = [];
             Type t = typeof(TEnum);
-            Array arr = Enum.GetValues(t);
-            foreach (var v in arr)
+            Array arr = Enum.GetNames(t);
+            foreach (string v in arr)
             {
                 // Enum members sharing one numeric value each appear under their own name; Add
                 // throws only on repeated names.
-                d.Add(v.ToString(), (int)v);
+                d.Add(v, (int)Enum.Parse(t, v));
             }
             return d;
         }
