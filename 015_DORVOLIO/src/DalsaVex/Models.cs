@@ -188,11 +188,10 @@ namespace DalsaVex
 		[System.Diagnostics.DebuggerBrowsable(System.Diagnostics.DebuggerBrowsableState.Never)]private System.DateTime _fecha;
 
 		/// <summary>
-		/// Fecha is both the primary key and a column filled on insert with a zero date, so a row
-		/// inserted through this mapping gets the zero date as its key whatever Fecha held; two
-		/// such inserts collide on the same key.
+		/// Fecha is the primary key and is inserted from the property value, so a row inserted
+		/// through this mapping is keyed by the date that Fecha held.
 		/// </summary>
-		[JsonProperty][FreeSql.DataAnnotations.Column(DbType = "date", IsPrimary = true, InsertValueSql = "0000-00-00")] public System.DateTime Fecha { [DebuggerStepThrough] get { return _fecha; } [DebuggerStepThrough] set { if (value == _fecha) return; _fecha = value; OnPropertyChanged(cd.Fecha); } }
+		[JsonProperty][FreeSql.DataAnnotations.Column(DbType = "date", IsPrimary = true)] public System.DateTime Fecha { [DebuggerStepThrough] get { return _fecha; } [DebuggerStepThrough] set { if (value == _fecha) return; _fecha = value; OnPropertyChanged(cd.Fecha); } }
 		/// <summary>
 		/// uint starts at 0 for a new row and ranges up to 4294967295; nothing here increments it.
 		/// </summary>
