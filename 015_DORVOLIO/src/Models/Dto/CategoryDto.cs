@@ -50,7 +50,7 @@ namespace DORVOLIO.Models.Dto
         /// not a CategoryGroup.
         /// </summary>
         public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderCallback(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderBy(i => (CategoryGroup) i.Key);
-        public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderCallbackDes(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderBy(i => (CategoryGroup) i.Key);
+        public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderCallbackDes(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderByDescending(i => (CategoryGroup) i.Key);
         public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderByName(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderBy(i => ((CategoryGroup) i.Key).CategoryName, new OrdinalPinyinSortComparer());
         public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderBySort(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderBy(i => ((CategoryGroup) i.Key).Sort, new OrdinalPinyinSortComparer());
         public static IOrderedEnumerable<IGrouping<object, ResOrdersMenu>> GroupOrderByIDCallback(IEnumerable<IGrouping<object, ResOrdersMenu>> group) => group.OrderBy(i => ((CategoryGroup) i.Key).CategoryID);
