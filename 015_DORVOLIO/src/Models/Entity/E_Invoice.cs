@@ -205,7 +205,7 @@ public class E_Invoice : DataTableBase
     [JsonMap]
     [JsonProperty]
     [Column(StringLength = -2)]
-    [DisplayName("发送数据Portugal")]
+    [DisplayName("发送数据Panama")]
     public TfhkaPaWebService.DocumentoElectronico? RequestPanama { get; set; }
     /// <summary>
     /// Same derived-text pattern as the other countries. It depends on RequestPanama, so changing
@@ -214,7 +214,7 @@ public class E_Invoice : DataTableBase
     [AutoGenerateColumn(Visible = false, ShowTips = true, TextEllipsis = true, ComponentType = typeof(Textarea))]
     [JsonProperty]
     [Column(IsIgnore = true)]
-    [DisplayName("发送数据Portugal")]
+    [DisplayName("发送数据Panama")]
     public String? RequestPanamaStr { get => RequestPanama?.ObjectToJsonIndented(); set => _blankStr = value; }
     /// <summary>
     /// Reads ResponsePanama, which is declared after this property. Declaration order does not
@@ -223,13 +223,13 @@ public class E_Invoice : DataTableBase
     [AutoGenerateColumn(Visible = false, ShowTips = true, TextEllipsis = true, ComponentType = typeof(Textarea))]
     [JsonProperty]
     [Column(IsIgnore = true)]
-    [DisplayName("接收数据Peru")]
+    [DisplayName("接收数据Panama")]
     public String? ResponsePanamaStr { get => ResponsePanama?.ObjectToJsonIndented(); set => _blankStr = value; }
     [AutoGenerateColumn(Ignore = true)]
     [JsonMap]
     [JsonProperty]
     [Column(StringLength = -2)]
-    [DisplayName("接收数据Peru")]
+    [DisplayName("接收数据Panama")]
     public TicketBAI.PanamaModels.PanamaEInvoiceRespone? ResponsePanama { get; set; }
     /// <summary>
     /// 发送的数据
