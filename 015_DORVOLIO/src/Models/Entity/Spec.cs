@@ -76,7 +76,8 @@ namespace DORVOLIO.Models.Entity
                 }
                 _childList = value;
                 // Notifies for childs because it is shown from this list. The cached _childs is
-                // not cleared here, so the getter keeps returning the string built earlier.
+                // cleared here, so the getter rebuilds the string from the new list.
+                _childs = null;
                 OnPropertyChanged(cd.childs);
                 OnPropertyChanged(cd.childList);
             }
@@ -91,7 +92,7 @@ namespace DORVOLIO.Models.Entity
         [Column(IsIgnore = true)]
         public string childs
         {
-            // Built lazily on first read and cached; the cache only changes when childs is
+            // Built lazily on first read and cached; the cache changes when childs or childList is
             // assigned. A null childList yields "" and caches it.
             get { return _childs ?? (_childs = childListToString(childList)); }
             set
