@@ -150,8 +150,9 @@ namespace DORVOLIO.Models.Entity
                     return;
                 }
                 _childList = value;
-                // Raises a notification for childs, but the cached _childs keeps its earlier value
-                // until childs is assigned directly.
+                _childs = null;
+                // Raises a notification for childs; the cached _childs is cleared so it is rebuilt
+                // from the new list on the next read.
                 OnPropertyChanged(cd.childs);
                 OnPropertyChanged(cd.childList);
             }
