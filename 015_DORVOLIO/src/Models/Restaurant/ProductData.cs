@@ -175,9 +175,9 @@ public class ResOrderDetailLite : DataTableBase
 public class ResOrderDetailPro : DataTableBase
 {
     /// <summary>
-    /// The field starts as today's date at midnight rather than null.
+    /// The field starts as null until a date is assigned.
     /// </summary>
-    private DateTime? _OrderDate = DateTime.Now.Date;
+    private DateTime? _OrderDate = null;
 
     /// <summary>
     /// The date is not stored in Order Details. It is only computed for display and export.

@@ -482,8 +482,7 @@ public class ResPurchaseDetailsPro : DORVOLIO.Models.Dto.DataTableBase {
     [JsonProperty, FreeSql.DataAnnotations.Column(IsIgnore = true), AutoGenerateColumn(FormatString = "yyyy-MM-dd"), System.ComponentModel.DisplayName("日期")]
     public DateTime OrderDate {
         // The date falls back in order: an explicit value, then the parent purchase's OrderDate,
-        // then today's date. Because the field is seeded with today's date, the Purchases fallback
-        // is reached only after the field has been set to null.
+        // then today's date.
         get => _OrderDate ?? Purchases?.OrderDate ?? DateTime.Now.Date;
         set {
             // This compares against the resolved date rather than the field. Setting a value equal
@@ -496,10 +495,9 @@ public class ResPurchaseDetailsPro : DORVOLIO.Models.Dto.DataTableBase {
     }
 
     /// <summary>
-    /// The field starts as today's local date, so an entity that is never assigned reports today
-    /// even when Purchases is loaded.
+    /// The field starts as null until a date is assigned.
     /// </summary>
-    private DateTime? _OrderDate = DateTime.Now.Date;
+    private DateTime? _OrderDate = null;
 
     [AutoGenerateColumn(Visible = false, IsReadonlyWhenEdit = true, IsReadonlyWhenAdd = true, IsVisibleWhenAdd = false, IsVisibleWhenEdit = false), JsonProperty, FreeSql.DataAnnotations.Column(IsIdentity = true)]
     public int ID {
