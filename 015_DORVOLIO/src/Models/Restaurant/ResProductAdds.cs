@@ -28,7 +28,7 @@ namespace DORVOLIO.Models.Restaurant
         /// </summary>
         [AutoGenerateColumn(Visible = false, IsVisibleWhenEdit = false, IsVisibleWhenAdd = false), JsonProperty]
         [Column(IsIdentity = true)]
-        public int AddID { get => AddID1; set { if (AddID1 != value) { AddID1 = value; OnPropertyChanged(new PropertyChangedEventArgs(nameof(PictureItem))); OnPropertyChanged(new PropertyChangedEventArgs(nameof(AddID))); } } }
+        public int AddID { get => AddID1; set { if (AddID1 != value) { AddID1 = value; pictureItem = null; OnPropertyChanged(new PropertyChangedEventArgs(nameof(PictureItem))); OnPropertyChanged(new PropertyChangedEventArgs(nameof(AddID))); } } }
 
         /// <summary>
         /// 中文名称
@@ -75,8 +75,8 @@ namespace DORVOLIO.Models.Restaurant
         public PictureBase PictureItem
         {
             // Built lazily on first read and cached, so PictureID takes the AddID current at that
-            // moment; a later AddID change does not rebuild it. For example, reading it while
-            // AddID is 0 fixes PictureID at "0".
+            // moment; a later AddID change clears the cache so the next read rebuilds it. For
+            // example, an item read while AddID is 0 has PictureID "0" until AddID changes.
             get => pictureItem ?? (pictureItem = new()
             {
                 PictureID = AddID.ToString(),
