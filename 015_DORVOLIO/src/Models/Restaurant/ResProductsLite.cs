@@ -209,7 +209,7 @@ namespace DORVOLIO.Models.Restaurant
         /// percent. The default of 0.21f is displayed with the N2 format.
         /// </summary>
         [DisplayName("税率"), AutoGenerateColumn(FormatString = "N2", Step = "0.01", Order = 16, Align = Alignment.Center)]
-        [JsonProperty, Column(Position = (short)15), System.ComponentModel.DataAnnotations.Range(0, 1)]
+        [JsonProperty, Column(Position = (short)15), System.ComponentModel.DataAnnotations.Range(0.0, 1.0)]
         public float Tax
         {
             get => tax;
