@@ -567,7 +567,7 @@ namespace DORVOLIO.Service
         /// <returns></returns>
         public static bool CheckValidAvatarFormat(string format)
         {
-            if (ValidAvatarFormat.Split(';').Any(f => format.IndexOf(f, StringComparison.OrdinalIgnoreCase) >= 0))
+            if (ValidAvatarFormat.Split(new[] { ';' }, StringSplitOptions.RemoveEmptyEntries).Any(f => format.IndexOf(f, StringComparison.OrdinalIgnoreCase) >= 0))
             {
                 return true;
             }
@@ -586,6 +586,8 @@ namespace DORVOLIO.Service
             // per folder.
             bool _debug = this.debug;
             this.debug = false;
+            try
+            {
             string UserPath = ("UserA");
             string sourceDirectory = @"C:\Users\user\Desktop\Fotos P.promo\SortedFiles";//单阶段源目录
             string targetDirectory = @"C:\Users\user\Desktop\Fotos P.promo\done";//单阶段目标目录
@@ -662,14 +664,18 @@ namespace DORVOLIO.Service
                     }
                     Console.WriteLine("文件移动完成！");
                 }
-                else
+                else if (!Directory.EnumerateFileSystemEntries(dir).Any())
                 {
-                    // A subfolder with no files is removed from the source.
+                    // A subfolder with no files and no subfolders is removed from the source.
                     Directory.Delete(dir);
                 }
 
             }
-            this.debug = _debug;
+            }
+            finally
+            {
+                this.debug = _debug;
+            }
 
 
         }
