@@ -23,8 +23,8 @@ public class Service
     public static async Task<(string, TicketBai_InformesDeIva)> Get_InformesDeIvaDay(DateTime datestart, DateTime dateend, FacturasAlta.Titular titular)
     {
         TicketBai_InformesDeIva? report = new TicketBai_InformesDeIva();
-        var client = new HttpClient();
-        var request = new HttpRequestMessage(HttpMethod.Post, "https://api.tbai.eu:5244/informes/iva");
+        using var client = new HttpClient();
+        using var request = new HttpRequestMessage(HttpMethod.Post, "https://api.tbai.eu:5244/informes/iva");
 
         string json = JsonConvert.SerializeObject(new TicketBai_InformesDeIvaRequst()
         {
@@ -37,7 +37,7 @@ public class Service
         });
         StringContent? content = new StringContent(json, null, "application/json");
         request.Content = content;
-        var response = await client.SendAsync(request);
+        using var response = await client.SendAsync(request);
         response.EnsureSuccessStatusCode();
         string? responseBody = await response.Content.ReadAsStringAsync();
 
@@ -109,7 +109,7 @@ public class Service
         int res = (dateend - datestart).Days;
         List<TicketBai_InformesDeIvaBase> list = new();
         // One HttpClient is shared by all the daily calls in this loop.
-        var client = new HttpClient();
+        using var client = new HttpClient();
         for (int i = 0; i < res; i++)
         {
             // Start and end are the same day, so each call reports a single day.
