@@ -13,11 +13,14 @@ namespace DORVOLIO.Unique
         /// </summary>
         public LocalUniqueShortString()
         {
-            if (sc == null)
+            lock (_lock)
             {
-                var chars = "0123456789abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ";
-                sc = chars.ToCharArray();
-                startTime = new DateTime(2020, 6, 1, 0, 0, 0, DateTimeKind.Utc);
+                if (sc == null)
+                {
+                    var chars = "0123456789abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ";
+                    startTime = new DateTime(2020, 6, 1, 0, 0, 0, DateTimeKind.Utc);
+                    sc = chars.ToCharArray();
+                }
             }
         }
         static char[] sc;
