@@ -224,7 +224,7 @@ namespace DORVOLIO.Winforms
         from Orders 
         left join [Product] p1 on Orders.ProductID = p1.ProductID
         left join [Product_Category] c1 on p1.CategoryID =c1.CategoryId
-        left join Supplier SUP on p1.SupplierID = SUP.ProductID 
+        left join Supplier SUP on p1.SupplierID = SUP.SupplierID 
         
         ";
 
