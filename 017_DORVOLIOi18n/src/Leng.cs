@@ -120,16 +120,16 @@ namespace DORVOLIO.i18n
                 I18nXlsxCache = null;
             }
             var ls = new List<Di18n>();
+            bool xlsxLoaded = false;
 
             if (I18nCacheTemp == null)
             {
                 ls.AddRange(FormatI18n(I18nNew.Replace("\r\n", "\n").Split('\n')));
-                I18nCacheTemp = ls;
+                I18nCacheTemp = ls.ToList();
                 Debug.WriteLine("i18n 初始化临时文件");
             }
-            else if (I18nXlsxCache == null && I18nCache == null)
+            else
             {
-                // Without the files, the built-in entries are the dictionary on every call, not only the first.
                 ls.AddRange(I18nCacheTemp);
             }
             string fileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "i18n", "i18n.xlsx");
@@ -145,12 +145,13 @@ namespace DORVOLIO.i18n
                     // directly.
                     ls.AddRange(info.Where(a => a.Name != null));
                     StampXlsx = fileStamp;
-                    I18nXlsxCache = ls;
+                    I18nXlsxCache = ls.ToList();
+                    xlsxLoaded = true;
                     Debug.WriteLine("i18n 初始化i18n.xlsx文件");
                 }
                 else
                 {
-                    ls = I18nXlsxCache;
+                    ls = I18nXlsxCache.ToList();
                 }
             }
 
@@ -158,7 +159,7 @@ namespace DORVOLIO.i18n
             if (File.Exists(fileName))
             {
                 DateTime fileStamp = File.GetLastWriteTime(fileName);
-                if (I18nCache == null || Stamp == null || fileStamp > Stamp)
+                if (I18nCache == null || Stamp == null || fileStamp > Stamp || xlsxLoaded)
                 {
                     var text = File.ReadAllLines(fileName, Encoding.UTF8);
                     ls.AddRange(FormatI18n(text));
