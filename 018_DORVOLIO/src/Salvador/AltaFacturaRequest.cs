@@ -58,11 +58,11 @@ namespace DORVOLIO.Salvador
             /// </summary>
             public string tipoDte => DTEType.ToCodeString(); /// 文档类型
             /// <summary>
-            /// Validation accepts only the DTE-01- prefix pattern. With an 8-character segment and
-            /// a 15-digit sequence it totals 31 characters.
+            /// Validation accepts the DTE- prefix followed by a two-digit type code. With an
+            /// 8-character segment and a 15-digit sequence it totals 31 characters.
             /// </summary>
             [StringLength(31, MinimumLength = 31, ErrorMessage = "numeroControl 必须为31位")]
-            [RegularExpression(@"^DTE-01-[A-Z0-9]{8}-[0-9]{15}$", ErrorMessage = "numeroControl 格式不正确")]
+            [RegularExpression(@"^DTE-[0-9]{2}-[A-Z0-9]{8}-[0-9]{15}$", ErrorMessage = "numeroControl 格式不正确")]
             public string numeroControl { get; set; }  /// 控制号码 D03 用DTE-03-9M000284-000000000320888格式
 
             /// <summary>
