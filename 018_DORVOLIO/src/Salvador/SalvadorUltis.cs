@@ -70,6 +70,12 @@ namespace DORVOLIO.Salvador
 
             if (numero < 100)
             {
+                if (numero < 30)
+                {
+                    string[] especiales = { "diez", "once", "doce", "trece", "catorce", "quince", "dieciséis", "diecisiete", "dieciocho", "diecinueve",
+                                            "veinte", "veintiuno", "veintidós", "veintitrés", "veinticuatro", "veinticinco", "veintiséis", "veintisiete", "veintiocho", "veintinueve" };
+                    return especiales[numero - 10];
+                }
                 long decena = numero / 10;
                 long unidad = numero % 10;
                 return decenas[decena] + (unidad > 0 ? " y " + unidades[unidad] : "");
