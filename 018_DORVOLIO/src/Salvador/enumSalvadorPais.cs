@@ -4,7 +4,7 @@ namespace DORVOLIO.Salvador
 {
     /// <summary>
     /// Countries, in two numbering schemes held in one enum. The first block numbers two-letter
-    /// codes 0 to 247 in alphabetical order. The second block uses four-digit values equal to the
+    /// codes 0 to 247 in alphabetical order, except that AI follows AL and GQ precedes GP. The second block uses four-digit values equal to the
     /// number shown in its label. Code that needs the country code must read it from the member
     /// name or the label prefix, not from the numeric value.
     /// </summary>
@@ -21,18 +21,17 @@ namespace DORVOLIO.Salvador
         [Description("AG - Antigua y Barbuda")] AG = 3,
         [Description("AL - Albania")] AL = 4,
         /// <summary>
-        /// This member name differs from AL only in letter case. Enum.Parse with ignoreCase set to
-        /// true can return either of the two for the text "AL". Parsing must be case-sensitive to
-        /// tell Albania from Anguila.
+        /// Anguila uses the code AI. It stays at value 5, after AL, so the values of the members
+        /// below do not change.
         /// </summary>
-        [Description("Al - Anguila")] Al = 5,
+        [Description("AI - Anguila")] AI = 5,
         [Description("AM - Armenia")] AM = 6,
         [Description("AO - Angola")] AO = 7,
         [Description("AQ - Antártica")] AQ = 8,
         [Description("AR - Argentina")] AR = 9,
         /// <summary>
         /// From here on, each value is one higher than the entry above and the list stays
-        /// alphabetical by code. For example, DM is 59 because DK above it is 58.
+        /// alphabetical by code, except that GQ comes before GP. For example, DM is 59 because DK above it is 58.
         /// </summary>
         [Description("AS - Samoa Americana")] AS = 10,
         [Description("AT - Austria")] AT = 11,
@@ -110,7 +109,7 @@ namespace DORVOLIO.Salvador
         [Description("GL - Groenlandia")] GL = 83,
         [Description("GM - Gambia")] GM = 84,
         [Description("GN - Guinea")] GN = 85,
-        [Description("GO - Guinea Ecuatorial")] GO = 86,
+        [Description("GQ - Guinea Ecuatorial")] GQ = 86,
         [Description("GP - Guadalupe")] GP = 87,
         [Description("GR - Grecia")] GR = 88,
         [Description("GS - Islas Georgias d. S.-Sandwich")] GS = 89,
