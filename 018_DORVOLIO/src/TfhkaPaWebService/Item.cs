@@ -48,7 +48,7 @@ namespace TfhkaPaWebService {
         
         [System.Runtime.Serialization.DataMemberAttribute(Order = 6)]
         public string codigoCPBSAbrev {
-            get => _codigoCPBSAbrev ?? (string.IsNullOrEmpty(codigoCPBS) || codigoCPBS.Length <= 2 ? "" : codigoCPBS.Substring(0, 2));
+            get => _codigoCPBSAbrev ?? (string.IsNullOrEmpty(codigoCPBS) || codigoCPBS.Length < 2 ? "" : codigoCPBS.Substring(0, 2));
             set => _codigoCPBSAbrev = value;
         }
         
