@@ -206,8 +206,8 @@ namespace DORVOLIO.TicketBAI
             /// <summary>
             /// The document code is the enum value padded to two digits, e.g. CREDITO = 4 gives
             /// "04". This property has no setter, so a "codigoDoc" in incoming JSON is not read
-            /// back, and 收据类型 stays FACTURA's default 0 unless it is set in code, which yields
-            /// "00".
+            /// back, and 收据类型 defaults to FACTURA unless it is set in code, which yields
+            /// "01".
             /// </summary>
             public string CodigoDoc => ((int)收据类型).ToString("D2");//发票类型
 
@@ -215,7 +215,7 @@ namespace DORVOLIO.TicketBAI
             /// 收据类型 only drives CodigoDoc and is not sent itself.
             /// </summary>
             [JsonIgnore]
-            public 收据类型代码 收据类型 { get; set; }
+            public 收据类型代码 收据类型 { get; set; } = 收据类型代码.FACTURA;
             public string Api_key { get; set; }
             public Emisor Emisor { get; set; }
             public Cliente Comprador { get; set; }

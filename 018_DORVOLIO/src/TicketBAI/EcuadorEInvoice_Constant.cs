@@ -54,7 +54,7 @@ namespace DORVOLIO.TicketBAI
 }";
 
             // Only members with setters are filled from this sample, so "codigoDoc" is dropped,
-            // CodigoDoc falls back to "00", and an unset 收据类型 stays 0. JSON names match the
+            // and CodigoDoc comes from 收据类型's default FACTURA, "01". JSON names match the
             // PascalCase properties because Newtonsoft matches names case-insensitively.
             var invoice = Newtonsoft.Json.JsonConvert.DeserializeObject<EcuadorInvoice>(json);
             return invoice;
