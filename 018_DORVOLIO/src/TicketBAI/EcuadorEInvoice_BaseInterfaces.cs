@@ -48,7 +48,7 @@ namespace DORVOLIO.TicketBAI
             [JsonIgnore]
             public DateTime OrderDate { get; set; }
             [System.ComponentModel.DisplayName("日期")]
-            public string Fecha_emision { get => fecha_emision ?? (OrderDate.ToString("yyyy/MM/dd")); set => fecha_emision = value; }
+            public string Fecha_emision { get => fecha_emision ?? (OrderDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture)); set => fecha_emision = value; }
             private string fecha_emision;
         }
 
@@ -259,7 +259,7 @@ namespace DORVOLIO.TicketBAI
 
             private string fecha_documento_sustento;
             [System.ComponentModel.DisplayName("日期")]
-            public string Fecha_documento_sustento { get => fecha_documento_sustento ?? (OrderDate.ToString("yyyy/MM/dd")); set => fecha_documento_sustento = value; }
+            public string Fecha_documento_sustento { get => fecha_documento_sustento ?? (OrderDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture)); set => fecha_documento_sustento = value; }
         }
 
         public class Documento_Modi : Documento_ModificadoBase
