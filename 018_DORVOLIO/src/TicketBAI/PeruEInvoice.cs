@@ -30,8 +30,8 @@ namespace DORVOLIO.TicketBAI
         }
 
         public static string Peru发票 = "sales/orders";
-        public static string Peru列出发票Get = "sales/orders/582/cancel";
-        public static string Peru取消发票Get = "/sales/orders?pageSize=20&created_at=2023-01-01*2023-10-31&filter_date=date&api_token=YOUR_API_TOKEN";
+        public static string Peru列出发票Get = "/sales/orders?pageSize=20&created_at=2023-01-01*2023-10-31&filter_date=date&api_token=YOUR_API_TOKEN";
+        public static string Peru取消发票Get = "sales/orders/582/cancel";
         public static string Peru凭证状态查询 = "?";
 
         public class PeruEInvoiceKeyRespone
