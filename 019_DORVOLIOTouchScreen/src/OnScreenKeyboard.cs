@@ -9,8 +9,10 @@ namespace DORVOLIO.TouchScreen
         public static void ToggleHideShow()
         {
             var winSxS = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), "winsxs");
-            var osk32 = Path.Combine(Directory.GetDirectories(winSxS, "amd64_microsoft-windows-osk_*")[0],
-                "osk.exe");
+            var osk32 = Environment.Is64BitOperatingSystem
+                ? Path.Combine(Directory.GetDirectories(winSxS, "amd64_microsoft-windows-osk_*")[0],
+                "osk.exe")
+                : null;
             var osk64 = @"C:\windows\system32\osk.exe";
             var virtualKeyboardProcessPath = Environment.Is64BitOperatingSystem ? osk32 : osk64;
 
