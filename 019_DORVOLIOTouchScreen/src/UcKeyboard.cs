@@ -148,8 +148,8 @@ namespace DORVOLIO.TouchScreen
             InitializeComponent();
             if (!LazyLoad)
             {
-                // The constructor runs before a designer or caller can set LazyLoad, so this check
-                // always sees the default false; the loop polls every 100 ms until the handle
+                // The constructor runs before a designer or caller can set LazyLoad, so it is
+                // checked again once the handle exists; the loop polls every 100 ms until the handle
                 // exists, then marshals Reload onto the UI thread because controls must be created
                 // there.
                 Task.Run(async() =>
@@ -158,7 +158,7 @@ namespace DORVOLIO.TouchScreen
                     {
                         await Task.Delay(100);
                     }
-                    Invoke(new Action(() => Reload()));
+                    Invoke(new Action(() => { if (!LazyLoad) Reload(); }));
                 });
             }
         }
@@ -176,6 +176,13 @@ namespace DORVOLIO.TouchScreen
             isInit = true;
             if (clear)
             {
+                foreach (var f in flps.ToList())
+                {
+                    f.Controls.Remove(TextBoxInput);
+                    var fonts = f.Controls.OfType<Button>().Select(b => b.Font).ToList();
+                    f.Dispose();
+                    fonts.ForEach(x => x.Dispose());
+                }
                 Controls.Clear();
                 flps.Clear();
             }
@@ -238,10 +245,9 @@ namespace DORVOLIO.TouchScreen
                     // 51 at DpiRate 1. The padding term grows with the square of BtnPadding.
                     int labelWidth = this.Width - (BtnPadding * (15 * BtnPadding));
                     BtnWidth = (int)(Math.Ceiling((decimal)labelWidth / 15) * (decimal)DpiRate);
-                    Btns = FullPad;
-                    // FullPad is the shared field itself, so this reverses it in place. Rows are
-                    // added bottom-up because of top docking, and the order flips on every
-                    // rebuild.
+                    Btns = new List<string>(FullPad);
+                    // Btns is a copy of FullPad, so the shared field keeps its order. Rows are
+                    // added bottom-up because of top docking.
                     Btns.Reverse();
                     foreach (var item in Btns)
                     {
@@ -331,12 +337,12 @@ namespace DORVOLIO.TouchScreen
                 return;
             }
             // Combos like "Ctrl+A" map to SendKeys modifier prefixes. Example: "Ctrl+A" is sent as
-            // "^+{A}". The length check lets a bare "+" fall through.
+            // "^{A}". The length check lets a bare "+" fall through.
             if (key.Length > 3 && key.Contains("+"))
             {
                 var map = key.Split('+');
                 key = map[0] == "Ctrl" ? "^" : map[0] == "Shift" ? "+" : map[0] == "Alt" ? "%" : map[0];
-                SendKeys.Send(key + "+{" + map[1] + "}");
+                SendKeys.Send(key + "{" + map[1] + "}");
                 return;
             }
             switch (key)
@@ -347,6 +353,7 @@ namespace DORVOLIO.TouchScreen
                     SendKeys.Send("{BS 50}");
                     TextBoxInput.Text = "";
                     break;
+                case "Menu":
                 case "Caps": break;
                 case "Del":
                 case "⌫":
@@ -545,6 +552,7 @@ namespace DORVOLIO.TouchScreen
             {
                 ToolTip tt = new ToolTip();
                 tt.SetToolTip(dynbutton, dynbutton.Text);
+                dynbutton.Disposed += (s, e) => tt.Dispose();
             }
             // The lambda captures the final label, after the mappings above, so "X" is handled as
             // "ESC" and "C" as "Caps".
@@ -745,6 +753,7 @@ namespace DORVOLIO.TouchScreen
                 }
             }
 
+            Btns.Reverse();
             this.Controls.AddRange(flps.ToArray());
         }
 
