@@ -170,13 +170,14 @@ namespace DORVOLIO.Services
 
             try
             {
-                // The parms argument is never passed on, and any exception is swallowed, so a
-                // failed command leaves no trace.
-                if (fsql.Ado.DataType == DataType.SqlServer) fsql.Ado.CommandFluent(query);
+                // The parms argument is passed on, and a failed command goes to the statement
+                // handler.
+                if (fsql.Ado.DataType == DataType.SqlServer) fsql.Ado.CommandFluent(query, parms).ExecuteNonQuery();
 
             }
             catch (Exception ex)
             {
+                connectorErrHadle.errHadle执行语句(dbname, ex, "CommandFluent");
             }
 
         }
@@ -277,6 +278,7 @@ namespace DORVOLIO.Services
                 }
                 catch (Exception exc)
                 {
+                    Ultis.Log("\r\n vpc3330TestDB ==> \r\n" + exc.ToString());
                     return null;
                 }
             }
@@ -639,7 +641,7 @@ namespace DORVOLIO.Services
             {
 
                 // Registers or refreshes the connection for this string before repairing. Any
-                // exception here or in the repair is swallowed.
+                // exception here or in the repair goes to the upgrade handler.
                 ib连接数据(ConnectionString, null, null, true);
 
                 // Calls the two-argument overload with 999; that overload's code is not shown
@@ -650,7 +652,7 @@ namespace DORVOLIO.Services
             }
             catch (Exception ek)
             {
-
+                connectorErrHadle.errHadle升级POS数据库(ConnectionString, ek, "修复商品表");
             }
 
 
