@@ -141,8 +141,8 @@ namespace DORVOLIO.Services
                 fsql.Update<Dbver>().SetSource(verM).UpdateColumns(a => new { a.ver }).ExecuteAffrows();
             }
 
-            // The row is reread after every pass, so the loop stops only when the stored coupon
-            // reaches verFinal (1).
+            // The row is reread after every pass, so the loop stops when the stored coupon
+            // reaches verFinal (1) or when a step fails.
             while (verM.coupon < verFinal)
             {
                 try
@@ -166,13 +166,14 @@ namespace DORVOLIO.Services
                     }
 
                     // Only the coupon column is saved. If a step fails, the log gets the message
-                    // and the reread shows the same step again.
+                    // and the loop stops, so the step runs again on the next call.
                     fsql.Update<Dbver>().SetSource(verM).UpdateColumns(a => new { a.coupon }).ExecuteAffrows();
                 }
                 catch (Exception e)
                 {
 
                     Ultis.Log(e.Message);
+                    break;
                 }
 
                 verM = fsql.Select<Dbver>().OrderBy(a=>a.id).First();
@@ -326,9 +327,9 @@ namespace DORVOLIO.Services
                             // rows are filled by the next update.
                             ExecuteNonQuery(dbname, "alter table [Products] add UUID nvarchar(450) DEFAULT NEWID();");
                             ExecuteNonQuery(dbname, "alter table [Products] add Views int DEFAULT 0;");
-                            // Guid.NewGuid() is evaluated once here, and that value is set on
-                            // every row whose UUID is null.
-                            fsql.Update<Products>().SetDto(new { UUID = Guid.NewGuid() }).Where(a => a.UUID == null).ExecuteAffrows();
+                            // NEWID() is evaluated per row, so every row whose UUID is null gets
+                            // its own value.
+                            ExecuteNonQuery(dbname, "update [Products] set UUID = NEWID() where UUID is null;");
                             fsql.Update<StringK>().SetDto(new { LanguageName = "124" }).Where(a => a.TaxType == 5).ExecuteAffrows();
                             break;
                         case "122":
@@ -353,6 +354,10 @@ namespace DORVOLIO.Services
                         case "112":
                         case "113":
                             fsql.Update<StringK>().SetDto(new { LanguageName = "120" }).Where(a => a.TaxType == 5).ExecuteAffrows();
+                            break;
+                        // Any other version below 112 is moved to 112, the lowest handled one.
+                        default:
+                            fsql.Update<StringK>().SetDto(new { LanguageName = "112" }).Where(a => a.TaxType == 5).ExecuteAffrows();
                             break;
 
                     }
@@ -422,10 +427,10 @@ namespace DORVOLIO.Services
         public static string TableAddColumn(string tablename, string columnsName,
                      string datatype, string defaultValue = "")
         {
-            // The guard is the same default-object check as in TableColumnSetDefaultValue. For a
+            // The guard checks whether the column is already on the table. For a
             // column that does not exist, the subquery yields no row, so the ALTER runs. An empty
             // defaultValue adds the column without a DEFAULT clause.
-            return "IF NOT EXISTS (SELECT name FROM sysobjects WHERE id = ( SELECT syscolumns.cdefault FROM sysobjects \r\n                    INNER JOIN syscolumns ON sysobjects.Id = syscolumns.Id\r\n                        WHERE sysobjects.name = N'" + tablename.TrimStart('[').TrimEnd(']') + "' AND syscolumns.name = N'" + columnsName + "' ) )\r\n                     ALTER TABLE " + tablename + "  ADD " + columnsName + " " + datatype + " " + (string.IsNullOrEmpty(defaultValue) ? "" : "DEFAULT " + defaultValue) + ";";
+            return "IF NOT EXISTS (SELECT syscolumns.name FROM sysobjects \r\n                    INNER JOIN syscolumns ON sysobjects.Id = syscolumns.Id\r\n                        WHERE sysobjects.name = N'" + tablename.TrimStart('[').TrimEnd(']') + "' AND syscolumns.name = N'" + columnsName + "' )\r\n                     ALTER TABLE " + tablename + "  ADD " + columnsName + " " + datatype + " " + (string.IsNullOrEmpty(defaultValue) ? "" : "DEFAULT " + defaultValue) + ";";
 
         }
         public static string TableDropColumn(string tablename, string columnsName)
