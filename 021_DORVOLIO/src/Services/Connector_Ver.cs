@@ -955,11 +955,10 @@ namespace DORVOLIO.Services
                             case 121:
                                 if (fsql.Ado.DataType == DataType.SqlServer)
                                 {
-                                    // The previous CustomerPay_Bak table is dropped, then the
-                                    // rename runs, then the copy. Because the drop comes first,
-                                    // the rename finds no source and only a single generation is
-                                    // kept.
-                                    ExecuteNonQuery(dbname, @"DROP TABLE CustomerPay_Bak");
+                                    // The older CustomerPay_Bak_0 table is dropped, then the
+                                    // current backup is renamed to it, then the copy runs, so
+                                    // two generations are kept.
+                                    ExecuteNonQuery(dbname, @"DROP TABLE CustomerPay_Bak_0");
                                     ExecuteNonQuery(dbname, @"EXEC sp_rename 'CustomerPay_Bak', 'CustomerPay_Bak_0'");
                                     ExecuteNonQuery(dbname, @"SELECT * INTO CustomerPay_Bak FROM CustomerPay");
                                 }
@@ -1549,13 +1548,15 @@ namespace DORVOLIO.Services
                             case 239:
                                 fsql.CodeFirst.SyncStructure<PaymentTypeWMS>();
                                 // PaymentTypeWMS and PaymentType are seeded with their Init lists
-                                // when empty. Otherwise their current rows are read and inserted
-                                // again by Name only, so the step adds a new row for every
-                                // existing name.
+                                // when empty. Otherwise their current rows are read, the table is
+                                // dropped and recreated, and the names are put back, so the ids
+                                // are assigned again.
                                 if (fsql.Select<PaymentTypeWMS>().Count() == 0) fsql.Insert(PaymentTypeWMS.Init()).InsertColumns(a => a.Name).ExecuteAffrows();
                                 else
                                 {
                                     var vs = fsql.Select<PaymentTypeWMS>().ToList();
+                                    ExecuteNonQuery(dbname, $"drop table PaymentTypeWMS");
+                                    fsql.CodeFirst.SyncStructure<PaymentTypeWMS>();
                                     fsql.Insert(vs).InsertColumns(a => a.Name).ExecuteAffrows();
                                 }
                                 fsql.CodeFirst.SyncStructure<PaymentType>();
@@ -1563,6 +1564,8 @@ namespace DORVOLIO.Services
                                 else
                                 {
                                     var vs = fsql.Select<PaymentType>().ToList();
+                                    ExecuteNonQuery(dbname, $"drop table PaymentType");
+                                    fsql.CodeFirst.SyncStructure<PaymentType>();
                                     fsql.Insert(vs).InsertColumns(a => a.Name).ExecuteAffrows();
                                 }
                                 fsql.CodeFirst.SyncStructure<DocumentType>();
@@ -2058,8 +2061,8 @@ namespace DORVOLIO.Services
                                     ExecuteNonQuery(dbname, TableDta_NONCLUSTERED_INDEX("Products", "ProductName5", null, true, INDEXMode.非聚集索引NONCLUSTERED));
                                     // The trigger refreshes ProductName5 after any insert or
                                     // update that touches ProductName. It selects rows through the
-                                    // deleted table, which is empty on insert, so newly inserted
-                                    // products are not refreshed by it.
+                                    // inserted table, which holds the new rows on both insert and
+                                    // update.
                                     var sp = @"create  TRIGGER triggerUpdateProductName
    on Products 
   after insert,update 
@@ -2067,7 +2070,7 @@ namespace DORVOLIO.Services
   if update (ProductName)  --当 ProductName 字段被更新时，才会触发此触发器
 BEGIN
     update  Products  set  ProductName5 = [dbo].[fun_getPY](ProductName) where ProductID in 
-		(SELECT ProductID FROM deleted) 
+		(SELECT ProductID FROM inserted) 
 end";
                                     // CREATE TRIGGER fails if a trigger with this name already
                                     // exists, which ends the step in the catch.
@@ -2083,7 +2086,7 @@ end";
                                     ExecuteNonQuery(dbname, "update Customers set PY=[dbo].[fun_getPY](isnull(CompanyName,'')+isnull(ContactName,''))");
                                     ExecuteNonQuery(dbname, TableDta_NONCLUSTERED_INDEX("Customers", "PY", null, true, INDEXMode.非聚集索引NONCLUSTERED));
                                     // This trigger works like the product trigger and has the same
-                                    // insert behaviour, because it also reads from the deleted
+                                    // insert behaviour, because it also reads from the inserted
                                     // table.
                                     var s = @"create  TRIGGER triggerUpdateCustomerName
    on Customers 
@@ -2092,7 +2095,7 @@ end";
   if update (CompanyName) or update (ContactName)  
 BEGIN
     update  Customers  set  PY = [dbo].[fun_getPY](isnull(CompanyName,'')+isnull(ContactName,'')) where CustomerID in 
-		(SELECT CustomerID FROM deleted) 
+		(SELECT CustomerID FROM inserted) 
 end";
                                     ExecuteNonQuery(dbname, s);
                                 }
