@@ -34,18 +34,30 @@ namespace tienda_Sql
             request.ContentType = "application/x-www-form-urlencoded";
             request.ContentLength = byteArray.Length;
             Stream dataStream = request.GetRequestStream();
-            dataStream.Write(byteArray, 0, byteArray.Length);
-            dataStream.Close();
+            try
+            {
+                dataStream.Write(byteArray, 0, byteArray.Length);
+            }
+            finally
+            {
+                dataStream.Close();
+            }
             WebResponse response = request.GetResponse();
-            Console.WriteLine(((HttpWebResponse)response).StatusDescription);
-            dataStream = response.GetResponseStream();
-            StreamReader reader = new StreamReader(dataStream);
-            string responseFromServer = reader.ReadToEnd();
-            Console.WriteLine(responseFromServer);
-            reader.Close();
-            dataStream.Close();
-            response.Close();
-            return responseFromServer;
+            try
+            {
+                Console.WriteLine(((HttpWebResponse)response).StatusDescription);
+                dataStream = response.GetResponseStream();
+                StreamReader reader = new StreamReader(dataStream);
+                string responseFromServer = reader.ReadToEnd();
+                Console.WriteLine(responseFromServer);
+                reader.Close();
+                dataStream.Close();
+                return responseFromServer;
+            }
+            finally
+            {
+                response.Close();
+            }
         }
 
         public static string POSTjson([Optional, DefaultParameterValue("")] ref string poststr, [Optional, DefaultParameterValue("")] ref string requeststr)
@@ -68,18 +80,30 @@ namespace tienda_Sql
             request.ContentType = "application/json";
             request.ContentLength = byteArray.Length;
             Stream dataStream = request.GetRequestStream();
-            dataStream.Write(byteArray, 0, byteArray.Length);
-            dataStream.Close();
+            try
+            {
+                dataStream.Write(byteArray, 0, byteArray.Length);
+            }
+            finally
+            {
+                dataStream.Close();
+            }
             WebResponse response = request.GetResponse();
-            Console.WriteLine(((HttpWebResponse)response).StatusDescription);
-            dataStream = response.GetResponseStream();
-            StreamReader reader = new StreamReader(dataStream);
-            string responseFromServer = reader.ReadToEnd();
-            Console.WriteLine(responseFromServer);
-            reader.Close();
-            dataStream.Close();
-            response.Close();
-            return responseFromServer;
+            try
+            {
+                Console.WriteLine(((HttpWebResponse)response).StatusDescription);
+                dataStream = response.GetResponseStream();
+                StreamReader reader = new StreamReader(dataStream);
+                string responseFromServer = reader.ReadToEnd();
+                Console.WriteLine(responseFromServer);
+                reader.Close();
+                dataStream.Close();
+                return responseFromServer;
+            }
+            finally
+            {
+                response.Close();
+            }
         }
 
         public static string Decrypt(string S)
