@@ -16,6 +16,9 @@ Public Class Cam
        (ByVal hWnd As IntPtr, ByVal psVideoFormat As IntPtr, _
        ByVal wSize As Integer) As Integer
 
+    Private Declare Function DestroyWindow Lib "User32.dll" _
+       (ByVal hWnd As IntPtr) As Boolean
+
    
     Const WM_USER As Integer = &H400
     Const WS_CHILD As Integer = &H40000000
@@ -159,10 +162,11 @@ Public Class Cam
     End Sub
 
     ''' <summary>
-    ''' Only the driver is disconnected; the next Start creates a new capture window.
+    ''' The driver is disconnected and the capture window destroyed; the next Start creates a new capture window.
     ''' </summary>
     Public Sub [Stop]()
         SendMessage(hWndC, WM_CAP_DRIVER_DISCONNECT, 0, 0)
+        DestroyWindow(hWndC)
         bStat = False
     End Sub
 
@@ -171,6 +175,7 @@ Public Class Cam
         ' file names.
         Dim nptr As IntPtr = Marshal.StringToHGlobalAnsi(path)
         SendMessage(hWndC, WM_CAP_SAVEDIB, 0, nptr.ToInt64)
+        Marshal.FreeHGlobal(nptr)
     End Sub
 
     Public Sub Kinescope(ByVal path As String)
@@ -178,6 +183,7 @@ Public Class Cam
         ' The capture file must be set before the sequence starts, since the sequence writes to
         ' that file.
         SendMessage(hWndC, WM_CAP_FILE_SET_CAPTURE_FILEA, 0, nptr.ToInt64)
+        Marshal.FreeHGlobal(nptr)
         SendMessage(hWndC, WM_CAP_SEQUENCE, 0, 0)
     End Sub
 
