@@ -46,7 +46,7 @@ Public Class FormDbviewer
                     Else
                         ComboBoxServerName.Text = str1 + "," + str2
                     End If
-                    ComboBoxDBname.Text = InputBox("数据库名称", "Port", "1433")
+                    ComboBoxDBname.Text = InputBox("数据库名称", "数据库名称")
                     RadioButtonSQL2k.Checked = True
                     RadioButtonSQLExpress.Checked = False
                     MaskedTextBoxUserName.Text = "sa"
@@ -172,8 +172,15 @@ Public Class FormDbviewer
                 client_port = TextBoxRemoteCon1.Text.Substring(TextBoxRemoteCon1.Text.IndexOf(",") + 1, TextBoxRemoteCon1.Text.Length - TextBoxRemoteCon1.Text.IndexOf(",") - 1)
                 txturi = "http://dvr.ddns.example/sql/?user=" + TextBoxRemoteCon1.Text.Substring(0, TextBoxRemoteCon1.Text.IndexOf(","))
             End If
-            My.Computer.Network.DownloadFile(txturi, loadip)
-            Dim ip As String = My.Computer.FileSystem.ReadAllText(loadip)
+            Dim ip As String = ""
+            Try
+                My.Computer.Network.DownloadFile(txturi, loadip)
+                ip = My.Computer.FileSystem.ReadAllText(loadip)
+            Catch ex As Exception
+                TextBoxMsg.Text &= vbNewLine & vbNewLine & ex.Message
+                Me.Cursor = Cursors.Arrow
+                Exit Sub
+            End Try
             ' The downloaded text may hold "address:port". Only the part before the first colon is
             ' kept, so "a:b" becomes "a".
             If ip.IndexOf(":") > 0 Then
@@ -288,7 +295,7 @@ Public Class FormDbviewer
                 My.Settings.SQLpassword = password
                 My.Settings.Save()
             End If
-            tablename(ComboBoxServerName.Text, False)
+            tablename(Conn.DataSource, False)
         Catch myerror As SqlException
 
             TextBoxMsg.Text &= Now & vbNewLine & vbNewLine & "   " & myerror.Message
@@ -429,7 +436,7 @@ Public Class FormDbviewer
     End Function
     ''' <summary>
     ''' An empty catalog connects to the login's default database. The four system databases are
-    ''' left out of the list. The reader and connection are closed only when no exception occurs.
+    ''' left out of the list. The connection is closed even when an exception occurs.
     ''' </summary>
     Private Sub dbname(ByVal ip As String)
         ComboBoxDBname.DropDownWidth = 264
@@ -444,6 +451,7 @@ Public Class FormDbviewer
         Dim DatabaseCommand As New SqlCommand("sp_Databases", DatabaseConnection)
         DatabaseCommand.CommandType = System.Data.CommandType.StoredProcedure
         DatabaseConnection.Open()
+        Try
         Dim databaseReder As SqlDataReader = DatabaseCommand.ExecuteReader()
         If databaseReder.HasRows Then
             While databaseReder.Read
@@ -456,7 +464,9 @@ Public Class FormDbviewer
 
         End If
         databaseReder.Close()
+        Finally
         DatabaseConnection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' This lists user tables (XType 'U') by name through a three-part name. A "]" is doubled so
@@ -486,6 +496,7 @@ Public Class FormDbviewer
         End If
         DatabaseCommand.CommandType = System.Data.CommandType.Text
         DatabaseConnection.Open()
+        Try
         Dim databaseReder As SqlDataReader = DatabaseCommand.ExecuteReader()
 
         If databaseReder.HasRows Then
@@ -497,7 +508,9 @@ Public Class FormDbviewer
             End While
         End If
         databaseReder.Close()
+        Finally
         DatabaseConnection.Close()
+        End Try
     End Sub
 
     Private Sub ComboBoxTableList_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTableList.DropDown
@@ -506,6 +519,7 @@ Public Class FormDbviewer
         Application.DoEvents()
         Try
             ComboBoxDBname.Items.Clear()
+            ComboBoxTableList.Items.Clear()
             If CheckBoxSQLDDNS.Checked Then
                 Dim ip As String = ddns2Con(TextBoxRemoteCon1.Text)
                 If ip <> "False" Then
@@ -651,13 +665,13 @@ Public Class FormDbviewer
                 If URL_ext = "bak" Then
 
                     If MsgBox("你确定要打开备份文件吗？系统会自动改变备份文件扩展名以便能直接使用.", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        ' This strips a prefix the length of AppPath\Bakup\ and assumes the file
-                        ' lives there. RenameFile takes only the new name, so "...\Bakup\d1.bak"
+                        ' This takes the file name from the chosen path, in whichever folder it
+                        ' lives. RenameFile takes only the new name, so "...\Bakup\d1.bak"
                         ' becomes "d1.mdf" in the same folder.
-                        Dim urlname As String = PictureUrl.Remove(0, Len(AppPath + "\Bakup\"))
+                        Dim urlname As String = Path.GetFileName(PictureUrl)
                         Dim newUrlName As String = urlname.Substring(0, urlname.Length - 3) + "mdf"
                         My.Computer.FileSystem.RenameFile(PictureUrl, newUrlName)
-                        PictureUrl = AppPath + "\Bakup\" + newUrlName
+                        PictureUrl = Path.Combine(Path.GetDirectoryName(PictureUrl), newUrlName)
                     End If
 
                 End If
