@@ -50,7 +50,7 @@ Public Class Form1
                 Exit For
             Next
             Me.Height = 435
-            Me.Button2.Enabled = True
+            Me.Button2.Enabled = My.Computer.FileSystem.FileExists(nowpath)
             Dim u As Integer = 0
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(oldinipath, FileIO.SearchOption.SearchAllSubDirectories, "user.config")
                 Dim tempstring As String
@@ -61,6 +61,7 @@ Public Class Form1
                 Me.ListBox1.Items.Add(tempstring)
                 ' The oldini index must match the ListBox index, because the upgrade and preview
                 ' handlers look up files by SelectedIndex.
+                If u > UBound(oldini) Then ReDim Preserve oldini(u)
                 oldini(u) = foundFile
                 u = u + 1
             Next
@@ -77,6 +78,7 @@ Public Class Form1
                 My.Computer.FileSystem.RenameDirectory(Me.LinkLabel1.Text, "RennonoInformatica  FixBak_" & Now.Month & "-" & Now.Day)
                 Me.TimerClose.Enabled = True
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -86,10 +88,12 @@ Public Class Form1
             Try
                 My.Computer.FileSystem.CopyFile(Me.oldini(Me.ListBox1.SelectedIndex), Application.StartupPath + "\bakup\ini.old\user.config", True)
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             Try
-                ' This runs even if the staging copy failed, using whatever file is already
+                ' This runs only after the staging copy succeeded, using the file just
                 ' staged.
                 My.Computer.FileSystem.CopyFile(Application.StartupPath + "\bakup\ini.old\user.config", nowpath, True)
                 Me.TimerClose.Enabled = True
