@@ -51,13 +51,12 @@ namespace DORVOLIO.Winforms
             {
                 // When true, the period is returned without clicking the query button.
                 if (LunchFormTopLevelControl) return l;
-                // Exceptions from the button's handlers are swallowed, and the dates are returned
-                // anyway.
+                // Exceptions from the button's handlers are passed on to the caller.
                 Btn查询按钮?.PerformClick();
             }
             catch
             {
-                // ignored
+                throw;
             }
 
             return l;

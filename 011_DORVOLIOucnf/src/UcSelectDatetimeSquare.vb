@@ -29,11 +29,11 @@ Public Class UcSelectDatetimeSquare
             ' True returns the period without clicking the query button.
             If LunchFormTopLevelControl = True Then Exit Try
 
-            ' Errors raised by the click land in the empty Catch, so the period is still returned.
+            ' Errors raised by the click are passed on to the caller.
             If Me.Btn查询按钮 IsNot Nothing Then Btn查询按钮.PerformClick()
 
         Catch ex As Exception
-
+            Throw
         End Try
         Return res
 
