@@ -59,7 +59,7 @@ namespace DORVOLIO.Winforms
 
         /// <summary>
         /// The default false clicks the search button, which is the opposite of UcSelectDate.
-        /// Passing true only returns the range. Errors from the click are swallowed.
+        /// Passing true only returns the range. Errors from the click are passed on to the caller.
         /// </summary>
         public List<DateTime> Apply(bool LunchFormTopLevelControl = false)
         {
@@ -73,8 +73,8 @@ namespace DORVOLIO.Winforms
             }
             catch
             {
+                throw;
             }
-            return DateList;
         }
 
         public void Reload(Button btnApply, bool Max7Days = false)

@@ -35,13 +35,12 @@ namespace DORVOLIO.Winforms
             var l = new List<DateTime>() { T1, T2 };
             try
             {
-                // Exceptions from the button's handlers are swallowed, and the dates are still
-                // returned.
+                // Exceptions from the button's handlers are passed on to the caller.
                 Btn查询按钮?.PerformClick();
             }
             catch
             {
-                // ignored
+                throw;
             }
 
             return l;

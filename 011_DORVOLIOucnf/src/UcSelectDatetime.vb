@@ -41,7 +41,7 @@ Public Class UcSelectDatetime
         Dim dtd2 As Date = New Date(Me.DateTimePickerMonthF_end.Value.Date.Year, Me.DateTimePickerMonthF_end.Value.Date.Month, Me.DateTimePickerMonthF_end.Value.Date.Day, Me.DateTimePickerT2.Value.Hour, Me.DateTimePickerT2.Value.Minute, Me.DateTimePickerT2.Value.Second)
 
         Dim list As New List(Of Date) From {dtd1, dtd2}
-        ' A failing click is ignored so the range is still returned.
+        ' Errors raised by the click are passed on to the caller.
         Try
             If LunchFormTopLevelControl = False Then
                 If Me.Btn查询按钮 IsNot Nothing Then
@@ -49,7 +49,7 @@ Public Class UcSelectDatetime
                 End If
             End If
         Catch ex As Exception
-
+            Throw
         End Try
 
         Return list

@@ -17,6 +17,7 @@ Public Class UcTwoDates
         Try
             If Me.Btn查询按钮 IsNot Nothing Then Btn查询按钮.PerformClick()
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
         Return res
