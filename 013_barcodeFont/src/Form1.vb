@@ -11,9 +11,12 @@ Public Class Form1
     Private Sub Label55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label55.Click
         Try
             ' The fonts folder path is built by replacing "system32" in the system folder path, so
-            ' "C:\Windows\system32" becomes "C:\Windows\Fonts". Both deletes share one Try, so if
-            ' the first fails the second is skipped, and any error is ignored.
+            ' "C:\Windows\system32" becomes "C:\Windows\Fonts". Each delete has its own Try, so if
+            ' the first fails the second still runs, and any error is ignored.
             My.Computer.FileSystem.DeleteFile((Environment.GetFolderPath(Environment.SpecialFolder.System)).Replace("system32", "Fonts") + "\C39HrP24DmTt.TTF")
+        Catch ex As Exception
+        End Try
+        Try
             My.Computer.FileSystem.DeleteFile((Environment.GetFolderPath(Environment.SpecialFolder.System)).Replace("system32", "Fonts") + "\code128.ttf")
         Catch ex As Exception
         End Try
@@ -55,6 +58,9 @@ Public Class Form1
             MsgBox("需要安装或修复条码字体,修复后请重启本程序再次检测。")
             Try
                 My.Computer.FileSystem.DeleteFile((Environment.GetFolderPath(Environment.SpecialFolder.System)).Replace("system32", "Fonts") + "\C39HrP24DmTt.TTF")
+            Catch ex As Exception
+            End Try
+            Try
                 My.Computer.FileSystem.DeleteFile((Environment.GetFolderPath(Environment.SpecialFolder.System)).Replace("system32", "Fonts") + "\code128.ttf")
             Catch ex As Exception
             End Try
@@ -64,9 +70,11 @@ Public Class Form1
             Dim p As System.Diagnostics.Process
             p = System.Diagnostics.Process.Start(psi)
             p.WaitForInputIdle()
-            ' The restart waits for the installer to exit so the next check sees its result.
+            ' The restart waits for the installer to exit and runs only if it succeeded, so the next check sees its result.
             p.WaitForExit()
-            Application.Restart()
+            If p.ExitCode = 0 Then
+                Application.Restart()
+            End If
         End If
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
