@@ -85,6 +85,10 @@ Public Class ClassSqlite
             End If
             sqliteCommand.Dispose()
         Catch ex As Exception
+        Finally
+            If conn IsNot Nothing Then
+                conn.Close()
+            End If
         End Try
     End Sub
 End Class
