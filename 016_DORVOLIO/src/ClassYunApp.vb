@@ -64,9 +64,9 @@ Public Class ClassYunApp
         shopid = "1"
 
         ' The start is a fixed early time and the end is the current time, so each request covers
-        ' all orders up to now. Now.ToString follows the current culture's date format.
+        ' all orders up to now. The end uses the same format as the start, whatever the culture.
         createTimeStart = "2011-11-11 14:49"
-        createTimeEnd = Now.ToString
+        createTimeEnd = Now.ToString("yyyy-MM-dd HH:mm", System.Globalization.CultureInfo.InvariantCulture)
 
         Dim arrParams_req_json As New System.Text.StringBuilder
 
@@ -92,11 +92,11 @@ Public Class ClassYunApp
 
             Dim q_obj_req_json As JObject = JsonConvert.DeserializeObject(strResponse)
 
-            If Not q_obj_req_json Is Nothing And q_obj_req_json.HasValues Then
+            If Not q_obj_req_json Is Nothing AndAlso q_obj_req_json.HasValues Then
 
                 Dim qdata_obj_req_json As JObject = JsonConvert.DeserializeObject(q_obj_req_json.Item("data").ToString)
 
-                If Not qdata_obj_req_json Is Nothing And qdata_obj_req_json.HasValues Then
+                If Not qdata_obj_req_json Is Nothing AndAlso qdata_obj_req_json.HasValues Then
                     ' A new table is made only once the response has a "data" object. An empty or
                     ' unparsable response therefore keeps the previous batch on screen.
                     ClassTongtu.tbOrderBatchTongtool = New DataTable()
@@ -105,7 +105,7 @@ Public Class ClassYunApp
 
                     Dim qList_array_req_json As JArray = JsonConvert.DeserializeObject(qdata_obj_req_json.Item("list").ToString)
 
-                    If Not qList_array_req_json Is Nothing And qList_array_req_json.HasValues Then
+                    If Not qList_array_req_json Is Nothing AndAlso qList_array_req_json.HasValues Then
 
                         For Each j_req_json As JToken In qList_array_req_json
 
@@ -128,7 +128,7 @@ Public Class ClassYunApp
                             Dim qclient_obj_req_json As JObject = JsonConvert.DeserializeObject(j_req_json("client").ToString)
 
 
-                            If Not qclient_obj_req_json Is Nothing And qclient_obj_req_json.HasValues Then
+                            If Not qclient_obj_req_json Is Nothing AndAlso qclient_obj_req_json.HasValues Then
 
                                 irecipient_ttPacket.recipientName = qclient_obj_req_json("name").ToString
                                 irecipient_ttPacket.recipientAddress1 = qclient_obj_req_json("address").ToString
@@ -144,7 +144,7 @@ Public Class ClassYunApp
 
                             Dim qdetails_obj_req_json As JArray = JsonConvert.DeserializeObject(j_req_json("details").ToString)
 
-                            If Not qdetails_obj_req_json Is Nothing And qdetails_obj_req_json.HasValues Then
+                            If Not qdetails_obj_req_json Is Nothing AndAlso qdetails_obj_req_json.HasValues Then
                                 For Each jdetails_req_json As JToken In qdetails_obj_req_json
                                     iTtPickingArray.quantity = jdetails_req_json("quantity").ToString
                                     iTtPickingArray.sku = jdetails_req_json("barCode").ToString
@@ -230,7 +230,7 @@ Public Class ClassYunApp
         Try
             Dim q_obj_mod_json As JObject = JsonConvert.DeserializeObject(postdata_mod_json)
 
-            If Not q_obj_mod_json Is Nothing And q_obj_mod_json.HasValues Then
+            If Not q_obj_mod_json Is Nothing AndAlso q_obj_mod_json.HasValues Then
 
                 Return q_obj_mod_json.Item("status").ToString & "   " & q_obj_mod_json.Item("msg").ToString
 
