@@ -85,7 +85,9 @@ Public Class Sysinfo
         Dim strsqlite As String = "SQLite:"
         Dim urlzip As String = "ZIP:"
         Try
-            Dim sqliteConn As SQLiteConnection
+            Dim sqliteConn As New SQLiteConnection("Data Source=:memory:")
+            sqliteConn.Open()
+            sqliteConn.Dispose()
             strsqlite &= "OK"
         Catch ex As Exception
             strsqlite &= "ERROR"
