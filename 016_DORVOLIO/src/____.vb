@@ -45,7 +45,7 @@ UnitsInStock|库存|Stock;
 UserCode|编号|Referencia;
 Barcode|条码|Código;
 UnitPrice|售价|Precio;
-Gana|利润}Gana;
+Gana|利润|Gana;
 UnitPricePuchase|进价|P.Compra;
 Total|合计|Total;
 参考号|参考号|UKEY;
