@@ -108,6 +108,10 @@ Public Class winformCtrl
             ' Failures here are ignored, for example when a file is absent or locked.
             Try
                 Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Environment.GetFolderPath(System.Environment.SpecialFolder.System).Replace("system32", "Fonts") & "\C39HrP24DmTt.TTF")
+            Catch ex As Exception
+
+            End Try
+            Try
                 Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(Environment.GetFolderPath(System.Environment.SpecialFolder.System).Replace("system32", "Fonts") & "\code128.ttf")
             Catch ex As Exception
 
