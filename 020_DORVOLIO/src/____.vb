@@ -404,10 +404,10 @@ Partial Public Class 手撸控件
                         PayModeTextBox.DataBindings.Add(New Binding("Text", DataTableA4BindingSource, "PayMode", True))
                         TaxNumberTextBox.DataBindings.Add(New Binding("Text", DataTableA4BindingSource, "TaxNumber", True))
                         ' The customer lookup below sends this label's text to the database. The
-                        ' bound CustomerID has to appear as a number here before that query runs.
-                        While Not DORVOLIO.Core.Tools.IsNumeric(CustomerIDTextBox.Text)
-                            Thread.Sleep(200)
-                        End While
+                        ' bound CustomerID is read into this label before that query runs.
+                        If Not DORVOLIO.Core.Tools.IsNumeric(CustomerIDTextBox.Text) Then
+                            CustomerIDTextBox.DataBindings("Text").ReadValue()
+                        End If
                         Iva_calc()
                     Catch ex As Exception
                     End Try
@@ -496,7 +496,7 @@ Partial Public Class 手撸控件
                                 ' The 23rd character (index 22) set to "1" uses the FillByPrice8
                                 ' lines. This needs an invoice number and the customer's fjson
                                 ' 'ibee' value equal to "True". The query embeds
-                                ' CustomerIDTextBox.Text, which Reload waits to see as numeric.
+                                ' CustomerIDTextBox.Text, which Reload reads from the bound CustomerID.
                                 If fmt.Substring(22, 1) = "1" AndAlso FacturaIDTextBox.Text IsNot Nothing Then
                                     If DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT  dbo.fn_parsejson(fjson, N'ibee')  FROM  [Customers] where [CustomerID]=" & CustomerIDTextBox.Text, True, False) = "True" Then
                                         Order_Details_TicketBindingSource.DataSource = DORVOLIO.vb.MsSQL.GetData(DORVOLIO.vb.Report.Order_Details_TicketTableAdapter.FillByPrice8(CStr(Prn_OrderID)))
@@ -658,9 +658,10 @@ Partial Public Class 手撸控件
                 End If
             Catch ex As Exception
             End Try
-            设置项.AutoExpPDFFilename = My.Computer.FileSystem.SpecialDirectories.Desktop & "\EXP_PDF\" & fileName & ".pdf"
+            Dim pdfPath As String = My.Computer.FileSystem.SpecialDirectories.Desktop & "\EXP_PDF\" & fileName & ".pdf"
+            设置项.AutoExpPDFFilename = pdfPath
             ' FileMode.Create overwrites an earlier PDF with the same name.
-            fs = New FileStream(设置项.AutoExpPDFFilename, FileMode.Create)
+            fs = New FileStream(pdfPath, FileMode.Create)
             fs.Write(bytes, 0, bytes.Length)
             fs.Close()
             ' When AutoClose is set, End ends the process right after the PDF is written.
@@ -1273,6 +1274,11 @@ Partial Public Class 手撸控件
             ' "21,5". Swapping commas for dots gives "21.5cm", which the renderer parses. The swap
             ' covers the whole string, so no setting may rely on a literal comma.
             Dim deviceInfoFixed As String = deviceInfo.Replace(",", ".")
+            If m_streams IsNot Nothing Then
+                For Each oldStream As Stream In m_streams
+                    oldStream.Close()
+                Next
+            End If
             m_streams = New List(Of Stream)()
             ReportViewer.LocalReport.Render("Image", deviceInfoFixed, AddressOf CreateStream, warnings)
             ' The renderer leaves each page stream at its end. Rewinding them lets Metafile in
@@ -1285,9 +1291,10 @@ Partial Public Class 手撸控件
         Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
             ' Each print page draws the next stored EMF page. HasMorePages stays True until every
             ' stream in m_streams has been used.
-            Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
-            ' Each page image is stretched to the full page bounds of the paper.
-            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+            Using pageImage As New Metafile(m_streams(m_currentPageIndex))
+                ' Each page image is stretched to the full page bounds of the paper.
+                ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+            End Using
             m_currentPageIndex += 1
             ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
         End Sub
