@@ -38,7 +38,7 @@ Public Class FormSqlServerConfig
             info = "附加数据库"
             config_log(info, False)
             Dim connectionString As String = "Server =.\sqlexpress;Database =master; Integrated Security = SSPI;"
-            Dim connection As SqlConnection = New SqlConnection(connectionString)
+            Using connection As SqlConnection = New SqlConnection(connectionString)
             Dim command As SqlCommand = New SqlCommand
             command.Connection = connection
             command.CommandTimeout = 600000
@@ -46,11 +46,13 @@ Public Class FormSqlServerConfig
             command = New SqlCommand(temp, connection)
             command.CommandType = CommandType.Text
             command.ExecuteScalar()
+            End Using
 
             info = "附加数据库成功"
             MsgBox(info)
             config_log(info, False)
             Att_str = ""
+            My.Computer.FileSystem.WriteAllText(logFile, Now & "  " & info & CTR1, False)
 
         Catch ex As SqlException
             info = "启动附加数据库错误  " & ex.Message
@@ -296,6 +298,7 @@ Public Class FormSqlServerConfig
             config_log(info)
             MsgBox("Win7用户请使用管理员权限打开本设置软件.")
             Me.Close()
+            Exit Sub
         Finally
             My.Computer.Registry.CurrentUser.Close()
         End Try
@@ -365,6 +368,9 @@ Public Class FormSqlServerConfig
             End If
 
         Catch ex As Exception
+            err = True
+            info = "错误  " & ex.Message
+            config_log(info)
         End Try
         System.Threading.Thread.Sleep(2000)
         Try
@@ -460,7 +466,7 @@ cont_1:  '附加数据库
             info = "附加数据库" & DB_name
             config_log(info)
             Dim connectionString As String = "Server =.\sqlexpress;Database =master; Integrated Security = SSPI;"
-            Dim connection As SqlConnection = New SqlConnection(connectionString)
+            Using connection As SqlConnection = New SqlConnection(connectionString)
             Dim command As SqlCommand = New SqlCommand
             command.Connection = connection
             command.CommandTimeout = 600000
@@ -472,6 +478,7 @@ cont_1:  '附加数据库
             command = New SqlCommand(sql_str, connection)
             command.CommandType = CommandType.Text
             command.ExecuteScalar()
+            End Using
 
         Catch ex As SqlException
             err = True
@@ -503,6 +510,7 @@ cont_1:  '附加数据库
             cmd.CommandTimeout = 600000
             cnn = New SqlConnection(str)
             cnn.Open()
+            cnn.Close()
             info = CTR1 & "测试连接" + DB_name + "成功"
             config_log(info)
             info = "--------------"
@@ -524,6 +532,7 @@ cont_1:  '附加数据库
         config_log(info)
         If Not err Then TimerClose.Enabled = True
         Thread.Sleep(4000)
+        ListBoxDBname.Items.Clear()
         RefeshDbList()
 
     End Sub
@@ -583,10 +592,10 @@ cont_1:  '附加数据库
         Try
             Dim Fileurl = URL
             Dim Req As System.Net.HttpWebRequest = System.Net.WebRequest.Create(Fileurl)
-            Dim Resp As System.Net.HttpWebResponse = Req.GetResponse
+            Using Resp As System.Net.HttpWebResponse = Req.GetResponse
             Dim fileLength As Long = Resp.ContentLength
-            Dim ReadStream As IO.Stream = Resp.GetResponseStream
-            Dim stream2 As IO.Stream = New IO.FileStream(Filename, IO.FileMode.Create)
+            Using ReadStream As IO.Stream = Resp.GetResponseStream
+            Using stream2 As IO.Stream = New IO.FileStream(Filename, IO.FileMode.Create)
             Dim downsize As Long = 0
             Dim buffer(1024) As Byte
             Dim size As Integer = ReadStream.Read(buffer, 0, buffer.Length)
@@ -600,6 +609,9 @@ cont_1:  '附加数据库
             End While
             stream2.Close()
             ReadStream.Close()
+            End Using
+            End Using
+            End Using
             Process.Start(Filename)
         Catch ex As Exception
             Txt.Text = ex.Message
@@ -741,7 +753,7 @@ cont_1:  '附加数据库
             Application.DoEvents()
 
             Dim connectionString As String = "Server =.\sqlexpress;Database =master; Integrated Security = SSPI;"
-            Dim connection As SqlConnection = New SqlConnection(connectionString)
+            Using connection As SqlConnection = New SqlConnection(connectionString)
 
             Dim command As SqlCommand = New SqlCommand
             command.Connection = connection
@@ -750,6 +762,7 @@ cont_1:  '附加数据库
             command = New SqlCommand(sql_str, connection)
             command.CommandType = CommandType.Text
             command.ExecuteScalar()
+            End Using
 
             info = "附加数据库成功" & DB_name
             config_log(info)
@@ -800,7 +813,7 @@ cont_1:  '附加数据库
                 My.Computer.FileSystem.WriteAllText(logFile, Now & "  " & info & CTR1, True)
                 Application.DoEvents()
                 Dim connectionString As String = "Server =.\sqlexpress;Database =master; Integrated Security = SSPI;"
-                Dim connection As SqlConnection = New SqlConnection(connectionString)
+                Using connection As SqlConnection = New SqlConnection(connectionString)
                 Dim command As SqlCommand = New SqlCommand
                 command.Connection = connection
                 command.CommandTimeout = 600000
@@ -812,6 +825,7 @@ cont_1:  '附加数据库
                 command = New SqlCommand(temp, connection)
                 command.CommandType = CommandType.Text
                 command.ExecuteScalar()
+                End Using
 
                 info = "分离数据库成功  " & ListBoxDBname.SelectedItem.ToString
                 ListBoxLog.Items.Add(info)
@@ -877,6 +891,8 @@ cont_1:  '附加数据库
                 Application.DoEvents()
             End If
         Catch ex As Exception
+            info = "错误  " & ex.Message
+            config_log(info)
         End Try
         System.Threading.Thread.Sleep(2000)
         Try
@@ -1026,7 +1042,9 @@ Application.StartupPath + "\Data\", FileIO.SearchOption.SearchTopLevelOnly, "*.m
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
-        DB_name = InputBox("请输入数据库名称", "修复数据库", DB_name)
+        Dim inputName As String = InputBox("请输入数据库名称", "修复数据库", DB_name)
+        If inputName.Length = 0 Then Exit Sub
+        DB_name = inputName
         Dim sql_str = "alter database [" + DB_name.Replace("]", "]]") + "] set emergency" '紧急模式
         Try
             Try
@@ -1038,7 +1056,7 @@ Application.StartupPath + "\Data\", FileIO.SearchOption.SearchTopLevelOnly, "*.m
             ListBoxLog.Items.Add(info)
             Application.DoEvents()
             Dim connectionString As String = "Server =.\sqlexpress;Database =master; Integrated Security = SSPI;"
-            Dim connection As SqlConnection = New SqlConnection(connectionString)
+            Using connection As SqlConnection = New SqlConnection(connectionString)
 
             Dim command As SqlCommand = New SqlCommand
             command.Connection = connection
@@ -1095,6 +1113,7 @@ Application.StartupPath + "\Data\", FileIO.SearchOption.SearchTopLevelOnly, "*.m
             command = New SqlCommand(sql_str, connection)
             command.CommandType = CommandType.Text
             command.ExecuteScalar()
+            End Using
 
             info = "9-8 清除数据库的单用户模式状态成功"
             config_log(info)
