@@ -103,6 +103,7 @@ Public Class FormCreatDB
 
         Catch
 
+            Dim retryStarted As Boolean = False
             Try
                 ServiceController1.Start()
 
@@ -113,6 +114,7 @@ Public Class FormCreatDB
                 End While
 
                 If ServiceController1.Status = ServiceProcess.ServiceControllerStatus.Running Then
+                    retryStarted = True
 
                     Application.DoEvents()
                     RichTextBox1.Text = RichTextBox1.Text + CRLF & Hour(Now) & ":" & Now.Minute & ":" & Now.Second & "  成功启动SQL服务"
@@ -130,9 +132,11 @@ Public Class FormCreatDB
             End Try
 
 
-            Application.DoEvents()
-            MessageBox.Show("服务: " & sqlname & " 未能启动！")
-            RichTextBox1.Text = RichTextBox1.Text + CRLF & Hour(Now) & ":" & Now.Minute & ":" & Now.Second & "  无法启动SQL服务"
+            If Not retryStarted Then
+                Application.DoEvents()
+                MessageBox.Show("服务: " & sqlname & " 未能启动！")
+                RichTextBox1.Text = RichTextBox1.Text + CRLF & Hour(Now) & ":" & Now.Minute & ":" & Now.Second & "  无法启动SQL服务"
+            End If
 
         End Try
 
@@ -198,14 +202,13 @@ Public Class FormCreatDB
                 RichTextBox1.Text = RichTextBox1.Text + CRLF & Hour(Now) & ":" & Now.Minute & ":" & Now.Second & "　附加数据库"
 
                 ' This is the default target. It changes only if one of the executables below is
-                ' found. FileExists resolves these relative names against the current directory,
-                ' not AppPath. When Monoply.exe exists, only the setting changes and this path
-                ' stays.
+                ' found. The executables are looked up in AppPath. When Monoply.exe exists, only
+                ' the setting changes and this path stays.
                 Dim filepath As String = "D:\中讯商业管理\中讯餐饮管理\data\res_data.mdf"
                 Dim dbname As String = "res_data"
-                If My.Computer.FileSystem.FileExists("Monoply.exe") Then
+                If My.Computer.FileSystem.FileExists(AppPath & "\Monoply.exe") Then
                     My.Settings.Mode = "Tienda2007 中讯商业管理软件"
-                ElseIf My.Computer.FileSystem.FileExists("tienda_Sql.exe") Then
+                ElseIf My.Computer.FileSystem.FileExists(AppPath & "\tienda_Sql.exe") Then
                     filepath = AppPath & "\data\jalvitia.mdf"
                     Try
                         ' Removing the old log lets sp_attach_single_file_db build a new one from
@@ -215,7 +218,7 @@ Public Class FormCreatDB
 
                     End Try
                     dbname = "jalvitia"
-                ElseIf My.Computer.FileSystem.FileExists("RestauranteSQL.exe") Then
+                ElseIf My.Computer.FileSystem.FileExists(AppPath & "\RestauranteSQL.exe") Then
                     filepath = AppPath & "\data\res_data.mdf"
                     Try
                         My.Computer.FileSystem.DeleteFile(AppPath & "\data\res_data_log.ldf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
@@ -240,9 +243,8 @@ Public Class FormCreatDB
                         com.CommandText = "EXEC sp_attach_single_file_db @dbname = @dbname, @physname = @physname"
                         com.Parameters.Clear()
                         ' Any failure of the first attach is treated as a name clash, and the user
-                        ' is asked for another name. A trailing space is appended to the typed
-                        ' name.
-                        com.Parameters.AddWithValue("@dbname", InputBox(dbname & " 数据库名称已经存在", "请输入其他的数据库名称") & " ")
+                        ' is asked for another name. The typed name is used as it is.
+                        com.Parameters.AddWithValue("@dbname", InputBox(dbname & " 数据库名称已经存在", "请输入其他的数据库名称"))
                         com.Parameters.AddWithValue("@physname", filepath)
                         com.ExecuteNonQuery()
                         i_str = "sp_attach_single_file_db ok" & CRLF & com.CommandText & CRLF
@@ -266,9 +268,13 @@ Public Class FormCreatDB
                     MsgBox("出现错误: " & CRLF & CRLF & err_str)
                 End If
             Catch ex As Exception
+                ProgressBar1.Visible = False
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
+            ProgressBar1.Visible = False
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
