@@ -33,7 +33,7 @@ Public Class BaseViewModel
     End Get
     Set(ByVal value As String)
       _setProperty = value
-      OnPropertyChanged("SomeProperty")
+      OnPropertyChanged("SetProperty")
     End Set
   End Property
 End Class
