@@ -61,6 +61,7 @@ Class ClassIniCfgs
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -105,6 +106,7 @@ Class ClassIniCfgs
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,6 +159,7 @@ Class ClassIniCfgs
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
