@@ -62,16 +62,16 @@ Class ClassParking
             txt0 = ParkingCard.Substring(0, Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_FType_Numeric", 2, "1")))
             Dim TickenType = Convert.ToInt32(txt0)
 
-            If Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_Ent", 2, "0")) <> TickenType Then
-                MsgBox("停车票号码异常")
-                Return 999999999998D
-            End If
-
-            ' This is reachable only when ParkingRate_Buy equals ParkingRate_Ent, because every
-            ' other type has already returned above.
+            ' The paid type is checked before the entry type, so a paid ticket is reported as
+            ' expired rather than as abnormal.
             If Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_Buy", 2, "3")) = TickenType Then
                 MsgBox("停车票是过期的")
                 Return 999999999997D
+            End If
+
+            If Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_Ent", 2, "0")) <> TickenType Then
+                MsgBox("停车票号码异常")
+                Return 999999999998D
             End If
 
             ' The global is restored only after both type checks pass, so a rejected ticket leaves
@@ -163,7 +163,7 @@ Class ClassParking
                     diff -= Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_2", 2, "60"))
                     ParkingRate_Gratis = Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_2", 2, "60"))
                 ElseIf NumericUpDownTotal >= Convert.ToDecimal(MsSQL.GetSettings2("ParkingRate_02", 2, "10.00")) And Convert.ToDecimal(MsSQL.GetSettings2("ParkingRate_02", 2, "10.00")) > 0 Then
-                    Dim ParkingRate_02 As Integer = Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_02", 2, "60"))
+                    Dim ParkingRate_02 As Decimal = Convert.ToDecimal(MsSQL.GetSettings2("ParkingRate_02", 2, "10.00"))
                     Dim ParkingRate_2 As Integer = Convert.ToInt32(MsSQL.GetSettings2("ParkingRate_2", 2, "60"))
                     ' Free minutes scale with the total. For example, with a threshold of 10, 60
                     ' minutes and a total of 25, you get 2.5 × 60 = 150 free minutes.
