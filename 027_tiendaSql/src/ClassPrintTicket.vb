@@ -115,6 +115,8 @@ Friend Class ClassPrintTicket
 
         Catch ex As Exception
 
+        Finally
+          con.Dispose()
         End Try
         printtext = printone("", something)
       Case "ED"
@@ -157,6 +159,8 @@ Friend Class ClassPrintTicket
 
         Catch ex As Exception
 
+        Finally
+          con.Dispose()
         End Try
         printtext = printoneED("", something)
 
@@ -400,7 +404,7 @@ Friend Class ClassPrintTicket
         If somethins("PrintTicketOnlyFirstPart") IsNot Nothing AndAlso CBool(somethins("PrintTicketOnlyFirstPart").ToString) Then
           TProductName = getNamePart(TProductName, 0)
         ElseIf somethins("PrintTicketOnlyLastPart") IsNot Nothing AndAlso CBool(somethins("PrintTicketOnlyLastPart").ToString) Then
-          TProductName = getNamePart(TProductName, 1)
+          TProductName = getNamePart(TProductName, TProductName.Split("*"c).Length - 1)
         End If
 
         '非英文的情况 按长度截取/清空
@@ -458,7 +462,8 @@ Friend Class ClassPrintTicket
     End If
 
     ' The query maps a NULL discount to 0, so an order without a discount prints no discount line.
-    Dim Discount As Double = QueryOrderValue("SELECT case when Discount is null then 0 else Discount end  FROM Orders where OrderID=@OrderID", somethins("prnOrderID").ToString)
+    Dim DiscountStr As String = QueryOrderValue("SELECT case when Discount is null then 0 else Discount end  FROM Orders where OrderID=@OrderID", somethins("prnOrderID").ToString)
+    Dim Discount As Double = If(DiscountStr.Length = 0, 0.0, Convert.ToDouble(DiscountStr))
 
     Dim discountline As String = If(Discount = 0, "", somethins("PrintStrDiscount").ToString & FormatNumber(Discount, 2) & vbCrLf)
 
@@ -563,7 +568,7 @@ Friend Class ClassPrintTicket
       处理(AddTitle, somethins("TaxNumberStr"), "")
       处理(AddTitle, somethins("TaxNumber"), vbCrLf)
       处理(AddTitle, somethins("Address"), "")
-      处理(AddTitle, somethins("City"), "")
+      处理(AddTitle, somethins("City"), "", ",")
       处理(AddTitle, somethins("PostalCode"), "", ",")
       处理(AddTitle, somethins("Phone"), "", "Tel: ")
 
@@ -701,7 +706,7 @@ WHERE   (OrderID = @OrderID)"
         If somethins("PrintTicketOnlyFirstPart") IsNot Nothing AndAlso CBool(somethins("PrintTicketOnlyFirstPart").ToString) Then
           TProductName = getNamePart(TProductName, 0)
         ElseIf somethins("PrintTicketOnlyLastPart") IsNot Nothing AndAlso CBool(somethins("PrintTicketOnlyLastPart").ToString) Then
-          TProductName = getNamePart(TProductName, 1)
+          TProductName = getNamePart(TProductName, TProductName.Split("*"c).Length - 1)
         End If
 
         '非英文的情况 按长度截取/清空
@@ -757,7 +762,8 @@ WHERE   (OrderID = @OrderID)"
     End If
 
 
-    Dim Discount As Double = QueryOrderValue("SELECT case when Discount is null then 0 else Discount end  FROM Orders where OrderID=@OrderID", somethins("prnOrderID").ToString)
+    Dim DiscountStr As String = QueryOrderValue("SELECT case when Discount is null then 0 else Discount end  FROM Orders where OrderID=@OrderID", somethins("prnOrderID").ToString)
+    Dim Discount As Double = If(DiscountStr.Length = 0, 0.0, Convert.ToDouble(DiscountStr))
 
     Dim discountline As String = If(Discount = 0, "", somethins("PrintStrDiscount").ToString & FormatNumber(Discount, 2) & vbCrLf)
 
