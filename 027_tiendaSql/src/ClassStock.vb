@@ -56,6 +56,7 @@ Class ClassStock
                         Dim sqlCmmnd As New SqlCommand(sql, sqlCon)
                         sqlDataReader = sqlCmmnd.ExecuteReader()
                     Catch ex As Exception
+                        Throw
                     End Try
                     Do While sqlDataReader.Read()
                         searchCount += 1

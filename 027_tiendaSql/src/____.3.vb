@@ -54,6 +54,7 @@ Friend Class 库存库位
                         sqlCommand.Parameters.Add("@code", SqlDbType.NVarChar).Value = If(code, "")
                         mySQLReader = sqlCommand.ExecuteReader()
                     Catch ex As Exception
+                        Throw
                     End Try
                     While mySQLReader.Read()
                         i = i + 1 '记录行数
