@@ -52,6 +52,8 @@ Public Class DialogProductCateforie2
                     ComboBoxCategory2.Items.Add(categoryname2)
                 End If
             End While
+            sqlRed1.Close()
+            ConPublic3.Close()
 
         Catch ex As Exception
 
@@ -103,6 +105,8 @@ Public Class DialogProductCateforie2
                             If cmbx.Items.IndexOf(categoryname2) = -1 Then cmbx.Items.Add(categoryname2)
                         End If
                     End While
+                    sqlRed1.Close()
+                    ConPublic3.Close()
 
                     Me.Controls.Add(cmbx)
                     AddHandler cmbx.KeyUp, AddressOf ComboBox1_SelectedIndexChanged
@@ -127,9 +131,8 @@ Public Class DialogProductCateforie2
         ComboBoxCategory2.Text = ""
         Dim iCount As Integer
         For iCount = 0 To ComboBox1Array.Count - 1
-            ' Only the box raising the event is checked. If it is empty the path stays empty.
-            ' Otherwise every box is joined, empty ones included, so "A", "", "C" gives "A\\C".
-            If sender.Text.Length > 0 Then
+            ' Each box is checked and only boxes with text are joined, so "A", "", "C" gives "A\C".
+            If ComboBox1Array(iCount).Text.Length > 0 Then
                 If ComboBoxCategory2.Text.Length = 0 Then
                     ComboBoxCategory2.Text = ComboBox1Array(iCount).Text
                 Else
