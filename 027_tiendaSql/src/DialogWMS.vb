@@ -14,8 +14,9 @@ Public Class DialogWMS
             DialogResult = DialogResult.Ignore
         ElseIf RadioButtonForceDoIt.Checked Then
             DialogResult = DialogResult.No
+        Else
+            DialogResult = DialogResult.OK
         End If
-        DialogResult = DialogResult.OK
         Me.Close()
     End Sub
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
