@@ -17,14 +17,15 @@ Public Class FinancialAddForm
     End Sub
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
         If FinancialForm.Model = "费用" Then
-            ' Expenses are stored as negative amounts, so a minus sign is prefixed to the typed
-            ' text before it goes to the insert.
-            ValueTextBox.Text = "-" & ValueTextBox.Text
+            ' Expenses are stored as negative amounts, so any typed minus sign is dropped and a
+            ' single minus sign is prefixed to the text before it goes to the insert.
+            ValueTextBox.Text = "-" & ValueTextBox.Text.TrimStart("-"c)
         End If
         Try
             Me.ExpenseIncomeTableAdapter.InsertQuery(UserIDComboBox.SelectedValue, ProjectComboBox.SelectedValue, DateTimePicker1.Value.Date, ValueTextBox.Text, RemarkTextBox.Text, FinancialForm.Model)
         Catch ex As Exception
-            MsgBox("添加出错。")
+            MsgBox("添加出错。" & vbCrLf & ex.Message)
+            Exit Sub
         End Try
         Me.Close()
         ' Runs after closing so the main form's timer refreshes its list with the new entry.

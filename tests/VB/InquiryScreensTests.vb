@@ -124,8 +124,10 @@ Public Class InquiryScreensTests
             f.ButtonIncome.PerformClick()
             Dim boxes = 模态(Sub() 已打开(Of FinancialAddForm)().ButtonSave.PerformClick())
             等()
-            Assert.Contains(boxes, Function(b) b.EndsWith(":添加出错。"))
+            Assert.Contains(boxes, Function(b) b.Contains(":添加出错。" & vbCrLf & "Conversion from string """""))
             Assert.Equal(1, f.ExpenseIncomeDataGridView.Rows.Count)
+            ' The entry stays open for another try; closing it gives the list back.
+            已打开(Of FinancialAddForm)().Close()
             Assert.True(f.Enabled)
         Finally
             f.Close()
