@@ -43,7 +43,7 @@ Partial Public Class 单据输入处理
 
         ' The "----" placeholder code is exempt, so a product picked as "----" is not turned into
         ' "0" by the leading-sign rule below.
-        If My.Settings.Todo1002 AndAlso sql_txt <> "----" Then
+        If My.Settings.Todo1002 AndAlso sql_txt <> "----" AndAlso sql_txt.Length > 0 Then
             Select Case sql_txt.Substring(0, 1)
                 Case "+", "-"
                     sql_txt = "0"
