@@ -28,6 +28,20 @@ Public Class Form退货管理
     调入单据()
   End Sub
   Private Sub 调入单据()
+    ' The return grid is built only on the first load. Later loads keep it and its existing rows.
+    If DgvTaget Is Nothing Then
+      DORVOLIO.ClassDGV.initGV(DgvTaget, "DgvTaget", True, New Point(466, 85), size:=New Size(450, 600), dpi:=dpirate, anchor:=CType((AnchorStyles.Top Or AnchorStyles.Left), AnchorStyles))
+      DgvTaget.Dock = DockStyle.Fill
+      TlpMain.Controls.Add(DgvTaget, 2, 3)
+      TlpMain.SetColumnSpan(DgvTaget, 2)
+      AddHandler DgvTaget.CellClick, AddressOf DgvCellClick
+      初始化DT(DtTaget, {"HideID", "Producto", "Cantidad", "Precio", "Dto%", "Suma"})
+      DgvTaget.DataSource = DtTaget
+      DgvTaget.Columns(0).Visible = (DgvTaget.Columns(0).HeaderText = "HideID") = False
+      DgvTaget.Columns(1).Width = "300"
+    End If
+    TlpMain.ResumeLayout(False)
+    TlpMain.PerformLayout()
     Dim OrderID As String = ""
     Dim StrCode As String = InputBox("Codigo")
     If String.IsNullOrWhiteSpace(StrCode) = False Then
@@ -64,21 +78,6 @@ Public Class Form退货管理
     DgvOrg.Columns(1).Width = "300"
 
 
-    ' The return grid is built only on the first load. Later loads keep it and its existing rows.
-    If DgvTaget Is Nothing Then
-      DORVOLIO.ClassDGV.initGV(DgvTaget, "DgvTaget", True, New Point(466, 85), size:=New Size(450, 600), dpi:=dpirate, anchor:=CType((AnchorStyles.Top Or AnchorStyles.Left), AnchorStyles))
-      DgvTaget.Dock = DockStyle.Fill
-      TlpMain.Controls.Add(DgvTaget, 2, 3)
-      TlpMain.SetColumnSpan(DgvTaget, 2)
-      AddHandler DgvTaget.CellClick, AddressOf DgvCellClick
-      初始化DT(DtTaget, {"HideID", "Producto", "Cantidad", "Precio", "Dto%", "Suma"})
-      DgvTaget.DataSource = DtTaget
-      DgvTaget.Columns(0).Visible = (DgvTaget.Columns(0).HeaderText = "HideID") = False
-      DgvTaget.Columns(1).Width = "300"
-    End If
-    TlpMain.ResumeLayout(False)
-    TlpMain.PerformLayout()
-
     Dim FieldName As String = IIf(My.Settings.Language = "", "", $"case when btnname_{My.Settings.Language} is null then btnname else btnname_{My.Settings.Language} end as ")
 
 
@@ -107,6 +106,7 @@ Public Class Form退货管理
   End Sub
   Private Sub DgvCellClick(sender As Object, e As Object)
     Dim SenderDgv As DataGridView = sender
+    If TypeOf e Is DataGridViewCellEventArgs AndAlso CType(e, DataGridViewCellEventArgs).RowIndex < 0 Then Return
     ' Column 2 is the quantity. A non-numeric cell, such as a blank row, is ignored.
     Dim StrSelected As String = SenderDgv.Item(2, SenderDgv.CurrentRow.Index).Value
     If IsNumeric(StrSelected) = False Then Return
@@ -127,15 +127,16 @@ Public Class Form退货管理
         DtTarget = DtOrg
     End Select
     '数量减一
-    Dim DrExistDtTarget As DataRow = 数据存在(StrCode, DtTarget)
+    Dim DrExistDtTarget As DataRow = 行存在(StrCode, StrPrice, StrDiscountRate, DtTarget)
+    Dim SenderRow As DataRow = CType(SenderDgv.CurrentRow.DataBoundItem, DataRowView).Row
     ' With one unit left, the row is removed. Otherwise the quantity drops by one and Suma is
     ' recomputed: price 10, quantity 3→2, Dto 10 gives 10*2*90/100 = 18.00.
     Select Case StrSelected
       Case 1
-        DtSender.Rows.RemoveAt(SenderDgv.CurrentRow.Index)
+        DtSender.Rows.Remove(SenderRow)
       Case Else
-        DtSender.Rows(SenderDgv.CurrentRow.Index)(2) = StrSelected - 1
-        DtSender.Rows(SenderDgv.CurrentRow.Index)(5) = FormatNumber((StrPrice * DtSender.Rows(SenderDgv.CurrentRow.Index)(2) * (100 - StrDiscountRate)) / 100, 2)
+        SenderRow(2) = StrSelected - 1
+        SenderRow(5) = FormatNumber((StrPrice * SenderRow(2) * (100 - StrDiscountRate)) / 100, 2)
     End Select
     If DrExistDtTarget Is Nothing Then
       ' A new row starts at quantity 1. Its Suma is not rounded here.
@@ -154,6 +155,14 @@ Public Class Form退货管理
     btnPaydemo.Enabled = DtTaget.Rows.Count > 0
     btnPrn.Enabled = btnPaydemo.Enabled
   End Sub
+  Private Function 行存在(code As String, price As String, discountRate As String, Dt As DataTable) As DataRow
+    For Each dr As DataRow In Dt.Rows
+      If dr(0) = code AndAlso CStr(dr(3)) = price AndAlso CStr(dr(4)) = discountRate Then
+        Return dr
+      End If
+    Next
+    Return Nothing
+  End Function
   Private Function 数据存在(code As String, Dt As DataTable) As DataRow
     For Each dr As DataRow In Dt.Rows
       If dr(0) = code Then
@@ -206,7 +215,7 @@ Public Class Form退货管理
       SQL_quiry1($"delete [Order Details] where OrderID={SQL_OrderID}", False, False)
     End If
     LabelTotalTar1.Text = SQL_OrderID
-    Dim sql As String = ($"update orders set subtotal={TotalTar} where orderid={SQL_OrderID}")
+    Dim sql As String = ($"update orders set subtotal={TotalTar.ToString(System.Globalization.CultureInfo.InvariantCulture)} where orderid={SQL_OrderID}")
     SQL_quiry1(sql, False, False)
     For Each item As DataRow In DtTaget.Rows
       Dim UserCode As String = item(0)
@@ -225,8 +234,8 @@ Public Class Form退货管理
     结算(SQL_OrderID)
   End Sub
   Private Function 结算(SQL_OrderID As String) As Boolean
-    ' Buttons and both grids are locked before the payment dialog. Nothing in this form unlocks
-    ' them again.
+    ' Buttons and both grids are locked before the payment dialog and unlocked again unless
+    ' the refund is paid.
     btnPaydemo.Enabled = False
     btnPrn.Enabled = btnPaydemo.Enabled
     DgvOrg.Enabled = False
@@ -278,6 +287,12 @@ Public Class Form退货管理
         End Try
         SQL_OrderID = 0
       End If
+    End If
+    If SQL_OrderID <> "0" Then
+      DgvOrg.Enabled = True
+      DgvTaget.Enabled = True
+      btnPaydemo.Enabled = DtTaget.Rows.Count > 0
+      btnPrn.Enabled = btnPaydemo.Enabled
     End If
     Return False
   End Function
