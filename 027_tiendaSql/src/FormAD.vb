@@ -13,7 +13,7 @@ Public Class FormAD
             Me.ToolStripStatusLabel1.Text = "读取"
 
             Me.WebBrowser1.Navigate(url)
-            Me.ToolStripStatusLabel1.Text = "错误"
+            Me.ToolStripStatusLabel1.Text = "读取"
         Catch ex As Exception
             Me.ToolStripStatusLabel1.Text = "错误" & ex.Message
         End Try
@@ -71,12 +71,12 @@ Public Class FormAD
         Dim Temp As Windows.Forms.Application
         Prog.Visible = True
         Dim myrq As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(URL)
-        Dim myrp As System.Net.HttpWebResponse = myrq.GetResponse()
+        Using myrp As System.Net.HttpWebResponse = myrq.GetResponse()
         Dim totalBytes As Long = myrp.ContentLength
         ' Convert.ToInt32 throws OverflowException when the length exceeds Int32.MaxValue bytes.
         Prog.Maximum = Convert.ToInt32(totalBytes)
-        Dim st As Stream = myrp.GetResponseStream()
-        Dim so As Stream = New FileStream(Filename, FileMode.Create)
+        Using st As Stream = myrp.GetResponseStream()
+        Using so As Stream = New FileStream(Filename, FileMode.Create)
 
         Dim totalDownloadedByte As Integer = 0
         ' A VB array bound is the upper index, so this buffer holds 1025 bytes.
@@ -96,6 +96,9 @@ Public Class FormAD
         Prog.Visible = False
         so.Close()
         st.Close()
+        End Using
+        End Using
+        End Using
 
     End Sub
 End Class

@@ -101,10 +101,13 @@ Public Class FormPos2017update
         myWebRequest = WebRequest.Create(URL)
 
         myWebResponse = myWebRequest.GetResponse()
+        Using myWebResponse
         myWebSize = myWebResponse.ContentLength
         Prog.Maximum = Convert.ToInt32(myWebSize)
         myStreamRes = myWebResponse.GetResponseStream()
+        Using myStreamRes
         myStreamWrite = New FileStream(Filename, FileMode.Create)
+        Using myStreamWrite
         Dim total As Long = 0
 
 
@@ -130,6 +133,9 @@ Public Class FormPos2017update
         Prog.Visible = False
         myStreamWrite.Close()
         myStreamRes.Close()
+        End Using
+        End Using
+        End Using
 
     End Sub
 
