@@ -113,7 +113,7 @@ Public Class FormAdvReport
                         Dim pName2 = pName.ToString
                         pName2 = pName2.PadLeft(10, " ")
                         pTotal = pTotal.PadLeft(10, " ")
-                        prnString &= pid & pName & pTotal & vbCrLf
+                        prnString &= pid & pName2 & pTotal & vbCrLf
 
                     Catch ex As Exception
 
@@ -381,8 +381,8 @@ Public Class FormAdvReport
             If j IsNot Nothing Then
                 title = j.Description1
                 Text = title
-                Dim jsonArray As JArray = JsonConvert.DeserializeObject(j.fjson)
-                If jsonArray IsNot Nothing And jsonArray.HasValues Then
+                Dim jsonArray As JArray = JsonConvert.DeserializeObject(If(j.fjson, ""))
+                If jsonArray IsNot Nothing AndAlso jsonArray.HasValues Then
                     Try
                         For Each jt In jsonArray
                             全局调试.Log(jt("menu").ToString, "", DORVOLIO.Enums.调试级别.一般)
@@ -465,7 +465,6 @@ ORDER BY Suppliers.CompanyName"
     End Sub
     Private Function 读取数据() As DataTable
         sqlstr = sqlstr0
-        sqlstr = AdvJSON(sqlstr, True)
 
         If FormAdvReportsqlstrAdv.Length > 0 Then
             '高级过滤数据
@@ -486,6 +485,7 @@ ORDER BY Suppliers.CompanyName"
     datatime(1).LastSecond(DateTimePicker2.Value) & "'  "
         sqlstr = sqlstr.Replace("daterange", monthQ2)
         全局调试.Log("ADV" & vbCrLf & sqlstr, "", DORVOLIO.Enums.调试级别.一般)
+        sqlstr = AdvJSON(sqlstr, True)
         Dim dt As DataTable = _state.fsql.Ado.ExecuteDataTable(sqlstr)
         Return dt
     End Function
@@ -506,6 +506,8 @@ ORDER BY QuantityTotal DESC, [Order Details].ProductID", selectedCategoryID)
             Order_Top_ProductsDataGridView.DataSource = dt
 
         Catch ex As Exception
+            Order_Top_ProductsDataGridView.DataSource = Nothing
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -529,6 +531,8 @@ ORDER BY QuantityTotal DESC, [Order Details].ProductID", SupplierID)
             Order_Top_ProductsDataGridView.DataSource = dt
 
         Catch ex As Exception
+            Order_Top_ProductsDataGridView.DataSource = Nothing
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
