@@ -14,6 +14,7 @@ Public Class FormAdvStockReport
 
     Dim fields2() As String '分行后的数组
     Dim stop1 As Boolean = False '手动停止信号
+    Dim pasteOffset As Integer = 0 ' first grid row that receives the current paste
     Private Sub 粘贴ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 粘贴ToolStripMenuItem.Click
         Try
             ProgressBar1.Visible = True
@@ -32,9 +33,12 @@ Public Class FormAdvStockReport
                     Try
                         ' One extra row per line break, so each piece index has a grid row to
                         ' write into.
+                        pasteOffset = ProductsDataGridView.Rows.Count
+                        If ProductsDataGridView.AllowUserToAddRows Then pasteOffset -= 1
                         ProductsDataGridView.Rows.AddCopies(0, fields4.Length - 1)
                         Application.DoEvents()
                     Catch ex As Exception
+                        MsgBox(ex.Message)
                         Exit Sub
                     End Try
 
@@ -46,20 +50,22 @@ Public Class FormAdvStockReport
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
 
     ''' <summary>
-    ''' Runs on the background thread started by the paste click; piece i always goes to grid row i.
+    ''' Runs on the background thread started by the paste click; piece i goes to grid row pasteOffset + i.
     ''' </summary>
     Public Sub 粘贴()
         Dim CRLF2 As String = Me.CRLF2 '分行符用以分解export Me.text2内的文本并组成新数据输出
         If Me.text2.Length > 0 Then
             fields2 = Me.text2.Split(vbCrLf)
-            Me.ProgressBar1.Maximum = fields2.Length - 1
+            Me.Invoke(New MethodInvoker(Sub() Me.ProgressBar1.Maximum = fields2.Length - 1))
             For i As Integer = 0 To fields2.Length - 1
-                Me.粘贴处理(i)
+                Dim idx As Integer = i
+                Me.Invoke(New MethodInvoker(Sub() Me.粘贴处理(idx)))
                 Application.DoEvents()
             Next
         Else
@@ -74,12 +80,12 @@ Public Class FormAdvStockReport
         ' Lines with fewer than three tab-separated columns leave their row empty.
         If fields3.Length > 2 Then '确保是三列文本
             Try
-                Me.ProductsDataGridView.Rows(i).Cells("StockName").Value = fields3(0)
+                Me.ProductsDataGridView.Rows(pasteOffset + i).Cells("StockName").Value = fields3(0)
             Catch ex As Exception
 
             End Try
             Try '库位编号 有些系统不会清库位只把库存改0 所以这个可有可无都不影响操作
-                Me.ProductsDataGridView.Rows(i).Cells("UserCode").Value = fields3(1).TrimEnd(vbCr).Replace("'", "") 'Excel到处的数据会自动加个单引号
+                Me.ProductsDataGridView.Rows(pasteOffset + i).Cells("UserCode").Value = fields3(1).TrimEnd(vbCr).Replace("'", "") 'Excel到处的数据会自动加个单引号
             Catch ex As Exception
 
             End Try
@@ -88,7 +94,7 @@ Public Class FormAdvStockReport
                 ' A non-numeric count is left blank, and the check then treats that row as matched
                 ' and hides it.
                 If IsNumeric(fields3(2)) Then
-                    Me.ProductsDataGridView.Rows(i).Cells("Quantity").Value = fields3(2)
+                    Me.ProductsDataGridView.Rows(pasteOffset + i).Cells("Quantity").Value = fields3(2)
                 End If
             Catch ex As Exception
 
