@@ -92,8 +92,8 @@ Public Class FormAmzonMain
             ModuleMain.ShowMessage(MessageOrder1.Text)
         End If
         Button生成单据.Enabled = False
-        ' Only an error-free file is moved. Rows skipped for their status, and exceptions caught
-        ' per row, do not raise unsucess, so they do not block the move.
+        ' Only an error-free file is moved. Rows skipped for their status do not raise unsucess,
+        ' so they do not block the move.
         If unsucess = 0 Then
             Try
                 If Not IO.Directory.Exists(My.MySettings.Default.AmazonDir & "\DONE") Then
@@ -289,13 +289,14 @@ Public Class FormAmzonMain
                 ' that each summary and DONE move reflects that file alone.
                 Dim fil = My.Computer.FileSystem.GetFiles(My.MySettings.Default.AmazonDir & "\", FileIO.SearchOption.SearchTopLevelOnly, ext)
                 Dim i As Integer = 0
-                ' An exception from any file, such as a load failure that leaves
-                ' Session_tbOrderBatch Nothing, ends the loop for all remaining files.
+                ' A file that fails to load, leaving Session_tbOrderBatch Nothing, is skipped. Any
+                ' other exception from a file ends the loop for all remaining files.
                 For Each file In fil
                     Text = "Amazon接口:" & (i + 1)
                     i += 1
                     _Log("打开文件" & IO.Path.GetFileName(file))
                     uploadfile1(file)
+                    If ClassFiles.Session_tbOrderBatch Is Nothing Then Continue For
                     Table = New DataTable
                     ColumnsTotal = 0
                     sucess = 0
@@ -304,13 +305,14 @@ Public Class FormAmzonMain
                 Next
             Catch ex As Exception
                 MsgBox(ex.Message)
-                ' isBatch is only cleared here, so after a batch that completes, later manual
-                ' imports also skip the summary message box.
+                ' isBatch is also cleared after the Try block, so later manual imports show the
+                ' summary message box.
                 isBatch = False
                 getNewOrdersingBoson = False
             End Try
             ' This flag is also cleared when the form closes.
             getNewOrdersingBoson = False
+            isBatch = False
             If Not isSilent Then
                 MsgBox("完成")
             Else
@@ -474,6 +476,7 @@ Public Class FormAmzonMain
 
         Catch ex As Exception
             LogErr(" 生成一张单据失败！ " & ex.Message)
+            unsucess += 1
         End Try
 
 
@@ -602,6 +605,7 @@ Public Class FormAmzonMain
 
         Catch ex As Exception
             LogErr(" 生成一张单据失败！ " & ex.Message)
+            unsucess += 1
         End Try
 
 
@@ -625,8 +629,8 @@ Public Class FormAmzonMain
         Dim GiftWrapCost As String = row(24).ToString
         Dim 朝鲜 = 0.0
         Dim cur = row(16).ToString
-        ' A non-numeric Quantity or BarCode makes CDbl throw. The empty Catch then drops the line
-        ' without logging it, and the caller still counts a success.
+        ' A non-numeric Quantity or BarCode makes CDbl throw. The Catch then logs the line and
+        ' counts a failure, and the order itself is still completed.
         Try
 
             If Not IsNumeric(PostageCost) Then PostageCost = 0
@@ -645,7 +649,9 @@ Public Class FormAmzonMain
             End If
             DORVOLIO.vb.OrdersOld.SaveDetailsII(New_OrderID, UnitPrice, BarCode, 0, 0, 0, True, 朝鲜, "", "", ProductName, "", "", False, False, False, "", "", "")
 
-        Catch
+        Catch ex As Exception
+            LogErr(" 生成一张单据失败！ " & ex.Message)
+            unsucess += 1
         End Try
 
     End Sub
@@ -681,7 +687,9 @@ Public Class FormAmzonMain
             ' other layout, because the columns play different roles in this file type.
             DORVOLIO.vb.OrdersOld.SaveDetailsII(New_OrderID, ProductName, BarCode, 0, 0, 0, True, 朝鲜, "", "", UnitPrice, "", "", False, False, False, "", "", "")
 
-        Catch
+        Catch ex As Exception
+            LogErr(" 生成一张单据失败！ " & ex.Message)
+            unsucess += 1
         End Try
 
     End Sub
