@@ -57,6 +57,7 @@ Public Class FormAnalysis
             '导出excel
             ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", dgv区域分析, "区域分析_" & Now, 1, False, False, False, False, "", Nothing)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
