@@ -30,7 +30,7 @@ Public Class FormAppCenter
 
             Dim command As SqlCommand
             Dim dataReader As SqlDataReader
-            Dim sqlConnection1 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
+            Using sqlConnection1 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
 
             sqlConnection1.Open()
 
@@ -49,9 +49,10 @@ Public Class FormAppCenter
 
             sqlConnection1.Close()
             sqlConnection1.Dispose()
+            End Using
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -96,7 +97,7 @@ Public Class FormAppCenter
 
                 Dim command As SqlCommand
                 Dim dataReader As SqlDataReader
-                Dim sqlConnection1 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
+                Using sqlConnection1 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
                 sqlConnection1.Open()
                 command = New SqlCommand(sql, sqlConnection1)
                 command.Parameters.AddWithValue("@OrderID", wText)
@@ -105,9 +106,9 @@ Public Class FormAppCenter
                     Dim wCompanyName As String = ""
                     Dim wSupplierID As String = ""
                     If dataReader.IsDBNull(1) = False Then
-                        ' Single quotes are doubled; double quotes and backslashes go into the
-                        ' JSON unchanged.
-                        wCompanyName = dataReader.GetString(1).Replace("'", "''")
+                        ' Single quotes are doubled; double quotes and backslashes are
+                        ' JSON-escaped.
+                        wCompanyName = JsonEsc(dataReader.GetString(1).Replace("'", "''"))
                     End If
                     If dataReader.IsDBNull(0) = False Then
                         wSupplierID = Convert.ToString(dataReader.GetInt32(0))
@@ -121,7 +122,7 @@ Public Class FormAppCenter
                     Dim dataReaderTemp As SqlDataReader
                     ' A second connection is needed because the supplier reader still holds
                     ' sqlConnection1 open.
-                    Dim sqlConnection2 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
+                    Using sqlConnection2 As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
                     sqlConnection2.Open()
                     commandTempTemp = New SqlCommand(sqlTemp, sqlConnection2)
                     commandTempTemp.Parameters.AddWithValue("@OrderID", wText)
@@ -137,10 +138,10 @@ Public Class FormAppCenter
                         Dim wPicture As String = ""
 
                         If dataReaderTemp.IsDBNull(0) = False Then
-                            wUserCode = dataReaderTemp.GetString(0).Replace("'", "''")
+                            wUserCode = JsonEsc(dataReaderTemp.GetString(0).Replace("'", "''"))
                         End If
                         If dataReaderTemp.IsDBNull(1) = False Then
-                            wProductName = dataReaderTemp.GetString(1).Replace("'", "''")
+                            wProductName = JsonEsc(dataReaderTemp.GetString(1).Replace("'", "''"))
                         End If
                         If dataReaderTemp.IsDBNull(2) = False Then
                             wQuantity = Convert.ToString(dataReaderTemp.GetDecimal(2))
@@ -150,33 +151,50 @@ Public Class FormAppCenter
                         End If
 
                         If dataReaderTemp.IsDBNull(4) = False Then
-                            wPicture = dataReaderTemp.GetString(4).Replace("'", "''")
+                            wPicture = JsonEsc(dataReaderTemp.GetString(4).Replace("'", "''"))
                         End If
                         ' Each item ends with a comma, which is trimmed when the array is closed.
                         builder.Append("{""UserCode""" & ":""" & wUserCode & """,""Quantity""" & ":""" & wQuantity & """,""ProductName""" & ":""" & wProductName & """,""UnitPrice""" & ":""" & wUnitPrice & """,""Picture""" & ":""" & wPicture & """},")
 
                     End While
 
-                    builder.Append("]")
-                    ' This turns the last ",]" into "]}", ending the array and the object. A
-                    ' supplier with no lines leaves "[]" and gets no closing brace.
-                    TextBox1.Text = builder.ToString.Replace(",]", "]}")
+                    If builder.Length > 0 AndAlso builder(builder.Length - 1) = ","c Then builder.Length -= 1
+                    builder.Append("]}")
+                    ' The trailing comma is trimmed and "]}" ends the array and the object, also
+                    ' for a supplier with no lines.
+                    TextBox1.Text = builder.ToString
                     ' There is one post per supplier. The target address is empty unless
                     ' DianHuoFTP is "jx".
-                    Dim strResultPost As String = DORVOLIO.vb.WebPost.POST(TextBox1.Text + "&MM_insert=add", If(My.Settings.DianHuoFTP = "jx", "http://shop-sync.example/sync/dpos/add.php", ""))
+                    Dim strResultPost As String = DORVOLIO.vb.WebPost.POST("json=" & System.Net.WebUtility.UrlEncode(builder.ToString.Substring(5)) + "&MM_insert=add", If(My.Settings.DianHuoFTP = "jx", "http://shop-sync.example/sync/dpos/add.php", ""))
 
                     ' The builder is reset so that the next supplier's post holds only its own
                     ' lines.
                     builder = New System.Text.StringBuilder()
                     sqlConnection2.Close()
                     sqlConnection2.Dispose()
+                    End Using
                 End While
                 sqlConnection1.Close()
                 sqlConnection1.Dispose()
+                End Using
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
     End Sub
+
+    Private Shared Function JsonEsc(s As String) As String
+        Dim sb As New StringBuilder()
+        For Each c As Char In s
+            Select Case c
+                Case """"c : sb.Append("\""")
+                Case "\"c : sb.Append("\\")
+                Case Else
+                    If AscW(c) < 32 Then sb.Append("\u" & AscW(c).ToString("x4")) Else sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Class
 End Namespace
