@@ -103,6 +103,7 @@ public class BriraRixTests
             Assert.Equal(12.50M, result.OrderPaid);
             Assert.Equal(1, result.Code);
             Assert.Contains("operation=startOperation&name=caja&password=secreto&type=1&posid=Caja1&posuser=Ana", machine.Requests[0]);
+            Assert.Contains("&parameters={\"amount\":\"1250\"}", machine.Requests[0]);
             Assert.Contains(machine.Requests, r => r.Contains("operation=acknowledgeOperationId&") && r.Contains("operationId=7"));
             Assert.Contains("operation=setOperationImported&", machine.Requests[machine.Requests.Count - 1]);
         }

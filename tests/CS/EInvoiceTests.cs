@@ -25,4 +25,10 @@ public class EInvoiceTests
         Assert.Equal("MIL DOSCIENTOS CINCUENTA DOLARES CON 75/100", request.resumen.totalLetras);
         Assert.Equal(1, request.identificacion.version);
     }
+
+    [Fact]
+    public void SalvadorAmountInWordsSaysTeensAsOneWord()
+    {
+        Assert.Equal("QUINCE DOLARES 00/100", 15m.NumeroALetras());
+    }
 }

@@ -62,6 +62,9 @@ public class WinformsFormsTests : IDisposable
         var chart = ChartOf(form);
         Assert.Equal(new[] { "Té", "Café" }, chart.AxisX[0].Labels);
         Assert.Equal(new[] { 6m, 5m }, chart.Series[0].Values.Cast<decimal>());
+
+        form.Controls.OfType<MenuStrip>().Single().Items.Cast<ToolStripItem>().Single(a => a.Text == "<<月份").PerformClick();
+        Assert.Equal(new[] { "Pan" }, chart.AxisX[0].Labels);
     }
 
     [Fact]
