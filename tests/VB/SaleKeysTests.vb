@@ -381,4 +381,25 @@ Public Class SaleKeysTests
                    Assert.Equal({"Agua"}, sale.JalvitiaDataSet.Order_Details.Select(Function(x) x.ProductName).ToArray())
                End Sub)
     End Sub
+
+    ' A quantity with no code ("3*") typed into the new row and Enter, with Todo1002 on: the leading-sign check on the
+    ' empty code threw (ArgumentOutOfRangeException), the Enter went on and committed the line unfinished
+    ' (NoNullAllowedException ended the program); the sale goes on.
+    <Fact>
+    Public Sub A_quantity_with_no_code_typed_with_Todo1002_keeps_the_sale()
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.Todo1002
+        在销售界面(Sub(f) f.Close(),
+                 Sub(sale, cnn)
+                     Dim g = sale.Order_DetailsDataGridView
+                     s.Todo1002 = True
+                     Try
+                         GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                         GridTypingTests.输入(g, "3*")
+                     Finally
+                         s.Todo1002 = before
+                     End Try
+                     Assert.True(sale.Visible)
+                 End Sub)
+    End Sub
 End Class
