@@ -84,14 +84,6 @@ namespace DORVOLIO.Winforms
             this.getData(false, false, resetOrderby: true);
         }
         private string CacheOrderby { get; set; }
-        private static IEnumerable<SelectedItem> OrderQuery(IEnumerable<SelectedItem> query, string orderby)
-        {
-            var parts = orderby.Split(' ');
-            var property = typeof(SelectedItem).GetProperty(parts[0]);
-            if (property == null) return query;
-            Func<SelectedItem, object?> key = a => property.GetValue(a);
-            return parts.Length < 2 || parts[1] == "asc" ? query.OrderBy(key) : query.OrderByDescending(key);
-        }
         private void getData(bool more = false, bool all = false, string? orderby = null, bool resetOrderby = false)
         {
 
@@ -128,7 +120,7 @@ namespace DORVOLIO.Winforms
             this.CacheOrderby = orderby ?? this.CacheOrderby;
             if (!string.IsNullOrEmpty(this.CacheOrderby))
             {
-                query = OrderQuery(query, this.CacheOrderby);
+                query = query.AsQueryable().OrderBy(this.CacheOrderby.Split(' ')[0], this.CacheOrderby.EndsWith(" desc"));
             }
             // Count covers all matching rows, before paging.
             Count = query.Count();

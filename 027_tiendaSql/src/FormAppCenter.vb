@@ -184,17 +184,10 @@ Public Class FormAppCenter
 
     End Sub
 
+    ''' <summary>The text JSON-escaped, without the quotes around it.</summary>
     Private Shared Function JsonEsc(s As String) As String
-        Dim sb As New StringBuilder()
-        For Each c As Char In s
-            Select Case c
-                Case """"c : sb.Append("\""")
-                Case "\"c : sb.Append("\\")
-                Case Else
-                    If AscW(c) < 32 Then sb.Append("\u" & AscW(c).ToString("x4")) Else sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
+        Dim quoted As String = Newtonsoft.Json.JsonConvert.ToString(s)
+        Return quoted.Substring(1, quoted.Length - 2)
     End Function
 End Class
 End Namespace
