@@ -147,6 +147,7 @@ Public Class FormAppSqlite
                 Try
                     ' The connection stays open in fsql_appSqlite, because detail lookups on row
                     ' click reuse it.
+                    If fsql_appSqlite IsNot Nothing Then fsql_appSqlite.Dispose()
                     fsql_appSqlite = _connector.初始化FreeSql($"sqlite:{photoName1}", False, Nothing, False, False, True, Nothing, False, False, False, False, False, Nothing)
 
                     ' Only the 20 newest orders, by descending ID, are loaded.
@@ -214,7 +215,7 @@ Public Class FormAppSqlite
             ' Unit cost is the line total divided by quantity, e.g. 30 / 4 = 7.5. A zero quantity
             ' gives an infinite double, which Convert.ToDecimal rejects, so that row is counted as
             ' a failure.
-            Dim moneyS As Decimal = Convert.ToDecimal(CDbl(amount_totalTXT) / CDbl(quantityTXT))
+            Dim moneyS As Decimal = Convert.ToDecimal(CDbl(amount_totalTXT) / CInt(quantityTXT))
             PurchaseOld.SavePucharseDetails(New_OrderID, productName, CInt(quantityTXT), 0, 0, moneyS, "")
             sucess += 1
         Catch ex As Exception
@@ -239,6 +240,7 @@ Public Class FormAppSqlite
         Try
             Call DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", Me.dgvLeft, "App- " & Now, 1, False, False, False, False, "", Nothing)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -247,6 +249,7 @@ Public Class FormAppSqlite
         Try
             Call DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", Me.dgvCenter, "App-D- " & Now, 1, False, False, False, False, "", Nothing)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
