@@ -36,8 +36,8 @@ Public Class FormBaoZhiQi
             End If
 
             Dim strPSFilename As String
-            strPSFilename = savedialog.FileName + ".eps"
-            PrintForm1.PrintFileName = savedialog.FileName
+            strPSFilename = If(savedialog.FileName.EndsWith(".eps", StringComparison.OrdinalIgnoreCase), savedialog.FileName, savedialog.FileName + ".eps")
+            PrintForm1.PrintFileName = strPSFilename
             PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToFile
 
             savedialog.Dispose()
