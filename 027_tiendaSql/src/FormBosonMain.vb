@@ -79,9 +79,11 @@ Public Class FormBosonMain
                 If Not System.IO.Directory.Exists(My.Settings.BosonDir + "\DONE") Then
                     System.IO.Directory.CreateDirectory(My.Settings.BosonDir + "\DONE")
                 End If
-                ' File.Move throws if a file of the same name is already in DONE. The error is
-                ' logged and the file stays where it is.
-                System.IO.File.Move(curFile, My.Settings.BosonDir + "\DONE\" + System.IO.Path.GetFileName(curFile))
+                ' If DONE already has a file of the same name, a time stamp is added to the moved
+                ' file's name so both are kept.
+                Dim doneFile As String = My.Settings.BosonDir + "\DONE\" + System.IO.Path.GetFileName(curFile)
+                If System.IO.File.Exists(doneFile) Then doneFile = My.Settings.BosonDir + "\DONE\" + System.IO.Path.GetFileNameWithoutExtension(curFile) + "_" + DateTime.Now.ToString("yyyyMMddHHmmssfff") + System.IO.Path.GetExtension(curFile)
+                System.IO.File.Move(curFile, doneFile)
 
             Catch ex As Exception
                 MessageOrder1.Text = "移动文件到完成文件夹出错," + ex.Message
@@ -93,7 +95,7 @@ Public Class FormBosonMain
             GridView1.DataSource = ClassFiles.Session_tbExp
             GridView1.Refresh()
         End If
-        Button生成单据.Enabled = True
+        Button生成单据.Enabled = (unsucess > 0)
     End Sub
 
 
@@ -104,7 +106,7 @@ Public Class FormBosonMain
     ''' field.
     ''' </summary>
     Private Sub 生成一张单据Boson()
-
+        Dim orderCreated As Boolean = False
         Try
             Dim o = Table.Rows.Item(0).Item(0)
             If o IsNot Nothing Then
@@ -141,6 +143,7 @@ Public Class FormBosonMain
                 ' apostrophe.
                 New_OrderID = ClassOrders.NewOrder("新网络订单[博讯][批次]" + 批次 + "   " & vbCrLf & sb.ToString.Replace("'", "‘"), "生成网络订单号", "", Nothing)
 
+                orderCreated = True
                 _Log("OID : " + New_OrderID)
                 _Log("账单号 : " + o.ToString)
 
@@ -238,9 +241,9 @@ Public Class FormBosonMain
             End If
 
         Catch ex As Exception
-            ' Any exception here counts the file as failed, even when the order was already
-            ' created, so the file is not moved.
-            unsucess += 1
+            ' Any exception here counts the file as failed, unless the order was already
+            ' created; then the file counts as imported, so it is moved and not imported again.
+            If orderCreated Then sucess += 1 Else unsucess += 1
 
             _Log(" 生成一张单据失败！ " + ex.Message)
         End Try
@@ -440,6 +443,7 @@ Public Class FormBosonMain
                     ' Each file is loaded and imported in turn with its own counters. A file that
                     ' fails stays in the folder.
                     uploadfile1(c)
+                    If ClassFiles.Session_tbOrderBatch Is Nothing Then Continue For
 
                     Table = New DataTable
                     ColumnsTotal = 0
@@ -454,6 +458,7 @@ Public Class FormBosonMain
                 getNewOrdersingBoson = False
             End Try
             getNewOrdersingBoson = False
+            isBatch = False
             If Not isSilent Then
                 MsgBox("完成")
             Else
