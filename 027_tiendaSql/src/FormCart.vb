@@ -41,7 +41,10 @@ Public Class FormCart
         Dim formatFlags = New StringFormat(StringFormatFlags.LineLimit)
         ' The size comes from the settings-bound NumericUpDown. A value of 0, which the control
         ' allows, makes the Font constructor throw.
-        e.Graphics.DrawString(Label2.Text, New Font("黑体", CSng(NumericUpDownCartPrintFontSize.Value)), New SolidBrush(Color.Black), rectangle, formatFlags)
+        Using printFont As New Font("黑体", CSng(NumericUpDownCartPrintFontSize.Value)), printBrush As New SolidBrush(Color.Black)
+            e.Graphics.DrawString(Label2.Text, printFont, printBrush, rectangle, formatFlags)
+        End Using
+        formatFlags.Dispose()
     End Sub
 
     ' 生成二维码
@@ -270,8 +273,8 @@ Public Class FormCart
     End Sub
 
     Friend Sub PrintStockName(cart As String)
-        makeQRcodeStockName(cart, "5")
-        PrintPreviewDialog1.Document = PrintDocument1
+        makeQRcodeStockName(cart, "LabelStockName1")
+        PrintPreviewDialog1.Document = PrintDocument2
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
@@ -380,10 +383,11 @@ Public Class FormCart
         '推车表
         Try
             ' Each table has its own Try, so a failure in one does not stop the others. Errors are
-            ' not shown.
+            ' shown in a message box.
             Me.CartBindingSource.EndEdit()
             Me.CartTableAdapter.Update(Me.JalvitiaDataSet.Cart)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
         '库位表
@@ -392,6 +396,7 @@ Public Class FormCart
             Me.StockNameBindingSource.EndEdit()
             Me.StockNameTableAdapter.Update(Me.JalvitiaDataSet.StockName)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
         '颜色表
@@ -400,6 +405,7 @@ Public Class FormCart
             Me.TagColorBindingSource.EndEdit()
             Me.TagColorTableAdapter.Update(Me.JalvitiaDataSet.TagColor)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
