@@ -27,11 +27,13 @@ Public Class FormCashtorAddMoney
         绑定设置项(Button加钱启动, NameOf(dataService.IsMoneyAddingInv), propertyName绑定.Enabled, dataService, DataSourceUpdateMode.OnPropertyChanged, False)
         绑定设置项(Button加钱结束, NameOf(dataService.IsMoneyAdding), propertyName绑定.Enabled, dataService, DataSourceUpdateMode.OnPropertyChanged, False)
         绑定设置项(Button加钱取消, NameOf(dataService.IsMoneyAdding), propertyName绑定.Enabled, dataService, DataSourceUpdateMode.OnPropertyChanged, False)
-        ' Runs after the bindings so loading starts as soon as the window opens.
-        Button加钱启动.PerformClick()
-
         附加多语言菜单(Me, MenuStrip1, Nothing, False, True, False, Nothing)
         TransFrom(Me, False, True, False)
+    End Sub
+
+    Private Sub FormCashtorAddMoney_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        ' Runs once the window is shown so the button can be clicked and loading starts right away.
+        Button加钱启动.PerformClick()
     End Sub
 
     Private Sub Button加钱启动_Click(sender As Object, e As EventArgs) Handles Button加钱启动.Click, Button加钱结束.Click, Button加钱取消.Click
