@@ -12,10 +12,10 @@ Public Class FormCashtorAlert
 
         '任务栏点击标签闪烁 fix 会导致 alt+tab 内容一样 无法区分窗体
         Dim res = DORVOLIO.win.Util.BlinkWindow.FlashWindowEx(Me.Handle, DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TRAY Or DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TIMERNOFG)
-        ' On False, flash again with FLASHW_TIMER, which keeps flashing until stopped instead of
-        ' stopping when the window reaches the foreground.
+        ' On False, flash again with FLASHW_TIMERNOFG, which stops flashing when the window
+        ' reaches the foreground.
         If res = False Then
-            DORVOLIO.win.Util.BlinkWindow.FlashWindowEx(Me.Handle, DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TRAY Or DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TIMER)
+            DORVOLIO.win.Util.BlinkWindow.FlashWindowEx(Me.Handle, DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TRAY Or DORVOLIO.win.Util.BlinkWindow.flashType.FLASHW_TIMERNOFG)
         End If
     End Sub
 
