@@ -75,6 +75,7 @@ Public Class FormCategoriesEdit
         End Try
     End Sub
     Dim 第一个可见列 As Integer = -1
+    Private _正在排序 As Boolean = False
 
     ''' <summary>
     ''' Enter is caught here before the grid handles it, and returning True consumes the key. A
@@ -117,6 +118,7 @@ Public Class FormCategoriesEdit
     End Sub
 
     Private Sub dgv类别_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles dgv类别.RowsRemoved
+        If _正在排序 Then Exit Sub
         Me.Toast("删除", Rookie.Component.AlertType.Success)
     End Sub
 
@@ -130,7 +132,12 @@ Public Class FormCategoriesEdit
                                           Sub(columnBindingName As String, sortMode As String, dgv As DataGridView)
                                               ' True is passed only for "asc", and any other
                                               ' sortMode string gives False.
-                                              dgv.DataSource = ReportService.CustomSort(columnBindingName, sortMode = "asc", dataService._itemList)
+                                              _正在排序 = True
+                                              Try
+                                                  dgv.DataSource = ReportService.CustomSort(columnBindingName, sortMode = "asc", dataService._itemList)
+                                              Finally
+                                                  _正在排序 = False
+                                              End Try
                                           End Sub,
                                           Function() As Boolean
                                               Try
@@ -151,9 +158,13 @@ Public Class FormCategoriesEdit
     ''' success toast is skipped.
     ''' </summary>
     Private Async Sub dgv类别_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgv类别.CellEndEdit
-        获得Item()
-        Await dataService.SaveItem()
-        Me.ToastSuccess("保存成功", Rookie.Component.AlertDuration.Normal)
+        Try
+            获得Item()
+            Await dataService.SaveItem()
+            Me.ToastSuccess("保存成功", Rookie.Component.AlertDuration.Normal)
+        Catch ex As Exception
+            Me.ToastError(ex.Message)
+        End Try
     End Sub
 End Class
 End Namespace
