@@ -125,13 +125,13 @@ Public Class FormConfigA4Factura
             ' 100, and 826.50 becomes 1000.
             Label_PRE.Text = If(TextBoxAlbformat.Text.Substring(17, 1) = "0", "82.65", "100")
             Label_SUBTOTAL.Text = If(TextBoxAlbformat.Text.Substring(17, 1) = "0", "826.50", "1000")
-            ' Quantity and total are reformatted from their own previous text. They survive
-            ' repeated calls only because the sample values are whole numbers: "10" becomes
-            ' "10.00" at 2 decimals and "10" again at 0.
+            ' Quantity is reformatted from its own previous text. It survives repeated calls
+            ' only because the sample value is a whole number: "10" becomes "10.00" at 2
+            ' decimals and "10" again at 0. The total is the sample 300.
             Label_CANTI.Text = FormatNumber(Label_CANTI.Text, TextBoxAlbformat.Text.Substring(11, 1), TriState.True, TriState.False, TriState.False)
-            Label_PRE.Text = FormatNumber(Label_PRE.Text, TextBoxAlbformat.Text.Substring(12, 1), TriState.True, TriState.False, TriState.False)
-            Label_SUBTOTAL.Text = FormatNumber(Label_SUBTOTAL.Text, TextBoxAlbformat.Text.Substring(13, 1), TriState.True, TriState.False, TriState.False)
-            LabelTotal.Text = FormatNumber(LabelTotal.Text, TextBoxAlbformat.Text.Substring(14, 1), TriState.True, TriState.False, TriState.False)
+            Label_PRE.Text = FormatNumber(Decimal.Parse(Label_PRE.Text, System.Globalization.CultureInfo.InvariantCulture), TextBoxAlbformat.Text.Substring(12, 1), TriState.True, TriState.False, TriState.False)
+            Label_SUBTOTAL.Text = FormatNumber(Decimal.Parse(Label_SUBTOTAL.Text, System.Globalization.CultureInfo.InvariantCulture), TextBoxAlbformat.Text.Substring(13, 1), TriState.True, TriState.False, TriState.False)
+            LabelTotal.Text = FormatNumber(300D, TextBoxAlbformat.Text.Substring(14, 1), TriState.True, TriState.False, TriState.False)
 
             ' Slot 16 set to "1" hides the remark, matching the inverted checkbox.
             LabelRemark.Visible = If(TextBoxAlbformat.Text.Substring(16, 1) = "1", False, True)
