@@ -213,7 +213,7 @@ Public Class FormConfigPi
         Try
             ' TextBoxIP must hold an IPv4 literal; a host name fails in Parse and lands in the
             ' Catch below.
-            Dim fd As New System.Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, Net.Sockets.SocketType.Stream, Net.Sockets.ProtocolType.Tcp)
+            Using fd As New System.Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, Net.Sockets.SocketType.Stream, Net.Sockets.ProtocolType.Tcp)
             ' 定義了一個要連線的對象( IP Address, Port )
             Dim endpoint As New System.Net.IPEndPoint(System.Net.IPAddress.Parse(Me.TextBoxIP.Text), Me.NumPort.Text)
             ' 開啟 socket 的連線
@@ -222,6 +222,7 @@ Public Class FormConfigPi
             fd.Send(System.Text.Encoding.ASCII.GetBytes(strPrint))
             ' 關閉連線
             fd.Close()
+            End Using
             ' This only means the bytes were handed to the socket, not that the printer printed
             ' them.
             MsgBox("IP Ticket OK")
