@@ -76,13 +76,17 @@ Public Class FormCus01Main
                 If My.Computer.FileSystem.DirectoryExists(My.Settings.cus01Dir + "\DONE") = False Then
                     My.Computer.FileSystem.CreateDirectory(My.Settings.cus01Dir + "\DONE")
                 End If
-                My.Computer.FileSystem.MoveFile(curFile, My.Settings.cus01Dir + "\DONE\" + Path.GetFileName(curFile))
+                ' If DONE already has a file with this name, a time stamp is added to the moved
+                ' file's name so both are kept.
+                Dim doneFile As String = My.Settings.cus01Dir + "\DONE\" + Path.GetFileName(curFile)
+                If My.Computer.FileSystem.FileExists(doneFile) Then doneFile = My.Settings.cus01Dir + "\DONE\" + Path.GetFileNameWithoutExtension(curFile) + "_" + DateTime.Now.ToString("yyyyMMddHHmmssfff") + Path.GetExtension(curFile)
+                My.Computer.FileSystem.MoveFile(curFile, doneFile)
             Catch ex As System.Exception
                 MessageOrder1.Text = "移动文件到完成文件夹出错," + ex.Message
                 LogErr(MessageOrder1.Text)
             End Try
         End If
-        Button生成单据.Enabled = True
+        Button生成单据.Enabled = (unsucess > 0)
     End Sub
     Private Sub 打开文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打开文件ToolStripMenuItem.Click
         _Log(String.Format("{0}: 打开", Now.ToString))
@@ -241,6 +245,9 @@ My.Settings.cus01Dir + "\", FileIO.SearchOption.SearchTopLevelOnly, sfiles)
                 count += 1
                 _Log("打开文件" + System.IO.Path.GetFileName(fls))
                 uploadfile1(fls)
+                If ClassFiles.Session_tbOrderBatch Is Nothing Then
+                    Continue For
+                End If
                 Table = New DataTable
                 ColumnsTotal = 0
                 sucess = 0
@@ -254,6 +261,7 @@ My.Settings.cus01Dir + "\", FileIO.SearchOption.SearchTopLevelOnly, sfiles)
         End Try
 
         getNewOrdersingBoson = False
+        isBatch = False
         If isSilent Then
             Me.Text = Me.Text + ". 完成"
         Else
@@ -405,6 +413,8 @@ My.Settings.cus01Dir + "\", FileIO.SearchOption.SearchTopLevelOnly, sfiles)
             Product_Number = CDbl(plaformNumber)
             Orders.SaveDetailsII(New_OrderID, "0", CInt(Code), 0, 0, 0, True, CStr(Product_Number), "", "", row(13).ToString + " | " + OrderDetails_Description, Model_Name2, "", False)
         Catch ex As System.Exception
+            LogErr("条码 : " + Code + " 商品明细保存失败！ " + ex.Message)
+            unsucess += 1
         End Try
     End Sub
 
