@@ -9,11 +9,11 @@ Public Class FormCusFac
             FormPayMode.UcTwoDates1.DateTimePickerMonthF.Value = I_GetDates(0).FirstSecond
             FormPayMode.UcTwoDates1.DateTimePickerMonthF_end.Value = I_GetDates(1).LastSecond
             FormPayMode.CheckBoxFac.Checked = True
-            ' With an empty grid CurrentCell is Nothing, and the empty Catch ends the click
-            ' silently.
+            ' With an empty grid CurrentCell is Nothing, and the Catch shows the error
+            ' message.
             FormPayMode.load_cid2(Convert.ToInt32(DataTableCusFacDataGridView.Rows(DataTableCusFacDataGridView.CurrentCell.RowIndex).Cells("CustomerID").Value))
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -55,7 +55,7 @@ Public Class FormCusFac
             FormReportMounthIvaDetalles.report(Convert.ToInt32(DataTableCusFacDataGridView.Rows(DataTableCusFacDataGridView.CurrentCell.RowIndex).Cells("CustomerID").Value))
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class

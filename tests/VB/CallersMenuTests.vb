@@ -405,11 +405,12 @@ Public Class CallersMenuTests
         End Using
         Using fac As New FormCusFac
             fac.Show()
-            fac.Button1.PerformClick()
+            ' No customer in the list: each click opens its screen and says in a box why it stopped there.
+            Assert.Single(模态(Sub() fac.Button1.PerformClick()))
             Dim pay = 已打开(Of FormPayMode)()
             Assert.True(pay.CheckBoxFac.Checked)
             关闭(pay)
-            fac.Button2.PerformClick()
+            Assert.Single(模态(Sub() fac.Button2.PerformClick()))
             关闭(已打开(Of FormReportMounthIvaDetalles)())
         End Using
         Using customers As New FormCustomer
