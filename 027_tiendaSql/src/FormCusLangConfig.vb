@@ -8,7 +8,7 @@ Public Class FormCusLangConfig
     End Sub
 
     ''' <summary>
-    ''' Edits are saved only here. If Update throws, the message is shown and closing is cancelled,
+    ''' Edits are saved here and before the filter reloads the grid. If Update throws, the message is shown and closing is cancelled,
     ''' so the window stays open with the edits still in the grid.
     ''' </summary>
     Private Sub FormCusLangConfig_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -110,8 +110,16 @@ Public Class FormCusLangConfig
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        Try
+            Me.Validate()
+            Me.DSP_CONFIGBindingSource.EndEdit()
+            Me.DSP_CONFIGTableAdapter.Update(Me.JalvitiaDataSet.DSP_CONFIG)
+        Catch ex As Exception
+            MsgBox("数据格式错误。" + vbNewLine + ex.Message)
+            Exit Sub
+        End Try
         If TextBox1.TextLength > 0 Then
-            ' ClearBeforeFill is set, so each refill drops edits not yet written to the database.
+            ' ClearBeforeFill is set, so edits are written to the database above before each refill.
             ' An empty box reloads the full list.
             Me.DSP_CONFIGTableAdapter.FillLANG_serch(Me.JalvitiaDataSet.DSP_CONFIG, "%" & TextBox1.Text & "%")
         Else
