@@ -12,7 +12,7 @@ Public Class FormCusLog2
                 Try
                     SUM1 = Convert.ToDouble(Cus_logDataGridView.Rows(i).Cells("SubTotal1").Value) + SUM1
                     Cus_logDataGridView.Rows(i).Cells("Suma1").Value = SUM1
-                    SQL_quiry1("Update cus_log set suma=" & SUM1 & " where ID=" & Cus_logDataGridView.Rows(i).Cells("ID1").Value.ToString, False, False)
+                    SQL_quiry1("Update cus_log set suma=" & SUM1.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where ID=" & Cus_logDataGridView.Rows(i).Cells("ID1").Value.ToString, False, False)
                 Catch ex1 As Exception
                 End Try
             Next
@@ -30,7 +30,7 @@ Public Class FormCusLog2
             Try
                 SUM1 = Convert.ToDouble(Cus_logDataGridView.Rows(i).Cells("SubTotal1").Value) + SUM1
                 Cus_logDataGridView.Rows(i).Cells("Suma1").Value = SUM1
-                SQL_quiry1("Update cus_log set suma=" & SUM1 & " where ID=" & Cus_logDataGridView.Rows(i).Cells("ID1").Value.ToString, False, False)
+                SQL_quiry1("Update cus_log set suma=" & SUM1.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where ID=" & Cus_logDataGridView.Rows(i).Cells("ID1").Value.ToString, False, False)
             Catch ex1 As Exception
             End Try
         Next
