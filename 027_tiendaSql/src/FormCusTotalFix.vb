@@ -49,6 +49,7 @@ Public Class FormCusTotalFix
             FormOrdersList.Show()
             FormOrdersList.load_cid(Convert.ToInt32(CusTotalFixDataGridView.Rows(CusTotalFixDataGridView.CurrentCell.RowIndex).Cells("CustomerID").Value))
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
