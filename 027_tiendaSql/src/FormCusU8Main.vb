@@ -90,13 +90,17 @@ Public Class FormCusU8Main
                 If IO.Directory.Exists(My.Settings.cus01Dir & "\DONE") = False Then
                     IO.Directory.CreateDirectory(My.Settings.cus01Dir & "\DONE")
                 End If
-                IO.File.Move(curFile, My.Settings.cus01Dir & "\DONE\" & IO.Path.GetFileName(curFile))
+                ' If DONE already has a file with this name, a time stamp is added to the moved
+                ' file's name so both are kept.
+                Dim doneFile As String = My.Settings.cus01Dir & "\DONE\" & IO.Path.GetFileName(curFile)
+                If IO.File.Exists(doneFile) Then doneFile = My.Settings.cus01Dir & "\DONE\" & IO.Path.GetFileNameWithoutExtension(curFile) & "_" & DateTime.Now.ToString("yyyyMMddHHmmssfff") & IO.Path.GetExtension(curFile)
+                IO.File.Move(curFile, doneFile)
             Catch ex As Exception
                 MessageOrder1.Text = "移动文件到完成文件夹出错," & ex.Message
                 LogErr(MessageOrder1.Text)
             End Try
         End If
-        Button生成单据.Enabled = True
+        Button生成单据.Enabled = (unsucess > 0)
 
     End Sub
 
@@ -289,6 +293,9 @@ Public Class FormCusU8Main
                     _Log("打开文件" & IO.Path.GetFileName(fileName))
 
                     uploadfile1(fileName)
+                    If Session_tbOrderBatch Is Nothing Then
+                        Continue For
+                    End If
                     Table = New DataTable()
                     ColumnsTotal = 0
                     sucess = 0
@@ -303,6 +310,7 @@ Public Class FormCusU8Main
                 getNewOrdersingBoson = False
             End Try
             getNewOrdersingBoson = False
+            isBatch = False
             If Not isSilent Then
 
                 MsgBox("完成")
@@ -438,6 +446,7 @@ Public Class FormCusU8Main
                 LogErr($"账单号NULL!!  生成一张单据失败！ ")
             End If
         Catch ex As Exception
+            unsucess += 1
             LogErr(" 生成一张单据失败！ " & ex.Message)
         End Try
     End Sub
@@ -459,7 +468,8 @@ Public Class FormCusU8Main
             num = Convert.ToDouble(count)
             DORVOLIO.vb.OrdersOld.SaveDetailsII(New_OrderID, "0", id, 0, 0, 0, True, num, "", "", 内部编码 & " | " & id2, PRICE, "", False, False, False, "", "", "")
         Catch ex As Exception
-
+            LogErr("条码 : " & id & " 商品明细保存失败！ " & ex.Message)
+            unsucess += 1
         End Try
     End Sub
 
