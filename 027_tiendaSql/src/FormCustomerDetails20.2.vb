@@ -28,8 +28,9 @@ Partial Public Class FormCustomerDetails20
             ' A new record is inserted when objOne has no ID yet, or when 新加 is set because the
             ' form opened without Edit_CustomerID. Otherwise the whole row is updated from objOne.
             If objOne.CustomerID = 0 OrElse 新加 Then
-                _state.fsql.Insert(Of DORVOLIO.Models.Entity.Customers) _
-                 .AppendData(objOne).ExecuteAffrows
+                objOne.CustomerID = CInt(_state.fsql.Insert(Of DORVOLIO.Models.Entity.Customers) _
+                 .AppendData(objOne).ExecuteIdentity)
+                新加 = False
             Else
                 _state.fsql.Update(Of DORVOLIO.Models.Entity.Customers) _
                  .SetSource(objOne) _
@@ -85,6 +86,7 @@ Partial Public Class FormCustomerDetails20
                         MyCmd.Parameters.AddWithValue("@ConsumerOnPurchase", TextBoxADD.Text)
                         MyCmd.CommandType = CommandType.Text
                         MyCmd.ExecuteScalar()
+                        Sync = False
                     Catch ex As Exception
 
                     End Try
@@ -180,7 +182,7 @@ Partial Public Class FormCustomerDetails20
                 ' Edit_CustomerID is cleared so the next opening starts a new customer unless the
                 ' caller sets it again.
                 Edit_CustomerID = Nothing
-                If CDbl(CustomerIDLabel1.Text) = 1 And My.Settings.EnableEditDefaultCustomer = False Then
+                If objOne.CustomerID = 1 And My.Settings.EnableEditDefaultCustomer = False Then
                     BindingNavigatorDeleteItem.Enabled = False
                     ButtonOK.Enabled = False
                     CustomersBindingNavigator.Enabled = False
@@ -198,6 +200,9 @@ Partial Public Class FormCustomerDetails20
             ' during Load has no effect before the form is shown.
             TimerFocus.Enabled = True
         Catch ex As Exception
+            MsgBox(ex.Message)
+            ButtonOK.Enabled = False
+            CustomersBindingNavigator.Enabled = False
         End Try
 
         新绑定()
@@ -515,6 +520,7 @@ Partial Public Class FormCustomerDetails20
 
     Private Sub 图片另存为ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 图片另存为ToolStripMenuItem.Click
         Dim img As Image = PicturePictureBox.Image
+        If img Is Nothing Then Exit Sub
         SaveFileDialog.FileName = CompanyNameTextBox.Text
         If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim file = SaveFileDialog.FileName
@@ -532,7 +538,9 @@ Partial Public Class FormCustomerDetails20
                 Dim Sr As New System.IO.FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete)
                 Try
                     Try
-                        PicturePictureBox.Image = Image.FromStream(Sr)
+                        Using tmp As Image = Image.FromStream(Sr)
+                            PicturePictureBox.Image = New Bitmap(tmp)
+                        End Using
                     Catch ex As Exception
                     End Try
                 Finally
