@@ -41,7 +41,7 @@ Partial Public Class FormCustomerDetails20
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         Try
-            If TaxTypeComboBox.SelectedIndex <> -1 Then
+            If TaxTypeComboBox.SelectedIndex = -1 Then
                 TaxTypeComboBox.SelectedIndex = My.Settings.DefaultTaxType
             End If
         Catch ex As Exception
@@ -92,7 +92,7 @@ Partial Public Class FormCustomerDetails20
                         If aa.Length > 0 Then
                             Me.HomePageRichTextBox.Text = aa
                         End If
-                    Catch ex As Exception
+                    Catch ex As Exception When Not TypeOf ex Is SqlException
 
                     End Try
                     comm2.CommandText = " select ConsumerOnPurchase from  Customers    WHERE   (VIPID =  @VIPID)"
@@ -102,11 +102,13 @@ Partial Public Class FormCustomerDetails20
                         If b.Length > 0 Then
                             Me.TextBoxADD.Text = b
                         End If
-                    Catch ex As Exception
+                    Catch ex As Exception When Not TypeOf ex Is SqlException
 
                     End Try
                 Catch ex As Exception
-
+                    con2.Close()
+                    MsgBox(ex.Message)
+                    Exit Sub
                 End Try
 
                 con2.Close()
@@ -136,6 +138,7 @@ Partial Public Class FormCustomerDetails20
         Try
             Dim cev As Decimal = Convert.ToDecimal(InputBox(xx, xTitle, "0"))
             cje += cev
+            Dim oldHome As String = Me.HomePageRichTextBox.Text
             Try
 
                 If Me.HomePageRichTextBox.Text.Length = 0 Then
@@ -153,11 +156,14 @@ Partial Public Class FormCustomerDetails20
                             insT2.Update(Of Customers).Set(Function(x) x.ConsumerOnPurchase + cev).Set(Function(x) x.LastPurchaseDate = Now).Set(Function(x) x.HomePage = Me.HomePageRichTextBox.Text).Where(Function(a) a.VIPID = Me.TextBoxVIP.Text AndAlso a.VIPID.Length > 0).ExecuteAffrows()
                             insT2.Insert(Of OrdersRemoteVIP).AppendData(New OrdersRemoteVIP() With {.CustomerID = VIPID, .EmployeeID = 当前用户.Username, .OrderDate = Now, .RequiredDate = Now, .ShipAddress = Environment.MachineName, .Remark = "存入" & FormatNumber_SaleDiamelBits(cev) & "到客户预付款." & "  操作员 " & 当前用户.UidPublic, .Subtotal = cev}).ExecuteAffrows()
                         Catch ex As Exception
-
+                            Throw
                         End Try
                     End If
                 Catch ex As Exception
                     VIP_puntoserver_online = False
+                    Me.HomePageRichTextBox.Text = oldHome
+                    cje -= cev
+                    MsgBox(ex.Message)
                 End Try
             Catch ex As Exception
 
