@@ -932,6 +932,7 @@ Partial Class FormCustomerDetails
                 Exit Sub
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 

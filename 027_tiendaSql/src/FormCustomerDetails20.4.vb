@@ -115,6 +115,7 @@ Partial Public Class FormCustomerDetails20
                 Exit Sub
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 
