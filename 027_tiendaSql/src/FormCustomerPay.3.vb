@@ -165,17 +165,21 @@ Partial Public Class FormCustomerPay
                        .Amount = Convert.ToDecimal(LabelDtoEnd.Text),
                        .fjson = json_str
                     }
-                    ' The insert and the stb statements are separate calls, so a failure in the
-                    ' second leaves the payment row saved.
-                    Dim id_ = _state.fsql.Insert(Of DORVOLIO.Models.Entity.CustomerPay)().AppendData(customerPay_n).ExecuteIdentity()
-                    '---------------------------------------------------------------------
-                    '更新对象
-                    _state.fsql.Ado.ExecuteNonQuery(stb.ToString, Nothing)
-                    '---------------------------------------------------------------------
+                    ' The insert and the stb statements run in one transaction, so a failure in the
+                    ' second also undoes the payment row.
+                    Dim id_ As Long = 0
+                    _state.fsql.Transaction(Sub()
+                                                id_ = _state.fsql.Insert(Of DORVOLIO.Models.Entity.CustomerPay)().AppendData(customerPay_n).ExecuteIdentity()
+                                                '---------------------------------------------------------------------
+                                                '更新对象
+                                                _state.fsql.Ado.ExecuteNonQuery(stb.ToString, Nothing)
+                                                '---------------------------------------------------------------------
+                                            End Sub)
                     PayIDLabel1.Text = id_.ToString
                 Catch ex As Exception
                     MsgBox("付款步骤出错，请返回检查付款单并重做付款单。")
                     Me.Close()
+                    Exit Sub
                 End Try
 
             Catch ex As Exception
