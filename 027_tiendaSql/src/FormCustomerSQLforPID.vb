@@ -21,6 +21,7 @@ Public Class FormCustomerSQLforPID
 
             FormCustomer.Close()
         Catch exs As Exception
+            MessageBox.Show(exs.Message)
         End Try
     End Sub
 End Class
