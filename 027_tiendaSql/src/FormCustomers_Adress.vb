@@ -50,9 +50,14 @@ Public Class FormCustomers_Adress
                 text1 = "Direcion"
             End If
             ' Insert writes straight to the database; the refill below clears the table first, so
-            ' unsaved grid edits are lost. A cancelled prompt yields an empty string, which is
-            ' inserted too.
-            Me.Customers_AdressTableAdapter.Insert(cid, InputBox(text1))
+            ' pending grid edits are saved before the insert. A cancelled prompt yields an empty
+            ' string, and nothing is inserted.
+            Dim adress As String = InputBox(text1)
+            If String.IsNullOrEmpty(adress) Then Exit Sub
+            Me.Validate()
+            Me.Customers_AdressBindingSource.EndEdit()
+            Me.Customers_AdressTableAdapter.Update(Me.JalvitiaDataSet.Customers_Adress)
+            Me.Customers_AdressTableAdapter.Insert(cid, adress)
             Me.Customers_AdressTableAdapter.FillBy(Me.JalvitiaDataSet.Customers_Adress, cid)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -67,6 +72,7 @@ Public Class FormCustomers_Adress
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
