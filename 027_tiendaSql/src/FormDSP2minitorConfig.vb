@@ -13,8 +13,13 @@ Public Class FormDSP2minitorConfig
                     '为什么用这种方式？有效解决文件名中英文问题
                     Dim fileStr As FileStream = New FileStream(opFile.FileName, FileMode.Open, FileAccess.Read)
                     Try
-                        PictureBox1.Image = Image.FromStream(fileStr)
+                        Dim ms As New MemoryStream()
+                        fileStr.CopyTo(ms)
+                        ms.Position = 0
+                        PictureBox1.Image = Image.FromStream(ms)
                     Catch ex As Exception
+                        fileStr.Close()
+                        Throw
                     End Try
 
                     fileStr.Flush()
