@@ -22,8 +22,7 @@ Public Class FormDistribute
             sql_str = AdvJSON(sql_str, True)
 
             '执行sql 
-            Dim MyConA As SqlClient.SqlConnection
-            MyConA = New SqlClient.SqlConnection(ConPublic.ConnectionString)
+            Using MyConA As SqlClient.SqlConnection = New SqlClient.SqlConnection(ConPublic.ConnectionString)
             MyConA.Open()
             Dim MyComA As SqlClient.SqlCommand
             MyComA = New SqlClient.SqlCommand(sql_str, MyConA)
@@ -40,6 +39,7 @@ Public Class FormDistribute
             End While
             MyConA.Close()
             MyConA.Dispose()
+            End Using
         Catch ex As Exception
             '错误有时候不要紧
         End Try
