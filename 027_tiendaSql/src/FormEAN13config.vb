@@ -115,7 +115,7 @@ Public Class FormEAN13config
 
             End If
         Catch ex As Exception
-
+            Throw
         End Try
         If ean13.Length = 12 Then
             sum_plus = odd_sum * 3 + even_sum    '奇数位和x3加上偶数位和
