@@ -60,7 +60,7 @@ Public Class FormEmpOrderAnalytics
             OrderAnalyticsResultTableAdapter.FillByOID(JalvitiaDataSet.OrderAnalyticsResult, oid)
          End If
       Catch ex As Exception
-
+         MsgBox(ex.Message)
       End Try
    End Sub
 
