@@ -84,9 +84,17 @@ Public Class FormEmployeeComisions
                 Dim datelist = UcTwoDates1.GetDates()
                 Me.EmployeeCommissionsTableAdapter.FillBy2Dates(Me.JalvitiaDataSet.EmployeeCommissions, datelist(0).FirstSecond, datelist(1).LastSecond)
             End If
-            ' Errors here are dropped without any message, unlike in selectByEmployye.
+            ' On error the grid is emptied and a message is shown, as in selectByEmployye.
             Total(Me.EmployeeCommissionsDataGridView)
         Catch ex As Exception
+            Me.JalvitiaDataSet.EmployeeCommissions.Clear()
+            Total(Me.EmployeeCommissionsDataGridView)
+            If My.Settings.Language = "es-ES" Then
+                MsgBox("Error Codigo  " & ex.Message)
+            Else
+
+                MsgBox("错误代码 " & ex.Message)
+            End If
 
         End Try
 
