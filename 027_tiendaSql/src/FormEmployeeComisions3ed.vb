@@ -256,14 +256,14 @@ Public Class FormEmployeeComisions3ed
 
 
     ''' <summary>
-    ''' The per-employee tab exports the order grid and the employee list. The other tab exports
+    ''' The per-employee tab exports the order grid and that employee's totals. The other tab exports
     ''' only 推销员合计, not the grand-total grid.
     ''' </summary>
     Private Sub 导出Excel_Click(sender As Object, e As EventArgs)
         Try
             If TabControl1.SelectedIndex = 1 Then
                 Call 导出Excel(Me.Text, 单据表, Nothing, Nothing)
-                Call 导出Excel(Me.Text & "- 合计", dgvEmployeeList, Nothing, Nothing)
+                Call 导出Excel(Me.Text & "- 合计", 单个推销员合计, Nothing, Nothing)
             Else
                 Call 导出Excel(Me.Text & " - 总表", 推销员合计, Nothing, Nothing)
             End If
@@ -276,7 +276,7 @@ Public Class FormEmployeeComisions3ed
         Try
             If TabControl1.SelectedIndex = 1 Then
                 Call 导出Excel(Me.Text, 单据表, Nothing, Nothing)
-                Call 导出Excel(Me.Text & "- 合计", dgvEmployeeList, Nothing, Nothing)
+                Call 导出Excel(Me.Text & "- 合计", 单个推销员合计, Nothing, Nothing)
             Else
                 Call 导出Excel(Me.Text & " - 总表", 推销员合计, Nothing, Nothing)
             End If
