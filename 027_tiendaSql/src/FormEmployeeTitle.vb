@@ -16,14 +16,15 @@ Public Class FormEmployeeTitle
     Private Sub ToolStripButtonEdit_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
         Try
 
-            ' With no current row, CurrentCell is Nothing and the Catch swallows the error, so
+            ' With no current row, CurrentCell is Nothing, so
             ' Edit does nothing on an empty list.
+            If DataGridView2.CurrentCell Is Nothing Then Exit Sub
             FormEmployeeTitleEdit.editid = CInt(DataGridView2.Rows(DataGridView2.CurrentCell.RowIndex).Cells("ID").Value.ToString)
             FormEmployeeTitleEdit.ShowDialog()
             FormEmployeeTitleEdit.Dispose()
             Me.EmployeeTitleTableAdapter.Fill(Me.JalvitiaDataSet.EmployeeTitle)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
