@@ -99,15 +99,17 @@ Public Class FormAmzonMain
                 If Not IO.Directory.Exists(My.MySettings.Default.AmazonDir & "\DONE") Then
                     IO.Directory.CreateDirectory(My.MySettings.Default.AmazonDir & "\DONE")
                 End If
-                ' File.Move throws when a file with the same name is already in DONE. The source
-                ' then stays in place and the error is listed.
-                IO.File.Move(curFile, My.MySettings.Default.AmazonDir & "\DONE\" & IO.Path.GetFileName(curFile))
+                ' When a file with the same name is already in DONE, a time stamp is added to the
+                ' moved file's name so both are kept.
+                Dim doneFile As String = My.MySettings.Default.AmazonDir & "\DONE\" & IO.Path.GetFileName(curFile)
+                If IO.File.Exists(doneFile) Then doneFile = My.MySettings.Default.AmazonDir & "\DONE\" & IO.Path.GetFileNameWithoutExtension(curFile) & "_" & DateTime.Now.ToString("yyyyMMddHHmmssfff") & IO.Path.GetExtension(curFile)
+                IO.File.Move(curFile, doneFile)
             Catch ex As Exception
                 MessageOrder1.Text = "移动文件到完成文件夹出错," & ex.Message
                 LogErr(MessageOrder1.Text)
             End Try
         End If
-        Button生成单据.Enabled = True
+        Button生成单据.Enabled = (unsucess > 0)
     End Sub
 
     Private Sub 打开文件ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 打开文件ToolStripMenuItem.Click

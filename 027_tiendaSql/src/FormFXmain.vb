@@ -74,7 +74,7 @@ Public Class FormFXmain
         MessageOrder1.Text = "正在处理数据， 请稍候......"
         _Log(MessageOrder1.Text)
 
-        ' If nothing was loaded, nothing is imported and the button is only re-enabled.
+        ' If nothing was loaded, nothing is imported.
         If ClassFiles.Session_tbOrderBatch Is Nothing = False Then
             Table = ClassFiles.Session_tbOrderBatch.Tables(0)
             ColumnsTotal = ClassFiles.Session_tbOrderBatch.Tables(0).Columns.Count
@@ -99,9 +99,11 @@ Public Class FormFXmain
             If unsucess = 0 AndAlso 全局设置.接口数据导入后不转移到完成文件夹 = False Then
                 Try
                     If Directory.Exists(My.Settings.FxDir & "\DONE") = False Then Directory.CreateDirectory(My.Settings.FxDir & "\DONE")
-                    ' File.Move throws if DONE already has a file with this name. The error is
-                    ' logged and the file stays in place.
-                    File.Move(curFile, My.Settings.FxDir & "\DONE\" & Path.GetFileName(curFile))
+                    ' If DONE already has a file with this name, a time stamp is added to the
+                    ' moved file's name so both are kept.
+                    Dim doneFile As String = My.Settings.FxDir & "\DONE\" & Path.GetFileName(curFile)
+                    If File.Exists(doneFile) Then doneFile = My.Settings.FxDir & "\DONE\" & Path.GetFileNameWithoutExtension(curFile) & "_" & DateTime.Now.ToString("yyyyMMddHHmmssfff") & Path.GetExtension(curFile)
+                    File.Move(curFile, doneFile)
                 Catch ex As Exception
                     MessageOrder1.Text = "移动文件到完成文件夹出错," & ex.Message
                     _LogErr(MessageOrder1.Text)
@@ -111,7 +113,7 @@ Public Class FormFXmain
                 GridView1.Refresh()
             End If
         End If
-        Button生成单据.Enabled = True
+        Button生成单据.Enabled = (unsucess > 0)
     End Sub
 
     Private Sub 生成一张单据fx()
@@ -334,8 +336,8 @@ Public Class FormFXmain
         End If
 
         Dim index = photoName1.LastIndexOf(".")
-        Dim fileType As String = Path.GetExtension(photoName1)
-        ' The comparison is case-sensitive, so ".XLSX" is rejected.
+        Dim fileType As String = Path.GetExtension(photoName1).ToLowerInvariant()
+        ' The extension is lower-cased first, so ".XLSX" is accepted.
         If fileType <> ".xlsx" AndAlso fileType <> ".xls" AndAlso fileType <> ".csv" Then '文件格式
             uptypeExcel.Text = If(My.Settings.Language = "es-ES", "¡El formato del archivo es incorrecto! Solo aceptar gif/jpg/pdf/png/jpeg/bmp." & "Su formato de archivo es:" & fileType, "文件格式不正确!只能传excel格式文件。您的文件格式为：" & fileType)
             _Log(uptypeExcel.Text) : Exit Sub

@@ -92,16 +92,18 @@ Public Class FormSageMain
         If unsucess = 0 Then
             Try
                 If Not Directory.Exists(My.Settings.cus01Dir & "\DONE") Then Directory.CreateDirectory(My.Settings.cus01Dir & "\DONE")
-                ' File.Move throws if a file with the same name is already in DONE. That error is
-                ' logged and the file is left in place.
-                System.IO.File.Move(curFile, My.Settings.cus01Dir & "\DONE\" & Path.GetFileName(curFile))
+                ' If DONE already has a file with this name, a time stamp is added to the moved
+                ' file's name so both are kept.
+                Dim doneFile As String = My.Settings.cus01Dir & "\DONE\" & Path.GetFileName(curFile)
+                If File.Exists(doneFile) Then doneFile = My.Settings.cus01Dir & "\DONE\" & Path.GetFileNameWithoutExtension(curFile) & "_" & DateTime.Now.ToString("yyyyMMddHHmmssfff") & Path.GetExtension(curFile)
+                System.IO.File.Move(curFile, doneFile)
             Catch ex As Exception
                 MessageOrder1.Text = "移动文件到完成文件夹出错," & ex.Message
                 LogErr(MessageOrder1.Text)
             End Try
         End If
-        ' The import button is re-enabled whether or not the file was moved.
-        Button生成单据.Enabled = True
+        ' The import button is re-enabled only after a failure, so a finished file is not imported twice.
+        Button生成单据.Enabled = (unsucess > 0)
     End Sub
 
 
@@ -245,6 +247,7 @@ Public Class FormSageMain
 
                     _Log("打开文件" & Path.GetFileName(fileinfoname))
                     uploadfile1(userPhoto)
+                    If DORVOLIO.ClassFiles.Session_tbOrderBatch Is Nothing Then Continue For
                     '------------------------------------------------------------------------------------------------
                     Table = New DataTable
                     ColumnsTotal = 0
@@ -261,6 +264,7 @@ Public Class FormSageMain
 
             ''///////////////////////
             getNewOrdersingBoson = False
+            isBatch = False
             If Not isSilent Then
                 MsgBox("完成")
             Else
@@ -289,7 +293,7 @@ Public Class FormSageMain
 
                 ' Column 11 is read as the line total and column 6 as the quantity, so the unit
                 ' price is total divided by quantity. For example, 120 / 8 gives 15.
-                Dim 价格 As Double = Convert.ToDouble(中文名称 / 数量)
+                Dim 价格 As Double = Convert.ToDouble(中文名称 / CInt(数量))
                 Dim objPu1 As New PurchaseOld(__log)
                 ''添加细节
                 objPu1.SavePucharseDetails(New_OrderID, 条码, 数量, 0, 0, 价格, "")
