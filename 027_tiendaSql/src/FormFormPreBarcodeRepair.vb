@@ -94,6 +94,7 @@ Public Class FormFormPreBarcodeRepair
                 ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("Usercode").Value = PreBarcodeDataGridView.Rows(PreBarcodeDataGridView.CurrentRow.Index).Cells("UserCode1").Value
                 ' The picked row is removed before the cursor advances, so a failed move past the
                 ' last row happens after the copy is already complete.
+                Timer1.Enabled = False
                 PreBarcodeDataGridView.Rows.RemoveAt(PreBarcodeDataGridView.CurrentRow.Index)
                 ProductsDataGridView.CurrentCell = ProductsDataGridView.Item(0, ProductsDataGridView.CurrentRow.Index + 1)
             End If
@@ -204,19 +205,20 @@ Public Class FormFormPreBarcodeRepair
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
+            Timer1.Enabled = False
             Label1.Text = "添加到选择列表"
 
             ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("BarCode").Value = PreBarcodeDataGridView.Rows(0).Cells("BarcodeOrg").Value
             ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("ID2").Value = PreBarcodeDataGridView.Rows(0).Cells("ID").Value
 
-            PreBarcodeDataGridView.Rows.RemoveAt(PreBarcodeDataGridView.CurrentRow.Index)
+            PreBarcodeDataGridView.Rows.RemoveAt(0)
             Try
                 ProductsDataGridView.CurrentCell = ProductsDataGridView.Item(0, ProductsDataGridView.CurrentRow.Index + 1)
             Catch ex As Exception
 
             End Try
 
-            ' The timer is stopped only after a pick, so one match is taken once per Enter.
+            ' The timer is stopped before the pick, so one match is taken once per Enter.
             Timer1.Enabled = False
             Label1.Visible = False
             TextBox1.Text = ""
@@ -271,6 +273,7 @@ Public Class FormFormPreBarcodeRepair
                 ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("BarCode").Value = PreBarcodeDataGridView.Rows(PreBarcodeDataGridView.CurrentRow.Index).Cells("BarcodeOrg").Value
                 ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("ID2").Value = PreBarcodeDataGridView.Rows(PreBarcodeDataGridView.CurrentRow.Index).Cells("ID").Value
                 ProductsDataGridView.Rows(ProductsDataGridView.CurrentRow.Index).Cells("Usercode").Value = PreBarcodeDataGridView.Rows(PreBarcodeDataGridView.CurrentRow.Index).Cells("UserCode1").Value
+                Timer1.Enabled = False
                 PreBarcodeDataGridView.Rows.RemoveAt(PreBarcodeDataGridView.CurrentRow.Index)
                 ProductsDataGridView.CurrentCell = ProductsDataGridView.Item(0, ProductsDataGridView.CurrentRow.Index + 1)
             End If
