@@ -143,10 +143,9 @@ Public Class FormIVA_detais
                                     p4 = (Me.OrderDetails_TaxDataGridView.Rows(3).Cells("Tax").Value * 100).ToString + "%"
                                     p4 = p4.PadLeft(3, " ") + " :  "
                                     IMP4 = Convert.ToDouble(FormatNumber_SaleDiamelBits((Me.OrderDetails_TaxDataGridView.Rows(3).Cells("TaxTotal").Value.ToString)))
-                                    ' In this branch the fourth group's tax is taken out of
-                                    ' PriceBaseTotal, while the first three use PriceBaseTotal as
-                                    ' it stands.
-                                    IMP0Base = Convert.ToDouble(FormatNumber_SaleDiamelBits(Convert.ToString((Me.OrderDetails_TaxDataGridView.Rows(3).Cells("PriceBaseTotal").Value) - (Me.OrderDetails_TaxDataGridView.Rows(3).Cells("TaxTotal").Value))))
+                                    ' In this branch the fourth group uses PriceBaseTotal as it
+                                    ' stands, like the first three.
+                                    IMP0Base = Convert.ToDouble(FormatNumber_SaleDiamelBits(Convert.ToString(Me.OrderDetails_TaxDataGridView.Rows(3).Cells("PriceBaseTotal").Value)))
                                 End If
                             End If
                         End If
@@ -245,7 +244,7 @@ Public Class FormIVA_detais
                         Case (My.Settings.IVA_SYS4 & "%").PadLeft(3, " ") + " :  " 'p1 = "16% :  "
                             TaxTotal1 = p1 + Convert.ToString(IMP1).PadLeft(8, " ") + "          " & multi_leng_str.Att_txt & "  " & My.Settings.IVA_SYS4_1 & "% :      " + FormatNumber_SaleDiamelBits(Convert.ToString(Convert.ToDouble(Base1) * Convert.ToDouble(My.Settings.IVA_SYS4_1) / 100.00)).ToString + vbNewLine
                         Case Else
-                            TaxTotal1 = TaxTotal1 + p1 + Convert.ToString(IMP1).PadLeft(8, " ") + "      " + vbNewLine
+                            TaxTotal1 = p1 + Convert.ToString(IMP1).PadLeft(8, " ") + "      " + vbNewLine
                     End Select
 
                     ' The later groups are matched in the same way as the first, each against its
