@@ -81,8 +81,8 @@ Public Class FormInvoiceSerial
         dataService2._itemList.Add(dataService2.objOneItem)
     End Sub
 
-    Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
-        dataService2.SaveItem()
+    Private Async Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
+        Await dataService2.SaveItem()
         ' An empty message means success: return to the first tab and reload.
         If String.IsNullOrEmpty(dataService2.SaveItemErrorMsg) Then
             TabControl1.SelectedIndex = 0
