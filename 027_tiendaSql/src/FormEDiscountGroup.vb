@@ -148,8 +148,8 @@ Public Class FormEDiscountGroup
             fjson &= ",""username"":""" & TextBoxUSERNAME.Text.ToLower & """"
             fjson &= ",""pw"":""" & MaskedTextBoxPW.Text.ToLower & """"
 
-        fjson &= ",""price"":" & NumericUpDown1.Value
-        fjson &= ",""EDG"":" & NumericUpDown2.Value
+        fjson &= ",""price"":" & NumericUpDown1.Value.ToString(Globalization.CultureInfo.InvariantCulture)
+        fjson &= ",""EDG"":" & NumericUpDown2.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         fjson &= ",""EDInc"":""" & CheckBox1.Checked & """}"
 
         SQL_quiry1("update Config set  [fjson]='" & fjson.Replace("'", "''") & "' where [EmployeeID]=" & LabelCaID.Text, True, False)

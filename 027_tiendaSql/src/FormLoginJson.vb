@@ -105,6 +105,7 @@ Public Class FormLoginJson
             Cursor = Cursors.Arrow
             multi_leng_str.Trans_DataGridHeaderText(DataGridView1, My.Settings.Language, False)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -113,8 +114,8 @@ Public Class FormLoginJson
         fjson = fjson & ",""username"":" & JsonConvert.ToString(TextBoxUSERNAME.Text.ToLower)
         fjson = fjson & ",""pw"":" & JsonConvert.ToString(MaskedTextBoxPW.Text.ToLower)
 
-        fjson = fjson & ",""price"":" & NumericUpDown1.Value & ""
-        fjson = fjson & ",""EDG"":" & NumericUpDown2.Value & ""
+        fjson = fjson & ",""price"":" & NumericUpDown1.Value.ToString(Globalization.CultureInfo.InvariantCulture) & ""
+        fjson = fjson & ",""EDG"":" & NumericUpDown2.Value.ToString(Globalization.CultureInfo.InvariantCulture) & ""
         fjson = fjson & ",""EDInc"":""" & CheckBox1.Checked & """}"
         SQL_quiry1("update Config set  [fjson]='" & fjson.Replace("'", "''") & "' where [EmployeeID]=" & Edit_CustomerID, True, False)
         Close()
