@@ -68,7 +68,9 @@ Partial Public Class FormMainMenu
                     ' current background unchanged.
                     Using fs = New FileStream(My.Settings.MainBG, FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
                         Try
-                            BackgroundImage = Image.FromStream(fs)
+                            Using img = Image.FromStream(fs)
+                                BackgroundImage = New Bitmap(img)
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -79,7 +81,9 @@ Partial Public Class FormMainMenu
                     If File.Exists(AppPath & "\Images\img22.jpg") Then
                         Using fs = New FileStream(AppPath & "\Images\img22.jpg", FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
                             Try
-                                BackgroundImage = Image.FromStream(fs)
+                                Using img = Image.FromStream(fs)
+                                    BackgroundImage = New Bitmap(img)
+                                End Using
                             Catch ex As Exception
 
                             End Try
@@ -268,9 +272,9 @@ Partial Public Class FormMainMenu
         Else
             Height = My.Settings.MainHeight
             Width = My.Settings.MainWidth
+            Location = My.Settings.MainLocation
             If Top < 0 Then Top = 10
             If Left < 0 Then Left = 10
-            Location = My.Settings.MainLocation
         End If
 
 
