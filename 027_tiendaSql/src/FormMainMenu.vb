@@ -403,7 +403,7 @@ Partial Public Class FormMainMenu
     ''' to stay right across the wrap. Environment.TickCount is the same counter read as a signed
     ''' value, so it needs the same care.
     ''' </summary>
-    Private Declare Function GetLastInputInfo Lib "user32" (ByVal plii As IntPtr) As Long
+    Private Declare Function GetLastInputInfo Lib "user32" (ByVal plii As IntPtr) As Integer
 
 End Class
 End Namespace
