@@ -82,9 +82,10 @@ Public Class FormMiniWebAPP
     End Sub
     Private Sub 导出()
         Try
-            ' Export errors are ignored without any message.
+            ' Export errors are shown in a message box.
             DORVOLIO.ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", dgv单据, String.Format("导出_{0}_", Me.Text) & Now(), 1, False, False, False, False, "")
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub UcOrmDgvT_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -203,7 +204,7 @@ Public Class FormMiniWebAPP
     End Sub
     Private Sub 单据按钮Click(sender As Object, e As DataGridViewCellEventArgs)
         If dgv单据.RowCount = 0 Then Exit Sub
-        ' Any exception raised here is swallowed, so a failed click shows nothing.
+        ' Any exception raised here is shown in a message box.
         Try
             If dgv单据.CurrentCell.ColumnIndex = dgv单据.Columns("btn编辑").Index Then
                 编辑()
@@ -213,7 +214,7 @@ Public Class FormMiniWebAPP
                 连接并发送单据(dataService.objOneItem2)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub 状态Changed(sender As Object, e As EventArgs)
