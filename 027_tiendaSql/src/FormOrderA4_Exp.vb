@@ -32,9 +32,9 @@ Public Class FormOrderA4_Exp
         ' The character at index 21 of the format string picks the default filter: a digit 1 to 5
         ' becomes the combo index, anything else gives 0. Setting SelectedIndex raises
         ' SelectedIndexChanged, which loads the grid.
-        If Len(strFacFormat) >= 21 Then
+        If Len(strFacFormat) >= 22 Then
             code = strFacFormat.Substring(21, 1)
-            Select Case code
+            Select Case Val(code)
                 Case 2
                     Me.ComboBox_CheckBox22_Pname.SelectedIndex = 2
                 Case 1
@@ -91,14 +91,16 @@ Public Class FormOrderA4_Exp
 
                 End If
             Case 4
-                ' Cases 4 and Else fill the form's own dataset table; the other cases replace the
-                ' binding source's DataSource.
+                ' Cases 4 and Else fill the form's own dataset table and bind to it; the other cases
+                ' bind the binding source to separately fetched data.
                 Me.Order_Details_TicketTableAdapter.FillByRemoveChnBarcode2(Me.JalvitiaDataSet.Order_Details_Ticket, CInt(Me.OrderIDTextBox.Text))
+                OrderDetailsTicketBindingSource.DataSource = Me.JalvitiaDataSet.Order_Details_Ticket
 
             Case 5
                 OrderDetailsTicketBindingSource.DataSource = GetData(DORVOLIO.vb.Report.Order_Details_TicketTableAdapter.FillByProductNameII(iOrderid), False)
             Case Else
                 Me.Order_Details_TicketTableAdapter.FillByLast2Codes(Me.JalvitiaDataSet.Order_Details_Ticket, CInt(Me.OrderIDTextBox.Text))
+                OrderDetailsTicketBindingSource.DataSource = Me.JalvitiaDataSet.Order_Details_Ticket
         End Select
 
     End Sub
