@@ -48,7 +48,8 @@ Public Class FormOrderJson
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonModifyStatus.Click
         If status2 = "" Then status2 = status1
         Dim s As String = InputBox(status1, "新的状态", status2)
-        s = "https://orders.example/app/push/30000/30003/?useraut=" & My.Settings.DianHuoFTP & "&action=modifyStatus&OrderID=" & oid & "&Status=" & s
+        If s = "" Then Exit Sub
+        s = "https://orders.example/app/push/30000/30003/?useraut=" & My.Settings.DianHuoFTP & "&action=modifyStatus&OrderID=" & oid & "&Status=" & Uri.EscapeDataString(s)
         GetHttpFile(s, "")
         MsgBox("OK")
         ButtonRefresh.PerformClick()
@@ -85,17 +86,18 @@ Public Class FormOrderJson
             Sqlodtail += "               [Order Details].UnitPrice, [Order Details].Quantity, [Order Details].Discount, Products.ProductName2, "
             Sqlodtail += "             Products.SupplierID, CAST(Categories.Description AS varchar(max))"
 
-            Dim scon As New SqlClient.SqlConnection(ConPublic.ConnectionString)
+            Using scon As New SqlClient.SqlConnection(ConPublic.ConnectionString)
             scon.Open()
 
             Dim cmd As New SqlClient.SqlCommand(Sqlodtail, scon)
             cmd.Parameters.AddWithValue("@oid", oid)
             cmd.Parameters.AddWithValue("@OrderID", OrderID)
-            Dim dr = cmd.ExecuteReader()
+            Using dr = cmd.ExecuteReader()
             While dr.Read()
-                sb2.Append(" VALUES (" & dr.GetValue(0) & ",'" & dr.GetValue(1).ToString.Replace("'", "''") & "','" & dr.GetValue(2).ToString.Replace("'", "''") & "','" & dr.GetValue(3).ToString.Replace("'", "''") & "'," & dr.GetValue(4) & "," & dr.GetValue(5) & "," & dr.GetValue(6) & ",'" & dr.GetValue(7).ToString.Replace("'", "''") & "'," & dr.GetValue(8) & ",'" & dr.GetValue(9).ToString.Replace("'", "''") & "');")
                 sb2.Append("INSERT INTO OrderDetails (OrderID,BarCode,UserCode,ProductName,UnitPrice,Quantity,Discount,ProductName2,SupplierID,CategoryDescription) ")
+                sb2.Append(JsonText(" VALUES (" & dr.GetValue(0) & ",'" & dr.GetValue(1).ToString.Replace("'", "''") & "','" & dr.GetValue(2).ToString.Replace("'", "''") & "','" & dr.GetValue(3).ToString.Replace("'", "''") & "'," & dr.GetValue(4) & "," & dr.GetValue(5) & "," & dr.GetValue(6) & ",'" & dr.GetValue(7).ToString.Replace("'", "''") & "'," & dr.GetValue(8) & ",'" & dr.GetValue(9).ToString.Replace("'", "''") & "');"))
             End While
+            End Using
 
 
             Dim json As String = sb2.ToString.TrimEnd(";") & """}"
@@ -106,8 +108,15 @@ Public Class FormOrderJson
             sb2 = New StringBuilder()
             scon.Close()
             scon.Dispose()
+            End Using
         Catch ex As Exception
+            MsgBox("提交数据失败" & vbCrLf & ex.Message)
         End Try
     End Sub
+
+    Private Shared Function JsonText(v As String) As String
+        Dim q As String = JsonConvert.ToString(v)
+        Return q.Substring(1, q.Length - 2)
+    End Function
 End Class
 End Namespace
