@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Namespace tienda_Sql
 Public Class FormOrderList2
-    Public id_from_Customer As String = "1"
+    Public id_from_Customer As String = "0"
     Private Sub ButtonOrderMonthF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOrderMonthF.Click
         Try
 
@@ -64,9 +64,10 @@ Public Class FormOrderList2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            FormCustomer.ShowDialog()
+            ' The customer chosen in the list (Enter or double-click) is the filter.
+            If FormCustomer.ShowDialog() = DialogResult.Yes Then id_from_Customer = FormCustomer.id_from_Customer_list
             Try
-                ' id_from_Customer is a String compared numerically with 0; it starts as "1".
+                ' id_from_Customer is a String compared numerically with 0; it starts as "0".
                 If id_from_Customer <> 0 Then
                     Me.PayMode2DatesTableAdapter.FillByCustomerID(Me.JalvitiaDataSet.PayMode2Dates, Me.DateTimePickerMonthF.Value.Date, Me.DateTimePickerMonthF_end.Value.Date, id_from_Customer)
                     Me.PayMode2DatesDetailsTableAdapter.FillByCustomerID(Me.JalvitiaDataSet.PayMode2DatesDetails, Me.DateTimePickerMonthF.Value.Date, Me.DateTimePickerMonthF_end.Value.Date, id_from_Customer)
@@ -105,66 +106,66 @@ Public Class FormOrderList2
         Select Case ComboBoxMes.Text
 
             Case "一月"
-                ' The string is converted to a Date with the current culture and the current year,
+                ' The dates are built from the current year,
                 ' so the month picked always falls in this year.
-                Me.DateTimePickerMonthF.Value = "1/1"
-                Me.DateTimePickerMonthF_end.Value = "1/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 1, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 1, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "二月"
-                Me.DateTimePickerMonthF.Value = "2/1"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 2, 1)
                 ' February's last day comes from the start date's year, so leap years are covered:
                 ' 2024 gives Feb 29, 2023 gives Feb 28.
                 Me.DateTimePickerMonthF_end.Value = New Date(Me.DateTimePickerMonthF.Value.Year, 2, Date.DaysInMonth(Me.DateTimePickerMonthF.Value.Year, 2))
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "三月"
-                Me.DateTimePickerMonthF.Value = "3/1"
-                Me.DateTimePickerMonthF_end.Value = "3/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 3, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 3, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "四月"
-                Me.DateTimePickerMonthF.Value = "4/1"
-                Me.DateTimePickerMonthF_end.Value = "4/30"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 4, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 4, 30)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "五月"
-                Me.DateTimePickerMonthF.Value = "5/1"
-                Me.DateTimePickerMonthF_end.Value = "5/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 5, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 5, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "六月"
-                Me.DateTimePickerMonthF.Value = "6/1"
-                Me.DateTimePickerMonthF_end.Value = "6/30"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 6, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 6, 30)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "七月"
-                Me.DateTimePickerMonthF.Value = "7/1"
-                Me.DateTimePickerMonthF_end.Value = "7/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 7, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 7, 31)
                 Me.ButtonOrderMonthF.PerformClick()
             Case "八月"
-                Me.DateTimePickerMonthF.Value = "8/1"
-                Me.DateTimePickerMonthF_end.Value = "8/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 8, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 8, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "九月"
-                Me.DateTimePickerMonthF.Value = "9/1"
-                Me.DateTimePickerMonthF_end.Value = "9/30"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 9, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 9, 30)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "十月"
-                Me.DateTimePickerMonthF.Value = "10/1"
-                Me.DateTimePickerMonthF_end.Value = "10/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 10, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 10, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "十一月"
-                Me.DateTimePickerMonthF.Value = "11/1"
-                Me.DateTimePickerMonthF_end.Value = "11/30"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 11, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 11, 30)
 
                 Me.ButtonOrderMonthF.PerformClick()
             Case "十二月"
-                Me.DateTimePickerMonthF.Value = "12/1"
-                Me.DateTimePickerMonthF_end.Value = "12/31"
+                Me.DateTimePickerMonthF.Value = New Date(Date.Today.Year, 12, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Date.Today.Year, 12, 31)
 
                 Me.ButtonOrderMonthF.PerformClick()
         End Select
