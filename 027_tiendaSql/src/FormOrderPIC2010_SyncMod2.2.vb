@@ -12,6 +12,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
     ''' already hold the wanted connection string.
     ''' </summary>
     Private Sub 强制同步类别(Optional skipddns As Boolean = False)
+        Dim sqls As SqlClient.SqlConnection = Nothing
         Try
 
             If skipddns = False Then
@@ -74,7 +75,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
             Dim sqlstr As String
             sqlstr = "SELECT   CategoryName, CategoryID,[Description],[CategoryName2],[Reserve_function] " & " FROM  Categories Order by CategoryID"
             Dim mysqldr As SqlClient.SqlDataReader
-            Dim sqls As New SqlClient.SqlConnection(con.ConnectionString)
+            sqls = New SqlClient.SqlConnection(con.ConnectionString)
             sqls.Open()
             Dim sqlC As New SqlClient.SqlCommand(sqlstr, sqls)
             mysqldr = sqlC.ExecuteReader
@@ -139,6 +140,8 @@ Partial Public Class FormOrderPIC2010_SyncMod2
                 MsgBox("同步类别 error" & ex.Message)
             End If
             _log.sale(0, "同步类别ERR: " & ex.Message, 2.5)
+        Finally
+            If sqls IsNot Nothing Then sqls.Dispose()
         End Try
     End Sub
 
@@ -147,6 +150,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
     ''' start at 2.
     ''' </summary>
     Private Sub 强制同步供应商(Optional skipddns As Boolean = False)
+        Dim sqls As SqlClient.SqlConnection = Nothing
         Try
             If skipddns = False Then
 
@@ -200,7 +204,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
             Dim sqlstr As String
             sqlstr = "SELECT CompanyName,Phone,ContactName,Address,AddressNumber,City,Region,PostalCode,Discount,[SupplierID] FROM [Suppliers] Order by SupplierID"
             Dim mysqldr As SqlClient.SqlDataReader
-            Dim sqls As New SqlClient.SqlConnection(con.ConnectionString)
+            sqls = New SqlClient.SqlConnection(con.ConnectionString)
             sqls.Open()
 
             Dim sqlC As New SqlClient.SqlCommand(sqlstr, sqls)
@@ -301,6 +305,7 @@ Partial Public Class FormOrderPIC2010_SyncMod2
                     End Try
 
                     Try
+                        If Not mysqldr.IsDBNull(8) Then Discount = Convert.ToInt32(mysqldr.GetValue(8))
                     Catch ex As Exception
                         Discount = 0
                     End Try
@@ -336,6 +341,8 @@ Partial Public Class FormOrderPIC2010_SyncMod2
                 MsgBox("强制同步供应商 error")
             End If
             _log.sale(0, "强制同步供应商ERR: " & ex.Message, 2.5)
+        Finally
+            If sqls IsNot Nothing Then sqls.Dispose()
         End Try
     End Sub
 
