@@ -876,7 +876,7 @@ Partial Class FormOrderPIC2010_SyncMod2
         '
         Me.Label1.AutoSize = True
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.Label1.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "BarCode2012", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Label1.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "OrdersDownloadPriceChange", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Label1.Location = New System.Drawing.Point(413, 13)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(181, 14)
@@ -895,7 +895,7 @@ Partial Class FormOrderPIC2010_SyncMod2
         Me.CheckBoxSpecial1.TabIndex = 1177
         Me.CheckBoxSpecial1.Text = "特殊1"
         Me.CheckBoxSpecial1.UseVisualStyleBackColor = True
-        Me.CheckBoxSpecial1.Visible = My.MySettings.Default.ShowLineNumberPucharse
+        Me.CheckBoxSpecial1.Visible = My.MySettings.Default.remoteEnforceSyncProducts
         '
         'FormOrderPIC2010_SyncMod2
         '
