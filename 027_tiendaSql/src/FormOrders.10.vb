@@ -34,23 +34,33 @@ Partial Public Class FormOrders
         Dim rect As New RectangleF(x, y, h, w)
         Dim format As New StringFormat(StringFormatFlags.LineLimit)
 
-        e.Graphics.DrawString(_销售.prn_string_head & vbCrLf, New Font("Arial Black", 12), Brushes.Black, rect, format)
+        Using headFont As New Font("Arial Black", 12)
+            e.Graphics.DrawString(_销售.prn_string_head & vbCrLf, headFont, Brushes.Black, rect, format)
+        End Using
         Try
             ' Header and body are drawn from the same top-left point. A header over 18 characters
             ' gets four leading line breaks instead of two, so the body starts lower and clears
             ' it.
             If _销售.prn_string_head.Length > 18 Then
-                e.Graphics.DrawString(vbCrLf & vbCrLf & vbCrLf & vbCrLf & _销售.prn_string & vbCrLf & vbCrLf,
-                                              New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
-                                              New SolidBrush(Color.Black), rect, format)
+                Using bodyFont As New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
+                      bodyBrush As New SolidBrush(Color.Black)
+                    e.Graphics.DrawString(vbCrLf & vbCrLf & vbCrLf & vbCrLf & _销售.prn_string & vbCrLf & vbCrLf,
+                                              bodyFont,
+                                              bodyBrush, rect, format)
+                End Using
             Else
-                e.Graphics.DrawString(vbCrLf & vbCrLf & _销售.prn_string & vbCrLf & vbCrLf,
-                                           New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
-                                           New SolidBrush(Color.Black), rect, format)
+                Using bodyFont As New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
+                      bodyBrush As New SolidBrush(Color.Black)
+                    e.Graphics.DrawString(vbCrLf & vbCrLf & _销售.prn_string & vbCrLf & vbCrLf,
+                                           bodyFont,
+                                           bodyBrush, rect, format)
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
-            e.Graphics.DrawString(_销售.prn_string, New Font("Chinese2312_2x1", 9), Brushes.Black, rect, format)
+            Using fallbackFont As New Font("Chinese2312_2x1", 9)
+                e.Graphics.DrawString(_销售.prn_string, fallbackFont, Brushes.Black, rect, format)
+            End Using
         End Try
 
     End Sub

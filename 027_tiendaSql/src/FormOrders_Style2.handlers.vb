@@ -150,12 +150,18 @@ Partial Class FormOrders_Style2
         Dim rect As New RectangleF(0, 0, 284, 0)
         Dim format As New StringFormat(StringFormatFlags.LineLimit)
         Dim head = If(prn_string_head, "")
-        e.Graphics.DrawString(head & vbCrLf, New Font("Arial Black", 12), Brushes.Black, rect, format)
+        Using headFont As New Font("Arial Black", 12)
+            e.Graphics.DrawString(head & vbCrLf, headFont, Brushes.Black, rect, format)
+        End Using
         Dim 空行 = If(head.Length > 18, vbCrLf & vbCrLf & vbCrLf & vbCrLf, vbCrLf & vbCrLf)
         Try
-            e.Graphics.DrawString(空行 & prn_string & vbCrLf & vbCrLf, New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)), Brushes.Black, rect, format)
+            Using bodyFont As New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize))
+                e.Graphics.DrawString(空行 & prn_string & vbCrLf & vbCrLf, bodyFont, Brushes.Black, rect, format)
+            End Using
         Catch ex As Exception
-            e.Graphics.DrawString(prn_string, New Font("Chinese2312_2x1", 9), Brushes.Black, rect, format)
+            Using fallbackFont As New Font("Chinese2312_2x1", 9)
+                e.Graphics.DrawString(prn_string, fallbackFont, Brushes.Black, rect, format)
+            End Using
         End Try
     End Sub
 
