@@ -787,7 +787,7 @@ Partial Public Class FormOrders
                             If My.Settings.PRINT_PREVIEW Then
                                 FormPrintPreview.Show()
                                 FormPrintPreview.RichTextBox1.Text = ""
-                                FormPrintPreview.RichTextBox1.Text = ticket_Class & vbCrLf & My.Settings.foot_txt_Vale
+                                FormPrintPreview.RichTextBox1.Text = str2 & vbCrLf & My.Settings.foot_txt_Vale
                             Else
                                 If res Then FormTicketHead.PrintTicket(str2 & vbCrLf & My.Settings.foot_txt_Vale, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
                             End If
@@ -807,16 +807,20 @@ Partial Public Class FormOrders
 
         ' An unpaid balance under Order_Out_Pedido adds the client line to the full receipt text
         ' and prints all of it once more.
-        If Decimal.Parse(SubtotalLabel1.Text) > 0 Then
+        Try
+            If Decimal.Parse(SubtotalLabel1.Text) > 0 Then
 
-            Dim chazhi_str = FormatNumber_SaleDiamelBits(Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text))
-            Dim xx_s23 = ticket_Classh.PadRight(klw - Len(找零金额标题) - Len(chazhi_str) - 18, " ")
+                Dim chazhi_str = FormatNumber_SaleDiamelBits(Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text))
+                Dim xx_s23 = ticket_Classh.PadRight(Math.Max(0, klw - Len(找零金额标题) - Len(chazhi_str) - 18), " ")
 
-            If chazhi_str < 0 AndAlso My.Settings.Order_Out_Pedido Then '打印未付金额
-                ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|2rC" & multi_leng_str.NO_client_txt & Label_CID.Text & "    " & LabelCustomer.Text & vbCrLf
-                If res Then FormTicketHead.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, "")
+                If chazhi_str < 0 AndAlso My.Settings.Order_Out_Pedido Then '打印未付金额
+                    ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|2rC" & multi_leng_str.NO_client_txt & Label_CID.Text & "    " & LabelCustomer.Text & vbCrLf
+                    If res Then FormTicketHead.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, "")
+                End If
             End If
-        End If
+        Catch ex As Exception
+
+        End Try
 
         Try
 
