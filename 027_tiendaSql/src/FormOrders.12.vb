@@ -331,7 +331,7 @@ ORDER BY Orders.OrderID, Orders.OrderDate"
             Try
 
                 Dim sq = SQL_quiry1("SELECT  count(*)  FROM      Products WHERE   (fjson2 IS NOT NULL)", True, False)
-                If sq.Length > 0 Then
+                If Val(sq) > 0 Then
 
                     ' Sums Size × Quantity and Weight × Quantity over lines whose product has
                     ' fjson2, and a missing value counts as 0. For example, Size 2 × 3 plus Size

@@ -25,7 +25,7 @@ Public Class FormStockD
         End Try
         ' Any failure here leaves LabelWeight with its designer text.
         Try
-            If (SQL_quiry1("SELECT  count(*)  FROM      Products WHERE   (fjson2 IS NOT NULL)", True, False).Length > 0) Then
+            If Val(SQL_quiry1("SELECT  count(*)  FROM      Products WHERE   (fjson2 IS NOT NULL)", True, False)) > 0 Then
                 ' A missing Size or Weight counts as 0, and each value is multiplied by
                 ' UnitsInStock: Size 2.5 with 4 in stock adds 10. Only rows with stock above zero
                 ' are summed.
