@@ -49,8 +49,9 @@ Partial Class FormOrders
                     .Where(Function(a) a.OrderID = Convert.ToInt32(OrderIDTextBox.Text)) _
                     .ExecuteAffrows
         Catch ex As Exception
-            ' Any failure, including a null scalar whose ToString throws, leaves the label at 1.
-            LabelFac3.Text = "1"
+            ' Any failure, including a null scalar whose ToString throws, is reported and the
+            ' label keeps its number.
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Venta")
         End Try
     End Sub
 
@@ -67,7 +68,7 @@ Partial Class FormOrders
                 _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), String.Format("{0}4.设置票号 A_", PCNameAndUid()) & AlbaranIDTextBox.Text, Convert.ToDecimal(SubtotalLabel1.Text))
             End If
         Catch ex As Exception
-            AlbaranIDTextBox.Text = "1"
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Venta")
         End Try
         If My.Settings.CheckBoxTaxDetailsAlb Then
             ' re_tax is True only while the ALB tax breakdown is computed, and is reset right
@@ -295,7 +296,7 @@ Partial Class FormOrders
             Me.Enabled = False
             打印票据(Nothing)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Venta")
         End Try
         ' Totals are recalculated even when the checkout block threw.
         _单据合计处理.计算合计接口("付款后设置票号并打印", True)
