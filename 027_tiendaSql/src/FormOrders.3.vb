@@ -39,12 +39,12 @@ Partial Public Class FormOrders
             Else
                 Dim subtotal As Decimal = Convert.ToDecimal(SubtotalLabel1.Text)
                 Dim received As Decimal = Convert.ToDecimal(ReceivdTextBox.Text)
-                ' Any failure here is swallowed, and the prepaid-share step below still runs.
+                ' Any failure here is reported, and the prepaid-share step below still runs.
                 _销售._state.fsql.Update(Of CustomersLite)().Set(Function(x) x.ConsumerOnOrder - subtotal).Set(Function(x) x.Prepaid - received).Set(Function(x) x.LastPurchaseDate = Now).Where(Function(a) a.CustomerID = cid).ExecuteAffrows()
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -90,10 +90,10 @@ Partial Public Class FormOrders
                                 OR1.Subtotal = dc
                                 fsqlP.Insert(Of OrdersRemoteVIP).AppendData(OR1).ExecuteAffrows()
                                 ' This entry is written only after both remote writes succeed.
-                                ' Inner failures are swallowed without marking the server offline.
+                                ' Inner failures are reported without marking the server offline.
                                 _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()}编辑单据:异地扣除{FormatNumber_SaleDiamelBits(dc)}{My.Settings.Sys_Default_Currency2}客户预付款", Convert.ToDecimal(SubtotalLabel1.Text))
                             Catch ex As Exception
-
+                                MsgBox(ex.Message)
                             End Try
                         End If
 
@@ -109,7 +109,7 @@ Partial Public Class FormOrders
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
