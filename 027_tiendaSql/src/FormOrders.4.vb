@@ -52,6 +52,10 @@ Partial Public Class FormOrders
             ' Any remote failure marks the server offline so later calls skip it. The local credit
             ' still stands.
             VIP_puntoserver_online = False
+            _销售._log.sale(Convert.ToInt32(OrderIDTextBox.Text), $"{PCNameAndUid()}异地退货单存入失败" & FormatNumber_SaleDiamelBits(存入到预付款金额) & My.Settings.Sys_Default_Currency2 & "到客户预付款" & vbCrLf & ex.Message, pay_info.单据金额)
+            _log.Set_log_cus(pay_info.客户ID, $"{PCNameAndUid()}异地退货单存入失败" & FormatNumber_SaleDiamelBits(存入到预付款金额) & My.Settings.Sys_Default_Currency2 & "到客户预付款" & vbCrLf & ex.Message, pay_info.单据金额)
+            MsgBox("异地退货单存入失败: " & ex.Message)
+            FormPay.退款到预付费_done = True
         End Try
         Return True
     End Function
