@@ -288,7 +288,7 @@ Partial Public Class FormOrders
                         If Not (IsNumeric(SubtotalLabel1.Text, False)) Then
                             SubtotalLabel1.Text = FormatNumber_SaleDiamelBits(0)
                         End If
-                        _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}5.验证单据 " & OrderIDTextBox.Text & " 是否重复.查询结果：[" & er.Status.ToString & "]", Convert.ToDecimal(SubtotalLabel1.Text))
+                        _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}5.验证单据 " & OrderIDTextBox.Text & " 是否重复.查询结果：[" & If(er.Status, "").ToString & "]", Convert.ToDecimal(SubtotalLabel1.Text))
                         ' Status rules, in order. A stored status of Nothing becomes in service. A
                         ' lock held by this machine returns to in service, unless the order is
                         ' already paid, voided or not yet issued. Otherwise, while paying, the
@@ -321,9 +321,11 @@ Partial Public Class FormOrders
                             Dim 新订单 = _销售._state.fsql.Insert(Of OrdersLite)().AppendData(_销售._orders).IgnoreColumns(Function(a) a.OrderID).ExecuteIdentity()
                             _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}6.1.验证 单据重复,生成新的ID:[" & 新订单 & "]", Convert.ToDecimal(SubtotalLabel1.Text))
                             _销售._log.sale(OrderIDTextBox.Text.ToInt, "-------------------------------------------------------------", Convert.ToDecimal(SubtotalLabel1.Text))
+                            Dim 原ID As String = OrderIDTextBox.Text
                             OrderIDTextBox.Text = 新订单.ToString
                             _销售.oid = OrderIDTextBox.Text.ToInt
-                            _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}1.验证 单据重复,原ID:[" & OrderIDTextBox.Text & "]  生成新的ID[" & _销售.oid & "]", Convert.ToDecimal(SubtotalLabel1.Text))
+                            _销售._orders.OrderID = OrderIDTextBox.Text.ToInt
+                            _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}1.验证 单据重复,原ID:[" & 原ID & "]  生成新的ID[" & _销售.oid & "]", Convert.ToDecimal(SubtotalLabel1.Text))
                         End If
                         _销售._log.sale(OrderIDTextBox.Text.ToInt, $"{PCNameAndUid()}6.验证单据结束", Convert.ToDecimal(SubtotalLabel1.Text))
                     End If
