@@ -35,6 +35,7 @@ Partial Public Class FormOrders
 
             Dim ID2 As String = InputBox($"原{类型}:{textbox1.Tag?.ToString}" & vbCrLf &
                                          $"输入新{类型}:", "超级用户  ", su)
+            If String.IsNullOrEmpty(ID2) Then Return
             If ID2.IsNumeric Then
                 Dim i As Integer? = Convert.ToInt32(ID2)
                 Dim newNumber As Integer = Convert.ToInt32(ID2)
@@ -44,9 +45,9 @@ Partial Public Class FormOrders
                     MsgBox($"取消发票号.{vbCrLf}Cancelar número de factura.")
                     i = Nothing
                 Else
-                    ' A non-zero number is rejected if it already appears in any of the three
-                    ' series on any row.
-                    If _销售._state.fsql.Select(Of DORVOLIO.Models.Entity.InvoiceSerial)().Where(Function(x) x.InvoiceA.Value = newNumber OrElse x.InvoiceB.Value = newNumber OrElse x.InvoiceC.Value = newNumber).Count > 0 Then
+                    ' A non-zero number other than the current one is rejected if it already
+                    ' appears in any of the three series on any row.
+                    If Convert.ToInt32(textbox1.Tag) <> newNumber AndAlso _销售._state.fsql.Select(Of DORVOLIO.Models.Entity.InvoiceSerial)().Where(Function(x) x.InvoiceA.Value = newNumber OrElse x.InvoiceB.Value = newNumber OrElse x.InvoiceC.Value = newNumber).Count > 0 Then
                         MsgBox($"票号重复,请重新选择票号.{vbCrLf}Número duplicado, vuelva a seleccionar el nuevo número")
                         ' Prompts again; that call does the save and refresh, so this one returns
                         ' at once.
@@ -152,7 +153,7 @@ Partial Public Class FormOrders
                 LabelFacOffice.Text = My.Settings.F3_Txt & LabelFac3.Text
             ElseIf FacturaID2TextBox.Text.Length > 0 Then
                 LabelFac3.Visible = False
-                LabelFac3.Visible = True
+                FacturaID2TextBox.Visible = True
                 FacturaIDTextBox.Visible = False
                 LabelFacOffice.Text = My.Settings.F2_Txt & FacturaID2TextBox.Text
             End If
