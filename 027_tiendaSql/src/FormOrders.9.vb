@@ -315,6 +315,7 @@ Partial Public Class FormOrders
 
             Catch ex As Exception
 
+                FormTicket.Close()
                 If My.Settings.Debug Then MsgBox("TicketChn Details Err: " & ex.Message)
                 If My.Settings.DebugDispSQL Then
                     Config_log(DsDebug("") & vbCrLf & ex.Message, True, 0)
@@ -764,9 +765,13 @@ Partial Public Class FormOrders
                             Thread.Sleep(1500)
                         End While
                         IsOPOSPrinting = True
-                        PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
-                        PrintDocument1.Print()
-                        IsOPOSPrinting = False
+                        Try
+                            PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
+                            PrintDocument1.Print()
+                        Finally
+                            IsOPOSPrinting = False
+                            Me.Enabled = True
+                        End Try
                         Try
                             ' This reactivates the sale form after printing. Failures are ignored.
                             ClassMain.f1 = Me
@@ -864,10 +869,13 @@ Partial Public Class FormOrders
                             End While
                             IsOPOSPrinting = True
 
-                            PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
-                            PrintDocument1.Print()
-
-                            IsOPOSPrinting = False
+                            Try
+                                PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
+                                PrintDocument1.Print()
+                            Finally
+                                IsOPOSPrinting = False
+                                Me.Enabled = True
+                            End Try
 
                             Try
                                 ClassMain.f1 = Me
@@ -891,7 +899,7 @@ Partial Public Class FormOrders
 
             End If
         Catch ex As Exception
-
+            MsgBox("Gift Ticket: " & ex.Message, vbCritical, "Ticket")
         End Try
         If pay_info.打印代金券 Then
             Try
@@ -1021,7 +1029,7 @@ Partial Public Class FormOrders
 
 
             Catch ex As Exception
-
+                MsgBox("Voucher: " & ex.Message, vbCritical, "Ticket")
             End Try
         End If
 

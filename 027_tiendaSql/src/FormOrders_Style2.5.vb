@@ -547,8 +547,14 @@ Partial Public Class FormOrders_Style2
                 Me.Enabled = False
                 ' The ticket text is placed in prn_string before Print is called.
                 prn_string = TicketTail
-                PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
-                PrintDocument1.Print()
+                Try
+                    PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
+                    PrintDocument1.Print()
+                Catch
+                    ' A printer error leaves the form usable.
+                    Me.Enabled = True
+                    Throw
+                End Try
 
                 Try
                     SendKeys.Send("%{Tab}")
