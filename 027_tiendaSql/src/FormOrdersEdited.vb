@@ -168,7 +168,7 @@ Public Class FormOrdersEdited
             ' Exports whatever the grid currently shows, including its current sort order.
             ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, , dgv单据多次编辑, "导出_单据多次编辑_" & Now)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
