@@ -144,6 +144,7 @@ Partial Public Class FormOrdersList
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -235,6 +236,7 @@ Partial Public Class FormOrdersList
 
     Private Sub 查询相关单据ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 查询相关单据ToolStripMenuItem.Click
         If Me.OrdersDataGridView.RowCount = 0 Then Exit Sub
+        If Me.OrdersDataGridView.CurrentCell Is Nothing Then Exit Sub
         Dim ID = Me.OrdersDataGridView.Rows(Me.OrdersDataGridView.CurrentCell.RowIndex).Cells("OrderID").Value.ToString
         Dim dt = SQL_quiry1("SELECT dbo.fn_parsejson(fjson, N'UKEY') as 参考号 FROM [Orders] WHERE OrderID =" & ID, False, False)
         Dim OrderCKH As New FormOrderCKHList
@@ -246,6 +248,7 @@ Partial Public Class FormOrdersList
 
     Private Sub ToolStripMenuItem分发配货单据_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem分发配货单据.Click
         If Me.OrdersDataGridView.RowCount = 0 Then Exit Sub
+        If Me.OrdersDataGridView.CurrentCell Is Nothing Then Exit Sub
         Dim ID = Me.OrdersDataGridView.Rows(Me.OrdersDataGridView.CurrentCell.RowIndex).Cells("OrderID").Value.ToString
         ClassOrders.分发配货单据(ID)
         ' Reloads the list so the dispatch change shows up.
@@ -330,7 +333,7 @@ Partial Public Class FormOrdersList
                   My.Settings.TaxNo2
                   }
             Dim k As System.Int32
-            For k = 0 To tmpi
+            For k = 0 To tmpi - 1
                 Application.DoEvents()
                 ProgressBar1.Value = k
                 Dim Fac_ID = SQL_quiry1("SELECT FacturaID FROM   Orders  WHERE ([OrderID] = " & tempOrderIDList(k) & ")", True, False)
@@ -379,7 +382,7 @@ FROM      Orders LEFT OUTER JOIN
                     (SELECT   COUNT(*) AS counta, OrderID
                      FROM      [Order Details]
                      GROUP BY OrderID) AS derivedtbl_1 ON Orders.OrderID = derivedtbl_1.OrderID
-WHERE   (Orders.Status LIKE '锁定中%') and derivedtbl_1.OrderID IS NULL", False, False)
+WHERE   (Orders.Status LIKE N'锁定中%') and derivedtbl_1.OrderID IS NULL", False, False)
 
                 MsgBox("数据清理成功.  Eliminado.")
                 ' Reloads the list after the purge.
