@@ -902,8 +902,8 @@ Partial Class FormOrdersList
         '
         '流水号ToolStripMenuItem1
         '
-        Me.流水号ToolStripMenuItem1.Checked = My.MySettings.Default.OrderListShowOrderID
         Me.流水号ToolStripMenuItem1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.流水号ToolStripMenuItem1.Checked = My.MySettings.Default.OrderListShowOrderID
         Me.流水号ToolStripMenuItem1.Name = "流水号ToolStripMenuItem1"
         resources.ApplyResources(Me.流水号ToolStripMenuItem1, "流水号ToolStripMenuItem1")
         '
@@ -914,22 +914,22 @@ Partial Class FormOrdersList
         '
         'AlbToolStripMenuItem
         '
-        Me.AlbToolStripMenuItem.Checked = My.MySettings.Default.OrderListShowAlbID
         Me.AlbToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AlbToolStripMenuItem.Checked = My.MySettings.Default.OrderListShowAlbID
         Me.AlbToolStripMenuItem.Name = "AlbToolStripMenuItem"
         resources.ApplyResources(Me.AlbToolStripMenuItem, "AlbToolStripMenuItem")
         '
         'FacToolStripMenuItem
         '
-        Me.FacToolStripMenuItem.Checked = My.MySettings.Default.OrderListShowFacID
         Me.FacToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.FacToolStripMenuItem.Checked = My.MySettings.Default.OrderListShowFacID
         Me.FacToolStripMenuItem.Name = "FacToolStripMenuItem"
         resources.ApplyResources(Me.FacToolStripMenuItem, "FacToolStripMenuItem")
         '
         '备注ToolStripMenuItem1
         '
-        Me.备注ToolStripMenuItem1.Checked = My.MySettings.Default.OrderListShowRemark
         Me.备注ToolStripMenuItem1.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.备注ToolStripMenuItem1.Checked = My.MySettings.Default.OrderListShowRemark
         Me.备注ToolStripMenuItem1.Name = "备注ToolStripMenuItem1"
         resources.ApplyResources(Me.备注ToolStripMenuItem1, "备注ToolStripMenuItem1")
         '
