@@ -103,7 +103,11 @@ Partial Public Class FormOrders_Style2
             MsgBox("密码不正确．")
             Exit Sub
         End If
-        My.Settings.EditPW = InputBox("请输入新密码:", "身份管理", My.Settings.EditPW)
+        Dim newPW As String = InputBox("请输入新密码:", "身份管理", My.Settings.EditPW)
+        If newPW.Length = 0 Then
+            Exit Sub
+        End If
+        My.Settings.EditPW = newPW
         My.Settings.Save()
         MsgBox("新密码已经保存！")
     End Sub
