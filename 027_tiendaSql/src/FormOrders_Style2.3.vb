@@ -160,9 +160,9 @@ Partial Public Class FormOrders_Style2
                             End Try
 
                             ' Writing this cell raises CellValueChanged again for the same cell
-                            ' whenever the stored code differs from the typed one, so the lookup
-                            ' runs once more with the stored code. If reading BarCode fails,
-                            ' UserCode is used instead.
+                            ' whenever the stored code differs from the typed one; that nested
+                            ' event is ignored while the line is being filled. If reading BarCode
+                            ' fails, UserCode is used instead.
                             Try
                                 If My.Settings.OrderUseBarCode = True Then
                                     .Cells("UserCode_Orders").Value = ProductsDataGridView.Rows(0).Cells("BarCode").Value 'user code
@@ -201,10 +201,12 @@ Partial Public Class FormOrders_Style2
                             .Cells("ProductID_Orders").Value = ProductsDataGridView.Rows(0).Cells("ProductID").Value
                             Try
                                 ' The discount is copied only when it is present and non-zero.
-                                ' Otherwise the order cell keeps its previous value. It is set to
-                                ' "0" only when the check throws.
+                                ' Otherwise, or when the check throws, the order cell is set to
+                                ' "0".
                                 If (ProductsDataGridView.Rows(0).Cells("Discount").Value Is Nothing = False) And (ProductsDataGridView.Rows(0).Cells("Discount").Value <> 0) Then
                                     .Cells("Discount_Orders").Value = ProductsDataGridView.Rows(0).Cells("Discount").Value 'Discount
+                                Else
+                                    .Cells("Discount_Orders").Value = "0" 'Discount
                                 End If
                             Catch
                                 .Cells("Discount_Orders").Value = "0" 'Discount
@@ -303,7 +305,9 @@ InputBox("商品: " & .Cells("ProductName_Orders").Value & " 销售价2为空，
                                         blnFileExists = My.Computer.FileSystem.FileExists(PrictureAddress)
                                         If blnFileExists Then
                                             PictureBox2.Visible = True
+                                            Dim oldImage As Image = PictureBox2.Image
                                             PictureBox2.Image = Image.FromFile(PrictureAddress)
+                                            If oldImage IsNot Nothing Then oldImage.Dispose()
                                         Else
                                             PictureBox2.Visible = False
                                         End If
