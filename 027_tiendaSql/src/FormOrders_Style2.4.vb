@@ -68,10 +68,10 @@ Partial Public Class FormOrders_Style2
                         Exit Select
                     End If
 
-                    ' Assigning to an Integer rounds a fractional package count. The quantity
+                    ' The package count is read as a Double, so a fractional count is kept. The quantity
                     ' becomes packages times the second per-unit size, for example 3 × 12 = 36.
                     ' The other package column is then derived from it: 36 / 6 = 6.
-                    Dim bultos2ndValue As Integer = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Bultos2nd").Value
+                    Dim bultos2ndValue As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Bultos2nd").Value
                     Dim perUnit2nd As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("QuantityPerUnit2nd").Value
 
                     If Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Quantity_Orders").Value <> bultos2ndValue * perUnit2nd Then
@@ -92,7 +92,7 @@ Partial Public Class FormOrders_Style2
                     If Not Order_DetailsDataGridView.Columns("bultos_orders").Visible Then
                         Exit Select
                     End If
-                    Dim bultos As Integer = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("bultos_orders").Value
+                    Dim bultos As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("bultos_orders").Value
                     Dim QuantityPerUnit As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("QuantityPerUnit_Orders").Value
                     If Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Quantity_Orders").Value <> bultos * QuantityPerUnit Then
                         Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Quantity_Orders").Value = bultos * QuantityPerUnit
@@ -136,9 +136,9 @@ Partial Public Class FormOrders_Style2
                     If Not Order_DetailsDataGridView.Columns("bultos_orders").Visible Then
                         Exit Select
                     End If
-                    ' The quantity is read as an Integer, but the package count may be fractional:
+                    ' The quantity is read as a Double, and the package count may be fractional:
                     ' 30 units / 12 per package = 2.5.
-                    Dim Quantity As Integer = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Quantity_Orders").Value
+                    Dim Quantity As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("Quantity_Orders").Value
                     Dim QuantityPerUnit__Orders As Double = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("QuantityPerUnit_Orders").Value
                     If Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("bultos_orders").Value <> Quantity / QuantityPerUnit__Orders Then
                         Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentRow.Index).Cells("bultos_orders").Value = Quantity / QuantityPerUnit__Orders
