@@ -512,10 +512,9 @@ Partial Public Class FormOrders_Style2
 
                 Dim factura As String = Fact_String + " " + OrderIDTextBox.Text
                 If iva_ = True Then factura = "Factura " + FacturaIDTextBox.Text
-                ' With PrintLine 40 and "  No. 123", this pads to 18 characters, so the label and
-                ' "Iva Incluido." take 31. A width below the text's length leaves it unchanged,
-                ' and a negative width throws.
-                factura = factura.PadRight(PrintLine - Len(factura) - Len("Iva Incluido."))
+                ' With PrintLine 40 and "  No. 123", this pads to 27 characters, so the label and
+                ' "Iva Incluido." take 40. A width below the text's length leaves it unchanged.
+                factura = factura.PadRight(PrintLine - Len("Iva Incluido."))
                 TicketTail = TicketTail + line_ + factura + "Iva Incluido." + line_
 
                 TicketTail = TicketTail + Lineas + line_

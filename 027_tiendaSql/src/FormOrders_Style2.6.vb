@@ -170,7 +170,7 @@ Partial Public Class FormOrders_Style2
 
                             Ticket = Ticket & val4 & val3 & " " & val5 & Divider
                         Catch ex As Exception
-                            Exit For
+                            Continue For
                         End Try
                     Next
                 End If
@@ -257,10 +257,10 @@ Partial Public Class FormOrders_Style2
                 End If
 
                 ' PadRight takes the final width, not the number of spaces to add. With a
-                ' 42-column line and "  No. 15" (8 characters), the text is padded to 42 - 8 - 13
-                ' = 21 characters, and "Iva Incluido." brings the line to 34. A negative width
+                ' 42-column line and "  No. 15" (8 characters), the text is padded to 42 - 13
+                ' = 29 characters, and "Iva Incluido." brings the line to 42. A negative width
                 ' throws, which skips the whole footer, but the ticket is still printed.
-                fotxt = fotxt.PadRight(MYNUM - Len(fotxt) - Len("Iva Incluido."), " ")
+                fotxt = fotxt.PadRight(MYNUM - Len("Iva Incluido."), " ")
 
                 ' ESC|cA centers the footer lines.
                 Ticket = Ticket & Escape & Divider & Escape & "|N" & Escape & "|bC" & Escape & "|cA" & fotxt & "Iva Incluido." & Divider
@@ -373,7 +373,9 @@ Partial Public Class FormOrders_Style2
                                 If b1 Then
 
                                     PictureBox2.Visible = True
+                                    Dim oldImage As Image = PictureBox2.Image
                                     PictureBox2.Image = Image.FromFile(FitxerFoto)
+                                    If oldImage IsNot Nothing Then oldImage.Dispose()
                                 Else
 
                                     PictureBox2.Visible = False
