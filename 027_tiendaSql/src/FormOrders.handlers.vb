@@ -78,6 +78,7 @@ Partial Class FormOrders
                 Else
                     dto = InputBox("请输入折扣%", "折扣%", "0")
                 End If
+                If dto < 0 Or dto > 100 Then Throw New ArgumentOutOfRangeException("dto")
 
                 ' RowCount - 2 leaves out the grid's last row, which is the new-row placeholder.
                 For x As Integer = 0 To Order_DetailsDataGridView.RowCount - 2

@@ -35,7 +35,12 @@ Partial Public Class FormOrders_Style2
                         Try
                             FormOrdersCustomer.PrepaidTextBox.Text = CDec(FormOrdersCustomer.PrepaidTextBox.Text) - CDec(ReceivdTextBox.Text)
                         Catch ex As Exception
-                            FormOrdersCustomer.PrepaidTextBox.Text = CDec(SubtotalLabel1.Text)
+                            Dim prepaid As Decimal
+                            Dim received As Decimal
+                            If Decimal.TryParse(FormOrdersCustomer.PrepaidTextBox.Text, prepaid) OrElse FormOrdersCustomer.PrepaidTextBox.Text.Trim() = "" Then
+                                Decimal.TryParse(ReceivdTextBox.Text, received)
+                                FormOrdersCustomer.PrepaidTextBox.Text = prepaid - received
+                            End If
                         End Try
                         FormOrdersCustomer.save()
                         FormOrdersCustomer.Close()
@@ -549,6 +554,7 @@ Partial Public Class FormOrders_Style2
                 Else
                     dto = InputBox("请输入折扣%", "折扣%", "0")
                 End If
+                If dto < 0 Or dto > 100 Then Throw New ArgumentOutOfRangeException("dto")
 
                 ' RowCount - 2 leaves out the grid's last row, which is the new-row placeholder.
                 For x As Integer = 0 To Order_DetailsDataGridView.RowCount - 2
