@@ -14,7 +14,10 @@ Public Class FormPDAReport
     Private Sub ButtonOrderMonthF_Click(sender As Object, e As EventArgs) Handles ButtonOrderMonthF.Click
         Try
             Me.Order_Subtotals_DayTableAdapter.FillBy2Date2(Me.jalvitiaDataSet.Order_Subtotals_Day, Me.DateTimePickerMonthF.Value.Date, Me.DateTimePickerMonthF_end.Value.Date)
+        Catch ex As ConstraintException
+            ' The day's rows are loaded and shown; only the table's constraints refuse them.
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         Try
             Me.PayMode2DatesTableAdapter.Fill(Me.jalvitiaDataSet.PayMode2Dates, Me.DateTimePickerMonthF.Value.Date, Me.DateTimePickerMonthF_end.Value.Date)
