@@ -74,6 +74,7 @@ Public Class FormParkingIn
         ' Each call inserts a new parking row, so clicking the barcode label also creates a
         ' record.
         TicketNO = NewParkingID(TextBoxCarNumber.Text.ToUpper)
+        Dim ParkingID As String = TicketNO
         F_TicketNO = MsSQL.GetSettings2("ParkingRate_F_NumericTicketNO", 2, "6")
         ' Keeps only the leading F_TicketNO digits of the new ID.
         If TicketNO.Length > F_TicketNO Then TicketNO = TicketNO.Substring(0, F_TicketNO)
@@ -96,7 +97,7 @@ Public Class FormParkingIn
         nextNo = TicketNO.PadLeft(F_TicketNO).Replace(" ", "0")
         LabelEJP.Text = LabelEJP.Text & nextNo
 
-        SQL_quiry1("update exParkingSystem set TicketNo=N'" & LabelEJP.Text.Replace(" ", "") & "' where ParkingID=" & TicketNO, False, False)
+        SQL_quiry1("update exParkingSystem set TicketNo=N'" & LabelEJP.Text.Replace(" ", "") & "' where ParkingID=" & ParkingID, False, False)
         LabelBarcode.Text = DORVOLIO.vb.BarcodeMaker.StringToCode128(LabelEJP.Text.Replace("  ", ""))
     End Sub
 
