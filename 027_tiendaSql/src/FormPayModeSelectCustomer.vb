@@ -15,7 +15,7 @@ Public Class FormPayModeSelectCustomer
 
                 ' The case order follows the mode list, so "ab" becomes "%ab%" in mode 0.
                 Select Case ComboBoxSqlType.SelectedIndex
-                    Case 0
+                    Case 0, -1
                         str = "%" & TextBoxFind.Text & "%"
                     Case 1
                         str = TextBoxFind.Text
@@ -32,7 +32,7 @@ Public Class FormPayModeSelectCustomer
                     Dim str As String = ""
 
                     Select Case ComboBoxSqlType.SelectedIndex
-                        Case 0
+                        Case 0, -1
                             str = "%" & TextBoxFind.Text & "%"
                         Case 1
                             str = TextBoxFind.Text
@@ -45,6 +45,7 @@ Public Class FormPayModeSelectCustomer
                     ' with the name pattern.
                     Me.CustomersTableAdapter.FillBy5(Me.JalvitiaDataSet.Customers, str, 0)
                 Catch ex2 As Exception
+                    MessageBox.Show(ex2.Message)
                 End Try
             End Try
         End If
