@@ -112,7 +112,9 @@ Public Class FormPriceComparison
                     Application.DoEvents()
                     粘贴()
                 Catch ex As Exception
-                    ' Any failure ends the paste silently; rows added before it stay in the list.
+                    ' Any failure ends the paste with a message; rows added before it stay in the list.
+                    _logger.LogError(ex, "快速录入......粘贴失败")
+                    MsgBox("粘贴失败: " & ex.Message)
                     Exit Sub
                 End Try
             Else
@@ -217,7 +219,7 @@ Public Class FormPriceComparison
                     Return 默认值
                 Else
                     If 过滤 Then fields(位置) = Regex.Replace(fields(位置), My.Settings.TxtFilterRule, "")
-                    If 过滤汉字 Then fields(位置) = Regex.Replace(fields(2), "[\u4e00-\u9fa5]", "")
+                    If 过滤汉字 Then fields(位置) = Regex.Replace(fields(位置), "[\u4e00-\u9fa5]", "")
                     ' Removes a trailing CR and all apostrophes before the numeric check.
                     fields(位置) = fields(位置).TrimEnd(ChrW(13)).Replace("'", "")
                     If 是数字 Then
