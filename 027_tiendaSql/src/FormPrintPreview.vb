@@ -49,27 +49,31 @@ Public Class FormPrintPreview
         Dim format As New StringFormat(StringFormatFlags.LineLimit)
 
         Dim CompanyName As String = My.Settings.CompanyName
-        Dim FontNameETC = New Font("Arial Black", 12)
-        e.Graphics.DrawString(CompanyName, FontNameETC, Brushes.Black, Position, format)
+        Using FontNameETC As New Font("Arial Black", 12)
+            e.Graphics.DrawString(CompanyName, FontNameETC, Brushes.Black, Position, format)
+        End Using
 
         Try
             ' A company name over 18 characters pushes the body down two extra blank lines below
             ' the header.
-            If CompanyName.Length > 18 Then
-                e.Graphics.DrawString(vbNewLine & vbNewLine & vbNewLine & vbNewLine & prn_string & vbNewLine & vbNewLine,
-                              New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
-                              New SolidBrush(Color.Black), Position, format)
-            Else
-                e.Graphics.DrawString(vbNewLine & vbNewLine & prn_string & vbNewLine & vbNewLine,
-                              New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)),
-                              New SolidBrush(Color.Black), Position, format)
-            End If
+            Using BodyFont As New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize)), BodyBrush As New SolidBrush(Color.Black)
+                If CompanyName.Length > 18 Then
+                    e.Graphics.DrawString(vbNewLine & vbNewLine & vbNewLine & vbNewLine & prn_string & vbNewLine & vbNewLine,
+                                  BodyFont,
+                                  BodyBrush, Position, format)
+                Else
+                    e.Graphics.DrawString(vbNewLine & vbNewLine & prn_string & vbNewLine & vbNewLine,
+                                  BodyFont,
+                                  BodyBrush, Position, format)
+                End If
+            End Using
         Catch ex As Exception
             ' If the font settings cannot build a Font, the error is shown and the body still
             ' prints in 9-point, without header spacing.
             MsgBox(ex.Message)
-            e.Graphics.DrawString(prn_string, New Font("Chinese2312_2x1", 9), Brushes.Black, Position, format)
+            e.Graphics.DrawString(prn_string, PrintFont, Brushes.Black, Position, format)
         End Try
+        PrintFont.Dispose()
 
     End Sub
 
@@ -106,7 +110,7 @@ Public Class FormPrintPreview
     End Sub
 
     Private Sub comboxFont_SelectedIndexChanged(sender As Object, e As EventArgs) Handles comboxFont.SelectedIndexChanged
-        RichTextBox1.Font = New Font(My.Settings.ChnTicketDefaultFont, Convert.ToSingle(My.Settings.CookFontSize))
+        RichTextBox1.Font = New Font(comboxFont.Text, Convert.ToSingle(My.Settings.CookFontSize))
     End Sub
 End Class
 End Namespace
