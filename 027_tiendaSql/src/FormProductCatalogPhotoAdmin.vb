@@ -41,6 +41,7 @@ Public Class FormProductCatalogPhotoAdmin
                     ' stream stays open until after Save.
                     PicturePictureBoxiPhone.Image() = Image.FromStream(myStream)
                 Catch ex As Exception
+                    Throw
                 Finally
 
                 End Try
@@ -72,6 +73,8 @@ Public Class FormProductCatalogPhotoAdmin
             Else
                 MsgBox("文件不存在或者格式不能识别")
             End If
+        Finally
+            If myStream IsNot Nothing Then myStream.Close()
         End Try
     End Sub
 
@@ -104,11 +107,11 @@ Public Class FormProductCatalogPhotoAdmin
        "SELECT   ISNULL (Categories.CategoryName2 ,Categories.CategoryName) as CategoryName2  FROM [Categories]  where [CategoryName] IS NOT NULL and CategoryName<>'' Order by [CategoryName2]"
 
 
-            Dim conn = New SqlClient.SqlConnection(ModuleMain.ConPublic.ConnectionString)
+            Using conn As New SqlClient.SqlConnection(ModuleMain.ConPublic.ConnectionString)
             conn.Open()
 
             Dim comm = New SqlClient.SqlCommand(v6, conn)
-            Dim reader = comm.ExecuteReader()
+            Using reader As SqlClient.SqlDataReader = comm.ExecuteReader()
 
             Dim strings As ArrayList = New ArrayList
             ' "新产品" always sits at index 0, ahead of the database names.
@@ -138,9 +141,11 @@ Public Class FormProductCatalogPhotoAdmin
                     End If
                 End If
             End While
+            End Using
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -238,6 +243,8 @@ Public Class FormProductCatalogPhotoAdmin
     End Sub
     Public Sub syncCatalogPhoto()
         Try
+            If ModuleMain.isSyncingCatalogPhotoPic Then Exit Sub
+            ModuleMain.isSyncingCatalogPhotoPic = True
             ' The upload runs off the UI thread so hashing and transfer do not freeze the window.
             Dim t As New Threading.Thread(AddressOf syncCatalogPhotoProcess)
             ' A background thread does not keep the process alive after the window's application
@@ -246,21 +253,21 @@ Public Class FormProductCatalogPhotoAdmin
             t.Start()
 
         Catch ex As Exception
-
+            ModuleMain.isSyncingCatalogPhotoPic = False
         End Try
 
     End Sub
     Public Sub syncCatalogPhotoProcess()
         Try
-            ' "F" means no connection, and the run stops before the syncing flag is set.
+            ' "F" means no connection, and the run stops here.
             If (ModuleMain.GetFtpInfo("") = "F") Then
-                Text = "网络连接故障，请检查是否连接上internet。"
+                更新界面(Sub() Text = "网络连接故障，请检查是否连接上internet。")
                 Exit Sub
             End If
             Dim list As String = ModuleMain.GetHttpFile(My.Settings.URL_upload_to_web_HttpPath + "/md5listhome.php", "")
 
-            ' Other code can read this flag while an upload is running. It is cleared only on the
-            ' success path below.
+            ' Other code can read this flag while an upload is running. It is cleared when the
+            ' run ends.
             ModuleMain.isSyncingCatalogPhotoPic = True
             Try
                 Dim exts As List(Of String) = New List(Of String)()
@@ -273,15 +280,14 @@ Public Class FormProductCatalogPhotoAdmin
                 ' Two extra steps are reserved beyond one per file, and the bar is set to its
                 ' maximum once the index has been uploaded. A file that fails leaves its step
                 ' unfilled.
-                ProgressBar1.Maximum = files.Count + 2
-                ProgressBar1.Value = 0
+                更新界面(Sub() ProgressBar1.Maximum = files.Count + 2)
+                更新界面(Sub() ProgressBar1.Value = 0)
                 Dim s2 As System.Text.StringBuilder = New System.Text.StringBuilder()
                 For Each s As String In files
                     Try
                         Dim fn As String = Path.GetFileName(s)
 
-                        ToolStripStatusLabel1.Text = "检查/上传: " + fn
-                        Application.DoEvents()
+                        更新界面(Sub() ToolStripStatusLabel1.Text = "检查/上传: " + fn)
                         Dim md5 As String = DORVOLIO.Tools.GetFileMd5Hash(s)
 
                         ' This is a plain substring search over the downloaded text, so any file
@@ -306,12 +312,11 @@ Public Class FormProductCatalogPhotoAdmin
                                 ModuleMain.Upload("sync/home/" & md5 & ".jpg", s, True)
                             End Try
                         End If
-                        ProgressBar1.Value = ProgressBar1.Value + 1
+                        更新界面(Sub() ProgressBar1.Value = ProgressBar1.Value + 1)
                     Catch ex As Exception
                         全局调试.Log("err " & ex.Message, "", DORVOLIO.Enums.调试级别.信息)
 
                         Try
-                            Application.DoEvents()
                             _log.sale(0, String.Format("--------------{0}[同步系统] 上传CatalogPhoto图片 Error:", ModuleMain.PCNameAndUid()) & "文件" & s & " [信息] " + ex.Message, 9999D)
 
 
@@ -319,7 +324,6 @@ Public Class FormProductCatalogPhotoAdmin
 
                         End Try
 
-                        Application.DoEvents()
                     End Try
                 Next
 
@@ -336,17 +340,30 @@ Public Class FormProductCatalogPhotoAdmin
                 Catch ex As Exception
 
                 End Try
-                ProgressBar1.Value = ProgressBar1.Maximum
+                更新界面(Sub() ProgressBar1.Value = ProgressBar1.Maximum)
                 MsgBox("成功上传CatalogPhoto资料", MsgBoxStyle.Information, "提示")
                 ModuleMain.isSyncingCatalogPhotoPic = False
 
-                ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料"
+                更新界面(Sub() ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料")
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
 
         Catch ex As Exception
 
+        Finally
+            ModuleMain.isSyncingCatalogPhotoPic = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs a change of the window on the window's own thread. Once the window is closed the change
+    ''' is skipped and the upload goes on.
+    ''' </summary>
+    Private Sub 更新界面(ByVal change As MethodInvoker)
+        Try
+            Invoke(change)
+        Catch ex As Exception When IsDisposed OrElse Not IsHandleCreated
         End Try
     End Sub
 
@@ -371,6 +388,7 @@ Public Class FormProductCatalogPhotoAdmin
                 Try
                     PictureBoxiPad.Image() = Image.FromStream(myStream)
                 Catch ex As Exception
+                    Throw
                 Finally
 
                 End Try
@@ -398,6 +416,8 @@ Public Class FormProductCatalogPhotoAdmin
             Else
                 MsgBox("文件不存在或者格式不能识别")
             End If
+        Finally
+            If myStream IsNot Nothing Then myStream.Close()
         End Try
     End Sub
 
@@ -411,6 +431,7 @@ Public Class FormProductCatalogPhotoAdmin
                 Try
                     PictureBoxGuia.Image() = Image.FromStream(myStream)
                 Catch ex As Exception
+                    Throw
                 Finally
 
                 End Try
@@ -438,6 +459,8 @@ Public Class FormProductCatalogPhotoAdmin
             Else
                 MsgBox("文件不存在或者格式不能识别")
             End If
+        Finally
+            If myStream IsNot Nothing Then myStream.Close()
         End Try
     End Sub
 
@@ -461,11 +484,11 @@ Public Class FormProductCatalogPhotoAdmin
                  "SELECT   CategoryName FROM      Categories WHERE   (CategoryName IS NOT NULL) and CategoryName<>'' ORDER BY CategoryName"
 
 
-            Dim conn = New SqlClient.SqlConnection(ModuleMain.ConPublic.ConnectionString)
+            Using conn As New SqlClient.SqlConnection(ModuleMain.ConPublic.ConnectionString)
             conn.Open()
 
             Dim comm = New SqlClient.SqlCommand(v6, conn)
-            Dim reader = comm.ExecuteReader()
+            Using reader As SqlClient.SqlDataReader = comm.ExecuteReader()
 
             Dim strings As ArrayList = New ArrayList
             ComboBox1.Items.Clear()
@@ -491,9 +514,11 @@ Public Class FormProductCatalogPhotoAdmin
                     End If
                 End If
             End While
+            End Using
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
