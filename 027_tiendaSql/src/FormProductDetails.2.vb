@@ -19,8 +19,8 @@ Partial Public Class FormProductDetails
         Dim lnTotal As Int32
         Dim lnCLe As Int32
 
-        ' A character that is not a digit ends the summing without any message. The check digit is
-        ' still appended from whatever was summed before that point.
+        ' A character that is not a digit ends the summing and the error is passed on to the
+        ' caller, so no check digit is appended.
         Try
             ichiffre = Convert.ToInt32(Mid(ean_13.Substring(1), 1, 1))
             impair += ichiffre
@@ -46,9 +46,9 @@ Partial Public Class FormProductDetails
 
             ichiffre = Convert.ToInt32(Mid(ean_13.Substring(4), 1, 1))
             pair += ichiffre
+            ichiffre = Convert.ToInt32(Mid(ean_13.Substring(6), 1, 1))
+            pair += ichiffre
             If ean_13.Length = 12 Then
-                ichiffre = Convert.ToInt32(Mid(ean_13.Substring(6), 1, 1))
-                pair += ichiffre
 
                 ichiffre = Convert.ToInt32(Mid(ean_13.Substring(8), 1, 1))
                 pair += ichiffre
@@ -58,7 +58,7 @@ Partial Public Class FormProductDetails
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 
@@ -98,7 +98,7 @@ Partial Public Class FormProductDetails
                         ' A 13- or 8-digit code is rebuilt from its leading digits, so a wrong
                         ' last digit is replaced by the computed one.
                         If NewCode.Length = 13 Then
-                            MakeEAN13(UserCodeTextBox.Text.Substring(0, 12))
+                            MakeEAN13(NewCode.Substring(0, 12))
                         ElseIf NewCode.Length = 8 Then
                             MakeEAN13(NewCode.Substring(0, 7))
                         End If
@@ -145,7 +145,15 @@ Partial Public Class FormProductDetails
                 ean13Check = BarCodeTextBox.Text
                 ' Only a 12-character bar code gets a check digit; 13 characters are kept as
                 ' typed.
-                If (ean13Check.Length = 12) Then BarCodeTextBox.Text = CheckCode(ean13Check)
+                Try
+                    If (ean13Check.Length = 12) Then BarCodeTextBox.Text = CheckCode(ean13Check)
+                Catch ex As Exception
+                    If My.Settings.Language = "es-ES" Then
+                        MsgBox("EAN13 Err")
+                    Else
+                        MsgBox("EAN13出现错误")
+                    End If
+                End Try
             End If
             '--------------検証記号-----------------
 
