@@ -1,5 +1,6 @@
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
+Imports System.Globalization
 
 Namespace tienda_Sql
 ''' <summary>
@@ -138,24 +139,24 @@ Public Class FormProductDetailsMore
             ' is closed after the Photo entry. The checkbox is written as the string "True" or
             ' "False".
             fjson = "'{""DiscountRatioOn"":""" & CheckBoxDiscountRatio.Checked & """"
-            fjson = fjson & ",""DiscountRatio2"":" & NumericUpDown2.Value
-            fjson = fjson & ",""DiscountRatio3"":" & NumericUpDown3.Value
-            fjson = fjson & ",""DiscountRatio4"":" & NumericUpDown4.Value
-            fjson = fjson & ",""DiscountRatio5"":" & NumericUpDown5.Value
-            fjson = fjson & ",""DiscountRatio6"":" & NumericUpDown6.Value
-            fjson = fjson & ",""DiscountRatio7"":" & NumericUpDown7.Value
-            fjson = fjson & ",""DiscountRatio8"":" & NumericUpDown8.Value
+            fjson = fjson & ",""DiscountRatio2"":" & NumericUpDown2.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio3"":" & NumericUpDown3.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio4"":" & NumericUpDown4.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio5"":" & NumericUpDown5.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio6"":" & NumericUpDown6.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio7"":" & NumericUpDown7.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatio8"":" & NumericUpDown8.Value.ToString(CultureInfo.InvariantCulture)
 
             ' An empty price box is saved as 0.
-            fjson = fjson & ",""DiscountRatioPrice2"":" & Convert.ToDecimal(If(UnitPriceTextBox2.TextLength = 0, 0, UnitPriceTextBox2.Text))
-            fjson = fjson & ",""DiscountRatioPrice3"":" & Convert.ToDecimal(If(UnitPriceTextBox3.TextLength = 0, 0, UnitPriceTextBox3.Text))
-            fjson = fjson & ",""DiscountRatioPrice4"":" & Convert.ToDecimal(If(UnitPriceTextBox4.TextLength = 0, 0, UnitPriceTextBox4.Text))
-            fjson = fjson & ",""DiscountRatioPrice5"":" & Convert.ToDecimal(If(UnitPriceTextBox5.TextLength = 0, 0, UnitPriceTextBox5.Text))
-            fjson = fjson & ",""DiscountRatioPrice6"":" & Convert.ToDecimal(If(UnitPriceTextBox6.TextLength = 0, 0, UnitPriceTextBox6.Text))
-            fjson = fjson & ",""DiscountRatioPrice7"":" & Convert.ToDecimal(If(UnitPriceTextBox7.TextLength = 0, 0, UnitPriceTextBox7.Text))
-            fjson = fjson & ",""DiscountRatioPrice8"":" & Convert.ToDecimal(If(UnitPriceTextBox8.TextLength = 0, 0, UnitPriceTextBox8.Text))
-            fjson = fjson & ",""Size"":" & NumSize.Value
-            fjson = fjson & ",""Weight"":" & NumWeight.Value
+            fjson = fjson & ",""DiscountRatioPrice2"":" & Convert.ToDecimal(If(UnitPriceTextBox2.TextLength = 0, 0, UnitPriceTextBox2.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice3"":" & Convert.ToDecimal(If(UnitPriceTextBox3.TextLength = 0, 0, UnitPriceTextBox3.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice4"":" & Convert.ToDecimal(If(UnitPriceTextBox4.TextLength = 0, 0, UnitPriceTextBox4.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice5"":" & Convert.ToDecimal(If(UnitPriceTextBox5.TextLength = 0, 0, UnitPriceTextBox5.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice6"":" & Convert.ToDecimal(If(UnitPriceTextBox6.TextLength = 0, 0, UnitPriceTextBox6.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice7"":" & Convert.ToDecimal(If(UnitPriceTextBox7.TextLength = 0, 0, UnitPriceTextBox7.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""DiscountRatioPrice8"":" & Convert.ToDecimal(If(UnitPriceTextBox8.TextLength = 0, 0, UnitPriceTextBox8.Text)).ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""Size"":" & NumSize.Value.ToString(CultureInfo.InvariantCulture)
+            fjson = fjson & ",""Weight"":" & NumWeight.Value.ToString(CultureInfo.InvariantCulture)
             ' JsonConvert.ToString quotes and escapes for JSON. Doubling single quotes then keeps
             ' the value inside the SQL literal.
             fjson = fjson & ",""Warehouse"":" & JsonConvert.ToString(TextBoxWarehouse.Text).Replace("'", "''")
