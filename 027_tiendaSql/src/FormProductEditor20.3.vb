@@ -8,8 +8,7 @@ Partial Public Class FormProductEditor20
 
     ''' <summary>
     ''' Stores the tier discount settings as one JSON text in Products.fjson2, keyed by ProductID.
-    ''' An empty price box is written as 0. Convert.ToDecimal throws on any other non-numeric text,
-    ''' and nothing here catches it.
+    ''' An empty or non-numeric price box is written as 0. Prices are written with a decimal point.
     ''' </summary>
     Private Sub 保存更多信息()
         ' This only ever sets DiscountRatio to True; an unchecked box leaves its current value
@@ -18,22 +17,22 @@ Partial Public Class FormProductEditor20
         ' The leading and trailing single quotes make the whole JSON an SQL string literal. The
         ' check state is written as the quoted text "True" or "False", not as a JSON boolean.
         fjson = "'{""DiscountRatioOn"":""" & CheckBoxDiscountRatio.Checked & """"
-        fjson = fjson & ",""DiscountRatio2"":" & NumericUpDown2.Value
-        fjson = fjson & ",""DiscountRatio3"":" & NumericUpDown3.Value
-        fjson = fjson & ",""DiscountRatio4"":" & NumericUpDown4.Value
-        fjson = fjson & ",""DiscountRatio5"":" & NumericUpDown5.Value
-        fjson = fjson & ",""DiscountRatio6"":" & NumericUpDown6.Value
-        fjson = fjson & ",""DiscountRatio7"":" & NumericUpDown7.Value
-        fjson = fjson & ",""DiscountRatio8"":" & NumericUpDown8.Value
+        fjson = fjson & ",""DiscountRatio2"":" & NumericUpDown2.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio3"":" & NumericUpDown3.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio4"":" & NumericUpDown4.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio5"":" & NumericUpDown5.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio6"":" & NumericUpDown6.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio7"":" & NumericUpDown7.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        fjson = fjson & ",""DiscountRatio8"":" & NumericUpDown8.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
-        fjson = fjson & ",""DiscountRatioPrice2"":" & Convert.ToDecimal(If(UnitPriceTextBox2.TextLength = 0, "0", UnitPriceTextBox2.Text))
-        fjson = fjson & ",""DiscountRatioPrice3"":" & Convert.ToDecimal(If(UnitPriceTextBox3.TextLength = 0, "0", UnitPriceTextBox3.Text))
-        fjson = fjson & ",""DiscountRatioPrice4"":" & Convert.ToDecimal(If(UnitPriceTextBox4.TextLength = 0, "0", UnitPriceTextBox4.Text))
-        fjson = fjson & ",""DiscountRatioPrice5"":" & Convert.ToDecimal(If(UnitPriceTextBox5.TextLength = 0, "0", UnitPriceTextBox5.Text))
+        fjson = fjson & ",""DiscountRatioPrice2"":" & PriceJson(UnitPriceTextBox2.Text)
+        fjson = fjson & ",""DiscountRatioPrice3"":" & PriceJson(UnitPriceTextBox3.Text)
+        fjson = fjson & ",""DiscountRatioPrice4"":" & PriceJson(UnitPriceTextBox4.Text)
+        fjson = fjson & ",""DiscountRatioPrice5"":" & PriceJson(UnitPriceTextBox5.Text)
 
-        fjson = fjson & ",""DiscountRatioPrice6"":" & Convert.ToDecimal(If(UnitPriceTextBox6.TextLength = 0, "0", UnitPriceTextBox6.Text))
-        fjson = fjson & ",""DiscountRatioPrice7"":" & Convert.ToDecimal(If(UnitPriceTextBox7.TextLength = 0, "0", UnitPriceTextBox7.Text))
-        fjson = fjson & ",""DiscountRatioPrice8"":" & Convert.ToDecimal(If(UnitPriceTextBox8.TextLength = 0, "0", UnitPriceTextBox8.Text))
+        fjson = fjson & ",""DiscountRatioPrice6"":" & PriceJson(UnitPriceTextBox6.Text)
+        fjson = fjson & ",""DiscountRatioPrice7"":" & PriceJson(UnitPriceTextBox7.Text)
+        fjson = fjson & ",""DiscountRatioPrice8"":" & PriceJson(UnitPriceTextBox8.Text)
 
         fjson = fjson & "}'"
 
@@ -41,6 +40,11 @@ Partial Public Class FormProductEditor20
         SQL_quiry1("update Products set  [fjson2]=" & fjson & " where [ProductID]='" & ProductIDTextBox.Text.Replace("'", "''") & "'", False, False)
 
     End Sub
+    Private Function PriceJson(ByVal text As String) As String
+        Dim v As Decimal
+        If Not Decimal.TryParse(text, v) Then v = 0
+        Return v.ToString(System.Globalization.CultureInfo.InvariantCulture)
+    End Function
     ''' <summary>
     ''' The cancel flag suppresses the empty-field prompts in the LostFocus handlers that fire while
     ''' the form closes.
@@ -247,7 +251,7 @@ Partial Public Class FormProductEditor20
                 acum2 = acum2 + t
             End If
         Catch ex As Exception
-
+            Throw
         End Try
         ' EAN-13 weights odd-indexed digits by 3, while EAN-8 weights even-indexed ones by 3. That
         ' is why the multiplier swaps here.
@@ -285,7 +289,7 @@ Partial Public Class FormProductEditor20
                         ' For a full code, the check digit is recomputed from the body. If the
                         ' result differs from what was typed, the box has been rewritten and the
                         ' user is told.
-                        If a.Length = 13 Then MakeEAN13(UserCodeTextBox.Text.Substring(0, 12)) Else If a.Length = 8 Then MakeEAN13(a.Substring(0, 7))
+                        If a.Length = 13 Then MakeEAN13(a.Substring(0, 12)) Else If a.Length = 8 Then MakeEAN13(a.Substring(0, 7))
                         If a <> UserCodeTextBox.Text Then
                             If My.Settings.Language = "es-ES" Then
                                 MsgBox("El código original barra de formato de error,cambiar [ " & a & " ] a [ " & UserCodeTextBox.Text & " ]")
