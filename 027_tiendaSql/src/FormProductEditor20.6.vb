@@ -31,7 +31,7 @@ Partial Public Class FormProductEditor20
     Private Sub ButtonMore_Click(sender As Object, e As EventArgs) Handles ButtonMore.Click
         Try
             ' CInt throws on non-numeric ID text, and the catch then skips the save and the dialog
-            ' without any message.
+            ' and shows the error message.
             myPID = CInt(ProductIDTextBox.Text)
             ' Saves before opening the details dialog so it works on the stored record.
             save()
@@ -51,7 +51,7 @@ Partial Public Class FormProductEditor20
             ' Disposing the default instance means the next use gets a fresh form.
             FormProductDetailsMore.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
