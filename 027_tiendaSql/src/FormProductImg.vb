@@ -13,7 +13,7 @@ Public Class FormProductImg
         Try
             Me.Products1TableAdapter.Fill(Me.JalvitiaDataSet.Products1, pid)
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
