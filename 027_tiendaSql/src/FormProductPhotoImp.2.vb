@@ -48,9 +48,11 @@ Partial Public Class FormProductPhotoImp
                     rawImagedATA = SQL_quiryIMG(ProductID)
                     If rawImagedATA IsNot Nothing Then
                         Dim userImage As Byte() = CType(rawImagedATA, Byte())
-                        Dim ms As New MemoryStream(userImage, True)
-                        System.Drawing.Image.FromStream(ms).Save(FileNewName, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        ms.Dispose()
+                        Using ms As New MemoryStream(userImage, True)
+                            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                                img.Save(FileNewName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            End Using
+                        End Using
                         ' Obtain the MD5 of the file and compare it to the hash in the database
                     End If
                     md5FromDB = getFileMd5Hash(FileNewName)

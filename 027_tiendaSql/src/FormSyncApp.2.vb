@@ -372,10 +372,12 @@ NextX:
                     Dim newMd5 As String
                     If imageData IsNot Nothing Then
                         Dim bytes As Byte() = CType(imageData, Byte())
-                        Dim ms As New MemoryStream(bytes, True)
-                        Image.FromStream(ms).Save(targetFile, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        Threading.Thread.Sleep(50)
-                        ms.Dispose()
+                        Using ms As New MemoryStream(bytes, True)
+                            Using img As Image = Image.FromStream(ms)
+                                img.Save(targetFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            End Using
+                            Threading.Thread.Sleep(50)
+                        End Using
                     End If
                     newMd5 = Tools.GetFileMd5Hash(targetFile)
                     Try
