@@ -78,7 +78,8 @@ Partial Public Class FormProductPhotoImp
                 Me.ProductsRemoteTableAdapter.FillBySYNC(Me.JalvitiaDataSet.ProductsRemote)
             End If
         Catch ex As Exception
-
+            ToolStripStatusLabel3.Text = ex.Message
+            Return
         End Try
         isSyncingHomePic = True
         remindSecounds = 0
@@ -158,11 +159,10 @@ Partial Public Class FormProductPhotoImp
                 Dim recordcount As Integer = SQL_quiry1("SELECT count(*) FROM Products " & IIf(coditional = "where", "", coditional), True)
                 ProgressBar1.Maximum = recordcount
                 Dim i As Integer = 0
-                Dim conn As SqlConnection
-                conn = New SqlConnection(My.Settings.ConnectionString)
+                Using conn As SqlConnection = New SqlConnection(My.Settings.ConnectionString)
                 conn.Open()
                 Dim cmd As SqlCommand = New SqlCommand(sqlcmds, conn)
-                Dim reader As SqlDataReader = cmd.ExecuteReader()
+                Using reader As SqlDataReader = cmd.ExecuteReader()
                 Do While reader.Read()
                     i = i + 1
 
@@ -279,6 +279,8 @@ Partial Public Class FormProductPhotoImp
 
 
                 Loop
+                End Using
+                End Using
                 ' Queued UPDATE statements are sent once as a single batch after the loop.
                 Debug.Print("对比E2 耗时" & watch.Elapsed.Minutes & "分" & watch.Elapsed.Seconds & "秒" & vbNewLine & vbNewLine)
                 If Not builderScanfile Is Nothing Then
@@ -296,11 +298,15 @@ Partial Public Class FormProductPhotoImp
             End If
 
         Catch ex As Exception
-
+            ToolStripStatusLabel3.Text = ex.Message
+            Return
         End Try
 
         ' Count minus one, so index runs over every row from 0 to count - 1. CInt needs the
         ' navigator's count text to be numeric.
+        If CInt(BindingNavigatorCountItem.Text) = 0 Then
+            Return
+        End If
         ProgressBar1.Maximum = CInt(BindingNavigatorCountItem.Text) - 1
 
         If My.Settings.ProductNoInportImage = True Or _
@@ -351,7 +357,7 @@ Partial Public Class FormProductPhotoImp
                 Dim productID As String = ProductsRemoteDataGridView.Rows(index).Cells("ProductID1").Value
 
 
-                Dim currenRealpath As String = BarCodeLabel1.Text.Replace("/", "-").Replace("\", "-") + ".jpg"
+                Dim currenRealpath As String = md5.Replace("/", "-").Replace("\", "-") + ".jpg"
 
                 ' The "<split>" prefix makes IndexOf match only text that follows that marker in
                 ' md5List, not any substring of a name.
@@ -415,9 +421,11 @@ Partial Public Class FormProductPhotoImp
 
                                     If Not ResultBLOB Is Nothing Then
                                         Dim imageBytes As Byte() = DirectCast(ResultBLOB, Byte())
-                                        Dim stream As New System.IO.MemoryStream(imageBytes, True)
-                                        Image.FromStream(stream).Save(desFilename, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                        stream.Dispose()
+                                        Using stream As New System.IO.MemoryStream(imageBytes, True)
+                                            Using img As Image = Image.FromStream(stream)
+                                                img.Save(desFilename, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                            End Using
+                                        End Using
                                     End If
 
                                     Dim DBphotoMd5MacBase64Q As String = getFileMd5Hash(desFilename)
@@ -492,7 +500,7 @@ Partial Public Class FormProductPhotoImp
 
                     Else
                         If md5List.Length > 1000 Then
-                            md5List.Replace(mLength, "")
+                            md5List = md5List.Replace(mLength, "")
                         End If
 
 

@@ -418,7 +418,7 @@ Partial Public Class FormSyncApp
                 Dim photoMD5FormCloud As String = Me.ProductsRemoteDataGridView.Rows(i).Cells("Column1").Value
                 Dim photoMD5FromDB As String = Me.ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value
                 Dim ProductID As String = Me.ProductsRemoteDataGridView.Rows(i).Cells("ProductID1").Value
-                Dim barcodephoto2 As String = Me.BarCodeLabel1.Text.Replace("/", "-").Replace("\", "-") & ".jpg"
+                Dim barcodephoto2 As String = barcode.Replace("/", "-").Replace("\", "-") & ".jpg"
                 ' In the grid pass, lookups prefix the key with the list separator. Local-picture
                 ' mode swaps the key for the file hash.
                 Dim bufMD5byFile = "<split>" & BarCodeText
@@ -479,9 +479,11 @@ Partial Public Class FormSyncApp
                                     Dim buf As Object = SQL_quiryIMG(ProductID)
                                     If buf IsNot Nothing Then
                                         Dim buf2 As Byte() = CType(buf, Byte())
-                                        Dim ms As New System.IO.MemoryStream(buf2, True)
-                                        Image.FromStream(ms).Save(pathn, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                        ms.Dispose()
+                                        Using ms As New System.IO.MemoryStream(buf2, True)
+                                            Using img As Image = Image.FromStream(ms)
+                                                img.Save(pathn, System.Drawing.Imaging.ImageFormat.Jpeg)
+                                            End Using
+                                        End Using
                                     End If
                                     Dim md5 = GetFileMd5Hash(pathn)
 
