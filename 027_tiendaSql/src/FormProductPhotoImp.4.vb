@@ -80,9 +80,11 @@ Partial Public Class FormProductPhotoImp
                             conn.Dispose()
                         End If
                     Catch ex As Exception
-                        ' Any schema or insert error is dropped without a message. The copy and
-                        ' MD5 below still run on whatever the file holds.
+                        ' Any schema or insert error is shown, and the copy and MD5 below are
+                        ' skipped.
                         IsFilecreated = False
+                        MsgBox("创建测试数据库出错。 " & ex.Message)
+                        Exit Sub
                     End Try
                 End If
             End Using
@@ -130,12 +132,16 @@ Partial Public Class FormProductPhotoImp
                 ' FileShare.Delete lets the delete below remove the file while this stream is
                 ' still open. That matters when the picked file is the destination itself.
                 myStream = New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete)
-                ' Image.FromStream needs its stream open for the life of the image, so the stream
-                ' is closed only after the PNG has been written.
+                ' Image.FromStream needs its stream open for the life of the image, so the picture
+                ' is copied into a new bitmap and the stream is closed right after decoding.
                 Try
-                    PictureBoxBGiPad.Image = Image.FromStream(myStream)
+                    Using img As Image = Image.FromStream(myStream)
+                        PictureBoxBGiPad.Image = New Bitmap(img)
+                    End Using
                 Catch ex As Exception
+                    Throw
                 Finally
+                    myStream.Close()
                 End Try
 
                 ' If loadingbgipad is empty or Nothing, the delete or save throws and ends in the
@@ -145,8 +151,8 @@ Partial Public Class FormProductPhotoImp
                     My.Computer.FileSystem.DeleteFile(dest)
                 End If
                 ' Always written as PNG, whatever the format of the picked file. If decoding
-                ' failed above and the box has no image, this throws and the outer catch shows the
-                ' format message.
+                ' failed above, the outer catch has already shown the format message and nothing
+                ' was deleted.
                 PictureBoxBGiPad.Image.Save(dest, Imaging.ImageFormat.Png)
 
                 myStream.Close()
@@ -326,7 +332,8 @@ Partial Public Class FormProductPhotoImp
             Try
                 Me.ProductsRemoteTableAdapter.FillBySYNC(Me.JalvitiaDataSet.ProductsRemote)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
             watch.Reset()
             watch.Start()
@@ -389,14 +396,20 @@ Partial Public Class FormProductPhotoImp
                     ' The remote file is named by QProductName, while the local file is named by
                     ' barcode.
                     Dim remoteurl As String = url1 & "/sync/" & ProductsRemoteDataGridView.Rows(i).Cells("QProductName").Value.ToString & ".jpg"
+                    Dim existedBefore As Boolean = File.Exists(file_name)
                     Try
                         ' Overwrite is False, so an existing local file raises an exception. The
-                        ' catch gives every failure the same label, including a timeout after 3000
-                        ' ms or a missing remote file.
+                        ' catch labels it as existing only if the file was there before the
+                        ' download; other failures such as a timeout after 3000 ms or a missing
+                        ' remote file are labelled as failed.
                         My.Computer.Network.DownloadFile(remoteurl, file_name, Nothing, Nothing, False, 3000, False, FileIO.UICancelOption.DoNothing)
                         ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已下载"
                     Catch ex As Exception
-                        ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已存在"
+                        If existedBefore Then
+                            ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已存在"
+                        Else
+                            ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "下载失败"
+                        End If
                     End Try
 
                 End If
@@ -410,8 +423,8 @@ Partial Public Class FormProductPhotoImp
             ProgressBar1.Value = ProgressBar1.Maximum
             Me.Text = "下载http缓存文件完毕"
             Try
-                ' Elapsed.Minutes is only the minutes part (0 to 59), so hours are not shown.
-                ModuleMain.Set_log_sale("0", "--------------(" & My.Computer.Name & ")[" & ModuleMain.EmployeID & "][同步系统] 下载http缓存文件完毕。" & watch.Elapsed.Minutes & ":" & watch.Elapsed.Seconds & "分钟", 9999)
+                ' Whole minutes from TotalMinutes, so hours are counted in the minutes.
+                ModuleMain.Set_log_sale("0", "--------------(" & My.Computer.Name & ")[" & ModuleMain.EmployeID & "][同步系统] 下载http缓存文件完毕。" & Math.Floor(watch.Elapsed.TotalMinutes) & ":" & watch.Elapsed.Seconds & "分钟", 9999)
             Catch ex As Exception
             End Try
         Catch ex As Exception

@@ -88,7 +88,8 @@ Partial Public Class FormSyncApp
             Try
                 Me.ProductsRemoteTableAdapter.FillByPic2Name(Me.JalvitiaDataSet.ProductsRemote)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             watch.Reset()
@@ -154,16 +155,16 @@ Partial Public Class FormSyncApp
                     ' The remote name comes from the QProductName cell as filled by
                     ' FillByPic2Name, under the "/sync/" folder of the configured address.
                     Dim httpfile As String = url1 & "/sync/" & ProductsRemoteDataGridView.Rows(i).Cells("QProductName").Value.ToString & ".jpg"
+                    Dim existedBefore As Boolean = My.Computer.FileSystem.FileExists(ftpfile)
                     Try
 
                         ' Overwrite is off, the timeout is 3000 ms and no dialog is shown. An
-                        ' existing target file throws here, as does any other failure such as a
-                        ' timeout or a missing remote file. All of these end in the catch branch
-                        ' and get the same mark.
+                        ' existing target file throws here and is marked as existing; any other
+                        ' failure such as a timeout or a missing remote file is marked as failed.
                         My.Computer.Network.DownloadFile(httpfile, ftpfile, Nothing, Nothing, False, 3000, False, FileIO.UICancelOption.DoNothing)
                         ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已下载"
                     Catch ex As Exception
-                        ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已存在"
+                        ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = If(existedBefore, "已存在", "下载失败")
 
                     End Try
                 End If
@@ -173,9 +174,8 @@ Partial Public Class FormSyncApp
             ProgressBar1.Value = ProgressBar1.Maximum
             Me.Text = "下载http缓存文件完毕"
             Try
-                ' Minutes and Seconds are components of the elapsed time, not totals. A run of 1 h
-                ' 5 min 3 s logs "5:3".
-                _log.sale(0, String.Format("--------------{0}[同步系统] 下载http缓存文件完毕。", PCNameAndUid()) & watch.Elapsed.Minutes & ":" & watch.Elapsed.Seconds & "分钟", 9999D)
+                ' Whole minutes from TotalMinutes, so hours are counted in the minutes.
+                _log.sale(0, String.Format("--------------{0}[同步系统] 下载http缓存文件完毕。", PCNameAndUid()) & Math.Floor(watch.Elapsed.TotalMinutes) & ":" & watch.Elapsed.Seconds & "分钟", 9999D)
             Catch ex As Exception
 
             End Try
@@ -322,7 +322,8 @@ Partial Public Class FormSyncApp
             Try
                 Me.ProductsRemoteTableAdapter.FillByRemark2ProductName(Me.JalvitiaDataSet.ProductsRemote)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             watch.Reset()
@@ -373,12 +374,13 @@ Partial Public Class FormSyncApp
                     ' value alone, plus ".jpg", is the download address, so it must hold an
                     ' absolute URL.
                     Dim httpfile As String = ProductsRemoteDataGridView.Rows(i).Cells("QProductName").Value.ToString & ".jpg"
+                    Dim existedBefore As Boolean = My.Computer.FileSystem.FileExists(ftpfile)
                     Try
 
                         My.Computer.Network.DownloadFile(httpfile, ftpfile, Nothing, Nothing, False, 3000, False, FileIO.UICancelOption.DoNothing)
                         ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已下载"
                     Catch ex As Exception
-                        ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = "已存在"
+                        ProductsRemoteDataGridView.Rows(i).Cells("ColumnDBPic").Value = If(existedBefore, "已存在", "下载失败")
 
                     End Try
                 End If
@@ -387,7 +389,7 @@ Partial Public Class FormSyncApp
             ProgressBar1.Value = ProgressBar1.Maximum
             Me.Text = "下载http缓存文件完毕"
             Try
-                _log.sale(0, String.Format("--------------{0}[同步系统] 下载http缓存文件完毕。", PCNameAndUid()) & watch.Elapsed.Minutes & ":" & watch.Elapsed.Seconds & "分钟", 9999D)
+                _log.sale(0, String.Format("--------------{0}[同步系统] 下载http缓存文件完毕。", PCNameAndUid()) & Math.Floor(watch.Elapsed.TotalMinutes) & ":" & watch.Elapsed.Seconds & "分钟", 9999D)
             Catch ex As Exception
 
             End Try
