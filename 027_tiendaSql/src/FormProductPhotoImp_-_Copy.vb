@@ -93,10 +93,10 @@ Partial Public Class FormProductPhotoImp
         content = content & vbCrLf & "TextBoxYunS0;" & TextBoxYunS0.Text & vbCrLf & "TextBoxYunS01;" & TextBoxYunS01.Text
 
         content = content & vbCrLf & "TextBoxYunS;" & TextBoxYunS.Text
-        ' Turns line breaks into a literal "/n" so the text stays on one line of the file. vbCr is
-        ' replaced before vbCrLf, so a CRLF becomes two markers: "a" & vbCrLf & "b" gives "a/n" &
-        ' vbLf & "b", then "a/n/nb".
-        about = TextBoxAbout.Text.Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n")
+        ' Turns line breaks into a literal "/n" so the text stays on one line of the file. vbCrLf is
+        ' replaced before vbCr and vbLf, so a CRLF becomes one marker: "a" & vbCrLf & "b" gives
+        ' "a/nb".
+        about = TextBoxAbout.Text.Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n")
         content = content & vbCrLf & "about;" & about
         'SyncPollInterval
         content = content & vbCrLf & "SyncPollInterval;" & My.Settings.dhSyncPollInterval
@@ -206,7 +206,7 @@ Partial Public Class FormProductPhotoImp
                     content
                 ' The name is overwritten without asking only when the cell is empty. Otherwise
                 ' the user confirms.
-                If DataGridView1.CurrentRow.Cells("Name1").Value = Nothing Then
+                If IsDBNull(DataGridView1.CurrentRow.Cells("Name1").Value) OrElse DataGridView1.CurrentRow.Cells("Name1").Value = Nothing Then
                     Dim content1 As String
                     content1 = FormProduct.ProductsDataGridView.Rows(FormProduct.ProductsDataGridView.CurrentCell.RowIndex).Cells("ProductName").Value.ToString
                     DataGridView1.CurrentRow.Cells("Name1").Value =
@@ -239,30 +239,33 @@ Partial Public Class FormProductPhotoImp
                             Try
                                 Dim strCategoryLogo As String
 
-                                ' Reads Description from row id - 1, which relies on home IDs
-                                ' matching grid positions (ID 1 at row 0).
-                                strCategoryLogo = ModuleMain.AppPath & "\" & "Bakup\Photo\home" & "\" & DataGridView1.Rows(id - 1).Cells("Description").Value.ToString
+                                ' Reads Description from the clicked grid row.
+                                strCategoryLogo = ModuleMain.AppPath & "\" & "Bakup\Photo\home" & "\" & DataGridView1.Rows(crow).Cells("Description").Value.ToString
                                 Dim picture As Byte()
                                 picture = CType(resultPIC, Byte())
                                 Dim ms As MemoryStream = New MemoryStream(picture, True)
-                                Image.FromStream(ms).Save(strCategoryLogo, ImageFormat.Jpeg)
-                                DataGridView1(2, crow).Value = Image.FromStream(ms)
+                                Dim img As Image = Image.FromStream(ms)
+                                img.Save(strCategoryLogo, ImageFormat.Jpeg)
+                                DataGridView1(2, crow).Value = New Bitmap(img)
                                 Dim conn As New SqlConnection(My.Settings.ConnectionString)
                                 Try
                                     conn.Open()
                                 Catch ex As Exception
                                 End Try
 
-                                Dim cmd As New SqlCommand
-                                cmd.Connection = conn
-                                ' 120 * 5000 = 600000 seconds.
-                                cmd.CommandTimeout = 120 * 5000
-                                cmd.CommandText = "UPDATE   home  SET Picture =  @bytes where ID=" & id
-                                ' The picture bytes go in as a parameter, so they never pass
-                                ' through the SQL text.
-                                cmd.Parameters.Add("@bytes", SqlDbType.Binary).Value = picture
-                                cmd.ExecuteScalar()
-                                conn.Close()
+                                Try
+                                    Dim cmd As New SqlCommand
+                                    cmd.Connection = conn
+                                    ' 120 * 5000 = 600000 seconds.
+                                    cmd.CommandTimeout = 120 * 5000
+                                    cmd.CommandText = "UPDATE   home  SET Picture =  @bytes where ID=" & id
+                                    ' The picture bytes go in as a parameter, so they never pass
+                                    ' through the SQL text.
+                                    cmd.Parameters.Add("@bytes", SqlDbType.Binary).Value = picture
+                                    cmd.ExecuteScalar()
+                                Finally
+                                    conn.Close()
+                                End Try
                                 ms.Dispose()
                             Catch ex As Exception
                             End Try
@@ -394,24 +397,29 @@ Partial Public Class FormProductPhotoImp
         Try
             If OpenFileDialogIMG.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                ' The stream stays open until after the save below, because an image made by
-                ' Image.FromStream needs its stream for as long as the image is used.
+                ' Image.FromStream needs its stream for as long as the image is used, so the picture
+                ' is copied into a new bitmap and the stream is closed after the save below.
                 myStream = CType(New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete), FileStream)
                 Try
-                    PictureBoxBG.Image = Image.FromStream(myStream)
-                Catch ex As Exception
+                    Try
+                        Using img As Image = Image.FromStream(myStream)
+                            PictureBoxBG.Image = New Bitmap(img)
+                        End Using
+                    Catch ex As Exception
+                        Throw
+                    Finally
+
+                    End Try
+                    Dim filename = Me.loadingbg
+                    ' Any existing file is deleted before saving, so the old background is always
+                    ' replaced.
+                    If My.Computer.FileSystem.FileExists(filename) Then My.Computer.FileSystem.DeleteFile(filename)
+                    ' Saved as PNG whatever format was picked, matching the .png name it is uploaded
+                    ' under.
+                    PictureBoxBG.Image.Save(filename, System.Drawing.Imaging.ImageFormat.Png)
                 Finally
-
+                    myStream.Close()
                 End Try
-                Dim filename = Me.loadingbg
-                ' Any existing file is deleted before saving, so the old background is always
-                ' replaced.
-                If My.Computer.FileSystem.FileExists(filename) Then My.Computer.FileSystem.DeleteFile(filename)
-                ' Saved as PNG whatever format was picked, matching the .png name it is uploaded
-                ' under.
-                PictureBoxBG.Image.Save(filename, System.Drawing.Imaging.ImageFormat.Png)
-
-                myStream.Close()
 
             End If
         Catch ex As Exception
@@ -442,15 +450,19 @@ Partial Public Class FormProductPhotoImp
         Try
             ' "F" stops before any upload is attempted.
             If ModuleMain.GetFtpInfo() = "F" Then
-                Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"))
                 Exit Sub
             End If
 
 
             ' Only loadingbg is set by this form's picker. The iPad file is uploaded as it already
             ' stands on disk.
-            ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True)
-            ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True)
+            Dim uploadedB As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True))
+            Dim uploadedIpad As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True))
+            If Not uploadedB OrElse Not uploadedIpad Then
+                MsgBox("用户取消或者出现错误！", vbInformation, "提示")
+                Exit Sub
+            End If
 
             Try
                 Dim id As String = "0"
@@ -463,7 +475,7 @@ Partial Public Class FormProductPhotoImp
             ' Cleared only when every step above completes. An exception leaves the flag as it
             ' was.
             ModuleMain.isSyncingCatalogPhotoPic = False
-            ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料"
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料"))
 
 
         Catch ex As Exception

@@ -107,10 +107,10 @@ Partial Public Class FormSyncApp
         content = content & vbCrLf & "TextBoxYunS0;" & TextBoxYunS0.Text & vbCrLf & "TextBoxYunS01;" & TextBoxYunS01.Text
 
         content = content & vbCrLf & "TextBoxYunS;" & TextBoxYunS.Text
-        ' Turns line breaks into a literal "/n" so the text stays on one line of the file. vbCr is
-        ' replaced before vbCrLf, so a CRLF becomes two markers: "a" & vbCrLf & "b" gives "a/n" &
-        ' vbLf & "b", then "a/n/nb".
-        about = TextBoxAbout.Text.Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n")
+        ' Turns line breaks into a literal "/n" so the text stays on one line of the file. vbCrLf is
+        ' replaced before vbCr and vbLf, so a CRLF becomes one marker: "a" & vbCrLf & "b" gives
+        ' "a/nb".
+        about = TextBoxAbout.Text.Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n")
         content = content & vbCrLf & "about;" & about
         'SyncPollInterval
         content = content & vbCrLf & "SyncPollInterval;" & My.Settings.dhSyncPollInterval
@@ -188,15 +188,19 @@ Partial Public Class FormSyncApp
         Try
             ' "F" stops before any upload is attempted.
             If ModuleMain.GetFtpInfo() = "F" Then
-                Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"))
                 Exit Sub
             End If
 
 
             ' Only loadingbg is set by this form's picker. The iPad file is uploaded as it already
             ' stands on disk.
-            ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True)
-            ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True)
+            Dim uploadedB As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True))
+            Dim uploadedIpad As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True))
+            If Not uploadedB OrElse Not uploadedIpad Then
+                MsgBox("用户取消或者出现错误！", vbInformation, "提示")
+                Exit Sub
+            End If
 
             Try
                 Dim id As String = "0"
@@ -209,7 +213,7 @@ Partial Public Class FormSyncApp
             ' Cleared only when every step above completes. An exception leaves the flag as it
             ' was.
             ModuleMain.isSyncingCatalogPhotoPic = False
-            ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料"
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() ToolStripStatusLabel1.Text = "成功上传CatalogPhoto资料"))
 
 
         Catch ex As Exception

@@ -32,12 +32,16 @@ Partial Class FormSyncApp
                 ' FileShare.Delete lets the delete below remove the file while this stream is
                 ' still open. That matters when the picked file is the destination itself.
                 myStream = New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete)
-                ' Image.FromStream needs its stream open for the life of the image, so the stream
-                ' is closed only after the PNG has been written.
+                ' Image.FromStream needs its stream open for the life of the image, so the picture
+                ' is copied into a new bitmap and the stream is closed right after decoding.
                 Try
-                    PictureBoxBGiPad.Image = Image.FromStream(myStream)
+                    Using img As Image = Image.FromStream(myStream)
+                        PictureBoxBGiPad.Image = New Bitmap(img)
+                    End Using
                 Catch ex As Exception
+                    Throw
                 Finally
+                    myStream.Close()
                 End Try
 
                 ' If loadingbgipad is empty or Nothing, the delete or save throws and ends in the
@@ -47,8 +51,8 @@ Partial Class FormSyncApp
                     My.Computer.FileSystem.DeleteFile(dest)
                 End If
                 ' Always written as PNG, whatever the format of the picked file. If decoding
-                ' failed above and the box has no image, this throws and the outer catch shows the
-                ' format message.
+                ' failed above, the outer catch has already shown the format message and nothing
+                ' was deleted.
                 PictureBoxBGiPad.Image.Save(dest, Imaging.ImageFormat.Png)
 
                 myStream.Close()
@@ -186,24 +190,23 @@ Partial Class FormSyncApp
         Try
             If OpenFileDialogIMG.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                ' The stream stays open until after the save below, because an image made by
-                ' Image.FromStream needs its stream for as long as the image is used.
+                ' Image.FromStream needs its stream for as long as the image is used, so the picture
+                ' is copied into a new bitmap and the stream is closed after the save below.
                 myStream = CType(New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete), FileStream)
                 Try
-                    PictureBoxBG.Image = Image.FromStream(myStream)
-                Catch ex As Exception
+                    Using img As Image = Image.FromStream(myStream)
+                        PictureBoxBG.Image = New Bitmap(img)
+                    End Using
+                    Dim filename = Me.loadingbg
+                    ' Any existing file is deleted before saving, so the old background is always
+                    ' replaced.
+                    If My.Computer.FileSystem.FileExists(filename) Then My.Computer.FileSystem.DeleteFile(filename)
+                    ' Saved as PNG whatever format was picked, matching the .png name it is uploaded
+                    ' under.
+                    PictureBoxBG.Image.Save(filename, System.Drawing.Imaging.ImageFormat.Png)
                 Finally
-
+                    myStream.Close()
                 End Try
-                Dim filename = Me.loadingbg
-                ' Any existing file is deleted before saving, so the old background is always
-                ' replaced.
-                If My.Computer.FileSystem.FileExists(filename) Then My.Computer.FileSystem.DeleteFile(filename)
-                ' Saved as PNG whatever format was picked, matching the .png name it is uploaded
-                ' under.
-                PictureBoxBG.Image.Save(filename, System.Drawing.Imaging.ImageFormat.Png)
-
-                myStream.Close()
 
             End If
         Catch ex As Exception
