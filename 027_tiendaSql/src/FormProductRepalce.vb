@@ -55,7 +55,7 @@ Public Class FormProductRepalce
         ' hold.
         Try
             ' The new purchase price is never taken here when it is zero.
-            If My.Settings.ProductUpdateLowPrice And Me.tb新进货价.Text < Me.tb进货价.Text And Me.tb新进货价.Text <> 0 Then Me.tb进货价.Text = Me.tb新进货价.Text
+            If My.Settings.ProductUpdateLowPrice AndAlso IsNumeric(Me.tb新进货价.Text) AndAlso IsNumeric(Me.tb进货价.Text) AndAlso CDbl(Me.tb新进货价.Text) < CDbl(Me.tb进货价.Text) AndAlso CDbl(Me.tb新进货价.Text) <> 0 Then Me.tb进货价.Text = Me.tb新进货价.Text
 
             If My.Settings.PPP = True Then
                 ' With PPP on, the sale price is the purchase price times PPPPrice, e.g. 2.50 ×
