@@ -69,7 +69,7 @@ Public Class FormProductStatsFromOrders
 
     Private Sub TextBoxFind_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBoxFind.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Button1.PerformClick()
+            ButtonFind.PerformClick()
 
         End If
     End Sub
