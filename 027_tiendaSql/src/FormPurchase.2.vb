@@ -75,12 +75,12 @@ Partial Public Class FormPurchase
                             End If
                         Catch ex As Exception
                         End Try
-                        Dim sProductName As String = cRow.Cells("ProductName_Orders").Value.ToString.Replace("'", "''").Replace(Qq, "").Replace(",", "")
+                        Dim sProductName As String = cRow.Cells("ProductName_Orders").Value.ToString.Replace(Qq, "").Replace(",", "")
                         If 使用备注打印食品标签ToolStripMenuItem.Checked Then
-                            sProductName = cRow.Cells("Remark2").Value.ToString
+                            sProductName = Convert.ToString(cRow.Cells("Remark2").Value)
                         End If
                         If 使用尺寸转换ToolStripMenuItem.Checked Then
-                            sProductName = cRow.Cells("Remark2").Value.ToString
+                            sProductName = Convert.ToString(cRow.Cells("Remark2").Value)
                         End If
                         Try
                             Dim Discount2i As Integer = CInt(cRow.Cells("Discount2").Value)
@@ -162,7 +162,7 @@ Partial Public Class FormPurchase
                             If My.Settings.BarCodeName = True Then
                                 sProductName = My.Settings.CompanyName & vbCrLf & My.Settings.CIF_text & My.Settings.TaxNo & vbCrLf & My.Settings.Adress & My.Settings.City & vbCrLf & My.Settings.PostalCode & "   TEL:" & My.Settings.Phone
                             End If
-                            sProductName = sProductName.Replace("'", "''")
+                            Dim sProductNameSql As String = sProductName.Replace("'", "''")
                             If My.Settings.BarcodeEAN13 = True Then 'EAN-13 barcode
                                 FormEAN13_Maker.TextBox1.Text = sUserCode
                                 Try
@@ -210,7 +210,7 @@ Partial Public Class FormPurchase
 
 
                                 sql1 = sql1 & ("INSERT INTO BarCode([UserCode],[BarCode],[Name] ,[Price],[pic],[Stock],[PcName])")
-                                sql1 = sql1 & "VALUES('" & suserCode2.Replace("'", "''") & "',N'" & sUserCode.Replace("'", "''") & "',N'" & sProductName & "'," & sUnitPrice.ToString.Replace(",", ".") & ",N'" & sqlImgPath.Replace("'", "''") & "',N'" & sStock.Replace("'", "''") & "',N'" & sPcName.Replace("'", "''") & "');"
+                                sql1 = sql1 & "VALUES('" & suserCode2.Replace("'", "''") & "',N'" & sUserCode.Replace("'", "''") & "',N'" & sProductNameSql & "'," & sUnitPrice.ToString.Replace(",", ".") & ",N'" & sqlImgPath.Replace("'", "''") & "',N'" & sStock.Replace("'", "''") & "',N'" & sPcName.Replace("'", "''") & "');"
 
                                 全局调试.Log(sql1, "", 调试级别.调试)
 
@@ -301,6 +301,7 @@ Partial Public Class FormPurchase
             Dim Qq As String = Chr(34)
             Dim PrintArray0 As String() = Nothing
             Dim PrintArray1 As String() = Nothing
+            Dim iLabels As Integer = 0
             For i As Integer = 0 To 单据DGV.RowCount - 1
                 ProgressBar1.Value = i
                 Try
@@ -317,12 +318,12 @@ Partial Public Class FormPurchase
                             End If
                         Catch ex As Exception
                         End Try
-                        Dim sProductName As String = cRow.Cells("ProductName_Orders").Value.ToString.Replace("'", "''").Replace(Qq, "").Replace(",", "")
+                        Dim sProductName As String = cRow.Cells("ProductName_Orders").Value.ToString.Replace(Qq, "").Replace(",", "")
                         If 使用备注打印食品标签ToolStripMenuItem.Checked Then
-                            sProductName = cRow.Cells("Remark2").Value.ToString
+                            sProductName = Convert.ToString(cRow.Cells("Remark2").Value)
                         End If
                         If 使用尺寸转换ToolStripMenuItem.Checked Then
-                            sProductName = cRow.Cells("Remark2").Value.ToString
+                            sProductName = Convert.ToString(cRow.Cells("Remark2").Value)
                         End If
                         Try
                             Dim Discount2i As Integer = CInt(cRow.Cells("Discount2").Value)
@@ -390,8 +391,7 @@ Partial Public Class FormPurchase
                         If My.Settings.BarCodeName = True Then
                             sProductName = My.Settings.CompanyName & vbCrLf & My.Settings.CIF_text & My.Settings.TaxNo & vbCrLf & My.Settings.Adress & My.Settings.City & vbCrLf & My.Settings.PostalCode & "   TEL:" & My.Settings.Phone
                         End If
-                        sProductName = sProductName.Replace("'", "''")
-                        If My.Settings.tscColumn > 1 AndAlso i Mod 2 = 0 Then
+                        If My.Settings.tscColumn > 1 AndAlso iLabels Mod 2 = 0 Then
                             PrintArray0 = {sProductName, sUserCode, FormatNumber_SaleDiamelBits(sUnitPrice).ToString, iQuantity_Orders, suserCode2}
                         ElseIf My.Settings.tscColumn > 1 Then
                             PrintArray1 = {sProductName, sUserCode, FormatNumber_SaleDiamelBits(sUnitPrice).ToString, iQuantity_Orders, suserCode2}
@@ -400,12 +400,16 @@ Partial Public Class FormPurchase
                             PrintArray0 = {sProductName, sUserCode, FormatNumber_SaleDiamelBits(sUnitPrice).ToString, iQuantity_Orders, suserCode2}
                             WindowsFormsPrint.TSCLIB_DLL.printBarCode(PrintArray0, Nothing)
                         End If
+                        iLabels += 1
                         Application.DoEvents()
                     End If
                     cRow = Nothing
                 Catch ex As Exception
                 End Try
             Next
+            If My.Settings.tscColumn > 1 AndAlso iLabels Mod 2 = 1 Then
+                WindowsFormsPrint.TSCLIB_DLL.printBarCode(PrintArray0, Nothing)
+            End If
         Catch ex As Exception
             If My.Settings.Language = "es-ES" Then
                 MsgBox("  Haciendo los codigo barras error" & ex.Message, MsgBoxStyle.YesNo, "Imp cod.barra")
