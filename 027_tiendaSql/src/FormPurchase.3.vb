@@ -172,7 +172,9 @@ Partial Public Class FormPurchase
                             ' visibility.
                             If str2.Length > 0 Then
                                 Try
+                                    Dim oldImage = Me.PictureBoxNoInDB.Image
                                     Me.PictureBoxNoInDB.Image = Tools.FileToImage(str2)
+                                    If oldImage IsNot Nothing Then oldImage.Dispose()
                                     Me.PictureBoxNoInDB.Visible = True
 
                                 Catch ex As Exception
