@@ -26,10 +26,10 @@ Partial Class FormPurchaseDirect
 
             If text2.Length > 0 Then
 
-                ' Split here receives vbCrLf as a single Char, so lines break at CR only; every
-                ' line after the first starts with the LF, which stays in that line's first field.
-                aa = text2.Split(vbCrLf) '以换行符分割为数组
-                Dim tests1 = aa(1).Split(vbNewLine1).Length
+                ' Split here receives vbCrLf as a whole string, so lines break at the CR LF
+                ' pair and no line keeps a leading LF in its first field.
+                aa = text2.Split(New String() {vbCrLf}, StringSplitOptions.None) '以换行符分割为数组
+                Dim tests1 = aa(If(aa.Length > 1, 1, 0)).Split(vbNewLine1).Length
                 If tests1 < 13 Then
                     If (MsgBox($"不是预料之中的格式.请检查源数据. 预期字段 14,数据字段 {tests1}{vbNewLine}{vbNewLine}{vbNewLine}按[否]强制使用数据", MsgBoxStyle.YesNo, "格式检查") = MsgBoxResult.Yes) Then
                         Exit Sub
@@ -58,9 +58,8 @@ Partial Class FormPurchaseDirect
                     If stop1 = True Then Exit For
                     With ProductsDataGridView.Rows(variablea).Cells
                         step1 += 1
-                        ' The refresh fires only when step1 equals the setting exactly, and the
-                        ' reset to 1 makes later gaps one row shorter: with a step of 10 and step1
-                        ' starting at 0, refreshes fall on rows 10, 19, 28.
+                        ' The refresh fires when step1 equals the setting, and the reset to 0
+                        ' keeps the gaps even: with a step of 10, refreshes fall on rows 10, 20, 30.
                         If step1 = (My.Settings.ProgressBarStep) Then '这样可以减少刷新当前处理进度显示的频率，加快处理效率，减少处理时间
                             ProgressBar1.Value = variablea
                             If My.Settings.Language = "es-ES" Then
@@ -74,7 +73,7 @@ Partial Class FormPurchaseDirect
                             ' Yielding lets the Stop button set stop1, tested at the top of each
                             ' row; rows added but not reached stay empty.
                             Application.DoEvents()
-                            step1 = 1
+                            step1 = 0
                         End If
 
 
@@ -218,9 +217,9 @@ Partial Class FormPurchaseDirect
     Private Sub 意大利欧华商品ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Try
 
+            ' Pressing No cancels before the grid is reset.
+            If MsgBox("意大利欧华，按类别选择，单独每个类别输出到 Excel，文件名称为类别名 ", MsgBoxStyle.YesNo, "导出帮助") = MsgBoxResult.No Then Exit Sub
             ButtonReset.PerformClick()
-            ' The answer is not read, so both buttons continue the import.
-            MsgBox("意大利欧华，按类别选择，单独每个类别输出到 Excel，文件名称为类别名 ", MsgBoxStyle.YesNo, "导出帮助")
 
             Dim line As String
             If My.Computer.Clipboard.ContainsText Then        '  并判断里面是否有文本数据
@@ -266,7 +265,7 @@ Partial Class FormPurchaseDirect
                                 End If
 
                                 Application.DoEvents()
-                                step1 = 1
+                                step1 = 0
                             End If
 
 
