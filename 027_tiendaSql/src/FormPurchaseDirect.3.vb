@@ -12,9 +12,9 @@ Partial Public Class FormPurchaseDirect
     Inherits System.Windows.Forms.Form
 
     Private Sub 意大利BOSONToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Pressing No cancels before the grid is reset.
+        If MsgBox("意大利BOSON，从BOSON系统导出商品资料：登录----销售-------详细查询----产品批量操作---仓 库选择'101主仓 库'---产品导出 ", MsgBoxStyle.YesNo, "导出帮助" & vbCrLf & "用记事本打开下载的csv文件，全选，复制") = MsgBoxResult.No Then Exit Sub
         ButtonReset.PerformClick()
-        ' The button pressed is never read, so the import goes on after either choice.
-        MsgBox("意大利BOSON，从BOSON系统导出商品资料：登录----销售-------详细查询----产品批量操作---仓 库选择'101主仓 库'---产品导出 ", MsgBoxStyle.YesNo, "导出帮助" & vbCrLf & "用记事本打开下载的csv文件，全选，复制")
         If My.Computer.Clipboard.ContainsText = False Then Exit Sub
         Dim rowstr() As String
         Dim colstr() As String
@@ -29,8 +29,9 @@ Partial Public Class FormPurchaseDirect
             ' Every row after the first therefore starts with a vbLf, which stays at the front of
             ' colstr(0).
             rowstr = text2.Split(vbCrLf)
-            ' Row 1 is used because row 0 is the header. This needs at least one line break in the
-            ' clipboard text; without one, rowstr(1) is out of range.
+            ' Row 1 is used because row 0 is the header. Text without a line break has no data
+            ' row, so the import ends there.
+            If rowstr.Length < 2 Then Exit Sub
             Dim colCount = rowstr(1).Split(CRLF2).Length
             If colCount < 20 Then
                 ' Yes aborts. No forces the import with fewer columns, and cells whose column is
@@ -57,9 +58,8 @@ Partial Public Class FormPurchaseDirect
                 If stop1 = True Then Exit For
                 With ProductsDataGridView.Rows.Item(i).Cells
                     step1 += 1
-                    ' step1 is reset to 1, not 0, so after the first update the label refreshes
-                    ' every ProgressBarStep - 1 rows. For example, a step of 10 fires at rows 10,
-                    ' 19, 28 and so on.
+                    ' step1 is reset to 0, so the label refreshes every ProgressBarStep rows.
+                    ' For example, a step of 10 fires at rows 10, 20, 30 and so on.
                     If step1 = My.Settings.ProgressBarStep Then
                         Me.ProgressBar1.Value = i
                         If My.Settings.Language = "es-ES" Then
@@ -69,7 +69,7 @@ Partial Public Class FormPurchaseDirect
                             Me.LabelMsg.Text = "处理总记录" & rowstr.Length - 1 & "中的第" & (i + 1) & "条,完成度" & CInt((i + 1) / (rowstr.Length - 1) * 100) & " %  处理时间: " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟"
                         End If
                         Application.DoEvents()
-                        step1 = 1
+                        step1 = 0
                     End If
                     colstr = rowstr(i).Split(CRLF2)
                     Try
@@ -206,8 +206,8 @@ Partial Public Class FormPurchaseDirect
         text2 = My.Computer.Clipboard.GetText.ToString
         text2 = text2.Replace("""", "")
         If text2.Length > 0 Then
-            rowstr = text2.Split(vbCrLf)
-
+            rowstr = text2.Split(New String() {vbCrLf}, StringSplitOptions.None)
+            If rowstr.Length < 2 Then Exit Sub
             Dim colCount = rowstr(1).Split(CRLF2).Length
             If colCount < 33 Then
                 If MsgBox("不是预料之中的格式.请检查源数据. 预期字段 33,数据字段 " & colCount & vbCrLf & vbCrLf & vbCrLf & "按[否]强制使用数据", vbYesNo, "格式检查") = vbYes Then
@@ -239,7 +239,7 @@ Partial Public Class FormPurchaseDirect
                             Me.LabelMsg.Text = "处理总记录" & rowstr.Length - 1 & "中的第" & (i + 1) & "条,完成度" & CInt((i + 1) / (rowstr.Length - 1) * 100) & " %  处理时间: " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟"
                         End If
                         Application.DoEvents()
-                        step1 = 1
+                        step1 = 0
                     End If
                     colstr = rowstr(i).Split(CRLF2)
                     Try
