@@ -525,7 +525,7 @@ Partial Public Class FormPurchaseDirect
                                 Else
 #Region "ddd"
                                     If cant > 0 AndAlso CheckBoxASM_REF_Repeat.Checked Then
-                                        Dim acode = _state.fsql.Select(Of ProductsLite).Where(Function(a) a.UserCode = AddProduct_usercode).ToOne.BarCode
+                                        Dim acode = _state.fsql.Select(Of ProductsLite).Where(Function(a) a.UserCode = AddProduct_usercode).ToOne()?.BarCode
                                         If acode <> AddProduct_barcode Then
                                             处理重复编号(cells, pp)
                                         End If
@@ -543,8 +543,10 @@ Partial Public Class FormPurchaseDirect
                             End If
                         End If
                     Catch ex As SqlException
-                        If ex.ErrorCode = -2146232060 Then
+                        If ex.Number = 2627 OrElse ex.Number = 2601 Then
                             更新资料()
+                        Else
+                            ErrsBuilder.Append($"{AddProduct_usercode}  {ex.Message}" & vbCrLf)
                         End If
 
 
@@ -578,7 +580,7 @@ Partial Public Class FormPurchaseDirect
                     Catch ex As Exception
                     End Try
                 Catch ex As Exception
-
+                    ErrsBuilder.Append($"{AddProduct_usercode}  {ex.Message}" & vbCrLf)
                 End Try
 
 
