@@ -58,6 +58,7 @@ Partial Public Class FormPurchaseDirect
             ProductOld.ProductUpLog(CInt(a1), False)
         Catch ex As Exception
             全局调试.Log("添加商品 " & AddProduct_barcode & ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub 新添商品(ByRef 单据行 As DataGridViewCellCollection, ByRef newItem As ProductsLite)
