@@ -33,12 +33,19 @@ Partial Class FormPurchaseDirect
                     Me.ProductsDataGridView.Rows.AddCopies(0, lines.Length - 1)
                     Application.DoEvents()
                 Catch ex As Exception
-                    ' An exit here leaves procceing True and the stop buttons shown.
+                    ' An exit here resets procceing and hides the stop buttons.
+                    procceing = False
+                    ButtonStop.Visible = False
+                    buttonStop1.Enabled = False
+                    MsgBox(ex.Message)
                     Exit Sub
                 End Try
                 mythread0 = New System.Threading.Thread(AddressOf 粘贴)
                 mythread0.Start()
             Else
+                procceing = False
+                ButtonStop.Visible = False
+                buttonStop1.Enabled = False
                 MsgBox("剪贴板没有有效数据")
             End If
 
@@ -63,11 +70,11 @@ Partial Class FormPurchaseDirect
             Dim separator As String = CRLF2
             Dim columns As String()
             If text2.Length > 0 Then
-                lines = text2.Split(ControlChars.Cr)
+                lines = text2.Split(New String() {vbCrLf}, StringSplitOptions.None)
 
                 '检查第一条是否符合格式
-                If lines(1).Split(separator).Length < 33 Then
-                    If MsgBox("不是预料之中的格式.请检查源数据. 预期字段 33,数据字段 " & lines(1).Split(separator).Length & vbCrLf & vbCrLf & vbCrLf & "按[否]强制使用数据", vbYesNo, "格式检查") = vbYes Then
+                If lines(If(lines.Length > 1, 1, 0)).Split(separator).Length < 33 Then
+                    If MsgBox("不是预料之中的格式.请检查源数据. 预期字段 33,数据字段 " & lines(If(lines.Length > 1, 1, 0)).Split(separator).Length & vbCrLf & vbCrLf & vbCrLf & "按[否]强制使用数据", vbYesNo, "格式检查") = vbYes Then
                         Exit Sub
                     End If
                 End If
@@ -90,8 +97,8 @@ Partial Class FormPurchaseDirect
                     If stop1 Then Exit For
                     With Me.ProductsDataGridView.Rows(i).Cells
                         step1 += 1
-                        ' The UI is refreshed only every ProgressBarStep rows, then the counter
-                        ' restarts at 1. With 101 elements and i = 49, the label shows 50 %.
+                        ' The UI is refreshed every ProgressBarStep rows, then the counter
+                        ' restarts at 0. With 101 elements and i = 49, the label shows 50 %.
                         If step1 = My.MySettings.Default.ProgressBarStep Then
                             ProgressBar1.Value = i
                             If My.Settings.Language = "es-ES" Then
@@ -100,7 +107,7 @@ Partial Class FormPurchaseDirect
                                 LabelMsg.Text = "处理总记录" & lines.Length - 1 & "中的第" & i + 1 & "条,完成度" & CInt((i + 1) / (lines.Length - 1) * 100) & " %  处理时间: " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟"
                             End If
                             Application.DoEvents()
-                            step1 = 1
+                            step1 = 0
                         End If
                         columns = lines(i).Split(separator)
                         '导入开始
@@ -120,7 +127,7 @@ Partial Class FormPurchaseDirect
                         Try
                             ' The name becomes column 1 and column 2 joined by "*", or column 1
                             ' alone when column 2 is empty.
-                            If columns.Length > 1 Then .Item("ProductName").Value = If(columns(2).Length > 0, columns(1) & "*" & columns(2), columns(1)) '3.名称
+                            If columns.Length > 1 Then .Item("ProductName").Value = If(columns.Length > 2 AndAlso columns(2).Length > 0, columns(1) & "*" & columns(2), columns(1)) '3.名称
                         Catch
 
                         End Try
