@@ -153,6 +153,21 @@ Partial Public Class FormPurchaseDirect20
         Return Product
     End Function
 
+    ''' <summary>
+    ''' Returns the code that follows the given one, keeping leading zeros. For a 13-digit code
+    ''' the first 12 digits are incremented and a new check digit is appended.
+    ''' </summary>
+    Private Function NextBarCode(ByVal code As String) As String
+        code = code.Trim()
+        Dim isEan13 As Boolean = Regex.IsMatch(code, "^\d{13}$")
+        Dim body As String = If(isEan13, code.Substring(0, 12), code)
+        Dim nextBody As String = (CDec(body) + 1).ToString().PadLeft(body.Length, "0"c)
+        If isEan13 AndAlso nextBody.Length = 12 Then
+            Return CStr(CheckDigit(nextBody))
+        End If
+        Return nextBody
+    End Function
+
     Private Sub FormPurchaseDirect20_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Each thread is stopped in its own Try so that a failure on one neither blocks the
@@ -230,7 +245,7 @@ Partial Public Class FormPurchaseDirect20
 
                     End Try
                     Try
-                        行("BarCode").Value = CDbl(Label2.Text) + 1
+                        行("BarCode").Value = NextBarCode(Label2.Text)
                     Catch ex As Exception
 
                     End Try
