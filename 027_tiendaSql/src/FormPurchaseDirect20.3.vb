@@ -70,8 +70,8 @@ Partial Public Class FormPurchaseDirect20
             i = ""
             For Each item1 In dataService._itemList
                 step1 += 1
-                ' step1 starts at 1 and is raised before this test. With ProgressBarStep = 10, the
-                ' refresh fires every 9 items. A setting below 2 never matches, so the label is
+                ' step1 is raised before this test and reset to 0, so with ProgressBarStep = 10 the
+                ' refresh fires every 10 items. A setting below 1 never matches, so the label is
                 ' never refreshed.
                 If step1 = My.Settings.ProgressBarStep Then
                     ProgressBar1.Value = j
@@ -85,7 +85,7 @@ Partial Public Class FormPurchaseDirect20
 
                     ' DoEvents lets the Stop button set stop1 while the loop runs.
                     Application.DoEvents()
-                    step1 = 1
+                    step1 = 0
                 End If
 
                 添加商品New(item1)
@@ -138,7 +138,11 @@ Partial Public Class FormPurchaseDirect20
                             ' re-encoded.
                             Dim myFile As New IO.FileStream(ProPath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Delete)
                             Try
-                                PicturePictureBox.Image = System.Drawing.Image.FromStream(myFile)
+                                Dim oldImage = PicturePictureBox.Image
+                                Using srcImage = System.Drawing.Image.FromStream(myFile)
+                                    PicturePictureBox.Image = New System.Drawing.Bitmap(srcImage)
+                                End Using
+                                If oldImage IsNot Nothing Then oldImage.Dispose()
                                 Dim mstream As New System.IO.MemoryStream
                                 Try
                                     ' The image is always stored as JPEG, whatever its source
@@ -168,13 +172,13 @@ Partial Public Class FormPurchaseDirect20
                                     Exit Sub
                                 End If
                                 Try
-                                    Dim con41 As SqlClient.SqlConnection
-                                    con41 = New SqlClient.SqlConnection(ConPublic.ConnectionString)
-                                    ' An open failure is swallowed here. ExecuteScalar then
-                                    ' throws, and the message goes to the window title.
+                                    Using con41 As SqlClient.SqlConnection = New SqlClient.SqlConnection(ConPublic.ConnectionString)
+                                    ' An open failure is passed on here, and its message goes
+                                    ' to the window title.
                                     Try
                                         con41.Open()
                                     Catch ex As Exception
+                                        Throw
                                     End Try
                                     Dim time_1 = CStr(Now.Ticks)
                                     Dim str1 As New SqlClient.SqlCommand With {
@@ -188,6 +192,7 @@ Partial Public Class FormPurchaseDirect20
                                     str1.Parameters.AddWithValue("@usercode", CStr(.Item("UserCode").Value & ""))
                                     str1.ExecuteScalar()
                                     con41.Close()
+                                    End Using
                                 Catch ex As Exception
                                     Me.Text = "商品[带图片]   " & UserCodeLabel1.Text & " 更新出错Ex3：" & ex.Message
                                 End Try
@@ -201,6 +206,7 @@ Partial Public Class FormPurchaseDirect20
                         MsgBox(ex.Message)
                     End Try
                 End With
+                j += 1
                 ' stop1 is checked only after a row is finished, so stopping never leaves a row
                 ' half done.
                 If stop1 Then
