@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports DORVOLIO
 Imports DORVOLIO.Enums
@@ -258,6 +259,9 @@ Partial Public Class FormPurchaseDirect20
                         If AddProduct_ProductName.Length > 255 Then
                             '截取
                             AddProduct_ProductName = AddProduct_ProductName.Substring(0, 255)
+                            If (AddProduct_ProductName.Length - AddProduct_ProductName.TrimEnd("'"c).Length) Mod 2 = 1 Then
+                                AddProduct_ProductName = AddProduct_ProductName.Substring(0, 254)
+                            End If
                         End If
 
                         '进货价
@@ -391,7 +395,7 @@ Partial Public Class FormPurchaseDirect20
                                 Try
                                     Dim sn As New StockNameJson With {
                                         .StockID = CInt(rrx),
-                                        .StockName = value
+                                        .StockName = value.Replace("''", "'")
                                     }
                                     Dim temp = JsonConvert.SerializeObject(sn)
                                     .Item("fjson").Value = temp
@@ -545,7 +549,7 @@ Partial Public Class FormPurchaseDirect20
 
                                 '第一次先插入数据，第二次在转换
                                 If CheckBoxRemark2P2.Checked Then
-                                    cmd.CommandText = String.Format("INSERT INTO Products (
+                                    cmd.CommandText = String.Format(CultureInfo.InvariantCulture, "INSERT INTO Products (
                                         [UserCode], [BarCode], [ProductName], [PricePurchase], 
                                         [UnitPrice],[UnitPrice2],[UnitPrice3],[UnitPrice4],
                                         [Tax],[Discount],[ProductName2], [ProductName3],
@@ -564,7 +568,7 @@ Partial Public Class FormPurchaseDirect20
                                                                           AddProduct_Familia, AddProduct_Suppelier, AddProduct_Unis, AddProduct_Unis2, AddProduct_StorageLocation,
                                                                           AddProduct_Plength, AddProduct_Pwidth, AddProduct_Pheight, AddProduct_Pweight)
                                 Else
-                                    cmd.CommandText = String.Format("INSERT INTO Products (
+                                    cmd.CommandText = String.Format(CultureInfo.InvariantCulture, "INSERT INTO Products (
                                         [UserCode], [BarCode], [ProductName], [PricePurchase], 
                                         [UnitPrice],[UnitPrice2],[UnitPrice3],[UnitPrice4],
                                         [Tax],[Discount],[ProductName2], [ProductName3],
@@ -670,7 +674,7 @@ Partial Public Class FormPurchaseDirect20
 
                                     cmd.CommandTimeout = 600000
                                     If CheckBoxRemark2P2.Checked Then
-                                        cmd.CommandText = String.Format("INSERT INTO Products (
+                                        cmd.CommandText = String.Format(CultureInfo.InvariantCulture, "INSERT INTO Products (
                                         [UserCode], [BarCode], [ProductName], [PricePurchase], 
                                         [UnitPrice],[UnitPrice2],[UnitPrice3],[UnitPrice4],
                                         [Tax],[Discount],[ProductName2], [ProductName3],
@@ -689,7 +693,7 @@ Partial Public Class FormPurchaseDirect20
                                                                           AddProduct_Familia, AddProduct_Suppelier, AddProduct_Unis, AddProduct_Unis2, AddProduct_StorageLocation,
                                                                           AddProduct_Plength, AddProduct_Pwidth, AddProduct_Pheight, AddProduct_Pweight)
                                     Else
-                                        cmd.CommandText = String.Format("INSERT INTO Products (
+                                        cmd.CommandText = String.Format(CultureInfo.InvariantCulture, "INSERT INTO Products (
                                         [UserCode], [BarCode], [ProductName], [PricePurchase], 
                                         [UnitPrice],[UnitPrice2],[UnitPrice3],[UnitPrice4],
                                         [Tax],[Discount],[ProductName2], [ProductName3],
@@ -720,7 +724,7 @@ Partial Public Class FormPurchaseDirect20
                         End If
 
                     Catch ex As SqlException
-                        If ex.ErrorCode = -2146232060 Then
+                        If ex.Number = 2627 Or ex.Number = 2601 Then
                             更新资料()
                         End If
                     End Try
