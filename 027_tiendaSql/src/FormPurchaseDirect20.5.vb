@@ -395,7 +395,7 @@ Partial Public Class FormPurchaseDirect20
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -493,6 +493,7 @@ Partial Public Class FormPurchaseDirect20
                         dgv录入.Rows.Add(span.Length)
                         Application.DoEvents()
                     Catch
+                        粘贴结束复位()
                         Exit Sub
                     End Try
                     If CID <> 1 Then
@@ -516,13 +517,21 @@ Partial Public Class FormPurchaseDirect20
 
 
             Else
-
+                粘贴结束复位()
             End If
 
         Catch ex As Exception
             If (Not mythread0 Is Nothing) AndAlso mythread0.IsAlive Then mythread0.Abort()
+            粘贴结束复位()
         End Try
 
+    End Sub
+    Private Sub 粘贴结束复位()
+        watch.Stop()
+        ProgressBar1.Visible = False
+        ButtonStop.Visible = False
+        buttonStop1.Enabled = False
+        procceing = False
     End Sub
     Friend Sub 粘贴代理()
         Me.Invoke(New initDelegate(AddressOf 粘贴))
@@ -567,8 +576,8 @@ Partial Public Class FormPurchaseDirect20
                 ' The stop button sets stop1; rows that were not reached stay as added copies.
                 If stop1 Then Exit For
                 step1 += 1
-                ' step1 starts at 1 and is reset to 1, so with ProgressBarStep = 50 the progress
-                ' text updates every 49 lines.
+                ' step1 is reset to 0, so with ProgressBarStep = 50 the progress text updates every
+                ' 50 lines.
                 If step1 = My.Settings.ProgressBarStep Then
                     ProgressBar1.Value = i
                     If My.Settings.Language = "es-ES" Then
@@ -579,7 +588,7 @@ Partial Public Class FormPurchaseDirect20
 
                     End If
                     Application.DoEvents()
-                    step1 = 1
+                    step1 = 0
                 End If
 
                 粘贴处理(i)
