@@ -26,9 +26,11 @@ Public Class FormPurchaseSupllierPay
                 Me.NumPayNow.Value = payNow
                 Me.NumPayNow.ReadOnly = True
             End If
+            Me.Button1.Enabled = True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Me.Button1.Enabled = False
         End Try
 
     End Sub
@@ -38,7 +40,7 @@ Public Class FormPurchaseSupllierPay
         Try
             Me.NumReceivd.Value = (Me.NumReceivd.Value + Me.NumPayNow.Value)
 
-            Me.TextBoxRemark.Text = (Me.TextBoxRemark.Text + vbLf + vbCr + "       " + Now.Date + If(payNow = 0, ": 后续付款  ", ": 退款转结  ") + Me.NumPayNow.Value.ToString)
+            Me.TextBoxRemark.Text = (Me.TextBoxRemark.Text + vbCr + vbLf + "       " + Now.Date + If(payNow = 0, ": 后续付款  ", ": 退款转结  ") + Me.NumPayNow.Value.ToString)
 
             ' Paid is incremented in the database rather than set from NumReceivd.
             SQL_quiry1("update Purchase set Paid=Paid+" + NumPayNow.Value.ToString + ",Remark=N'" + Me.TextBoxRemark.Text.Replace("'", "''") + "' where OrderID=" + OrderID2.ToString, False, True)
