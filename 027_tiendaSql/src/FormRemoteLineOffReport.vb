@@ -90,6 +90,7 @@ Public Class FormRemoteLineOffReport
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -105,8 +106,8 @@ Public Class FormRemoteLineOffReport
         ' fields are set before it loads.
         FormSplitOrdersBySup.Close()
         Dim date2 = UcTwoDates1.GetDates
-        ' This is a SQL fragment for the split form, built from the dates' current-culture text.
-        Dim select1 = " BETWEEN '" & date2(0).FirstSecond & "' AND '" & date2(1).LastSecond & "'"
+        ' This is a SQL fragment for the split form, built from the dates' culture-independent ISO text.
+        Dim select1 = " BETWEEN '" & date2(0).FirstSecond.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "' AND '" & date2(1).LastSecond.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
         FormSplitOrdersBySup.cupdate2sql = select1
         FormSplitOrdersBySup.cupdate2 = UcTwoDates1.DateTimePickerMonthF.Value.Date.ToString + "-" + UcTwoDates1.DateTimePickerMonthF_end.Value.Date.ToString
 
