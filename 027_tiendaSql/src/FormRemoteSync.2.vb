@@ -293,7 +293,7 @@ Partial Class FormRemoteSync
     Private Sub RemoteStrsDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles RemoteStrsDataGridView.CellContentClick
         If e.ColumnIndex = 4 Then
             Try
-                Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf loadp_Init))
+                Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf loadp_Init))))
                 MyThread.IsBackground = True
                 MyThread.Start()
             Catch ex As Exception
@@ -301,7 +301,7 @@ Partial Class FormRemoteSync
             End Try
         ElseIf e.ColumnIndex = 5 Then
             Try
-                Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf Sync_to_local))
+                Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Sync_to_local))))
                 MyThread.IsBackground = True
                 MyThread.Start()
             Catch ex As Exception
@@ -309,7 +309,7 @@ Partial Class FormRemoteSync
             End Try
         ElseIf e.ColumnIndex = 6 Then
             Try
-                Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf Save_to_local))
+                Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Save_to_local))))
                 MyThread.IsBackground = True
                 MyThread.Start()
             Catch ex As Exception
@@ -346,7 +346,7 @@ Partial Class FormRemoteSync
 
                 If CategoryID = 0 Then
                     Try
-                        CategoryID = SQL_quiry(conTarget.ConnectionString, "INSERT INTO [Categories] (CategoryName)  values ('" & Replace(Category, "'", "''") & "');select scope_identity()", True)
+                        CategoryID = SQL_quiry(conTarget.ConnectionString, "INSERT INTO [Categories] (CategoryName)  values (N'" & Replace(Category, "'", "''") & "');select scope_identity()", True)
 
                     Catch ex As Exception
 
@@ -412,7 +412,7 @@ Partial Class FormRemoteSync
 
     Private Sub 连接ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 连接ToolStripMenuItem.Click
         Try
-            Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf InitRemote))
+            Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf InitRemote))))
             MyThread.IsBackground = True
             MyThread.Start()
         Catch ex As Exception

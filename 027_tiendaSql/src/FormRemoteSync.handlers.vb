@@ -3,15 +3,15 @@ Imports System.Threading
 Namespace tienda_Sql
 Partial Class FormRemoteSync
 
-    ' The buttons run the form's own routines on a background thread, as RemoteStrsDataGridView's
-    ' columns and 连接ToolStripMenuItem do.
+    ' The buttons hand the form's own routines back to the form's thread, which alone touches its
+    ' controls, as RemoteStrsDataGridView's columns and 连接ToolStripMenuItem do.
 
     Private Sub ButtonDownload_Click(sender As Object, e As EventArgs) Handles ButtonDownload.Click
         连接ToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub ButtonLoad_Click(sender As Object, e As EventArgs) Handles ButtonLoad.Click
-        Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf loadp))
+        Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf loadp))))
         MyThread.IsBackground = True
         MyThread.Start()
     End Sub
@@ -20,7 +20,7 @@ Partial Class FormRemoteSync
     ''' "将下载的数据导入到本地": the downloaded rows go to this shop's database.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf Save_to_local))
+        Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Save_to_local))))
         MyThread.IsBackground = True
         MyThread.Start()
     End Sub
@@ -30,7 +30,7 @@ Partial Class FormRemoteSync
     ''' RemoteStrsDataGridView.
     ''' </summary>
     Private Sub ToolStripButtonExport_Click(sender As Object, e As EventArgs) Handles ToolStripButtonExport.Click, ButtonTestConnect.Click
-        Dim MyThread As Thread = New Thread(New ThreadStart(AddressOf Sync_to_local))
+        Dim MyThread As Thread = New Thread(New ThreadStart(Sub() Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Sync_to_local))))
         MyThread.IsBackground = True
         MyThread.Start()
     End Sub
