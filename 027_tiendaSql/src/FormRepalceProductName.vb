@@ -116,9 +116,9 @@ Public Class FormRepalceProductName
         Dim p结尾 As String = Nothing
         Dim addText As String = TextBox名称添加.Text.Replace("'", "''")
         If RadioButton添加商品名前缀.Checked Then
-            condition = $"ProductName = CONCAT('{addText}',ProductName)"
+            condition = $"ProductName = CONCAT(N'{addText}',ProductName)"
         ElseIf RadioButton添加商品名后缀.Checked Then
-            condition = $"ProductName = CONCAT(ProductName,'{addText}')"
+            condition = $"ProductName = CONCAT(ProductName,N'{addText}')"
         Else
             MsgBox("功能未完成")
         End If
