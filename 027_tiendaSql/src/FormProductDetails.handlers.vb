@@ -123,6 +123,7 @@ Partial Class FormProductDetails
             textBrush = Brushes.White
         End If
         e.Graphics.DrawString(itemText, ComboBox1.Font, textBrush, rect.X, rect.Y)
+        colorBrush.Dispose()
 
     End Sub
 

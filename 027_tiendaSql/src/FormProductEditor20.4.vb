@@ -541,6 +541,7 @@ Partial Public Class FormProductEditor20
             textBrush = Brushes.White
         End If
         e.Graphics.DrawString(itemText, ComboBox1.Font, textBrush, rect.X, rect.Y)
+        colorBrush.Dispose()
 
     End Sub
 

@@ -122,6 +122,7 @@ Public Class FormRopaColor
 
         ' 文字色を描画
         e.Graphics.DrawString(itemStr, ComboBox1.Font, tColor, textBounds.X, textBounds.Y)
+        br.Dispose()
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs)

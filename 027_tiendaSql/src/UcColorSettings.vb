@@ -111,6 +111,7 @@ Public Class UcColorSettings
         ' 384, so it gets black text; Navy gives 128, so white.
         Dim txtBrush = If(CInt(brush.Color.R) + brush.Color.G + brush.Color.B > 384, Brushes.Black, Brushes.White)
         sender.Graphics.DrawString(Txt, ComboB.Font, txtBrush, rect.X, rect.Y)
+        brush.Dispose()
 
     End Sub
     Private Sub SetColor_ComboBox1_DrawItem(sender As Object, e As DrawItemEventArgs) Handles SetColor_ComboBoxGlobal.DrawItem,
