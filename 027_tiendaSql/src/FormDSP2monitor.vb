@@ -34,6 +34,7 @@ Public Class FormDSP2monitor
         If My.Settings.DSP2minitorConfigStyleVertical Then
             SplitContainer1.Orientation = System.Windows.Forms.Orientation.Vertical
             LabelMsg.TextAlign = ContentAlignment.MiddleLeft
+            LabelMsg2.Visible = True
 
         Else
             SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
@@ -94,6 +95,10 @@ Public Class FormDSP2monitor
 
                 ' The list is only replaced when the folder exists; otherwise the earlier pictures
                 ' keep rotating.
+                If ImageList.Contains(PictureBox1.Image) Then PictureBox1.Image = Nothing
+                For Each oldImage As Image In ImageList
+                    oldImage.Dispose()
+                Next
                 ImageList = New System.Collections.ArrayList
                 System.GC.Collect()
 
@@ -147,7 +152,7 @@ Public Class FormDSP2monitor
                 Exit Sub
             End If
             ' Wraps to the first picture after the last, e.g. with 3 pictures: 0, 1, 2, 0.
-            If filescount = ImageList.Count Then
+            If filescount >= ImageList.Count Then
                 filescount = 0
 
             End If
@@ -156,7 +161,7 @@ Public Class FormDSP2monitor
 
             ' 处理ArrayList中的下一个图片
             filescount = filescount + 1
-            LinkLabel1.Text = filescount & "/" & ImageList.Count - 1
+            LinkLabel1.Text = filescount & "/" & ImageList.Count
 
         Catch ex As Exception
             ModuleMain.Config_log(ModuleMain.DsDebug("") + vbCrLf + ex.Message, True, 0)
