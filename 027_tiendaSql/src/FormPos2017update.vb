@@ -4,7 +4,7 @@ Imports DORVOLIO
 
 Namespace tienda_Sql
 Public Class FormPos2017update
-    Friend AppPath As String = Application.StartupPath
+    Friend AppPath As String = Application.StartupPath & Path.DirectorySeparatorChar
     Dim _url As String = DORVOLIO.StaticURL.PosDownloadOld
 
     Private _files As String() = New String(4) {"1.xp-net35sp1.exe", "2.xp-net35sp2.exe", "3.xp-net20sp3.exe", "4.ReportViewer10.0.exe", "lite17.exe"}
@@ -18,6 +18,7 @@ Public Class FormPos2017update
 
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
