@@ -300,6 +300,27 @@ Public Class CallersSalesTests
         End Using
     End Sub
 
+    ' The account log's running total with a fraction is stored as a number under a comma culture (es-ES).
+    <Fact>
+    Public Sub The_account_log_stores_a_fractional_running_total_under_a_comma_culture()
+        MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName, VIPID) VALUES (N'Cliente coma', N'V-43')")
+        Dim cid = MsSQL.SQL_quiry1("SELECT CustomerID FROM Customers WHERE VIPID = N'V-43'", True)
+        MsSQL.SQL_quiry1("INSERT INTO cus_log (CID, SubTotal) VALUES (" & cid & ", 2.5)")
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Using f As New FormCustomerDetails
+            f.Show()
+            f.CustomerIDLabel1.Text = cid
+            f.CompanyNameTextBox.Text = "Cliente coma"
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            Try
+                Assert.True(载入(Global.My.MyProject.Forms.FormCusLog, Sub() 点(f.LinkLabel1)))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = before
+            End Try
+        End Using
+        Assert.Equal("2.5000", MsSQL.SQL_quiry1("SELECT Suma FROM cus_log WHERE CID = " & cid, True))
+    End Sub
+
     <Fact>
     Public Sub The_A4_invoice_settings_try_the_ticket_lines_of_an_order()
         MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (GETDATE(), N'服务中', 5, N'prueba')")

@@ -148,6 +148,23 @@ Public Class CustomerScreensTests
         Assert.Equal("600100200", MsSQL.SQL_quiry1("SELECT Phone FROM Customers WHERE CompanyName = N'Nuevo SL'", True))
     End Sub
 
+    ' The toolbar's save, then OK: the new customer is stored once.
+    <Fact>
+    Public Sub A_new_customer_saved_and_then_confirmed_is_stored_once()
+        Using list As New FormCustomer
+            list.Show()
+            list.BindingNavigatorAddNewItem.PerformClick()
+            Dim details = Application.OpenForms.OfType(Of FormCustomerDetails)().Last()
+            details.CompanyNameTextBox.Focus()
+            details.CompanyNameTextBox.Text = "Una Vez SL"
+            details.ButtonOK.Focus()
+            details.CustomersBindingNavigatorSaveItem.PerformClick()
+            details.ButtonOK.PerformClick()
+            Assert.False(details.Visible)
+        End Using
+        Assert.Equal("1", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers WHERE CompanyName = N'Una Vez SL'", True))
+    End Sub
+
     <Fact>
     Public Sub The_attached_tax_box_shows_the_customers_setting_saves_its_change_and_the_details_close()
         Dim cid = 客户("Recargo SL")

@@ -96,6 +96,25 @@ Public Class ProductEditorTests
         Assert.Equal(before, 商品行(id))
     End Sub
 
+    ' #73: on a decimal-comma system a tier price was stored in fjson2 as 2,5, which is no JSON.
+    <Fact>
+    Public Sub A_tier_price_typed_with_a_decimal_comma_is_stored_as_a_JSON_number()
+        Dim antes = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            Assert.True(编辑("A103", Sub(f)
+                                         f.UnitPriceTextBox2.Focus()
+                                         f.UnitPriceTextBox2.Text = "2,5"
+                                         f.ButtonOK.Focus()
+                                         f.ButtonOK.PerformClick()
+                                     End Sub), "A103's editor stayed open")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = antes
+        End Try
+        Dim fjson2 = Newtonsoft.Json.Linq.JObject.Parse(MsSQL.SQL_quiry1("SELECT fjson2 FROM Products WHERE UserCode = N'A103'", True))
+        Assert.Equal(2.5D, CDec(fjson2("DiscountRatioPrice2")))
+    End Sub
+
     ' [AL] 2: 商品附加资料 showed every bound box empty and wrote the empty code back.
     <Fact>
     Public Sub The_more_details_show_the_product_store_its_length_with_its_code_and_cancel_changes_nothing()

@@ -36,6 +36,25 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub A_seven_digit_code_typed_on_the_editor_gets_its_EAN8_check_digit()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'ED8', N'Cuenco')")
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.EAN13
+        s.EAN13 = True
+        Try
+            Using editor As New FormProductDetails With {.Edit_Usercode = "ED8"}
+                editor.Show()
+                ' The code typed, then Enter: 9638507 takes the check digit 4 (3×(9+3+5+7) + 6+8+0 = 86).
+                editor.UserCodeTextBox.Text = "9638507"
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor.UserCodeTextBox, {New KeyEventArgs(Keys.Enter)})
+                Assert.Equal("96385074", editor.UserCodeTextBox.Text)
+            End Using
+        Finally
+            s.EAN13 = before
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub A_photo_imported_becomes_the_product_picture()
         MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName) VALUES (N'PH1', N'Plato')")
         Dim photo = Path.Combine(Path.GetTempPath(), "PH1-" & Guid.NewGuid().ToString("N") & ".jpg")

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports tienda_Sql
 
 ' [AA] the purchase (Buy > 商品入仓) as a user types it, and the direct entry (Buy > 初期数据录入) that sends its lines on
@@ -82,6 +83,28 @@ Public Class PurchaseEntryTests
         Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
     End Sub
 
+    ' [AA] 4: one line, printed by 专业条码打印机方案 on a two-column label printer: its label is printed, with the name as
+    ' it is (an odd last label was never printed, and the name went with its apostrophe doubled).
+    <Fact>
+    Public Sub The_label_printer_prints_the_odd_last_label_with_its_name()
+        Dim settings = Global.My.MySettings.Default, antes = (settings.tscColumn, WindowsFormsPrint.TSCLIB_DLL.LabelFile)
+        settings.tscColumn = 2
+        WindowsFormsPrint.TSCLIB_DLL.LabelFile = Path.GetTempFileName()
+        Try
+            进货(Sub(f, g)
+                   DORVOLIO.vb.MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, PricePurchase, UnitPrice, Tax, UnitsInStock) VALUES (N'P004', N'8400000000042', N'Pan d''oro', 2, 4, 0.1, 10)")
+                   GridTypingTests.点击(g, "UserCode_Orders", g.NewRowIndex)
+                   GridTypingTests.输入(g, "P004")
+                   f.专业条码打印机方案ToolStripMenuItem.PerformClick()
+               End Sub)
+            Assert.Equal("Pan d'oro", File.ReadAllLines(WindowsFormsPrint.TSCLIB_DLL.LabelFile).Single().Split(vbTab)(0))
+        Finally
+            File.Delete(WindowsFormsPrint.TSCLIB_DLL.LabelFile)
+            settings.tscColumn = antes.Item1
+            WindowsFormsPrint.TSCLIB_DLL.LabelFile = antes.Item2
+        End Try
+    End Sub
+
     ' [AD] 2: a code that found no product (ZZZ999 + Enter, the box 商品不存在，添加新商品吗? answered No) between two codes is
     ' no line: 结账 stores the two lines, their SubTotal and stock, and nothing for it (it was stored as a line with
     ' OrderID and ProductID NULL).
@@ -146,6 +169,7 @@ Public Class PurchaseEntryTests
                           框.Start()
                           d.Button执行添加.PerformButtonClick()
                           框.Stop()
+                          Assert.Contains("/2", d.LabelMsg.Text) ' both rows counted as done (it said /0: the row index never moved on)
                           d.Close()
                           Assert.Equal(36D, CDec(查("SELECT SubTotal FROM Purchase WHERE Remark = N'快速录入-进货'")))
 

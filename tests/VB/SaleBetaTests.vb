@@ -269,4 +269,21 @@ Public Class SaleBetaTests
                                                                         End Function).ToArray())
                  End Sub)
     End Sub
+
+    ' [73] A line's code retyped with a product without discount drops the discount of the product it had, and
+    ' the line's subtotal is the new product's full price.
+    <Fact>
+    Public Sub A_line_retyped_with_a_product_without_discount_loses_the_old_discount()
+        在开单Beta("(N'B14', N'8400000000324', N'Queso', 10, 0.1, 10), (N'B15', N'8400000000325', N'Leche', 2, 0.1, 10)",
+                 Sub(beta, cnn)
+                     Call New SqlCommand("UPDATE Products SET Discount = 50 WHERE UserCode = N'B14'", cnn).ExecuteNonQuery()
+                     Dim g = beta.Order_DetailsDataGridView
+                     输入(g, "B14")
+                     Assert.Equal(5.0, CDbl(g("Subtotal_Orders", 0).Value))
+                     g.CurrentCell = g("UserCode_Orders", 0)
+                     输入(g, "B15")
+                     Assert.Equal("Leche", g("ProductName_Orders", 0).Value)
+                     Assert.Equal(2.0, CDbl(g("Subtotal_Orders", 0).Value))
+                 End Sub)
+    End Sub
 End Class

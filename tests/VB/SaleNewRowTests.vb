@@ -97,6 +97,31 @@ Public Class SaleNewRowTests
                    Assert.Equal(8D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                End Sub)
     End Sub
+    ' Point 6: the ticket on screen was voided (被注销) meanwhile; saved again by a user without the
+    ' ReportHide right, it goes to a new number and the voided order's row stays as it was.
+    <Fact>
+    Public Sub A_ticket_voided_meanwhile_is_saved_under_a_new_number()
+        Dim 权 = Sub(v As Integer)
+                    Using c As New SqlConnection(_server.ConnectionString("jalvitia"))
+                        c.Open()
+                        Call New SqlCommand("UPDATE Config SET ReportHide = " & v & " WHERE UserID = N'admin'", c).ExecuteNonQuery()
+                    End Using
+                End Sub
+        权(0)
+        Try
+            在销售界面(Sub(sale, cnn)
+                       Dim oid = CInt(sale.OrderIDTextBox.Text)
+                       Call New SqlCommand("UPDATE Orders SET Status = N'被注销' WHERE OrderID = " & oid, cnn).ExecuteNonQuery()
+
+                       sale.OrdersBindingNavigatorSaveItem.PerformClick()
+
+                       Assert.NotEqual(oid, CInt(sale.OrderIDTextBox.Text))
+                       Assert.Equal("被注销", New SqlCommand("SELECT Status FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar())
+                   End Sub)
+        Finally
+            权(1)
+        End Try
+    End Sub
     ' Point 5: the order opened again is paid (FormPay answered with its proposed cash): the order, its
     ' total and the stock change are stored, with the ticket printer set by ipPrinterIpAdress /
     ' ipPrinterPort (a listener here).

@@ -218,6 +218,26 @@ Public Class SyncInterfacesTests
         Global.My.MySettings.Default.FxDir = ""
     End Sub
 
+    ' A file named like one already in DONE is moved there too, not imported again by every run.
+    <Fact>
+    Public Sub The_fx_folder_import_moves_a_file_whose_name_DONE_already_holds()
+        Dim dir = Path.Combine(Path.GetTempPath(), "fx027d")
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Directory.CreateDirectory(Path.Combine(dir, "DONE"))
+        IO.File.WriteAllText(Path.Combine(dir, "DONE", "pedido.csv"), "ayer")
+        IO.File.WriteAllText(Path.Combine(dir, "pedido.csv"), String.Join(vbCrLf, {"订单编号 : Y7 客户名称 : Ana 业务员 : Luis,,,,,,",
+            "Y7 公司名称 : Ana : Sol : 600,,,,,,", "联系地址 : Sol 1,,,,,,", "B123,,,,,,", ",,,,,,", "订单备注 : nada,,,,,,", ",编号,,,,,", ",P1,,,,2,1.5"}) & vbCrLf)
+        Global.My.MySettings.Default.FxDir = dir
+        Dim fx = Global.My.MyProject.Forms.FormFXmain
+        fx.Show()
+        fx.isSilent = True
+        fx.GetNewOrdersFX()
+        fx.Close()
+        Global.My.MySettings.Default.FxDir = ""
+        Assert.False(IO.File.Exists(Path.Combine(dir, "pedido.csv")))
+        Assert.Equal(2, Directory.GetFiles(Path.Combine(dir, "DONE")).Length)
+    End Sub
+
     <Fact>
     Public Sub The_crash_mail_goes_to_the_mail_server_the_hosts_setting_names()
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
