@@ -183,11 +183,5 @@ Public Class FormAppCenter
         End If
 
     End Sub
-
-    ''' <summary>The text JSON-escaped, without the quotes around it.</summary>
-    Private Shared Function JsonEsc(s As String) As String
-        Dim quoted As String = Newtonsoft.Json.JsonConvert.ToString(s)
-        Return quoted.Substring(1, quoted.Length - 2)
-    End Function
 End Class
 End Namespace

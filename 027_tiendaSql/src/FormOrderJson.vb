@@ -95,7 +95,7 @@ Public Class FormOrderJson
             Using dr = cmd.ExecuteReader()
             While dr.Read()
                 sb2.Append("INSERT INTO OrderDetails (OrderID,BarCode,UserCode,ProductName,UnitPrice,Quantity,Discount,ProductName2,SupplierID,CategoryDescription) ")
-                sb2.Append(JsonText(" VALUES (" & dr.GetValue(0) & ",'" & dr.GetValue(1).ToString.Replace("'", "''") & "','" & dr.GetValue(2).ToString.Replace("'", "''") & "','" & dr.GetValue(3).ToString.Replace("'", "''") & "'," & dr.GetValue(4) & "," & dr.GetValue(5) & "," & dr.GetValue(6) & ",'" & dr.GetValue(7).ToString.Replace("'", "''") & "'," & dr.GetValue(8) & ",'" & dr.GetValue(9).ToString.Replace("'", "''") & "');"))
+                sb2.Append(JsonEsc(" VALUES (" & dr.GetValue(0) & ",'" & dr.GetValue(1).ToString.Replace("'", "''") & "','" & dr.GetValue(2).ToString.Replace("'", "''") & "','" & dr.GetValue(3).ToString.Replace("'", "''") & "'," & dr.GetValue(4) & "," & dr.GetValue(5) & "," & dr.GetValue(6) & ",'" & dr.GetValue(7).ToString.Replace("'", "''") & "'," & dr.GetValue(8) & ",'" & dr.GetValue(9).ToString.Replace("'", "''") & "');"))
             End While
             End Using
 
@@ -113,10 +113,5 @@ Public Class FormOrderJson
             MsgBox("提交数据失败" & vbCrLf & ex.Message)
         End Try
     End Sub
-
-    Private Shared Function JsonText(v As String) As String
-        Dim q As String = JsonConvert.ToString(v)
-        Return q.Substring(1, q.Length - 2)
-    End Function
 End Class
 End Namespace

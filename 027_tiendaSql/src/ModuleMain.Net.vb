@@ -91,5 +91,11 @@ Partial Module ModuleMain
             Return If(App.serviceProvider.GetRequiredService(Of Connector)().vers?.ver, 0)
         End Get
     End Property
+
+    ''' <summary>The text JSON-escaped, without the quotes around it, for JSON built up by hand.</summary>
+    Friend Function JsonEsc(s As String) As String
+        Dim quoted As String = Newtonsoft.Json.JsonConvert.ToString(s)
+        Return quoted.Substring(1, quoted.Length - 2)
+    End Function
 End Module
 End Namespace
