@@ -32,7 +32,7 @@ Public Class FormRopaPopSelect
 
             ' Binding replaces the designer columns with columns named after the SELECT aliases.
             ' The lookups below depend on those names. A missing name throws, and the outer Catch
-            ' silently skips the remaining setup.
+            ' reports the error and skips the remaining setup.
             ProductsDataGridView.DataSource = tb
 
             Me.Cursor = Cursors.Arrow
@@ -75,7 +75,7 @@ Public Class FormRopaPopSelect
             ProductsDataGridView.Columns("QuantityPerUnit2nd").ReadOnly = True
 
         Catch ex As Exception
-
+            MsgBox("Error: " & ex.Message)
         End Try
 
     End Sub
