@@ -11,7 +11,12 @@ Public Class FormRopaRestore
             Try
                 ' A failed delete skips starting the helper and shows the manual-delete message.
                 IO.File.Delete(AppPath & "\Data\Ropa.mdf")
-                Process.Start(AppPath & "\Data\Ropa.exe")
+                Try
+                    Process.Start(AppPath & "\Data\Ropa.exe")
+                Catch ex2 As Exception
+                    MsgBox("数据文件已删除，但启动 " & AppPath & "\Data\Ropa.exe 失败：" & ex2.Message)
+                    Exit Sub
+                End Try
                 MsgBox("恢复初始配置数据成功")
             Catch ex As Exception
 
