@@ -8,11 +8,11 @@ Public Class FormRopaSize
         Try
             Me.SizeTableAdapter.Fill(Me.JalvitiaDataSet.Size)
         Catch ex As Exception
-            ' Retried once; a second failure is ignored and the form still opens.
+            ' Retried once; a second failure is reported and the form still opens.
             Try
                 Me.SizeTableAdapter.Fill(Me.JalvitiaDataSet.Size)
             Catch ex1 As Exception
-
+                MsgBox(ex1.Message)
             End Try
         End Try
         SizeDataGridView.DataSource = SizeBindingSource
