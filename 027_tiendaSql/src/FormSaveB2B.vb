@@ -72,10 +72,14 @@ Public Class FormSaveB2B
     Private Async Sub 导出商品ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 导出商品ToolStripMenuItem.Click
         Dim msg = $"{Now().ToString()}: 启动导出商品"
         _Log(msg)
-        Dim ret = Await Me._dataService.Saveb2b_产品(100, Nothing)
-        msg = $"{Now().ToString()}: 传送至Saveb2b  {ret}"
-        _Log(msg)
-        Me.__log.sale(0, $"{PCNameAndUid()}传送至Saveb2b : " & msg)
+        Try
+            Dim ret = Await Me._dataService.Saveb2b_产品(100, Nothing)
+            msg = $"{Now().ToString()}: 传送至Saveb2b  {ret}"
+            _Log(msg)
+            Me.__log.sale(0, $"{PCNameAndUid()}传送至Saveb2b : " & msg)
+        Catch ex As Exception
+            LogErr($"{Now().ToString()}: 传送至Saveb2b 失败, {ex.Message}")
+        End Try
 
     End Sub
 
