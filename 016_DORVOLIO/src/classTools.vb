@@ -120,9 +120,9 @@ Public Class ClassTools
         Dim MailMessage As New Net.Mail.MailMessage
         Try
             Dim RequestStr As String = "from=TPV2024<info@vendor.example>"
-            RequestStr += "&to=" & mailRecipeter
-            RequestStr += "&subject=" & SubjectStr
-            RequestStr += "&emailBody=" & BodyStr
+            RequestStr += "&to=" & Net.WebUtility.UrlEncode(mailRecipeter)
+            RequestStr += "&subject=" & Net.WebUtility.UrlEncode(SubjectStr)
+            RequestStr += "&emailBody=" & Net.WebUtility.UrlEncode(BodyStr)
             Services.Connector.DownloadString(String.Format("https://{0}/app/mail/mailwithfiles.php?{1}", Services.Connector.主机("mailservice.example"), RequestStr))
             SuccStr = True
         Catch ex As Exception

@@ -4,6 +4,7 @@ Imports DORVOLIO.FileExtensions
 Imports DORVOLIO.Models
 Imports Microsoft.Extensions.DependencyInjection
 Imports Newtonsoft.Json
+Imports System.Net
 
 
 Namespace tienda_Sql
@@ -24,28 +25,28 @@ Public Class FormSentMail
 
     Private Sub ButtonMail_Click(sender As Object, e As EventArgs) Handles ButtonMail.Click
         Dim strpart As String
-        strpart = $"from={TextBoxFrom.Text}<mail@mailer.example>"
-        strpart = strpart + "&to=" + TextBoxTo.Text
+        strpart = $"from={WebUtility.UrlEncode(TextBoxFrom.Text)}<mail@mailer.example>"
+        strpart = strpart + "&to=" + WebUtility.UrlEncode(TextBoxTo.Text)
         If isXML = True Then
             ' The e-invoice branch rebuilds the string from scratch, discarding the "&to" appended
             ' above, so the recipient is added again after the extra sender addresses.
-            strpart = $"from={TextBoxFrom.Text}<mail@mailer.example>"
+            strpart = $"from={WebUtility.UrlEncode(TextBoxFrom.Text)}<mail@mailer.example>"
 
-            If My.Settings.MyPEC.Length > 0 Then strpart += "," + My.Settings.MyPEC
-            If My.Settings.MyEmail.Length > 0 Then strpart += "," + My.Settings.MyEmail
-            strpart = strpart + "&to=" + TextBoxTo.Text
+            If My.Settings.MyPEC.Length > 0 Then strpart += "," + WebUtility.UrlEncode(My.Settings.MyPEC)
+            If My.Settings.MyEmail.Length > 0 Then strpart += "," + WebUtility.UrlEncode(My.Settings.MyEmail)
+            strpart = strpart + "&to=" + WebUtility.UrlEncode(TextBoxTo.Text)
             strpart += "&subject=Fatturazione elettronica"
             strpart += "&emailBody=Fatturazione elettronica"
         Else
-            strpart = strpart + "&subject=" + TextBoxSubject.Text
-            strpart = strpart + "&emailBody=" + TextBoxEmailBody.Text
+            strpart = strpart + "&subject=" + WebUtility.UrlEncode(TextBoxSubject.Text)
+            strpart = strpart + "&emailBody=" + WebUtility.UrlEncode(TextBoxEmailBody.Text)
         End If
         ' Attachment order is fixed: index 0 is the PDF (or the XML), and index 1 is the
         ' spreadsheet. They map to "file" and "file2" under the incoming/ folder.
-        If ListBox1.Items.Count > 0 Then strpart = strpart + "&file=incoming/" + ListBox1.Items(0).ToString
-        If ListBox1.Items.Count > 1 Then strpart = strpart + "&file2=incoming/" + ListBox1.Items(1).ToString
+        If ListBox1.Items.Count > 0 Then strpart = strpart + "&file=incoming/" + WebUtility.UrlEncode(ListBox1.Items(0).ToString)
+        If ListBox1.Items.Count > 1 Then strpart = strpart + "&file2=incoming/" + WebUtility.UrlEncode(ListBox1.Items(1).ToString)
 
-        If TextBoxJson.TextLength > 1 Then strpart = strpart + "&json=" + TextBoxJson.Text
+        If TextBoxJson.TextLength > 1 Then strpart = strpart + "&json=" + WebUtility.UrlEncode(TextBoxJson.Text)
         Dim PostURL2 As String = 邮件服务器 & "/app/mail/mailwithfiles.php"
         MsgBox(vb.WebPost.postRequest(PostURL2, strpart, "Accept-Language:cn", "application/x-www-form-urlencoded", ""), MsgBoxStyle.OkOnly, "系统提示")
     End Sub
@@ -134,7 +135,7 @@ Public Class FormSentMail
             FormOuput.Show()
             FormOuput.config_log(ex1.Message(), False)
         Finally
-
+            PublicReportAutoExpPDF = False
         End Try
         ' The function returns "OK" on every path, so callers cannot detect failure from the
         ' result.
