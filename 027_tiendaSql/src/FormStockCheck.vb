@@ -21,18 +21,23 @@ Public Class FormStockCheck
     Public Sub FindFormProducts(pid As Integer)
         Try
             If showallstock Then
-                StockDetailsTableAdapter.FillByPIDAll(JalvitiaDataSet.StockDetails, ProductID1)
+                StockDetailsTableAdapter.FillByPIDAll(JalvitiaDataSet.StockDetails, pid)
             Else
-                StockDetailsTableAdapter.FillByStockProductID(JalvitiaDataSet.StockDetails, ProductID1)
+                StockDetailsTableAdapter.FillByStockProductID(JalvitiaDataSet.StockDetails, pid)
             End If
 
             WindowState = FormWindowState.Normal
-            ' Rows(0) throws when the fill returns no rows, so the empty Catch skips both the text
-            ' box and the total.
-            Me.sql_txt2 = CStr(StockDetailsDataGridView.Rows(0).Cells("UserCode").Value)
+            ' When the fill returns no rows the text box is cleared, and the total is always
+            ' refreshed.
+            If StockDetailsDataGridView.Rows.Count > 0 Then
+                Me.sql_txt2 = CStr(StockDetailsDataGridView.Rows(0).Cells("UserCode").Value)
+            Else
+                Me.sql_txt2 = ""
+            End If
             Me.TextBoxFind.Text = sql_txt2
             QuantityTotal()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -67,10 +72,13 @@ Public Class FormStockCheck
             End Try
             Me.Label1.Text = CStr(qty)
             QuantityTotal()
+            If qty > 0 And que < qty Then
+                MsgBox("注意:库位库存不足!", MsgBoxStyle.Exclamation, "库位库存不足")
+            End If
         Catch ex As Exception
             ' Only the fill and the label update sit outside inner Try blocks, so this message
-            ' shows only when one of those fails.
-            MsgBox("注意:库位库存不足!", MsgBoxStyle.Exclamation, "库位库存不足")
+            ' shows when one of those fails.
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -155,10 +163,14 @@ Public Class FormStockCheck
             ' Disposing the default instance makes the next My.Forms access build a new form.
             My.Forms.FormStockMoveOrders.Dispose()
 
-            ' This refills by sql_txt2, the code taken from the first row of the last product
-            ' lookup, not by what is typed in TextBoxFind.
-            Me.StockDetailsTableAdapter.FillByUserCode(Me.JalvitiaDataSet.StockDetails, sql_txt2)
-            QuantityTotal()
+            ' This refills by the user's search in TextBoxFind, or by the product's code when the
+            ' box still holds the code that the product lookup put there.
+            If sql_txt2 <> "" AndAlso TextBoxFind.Text = sql_txt2 Then
+                Me.StockDetailsTableAdapter.FillByUserCode(Me.JalvitiaDataSet.StockDetails, sql_txt2)
+                QuantityTotal()
+            Else
+                Find()
+            End If
         Catch ex As Exception
         End Try
 
@@ -176,7 +188,9 @@ Public Class FormStockCheck
         If (showallstock = True Or My.Settings.OrderCheckStock = False) Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ElseIf My.Settings.OrderCheckStock = True Then
-            Se_qty = CInt(StockDetailsDataGridView.Rows(StockDetailsDataGridView.CurrentRow.Index).Cells("Units").Value)
+            If StockDetailsDataGridView.Rows(StockDetailsDataGridView.CurrentRow.Index).Cells("Units").IsNotNullNotEmpty() Then
+                Se_qty = CInt(StockDetailsDataGridView.Rows(StockDetailsDataGridView.CurrentRow.Index).Cells("Units").Value)
+            End If
             ' qty 0 never passes, and with the default of -1 any row with Units of -1 or more
             ' passes. Example: qty 5 and Units 3 gives the "choose another location" message.
             If qty <> 0 And Se_qty >= qty Then
