@@ -50,13 +50,13 @@ Public Class FormStockDetaisList
     End Sub
 
     ''' <summary>
-    ''' Errors are swallowed here without a message, unlike the menu handlers.
+    ''' Errors are shown in a message, like the menu handlers.
     ''' </summary>
     Public Sub find(sql_txt As String)
         Try
             Me.StockDetailsListTableAdapter.FillLIKEUID(Me.JalvitiaDataSet.StockDetailsList, sql_txt)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ButtonFind_Click(sender As Object, e As EventArgs) Handles ButtonFind.Click
