@@ -39,13 +39,16 @@ Public Class FormStockMoveOrders
             StockDetailsTableAdapter.FillByStockIdNoInside(JalvitiaDataSet.StockDetails, ProductID1, LabelDestAlmacenID.Text)
             Dim i As Object
             ' If the destination has no Stock rows for this product, the result is not numeric and
-            ' UinStock keeps its previous value. An empty LabelDestAlmacenID makes CInt throw, and
+            ' UinStock is reset to 0. An empty LabelDestAlmacenID makes CInt throw, and
             ' the rest of init is skipped.
             i = ModuleMain.SQL_quiry1("SELECT SUM(Units) AS Units  FROM  Stock where ProductID=" & ProductID1 & " and StockId=" & CInt(LabelDestAlmacenID.Text) & " GROUP BY StockId", True, False)
             If IsNumeric(i) Then
                 UinStock = i
                 NumericUpDownTargetStock1.Value = UinStock
                 LabelTargetStockCur1.Text = SourceGridView.CurrentRow.Cells("Units").Value.ToString
+            Else
+                UinStock = 0
+                NumericUpDownTargetStock1.Value = UinStock
             End If
 
             ' Caps both boxes at the product's total stock shown in the bound LabelStock.
@@ -55,7 +58,7 @@ Public Class FormStockMoveOrders
                 ' Defaults the move to the destination's shortfall, e.g. need 10, destination 4,
                 ' move 6. A value outside Minimum or Maximum throws, and the rest of init is
                 ' skipped.
-                NumericUpDownMove1.Value = ModuleMain.StockMoveOrders_Need - UinStock
+                NumericUpDownMove1.Value = Math.Max(NumericUpDownMove1.Minimum, ModuleMain.StockMoveOrders_Need - UinStock)
             Else
                 NumericUpDownMove1.Value = 0
             End If
@@ -121,7 +124,7 @@ Public Class FormStockMoveOrders
                 ' Takes the smaller of the shortfall and the row's units, e.g. need 10,
                 ' destination 4, row 3, move 3.
                 If NumericUpDownMove1.Maximum > ModuleMain.StockMoveOrders_Need - UinStock Then
-                    NumericUpDownMove1.Value = ModuleMain.StockMoveOrders_Need - UinStock
+                    NumericUpDownMove1.Value = Math.Max(NumericUpDownMove1.Minimum, ModuleMain.StockMoveOrders_Need - UinStock)
                 Else
                     NumericUpDownMove1.Value = NumericUpDownMove1.Maximum
                 End If
@@ -153,10 +156,11 @@ Public Class FormStockMoveOrders
             ' Both rows are dated today and carry the current employee.
             StockTableAdapter.Insert(0, SourceGridView.CurrentRow.Cells("StockId").Value, ProductID1, -NumericUpDownMove1.Value, "MOVE_ORG", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
             StockTableAdapter.Insert(0, LabelDestAlmacenID.Text, ProductID1, NumericUpDownMove1.Value, "MOVE_TAR", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
+            UinStock += CInt(NumericUpDownMove1.Value)
             If ModuleMain.Form_Ordering Then _log.sale(FormOrders.OrderIDTextBox.Text, String.Format("{0}--库位调拨完成", ModuleMain.PCNameAndUid), CDec(FormOrders.SubtotalLabel1.Text))
 
             ' Removing the date text from Now leaves only the time. New entries go on top.
-            TextBox2.Text = Now.ToString.Replace(Now.Date.ToString, "") & msg & vbNewLine & TextBox2.Text
+            TextBox2.Text = Now.ToString.Replace(Now.ToShortDateString, "") & msg & vbNewLine & TextBox2.Text
 
             msg_remark = " --库位调拨: 将商品(" & LabelPCode.Text & ")" & LabelPname.Text & " 从 [" & SourceGridView.CurrentRow.Cells("StockName").Value.ToString & "]  调拨数量 " & NumericUpDownMove1.Value & " 至[" & LabelDestAlmacen.Text & "]"
 
@@ -185,6 +189,7 @@ Public Class FormStockMoveOrders
                 End If
                 If MsgBox(msg1, MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                     Me.Close()
+                    Return
 
                 End If
 
@@ -198,11 +203,12 @@ Public Class FormStockMoveOrders
                 End If
                 If MsgBox(msg1, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Me.Close()
+                    Return
                 End If
 
             End If
         Catch ex As Exception
-            TextBox2.Text = Now.ToString.Replace(Now.Date.ToString, "") & "  库位调拨" & vbNewLine & TextBox2.Text
+            TextBox2.Text = Now.ToString.Replace(Now.ToShortDateString, "") & "  库位调拨" & vbNewLine & TextBox2.Text
             If ModuleMain.Form_Ordering Then _log.sale(FormOrders.OrderIDTextBox.Text, String.Format("{0}--库位调拨出错 ", ModuleMain.PCNameAndUid) & ex.Message, CDec(FormOrders.SubtotalLabel1.Text))
 
             MsgBox("库位调拨出错" & ex.Message)
