@@ -28,6 +28,7 @@ Public Class FormSupplierRemote
                 sda.Fill(dbDataSet)
                 SuppliersBindingSource.DataSource = dbDataSet
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         Catch ex As Exception
         End Try
