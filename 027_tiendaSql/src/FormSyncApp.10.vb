@@ -89,7 +89,7 @@ Partial Public Class FormSyncApp
                             For Each Case_Item As String In Diff_Cases
                                 If File.Exists(Case_Item) Then
 
-                                    Path.ChangeExtension(Case_Item, ".jpg")
+                                    File.Move(Case_Item, Path.ChangeExtension(Case_Item, ".jpg"))
                                     Exit For
                                 End If
 
@@ -136,7 +136,8 @@ Partial Public Class FormSyncApp
                             ' task runs.
                             Dim rowIndex = i
                             Task.Run(Sub()
-                                         ProductsRemoteDataGridView.Rows(rowIndex).Cells("Column1").Value = DORVOLIO.Tools.GetFileMd5Hash(v1)
+                                         Dim hash = DORVOLIO.Tools.GetFileMd5Hash(v1)
+                                         ProductsRemoteDataGridView.BeginInvoke(Sub() ProductsRemoteDataGridView.Rows(rowIndex).Cells("Column1").Value = hash)
                                      End Sub)
 
 
@@ -156,7 +157,8 @@ Partial Public Class FormSyncApp
                             r += 1
                             Dim rowIndex = i
                             Task.Run(Sub()
-                                         ProductsRemoteDataGridView.Rows(rowIndex).Cells("Column1").Value = DORVOLIO.Tools.GetFileMd5Hash(v2)
+                                         Dim hash = DORVOLIO.Tools.GetFileMd5Hash(v2)
+                                         ProductsRemoteDataGridView.BeginInvoke(Sub() ProductsRemoteDataGridView.Rows(rowIndex).Cells("Column1").Value = hash)
                                      End Sub)
                         Else
                             ' "False" means neither name matched.
