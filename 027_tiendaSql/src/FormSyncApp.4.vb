@@ -144,7 +144,7 @@ Partial Public Class FormSyncApp
 
                     Dim command As SqlCommand
                     Dim dataReader As SqlDataReader
-                    Dim cn As New SqlConnection(ConPublic.ConnectionString)
+                    Using cn As New SqlConnection(ConPublic.ConnectionString)
                     cn.Open()
                     command = New SqlCommand(SqlProducts, cn)
                     dataReader = command.ExecuteReader()
@@ -197,16 +197,16 @@ Partial Public Class FormSyncApp
                             ' ';' is the field separator of the text files and each record must
                             ' stay on one line. So ';' is removed, quotes are doubled, and line
                             ' breaks become the literal text "/n".
-                            UserCode = dataReader.GetString(0).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
+                            UserCode = dataReader.GetString(0).Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
                         End If
                         If Not dataReader.IsDBNull(1) Then
                             Barcode = dataReader.GetString(1).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
                         End If
                         If Not dataReader.IsDBNull(2) Then
-                            ProductName = dataReader.GetString(2).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
+                            ProductName = dataReader.GetString(2).Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
                         End If
                         If Not dataReader.IsDBNull(3) Then
-                            ProductName2 = dataReader.GetString(3).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
+                            ProductName2 = dataReader.GetString(3).Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n")
                         End If
                         If Not dataReader.IsDBNull(4) Then
                             PricePurchase = dataReader.GetDecimal(4)
@@ -269,22 +269,22 @@ Partial Public Class FormSyncApp
                             Discount = (dataReader.GetInt32(18))
                         End If
                         If Not dataReader.IsDBNull(19) Then
-                            Remark = (dataReader.GetString(19).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
+                            Remark = (dataReader.GetString(19).Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
                         End If
                         If Not dataReader.IsDBNull(20) Then
-                            CategoryDescription = (dataReader.GetString(20).Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
+                            CategoryDescription = (dataReader.GetString(20).Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
                         End If
 
                         If Not dataReader.IsDBNull(21) Then
                             ' Category and company names also have '/' turned into '-', as picture
                             ' names do.
-                            CategoryName = (dataReader.GetString(21).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
+                            CategoryName = (dataReader.GetString(21).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
                         End If
                         If Not dataReader.IsDBNull(22) Then
-                            CategoryName2 = (dataReader.GetString(22).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
+                            CategoryName2 = (dataReader.GetString(22).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
                         End If
                         If Not dataReader.IsDBNull(23) Then
-                            CompanyName = (dataReader.GetString(23).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCr, "/n").Replace(vbCrLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
+                            CompanyName = (dataReader.GetString(23).Replace("/", "-").Replace("'", "''").Replace(";", "").Replace(vbCrLf, "/n").Replace(vbCr, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n").Replace(vbLf, "/n"))
                         End If
                         If DBver > 51 Then
                             If Not dataReader.IsDBNull(24) Then
@@ -391,6 +391,7 @@ Partial Public Class FormSyncApp
                     Loop
                     cn.Close()
                     cn.Dispose()
+                    End Using
 
                 Catch ex As Exception
                 End Try
@@ -420,7 +421,7 @@ ORDER BY CategoryID"
 
                     Dim command As SqlCommand
                     Dim dataReader As SqlDataReader
-                    Dim cn As New SqlConnection(ConPublic.ConnectionString)
+                    Using cn As New SqlConnection(ConPublic.ConnectionString)
                     cn.Open()
                     command = New SqlCommand(SqlProducts, cn)
                     dataReader = command.ExecuteReader()
@@ -488,6 +489,7 @@ ORDER BY CategoryID"
                     Loop
                     cn.Close()
                     cn.Dispose()
+                    End Using
                 Catch ex As Exception
                 End Try
                 Try
@@ -496,7 +498,7 @@ ORDER BY CategoryID"
                     Dim SqlProducts As String = "SELECT   CompanyName, SupplierID  FROM  Suppliers Order by SupplierID"
                     Dim command As SqlCommand
                     Dim dataReader As SqlDataReader
-                    Dim cn As New SqlConnection(ConPublic.ConnectionString)
+                    Using cn As New SqlConnection(ConPublic.ConnectionString)
                     cn.Open()
                     command = New SqlCommand(SqlProducts, cn)
                     dataReader = command.ExecuteReader()
@@ -520,6 +522,7 @@ ORDER BY CategoryID"
                     Loop
                     cn.Close()
                     cn.Dispose()
+                    End Using
                 Catch ex As Exception
                 End Try
 
@@ -535,7 +538,7 @@ ORDER BY CategoryID"
                     SqlProducts = AdvJSON(SqlProducts)
                     Dim command As SqlCommand
                     Dim dataReader As SqlDataReader
-                    Dim cn As New SqlConnection(ConPublic.ConnectionString)
+                    Using cn As New SqlConnection(ConPublic.ConnectionString)
                     cn.Open()
                     command = New SqlCommand(SqlProducts, cn)
                     dataReader = command.ExecuteReader()
@@ -549,6 +552,7 @@ ORDER BY CategoryID"
                     Loop
                     cn.Close()
                     cn.Dispose()
+                    End Using
                     ' This inner Try lets the staff lines still be written to USER.txt if the
                     ' customer query fails.
                     Try
@@ -561,8 +565,7 @@ ORDER BY CategoryID"
                         SqlProducts = AdvJSON(SqlProducts)
 
                         command = New SqlCommand()
-                        cn = New SqlConnection()
-                        cn = New SqlConnection(ConPublic.ConnectionString)
+                        Using cn As New SqlConnection(ConPublic.ConnectionString)
                         cn.Open()
                         command = New SqlCommand(SqlProducts, cn)
                         dataReader = command.ExecuteReader()
@@ -574,6 +577,7 @@ ORDER BY CategoryID"
                         Loop
                         cn.Close()
                         cn.Dispose()
+                        End Using
                     Catch ex As Exception
                     End Try
                     Do Until My.Computer.FileSystem.ReadAllText(ftpPath & "\" & "USER.txt") = txt.ToString
@@ -592,13 +596,13 @@ ORDER BY CategoryID"
                         ' still gets a row through the RIGHT OUTER JOIN, and the NULL subtotal
                         ' makes Remark2 NULL, so it stays empty.
                         SqlProducts = "SELECT     Customers.CustomerID, Customers.VIPID, Customers.CompanyName, Customers.ContactName, Customers.TaxNumber, Customers.Address, Customers.AddressNumber, Customers.City, " & _
-                                      "                      Customers.Region, Customers.PostalCode, Customers.Phone, Customers.Fax, Customers.Discount, Customers.TaxType, Customers.Remark, Customers.EmployeeID , CONVERT(VARCHAR, isnull(Orders.OrderDate,N''),101) + ' 金额: ' + CONVERT(VARCHAR,Orders.SubTotal) + ' [' +  isnull(Orders.Status,Orders.Status)  +'] ' + isnull(Orders.SalesMan,N'') as Remark2 FROM         Orders INNER JOIN " & _
+                                      "                      Customers.Region, Customers.PostalCode, Customers.Phone, Customers.Fax, Customers.Discount, Customers.TaxType, Customers.Remark, Customers.EmployeeID , CONVERT(VARCHAR, isnull(Orders.OrderDate,N''),101) + ' 金额: ' + CONVERT(VARCHAR,Orders.SubTotal) + ' [' +  isnull(Orders.Status,N'')  +'] ' + isnull(Orders.SalesMan,N'') as Remark2 FROM         Orders INNER JOIN " & _
                                       " (SELECT     CustomerID, MAX(OrderID) AS maxTime   FROM          Orders AS Orders_1   GROUP BY CustomerID) AS temp ON Orders.OrderID IN (temp.maxTime) RIGHT OUTER JOIN  " & _
                                       " Customers ON Orders.CustomerID = Customers.CustomerID ORDER BY Customers.CustomerID"
                     End If
                     Dim command As SqlCommand
                     Dim dataReader As SqlDataReader
-                    Dim cn As New SqlConnection(ConPublic.ConnectionString)
+                    Using cn As New SqlConnection(ConPublic.ConnectionString)
                     cn.Open()
                     command = New SqlCommand(SqlProducts, cn)
                     dataReader = command.ExecuteReader()
@@ -692,6 +696,7 @@ ORDER BY CategoryID"
                     Loop
                     cn.Close()
                     cn.Dispose()
+                    End Using
                 Catch ex As Exception
                 End Try
 
