@@ -95,10 +95,10 @@ Partial Public Class FormSyncApp
         End Try
 
         Try
-            ' 1024*500*9 is 4,608,000 bytes (about 4.4 MB), and this count and the size sum below
+            ' 1024*500 is 512,000 bytes (500 KB), and this count and the size sum below
             ' use the same limit, so the two figures cover the same rows.
-            Dim jsonResult$ = SQL_quiry1("SELECT count(*) FROM Products where DATALENGTH([Image])>1024*500*9", True, False) '大于500kb的图片
-            Dim picSize500kM$ = SQL_quiry1("SELECT sum( cast(isnull(DATALENGTH([Image]),0) as bigint)  ) as ImageLength   FROM Products where DATALENGTH([Image])>1024*500*9", True, False) '计算大于500K的图片总体积
+            Dim jsonResult$ = SQL_quiry1("SELECT count(*) FROM Products where DATALENGTH([Image])>1024*500", True, False) '大于500kb的图片
+            Dim picSize500kM$ = SQL_quiry1("SELECT sum( cast(isnull(DATALENGTH([Image]),0) as bigint)  ) as ImageLength   FROM Products where DATALENGTH([Image])>1024*500", True, False) '计算大于500K的图片总体积
             ' No matching rows gives an empty sum; "0" keeps the label readable.
             If picSize500kM.Length = 0 Then picSize500kM = "0"
             Dim picSizeM$ = SQL_quiry1("SELECT sum( cast(isnull(DATALENGTH([Image]),0) as bigint)  ) as ImageLength  FROM Products where DATALENGTH([Image])>0", True, False)  '图片总体积
