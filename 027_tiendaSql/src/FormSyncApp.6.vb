@@ -182,7 +182,9 @@ Partial Public Class FormSyncApp
                 Using myStream
 
                     Try
-                        PictureBoxBG.Image = Image.FromStream(myStream)
+                        Using img As Image = Image.FromStream(myStream)
+                            PictureBoxBG.Image = New Bitmap(img)
+                        End Using
                     Catch ex2 As Exception
 
                     End Try
@@ -207,7 +209,9 @@ Partial Public Class FormSyncApp
                 Using myStream
 
                     Try
-                        PictureBoxBGiPad.Image = Image.FromStream(myStream)
+                        Using img As Image = Image.FromStream(myStream)
+                            PictureBoxBGiPad.Image = New Bitmap(img)
+                        End Using
                     Catch ex2 As Exception
 
                     End Try
@@ -271,7 +275,7 @@ Partial Public Class FormSyncApp
         Dim sqlCMD As SqlCommand
         Dim sqlDr As SqlDataReader
         Try
-            Dim con As New SqlConnection(ConPublic.ConnectionString)
+            Using con As New SqlConnection(ConPublic.ConnectionString)
             con.Open()
 
             stringSQL = "SELECT String1,String2  FROM TransString"
@@ -352,6 +356,7 @@ Partial Public Class FormSyncApp
             Loop
             con.Close()
             con.Dispose()
+            End Using
         Catch ex As Exception
 
         End Try
