@@ -17,6 +17,7 @@ Public Class FormSysLogAll_One_window
             oid_1 = oid
             Load_Order_ID = 0
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         FormLoading.Close()
     End Sub
