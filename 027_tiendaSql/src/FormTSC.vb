@@ -6,9 +6,10 @@ Public Class FormTSC
             ' Blocks repeat clicks while printing.
             Me.Print.Enabled = False
             Call DoPrint()
-            Me.Print.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+        Finally
+            Me.Print.Enabled = True
         End Try
     End Sub
 
