@@ -57,7 +57,11 @@ Public Class FormTaskList
     Private select1
     Public Sub 显示表(Of T As Class)()
         Dim tableName = GetType(T).Name
-        select1 = fsql.Select(Of TaskList).OrderByDescending(Function(a) a.ID)
+        If GetType(T) Is GetType(TaskList) Then
+            select1 = fsql.Select(Of TaskList).OrderByDescending(Function(a) a.ID)
+        Else
+            select1 = fsql.Select(Of T)
+        End If
         页码 = 1
         记录数量 = fsql.Select(Of T).Count
         总页码 = Math.Ceiling(记录数量 / 分页数量)
