@@ -189,6 +189,7 @@ ORDER BY DispatchLists.cInvCode"
     End Sub
 
     Private Sub DataGridView客户单据列表_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView客户单据列表.CellContentClick
+        Try
         If Me.DataGridView客户单据列表.CurrentCell Is Nothing Then
             Me.DataGridView客户单据列表.CurrentCell = Me.DataGridView客户单据列表.Item(0, 0)
         End If
@@ -199,7 +200,6 @@ ORDER BY DispatchLists.cInvCode"
 
         Dim strConn = Exp_sql_ConnectionString(My.MySettings.Default.U8ddns, My.MySettings.Default.u8Server, "", My.MySettings.Default.RemotePort, True)
         Dim sql = ""
-        Try
 
             sql = String.Format(sql多单据合并, number)
             Me.TextBoxSQLtxt.Text = sql
