@@ -41,9 +41,9 @@ Public Class FormWidgetAdvReport
                     ComboBoxSQL.ValueMember = "SupplierID"
                 Case 2
                     ' Button1_Click repeats this CASE expression in its case 2 filter, so both
-                    ' must stay identical or the chosen value won't match. TOP (100) limits the
-                    ' grouping to 100 category rows.
-                    queryString = "select pf.topCategoryName from (SELECT top (100) case when dbo.fn_find('\', CategoryName2, 1)=0 then CategoryName2 else SUBSTRING(CategoryName2,0, dbo.fn_find('\', CategoryName2, 1)) end as topCategoryName  FROM Categories where CategoryName2 IS NOT NULL ) pf  GROUP BY  pf.topCategoryName ORDER BY pf.topCategoryName "
+                    ' must stay identical or the chosen value won't match. Every category row
+                    ' with a path is grouped.
+                    queryString = "select pf.topCategoryName from (SELECT case when dbo.fn_find('\', CategoryName2, 1)=0 then CategoryName2 else SUBSTRING(CategoryName2,0, dbo.fn_find('\', CategoryName2, 1)) end as topCategoryName  FROM Categories where CategoryName2 IS NOT NULL ) pf  GROUP BY  pf.topCategoryName ORDER BY pf.topCategoryName "
                     fillOrders(queryString)
                     ComboBoxSQL.DisplayMember = "topCategoryName"
                     ComboBoxSQL.ValueMember = "topCategoryName"
@@ -99,8 +99,8 @@ Public Class FormWidgetAdvReport
         My.Application.DoEvents()
 
         Try
-            ' An empty string skips the query. A failing query is swallowed and leaves the
-            ' previous list bound.
+            ' An empty string skips the query. A failing query gives Nothing, which leaves the
+            ' list empty.
             If sqlstr.Length > 0 Then
                 Dim ordersadp As DataTable = GetData(sqlstr, False)
                 ' Items.Clear throws while a DataSource is bound, so the binding is removed first.
