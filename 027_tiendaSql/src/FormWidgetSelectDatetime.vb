@@ -6,10 +6,10 @@ Namespace tienda_Sql
 Public Class FormWidgetSelectDatetime
     Public exitme As Boolean = False
     Private Sub ButtonApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonApply.Click
-        ' Joins the day of the date picker with the time of the time picker as month/day/year
-        ' h:m:s, unpadded, so 08:05:00 becomes 8:5:0.
-        Dim fecha_inicio As Date = "#" & DateTimePickerMonthF.Value.Date.Month & "/" & DateTimePickerMonthF.Value.Date.Day & "/" & DateTimePickerMonthF.Value.Date.Year & " " & DateTimePickerT1.Value.Hour & ":" & DateTimePickerT1.Value.Minute & ":" & DateTimePickerT1.Value.Second & "#"
-        Dim fecha_fin As Date = "#" & DateTimePickerMonthF_end.Value.Date.Month & "/" & DateTimePickerMonthF_end.Value.Date.Day & "/" & DateTimePickerMonthF_end.Value.Date.Year & " " & DateTimePickerT2.Value.Hour & ":" & DateTimePickerT2.Value.Minute & ":" & DateTimePickerT2.Value.Second & "#"
+        ' Joins the day of the date picker with the time of the time picker (hour, minute,
+        ' second).
+        Dim fecha_inicio As Date = New Date(DateTimePickerMonthF.Value.Date.Year, DateTimePickerMonthF.Value.Date.Month, DateTimePickerMonthF.Value.Date.Day, DateTimePickerT1.Value.Hour, DateTimePickerT1.Value.Minute, DateTimePickerT1.Value.Second)
+        Dim fecha_fin As Date = New Date(DateTimePickerMonthF_end.Value.Date.Year, DateTimePickerMonthF_end.Value.Date.Month, DateTimePickerMonthF_end.Value.Date.Day, DateTimePickerT2.Value.Hour, DateTimePickerT2.Value.Minute, DateTimePickerT2.Value.Second)
         ' When exitme is False, Apply neither sets DialogResult nor closes.
         If (exitme) Then
             DialogResult = Windows.Forms.DialogResult.OK
@@ -20,7 +20,8 @@ Public Class FormWidgetSelectDatetime
 
     Private Sub FormWidgetSelectDatetime_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled and the form only hidden, so the same instance and its picker
-        ' values stay available for the next show.
+        ' values stay available for the next show. Application exit and Windows shutdown go through.
+        If e.CloseReason = CloseReason.ApplicationExitCall OrElse e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         If (Not exitme) Then
             Me.Hide()
             e.Cancel = True
@@ -133,6 +134,7 @@ Public Class FormWidgetSelectDatetime
                 Try
                     DateTimePickerMonthF.Value = CDate("2009/01/01")
                     DateTimePickerMonthF_end.Value = CDate("2009/12/31")
+                    ButtonApply.PerformClick()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
