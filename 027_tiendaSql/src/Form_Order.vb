@@ -163,7 +163,7 @@ Partial Public Class 单据输入处理
 
                     End Try
 
-                    If _销售.单据DGV.CurrentRow.Index = _销售.单据DGV.RowCount Then
+                    If _销售.单据DGV.CurrentRow.Index = _销售.单据DGV.RowCount - 2 Then
                         Async单行只读()
                     End If
                 Case "DiscountO", "DiscountI", "DiscountII"
