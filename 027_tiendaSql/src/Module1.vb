@@ -76,7 +76,7 @@ Module Module1
     ''' This is an Integer because the value exceeds Short's 32767. The states below are bits, but
     ''' OK is 0, so test OK by equality: And with 0 always yields 0.
     ''' </summary>
-    Public Const PTR_CART_UNKNOWN As Integer = 258435456	' Cartridge state is unknown
+    Public Const PTR_CART_UNKNOWN As Integer = 268435456	' Cartridge state is unknown
     Public Const PTR_CART_OK As Short = 0   		 	' Working properly 
     Public Const PTR_CART_REMOVED As Short = 1   	' Currently being changed
     Public Const PTR_CART_EMPTY As Short = 2
