@@ -62,8 +62,9 @@ Partial Module ModuleMain
     ''' </summary>
     Private Sub StartBarcodeFromSerialPort()
 
+        Dim SerialPort1 As SerialPort = Nothing
         Try
-            Dim SerialPort1 As New SerialPort With {
+            SerialPort1 = New SerialPort With {
                 .PortName = My.Settings.LectorSerialPort,
                 .BaudRate = 9600,
                 .ReadTimeout = 500,
@@ -110,6 +111,7 @@ Partial Module ModuleMain
             End While
 
         Catch ex As Exception
+            If SerialPort1 IsNot Nothing Then SerialPort1.Close()
         End Try
     End Sub
 
@@ -201,8 +203,9 @@ Partial Module ModuleMain
 
     Friend Function MsgBoxDS(InfoChn As String, Optional TitleChn As String = "POS", Optional InfoES As String = "", Optional TitleES As String = "", Optional CheckBoxVisible As Boolean = False, Optional pworg As String = "", Optional savesettings As String = "", Optional InfoEN As String = "", Optional TitleEN As String = "", Optional height As Integer = 232, Optional btn0 As String = "", Optional btn1_OK As String = "确定", Optional btn2_Cancel As String = "取消", Optional btn3 As String = "", Optional btn0es As String = "", Optional btn1es As String = "OK", Optional btn2es As String = "Cancelar", Optional btn3es As String = "", Optional btn0en As String = "", Optional btn1en As String = "OK", Optional btn2en As String = "Cancel", Optional btn3en As String = "", Optional timerActivet As Boolean = False, Optional btn4 As String = "") As 对话框结果
 
+        Dim MsgBoxDSwin As DialogBakup = Nothing
         Try
-            Dim MsgBoxDSwin As DialogBakup = New DialogBakup
+            MsgBoxDSwin = New DialogBakup
             ' Height is scaled by dpirate, e.g. 232 * 1.25 = 290 pixels.
             MsgBoxDSwin.Height = Convert.ToInt32(height * dpirate)
             ' Language comes from My.Settings.Language, not the thread culture that IsES reads.
@@ -262,7 +265,7 @@ Partial Module ModuleMain
                     MsgBoxDSwin.Close()
                     Return DORVOLIO.Enums.对话框结果.KEY0
                 Case DialogResult.OK
-                    Dim pw = MsgBoxDSwin.TextBox1.Text
+                    Dim pw = MsgBoxDSwin.MaskedTextBoxPW.Text
                     MsgBoxDSwin.Close()
                     ' With a non-empty pworg, OK gives KEY6 when the text matches and
                     ' KEY_FORCE_CLOSE when it does not. With an empty pworg it gives KEY1_OK.
@@ -290,6 +293,8 @@ Partial Module ModuleMain
         Catch ex As Exception
             ' Any exception also returns KEY0, so callers cannot tell a failure from an Abort.
             Return DORVOLIO.Enums.对话框结果.KEY0
+        Finally
+            If MsgBoxDSwin IsNot Nothing Then MsgBoxDSwin.Dispose()
         End Try
 
     End Function
@@ -306,8 +311,8 @@ Partial Module ModuleMain
         Dim orderJson As String
         ' The grid is replaced only for a non-empty JSON object. An empty object or null leaves
         ' the current rows in place.
-        If Not jObj Is Nothing AndAlso jObj.HasValues Then
-            ' A reply with no ORDER key makes this line throw NullReferenceException. A top-level
+        If Not jObj Is Nothing AndAlso jObj.HasValues AndAlso jObj("ORDER") IsNot Nothing Then
+            ' A reply with no ORDER key leaves the current rows in place. A top-level
             ' JSON array fails the CType above with InvalidCastException.
             orderJson = jObj("ORDER").ToString
             Dim orderDataTable = JsonConvert.DeserializeObject(Of DataTable)(orderJson)
@@ -439,6 +444,7 @@ Partial Module ModuleMain
     Friend Sub Save_config_roman()
 
         MsSQL.SetSettings("OrderUsePayModeBank", Convert.ToString(FormConfig.CheckBoxOrderUsePayModeBank.Checked), "使用付款模式-银行")
+        OrderUsePayModeBank = FormConfig.CheckBoxOrderUsePayModeBank.Checked
 
         MsSQL.SetSettings("OrderValeUseDateLimit", Convert.ToString(FormConfig.NumericUpDownOrderValeUseDateLimit.Value), "代金券使用期限")
 
@@ -477,6 +483,13 @@ Partial Module ModuleMain
         MsSQL.SetSettings("notify_delOrder", Convert.ToString(FormConfig.Cb_notify_delOrder.Checked), "通知del")
         MsSQL.SetSettings("notify_delOrder2", Convert.ToString(FormConfig.Cb_notify_delOrder2.Checked), "通del2")
         MsSQL.SetSettings("notify_syserror", Convert.ToString(FormConfig.Cb_notify_syserror.Checked), "通知syserror")
+        notify_reportEmail = FormConfig.text_notify_dayreport.Text
+        notify_dayreport = FormConfig.Cb_notify_dayreport.Checked
+        notify_mounthreport = FormConfig.Cb_notify_mounthreport.Checked
+        notify_dto = FormConfig.Cb_notify_dto.Checked
+        notify_delOrder = FormConfig.Cb_notify_delOrder.Checked
+        notify_delOrder2 = FormConfig.Cb_notify_delOrder2.Checked
+        notify_syserror = FormConfig.Cb_notify_syserror.Checked
 
         MsSQL.SetSettings("EmployEditVIPID", Convert.ToString(FormConfig.CheckBoxEmployEditVIPID.Checked), "无编辑权限销售员可以编辑VIP编号")
         EmployEditVIPID = FormConfig.CheckBoxEmployEditVIPID.Checked
