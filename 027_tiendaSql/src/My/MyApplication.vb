@@ -29,7 +29,7 @@ Partial Friend Class MyApplication
                 System.IO.Directory.CreateDirectory("bug")
             End If
             ' The relative "bug" folder resolves against the current working directory.
-            System.IO.File.WriteAllText(String.Format("bug\bug-{0:yyyy-MM-HHmmss}.txt", System.DateTime.Now), errorlog)
+            System.IO.File.WriteAllText(String.Format("bug\bug-{0:yyyy-MM-dd-HHmmss}.txt", System.DateTime.Now), errorlog)
 
             Dim subject = "BUG / " & compiletime & "/ " & My.Settings.CompanyName & " / " & GetHWFingerPrinter()
             SentMail(subject, compiletime & vbCrLf & errorlog, "bugreports@mail.example")
