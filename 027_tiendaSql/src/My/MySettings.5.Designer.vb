@@ -451,7 +451,7 @@ Namespace My
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("SELECT   CategoryID+10 AS ID, 1 AS [Active (0/1)], CategoryName, 'Home' AS [Parent category]" &
         ", 0 AS [Root category (0/1)], Description, CategoryName AS [Meta title], CategoryN" &
-        "dorvolio AS [Meta title], CategoryName AS [Meta title], CategoryName AS [Meta title], " &
+        "ame AS [Meta keywords], CategoryName AS [Meta description], CategoryName AS [URL rewritten], " &
         " '' as URL1 FROM  Categories  ORDER BY ID")>
         Public Property ExpFamily() As String
             Get
