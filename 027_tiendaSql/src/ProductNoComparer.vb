@@ -11,7 +11,7 @@ Friend Class ProductNoComparer
         If x Is Nothing Then
             Return y Is Nothing
         Else
-            Return x.UserCode = y.UserCode
+            Return y IsNot Nothing AndAlso x.UserCode = y.UserCode
         End If
     End Function
 
@@ -20,7 +20,7 @@ Friend Class ProductNoComparer
             Return 0
         Else
             ' Hashing UserCode keeps equal items in the same bucket.
-            Return p.UserCode.GetHashCode()
+            Return If(p.UserCode, String.Empty).GetHashCode()
         End If
     End Function
 End Class
