@@ -35,7 +35,7 @@ Public Class Test_Order
         f.CurrentCell = f.Item(1, 0)
         Threading.Thread.Sleep(100)
         Dim ran = New Random
-        Dim MoneySum As Decimal = 100
+        Dim MoneySum As Decimal = -100
         ' order by newid() picks up to 10 random in-stock rows.
         Dim dt = GetData($"select top {Conut} Usercode,UnitPrice,UnitsInStock from  [Products] where UnitsInStock>0 order by newid()", False)
         For Each r As DataRowView In dt.DefaultView
