@@ -9,14 +9,16 @@ Public Class UcColorSettings
 
     Friend Sub SetColors(Optional ctrl As ComboBox = Nothing)
 
+        Dim tasks As New List(Of Task)
         For Each cmbx In ListComboBox
-            Task.Run(Sub()
+            tasks.Add(Task.Run(Sub()
                          ' With ctrl given, every key, GlobalBG included, gets ctrl's text.
                          ' Otherwise each box saves its own, e.g. SetColor_ComboBoxOrderList saves
                          ' to "OrderListBG".
                          SetColor((If(ctrl, cmbx)), cmbx.Name.Replace("SetColor_ComboBox", "") & "BG")
-                     End Sub)
+                     End Sub))
         Next
+        Task.WaitAll(tasks.ToArray)
     End Sub
     Friend Sub LoadColors()
         ' The list is built on first load only; later loads reuse it.
@@ -77,7 +79,7 @@ Public Class UcColorSettings
 
             ' An empty choice leaves the stored colour as it was.
             If ComboB.Text.Length > 0 Then
-                result1 = SQL_quiry1("update TransString set String2='" & ComboB.Text.Replace("'", "''") & "' WHERE String1 like '" & colorname & "'", False, False)
+                result1 = SQL_quiry1("update TransString set String2='" & ComboB.Text.Replace("'", "''") & "' WHERE String1 like '" & colorname & "'", False, True)
 
 
             End If
@@ -93,12 +95,12 @@ Public Class UcColorSettings
         ' Index is -1 when there is no item to draw.
         If sender.Index < 0 Then Exit Sub
         Dim rect As Rectangle = sender.Bounds
-        If sender.State = DrawItemState.Selected Then
+        If (sender.State And DrawItemState.Selected) = DrawItemState.Selected Then
             sender.Graphics.FillRectangle(SystemBrushes.Highlight, rect)
         Else
             sender.Graphics.FillRectangle(SystemBrushes.Window, rect)
         End If
-        Dim Txt = SetColor_ComboBoxLogin.Items(sender.Index).ToString
+        Dim Txt = ComboB.Items(sender.Index).ToString
 
         Dim brush = New SolidBrush(Color.FromName(Txt))
         ' Shrinks the swatch by 16 px on each side and 2 px top and bottom, e.g. 200x20 becomes
