@@ -1,4 +1,5 @@
 Imports DORVOLIO
+Imports Microsoft.Extensions.Logging
 
 Namespace tienda_Sql
 ''' <summary>
@@ -32,7 +33,10 @@ Public Class UcOrmDgv
         Dim times = UcSelectDate1.Apply()
         '数据整理
         Me._itemList = Me._dataService.Settlements佣金报表(times(0), times(1), Nothing, UcSelectDate1.CheckBoxAllDates.Checked, "全部", "无", "*")
-        If Not Me._itemList.Any() Then Return
+        If Not Me._itemList.Any() Then
+            Me.dgv单据.DataSource = Me._itemList
+            Return
+        End If
 
         ' Binding must come first, because the colouring loop below needs the rows to exist.
         Me.dgv单据.DataSource = Me._itemList
@@ -45,10 +49,11 @@ Public Class UcOrmDgv
         ' 方式5：高级回调函数（提供更多控制）
         Me.dgv单据.DGV点击排序Handler(Sub(columnBindingName, sortMode, dgv)
                                           dgv.DataSource = DORVOLIO.Services.ReportService.CustomSort(columnBindingName, sortMode = "asc", Me._itemList)
+                                          行着色(Me.dgv单据)
                                       End Sub)
 
         ' Row idx is matched to list item idx, which holds only for the unsorted order bound
-        ' above. A header click rebinds the grid, and these row colours are not reapplied.
+        ' above. A header click rebinds the grid, and 行着色 reapplies the colours by bound item.
         For idx = 0 To _itemList.Count - 1
             If _itemList(idx).color.HasValue Then
                 dgv单据.Rows(idx).DefaultCellStyle.ForeColor = _itemList(idx).color.Value
@@ -61,10 +66,23 @@ Public Class UcOrmDgv
     End Sub
 
 
+    Private Sub 行着色(grid As DataGridView)
+        For Each row As DataGridViewRow In grid.Rows
+            Dim item = TryCast(row.DataBoundItem, Models.Entity.Settlements)
+            If item IsNot Nothing AndAlso item.color.HasValue Then
+                row.DefaultCellStyle.ForeColor = item.color.Value
+                row.DefaultCellStyle.SelectionForeColor = item.color.Value
+                row.DefaultCellStyle.SelectionBackColor = Color.White
+            End If
+        Next
+    End Sub
+
     Private Sub 导出()
         Try
             ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", Me.dgv单据, $"导出_{Me.mytitle}_" & Now, 1, False, False, False, False, "", Nothing)
         Catch ex As Exception
+            Me._logger?.LogError(ex, "Excel export failed")
+            MessageBox.Show("导出失败: " & ex.Message, Me.mytitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End Try
     End Sub
