@@ -36,8 +36,11 @@ Public Class UcOrmDgvSalesRecord
         Dim times = UcSelectDate1.Apply()
         '数据整理
         Me._itemList = Me._dataService.SalesRecord销售记录表(times(0), times(1), Nothing, UcSelectDate1.CheckBoxAllDates.Checked)
-        ' On an empty result the grid is not rebound and keeps showing the previous rows.
-        If Not Me._itemList.Any() Then Return
+        ' On an empty result the grid is bound to the empty list so no earlier rows remain.
+        If Not Me._itemList.Any() Then
+            Me.dgv单据.DataSource = Me._itemList
+            Return
+        End If
 
         Me.dgv单据.DataSource = Me._itemList
         ' The returned grid is assigned back, so the sort setup below applies to it.
@@ -57,6 +60,7 @@ Public Class UcOrmDgvSalesRecord
         Try
             ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", Me.dgv单据, $"导出_{Me.mytitle}_" & Now, 1, False, False, False, False, "", Nothing)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.mytitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End Try
     End Sub
