@@ -56,6 +56,7 @@ Public Class UcOrmDgvT
         Try
             ClassExpToFile.ExpExcel(My.Settings.Exp2Excel2007Plus, My.Settings.ExpExcelCfg1, "", dgv单据, $"导出_{Me._mytitle}_" & Now, 1, False, False, False, False, "", dgvBottom)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me._mytitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End Try
     End Sub
