@@ -11,6 +11,7 @@ Public Class 缓存
     Private _窗体背景颜色 As New Dictionary(Of Object, Color)
     Private _颜色标签 As New List(Of ToolStripMenuItem)
     Private _颜色列表 As New List(Of String)
+    Private _颜色标签重试中 As Boolean
 
     Protected Sub New()
         Debug.WriteLine($"{DateTime.Now.ToLongTimeString}-----  初始化缓存 -----  ")
@@ -124,6 +125,8 @@ Public Class 缓存
                 rd.Close()
                 conn.Close()
             Catch ex As Exception
+                conn.Close()
+                If _颜色标签重试中 Then Return 颜色标签
                 ' Any failure while reading lands here, not only a missing table. CREATE is tried
                 ' first, and the seed inserts are each guarded by "if not exists", so running this
                 ' again never adds a second row with the same name.
@@ -136,7 +139,12 @@ Public Class 缓存
                 SQL_quiry1("if not exists(select * from TagColor where Colorname='黄')  INSERT INTO [TagColor] (Colorname,Colorvalue) VALUES ('黄','#ffff00')", False, False)
                 SQL_quiry1("if not exists(select * from TagColor where Colorname='绿')  INSERT INTO [TagColor] (Colorname,Colorvalue) VALUES ('绿','#00ff40')", False, False)
                 ' Reads again so the returned list holds the rows just seeded.
-                Return 初始化颜色标签()
+                _颜色标签重试中 = True
+                Try
+                    Return 初始化颜色标签()
+                Finally
+                    _颜色标签重试中 = False
+                End Try
             End Try
         Catch ex As Exception
         End Try
@@ -174,6 +182,8 @@ Public Class 缓存
                 rd.Close()
                 conn.Close()
             Catch ex As Exception
+            Finally
+                conn.Close()
             End Try
         Catch ex As Exception
         End Try
