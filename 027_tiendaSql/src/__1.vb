@@ -168,7 +168,11 @@ Class 打印功能
             End If
 
         Catch ex As Exception
-
+            If FormA IsNot Nothing Then
+                FormA.ToastError("订单打印请求失败,请重试!")
+            Else
+                MessageBox.Show("订单打印请求失败,请重试!")
+            End If
         End Try
     End Sub
 
