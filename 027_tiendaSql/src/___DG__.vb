@@ -120,11 +120,9 @@ Public Class 折扣组DG
             If _销售.单据DGV Is Nothing Then Exit Sub
             If _销售.单据DGV.IsDisposed Then Exit Sub
 
-            Task.Run(Sub()
-                         _销售.单据DGV.Invoke(Sub()
-                                                    Call 折扣组DG计算()
-                                                End Sub)
-                     End Sub)
+            _销售.单据DGV.Invoke(Sub()
+                                       Call 折扣组DG计算()
+                                   End Sub)
 
 
         Catch ex As Exception
@@ -158,7 +156,7 @@ Public Class 折扣组DG
                 If R("ProductName_Orders").IsNull() Then Continue For
                 ' Rows whose product name starts with an excluded prefix keep their current
                 ' discount.
-                Dim 不打折的商品 As Boolean = R("ProductName_Orders").ToString_("").StartsWith(My.Settings.ProductCanNotDto) OrElse R("ProductName_Orders").ToString_("").StartsWith(_销售._公共.appSetting.ForciblyNotDtoIDtoII)
+                Dim 不打折的商品 As Boolean = (Not String.IsNullOrEmpty(My.Settings.ProductCanNotDto) AndAlso R("ProductName_Orders").ToString_("").StartsWith(My.Settings.ProductCanNotDto)) OrElse (Not String.IsNullOrEmpty(_销售._公共.appSetting.ForciblyNotDtoIDtoII) AndAlso R("ProductName_Orders").ToString_("").StartsWith(_销售._公共.appSetting.ForciblyNotDtoIDtoII))
                 If 不打折的商品 Then
                     Continue For
                 End If
