@@ -1,5 +1,6 @@
 Namespace tienda_Sql
 Friend Class 客显接口
+    Private Shared ReadOnly serialPortLock As New Object
 
     ''' <summary>
     ''' 发送消息到客显
@@ -47,7 +48,7 @@ Friend Class 客显接口
     ''' </summary>
     ''' <param name="Name2"></param>
     Friend Shared Sub SendSer1(ByVal Name2 As String)
-
+        SyncLock serialPortLock
         Try
             If My.Settings.ListBoxSerialPortNames.Length = 0 Or My.Settings.ListBoxSerialPortNames.ToLower = "none" Then
                 Return
@@ -186,7 +187,7 @@ Friend Class 客显接口
 
         Catch ex As Exception
         End Try
-
+        End SyncLock
     End Sub
 
 
@@ -256,7 +257,7 @@ Friend Class 客显接口
     ''' </summary>
     ''' <param name="Msg"></param>
     Friend Shared Sub SendSer(Msg As String)
-
+        SyncLock serialPortLock
         Try
             If My.Settings.ListBoxSerialPortNames.Length = 0 Or My.Settings.ListBoxSerialPortNames.ToLower = "none" Then
                 Return
@@ -318,7 +319,7 @@ Friend Class 客显接口
 
         Catch ex As Exception
         End Try
-
+        End SyncLock
     End Sub
 
     Friend Shared Sub Play_waring(Msg As String)
@@ -327,9 +328,8 @@ Friend Class 客显接口
 
     Friend Shared Function PiPrint(print As String) As String
         ' vbNewLine is replaced first, so a CR LF pair becomes one literal "\n" instead of two.
-        ' Only line breaks and spaces are escaped; every other character goes into the URL
-        ' unchanged.
-        print = print.Replace(vbNewLine, "\n").Replace(vbLf, "\n").Replace(vbCr, "\n").Replace(" ", "%20")
+        ' The text is then percent-encoded as a whole before it goes into the URL.
+        print = System.Uri.EscapeDataString(print.Replace(vbNewLine, "\n").Replace(vbLf, "\n").Replace(vbCr, "\n"))
         ' The result is whatever GetHttpFile returns for the built URL.
         print = ClassDDNS.URL_quavevo + "/app/printonline/add.php?MM_insert=add" + "&sn=" + My.Settings.PrinterPiSerial + "&print=1&print_txt=" + print
         Return GetHttpFile(print, "")
