@@ -178,9 +178,9 @@ Friend Class 开单工具
         If My.Settings.AskSplitOrdersBySup OrElse ForceAsk Then
             If MsgBoxDS2("按供应商分单输出Excel文件？", "", "", "确定", "取消", "") = 对话框结果.确定 Then
                 SplitOrdersBySupOrder_ID = OrderID
-                ' OrderID was just stored, so this is true only when the setting is on and OrderID
-                ' is non-zero. The save happens only in the else branch and only for Status 0.
-                If My.Settings.AskSplitOrdersBySup AndAlso SplitOrdersBySupOrder_ID <> 0 Then
+                ' OrderID was just stored. The save happens only in the else branch and only for
+                ' Status 0.
+                If Status <> 0 Then
                 Else
                     If Status = 0 Then RaiseEvent Event执行(销售Handler.保存单据, "按供应商分单输出Excel,保存单据")
                     SplitOrdersBySupOrder_ID = OrderID
@@ -247,7 +247,9 @@ Friend Class 开单工具
                                 RaiseEvent Event执行(销售Handler.设定客户编号, loc_s661)
                             End If
                         End If
-                    Catch : End Try
+                    Catch ex As Exception
+                        MsgBox(ex.Message)
+                    End Try
                 End If
             Else
                 MsgBox("ERROR", MsgBoxStyle.Information, "客户资料查询出错")
