@@ -250,9 +250,9 @@ Partial Public Class FormOrders
                             ' Difference of all payments and the subtotal. Card 20.00, others 0,
                             ' cash 50.00 on a 62.40 subtotal gives 7.60. A positive value is
                             ' change, a negative one is still pending.
-                            Dim chazhi = Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text)
+                            Dim chazhi = Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + If(IsNumeric(TextBoxBank.Text, False), Convert.ToDecimal(TextBoxBank.Text), 0) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text)
                             Dim xx_s23 = ""
-                            left_space_max = (klw - Len(找零金额标题) - Len(chazhi) - 18)
+                            left_space_max = (klw - Len(找零金额标题) - Len(chazhi.ToString) - 18)
                             If left_space_max < 0 Then left_space_max = 0
                             xx_s23 = ticket_Classh.PadRight(left_space_max, " ")
 
@@ -399,7 +399,7 @@ Partial Public Class FormOrders
                         找零金额标题 = multi_leng_str.change_txt
                     End If
 
-                    Dim yh_klw = (klw - Len(找零金额标题) - Len(总金额cp) - 18)
+                    Dim yh_klw = (klw - Len(找零金额标题) - Len(总金额cp.ToString) - 18)
                     ' Math.Abs keeps PadRight from throwing on a negative width. When label and
                     ' amount overflow the line, the overflow is padded instead: yh_klw = -3 gives
                     ' 3 spaces.
@@ -768,10 +768,9 @@ Partial Public Class FormOrders
                         If res Then FormTicketLPT.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
                         If str2.Length > 0 Then
                             ' The voucher ticket gets the voucher footer appended. barcodeNo is
-                            ' cleared after the first copy, so later copies run with an empty
-                            ' barcodeNo.
+                            ' cleared after the last copy.
                             If res Then FormTicketLPT.PrintTicket(str2 & vbCrLf & My.Settings.foot_txt_Vale, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
-                            barcodeNo = ""
+                            If index1 = Convert.ToInt32(My.Settings.AlbaranP) Then barcodeNo = ""
                         End If
                     Else
                         ' In preview mode the receipt is shown in the preview form instead of
@@ -792,7 +791,7 @@ Partial Public Class FormOrders
                                 If res Then FormTicketHead.PrintTicket(str2 & vbCrLf & My.Settings.foot_txt_Vale, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
                             End If
 
-                            barcodeNo = ""
+                            If index1 = Convert.ToInt32(My.Settings.AlbaranP) Then barcodeNo = ""
                         End If
                     End If
                 Next
@@ -810,7 +809,7 @@ Partial Public Class FormOrders
         Try
             If Decimal.Parse(SubtotalLabel1.Text) > 0 Then
 
-                Dim chazhi_str = FormatNumber_SaleDiamelBits(Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text))
+                Dim chazhi_str = FormatNumber_SaleDiamelBits(Decimal.Parse(TextBoxVISA.Text) + Decimal.Parse(TextBoxOthers.Text) + If(IsNumeric(TextBoxBank.Text, False), Convert.ToDecimal(TextBoxBank.Text), 0) + Decimal.Parse(TextBoxPay.Text) - Decimal.Parse(SubtotalLabel1.Text))
                 Dim xx_s23 = ticket_Classh.PadRight(Math.Max(0, klw - Len(找零金额标题) - Len(chazhi_str) - 18), " ")
 
                 If chazhi_str < 0 AndAlso My.Settings.Order_Out_Pedido Then '打印未付金额

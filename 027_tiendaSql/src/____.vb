@@ -208,8 +208,8 @@ Public Class 打印处理
                             ' A positive result is change and a negative one is an amount still
                             ' pending. Example: 20 cash on a 15.50 subtotal gives 4.50 change; 10
                             ' cash gives -5.50, printed as pending 5.50.
-                            Dim v_other = ov.VISA.Value + ov.PayOthers.Value + ov.Cash.Value - ov.SubTotal
-                            OneLineWords1 = OneLineWords - Len(应找钱) - Len(v_other) - 18
+                            Dim v_other = ov.VISA.Value + ov.PayOthers.Value + ov.Bank.Value + ov.Cash.Value - ov.SubTotal
+                            OneLineWords1 = OneLineWords - Len(应找钱) - Len(v_other.ToString) - 18
                             If OneLineWords1 < 0 Then OneLineWords1 = 0
                             Dim Line00 As String = Line0.PadRight(OneLineWords1, " ")
                             ' With Order_Out_Pedido a negative balance is printed as pending.
@@ -259,7 +259,7 @@ Public Class 打印处理
                                 End If
                             End If
                         End If
-                        If ov.PayOthers.Value <> 0 Then
+                        If ov.PayOthers.Value > 0 Then
                             OneLineWords1 = OneLineWords - Len(multi_leng_str.pay4others_txt) - Len(FormatNumber_SaleTitcktTotalDiamelBits(pay_info.其他)) - 18
                             If OneLineWords1 < 0 Then OneLineWords1 = 0
                             Dim Line00 As String
@@ -339,7 +339,7 @@ Public Class 打印处理
                         Else
                             应找钱 = multi_leng_str.change_txt
                         End If
-                        OneLineWords1 = OneLineWords - Len(应找钱) - Len(实收) - 18
+                        OneLineWords1 = OneLineWords - Len(应找钱) - Len(实收.ToString) - 18
                         If OneLineWords1 < 0 Then OneLineWords1 = 0
                         Dim LineChange = Line0.PadRight(OneLineWords1, " ")
                         '待付款数量不为0则打印
@@ -667,7 +667,7 @@ Public Class 打印处理
                         If 小票带数量 Then
                             FormTicketLPT.PrintTicket(prn_ticket_sera & vbNewLine & My.Settings.foot_txt_Vale, ov.OrderDate, ov.OrderDate, Fac1, 0, tnx)
                         End If
-                        barcodeNo = ""
+                        If i35 = My.Settings.AlbaranP Then barcodeNo = ""
                     End If
                 Else
                     ' With PRINT_PREVIEW the main ticket goes to the preview form instead of the
@@ -685,13 +685,13 @@ Public Class 打印处理
                         If My.Settings.PRINT_PREVIEW Then
                             FormPrintPreview.Show()
                             FormPrintPreview.RichTextBox1.Text = ""
-                            FormPrintPreview.RichTextBox1.Text = 小票抬头 & vbNewLine & My.Settings.foot_txt_Vale
+                            FormPrintPreview.RichTextBox1.Text = prn_ticket_sera & vbNewLine & My.Settings.foot_txt_Vale
                         Else
                             If 小票带数量 Then
                                 FormTicketHead.PrintTicket(prn_ticket_sera & vbNewLine & My.Settings.foot_txt_Vale, ov.OrderDate, ov.OrderDate, Fac1, 0, tnx)
                             End If
                         End If
-                        barcodeNo = ""
+                        If i35 = My.Settings.AlbaranP Then barcodeNo = ""
                     End If
                 End If
             Next
@@ -700,7 +700,7 @@ Public Class 打印处理
         End Try
         '打印未提货的客户编号 10 20
         If ov.SubTotal > 0 Then
-            Dim v_other = ov.VISA.Value + ov.PayOthers.Value + ov.Cash.Value - ov.SubTotal
+            Dim v_other = ov.VISA.Value + ov.PayOthers.Value + ov.Bank.Value + ov.Cash.Value - ov.SubTotal
             If v_other < 0 AndAlso My.Settings.Order_Out_Pedido Then
                 小票抬头 &= ESC & "|bC" & ESC & "|2rC" & multi_leng_str.NO_client_txt & ov.Customers.CustomerID & "    " & ov.Customers.CompanyName & vbNewLine
                 If 小票带数量 Then
