@@ -47,20 +47,19 @@ Public Class 量比折扣Tools
         If remark Is Nothing Then
             Return
         Else
-            ' A remark holding only one line is skipped, so a rule written as the whole remark
-            ' never applies.
+            ' Every line of the remark, including a remark of a single line, is checked for a rule.
             Dim lines As String() = remark.Split(vbLf)
-            If lines.Length > 1 Then
+            If lines.Length > 0 Then
                 Try
                     For i = 0 To lines.Length - 1
-                        ' Rule lines look like "-code:quantity:price". Replace("-","") strips
-                        ' every hyphen, including one inside the code or a minus sign, so "-5"
-                        ' reads as 5.
+                        ' Rule lines look like "-code:quantity:price". Only the leading hyphen is
+                        ' removed from the code; Replace("-","") on quantity and price strips
+                        ' every hyphen, including a minus sign, so "-5" reads as 5.
                         If lines(i).StartsWith("-") Then '检查是不是已 "-" 开头
                             Dim columns As String() = lines(i).Split(":")
                             ' Applies only while the quantity is still 0. The first matching line
                             ' wins because of Exit For.
-                            If columns.Length > 0 AndAlso columns(0).Replace("-", "") = inputcode AndAlso cantidad = 0 Then
+                            If columns.Length > 0 AndAlso columns(0).Substring(1) = inputcode AndAlso cantidad = 0 Then
                                 ' The special price is set before the quantity so the ratio
                                 ' calculation starts from it.
                                 If columns.Length > 2 AndAlso IsNumeric(columns(2).Replace("-", "")) Then '设置优惠价

@@ -72,9 +72,9 @@ Partial Public Class 单据输入处理
 #Region "量比折扣"
     Private Sub 量比折扣(sql_txt As String, ByRef cantidad As Decimal, ByRef price As Decimal, ByRef AutoName As Boolean)
         Dim 商品备注 As String = _销售._listProduct.FirstOrDefault.Remark & ""
-        ' A remark with a single line holds no rules, so it is skipped entirely.
+        ' Every line of the remark, including a remark of a single line, is checked for a rule.
         Dim 折扣备注() As String = 商品备注.Split(vbLf)
-        If 折扣备注.Length > 1 Then
+        If 折扣备注.Length > 0 Then
             Dim 行 As DataGridViewCellCollection = _销售.商品DGV.Rows(0).Cells
 
             Try
@@ -86,9 +86,9 @@ Partial Public Class 单据输入处理
                         Dim delimStr As String = ":"
                         Dim splitExample As String = 折扣备注(i)
                         dis_split = splitExample.Split(delimStr)
-                        ' A rule applies only when no quantity was given yet, and every dash is
-                        ' stripped before comparing.
-                        If dis_split.Length > 0 AndAlso dis_split(0).Replace("-", "") = sql_txt AndAlso cantidad = 0 Then
+                        ' A rule applies only when no quantity was given yet, and only the leading
+                        ' dash is removed before comparing.
+                        If dis_split.Length > 0 AndAlso dis_split(0).Substring(1) = sql_txt AndAlso cantidad = 0 Then
                             If dis_split.Length > 2 AndAlso IsNumeric(dis_split(2).Replace("-", "")) Then
                                 price = dis_split(2).Replace("-", "")
                                 AutoName = False
