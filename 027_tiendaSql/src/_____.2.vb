@@ -195,7 +195,7 @@ Public Class 客制化功能
     End Sub
     Friend Sub 测试自动开单(qty As Integer, looptimes As Integer, total As Integer)
         For xx As Integer = 1 To looptimes
-            RaiseEvent Event屏幕回显信息(String.Format("测试自动开单{0}/{1}", xx, looptimes - 1), True)
+            RaiseEvent Event屏幕回显信息(String.Format("测试自动开单{0}/{1}", xx, looptimes), True)
             My.Application.DoEvents()
             Dim OrderID As String = ClassOrders.NewOrder("测试自动开单", "生成网络订单号", "", Nothing)
             Dim random As New Random()
@@ -528,14 +528,13 @@ FROM      [Order Details] WHERE  OrderID = {0}", OrderID), False, False)
             FormClienteInfo.Show()
 
             System.Threading.Thread.Sleep(50)
-            ' The head-office connection comes from settings. Any failure in building or inserting
-            ' is swallowed, and "OK" appears only after a successful insert.
+            ' The head-office connection comes from settings. Any failure in building the text
+            ' is swallowed, SQL_quiry shows an insert failure, and "OK" appears only after a successful insert.
             Dim conp = Exp_sql_ConnectionString(My.Settings.uplevelServerDDNS, My.Settings.uplevelServer, "", My.Settings.RemotePort)
 
             Try
-                SQL_quiry(conp, String.Format("INSERT INTO [ExtOrders]  ([ExtOrderTxt],[ClientPhone],[ClientInfo],[Total],[ExtDate])
-                VALUES  ('{0}','{1}','{2}',{3},'{4}')", (sb.ToString & vbCrLf).Replace("'", "''"), str1.Replace("'", "''"), CStr(CustomerInfoID).Replace("'", "''"), CDbl(Me._销售.SubtotalLabel1.Text), Now), False)
-                MsgBox("OK")
+                If SQL_quiry(conp, String.Format("INSERT INTO [ExtOrders]  ([ExtOrderTxt],[ClientPhone],[ClientInfo],[Total],[ExtDate])
+                VALUES  ('{0}','{1}','{2}',{3},'{4}')", (sb.ToString & vbCrLf).Replace("'", "''"), str1.Replace("'", "''"), CStr(CustomerInfoID).Replace("'", "''"), CDbl(Me._销售.SubtotalLabel1.Text).ToString(System.Globalization.CultureInfo.InvariantCulture), Now.ToString("yyyy-MM-ddTHH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)), False, True) <> "" Then MsgBox("OK")
             Catch ex As Exception
 
             End Try
@@ -622,14 +621,14 @@ FROM      [Order Details] WHERE  OrderID = {0}", OrderID), False, False)
         ' value fits its column, because PadLeft and PadRight never truncate.
         Dim prndescrop = CInt(charcount) - 4 - 8 - 3 - 8 - 7
         detile = detile & "Can ".PadRight(4, simbolpadRight)
-        detile = detile & "Pre ".PadRight(6, simbolpadRight)
+        detile = detile & "Pre ".PadRight(8, simbolpadRight)
         detile = detile & "Descripcion".PadRight(prndescrop, simbolpadRight)
 
 
-        detile = detile & "Dto ".PadRight(2, simbolpadRight)
+        detile = detile & "Dto".PadLeft(3, simbolpadRight)
 
-        detile = detile & "Base".PadLeft(6, simbolpadRight)
-        detile = detile & "Suma".PadLeft(6, simbolpadRight)
+        detile = detile & "Base".PadLeft(8, simbolpadRight)
+        detile = detile & "Suma".PadLeft(7, simbolpadRight)
         detile = detile & vbCrLf
         detile = detile & linesimbol2
 
