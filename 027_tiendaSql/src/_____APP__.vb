@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Collections.Generic
 Imports System.Threading
 Imports System.Text
 Imports DORVOLIO
@@ -62,6 +63,7 @@ Public Class 网站APP相关
             ' from any previous owner.
             For Each item In 全局缓存.颜色标签
                 ComboB.DropDownItems.Add(item)
+                RemoveHandler item.Click, AddressOf MyTag_TextChanged
                 AddHandler item.Click, AddressOf MyTag_TextChanged
             Next
             ' Exceptions are swallowed, so the completion log below runs even when filling fails.
@@ -72,15 +74,23 @@ Public Class 网站APP相关
     End Sub
     Private Sub MyTag_TextChanged(sender As Object, e As EventArgs)
         Try
+            ' A shared item belongs to one menu at a time; a handler from a menu that no longer
+            ' owns it detaches itself.
+            If sender.OwnerItem IsNot Menu标签 Then
+                RemoveHandler CType(sender, ToolStripItem).Click, AddressOf MyTag_TextChanged
+                Exit Sub
+            End If
 
             Menu标签.BackColor = sender.BackColor
             _销售.单据类型ToolStripMenuItem.BackColor = sender.BackColor
             ' Read-modify-write of the order's fjson: only myTag is changed before the whole
             ' object is saved back.
             Dim _orderfJson = MsSQL.GetOrdersfjson(_销售.OrderIDTextBox.Text)
+            If _orderfJson Is Nothing Then _orderfJson = New Models.OrdersfJson()
             _orderfJson.myTag = sender.Tag
             MsSQL.SetOrdersfjson(_orderfJson, _销售.OrderIDTextBox.Text)
         Catch ex As Exception
+            RaiseEvent Event屏幕回显信息(ex.Message, True)
         End Try
     End Sub
 
@@ -186,6 +196,7 @@ Public Class 网站APP相关
 
         Try
             Dim _orders = MsSQL.GetOrdersfjson(_销售.OrderIDTextBox.Text)
+            If _orders Is Nothing Then _orders = New Models.OrdersfJson()
             _orders.UKEY = 新参考号("S")
             _orders.STEP = "输出【提货单】" & 当前用户.UidPublic
             Dim 步骤 As String = SQL_quiry1("Select dbo.fn_parsejson(fjson, N'STEP') as 步骤 FROM [Orders] WHERE  datalength(fjson)>0 and OrderID =" & 整数SQL值(_销售.OrderIDTextBox.Text), False, False)
@@ -219,6 +230,8 @@ Public Class 网站APP相关
             ' UKEY and STEP.
             MsSQL.SetOrdersfjson(_orders, _销售.OrderIDTextBox.Text)
         Catch ex As Exception
+            RaiseEvent Event屏幕回显信息(ex.Message, True)
+            Exit Sub
         End Try
         RaiseEvent Event执行(CType(12, 销售Handler), "输出提货单,保存单据")
         RaiseEvent Event执行(销售Handler.保存单据引发, 0)
@@ -286,7 +299,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                     "",
                     False,
                     ""
-                    ) = 对话框结果.Cancel Then
+                    ) = 对话框结果.OK Then
                 _销售.LabelLabelEmployeeID.Text = 当前用户.EmployeeID.ToString
                 _销售._log.sale(_销售.OrderIDTextBox.Text, "" & PCNameAndUid() & "生成新的库位提货单：关联推销员 :  " & 当前用户.EmployeeID)
         End If
@@ -305,12 +318,6 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
             RaiseEvent Event执行(CType(12, 销售Handler), "生成提货单,保存单据")
             RaiseEvent Event执行(CType(20, 销售Handler), 0)
 
-            ' The new UKEY is set in memory and then written with STEP into the stored fjson,
-            ' after the save events have run.
-            _销售._orders.fjson.UKEY = 新参考号("S")
-            Fjsonadd("UKEY", _销售._orders.fjson?.UKEY, "SELECT fjson FROM Orders where  OrderID =" & _销售.OrderIDTextBox.Text,
-                                                                   " UPDATE Orders SET fjson = N'fjsonnew'  WHERE ([OrderID] = " & _销售.OrderIDTextBox.Text & ")", "STEP", "输出【提货单】" & 当前用户.UidPublic)
-
 
             Dim SQL As String
             Dim T_Check_Org As String =
@@ -326,6 +333,11 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                                         "提货单数据存在，不可重复生成提货单！如需重新操作，请先[清空提货单]."), True)
                 Exit Sub
             Else
+                ' The new UKEY is set in memory and then written with STEP into the stored fjson,
+                ' after the save events have run.
+                _销售._orders.fjson.UKEY = 新参考号("S")
+                Fjsonadd("UKEY", _销售._orders.fjson?.UKEY, "SELECT fjson FROM Orders where  OrderID =" & _销售.OrderIDTextBox.Text,
+                                                                   " UPDATE Orders SET fjson = N'fjsonnew'  WHERE ([OrderID] = " & _销售.OrderIDTextBox.Text & ")", "STEP", "输出【提货单】" & 当前用户.UidPublic)
 
 
                 _销售._log.sale(_销售.OrderIDTextBox.Text.ToString(), "" & PCNameAndUid() & "web生成提货单", 9999)
@@ -336,6 +348,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
 
                 Dim sqlstrINSERT_Org_upd As New StringBuilder()
                 Dim Stepsave As Integer = 0
+                Dim 保留条码 As New List(Of String)
                 Dim strCon As String = ConPublic.ConnectionString
                 Dim sqlConnection1 As New SqlConnection(strCon)
                 ' A second connection is needed because the order reader stays open on
@@ -343,6 +356,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                 ' barcode.
                 Dim sqlConnectionStock As New SqlConnection(strCon)
 
+                Try
                 sqlConnection1.Open()
 
                 Dim reader As SqlDataReader = Nothing
@@ -357,6 +371,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                 Dim 已处理数量_Org As Integer = 0
                 Dim 处理描述 As String = ""
                 While reader.Read 'check order detail
+                    Dim 本条码SQL As New StringBuilder()
                     是否找的到Stock = False
                     已处理数量 = 0
                     已处理数量_Org = 0
@@ -430,7 +445,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                                         ' text. It must not appear anywhere else in the formatted
                                         ' statement, or that occurrence would be replaced too.
                                         sql = sql.Replace("'fjson'", SQLjsoon)
-                                        sqlstrINSERT_Org_upd.Append(sql)
+                                        本条码SQL.Append(sql)
                                         Exit While
                                     Else
                                         Dim m = StockQty
@@ -454,7 +469,7 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                                         sql =
                                             String.Format(_销售.sqlstrINSERT_Org & "  select top 1 [OrderID], [ProductID],'{0} ' as  [BarCode], [UserCode], [ProductName],  [UnitPricePuchase], [UnitPrice], [Discount],[EDiscount],{1} as [Quantity],[QuantityPerUnit2nd],[QuantityPerUnit],[Bultos2nd],[Bultos] ,[Tax], [TaxC],[PriceBase],[PriceIncTax],{2} as fjson,EC   FROM  [Order Details]  where OrderID={3} and  BarCode=N'{4}'; ", t_NAME_String.Replace("'", "''"), m, "'fjson'", Load_Order_ID, code.Replace("'", "''"))
                                         sql = sql.Replace("'fjson'", SQLjsoon)
-                                        sqlstrINSERT_Org_upd.Append(sql)
+                                        本条码SQL.Append(sql)
 
                                     End If
                                 End If
@@ -463,8 +478,20 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                             sqlConnectionStock.Close()
 
                         End If
+                        ' A barcode with stock gets its pick lines and one line without a location
+                        ' for what the locations lack; one without stock keeps its original lines.
+                        If 是否找的到Stock Then
+                            If 已处理数量 <> 0 Then
+                                本条码SQL.Append(String.Format(_销售.sqlstrINSERT_Org & "  select top 1 [OrderID], [ProductID],[BarCode], [UserCode], [ProductName],  [UnitPricePuchase], [UnitPrice], [Discount],[EDiscount],{0} as [Quantity],[QuantityPerUnit2nd],[QuantityPerUnit],[Bultos2nd],[Bultos] ,[Tax], [TaxC],[PriceBase],[PriceIncTax],'{{""SQL_QtyOrg"":""{1}"",""auto"":""1""}}' as fjson,EC   FROM  [Order Details]  where OrderID={2} and  BarCode=N'{3}'; ", 已处理数量, count_ORDERorg, Load_Order_ID, code.Replace("'", "''")))
+                            End If
+                            sqlstrINSERT_Org_upd.Append(本条码SQL.ToString)
+                        ElseIf count_ORDER <> 0 Then
+                            保留条码.Add(code)
+                        End If
 
                     Catch ex As Exception
+                        sqlConnectionStock.Close()
+                        保留条码.Add(Convert.ToString(reader.GetValue(0)))
                         RaiseEvent Event屏幕回显信息(ex.Message, True)
                     End Try
 
@@ -481,8 +508,10 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
 
                 End While
                 sqlConnection1.Close()
+                Finally
                 sqlConnection1.Dispose()
                 sqlConnectionStock.Dispose()
+                End Try
 
                 Dim sqlfinal As String = sqlstrINSERT_Org_upd.ToString
                 ' The order is reassigned to the current user in the same batch as the final
@@ -490,9 +519,14 @@ WHERE   (dbo.fn_parsejson(Orders.fjson, N'distribute') = 'True') and OrderID =" 
                 sqlfinal &= ";update Orders set EmployeeID=" & 当前用户.EmployeeID & " where OrderID=" & Load_Order_ID
 
                 SQL_quiry1(sqlfinal, False, False)
-                ' Removes only the source lines that carry no SQL_QtyOrg, so this must run after
+                Dim 保留条件 As New StringBuilder()
+                For Each 条码 In 保留条码
+                    保留条件.Append(" and BarCode<>N'" & 条码.Replace("'", "''") & "'")
+                Next
+                ' Removes only the source lines that carry no SQL_QtyOrg, except those of barcodes
+                ' without stock or that failed, so this must run after
                 ' the batched inserts have been executed.
-                SQL_quiry1("DELETE FROM  [Order Details]  where OrderID=" & Load_Order_ID & " and dbo.fn_parsejson(fjson, N'SQL_QtyOrg') is null", False, False)
+                SQL_quiry1("DELETE FROM  [Order Details]  where OrderID=" & Load_Order_ID & " and dbo.fn_parsejson(fjson, N'SQL_QtyOrg') is null" & 保留条件.ToString, False, False)
 
 
                 全局调试.Log(Now & " 执行sql完毕", "", CType(0, 调试级别))
