@@ -204,7 +204,7 @@ Public Class 推销员折扣ED
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 
