@@ -367,8 +367,8 @@ Partial Public Class 手撸控件
         Private Sub btn_Click(sender As Object, e As EventArgs) Handles btn.Click
             MsgBox("这是我用代码新建的Form")
 
-            ' This closes the separate myForm instance, not this window.
-            myForm.Close()
+            ' The button closes this window.
+            Me.Close()
         End Sub
 
         Private Sub Reload()

@@ -13,8 +13,8 @@ Partial Friend Class from打印大票
 
     Private Sub btn_Click(sender As Object, e As EventArgs) Handles btn.Click
         MsgBox("这是我用代码新建的Form")
-        ' The button closes myForm, a separate instance, not this window.
-        myForm.Close()
+        ' The button closes this window.
+        Me.Close()
     End Sub
 
 End Class
