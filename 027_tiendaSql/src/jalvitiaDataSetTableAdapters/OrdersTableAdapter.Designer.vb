@@ -276,8 +276,8 @@ Namespace tienda_Sql.jalvitiaDataSetTableAdapters
                 "mark, RequiredDate, ReserveID, SalesMan, SalesManID, ShipAddress, ShipCity, Ship" & _ 
                 "Country, ShipName, ShipPostalCode, ShipRegion, ShipType, ShipVia, ShippedDate, S" & _ 
                 "tatus, SubTotal, TaxC, TaxInclude, TaxType, Type19, UUID, VISA, ValueAddTax, Vou" & _ 
-                "chers, VouchersID, fjson, size, sn, ticketInfo FROM Orders WHERE (Status = '已结帐')" & _ 
-                " OR (Status = '服务中') ORDER BY OrderID"
+                "chers, VouchersID, fjson, size, sn, ticketInfo FROM Orders WHERE (Status = N'已结账')" & _ 
+                " OR (Status = N'服务中') ORDER BY OrderID"
             Me._commandCollection(16).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(17) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(17).Connection = Me.Connection
