@@ -87,9 +87,9 @@ Public Class FormSageMain
         If Not isBatch Then ShowMessage(MessageOrder1.Text)
 
         Button生成单据.Enabled = False
-        ' The file is moved only when no line failed. A file with failures stays in the folder and
-        ' is read again by the next batch run.
-        If unsucess = 0 Then
+        ' The file is moved when no line failed or when any line was imported. A file where every
+        ' line failed stays in the folder and is read again by the next batch run.
+        If unsucess = 0 OrElse sucess > 0 Then
             Try
                 If Not Directory.Exists(My.Settings.cus01Dir & "\DONE") Then Directory.CreateDirectory(My.Settings.cus01Dir & "\DONE")
                 ' If DONE already has a file with this name, a time stamp is added to the moved
@@ -302,9 +302,10 @@ Public Class FormSageMain
                 sucess += 1
 
             Catch ex As Exception
-                ' A failed line only raises the failure count. The remaining rows are still
-                ' processed into the same order.
+                ' A failed line raises the failure count and is listed with its error. The
+                ' remaining rows are still processed into the same order.
                 unsucess += 1
+                LogErr(条码 & " / " & 数量 & " / " & 中文名称 & ": " & ex.Message)
             End Try
         End If
         ''
