@@ -151,7 +151,9 @@ NextX:
             myFileStream = New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Delete)
             Try
                 If Not onlyUpsateTimestamp Then
-                    Me.PicturePictureBox.Image = Image.FromStream(myFileStream) '只为转换jpg格式，不显示，所以不释放
+                    Dim oldImage As Image = Me.PicturePictureBox.Image
+                    Me.PicturePictureBox.Image = Image.FromStream(myFileStream) '只为转换jpg格式，不显示，上一张图在替换后释放
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                     myFileStream.Flush()
                     Dim ms As New System.IO.MemoryStream()
                     Try
@@ -202,8 +204,9 @@ NextX:
                         End Try
                     End If
 
+                    Dim sqlConnection11 As SqlConnection = Nothing
                     Try
-                        Dim sqlConnection11 As New SqlConnection(ConPublic.ConnectionString)
+                        sqlConnection11 = New SqlConnection(ConPublic.ConnectionString)
                         Try
                             sqlConnection11.Open()
                         Catch ex As Exception
@@ -227,7 +230,9 @@ NextX:
                         command11.ExecuteScalar()
                         sqlConnection11.Close()
                     Catch ex As Exception
+                        Throw
                     Finally
+                        If sqlConnection11 IsNot Nothing Then sqlConnection11.Dispose()
                     End Try
 
                 Else
@@ -255,6 +260,7 @@ NextX:
                 ' outer Catch.
                 MsSQL.SetSettings("LastUpdate", Now.Ticks.ToString, "最后更新资料时间")
             Catch ex As Exception
+                myFileStream.Dispose()
                 Me.Text = "商品[带图片]   " & QQQUserCode & " 更新出错Ex3：" & ex.Message
             End Try
 
