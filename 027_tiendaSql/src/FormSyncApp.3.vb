@@ -62,7 +62,7 @@ Partial Public Class FormSyncApp
             End If
 
             ' A non-numeric count makes Integer.Parse throw here. The earlier updates have already
-            ' run, and the error is swallowed.
+            ' run, and the error is shown, unless TimerRepeat runs the scan unattended.
             Try
                 Dim isChanged As Boolean = False
                 If CheckBoxOutOfStock2Status.Checked Then
@@ -83,7 +83,7 @@ Partial Public Class FormSyncApp
                 End If
 
             Catch ex As Exception
-
+                If Me.TimerRepeat.Enabled = False Then MsgBox(ex.Message)
             End Try
             ' Counters restart for each scan. Recores1 counts files to upload and upload_skip
             ' counts files already cached.
@@ -177,7 +177,7 @@ Partial Public Class FormSyncApp
 
                     Dim Recores As Integer = 0
 
-                    Dim ConMysql As New SqlClient.SqlConnection(ConPublic.ConnectionString)
+                    Using ConMysql As New SqlClient.SqlConnection(ConPublic.ConnectionString)
                     ConMysql.Open()
                     Dim Command As New SqlClient.SqlCommand(SQL1, ConMysql)
                     Dim Reader As SqlClient.SqlDataReader
@@ -333,6 +333,7 @@ Partial Public Class FormSyncApp
                     End While
                     ConMysql.Close()
                     ConMysql.Dispose()
+                    End Using
                     全局调试.Log("对比E2 耗时" & watch.Elapsed.Minutes & "分" & watch.Elapsed.Seconds & "秒" & vbCrLf & vbCrLf, "", 0)
                     If builderScanfile IsNot Nothing Then
 
@@ -511,7 +512,7 @@ Partial Public Class FormSyncApp
 
                                 '比对
                                 Try
-                                    ' Re-check uses the label's file name, the separator and the
+                                    ' Re-check uses the row's file name, the separator and the
                                     ' fresh hash.
                                     Dim bufMD5byFile2 = barcodephoto2 & "<split>" & GetFileMd5Hash(pathn)
                                     fileNameInDB = result.IndexOf(bufMD5byFile2)
