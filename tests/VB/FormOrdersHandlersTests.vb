@@ -138,6 +138,36 @@ Partial Public Class FormOrdersTests
         End Try
     End Sub
 
+    ' 传送至上级主机 under a comma culture (es-ES): the ticket's fractional total and the date reach ExtOrders as SQL reads them.
+    <Fact>
+    Public Sub 传送至上级主机_stores_a_fractional_total_under_a_comma_culture()
+        Dim s = Global.My.MySettings.Default
+        Dim server = s.uplevelServer, port = s.RemotePort
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            s.uplevelServer = "127.0.0.1"
+            s.RemotePort = _tienda.Server.Port
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            在销售界面(Sub(sale, cnn)
+                       两行有客户(sale, cnn)
+                       ' The ticket's total (3 × 2.50 + 2 × 1.20) as the sale recomputes it on a click of CheckBoxFac and back.
+                       sale.CheckBoxFac.Checked = Not sale.CheckBoxFac.Checked
+                       sale.CheckBoxFac.Checked = Not sale.CheckBoxFac.Checked
+                       Assert.Equal(9.9D, CDec(sale.SubtotalLabel1.Text))
+                       Dim n = CInt(New SqlCommand("SELECT COUNT(*) FROM ExtOrders", cnn).ExecuteScalar())
+                       sale.传送至上级主机ToolStripMenuItem.PerformClick()
+                       Application.DoEvents()
+                       Assert.Equal(n + 1, CInt(New SqlCommand("SELECT COUNT(*) FROM ExtOrders", cnn).ExecuteScalar()))
+                       Assert.Equal(9.9D, CDec(New SqlCommand("SELECT TOP 1 Total FROM ExtOrders ORDER BY ID DESC", cnn).ExecuteScalar()))
+                   End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            s.uplevelServer = server
+            s.RemotePort = port
+            s.Save()
+        End Try
+    End Sub
+
     ''' <summary>A second line, 2 × Pan at 1.20, under the ticket's Piña, with the grid's new row below them as the sale shows it;
     ''' the ticket's customer (默认客户) gets a contact and a phone.</summary>
     Private Sub 两行有客户(sale As FormOrders, cnn As SqlConnection)

@@ -215,6 +215,28 @@ Public Class InquiryScreensTests
     End Sub
 
     <Fact>
+    Public Sub A_settlements_search_of_dates_without_settlements_empties_the_grid()
+        Dim fsql = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)().fsql
+        fsql.CodeFirst.SyncStructure(GetType(DORVOLIO.Models.Entity.Settlements), GetType(DORVOLIO.Models.Entity.SalesRecord))
+        fsql.Insert(New DORVOLIO.Models.Entity.Settlements With {.SettlementDate = Today, .EmployeeName = "Luis", .Arrears = 20D}).ExecuteAffrows()
+        ' As the menu's btnFormSettlements opens it.
+        Dim f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSettlements)()
+        f.Show()
+        Try
+            f.TabControl1.SelectedIndex = 1
+            Dim tab = f.UcOrmDgv2
+            For Each day In {Today, Today.AddYears(-1)}
+                tab.UcSelectDate1.DateTimePickerMonthF.Value = day
+                tab.UcSelectDate1.DateTimePickerMonthF_end.Value = day
+                tab.UcSelectDate1.btnSearch.PerformClick()
+                Assert.Equal(If(day = Today, 1, 0), tab.dgv单据.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub A_connection_that_tests_well_can_be_applied()
         Global.My.MyProject.Forms.FormMainMenu.TSMenuItem_MM_Config_多点数据连接.PerformClick()
         Dim f = 已打开(Of FormSQL_Muit)()

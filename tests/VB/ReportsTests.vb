@@ -102,6 +102,31 @@ Public Class ReportsTests
         Assert.True(File.Exists(Path.Combine(dir, "DONE", "compra.csv")))
     End Sub
     <Fact>
+    Public Sub The_Sage_import_moves_a_file_with_a_failed_line_and_lists_the_line()
+        Dim dir = Path.Combine(Path.GetTempPath(), "sage027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        ' A1 is a product, Z9 none: its line fails.
+        File.WriteAllLines(Path.Combine(dir, "compra.csv"), {"code,b,c,d,e,f,qty,h,i,j,k,total", "A1,,,,,,8,,,,,24", "Z9,,,,,,2,,,,,4"})
+        Dim s = Global.My.MySettings.Default
+        Dim before = s.cus01Dir
+        Dim errors = ""
+        Try
+            s.cus01Dir = dir
+            tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+            Using import = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSageMain)()
+                import.isSilent = True
+                import.Show()
+                import.全自动导入ToolStripMenuItem.PerformClick()
+                errors = String.Join(";", import.ListBoxError.Items.Cast(Of Object))
+            End Using
+        Finally
+            s.cus01Dir = before
+        End Try
+        ' Left in the folder, the next batch run imported A1 again into a new purchase.
+        Assert.True(File.Exists(Path.Combine(dir, "DONE", "compra.csv")))
+        Assert.Contains("Z9", errors)
+    End Sub
+    <Fact>
     Public Sub The_main_menus_advanced_report_opens_the_advanced_report()
         Assert.True(FormLogin.登录("admin", ""))
         Dim menu = Global.My.MyProject.Forms.FormMainMenu

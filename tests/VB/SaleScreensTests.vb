@@ -176,7 +176,7 @@ Public Class SaleScreensTests
                   sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
                   g.CurrentCell = g("UserCode_Orders", 0)
 
-                  Dim 来源 As String = "", 目标 As String = "", 提示 As New List(Of String)
+                  Dim 来源 As String = "", 目标 As String = "", 库位 As String = "", 提示 As New List(Of String)
                   Using 答 As New Timer With {.Interval = 200}
                       AddHandler 答.Tick, Sub()
                                              For Each m In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.GetType().Namespace = "System.Windows.Forms").ToList()
@@ -199,6 +199,7 @@ Public Class SaleScreensTests
                                                                                                                End Sub)
                                                                     check.ButtonMove.PerformClick()
                                                                 End Using
+                                                                库位 = String.Join(";", check.StockDetailsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("StockName").Value & " " & r.Cells("Units").Value))
                                                                 check.Close()
                                                             End Sub)
                           sale.库位查询ToolStripMenuItem.PerformClick()
@@ -208,6 +209,8 @@ Public Class SaleScreensTests
 
                   Assert.Equal("ALMACEN 1 15", 来源)
                   Assert.Equal("ALMACEN 2", 目标)
+                  ' After the move the check lists the line's product again, with its new stock.
+                  Assert.Equal("ALMACEN 1 12;ALMACEN 2 8", 库位)
                   Assert.DoesNotContain(提示, Function(t) t.Contains("库位调拨出错"))
                   Using r = New SqlCommand("SELECT StockId, Units, Remark FROM Stock WHERE Remark LIKE N'MOVE%' ORDER BY id", cnn).ExecuteReader()
                       Assert.True(r.Read())

@@ -81,6 +81,25 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub The_reprint_of_a_sale_paid_in_cash_and_by_bank_shows_nothing_pending()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, EmployeeID, Status, SubTotal, OrderDate, RequiredDate, AlbaranID, FacturaID, Receivd, Cash, VISA, Bank, PayOthers, Vouchers, Discount, TaxType) VALUES (1, 1, N'已结账', 16, GETDATE(), GETDATE(), 1, 0, 16, 10, 0, 6, 0, 0, 0, 0)")
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
+        MsSQL.SQL_quiry1($"INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES ({id}, 1, N'A1', N'Pan', 2, 8, 0)")
+        tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+        ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicket") = "False"
+        Global.My.MySettings.Default.PRINT_PREVIEW = True
+        Global.My.MySettings.Default.Order_Out_Pedido = True
+        Try
+            Dim 重打 = True
+            Dim 小票 = New 打印处理().PrnDay(id, False, "", "", False, 16, Nothing, 重打)
+            Assert.DoesNotContain(ModuleMain.multi_leng_str.Pendiente_txt, 小票)
+            Assert.DoesNotContain(ModuleMain.multi_leng_str.NO_client_txt, 小票)
+        Finally
+            Global.My.MySettings.Default.Order_Out_Pedido = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_older_sale_screen_adds_the_attach_tax_on_its_base()
         ' The tax types the screen offers (table String).
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [String]", True) = "0" Then

@@ -167,6 +167,49 @@ Public Class SyncInterfacesTests
     End Sub
 
     <Fact>
+    Public Sub The_app_sync_counts_a_picture_over_500k_in_its_status_bar()
+        Using con As New SqlClient.SqlConnection(_cs), cmd As New SqlClient.SqlCommand("INSERT INTO Products (UserCode, ProductName, UnitPrice, Image) VALUES (N'G1', N'Mantel', 9, @p)", con)
+            cmd.Parameters.Add("@p", SqlDbType.Image).Value = New Byte(600 * 1024 - 1) {}
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim s = Global.My.MySettings.Default
+        Dim url = s.URL_upload_to_web_HttpPath
+        ' The sizes are counted only with a web address set; nothing answers at this one.
+        s.URL_upload_to_web_HttpPath = "http://127.0.0.1:1"
+        Try
+            Using f As New FormSyncApp
+                f.Show()
+                Dim sw = Stopwatch.StartNew()
+                While f.ToolStripStatusLabelPsize.Text = "图片大小" AndAlso sw.ElapsedMilliseconds < 10000
+                    等待(100)
+                End While
+                Assert.Contains(">500k:[1]", f.ToolStripStatusLabelPsize.Text)
+            End Using
+        Finally
+            s.URL_upload_to_web_HttpPath = url
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_app_data_file_keeps_line_breaks_and_the_last_order_without_status()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'B1', N'Vino" & vbCrLf & "Tinto', 4)")
+        Dim cid = MsSQL.SQL_quiry1("INSERT INTO Customers (CompanyName) VALUES (N'Cliente Sin Estado'); SELECT MAX(CustomerID) FROM Customers", True)
+        MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, SubTotal, CustomerID) VALUES (GETDATE(), 7, " & cid & ")")
+        Dim folder As String
+        Using f As New FormSyncApp
+            f.Show()
+            f.CheckBoxSyncClientLastOrder.Checked = True
+            f.导出数据文件ToolStripMenuItem.PerformClick()
+            folder = GetType(FormSyncApp).GetField("ftpPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f).ToString().Replace("\"c, "/"c)
+        End Using
+        ' One break marker for one CRLF; the order without status still fills Remark2 (the last field).
+        Assert.Contains("B1;xxx;Vino/nTinto;", File.ReadAllText(folder & "/PRODUCTS.txt"))
+        Dim line = File.ReadAllLines(folder & "/Customer.txt").Single(Function(l) l.StartsWith(cid & ";"))
+        Assert.Contains(" [] ", line)
+    End Sub
+
+    <Fact>
     Public Sub The_b2b_screen_opens_on_the_second_ftp_setting()
         Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
         g.appSetting.FTPs(1).HostName = "127.0.0.1"
@@ -174,6 +217,25 @@ Public Class SyncInterfacesTests
         f.Show()
         Assert.Equal("127.0.0.1", f.TextBoxServer.Text)
         Assert.Equal("", f.TextBoxToken.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub The_b2b_product_export_to_a_server_that_is_down_lists_the_error()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'B2B1', N'Pan', 1)")
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        g.appSetting.FTPs(1).HostName = "127.0.0.1:" & CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Dim f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormSaveB2B)()
+        f.Show()
+        f.导出商品ToolStripMenuItem.PerformClick()
+        Dim sw = Stopwatch.StartNew()
+        While f.ListBoxError.Items.Count = 0 AndAlso sw.ElapsedMilliseconds < 10000
+            等待(100)
+        End While
+        Assert.Contains("传送至Saveb2b 失败", Convert.ToString(f.ListBoxError.Items.Cast(Of Object)().FirstOrDefault()))
         f.Close()
     End Sub
 
