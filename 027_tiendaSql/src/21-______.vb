@@ -315,7 +315,7 @@ Partial Public Class 单据输入处理
                 Try
                     ' The prefixes are tested on the product grid name, before the P4 marker is
                     ' added to the row name below.
-                    Dim Nodto As Boolean = ((Not String.IsNullOrEmpty(My.Settings.ProductCanNotDto) AndAlso RowP("ProductName").ToString_("").StartsWith(My.Settings.ProductCanNotDto)) OrElse (Not String.IsNullOrEmpty(_销售._公共.appSetting.ForciblyNotDtoIDtoII) AndAlso RowP("ProductName").ToString_("").StartsWith(_销售._公共.appSetting.ForciblyNotDtoIDtoII)))
+                    Dim Nodto As Boolean = 折扣组DG.不打折的商品(RowP("ProductName").ToString_(""), _销售._公共.appSetting.ForciblyNotDtoIDtoII)
                     If Not Nodto Then
                         RaiseEvent Event执行(销售Handler.打折, New Object() {RowID, True}) '再计算一次
                     Else

@@ -229,8 +229,6 @@ NextX:
                         command11.Parameters.Add("@usercode", SqlDbType.NVarChar).Value = QQQUserCode
                         command11.ExecuteScalar()
                         sqlConnection11.Close()
-                    Catch ex As Exception
-                        Throw
                     Finally
                         If sqlConnection11 IsNot Nothing Then sqlConnection11.Dispose()
                     End Try

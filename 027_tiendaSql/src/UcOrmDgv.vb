@@ -33,13 +33,10 @@ Public Class UcOrmDgv
         Dim times = UcSelectDate1.Apply()
         '数据整理
         Me._itemList = Me._dataService.Settlements佣金报表(times(0), times(1), Nothing, UcSelectDate1.CheckBoxAllDates.Checked, "全部", "无", "*")
-        If Not Me._itemList.Any() Then
-            Me.dgv单据.DataSource = Me._itemList
-            Return
-        End If
-
-        ' Binding must come first, because the colouring loop below needs the rows to exist.
+        ' Binding must come first, because the colouring below needs the rows to exist; an empty result is bound too,
+        ' so no earlier rows remain.
         Me.dgv单据.DataSource = Me._itemList
+        If Not Me._itemList.Any() Then Return
         Me.dgv单据 = winformCtrl.MethodTransGridViewTitle(Me.dgv单据, Nothing, {"SettlementID|10", "SettlementDate",
                                                           "OrderType", "OrderTotal", "Received", "Commission", "Arrears", "EmployeeName",
                                                           "RemindDate", "SettlementEmployeeName", "EmployeeName", "Remark", "Review"},
@@ -52,17 +49,8 @@ Public Class UcOrmDgv
                                           行着色(Me.dgv单据)
                                       End Sub)
 
-        ' Row idx is matched to list item idx, which holds only for the unsorted order bound
-        ' above. A header click rebinds the grid, and 行着色 reapplies the colours by bound item.
-        For idx = 0 To _itemList.Count - 1
-            If _itemList(idx).color.HasValue Then
-                dgv单据.Rows(idx).DefaultCellStyle.ForeColor = _itemList(idx).color.Value
-                dgv单据.Rows(idx).DefaultCellStyle.SelectionForeColor = _itemList(idx).color.Value
-                ' The row colour is also used as the selection foreground on a white background,
-                ' so a highlighted row keeps its colour when selected.
-                dgv单据.Rows(idx).DefaultCellStyle.SelectionBackColor = Color.White
-            End If
-        Next
+        ' A header click rebinds the grid, and 行着色 reapplies the colours by bound item.
+        行着色(Me.dgv单据)
     End Sub
 
 
@@ -72,6 +60,8 @@ Public Class UcOrmDgv
             If item IsNot Nothing AndAlso item.color.HasValue Then
                 row.DefaultCellStyle.ForeColor = item.color.Value
                 row.DefaultCellStyle.SelectionForeColor = item.color.Value
+                ' The row colour is also used as the selection foreground on a white background,
+                ' so a highlighted row keeps its colour when selected.
                 row.DefaultCellStyle.SelectionBackColor = Color.White
             End If
         Next

@@ -36,13 +36,9 @@ Public Class UcOrmDgvSalesRecord
         Dim times = UcSelectDate1.Apply()
         '数据整理
         Me._itemList = Me._dataService.SalesRecord销售记录表(times(0), times(1), Nothing, UcSelectDate1.CheckBoxAllDates.Checked)
-        ' On an empty result the grid is bound to the empty list so no earlier rows remain.
-        If Not Me._itemList.Any() Then
-            Me.dgv单据.DataSource = Me._itemList
-            Return
-        End If
-
+        ' An empty result is bound too, so no earlier rows remain.
         Me.dgv单据.DataSource = Me._itemList
+        If Not Me._itemList.Any() Then Return
         ' The returned grid is assigned back, so the sort setup below applies to it.
         Me.dgv单据 = winformCtrl.MethodTransGridViewTitle(Me.dgv单据, Nothing, Nothing, Nothing, Nothing, 2, DataGridViewColumnSortMode.Programmatic, Nothing,, "", DataGridViewAutoSizeColumnsMode.Fill)
         Me.dgv单据.DGV点击排序(DataGridViewColumnSortMode.Programmatic)

@@ -22,6 +22,12 @@ Public Class 折扣组DG
 
     Private Delegate Sub 委托_折扣菜单(obj As Object)
 
+    ''' <summary>A product name that starts with an excluded prefix (ProductCanNotDto, or the forced one) keeps its
+    ''' discount; an empty prefix excludes nothing.</summary>
+    Friend Shared Function 不打折的商品(商品名 As String, 强制前缀 As String) As Boolean
+        Return (Not String.IsNullOrEmpty(My.Settings.ProductCanNotDto) AndAlso 商品名.StartsWith(My.Settings.ProductCanNotDto)) OrElse (Not String.IsNullOrEmpty(强制前缀) AndAlso 商品名.StartsWith(强制前缀))
+    End Function
+
     ''' <summary>
     ''' Blocks the calling thread for 300 ms, then builds the menu on the grid's UI thread through
     ''' Invoke.
@@ -156,8 +162,7 @@ Public Class 折扣组DG
                 If R("ProductName_Orders").IsNull() Then Continue For
                 ' Rows whose product name starts with an excluded prefix keep their current
                 ' discount.
-                Dim 不打折的商品 As Boolean = (Not String.IsNullOrEmpty(My.Settings.ProductCanNotDto) AndAlso R("ProductName_Orders").ToString_("").StartsWith(My.Settings.ProductCanNotDto)) OrElse (Not String.IsNullOrEmpty(_销售._公共.appSetting.ForciblyNotDtoIDtoII) AndAlso R("ProductName_Orders").ToString_("").StartsWith(_销售._公共.appSetting.ForciblyNotDtoIDtoII))
-                If 不打折的商品 Then
+                If 折扣组DG.不打折的商品(R("ProductName_Orders").ToString_(""), _销售._公共.appSetting.ForciblyNotDtoIDtoII) Then
                     Continue For
                 End If
                 ' The first row without a barcode ends the loop, so later rows are left untouched.
