@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's written forms ([L]) opened from where the program calls them: the main menu, App's service
+' 027's written forms opened from where the program calls them: the main menu, App's service
 ' container, ModuleMain and the report, employee, remote and customer screens, on the program's
 ' schema (Data/jalvitia.sql) in the SQL Server stand-in, after the program's start (App.Main).
 Public Class CallersMenuTests
@@ -151,7 +151,7 @@ Public Class CallersMenuTests
         Assert.True(lock.IsDisposed)
     End Sub
 
-    ' [Z] 4: 多点数据连接's 测试 with no address in 连接1 (a name typed beside it) says the connection failed, not the
+    ' 多点数据连接's 测试 with no address in 连接1 (a name typed beside it) says the connection failed, not the
     ' format of a connection string "ERROR"; with the address it connects.
     <Fact>
     Public Sub The_multi_point_connection_test_tells_a_missing_address_and_connects_to_one()
@@ -174,7 +174,7 @@ Public Class CallersMenuTests
         End Try
     End Sub
 
-    ' [Z] 5: 锁定系统 and 供应商 open from the main menu as the dialogs they are: the lock holds the menu until a user of
+    ' 锁定系统 and 供应商 open from the main menu as the dialogs they are: the lock holds the menu until a user of
     ' Config unlocks it, the supplier's OK stores it and closes it.
     <Fact>
     Public Sub The_lock_and_the_supplier_open_as_dialogs_from_the_main_menu()
@@ -196,7 +196,7 @@ Public Class CallersMenuTests
         menu.Close()
     End Sub
 
-    ' [Z] 6: a user logged in without the ReportDay right finds 日报表 (menu and toolbar) closed to him; admin has it.
+    ' A user logged in without the ReportDay right finds 日报表 (menu and toolbar) closed to him; admin has it.
     <Fact>
     Public Sub The_daily_report_follows_the_users_ReportDay_right()
         Dim 日报表 = Function(user As String, pw As String)
@@ -216,7 +216,7 @@ Public Class CallersMenuTests
         End Try
     End Sub
 
-    ' [Y] 9: 广告副屏 from the main menu shows the customer display the sale writes to: a sale line appears on it.
+    ' 广告副屏 from the main menu shows the customer display the sale writes to: a sale line appears on it.
     <Fact>
     Public Sub The_customer_display_from_the_menu_shows_the_sales_lines()
         Dim menu = Global.My.MyProject.Forms.FormMainMenu
@@ -444,7 +444,7 @@ Public Class CallersMenuTests
         关闭(splash)
     End Sub
 
-    ' [X] 11: the program ends when its main window closes: the framework's shutdown ends the Redis client's retries of
+    ' The program ends when its main window closes: the framework's shutdown ends the Redis client's retries of
     ' a server it cannot reach (a thread of its own, not a background one, which kept the process after Orders > Exit).
     <Fact>
     Public Sub The_application_frameworks_shutdown_ends_the_redis_clients_retries()

@@ -5,7 +5,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' [L]: the forms written for 027 that the product, purchase and sync screens open, each opened by
+' The forms written for 027 that the product, purchase and sync screens open, each opened by
 ' its caller's own code (its button, menu item or link), on the program's schema (Data/jalvitia.sql)
 ' in the SQL Server stand-in, after the program's start (App.Main).
 Public Class CallersProductsTests

@@ -4,7 +4,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's written forms of the sale and customer screens ([L]), each opened by its caller's own code
+' 027's written forms of the sale and customer screens, each opened by its caller's own code
 ' (the menu item, button or link the program wires), on the program's schema in the SQL Server
 ' stand-in, after the program's start (App.Main).
 Public Class CallersSalesTests

@@ -3,7 +3,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 Imports Xunit
 
-' 027's category list (Stock > 类别列表, [R]) opened from the main menu, on the program's schema
+' 027's category list (Stock > 类别列表) opened from the main menu, on the program's schema
 ' (Data/jalvitia.sql) in the SQL Server stand-in, after the program's start.
 Public Class CategoriesTypingTests
     Implements IClassFixture(Of SqlServerStandIn)

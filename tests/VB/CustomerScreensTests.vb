@@ -86,7 +86,7 @@ Public Class CustomerScreensTests
         Return oid
     End Function
 
-    ' [X] 6 and [Z] 1: a click on another order of the list shows its tax box and its lines (the click ended the program).
+    ' A click on another order of the list shows its tax box and its lines (the click ended the program).
     <Fact>
     Public Sub A_click_on_another_order_of_the_list_shows_its_tax_box_and_its_lines()
         Dim cid = 客户("Clic SL")
@@ -105,7 +105,7 @@ Public Class CustomerScreensTests
         End Using
     End Sub
 
-    ' [Z] 1: the order list by pay mode (OrderPList) shows the lines of the order clicked.
+    ' The order list by pay mode (OrderPList) shows the lines of the order clicked.
     <Fact>
     Public Sub The_paid_orders_list_shows_the_lines_of_the_order_clicked()
         Dim cid = 客户("Lineas SL")
@@ -195,7 +195,7 @@ Public Class CustomerScreensTests
             OrderBy(Function(x) x.Left).FirstOrDefault()
     End Function
 
-    ' [AK]: each field's label stands directly left of its own box, so what is typed beside PhoneLabel and
+    ' Each field's label stands directly left of its own box, so what is typed beside PhoneLabel and
     ' TaxNumberLabel is stored as the phone and the tax number.
     <Fact>
     Public Sub The_boxes_beside_the_phone_and_tax_number_labels_store_the_phone_and_the_tax_number()
@@ -218,7 +218,7 @@ Public Class CustomerScreensTests
         Assert.Equal("600222333|B12345678", MsSQL.SQL_quiry1("SELECT Phone + N'|' + TaxNumber FROM Customers WHERE CompanyName = N'Junto SL'", True))
     End Sub
 
-    ' [AJ]: the empty name box has the focus that the screen's TimerFocus gives it, and the click on OK takes it.
+    ' The empty name box has the focus that the screen's TimerFocus gives it, and the click on OK takes it.
     <Fact>
     Public Sub A_customer_without_a_name_is_not_stored_and_its_details_stay_open()
         Dim before = MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Customers", True)
@@ -312,7 +312,7 @@ Public Class CustomerScreensTests
         alert.Close()
     End Sub
 
-    ' [Z] 3: the tax and base of a line of 2 are its own (the sale stores them as the line's totals), not twice them.
+    ' The tax and base of a line of 2 are its own (the sale stores them as the line's totals), not twice them.
     <Fact>
     Public Sub The_invoice_tax_detail_splits_an_order_by_its_tax_rates()
         Dim cid = 客户("Iva SL")
@@ -320,7 +320,7 @@ Public Class CustomerScreensTests
         Dim oid = MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders WHERE CustomerID = " & cid, True)
         ' The line as the sale stores it (单据合计处理): 2 × 12.10, the line's base 20 and tax 4.2 beside the price with tax.
         MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName, UnitPrice, Quantity, Discount, Tax, PriceBase, TaxC) VALUES (" & oid & ", 1, N'Uno', 12.1, 2, 0, 0.21, 20, 4.2)")
-        ' [AB] 3: the order's tax and base as the sale's checkout stores them (单据合计处理) show in the 税 and Base boxes
+        ' The order's tax and base as the sale's checkout stores them (单据合计处理) show in the 税 and Base boxes
         MsSQL.SQL_quiry1("UPDATE Orders SET TaxC = 4.2, PriceBase = 20, AttachTax = 0 WHERE OrderID = " & oid)
         Using f As New FormIVA_detais
             f.Show()
@@ -335,7 +335,7 @@ Public Class CustomerScreensTests
         End Using
     End Sub
 
-    ' [AE] 4: the id box shows the designer's width (Mono laid it out 1 px wide: an id typed was not seen, and End hung
+    ' The id box shows the designer's width (Mono laid it out 1 px wide: an id typed was not seen, and End hung
     ' the program), and an id typed, Home, End and BackSpace work in it as the keyboard sends them.
     <Fact>
     Public Sub The_invoice_tax_details_id_box_shows_its_width_and_takes_End_and_BackSpace()

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports tienda_Sql
 
-' 027 FormOrders: a handler of the owner's list ([M]) and the exports of its menus ([AL]) on the sale screen that
+' 027 FormOrders: a handler and the exports of its menus on the sale screen that
 ' FormOrdersTests drives.
 Partial Public Class FormOrdersTests
 
@@ -60,7 +60,7 @@ Partial Public Class FormOrdersTests
                End Sub)
     End Sub
 
-    ' [AL] 5: ToolStripDropDownButton1 > 输出销售到 asks for the format (输出文本文件) and the file, and writes the ticket's lines,
+    ' ToolStripDropDownButton1 > 输出销售到 asks for the format (输出文本文件) and the file, and writes the ticket's lines,
     ' its total and its customer's text there ("" for MsgBoxDS's Boolean CheckBoxVisible ended it before it asked).
     <Fact>
     Public Sub 输出销售到_writes_the_tickets_lines_total_and_customer_to_a_text_file()
@@ -75,7 +75,7 @@ Partial Public Class FormOrdersTests
                    Assert.Contains(vbLf & "A2" & vbTab & "2" & vbTab & "A2" & vbTab & "Pan" & vbTab, text)
                    Assert.Contains("合计:" & sale.SubtotalLabel1.Text & vbCrLf & "公司名称:  默认客户", text)
                    Assert.Contains("联系人 :  ANA PEREZ", text)
-                   ' [AM]: the open ticket was saved before the export, which showed its progress on the sale's echo line.
+                   ' The open ticket was saved before the export, which showed its progress on the sale's echo line.
                    Dim oid = CInt(sale.OrderIDTextBox.Text)
                    Assert.Equal(2, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
                    Assert.Equal(Val(sale.SubtotalLabel1.Text), Val(Convert.ToString(New SqlCommand("SELECT SubTotal FROM Orders WHERE OrderID = " & oid, cnn).ExecuteScalar())))
@@ -83,7 +83,7 @@ Partial Public Class FormOrdersTests
                End Sub, 答输出(file))
     End Sub
 
-    ' [AM]: 打印推销员折扣单 saves an open ticket before it reads its stored salesperson discount, and leaves a paid one as it
+    ' 打印推销员折扣单 saves an open ticket before it reads its stored salesperson discount, and leaves a paid one as it
     ' is stored (nothing listened to the 保存主单 that the sale's 客制化功能 raises).
     <Fact>
     Public Sub 打印推销员折扣单_saves_an_open_ticket_and_not_a_paid_one()
@@ -101,7 +101,7 @@ Partial Public Class FormOrdersTests
                End Sub)
     End Sub
 
-    ' [AL] 6: 单据类型 > Menu打印输出 > 传送至上级主机 with the head office (uplevelServer, RemotePort) on this stand-in stores the
+    ' 单据类型 > Menu打印输出 > 传送至上级主机 with the head office (uplevelServer, RemotePort) on this stand-in stores the
     ' ticket with its customer's text in ExtOrders, and FormClienteInfo, which makes that text, is gone after it and after
     ' 输出销售到, whose file gets the customer's text again (Mono refused its close over the empty 默认折扣, so it stayed up and
     ' its next Show ran no Load: the text was the customer's number); the program's upgrade made ExtOrders with its ID only.

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [O]/[R] lines typed into the grids' new rows (新行DataGridView) as a user types them: clicks on the cells
+' Lines typed into the grids' new rows (新行DataGridView) as a user types them: clicks on the cells
 ' (the grid's own mouse handling), the code typed into the cell's editing control, Enter.
 Public Class GridTypingTests
     Implements IClassFixture(Of GridTypingTests.Tienda)
@@ -39,7 +39,7 @@ Public Class GridTypingTests
         g.EditingControl.PreProcessMessage(New Message With {.HWnd = g.EditingControl.Handle, .Msg = &H100, .WParam = New IntPtr(键)})
     End Sub
 
-    ' [O] 1: the sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
+    ' The sale's new row clicked in one cell and then in another, then a code typed + Enter fills the line.
     <Fact>
     Public Sub The_sales_new_row_clicked_twice_then_a_code_typed_fills_its_line()
         在主菜单(_cs, Sub(menu)
@@ -60,7 +60,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [X] the sale's last line deleted by the lines' menu 删除: it leaves the ticket (Mono's Rows.Remove took the grid's row alone).
+    ' The sale's last line deleted by the lines' menu 删除: it leaves the ticket (Mono's Rows.Remove took the grid's row alone).
     <Fact>
     Public Sub The_sales_last_line_deleted_leaves_the_ticket()
         在主菜单(_cs, Sub(menu)
@@ -83,7 +83,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [X] 1: Esc in a new ticket's code cell, a wrong code whose product list is closed, Esc and a click on another
+    ' Esc in a new ticket's code cell, a wrong code whose product list is closed, Esc and a click on another
     ' line: the sale goes on (Mono's grid ended the program: NullReferenceException, NoNullAllowedException) with
     ' its one line, the new row untouched and dropped.
     <Fact>
@@ -123,7 +123,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [X] 2: the first column the sale's lines show is the code column (ProductID is hidden, as in 零售单 and
+    ' The first column the sale's lines show is the code column (ProductID is hidden, as in 零售单 and
     ' 开单Beta): a code typed there + Enter fills its line.
     <Fact>
     Public Sub A_code_typed_into_the_sales_first_column_fills_its_line()
@@ -144,7 +144,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [R] locations: FormStockName (FormWMSMain's 库位) takes two locations typed into its new row + Enter, and 确定 stores them.
+    ' Locations: FormStockName (FormWMSMain's 库位) takes two locations typed into its new row + Enter, and 确定 stores them.
     <Fact>
     Public Sub A_location_typed_into_the_locations_grid_is_stored()
         在主菜单(_cs, Sub(menu)
@@ -166,7 +166,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [R] the purchase (Buy > 商品入仓): two codes typed into its lines grid + Enter give two lines, and 结账 stores them with the stock up.
+    ' The purchase (Buy > 商品入仓): two codes typed into its lines grid + Enter give two lines, and 结账 stores them with the stock up.
     <Fact>
     Public Sub Two_codes_typed_into_the_purchases_lines_are_stored_with_the_stock_up()
         在主菜单(_cs, Sub(menu)
@@ -187,7 +187,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [X] 4: the purchase's last line's quantity typed + Enter (the move into the new row): the purchase goes on, the
+    ' The purchase's last line's quantity typed + Enter (the move into the new row): the purchase goes on, the
     ' quantity is the line's and the cursor is in the new row.
     <Fact>
     Public Sub A_quantity_typed_with_Enter_in_the_purchases_last_line_is_kept()
@@ -210,7 +210,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [R] 鞋类管理 颜色: a colour typed into FormRopaColor's new row (its name, Tab, its code, Enter) is stored by its save.
+    ' 鞋类管理 颜色: a colour typed into FormRopaColor's new row (its name, Tab, its code, Enter) is stored by its save.
     <Fact>
     Public Sub A_colour_typed_with_its_code_is_stored()
         在主菜单(_cs, Sub(menu)
@@ -228,7 +228,7 @@ Public Class GridTypingTests
               End Sub)
     End Sub
 
-    ' [X] 5 鞋类管理 尺寸: "abc" typed into a size (numeric, not null) + Tab is refused by the grid, as on Windows; the
+    ' 鞋类管理 尺寸: "abc" typed into a size (numeric, not null) + Tab is refused by the grid, as on Windows; the
     ' program goes on and the sizes then typed in its place are stored by the save.
     <Fact>
     Public Sub Letters_typed_as_a_size_are_refused_and_the_sizes_then_typed_are_stored()

@@ -4,7 +4,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' 027: handlers of the owner's list ([M]) on the forms no other test drives through one: the sync of
+' 027: handlers on the forms no other test drives through one: the sync of
 ' categories (FormOrderPIC2010_SyncMod2), the remote list's filters (FormRemoteSync), the product
 ' editor's cost (FormProductDetails) and the customer payment's list of all debts (FormCustomerPay),
 ' on the program's schema in the SQL Server stand-in. This shop's database is handlers027, the other

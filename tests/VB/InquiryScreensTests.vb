@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's Inquiry screens ([S]) opened as their menu items open them, on three paid sales of today
+' 027's Inquiry screens opened as their menu items open them, on three paid sales of today
 ' (the program's own format: OrderDate the day, RequiredDate its time, the lines' TaxC/PriceBase per unit), in the SQL Server stand-in:
 ' 101 = 2 Manzana @2.50 (21%) + 1 Pan @1.20 (10%), cash, invoice 1 of customer 1; 102 = 3 Pan, card;
 ' 103 = 1 Manzana, cash. Manzana was never bought.

@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' The main menu's items ([P]) clicked as the program joins them: a Tag in FormMainMenu.resx that
+' The main menu's items clicked as the program joins them: a Tag in FormMainMenu.resx that
 ' 注册功能 (FormMainMenu.5) hooks, or a line in FormMainMenu.handlers.vb; one test a menu family.
 Public Class MainMenuJoinsTests
     Implements IClassFixture(Of SqlServerStandIn)

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [AA] 4-7, [AE] 1-3: what the main menu's dialog, the sites, colours and sizes grids and the tool strips' place store, as a user types it.
+' What the main menu's dialog, the sites, colours and sizes grids and the tool strips' place store, as a user types it.
 Public Class MenuStoresTests
     Implements IClassFixture(Of GridTypingTests.Tienda)
 
@@ -10,7 +10,7 @@ Public Class MenuStoresTests
         _cs = tienda.Server.ConnectionString("jalvitia")
     End Sub
 
-    ' [AA] 4 Buy > 供应商 (FormSupplierDetails, a dialog), twice from the menu: it opens empty each time and stores each
+    ' Buy > 供应商 (FormSupplierDetails, a dialog), twice from the menu: it opens empty each time and stores each
     ' supplier once (the menu's default instance kept the last supplier, and OK stored it again).
     <Fact>
     Public Sub The_supplier_dialog_opens_empty_again_and_stores_each_supplier_once()
@@ -40,7 +40,7 @@ Public Class MenuStoresTests
               End Sub)
     End Sub
 
-    ' [AA] 6 鞋类管理 颜色: a colour typed into the new row and saved, then a second: both are stored.
+    ' 鞋类管理 颜色: a colour typed into the new row and saved, then a second: both are stored.
     <Fact>
     Public Sub Two_colours_typed_and_saved_one_after_the_other_are_stored()
         在主菜单(_cs, Sub(menu)
@@ -62,7 +62,7 @@ Public Class MenuStoresTests
               End Sub)
     End Sub
 
-    ' [AE] 1 鞋类管理 尺寸: a size's end left in its cell when 保存数据 is clicked is stored (the save ended on "Column
+    ' 鞋类管理 尺寸: a size's end left in its cell when 保存数据 is clicked is stored (the save ended on "Column
     ' 'End_Size' does not allow nulls." and stored nothing), and so is the next size typed after that save.
     <Fact>
     Public Sub Two_sizes_saved_with_the_last_number_in_its_cell_are_stored()
@@ -95,7 +95,7 @@ Public Class MenuStoresTests
               End Sub)
     End Sub
 
-    ' [AE] 2 尺寸 and 颜色 opened with rows stored show them, and a click into the grid goes on (they showed one empty row
+    ' 尺寸 and 颜色 opened with rows stored show them, and a click into the grid goes on (they showed one empty row
     ' only, and the click ended the program: NoNullAllowedException).
     <Fact>
     Public Sub Sizes_and_colours_stored_are_shown_and_a_click_into_the_grid_goes_on()
@@ -117,7 +117,7 @@ Public Class MenuStoresTests
         DORVOLIO.vb.MsSQL.SQL_quiry1("DELETE FROM Color")
     End Sub
 
-    ' [AE] 3 尺寸 sorted by a click on 尺码-始: 20 changed to 40 and a click on another row changes that size alone (the 40
+    ' 尺寸 sorted by a click on 尺码-始: 20 changed to 40 and a click on another row changes that size alone (the 40
     ' was written into every row the edited one passed on its way to its new place, and 保存数据 stored it).
     <Fact>
     Public Sub An_edit_in_the_sizes_sorted_by_a_header_click_changes_that_size_alone()
@@ -141,7 +141,7 @@ Public Class MenuStoresTests
               End Sub)
     End Sub
 
-    ' [AA] 5 Buy > 商品调拨 > 设置 (远程设置): two sites typed into the grid's new row are stored as typed by 保存 (Mono's plain
+    ' Buy > 商品调拨 > 设置 (远程设置): two sites typed into the grid's new row are stored as typed by 保存 (Mono's plain
     ' grid stored an empty site); then a click on the Name header (which sorted the list), a rename and a click on the other
     ' site: 保存 stores the new name in the site edited alone (it was written into both).
     <Fact>
@@ -173,7 +173,7 @@ Public Class MenuStoresTests
               End Sub)
     End Sub
 
-    ' [AA] 7 Help > 主界面 > 快捷菜单方位 下: the tool strips' place is in the saved settings that the next start reads.
+    ' Help > 主界面 > 快捷菜单方位 下: the tool strips' place is in the saved settings that the next start reads.
     <Fact>
     Public Sub The_tool_strips_place_is_kept_for_the_next_start()
         在主菜单(_cs, Sub(menu)

@@ -5,7 +5,7 @@ Imports System.Threading.Tasks
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' 027's forms that its code calls and that were missing ([L]): tickets, payment, passwords,
+' 027's forms that its code calls and that were missing: tickets, payment, passwords,
 ' exports and the small editors, on the SQL Server stand-in and a receipt printer listening on
 ' this machine.
 Public Class MissingFormsTests

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [AF] 1: grids whose rows are filled while they are bound (Stock > 查询's bins, the purchase import's products): the rows
+' Grids whose rows are filled while they are bound (Stock > 查询's bins, the purchase import's products): the rows
 ' show and a click on a row or into the new row leaves the program running and the list as it was.
 Public Class NewRowGridsMoreTests
     Implements IClassFixture(Of GridTypingTests.Tienda)

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [AF] 1: the bound grids whose new row a click ended the program (Mono's grid took the new row twice and committed the
+' The bound grids whose new row a click ended the program (Mono's grid took the new row twice and committed the
 ' first, untouched row: NoNullAllowedException).
 Public Class NewRowGridsTests
     Implements IClassFixture(Of GridTypingTests.Tienda)
@@ -19,7 +19,7 @@ Public Class NewRowGridsTests
         在主菜单(_cs, Sub(menu)
                   ' VIP消费记录 with no record yet, the new row its list's only row: the same steps, then a click on another cell (Mono's
                   ' CancelEdit read the current cell gone with the row taken: the program ended).
-                  ' [AG] 3: then, on it and on 调整中心 with no sale, a click into the new row and a click on a header (Mono's sort kept
+                  ' Then, on it and on 调整中心 with no sale, a click into the new row and a click on a header (Mono's sort kept
                   ' the row taken as a row with a negative id), then clicks on the new row (the next click ended the program).
                   For Each 项 In {(menu.TSMenuItem_MM_Config_高级_VIP消费记录, GetType(FormOrderVIP)), (menu.TSMenuItem_MM_Inquiry_调整中心, GetType(FormCusTotalFix))}
                       项.Item1.PerformClick()
@@ -65,7 +65,7 @@ Public Class NewRowGridsTests
                           Assert.Equal(行数, g.NewRowIndex)
                           Assert.Equal(存有, DORVOLIO.vb.MsSQL.SQL_quiry1("SELECT COUNT(*) FROM " & 项.Item3, True))
                       Next
-                      ' [AG] 3: a click into the new row, a click on a header, then clicks on the first row and on the new row.
+                      ' A click into the new row, a click on a header, then clicks on the first row and on the new row.
                       GridTypingTests.点击(g, 列, g.NewRowIndex)
                       GridTypingTests.点击(g, 列, -1)
                       GridTypingTests.点击(g, 列, 0)

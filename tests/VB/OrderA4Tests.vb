@@ -3,7 +3,7 @@ Imports System.IO
 Imports Microsoft.Reporting.WinForms
 Imports tienda_Sql
 
-' [AG] 1: the A4 of an order in the new format (FormOrdersA4_2, OrderFormatNewA4 on).
+' The A4 of an order in the new format (FormOrdersA4_2, OrderFormatNewA4 on).
 Public Class OrderA4Tests
     Implements IClassFixture(Of SaleNewRowTests.Tienda)
 
@@ -21,7 +21,7 @@ Public Class OrderA4Tests
                                         Dim a4 = Application.OpenForms.OfType(Of FormOrdersA4_2)().Single()
                                         Dim viewer = a4.Controls.OfType(Of ReportViewer)().Single()
                                         Assert.Contains("PedidoID: " & oid, viewer.Controls.OfType(Of TextBox)().Single().Text)
-                                        ' [AH] 1: the total that the save stored from the screen's label (it stored none: Total 0.00).
+                                        ' The total that the save stored from the screen's label (it stored none: Total 0.00).
                                         Assert.Contains("Total: 6.50", viewer.Controls.OfType(Of TextBox)().Single().Text)
                                         Assert.Equal(6.5, CDbl(a4.OrderDetails_TaxDataGridView("Subtotal", 0).Value))
                                         Dim lines = CType(viewer.LocalReport.DataSources.Single(Function(d) d.Name = "jalvitiaDataSet_Order_Details_Ticket").Value, BindingSource)
@@ -44,7 +44,7 @@ Public Class OrderA4Tests
                                     End Sub)
     End Sub
 
-    ' [AH] 2: with 打印预览 off the A4 prints at once and closes: its pages go to the temp folder that the program's start
+    ' With 打印预览 off the A4 prints at once and closes: its pages go to the temp folder that the program's start
     ' makes in its folder (AppPath, which the start sets to the program's folder: here the current one); a date's slashes
     ' in their names made no file.
     <Fact>

@@ -194,7 +194,7 @@ Public Class OrdersScreensTests
         End Using
     End Sub
 
-    ' [AB] 2: a line of 2 as the sale stores it (单据合计处理): its TaxC and PriceBase are the line's, not each unit's.
+    ' A line of 2 as the sale stores it (单据合计处理): its TaxC and PriceBase are the line's, not each unit's.
     <Fact>
     Public Sub The_tax_totals_sum_the_paid_sales_of_the_dates_by_rate()
         MsSQL.SQL_quiry1("INSERT INTO Orders (OrderDate, Status, SubTotal, Remark) VALUES (DATEADD(day, -800, GETDATE()), N'已结账', 0, N'iva')")

@@ -77,7 +77,7 @@ Public Class PhotoImpTests
         End Try
     End Sub
 
-    ' [X] 7: the picture import with no folder chosen yet takes the program's picture folder, and each
+    ' The picture import with no folder chosen yet takes the program's picture folder, and each
     ' picture's line starts with its file name.
     <Fact>
     Public Sub The_picture_import_with_no_folder_chosen_copies_the_lines_of_the_programs_pictures()
@@ -119,7 +119,7 @@ Public Class PhotoImpTests
         End Try
     End Sub
 
-    ' [W] 1: the picture import of a chosen folder's two pictures, named by barcode, makes two products through the
+    ' The picture import of a chosen folder's two pictures, named by barcode, makes two products through the
     ' direct entry it opens (FormPurchaseDirect20, as the program makes it): its paste, then its add.
     <Fact>
     Public Sub The_picture_import_makes_a_product_of_each_picture_through_the_direct_entry()

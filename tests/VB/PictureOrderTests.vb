@@ -60,7 +60,7 @@ Public Class PictureOrderTests
         f.Close()
     End Sub
 
-    ' [Y] A product with no barcode, found by its code, is stored on the order beside one found by its barcode, and
+    ' A product with no barcode, found by its code, is stored on the order beside one found by its barcode, and
     ' the order is stored with its total.
     <Fact>
     Public Sub A_product_without_barcode_is_stored_on_the_order_with_its_total()

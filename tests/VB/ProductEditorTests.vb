@@ -3,7 +3,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' [R]: the product editor (FormProductEditor20) as Stock > 商品列表 > 新添 and ToolStripButtonEdit open it, and its
+' The product editor (FormProductEditor20) as Stock > 商品列表 > 新添 and ToolStripButtonEdit open it, and its
 ' 商品附加资料, on the program's schema in the SQL Server stand-in (no supplier yet), after the program's start (App.Main).
 Public Class ProductEditorTests
     Implements IClassFixture(Of SqlServerStandIn)
@@ -75,7 +75,7 @@ Public Class ProductEditorTests
         Return ticks <= 200
     End Function
 
-    ' [AL] 1: a tab whose spinners are bound to the product's double? width, length, height and weight locked the editor.
+    ' A tab whose spinners are bound to the product's double? width, length, height and weight locked the editor.
     <Fact>
     Public Sub The_weight_typed_on_the_third_tab_is_stored_by_OK_and_an_editor_that_showed_that_tab_closes_with_X()
         Assert.True(编辑("A101", Sub(f)
@@ -96,7 +96,7 @@ Public Class ProductEditorTests
         Assert.Equal(before, 商品行(id))
     End Sub
 
-    ' #73: on a decimal-comma system a tier price was stored in fjson2 as 2,5, which is no JSON.
+    ' On a decimal-comma system a tier price was stored in fjson2 as 2,5, which is no JSON.
     <Fact>
     Public Sub A_tier_price_typed_with_a_decimal_comma_is_stored_as_a_JSON_number()
         Dim antes = Threading.Thread.CurrentThread.CurrentCulture
@@ -115,7 +115,7 @@ Public Class ProductEditorTests
         Assert.Equal(2.5D, CDec(fjson2("DiscountRatioPrice2")))
     End Sub
 
-    ' [AL] 2: 商品附加资料 showed every bound box empty and wrote the empty code back.
+    ' 商品附加资料 showed every bound box empty and wrote the empty code back.
     <Fact>
     Public Sub The_more_details_show_the_product_store_its_length_with_its_code_and_cancel_changes_nothing()
         Dim id = MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'A102'", True)

@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's product pictures, supplier payments and categories ([R]) opened from the main menu, on the
+' 027's product pictures, supplier payments and categories opened from the main menu, on the
 ' program's schema (Data/jalvitia.sql) in the SQL Server stand-in, after the program's start.
 Public Class ProductsMoreTests
     Implements IClassFixture(Of SqlServerStandIn)
@@ -94,7 +94,7 @@ Public Class ProductsMoreTests
         f.Close()
     End Sub
 
-    ' [AL] 3: a product with no Image (and QuantityPerUnit 1, Discount 0, as the program stores it) shows its barcode, and
+    ' A product with no Image (and QuantityPerUnit 1, Discount 0, as the program stores it) shows its barcode, and
     ' the photo lookup finds the picture named by it.
     <Fact>
     Public Sub The_picture_item_shows_the_barcode_of_a_product_with_no_image_and_finds_its_picture_by_it()
@@ -119,7 +119,7 @@ Public Class ProductsMoreTests
         End Try
     End Sub
 
-    ' [Z] 2: the purchase's amounts and supplier show (a purchase with nothing paid yet), and 4 paid of its 10 is stored.
+    ' The purchase's amounts and supplier show (a purchase with nothing paid yet), and 4 paid of its 10 is stored.
     <Fact>
     Public Sub The_supplier_payment_asks_for_the_purchase_and_stores_the_payment()
         Dim menu = Global.My.MyProject.Forms.FormMainMenu
@@ -133,7 +133,7 @@ Public Class ProductsMoreTests
         Assert.Equal("4", MsSQL.SQL_quiry1("SELECT CAST(Prepaid AS int) FROM Suppliers WHERE SupplierID = 1", True))
     End Sub
 
-    ' [Z] 1: 进货记录 lists the purchases and shows the lines of the purchase clicked.
+    ' 进货记录 lists the purchases and shows the lines of the purchase clicked.
     <Fact>
     Public Sub The_purchase_records_list_the_purchases_and_show_the_lines_of_the_one_clicked()
         ' As the menu item opens it (its Tag): a new window.

@@ -5,7 +5,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports DORVOLIO.vb
 Imports tienda_Sql
 
-' [R]: products and purchases as a user runs them, each screen opened as its caller opens it, on the
+' Products and purchases as a user runs them, each screen opened as its caller opens it, on the
 ' program's schema in the SQL Server stand-in, after the program's start (App.Main).
 Public Class ProductsPurchasesTests
     Implements IClassFixture(Of SqlServerStandIn)

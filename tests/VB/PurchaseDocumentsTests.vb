@@ -2,7 +2,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' [R] the purchase documents of the main menu's Buy (商品入仓, 入仓退货, 商品报废): the purchase screen, its
+' The purchase documents of the main menu's Buy (商品入仓, 入仓退货, 商品报废): the purchase screen, its
 ' lines brought in through its product list (ToolStripButtonMenu → FormProduct → 使用), closed with 结账.
 Public Class PurchaseDocumentsTests
     Implements IClassFixture(Of SqlServerStandIn)
@@ -90,7 +90,7 @@ Public Class PurchaseDocumentsTests
         Assert.Equal(7.0, Convert.ToDouble(查("SELECT UnitsInStock FROM Products WHERE UserCode = N'P3003'")))
     End Sub
 
-    ' [X] 9: the purchase screen closes (Mono's validation of a box bound to the purchase's empty amount cancelled
+    ' The purchase screen closes (Mono's validation of a box bound to the purchase's empty amount cancelled
     ' the close: the screen stayed).
     <Fact>
     Public Sub The_purchase_screen_closes()

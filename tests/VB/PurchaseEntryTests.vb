@@ -1,7 +1,7 @@
 Imports System.IO
 Imports tienda_Sql
 
-' [AA] the purchase (Buy > 商品入仓) as a user types it, and the direct entry (Buy > 初期数据录入) that sends its lines on
+' The purchase (Buy > 商品入仓) as a user types it, and the direct entry (Buy > 初期数据录入) that sends its lines on
 ' as a purchase: the purchase's SubTotal, an untouched row, the direct entry's lines.
 Public Class PurchaseEntryTests
     Implements IClassFixture(Of PurchaseEntryTests.Tienda)
@@ -42,7 +42,7 @@ Public Class PurchaseEntryTests
         Return id
     End Function
 
-    ' [AA] 1: P001 + Tab and its quantity 5 + Tab (the line is still the grid's new row), P003 + Enter: 结账 stores the
+    ' P001 + Tab and its quantity 5 + Tab (the line is still the grid's new row), P003 + Enter: 结账 stores the
     ' sum of the lines, 2.0 + 0.3 (it stored 2.0: the lines were summed before the line typed last was committed, and
     ' not again once the purchase was closed).
     <Fact>
@@ -59,7 +59,7 @@ Public Class PurchaseEntryTests
         Assert.Equal(2.3, CDbl(查("SELECT SUM(UnitPrice * Quantity) FROM [Purchase Details] WHERE OrderID = " & id)), 4)
     End Sub
 
-    ' [AA] 2: three codes + Tab, the first line's quantity + Tab, the last line's quantity + Enter, then a code + Enter into
+    ' Three codes + Tab, the first line's quantity + Tab, the last line's quantity + Enter, then a code + Enter into
     ' the row the Enter moved to and its quantity + Enter: 结账 stores the four lines and no line without a product (the
     ' click on the first line left an empty row above the new row, which the Enter moved to and which took no code; the
     ' new row that the last Enter took was stored as a line with no product).
@@ -83,7 +83,7 @@ Public Class PurchaseEntryTests
         Assert.Equal("0", 查("SELECT COUNT(*) FROM [Purchase Details] WHERE ProductID IS NULL"))
     End Sub
 
-    ' [AA] 4: one line, printed by 专业条码打印机方案 on a two-column label printer: its label is printed, with the name as
+    ' One line, printed by 专业条码打印机方案 on a two-column label printer: its label is printed, with the name as
     ' it is (an odd last label was never printed, and the name went with its apostrophe doubled).
     <Fact>
     Public Sub The_label_printer_prints_the_odd_last_label_with_its_name()
@@ -105,7 +105,7 @@ Public Class PurchaseEntryTests
         End Try
     End Sub
 
-    ' [AD] 2: a code that found no product (ZZZ999 + Enter, the box 商品不存在，添加新商品吗? answered No) between two codes is
+    ' A code that found no product (ZZZ999 + Enter, the box 商品不存在，添加新商品吗? answered No) between two codes is
     ' no line: 结账 stores the two lines, their SubTotal and stock, and nothing for it (it was stored as a line with
     ' OrderID and ProductID NULL).
     <Fact>
@@ -131,7 +131,7 @@ Public Class PurchaseEntryTests
         End Try
     End Sub
 
-    ' [AH] 1: a line, then 挂单 (ToolStripDropDownButton1 > Save) with PARK1 typed at its prompt: the purchase's Remark holds
+    ' A line, then 挂单 (ToolStripDropDownButton1 > Save) with PARK1 typed at its prompt: the purchase's Remark holds
     ' the note (it stayed empty: Mono's EndEdit writes back no bound box that the code set).
     <Fact>
     Public Sub A_purchase_parked_with_a_note_stores_the_note()
@@ -148,7 +148,7 @@ Public Class PurchaseEntryTests
                   End Sub)
     End Sub
 
-    ' [AA] 3: the direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
+    ' The direct entry (初期数据录入) pastes two rows and 添加 sends them on as a purchase; the next 商品入仓 opens
     ' empty (it took the two lines again: they stayed queued in PidI/PidC).
     <Fact>
     Public Sub The_next_purchase_after_the_direct_entrys_add_opens_empty()

@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [X] the purchase's lines grid (Buy > 商品入仓) as a user works it: lines typed in by code + Enter, a line
+' The purchase's lines grid (Buy > 商品入仓) as a user works it: lines typed in by code + Enter, a line
 ' removed by its row header and Delete, a quantity typed into a line before 结账.
 Public Class PurchaseLinesTests
     Implements IClassFixture(Of GridTypingTests.Tienda)
@@ -34,7 +34,7 @@ Public Class PurchaseLinesTests
         Return DORVOLIO.vb.MsSQL.SQL_quiry1(sql, True)
     End Function
 
-    ' [X] 1: a line (its cell, then its row header) and Delete, the last line and then the first one, then a code typed
+    ' A line (its cell, then its row header) and Delete, the last line and then the first one, then a code typed
     ' into the new row: the lines are removed and the typed one added (Mono's Rows.Remove took out the grid's row alone,
     ' and from the last line moved the current cell into the new row and took it: each ended the program).
     <Fact>
@@ -55,7 +55,7 @@ Public Class PurchaseLinesTests
         Assert.Equal("2", 查("SELECT CAST(ProductID AS nvarchar(9)) FROM [Purchase Details] WHERE OrderID = " & id))
     End Sub
 
-    ' [X] 2: a code typed into the new row and Tab fills the line (Mono's grid kept the row its new row, whose cells read
+    ' A code typed into the new row and Tab fills the line (Mono's grid kept the row its new row, whose cells read
     ' empty: the line had no product and was stored outside the purchase).
     <Fact>
     Public Sub A_code_typed_into_the_new_row_and_Tab_fills_its_line()
@@ -67,7 +67,7 @@ Public Class PurchaseLinesTests
         Assert.Equal("3", 查("SELECT CAST(COUNT(ProductID) AS nvarchar(9)) FROM [Purchase Details] WHERE OrderID = " & id))
     End Sub
 
-    ' [X] 2: 10 typed into the first line's quantity, Tab, a click on the other line: 结账 stores 10.
+    ' 10 typed into the first line's quantity, Tab, a click on the other line: 结账 stores 10.
     <Fact>
     Public Sub A_quantity_typed_then_Tab_and_a_click_on_another_line_is_stored()
         Dim id = 进货(Sub(f, g)

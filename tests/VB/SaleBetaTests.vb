@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports tienda_Sql
 
-' [O] 开单Beta (main menu Orders > 开单Beta, FormOrders_Style2): a sale typed from the keyboard.
+' 开单Beta (main menu Orders > 开单Beta, FormOrders_Style2): a sale typed from the keyboard.
 Public Class SaleBetaTests
     Implements IClassFixture(Of SaleNewRowTests.Tienda)
 
@@ -80,7 +80,7 @@ Public Class SaleBetaTests
         End Try
     End Sub
 
-    ' [AF] 3: 打印报价单 with 打印大票 on and OrderFormatNewA4 off opens the order's A4 preview (FormOrdersA4), and 关闭
+    ' 打印报价单 with 打印大票 on and OrderFormatNewA4 off opens the order's A4 preview (FormOrdersA4), and 关闭
     ' closes it (Mono's validation of its box bound to the order's NULL SubTotal refused the close).
     <Fact>
     Public Sub The_A4_preview_of_a_quotation_closes()
@@ -122,7 +122,7 @@ Public Class SaleBetaTests
                      Assert.Equal("Sal", g("ProductName_Orders", 1).Value)
                  End Sub)
     End Sub
-    ' [X] 3: a quantity mistyped (".") + Enter on the ticket's only line drops it once Enter's move is over (removed
+    ' A quantity mistyped (".") + Enter on the ticket's only line drops it once Enter's move is over (removed
     ' during the move, the move committed the empty new row and the program ended); the cursor is in the new row's
     ' code cell, where the next code typed fills its line.
     <Fact>
@@ -142,7 +142,7 @@ Public Class SaleBetaTests
                  End Sub)
     End Sub
 
-    ' [AI] 1: a double-click on a line opens its product's editor (FormProductDetails), which shows a discontinued
+    ' A double-click on a line opens its product's editor (FormProductDetails), which shows a discontinued
     ' product's box ticked and closes (Mono's grid raises no CellContentDoubleClick, and its binding showed the box unticked).
     <Fact>
     Public Sub A_double_click_on_a_line_opens_its_product_with_its_discontinued_box_and_the_editor_closes()
@@ -171,7 +171,7 @@ Public Class SaleBetaTests
         Assert.True(ticked)
     End Sub
 
-    ' [X] 8: a ticket left untouched closes without an error box (its save on close committed the grid's empty new
+    ' A ticket left untouched closes without an error box (its save on close committed the grid's empty new
     ' row: 数据存储出现问题).
     <Fact>
     Public Sub An_untouched_ticket_closes_without_an_error()
@@ -194,7 +194,7 @@ Public Class SaleBetaTests
         Assert.Empty(boxes)
     End Sub
 
-    ' [AF] 2: on 开单Beta and on 零售单 a code typed into the new row and left with Tab fills its line, the total shown with
+    ' On 开单Beta and on 零售单 a code typed into the new row and left with Tab fills its line, the total shown with
     ' it, as with Enter (Mono's grid committed it while the row was still its new row: the line got no product, and the
     ' total counted it only at a later key); a code with no product gives what Enter gives: 开单Beta drops its line and opens
     ' the product list on the code (with Enter this ended the program: stack overflow), 零售单 keeps it in edit, marked
@@ -254,7 +254,7 @@ Public Class SaleBetaTests
         End Try
     End Sub
 
-    ' [AG] 5: on 开单Beta each code typed into the new row + Enter fills its line and the total counts it (Mono's grid raised
+    ' On 开单Beta each code typed into the new row + Enter fills its line and the total counts it (Mono's grid raised
     ' no KeyUp for that Enter, whose KeyUp gives the totals: they kept the last value).
     <Fact>
     Public Sub Two_codes_typed_with_Enter_on_the_beta_each_show_the_total()
@@ -270,7 +270,7 @@ Public Class SaleBetaTests
                  End Sub)
     End Sub
 
-    ' [73] A line's code retyped with a product without discount drops the discount of the product it had, and
+    ' A line's code retyped with a product without discount drops the discount of the product it had, and
     ' the line's subtotal is the new product's full price.
     <Fact>
     Public Sub A_line_retyped_with_a_product_without_discount_loses_the_old_discount()

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports tienda_Sql
 
-' [O] the sale's devices: the cash drawer (the sale's ToolStripButtonCash calls
+' The sale's devices: the cash drawer (the sale's ToolStripButtonCash calls
 ' FormTicketHead.Open_CashDrawer) at a ticket printer listening on this machine.
 Public Class SaleDevicesTests
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports tienda_Sql
 
-' [O] the sale screen (FormOrders) as the till takes it: codes typed into the lines grid and Enter, the
+' The sale screen (FormOrders) as the till takes it: codes typed into the lines grid and Enter, the
 ' product list for a code not found, a changed quantity and line discount, 折上折, F12 to pay.
 Public Class SaleKeysTests
     Implements IClassFixture(Of SaleKeysTests.Tienda)
@@ -76,7 +76,7 @@ Public Class SaleKeysTests
         sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), key})
     End Sub
 
-    ' Point 2: F12 on the sale pays it (ToolStripButtonToPay → FormPay), and the ticket is stored as paid.
+    ' F12 on the sale pays it (ToolStripButtonToPay → FormPay), and the ticket is stored as paid.
     <Fact>
     Public Sub F12_pays_the_ticket()
         在销售界面(Sub(f) If TypeOf f Is FormPay Then CType(f, FormPay).OK_Button.PerformClick() Else f.Close(),
@@ -123,7 +123,7 @@ Public Class SaleKeysTests
         End Using
     End Function
 
-    ' [Y] Point 1: Factura ticked at the payment gives the ticket the next invoice number and the shop's tax type.
+    ' Factura ticked at the payment gives the ticket the next invoice number and the shop's tax type.
     <Fact>
     Public Sub An_invoice_ticked_at_the_payment_gets_the_next_invoice_number()
         Dim 下一个 = CInt(读("SELECT ISNULL(MAX(FacturaID), 0) + 1 FROM Orders"))
@@ -136,7 +136,7 @@ Public Class SaleKeysTests
         Assert.Equal(Global.My.MySettings.Default.DefaultTaxType, CInt(读("SELECT TaxType FROM Orders WHERE OrderID = " & oid)))
     End Sub
 
-    ' [Y] Point 2: a customer picked for the ticket whose tax type was never set sells at the shop's tax type.
+    ' A customer picked for the ticket whose tax type was never set sells at the shop's tax type.
     <Fact>
     Public Sub A_customer_picked_with_no_tax_type_sells_at_the_shops_tax()
         Dim cid = CInt(读("INSERT INTO Customers (CompanyName) VALUES (N'Sin Tipo'); SELECT CAST(SCOPE_IDENTITY() AS int)"))
@@ -158,7 +158,7 @@ Public Class SaleKeysTests
         Assert.Equal(0.23D, Math.Round(CDec(读("SELECT TaxC FROM Orders WHERE OrderID = " & oid)), 2))
     End Sub
 
-    ' [Y] Point 3: a ticket with no customer picked is the schema's default customer's (1), whose spending
+    ' A ticket with no customer picked is the schema's default customer's (1), whose spending
     ' starts at 0 and takes in the ticket.
     <Fact>
     Public Sub A_ticket_with_no_customer_picked_is_the_default_customers_and_adds_to_its_spending()
@@ -169,7 +169,7 @@ Public Class SaleKeysTests
         Assert.Equal(之前 + 2.5D, CDec(读("SELECT ConsumerOnOrder FROM Customers WHERE CustomerID = 1")))
     End Sub
 
-    ' [Y] Point 4: a checked-out ticket is final, and 客户消费趋势 (from the main menu) lists its customer.
+    ' A checked-out ticket is final, and 客户消费趋势 (from the main menu) lists its customer.
     <Fact>
     Public Sub A_checked_out_ticket_is_final_and_counts_in_the_customers_trends()
         Dim 客户 As New List(Of String)
@@ -187,7 +187,7 @@ Public Class SaleKeysTests
         Assert.Contains("默认客户", 客户)
     End Sub
 
-    ' [Y] Point 5: a ticket checked out with "No pagado" is a debt with no cash taken.
+    ' A ticket checked out with "No pagado" is a debt with no cash taken.
     <Fact>
     Public Sub An_unpaid_ticket_stores_no_cash()
         Dim oid = 结账P2(Sub(pago)
@@ -200,7 +200,7 @@ Public Class SaleKeysTests
         Assert.Equal(0D, CDec(读("SELECT Cash FROM Orders WHERE OrderID = " & oid)))
     End Sub
 
-    ' [Y] Point 6: cash below the amount due shows FormPay's message and keeps the payment open; the cash
+    ' Cash below the amount due shows FormPay's message and keeps the payment open; the cash
     ' then typed to cover it pays the ticket.
     <Fact>
     Public Sub Cash_below_the_amount_due_shows_a_message_and_keeps_the_payment_open()
@@ -228,7 +228,7 @@ Public Class SaleKeysTests
         Assert.Equal(2.5D, CDec(读("SELECT Cash FROM Orders WHERE OrderID = " & oid)))
     End Sub
 
-    ' Point 1: a code not found opens the product list with it; a search typed there and the product
+    ' A code not found opens the product list with it; a search typed there and the product
     ' picked put that product's line on the ticket.
     <Fact>
     Public Sub A_code_not_found_opens_the_list_and_the_product_picked_there_goes_on_the_ticket()
@@ -254,7 +254,7 @@ Public Class SaleKeysTests
                End Sub)
     End Sub
 
-    ' Point 1: Esc closes the list without a pick; the ticket stays without a line and takes the next code.
+    ' Esc closes the list without a pick; the ticket stays without a line and takes the next code.
     <Fact>
     Public Sub Esc_closes_the_list_and_the_ticket_takes_the_next_code()
         在销售界面(Sub(f)
@@ -271,7 +271,7 @@ Public Class SaleKeysTests
                End Sub)
     End Sub
 
-    ' Point 3: on a ticket of two products, a quantity typed over and a line discount recompute the
+    ' On a ticket of two products, a quantity typed over and a line discount recompute the
     ' amount due and the tax.
     <Fact>
     Public Sub A_changed_quantity_and_a_line_discount_recompute_the_totals_and_the_tax()
@@ -289,7 +289,7 @@ Public Class SaleKeysTests
                  End Sub)
     End Sub
 
-    ' Point 4: the 折上折 dialog shows the ticket's amount, and its 折上折 I comes off the amount due (of
+    ' The 折上折 dialog shows the ticket's amount, and its 折上折 I comes off the amount due (of
     ' this ticket only).
     <Fact>
     Public Sub The_discount_on_top_dialog_shows_the_tickets_amount_and_its_discount_comes_off()
@@ -316,7 +316,7 @@ Public Class SaleKeysTests
                End Sub)
     End Sub
 
-    ' [AD] 1: a code typed into the new row and left with Tab fills its line, as with Enter, and the click on the new row
+    ' A code typed into the new row and left with Tab fills its line, as with Enter, and the click on the new row
     ' commits it (the line got no product, and the click ended the program: Column 'ProductID' does not allow nulls); a
     ' quantity typed there before any code and left with Tab is no line to commit: the click on the new row is refused.
     <Fact>
@@ -341,7 +341,7 @@ Public Class SaleKeysTests
                  End Sub)
     End Sub
 
-    ' [AD] 1: two lines, a click on the first line's quantity and then on the new row's quantity, a quantity + Tab before any
+    ' Two lines, a click on the first line's quantity and then on the new row's quantity, a quantity + Tab before any
     ' code: the program ended on the Tab (ArgumentOutOfRangeException from the sale's move to the line's code cell).
     <Fact>
     Public Sub A_quantity_typed_into_the_new_row_clicked_from_the_first_line_keeps_the_sale()
@@ -361,7 +361,7 @@ Public Class SaleKeysTests
                  End Sub)
     End Sub
 
-    ' [AD] 1: a code with no product typed into the new row and left with Tab, Esc on the product list: the program ended
+    ' A code with no product typed into the new row and left with Tab, Esc on the product list: the program ended
     ' (Column 'ProductID' does not allow nulls, from the Tab's move); the sale goes on and a code typed then fills the line.
     <Fact>
     Public Sub A_code_with_no_product_left_with_Tab_and_Esc_on_the_list_keeps_the_sale()

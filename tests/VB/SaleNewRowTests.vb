@@ -4,7 +4,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports tienda_Sql
 
-' [O] the sale screen (FormOrders) opened from the main menu's sale button: its lines grid
+' The sale screen (FormOrders) opened from the main menu's sale button: its lines grid
 ' (新行DataGridView) and the orders it opens.
 Public Class SaleNewRowTests
     Implements IClassFixture(Of SaleNewRowTests.Tienda)
@@ -43,7 +43,7 @@ Public Class SaleNewRowTests
                   End Sub)
     End Sub
 
-    ' Point 1: entering the grid's new row, as a click on the code cell does, leaves that untouched
+    ' Entering the grid's new row, as a click on the code cell does, leaves that untouched
     ' row uncommitted (Mono's grid used to commit it and the program closed) and the code cell current.
     <Fact>
     Public Sub Entering_the_lines_grids_new_row_commits_no_line()
@@ -58,7 +58,7 @@ Public Class SaleNewRowTests
                End Sub)
     End Sub
 
-    ' Point 2: a code typed into the new row's code cell (its editing control) and Enter, as at the till, adds
+    ' A code typed into the new row's code cell (its editing control) and Enter, as at the till, adds
     ' that product's line; a second code adds the second line under it, and the totals follow.
     <Fact>
     Public Sub Codes_typed_into_the_code_cell_with_Enter_add_their_products_lines()
@@ -83,7 +83,7 @@ Public Class SaleNewRowTests
                End Sub)
     End Sub
 
-    ' Point 4: an order opened again on the sale screen (刷新, 打开单据) shows its stored lines and total.
+    ' An order opened again on the sale screen (刷新, 打开单据) shows its stored lines and total.
     <Fact>
     Public Sub An_order_opened_again_shows_its_stored_lines_and_total()
         在销售界面(Sub(sale, cnn)
@@ -97,7 +97,7 @@ Public Class SaleNewRowTests
                    Assert.Equal(8D, Convert.ToDecimal(sale.SubtotalLabel1.Text))
                End Sub)
     End Sub
-    ' Point 6: the ticket on screen was voided (被注销) meanwhile; saved again by a user without the
+    ' The ticket on screen was voided (被注销) meanwhile; saved again by a user without the
     ' ReportHide right, it goes to a new number and the voided order's row stays as it was.
     <Fact>
     Public Sub A_ticket_voided_meanwhile_is_saved_under_a_new_number()
@@ -122,7 +122,7 @@ Public Class SaleNewRowTests
             权(1)
         End Try
     End Sub
-    ' Point 5: the order opened again is paid (FormPay answered with its proposed cash): the order, its
+    ' The order opened again is paid (FormPay answered with its proposed cash): the order, its
     ' total and the stock change are stored, with the ticket printer set by ipPrinterIpAdress /
     ' ipPrinterPort (a listener here).
     <Fact>

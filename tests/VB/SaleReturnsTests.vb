@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' [O] the returns (退货, Form退货管理) opened from the main menu: a line of a stored sale returned
+' The returns (退货, Form退货管理) opened from the main menu: a line of a stored sale returned
 ' and paid back.
 Public Class SaleReturnsTests
     Implements IClassFixture(Of SqlServerStandIn)

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.IO
 Imports tienda_Sql
 
-' [O] points 3, 5 and 8 (part): the sale's product list (FormProduct), the ticket printer's settings
+' The sale's product list (FormProduct), the ticket printer's settings
 ' (FormConfigPi from the settings screen) and the other sale screens, opened as their menus open them.
 Public Class SaleScreensTests
     Implements IClassFixture(Of SaleScreensTests.Tienda)
@@ -82,7 +82,7 @@ Public Class SaleScreensTests
         Loop
     End Sub
 
-    ' Point 3: the sale's product list (ToolStripButtonMenu): a product found by name and picked there
+    ' The sale's product list (ToolStripButtonMenu): a product found by name and picked there
     ' is handed to the sale's add-a-line step.
     <Fact>
     Public Sub A_product_picked_in_the_sales_product_list_is_handed_to_the_sale()
@@ -111,7 +111,7 @@ Public Class SaleScreensTests
               End Sub)
     End Sub
 
-    ' Point 5: the settings screen's ticket group opens FormConfigPi (LinkLabel4, beside the direct-print
+    ' The settings screen's ticket group opens FormConfigPi (LinkLabel4, beside the direct-print
     ' port); the printer's IP and port typed there are kept by the settings screen's save.
     <Fact>
     Public Sub The_ticket_printers_address_is_set_from_the_settings_screen()
@@ -133,7 +133,7 @@ Public Class SaleScreensTests
               End Sub)
     End Sub
 
-    ' Point 8 (part): the simple sale (零售单, the main menu's ToolStripButton_SimpleSale): 商品F2 opens the
+    ' The simple sale (零售单, the main menu's ToolStripButton_SimpleSale): 商品F2 opens the
     ' product list and the product picked there is handed to the ticket's TimerUserCodeFromProduct.
     <Fact>
     Public Sub The_simple_sales_product_button_hands_the_picked_product_to_the_ticket()
@@ -156,7 +156,7 @@ Public Class SaleScreensTests
               End Sub)
     End Sub
 
-    ' [AL] point 4: the sale (Orders > Order) lists the warehouses in its box; with ALMACEN 2 chosen, a line's
+    ' The sale (Orders > Order) lists the warehouses in its box; with ALMACEN 2 chosen, a line's
     ' 库位查询 > ButtonMove (FormStockMoveOrders) moves 3 of A101 from ALMACEN 1 to it.
     <Fact>
     Public Sub A_lines_stock_moves_from_another_warehouse_to_the_sales_one()

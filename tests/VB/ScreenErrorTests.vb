@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.ApplicationServices
 Imports tienda_Sql
 Imports Xunit
 
-' [AG] 2: the program as its application framework starts it (Startup, the main form), on the program's schema in the
+' The program as its application framework starts it (Startup, the main form), on the program's schema in the
 ' SQL Server stand-in: an error in a screen's handler is reported and the program goes on, as on Windows.
 Public Class ScreenErrorTests
     Implements IClassFixture(Of SqlServerStandIn)

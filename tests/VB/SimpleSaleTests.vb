@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports tienda_Sql
 
-' [O] the simple sale (FormOrdersSimple, 零售单) opened from the main menu's simple-sale button.
+' The simple sale (FormOrdersSimple, 零售单) opened from the main menu's simple-sale button.
 Public Class SimpleSaleTests
     Implements IClassFixture(Of SaleNewRowTests.Tienda)
 
@@ -94,7 +94,7 @@ Public Class SimpleSaleTests
         sale.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New Message(), Keys.Enter})
     End Sub
 
-    ' [Y] A ticket held (挂单) is stored open with its total; 调单 with its number typed opens it again with its
+    ' A ticket held (挂单) is stored open with its total; 调单 with its number typed opens it again with its
     ' lines, 复位ESC drops a line typed since, and 销单 stores it cancelled and starts a new ticket.
     <Fact>
     Public Sub A_held_ticket_keeps_its_total_and_is_recalled_reset_and_cancelled()
@@ -145,7 +145,7 @@ Public Class SimpleSaleTests
         End Try
     End Sub
 
-    ' [X] The ticket screen closes (the window's close), its new ticket's amount boxes still empty.
+    ' The ticket screen closes (the window's close), its new ticket's amount boxes still empty.
     <Fact>
     Public Sub A_new_ticket_screen_closes()
         在主菜单(_server.ConnectionString("jalvitia"), Sub(menu)

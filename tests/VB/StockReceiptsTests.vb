@@ -2,7 +2,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' [R] the receipt of goods into a location (FormWMSMain > 收货, FormAddStock), on the program's schema in the SQL
+' The receipt of goods into a location (FormWMSMain > 收货, FormAddStock), on the program's schema in the SQL
 ' Server stand-in: location B-01 holds 4 of P001, received on 2026-12-01.
 Public Class StockReceiptsTests
     Implements IClassFixture(Of SqlServerStandIn)

@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's stock screens ([R] points: locations, labels, stock figures) opened as their menu items open them, in the
+' 027's stock screens (locations, labels, stock figures) opened as their menu items open them, in the
 ' SQL Server stand-in: P001 Manzana (3 in stock, reorder level 10, expires 2099-12-31), P002 Pan (50 in stock, level 10);
 ' location B-01 holds 4 Manzana.
 Public Class StockScreensTests
@@ -69,7 +69,7 @@ Public Class StockScreensTests
         End Try
     End Sub
 
-    ' [AI] 1: 成品条码经营历程 shows a ready barcode's Sale ticked, and a box cleared is saved by OK, which closes it.
+    ' 成品条码经营历程 shows a ready barcode's Sale ticked, and a box cleared is saved by OK, which closes it.
     <Fact>
     Public Sub The_ready_barcode_log_shows_and_saves_its_sale_box()
         MsSQL.SQL_quiry1("INSERT INTO PuechasePreBarcode (ProductID, Barcode, Sale) VALUES (0, N'PB1', 1)")

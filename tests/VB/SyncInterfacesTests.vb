@@ -3,7 +3,7 @@ Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
-' 027's sync screens and external interfaces ([T]) opened as the program opens them, on the program's
+' 027's sync screens and external interfaces opened as the program opens them, on the program's
 ' schema (Data/jalvitia.sql) in the SQL Server stand-in: this shop is sync027t, the other store sync027u.
 Public Class SyncInterfacesTests
     Implements IClassFixture(Of SqlServerStandIn)
@@ -79,14 +79,14 @@ Public Class SyncInterfacesTests
             Assert.Contains(seen, Function(s) s.Contains("成功"))
         End Using
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Orders WHERE Status = N'服务中' AND sn IN (N'M1', N'M2')", True))
-        ' [Y] each line carries its product, found by its code, as a line typed into the sale does
+        ' Each line carries its product, found by its code, as a line typed into the sale does
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID JOIN Products p ON p.ProductID = d.ProductID WHERE o.sn IN (N'M1', N'M2') AND d.BarCode = N'8400000000991' AND d.Tax = p.Tax", True))
-        ' [AB] 1: no customer has the phone: the sale's default customer 1; the line's amounts as the sale gives them (2 × 1.50 at 10 %), summed into the order;
-        ' [AD] 3 and Discount 0, as the sale's lines (发票IVA详单's Subtotal, (100 - Discount), was empty)
+        ' No customer has the phone: the sale's default customer 1; the line's amounts as the sale gives them (2 × 1.50 at 10 %), summed into the order;
+        ' and Discount 0, as the sale's lines (发票IVA详单's Subtotal, (100 - Discount), was empty)
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM [Order Details] d JOIN Orders o ON o.OrderID = d.OrderID WHERE o.sn IN (N'M1', N'M2') AND o.CustomerID = 1 AND d.Discount = 0 AND d.PriceIncTax = 3 AND ABS(d.PriceBase - 3 / 1.1) < 0.001 AND ABS(d.TaxC - (3 - 3 / 1.1)) < 0.001 AND o.TaxC = d.TaxC AND o.PriceBase = d.PriceBase AND o.PriceIncTax = 3", True))
     End Sub
 
-    ' [W] 编辑 on a mini order (its row's 编辑 cell): a phone that matches no customer opens FormMiniOrderEdit on a new
+    ' 编辑 on a mini order (its row's 编辑 cell): a phone that matches no customer opens FormMiniOrderEdit on a new
     ' one with the order's name, phone and address split into the second address, and its save stores it; the phone
     ' of a stored customer opens that customer, and its save updates it.
     <Fact>
@@ -329,7 +329,7 @@ Public Class SyncInterfacesTests
         sites.Close()
     End Sub
 
-    ' [X] 10: 远程设置's 保存 stores a site's name edited in its grid (SqlCommandBuilder's key-info batch, ending in
+    ' 远程设置's 保存 stores a site's name edited in its grid (SqlCommandBuilder's key-info batch, ending in
     ' " SET NO_BROWSETABLE OFF" with no ';', is taken as SQL Server takes it).
     <Fact>
     Public Sub The_sites_list_stores_a_site_edited_in_its_grid()
@@ -349,7 +349,7 @@ Public Class SyncInterfacesTests
         sites.Close()
     End Sub
 
-    ' [W] 1: U8接口 (FormU8main, as the menu makes it) on a U8-shaped source: a second catalog reached through the
+    ' U8接口 (FormU8main, as the menu makes it) on a U8-shaped source: a second catalog reached through the
     ' string its 链接助手 (FormRemoteConStrAgente) builds. The customer and its delivery notes fill, 合并 merges the
     ' ticked notes, 导入 stores the customer and pastes the merged lines into FormPurchaseDirect20, whose add (run
     ' by itself for the customer) stores their products and the customer's sale of their quantities.

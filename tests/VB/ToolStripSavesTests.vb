@@ -1,6 +1,6 @@
 Imports tienda_Sql
 
-' [AG] 4: saves with the typed value still in its cell. A tool-strip item takes no focus, and Mono's Validate did
+' Saves with the typed value still in its cell. A tool-strip item takes no focus, and Mono's Validate did
 ' nothing: 库位's 保存数据 dropped the value ("Column 'stock_ID' does not allow nulls.", a rename not stored).
 ' FormStockDB's 保存 (a button) stored it, but its grid then showed an empty line above the new row.
 Public Class ToolStripSavesTests
