@@ -13,7 +13,7 @@ Namespace tienda_Sql
 Partial Public Class FormMainMenu
 
     ''' <summary>
-    ''' The tokens of the timer loops in FormMainMenu.4; setTimers makes them. A loop whose token is
+    ''' The tokens of the timer loops in FormMainMenu.Timers; setTimers makes them. A loop whose token is
     ''' Nothing stops at its next turn.
     ''' </summary>
     Friend cts公用定时器 As CancellationTokenSource
@@ -142,7 +142,7 @@ Partial Public Class FormMainMenu
     End Sub
 
     ''' <summary>
-    ''' Starts the timer loops of FormMainMenu.4 that the settings ask for.
+    ''' Starts the timer loops of FormMainMenu.Timers that the settings ask for.
     ''' </summary>
     Sub setTimers()
         cts公用定时器 = New CancellationTokenSource

@@ -1,7 +1,7 @@
 Namespace tienda_Sql
 Partial Public Class FormMainMenu
 
-    ' The menu items that neither a Tag nor the registration routines (FormMainMenu.5) hook: each
+    ' The menu items that neither a Tag nor the registration routines (FormMainMenu.Load) hook: each
     ' opens the screen its name stands for.
 
     Private Sub TSMenuItem_MM_Buy_初期数据录入_Click(sender As Object, e As EventArgs) Handles TSMenuItem_MM_Buy_初期数据录入.Click

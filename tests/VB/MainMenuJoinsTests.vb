@@ -4,7 +4,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' The main menu's items clicked as the program joins them: a Tag in FormMainMenu.resx that
-' 注册功能 (FormMainMenu.5) hooks, or a line in FormMainMenu.handlers.vb; one test a menu family.
+' 注册功能 (FormMainMenu.Load) hooks, or a line in FormMainMenu.handlers.vb; one test a menu family.
 Public Class MainMenuJoinsTests
     Implements IClassFixture(Of SqlServerStandIn)
 
