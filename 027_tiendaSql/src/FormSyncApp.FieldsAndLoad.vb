@@ -48,7 +48,7 @@ Partial Public Class FormSyncApp
     End Sub
 
     Friend retry_updatosUser As Integer = 0
-    Private Sub FormProductPhotoImp_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormSyncApp_Load(sender As Object, e As EventArgs) Handles Me.Load
         AddHandler ProductsRemoteDataGridView.RowPostPaint, AddressOf DORVOLIO.DataGridViewExtension.DGV显示序号 '显示行序号
         Me.SuppliersTableAdapter.Fill(Me.JalvitiaDataSet.Suppliers)
         ' An empty setting keeps the default folder; a set path gets the trailing backslash the

@@ -363,7 +363,7 @@ Partial Public Class FormSyncApp
 
     End Sub
 
-    Private Sub FormProductPhotoImp_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormSyncApp_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This is saved on every close attempt, including ones the user cancels below.
         My.Settings.DianHuoOnlyDownloadOneSupName = ComboBox4.Text
         Try
