@@ -94,7 +94,7 @@ Public Class FormDbviewer
     ''' designer default of SQL Server. The fields are loaded so the first connection uses the saved
     ''' values.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormDbviewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Select Case My.Settings.SqlServer_Tpye
             Case 0
                 RadioButtonSQL2k.Checked = True

@@ -111,7 +111,7 @@ Public Class FormSqlServerConfig
         End If
     End Sub
 
-    Private Sub DialogConfigSqlServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSqlServerConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Me.Text + String.Format("  V{0}", My.Application.Info.Version.ToString)
         If My.Settings.V2014 = True Then
             PW = "<SA_PASSWORD_2014>"

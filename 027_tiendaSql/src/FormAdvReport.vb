@@ -42,7 +42,7 @@ Public Class FormAdvReport
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
-    Private Sub FormSalesbyCategory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormAdvReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         UcTwoDates1.Btn查询按钮 = Me.ButtonOrderMonthF
         刷新ToolStripMenuItem.PerformClick()
 

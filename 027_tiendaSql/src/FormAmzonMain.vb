@@ -325,7 +325,7 @@ Public Class FormAmzonMain
 
     End Sub
 
-    Private Sub FormBosonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormAmzonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         getNewOrdersingBoson = False
     End Sub
 

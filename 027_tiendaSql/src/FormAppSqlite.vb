@@ -191,7 +191,7 @@ Public Class FormAppSqlite
         ProcessStart()
     End Sub
 
-    Private Sub FormBosonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormAppSqlite_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         getNewOrdersingBoson = False
 
     End Sub

@@ -16,11 +16,11 @@ Public Class FormBarcodeExpressPro
     Private Cfgkeys = _公共.appSetting.BarcodeExCfg.Select(Function(a) a.Key).ToList()
     Private CfgkeysII = _公共.appSetting.BarcodeExCfgII.Select(Function(a) a.Key).ToList()
     Dim one As New DORVOLIO.Models.Dto.ProductsBase
-    Private Sub FormBarcodeExpress_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub FormBarcodeExpressPro_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         TextBoxBarcode.Focus()
     End Sub
 
-    Private Sub FormBarcodeExpress_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormBarcodeExpressPro_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             TextBoxBarcode.Focus()
             TextBoxBarcode.SelectAll()
@@ -31,7 +31,7 @@ Public Class FormBarcodeExpressPro
         End If
     End Sub
 
-    Private Sub FormBarcodeExpress_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormBarcodeExpressPro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextBoxBarcode.Focus()
         ButtonTest.Enabled = False
     End Sub

@@ -269,7 +269,7 @@ My.Settings.cus01Dir + "\", FileIO.SearchOption.SearchTopLevelOnly, sfiles)
         End If
 
     End Sub
-    Private Sub FormBosonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormCus01Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         getNewOrdersingBoson = False
 
     End Sub

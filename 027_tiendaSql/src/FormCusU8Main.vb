@@ -320,7 +320,7 @@ Public Class FormCusU8Main
         End If
     End Sub
 
-    Private Sub FormBosonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormCusU8Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         getNewOrdersingBoson = False
     End Sub
 
@@ -477,7 +477,7 @@ Public Class FormCusU8Main
         TabPage1.Text = "数据" & GridView1.RowCount()
     End Sub
 
-    Private Sub FormCus01Main_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormCusU8Main_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 End Class

@@ -11,7 +11,7 @@ Public Class FormCustomerDB
     End Sub
 
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormCustomerDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CustomersTableAdapter.Fill(Me.JalvitiaDataSet.Customers)
 
     End Sub

@@ -120,7 +120,7 @@ Partial Class FormCustomerDetails
 
     End Sub
 
-    Private Sub FormCustomer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormCustomerDetails_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

@@ -107,7 +107,7 @@ Partial Public Class FormCustomerDetails20
 
     End Sub
 
-    Private Sub FormCustomer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormCustomerDetails20_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

@@ -31,7 +31,7 @@ Public Class FormEDiscountGroup
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
 
-    Private Sub FormDiscountGroup_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormEDiscountGroup_Load(sender As Object, e As EventArgs) Handles Me.Load
 
 
         sqlstr0 = " SELECT   EmployeeID, UserID,dbo.fn_parsejson(fjson, N'EDG') AS 折扣, dbo.fn_parsejson(fjson, N'EDInc') AS 包含 FROM Config"

@@ -46,7 +46,7 @@ Public Class FormEmployeeComisions3ed
         ' Add any initialization after the InitializeComponent() call.
         Call ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
-    Private Sub FormEmployeeComisions2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormEmployeeComisions3ed_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' A logging failure is ignored so the form still opens.
             _log.sale(0, $"--------------{PCNameAndUid()}[系统操作] 打开销售员提成2", 9999)

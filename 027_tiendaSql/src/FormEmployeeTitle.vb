@@ -37,7 +37,7 @@ Public Class FormEmployeeTitle
 
     End Sub
 
-    Private Sub FormEmp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormEmployeeTitle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.EmployeeTitleTableAdapter.Fill(Me.JalvitiaDataSet.EmployeeTitle)
     End Sub
 

@@ -13,7 +13,7 @@ Public Class FormFormPreBarcodeRepair
     End Sub
 
 
-    Private Sub FormPreBarcodeMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormFormPreBarcodeRepair_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             TextBox1.Focus()
             TextBox1.SelectAll()

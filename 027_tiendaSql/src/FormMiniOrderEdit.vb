@@ -28,13 +28,13 @@ Public Class FormMiniOrderEdit
 
     End Sub
 
-    Private Sub FormCustomer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormMiniOrderEdit_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
 
-    Private Sub FormCustomerDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormMiniOrderEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The customer is matched by the order's contact phone, and the first match is used.
         Dim objIN = _state.fsql.Select(Of Models.Dto.CustomersLite)().Where(Function(a) a.Phone = miniOrders.LinkmanPhone).ToOne
         If objIN Is Nothing Then

@@ -88,7 +88,7 @@ Public Class FormMiniWebAPP
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub UcOrmDgvT_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormMiniWebAPP_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' DoubleBuffered is a protected member of Control, so it can only be set from outside
         ' through reflection. It reduces flicker while the order grid repaints.
         dgv单据.GetType().GetProperty("DoubleBuffered",

@@ -9,7 +9,7 @@ Public Class FormModiPrice
         ' 在 InitializeComponent() 调用之后添加任何初始化。
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
-    Private Sub FormHistoryProduct_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormModiPrice_Load(sender As Object, e As EventArgs) Handles Me.Load
         ComboBoxSqlType.SelectedIndex = 0
         UcTwoDates1.Btn查询按钮 = ButtonFind
     End Sub

@@ -22,7 +22,7 @@ Public Class FormOrderList2
         显示子行(Order_DetailsDataGridView, Order_DetailsBindingSource, PayMode2DatesDetailsBindingSource.Current, "FK_Order_Details_Orders1")
     End Sub
 
-    Private Sub FormPayMode_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormOrderList2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono lays the 号码 box out as wide as its text, 1 px while empty (what was typed was not seen, and Home or End in
         ' it hung the program): its text box keeps the designer's width.
         ToolStripTextBoxFind.TextBox.MinimumSize = New Size(100, 0)

@@ -15,7 +15,7 @@ Public Class FormOrdersA4
     Friend m_currentPageIndex As Integer
     Public OrderID As Integer = 0
     Dim delfilename As String
-    Private Sub FormOrdersFactura_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FormOrdersA4_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Mono's validation of the children refuses the close while a box bound to an amount of the
         ' order that is NULL (SubTotal) shows no text (as FormOrders): 关闭, Esc and 打印's close did nothing.
         e.Cancel = False
@@ -34,7 +34,7 @@ Public Class FormOrdersA4
         End If
     End Sub
 
-    Private Sub FormOrdersA4Factura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormOrdersA4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono lays the id box out as wide as its text, 1 px while empty (an id typed was not seen, and Home or End in it
         ' hung the program): its text box keeps the designer's width.
         OrderIDToolStripTextBox.TextBox.MinimumSize = New Size(100, 0)

@@ -126,7 +126,7 @@ Partial Public Class FormOrders_Style2
         LoadToolStripMenuItem.PerformClick()
     End Sub
 
-    Private Sub FormOrders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormOrders_Style2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Set_log(0, "--------------(" & My.Computer.Name & ")[" & EmployeID & "][系统操作] 打开销售2", 9999)
         Catch ex As Exception
@@ -189,7 +189,7 @@ Partial Public Class FormOrders_Style2
         End Try
     End Sub
 
-    Private Sub FormOrders_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormOrders_Style2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Mono's validation of the children refuses the close while a box bound to an amount of the
         ' order that is NULL shows no text (as FormOrders).
         e.Cancel = False
@@ -209,7 +209,7 @@ Partial Public Class FormOrders_Style2
         End If
     End Sub
 
-    Private Sub FormOrders2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormOrders_Style2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F2
                 ToolStripButtonMenu.PerformClick()

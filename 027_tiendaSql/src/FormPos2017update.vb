@@ -23,7 +23,7 @@ Public Class FormPos2017update
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormPos2017update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If System.IO.Directory.Exists("D:\RENNONO CD\") Then
             If Not System.IO.Directory.Exists("D:\RENNONO CD\2017\") Then
 

@@ -30,7 +30,7 @@ Public Class FormPreBarcodeLog
         Me.Close()
     End Sub
 
-    Private Sub FormPreBarcodeMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormPreBarcodeLog_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

@@ -11,7 +11,7 @@ Public Class FormPrintPreview
     ''' <summary>
     ''' Fills the font list and sets the preview to the ticket font and size.
     ''' </summary>
-    Private Sub FormDEBUG_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormPrintPreview_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         For Each aFontFamily As System.Drawing.FontFamily In FontFamily.Families
             Me.comboxFont.Items.Add(aFontFamily.Name)

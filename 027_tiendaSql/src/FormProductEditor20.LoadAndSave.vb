@@ -13,9 +13,9 @@ Namespace tienda_Sql
 Partial Class FormProductEditor20
     Inherits Form
 
-#Region "FormProduceAdd_Load"
+#Region "FormProductEditor20_Load"
 
-    Private Sub FormProduceAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormProductEditor20_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         EnableFormatting(Me)
         Try
             ButtonAddTAX.Text = "+" & My.Settings.Sys_Default_TaxName
@@ -411,7 +411,7 @@ FormProduct.TextBoxFind.Text.Length > 0 Then
         End If
     End Sub
 
-    Private Sub FormProductDetails_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormProductEditor20_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             If myStream IsNot Nothing Then
@@ -426,14 +426,14 @@ FormProduct.TextBoxFind.Text.Length > 0 Then
     End Sub
 
 
-    Private Sub FormProductDetails_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormProductEditor20_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
 
 
-    Private Sub FormProductDetails_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub FormProductEditor20_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyUp
         ' The clipboard shortcuts work only while the third tab holds focus.
         If TabControlP.TabPages(2).ContainsFocus = False Then Exit Sub
         If e.KeyValue = Keys.V AndAlso (e.KeyData And Keys.Control) = Keys.Control Then

@@ -16,7 +16,7 @@ Public Class FormProductadminDB
 
     End Sub
 
-    Private Sub FormProductadmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormProductadminDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.ProductsTableAdapter.Fill(Me.JalvitiaDataSet.Products)
 
     End Sub

@@ -19,7 +19,7 @@ Public Class FormPuSelectEmp
         End Try
     End Sub
 
-    Private Sub FormSelectEmp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormPuSelectEmp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' A logging failure is swallowed so the employee list still loads.
             _log.sale(0, $"--------------{ModuleMain.PCNameAndUid()}[系统操作] 销售，选择营业员", 9999D)

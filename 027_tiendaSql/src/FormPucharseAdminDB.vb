@@ -17,7 +17,7 @@ Public Class FormPucharseAdminDB
 
     End Sub
 
-    Private Sub FormPucharseAdmin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormPucharseAdminDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The lower grid follows the purchase relation, so it lists only lines of the current
         ' purchase.
         Me.Purchase_DetailsTableAdapter.Fill(Me.JalvitiaDataSet.Purchase_Details)

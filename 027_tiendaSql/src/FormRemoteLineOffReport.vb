@@ -10,7 +10,7 @@ Public Class FormRemoteLineOffReport
 
     End Sub
 
-    Private Sub FormMain1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormRemoteLineOffReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
         Me.OrderDetailsRemote1TableAdapter.Fill(Me.JalvitiaDataSet.OrderDetailsRemote1)
         Me.OrderDetailsRemoteTableAdapter.Fill(Me.JalvitiaDataSet.OrderDetailsRemote)

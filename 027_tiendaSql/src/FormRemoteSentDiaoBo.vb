@@ -496,7 +496,7 @@ Public Class FormRemoteSentDiaoBo
     End Try
   End Sub
 
-  Private Sub FormRemoteUpdate_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+  Private Sub FormRemoteSentDiaoBo_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
     Try
       con远程.Close()
     Catch ex As Exception
@@ -515,7 +515,7 @@ Public Class FormRemoteSentDiaoBo
   ''' Preselects the remote whose Name equals the order screen's customer label. Yes starts the
   ''' silent connect on mythread1; No or Cancel keeps checking later rows.
   ''' </summary>
-  Private Sub FormRemoteUpdate_Load(sender As Object, e As EventArgs) Handles Me.Load
+  Private Sub FormRemoteSentDiaoBo_Load(sender As Object, e As EventArgs) Handles Me.Load
     ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     If My.Settings.RemoteSlientMode = True Then
       获取数据ToolStripMenuItem.Visible = False

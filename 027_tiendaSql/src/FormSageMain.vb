@@ -273,7 +273,7 @@ Public Class FormSageMain
         End If
     End Sub
 
-    Private Sub FormBosonMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FormSageMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         getNewOrdersingBoson = False
     End Sub
 

@@ -24,7 +24,7 @@ Public Class FormShowMergeOrders
 
     End Sub
 
-    Private Sub FormCustomer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FormShowMergeOrders_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Close()
         End If

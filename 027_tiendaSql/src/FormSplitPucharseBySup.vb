@@ -27,13 +27,13 @@ Public Class FormSplitPucharseBySup
     ''' </summary>
     Protected _state As SessionState = App.serviceProvider.GetRequiredService(Of SessionState)()
 
-    Private Sub FormSplitOrdersBySup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormSplitPucharseBySup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This is cleared on close, so a form opened later does not name its exports with this Alb
         ' number.
         Load_Purcharse_Alb_ID = 0
     End Sub
 
-    Private Sub FormSplitOrdersBySup_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormSplitPucharseBySup_Load(sender As Object, e As EventArgs) Handles Me.Load
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
     End Sub
 

@@ -1,6 +1,6 @@
 Namespace tienda_Sql
 Public Class FormStockSelect
-    Private Sub FormSrockSelect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormStockSelect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ClassLanguageHelper.HiDpiForeachPanelControls(Me)
         Try
             ' With no product picked (zero or less), nothing loads and the grid stays empty

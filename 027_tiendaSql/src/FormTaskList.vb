@@ -71,7 +71,7 @@ Public Class FormTaskList
         分页查询()
 
     End Sub
-    Private Sub FormDBViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormTaskList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         显示表(Of TaskList)()
     End Sub
 

@@ -13,7 +13,7 @@ Public Class UcFindProduct
 
     Friend item As DORVOLIO.Models.Dto.ProductsOrder
     Friend _product As New List(Of DORVOLIO.Models.Dto.ProductsOrder)
-    Private Sub FindProduct_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub UcFindProduct_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
 
     Sub 初始化DGV()

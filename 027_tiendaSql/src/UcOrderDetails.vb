@@ -20,7 +20,7 @@ Public Class UcOrderDetails
     Friend 数字字段() As String = New String() {"UnitPrice", "UnitPrice2", "UnitPrice3", "UnitPrice4", "UnitPrice5", "UnitPrice6", "UnitPrice7", "UnitPrice8", "PricePurchase"}
 
     Friend _product As New List(Of DORVOLIO.Models.Dto.ProductsOrder)
-    Private Sub FindProduct_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub UcOrderDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
     Friend Sub 初始化A(state As DORVOLIO.Models.SessionState, OrderID As Integer, logger As Microsoft.Extensions.Logging.ILogger(Of FormOrderTest))
         _state = state
