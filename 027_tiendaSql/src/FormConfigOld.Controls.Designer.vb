@@ -69,5 +69,69 @@ Partial Class FormConfigOld
     Friend WithEvents DSP_Label23 As System.Windows.Forms.Label
     Friend WithEvents DSP_TextBoxTestDisp As System.Windows.Forms.TextBox
 
+
+    Friend WithEvents DSP_ButtonTestDisp As System.Windows.Forms.Button
+    Friend WithEvents DSP_NumericUpDownSerialPortNames As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxTodo100 As System.Windows.Forms.CheckBox
+    Friend WithEvents DSP_ButtonTestCashCom As System.Windows.Forms.Button
+    Friend WithEvents DSP_ComboBoxCashCom As System.Windows.Forms.ComboBox
+    Friend WithEvents DSP_Label29COM As System.Windows.Forms.Label
+    Friend WithEvents StringBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StringTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.StringTableAdapter
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TaxTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxDoubleUnits As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3Units As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxStockAlert As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDispPricePucharse As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents PurchaseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SuppliersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SuppliersTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.SuppliersTableAdapter
+    Friend WithEvents ButtonUpdateQueryReorderLevelZero As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownFacturaP As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownAlbaranP As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxShowPListWhen2SameBarcode As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPStsta As System.Windows.Forms.CheckBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxUnicodeTicket As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLabelRegOnline As System.Windows.Forms.LinkLabel
+    Friend WithEvents DSP_ComboBoxDSPType As System.Windows.Forms.ComboBox
+    Friend WithEvents StockBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StockTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.StockTableAdapter
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxDefaultAlmacen As System.Windows.Forms.ComboBox
+    Friend WithEvents StockNameBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StockNameTableAdapter As tienda_Sql.jalvitiaDataSetTableAdapters.StockNameTableAdapter
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonSQL1 As System.Windows.Forms.Button
 End Class
 End Namespace
