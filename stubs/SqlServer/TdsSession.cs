@@ -415,7 +415,7 @@ public sealed class TdsSession
                     return;
                 case Kind.Text:
                     if (isNull) { I64(-1); return; }
-                    var sb = Encoding.Unicode.GetBytes(v is double d2 ? d2.ToString(inv) : v is byte[] raw ? Encoding.UTF8.GetString(raw) : Convert.ToString(v, inv));
+                    var sb = Encoding.Unicode.GetBytes(v is double dbl ? dbl.ToString(inv) : v is byte[] raw ? Encoding.UTF8.GetString(raw) : Convert.ToString(v, inv));
                     I64(sb.Length); if (sb.Length > 0) { I32(sb.Length); Bytes(sb); } I32(0);
                     return;
                 case Kind.Binary:
