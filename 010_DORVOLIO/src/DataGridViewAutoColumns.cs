@@ -21,8 +21,7 @@ namespace DORVOLIO
             {
                 foreach (DataGridViewColumn c in dgv.Columns)
                 {
-                    var i = names.IndexOf(string.IsNullOrEmpty(c.DataPropertyName) ? c.Name : c.DataPropertyName);
-                    c.Visible = i < 0;
+                    c.Visible = names.IndexOf(string.IsNullOrEmpty(c.DataPropertyName) ? c.Name : c.DataPropertyName) < 0;
                     c.SortMode = DataGridViewColumnSortMode.Programmatic;
                 }
             };
