@@ -73,8 +73,7 @@ namespace DORVOLIO.Services
             }
             item.Status = 状态;
             var id = item.ID;
-            var n = fsql.Update<MiniOrders>().Set(a => a.Status, 状态).Where(a => a.ID == id).ExecuteAffrows();
-            return Task.FromResult(n == 1);
+            return Task.FromResult(fsql.Update<MiniOrders>().Set(a => a.Status, 状态).Where(a => a.ID == id).ExecuteAffrows() == 1);
         }
 
         /// <summary>The merge list's rows all chosen (全选), none (取消) or the other way round (反选).</summary>
