@@ -40,13 +40,13 @@ namespace DORVOLIO.Services
         public List<销售排行项> 销售排行榜(DateTime start, DateTime end, string 查找, bool 按金额, bool 含未结账, int? customerID, int top)
         {
             var to = end.Date.AddDays(1);
-            var orders = fsql.Select<Orders>().Where(a => a.OrderDate >= start.Date && a.OrderDate < to)
+            var orderIds = fsql.Select<Orders>().Where(a => a.OrderDate >= start.Date && a.OrderDate < to)
                 .WhereIf(!含未结账, a => a.Status == "已结账")
                 .WhereIf(customerID.HasValue, a => a.CustomerID == customerID)
                 .ToList().Select(a => a.OrderID).ToList();
-            if (orders.Count == 0) return new List<销售排行项>();
-            int min = orders.Min(), max = orders.Max();
-            var ids = new HashSet<int>(orders);
+            if (orderIds.Count == 0) return new List<销售排行项>();
+            int min = orderIds.Min(), max = orderIds.Max();
+            var ids = new HashSet<int>(orderIds);
             var rows = fsql.Select<OrderDetails>().Where(a => a.OrderID >= min && a.OrderID <= max).ToList()
                 .Where(a => ids.Contains(a.OrderID ?? 0))
                 .Where(a => string.IsNullOrEmpty(查找) || (a.ProductName ?? "").Contains(查找) || (a.BarCode ?? "").Contains(查找))
