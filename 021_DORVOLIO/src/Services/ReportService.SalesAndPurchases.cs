@@ -60,11 +60,11 @@ namespace DORVOLIO.Services
             {
                 var o = fsql.Select<Orders>().Where(a => a.OrderID == k.OrderID).First();
                 if (o == null) continue;
-                var a1 = o.FacturaID ?? k.InvoiceA;
-                var a2 = o.FacturaID2 ?? k.InvoiceB;
-                var a3 = o.FacturaID3 ?? k.InvoiceC;
-                if (a1 == o.FacturaID && a2 == o.FacturaID2 && a3 == o.FacturaID3) continue;
-                n += fsql.Update<Orders>().Set(a => a.FacturaID, a1).Set(a => a.FacturaID2, a2).Set(a => a.FacturaID3, a3).Where(a => a.OrderID == o.OrderID).ExecuteAffrows();
+                var facturaID = o.FacturaID ?? k.InvoiceA;
+                var facturaID2 = o.FacturaID2 ?? k.InvoiceB;
+                var facturaID3 = o.FacturaID3 ?? k.InvoiceC;
+                if (facturaID == o.FacturaID && facturaID2 == o.FacturaID2 && facturaID3 == o.FacturaID3) continue;
+                n += fsql.Update<Orders>().Set(a => a.FacturaID, facturaID).Set(a => a.FacturaID2, facturaID2).Set(a => a.FacturaID3, facturaID3).Where(a => a.OrderID == o.OrderID).ExecuteAffrows();
             }
             return n;
         }
