@@ -14,19 +14,19 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  bool exWebAutCode
   {
-    get => aqn;
+    get => _exWebAutCode;
     set
     {
       SettingsBase settingsBase = this;
       // For bool properties == is a plain value test. Setting false on a fresh instance, whose
       // field already defaults to false, is therefore silent until the value first differs.
-      if (aqn == value)
+      if (_exWebAutCode == value)
         return;
       // The old value is taken before the field is written. If the two lines were swapped,
       // oldValue and newValue would always be equal and the change report would carry no
       // information.
       object oldValue = settingsBase.exWebAutCode;
-      aqn = value;
+      _exWebAutCode = value;
       // The new value is read back through the getter rather than copied from value, so the
       // notification carries exactly what a later read of the property returns.
       object newValue = settingsBase.exWebAutCode;
@@ -42,30 +42,30 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal CartPrintFontSize
   {
-    get => aqo;
+    get => _CartPrintFontSize;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqo == value)
+      if (_CartPrintFontSize == value)
         return;
       // Boxing a decimal into object copies the value, so oldValue keeps the number it had before
       // the assignment below.
       object oldValue = settingsBase.CartPrintFontSize;
-      aqo = value;
+      _CartPrintFontSize = value;
       object newValue = settingsBase.CartPrintFontSize;
       settingsBase.OnPropertyChanged("CartPrintFontSize", oldValue, newValue);
     }
   }
   public  decimal StockNamePrintFontSize
   {
-    get => aqp;
+    get => _StockNamePrintFontSize;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqp == value)
+      if (_StockNamePrintFontSize == value)
         return;
       object oldValue = settingsBase.StockNamePrintFontSize;
-      aqp = value;
+      _StockNamePrintFontSize = value;
       object newValue = settingsBase.StockNamePrintFontSize;
       settingsBase.OnPropertyChanged("StockNamePrintFontSize", oldValue, newValue);
     }
@@ -77,18 +77,18 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  string ProductBatchUpdateStr1
   {
-    get => aqq;
+    get => _ProductBatchUpdateStr1;
     set
     {
       SettingsBase settingsBase = this;
       // string.Equals with two nulls returns true, so setting null over null raises nothing. Null
       // over "" or "" over null does count as a change, because the two are not equal here.
-      if (string.Equals(aqq, value, StringComparison.Ordinal))
+      if (string.Equals(_ProductBatchUpdateStr1, value, StringComparison.Ordinal))
         return;
       // The cast to object is only a reference conversion for strings. The stored string is passed
       // on as it is.
       object oldValue = (object) settingsBase.ProductBatchUpdateStr1;
-      aqq = value;
+      _ProductBatchUpdateStr1 = value;
       object newValue = (object) settingsBase.ProductBatchUpdateStr1;
       settingsBase.OnPropertyChanged("ProductBatchUpdateStr1", oldValue, newValue);
     }
@@ -96,14 +96,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string ProductBatchUpdateStr2
   {
-    get => aqr;
+    get => _ProductBatchUpdateStr2;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(aqr, value, StringComparison.Ordinal))
+      if (string.Equals(_ProductBatchUpdateStr2, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.ProductBatchUpdateStr2;
-      aqr = value;
+      _ProductBatchUpdateStr2 = value;
       object newValue = (object) settingsBase.ProductBatchUpdateStr2;
       settingsBase.OnPropertyChanged("ProductBatchUpdateStr2", oldValue, newValue);
     }
@@ -111,14 +111,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string ProductBatchUpdateStr3
   {
-    get => aqs;
+    get => _ProductBatchUpdateStr3;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(aqs, value, StringComparison.Ordinal))
+      if (string.Equals(_ProductBatchUpdateStr3, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.ProductBatchUpdateStr3;
-      aqs = value;
+      _ProductBatchUpdateStr3 = value;
       object newValue = (object) settingsBase.ProductBatchUpdateStr3;
       settingsBase.OnPropertyChanged("ProductBatchUpdateStr3", oldValue, newValue);
     }
@@ -126,14 +126,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string ProductBatchUpdateStr4
   {
-    get => aqt;
+    get => _ProductBatchUpdateStr4;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(aqt, value, StringComparison.Ordinal))
+      if (string.Equals(_ProductBatchUpdateStr4, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.ProductBatchUpdateStr4;
-      aqt = value;
+      _ProductBatchUpdateStr4 = value;
       object newValue = (object) settingsBase.ProductBatchUpdateStr4;
       settingsBase.OnPropertyChanged("ProductBatchUpdateStr4", oldValue, newValue);
     }
@@ -141,14 +141,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string ProductBatchUpdateStr5
   {
-    get => aqu;
+    get => _ProductBatchUpdateStr5;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(aqu, value, StringComparison.Ordinal))
+      if (string.Equals(_ProductBatchUpdateStr5, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.ProductBatchUpdateStr5;
-      aqu = value;
+      _ProductBatchUpdateStr5 = value;
       object newValue = (object) settingsBase.ProductBatchUpdateStr5;
       settingsBase.OnPropertyChanged("ProductBatchUpdateStr5", oldValue, newValue);
     }
@@ -156,14 +156,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool UseEDx
   {
-    get => aqv;
+    get => _UseEDx;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqv == value)
+      if (_UseEDx == value)
         return;
       object oldValue = settingsBase.UseEDx;
-      aqv = value;
+      _UseEDx = value;
       object newValue = settingsBase.UseEDx;
       settingsBase.OnPropertyChanged("UseEDx", oldValue, newValue);
     }
@@ -175,14 +175,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  string PrinterED
   {
-    get => aqw;
+    get => _PrinterED;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(aqw, value, StringComparison.Ordinal))
+      if (string.Equals(_PrinterED, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.PrinterED;
-      aqw = value;
+      _PrinterED = value;
       object newValue = (object) settingsBase.PrinterED;
       settingsBase.OnPropertyChanged("PrinterED", oldValue, newValue);
     }
@@ -190,14 +190,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool AutoStartPrintServer
   {
-    get => aqx;
+    get => _AutoStartPrintServer;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqx == value)
+      if (_AutoStartPrintServer == value)
         return;
       object oldValue = settingsBase.AutoStartPrintServer;
-      aqx = value;
+      _AutoStartPrintServer = value;
       object newValue = settingsBase.AutoStartPrintServer;
       settingsBase.OnPropertyChanged("AutoStartPrintServer", oldValue, newValue);
     }
@@ -205,14 +205,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool PucharseDirectAutoExt
   {
-    get => aqy;
+    get => _PucharseDirectAutoExt;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqy == value)
+      if (_PucharseDirectAutoExt == value)
         return;
       object oldValue = settingsBase.PucharseDirectAutoExt;
-      aqy = value;
+      _PucharseDirectAutoExt = value;
       object newValue = settingsBase.PucharseDirectAutoExt;
       settingsBase.OnPropertyChanged("PucharseDirectAutoExt", oldValue, newValue);
     }
@@ -220,14 +220,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool UseLocalPrinter
   {
-    get => aqz;
+    get => _UseLocalPrinter;
     set
     {
       SettingsBase settingsBase = this;
-      if (aqz == value)
+      if (_UseLocalPrinter == value)
         return;
       object oldValue = settingsBase.UseLocalPrinter;
-      aqz = value;
+      _UseLocalPrinter = value;
       object newValue = settingsBase.UseLocalPrinter;
       settingsBase.OnPropertyChanged("UseLocalPrinter", oldValue, newValue);
     }
@@ -235,14 +235,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string TaxNumberAtt
   {
-    get => ara;
+    get => _TaxNumberAtt;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(ara, value, StringComparison.Ordinal))
+      if (string.Equals(_TaxNumberAtt, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.TaxNumberAtt;
-      ara = value;
+      _TaxNumberAtt = value;
       object newValue = (object) settingsBase.TaxNumberAtt;
       settingsBase.OnPropertyChanged("TaxNumberAtt", oldValue, newValue);
     }
@@ -254,14 +254,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  string Country
   {
-    get => arb;
+    get => _Country;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(arb, value, StringComparison.Ordinal))
+      if (string.Equals(_Country, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.Country;
-      arb = value;
+      _Country = value;
       object newValue = (object) settingsBase.Country;
       settingsBase.OnPropertyChanged("Country", oldValue, newValue);
     }
@@ -269,14 +269,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool PrintStocknameCode128
   {
-    get => arc;
+    get => _PrintStocknameCode128;
     set
     {
       SettingsBase settingsBase = this;
-      if (arc == value)
+      if (_PrintStocknameCode128 == value)
         return;
       object oldValue = settingsBase.PrintStocknameCode128;
-      arc = value;
+      _PrintStocknameCode128 = value;
       object newValue = settingsBase.PrintStocknameCode128;
       settingsBase.OnPropertyChanged("PrintStocknameCode128", oldValue, newValue);
     }
@@ -288,14 +288,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal StocknameCode128FontSize
   {
-    get => ard;
+    get => _StocknameCode128FontSize;
     set
     {
       SettingsBase settingsBase = this;
-      if (ard == value)
+      if (_StocknameCode128FontSize == value)
         return;
       object oldValue = settingsBase.StocknameCode128FontSize;
-      ard = value;
+      _StocknameCode128FontSize = value;
       object newValue = settingsBase.StocknameCode128FontSize;
       settingsBase.OnPropertyChanged("StocknameCode128FontSize", oldValue, newValue);
     }
@@ -303,14 +303,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool BarcodeExpressCode128
   {
-    get => are;
+    get => _BarcodeExpressCode128;
     set
     {
       SettingsBase settingsBase = this;
-      if (are == value)
+      if (_BarcodeExpressCode128 == value)
         return;
       object oldValue = settingsBase.BarcodeExpressCode128;
-      are = value;
+      _BarcodeExpressCode128 = value;
       object newValue = settingsBase.BarcodeExpressCode128;
       settingsBase.OnPropertyChanged("BarcodeExpressCode128", oldValue, newValue);
     }
@@ -318,14 +318,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string MyPEC
   {
-    get => arf;
+    get => _MyPEC;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(arf, value, StringComparison.Ordinal))
+      if (string.Equals(_MyPEC, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.MyPEC;
-      arf = value;
+      _MyPEC = value;
       object newValue = (object) settingsBase.MyPEC;
       settingsBase.OnPropertyChanged("MyPEC", oldValue, newValue);
     }
@@ -333,14 +333,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string MyIdCodice
   {
-    get => arg;
+    get => _MyIdCodice;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(arg, value, StringComparison.Ordinal))
+      if (string.Equals(_MyIdCodice, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.MyIdCodice;
-      arg = value;
+      _MyIdCodice = value;
       object newValue = (object) settingsBase.MyIdCodice;
       settingsBase.OnPropertyChanged("MyIdCodice", oldValue, newValue);
     }
@@ -348,14 +348,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string MyEmail
   {
-    get => arh;
+    get => _MyEmail;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(arh, value, StringComparison.Ordinal))
+      if (string.Equals(_MyEmail, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.MyEmail;
-      arh = value;
+      _MyEmail = value;
       object newValue = (object) settingsBase.MyEmail;
       settingsBase.OnPropertyChanged("MyEmail", oldValue, newValue);
     }
@@ -363,14 +363,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool ProductPY
   {
-    get => ari;
+    get => _ProductPY;
     set
     {
       SettingsBase settingsBase = this;
-      if (ari == value)
+      if (_ProductPY == value)
         return;
       object oldValue = settingsBase.ProductPY;
-      ari = value;
+      _ProductPY = value;
       object newValue = settingsBase.ProductPY;
       settingsBase.OnPropertyChanged("ProductPY", oldValue, newValue);
     }
@@ -378,14 +378,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool Exp2Excel2007Plus
   {
-    get => arj;
+    get => _Exp2Excel2007Plus;
     set
     {
       SettingsBase settingsBase = this;
-      if (arj == value)
+      if (_Exp2Excel2007Plus == value)
         return;
       object oldValue = settingsBase.Exp2Excel2007Plus;
-      arj = value;
+      _Exp2Excel2007Plus = value;
       object newValue = settingsBase.Exp2Excel2007Plus;
       settingsBase.OnPropertyChanged("Exp2Excel2007Plus", oldValue, newValue);
     }
@@ -393,14 +393,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderForceSelectClient
   {
-    get => ark;
+    get => _OrderForceSelectClient;
     set
     {
       SettingsBase settingsBase = this;
-      if (ark == value)
+      if (_OrderForceSelectClient == value)
         return;
       object oldValue = settingsBase.OrderForceSelectClient;
-      ark = value;
+      _OrderForceSelectClient = value;
       object newValue = settingsBase.OrderForceSelectClient;
       settingsBase.OnPropertyChanged("OrderForceSelectClient", oldValue, newValue);
     }
@@ -408,14 +408,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool Remind_Customer_VipExpDate
   {
-    get => arl;
+    get => _Remind_Customer_VipExpDate;
     set
     {
       SettingsBase settingsBase = this;
-      if (arl == value)
+      if (_Remind_Customer_VipExpDate == value)
         return;
       object oldValue = settingsBase.Remind_Customer_VipExpDate;
-      arl = value;
+      _Remind_Customer_VipExpDate = value;
       object newValue = settingsBase.Remind_Customer_VipExpDate;
       settingsBase.OnPropertyChanged("Remind_Customer_VipExpDate", oldValue, newValue);
     }
@@ -423,14 +423,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrdersAutoPrintEDticket
   {
-    get => arm;
+    get => _OrdersAutoPrintEDticket;
     set
     {
       SettingsBase settingsBase = this;
-      if (arm == value)
+      if (_OrdersAutoPrintEDticket == value)
         return;
       object oldValue = settingsBase.OrdersAutoPrintEDticket;
-      arm = value;
+      _OrdersAutoPrintEDticket = value;
       object newValue = settingsBase.OrdersAutoPrintEDticket;
       settingsBase.OnPropertyChanged("OrdersAutoPrintEDticket", oldValue, newValue);
     }
@@ -438,14 +438,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrdersEmpDtoForce
   {
-    get => arn;
+    get => _OrdersEmpDtoForce;
     set
     {
       SettingsBase settingsBase = this;
-      if (arn == value)
+      if (_OrdersEmpDtoForce == value)
         return;
       object oldValue = settingsBase.OrdersEmpDtoForce;
-      arn = value;
+      _OrdersEmpDtoForce = value;
       object newValue = settingsBase.OrdersEmpDtoForce;
       settingsBase.OnPropertyChanged("OrdersEmpDtoForce", oldValue, newValue);
     }
@@ -453,14 +453,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool SearchProductName2
   {
-    get => aro;
+    get => _SearchProductName2;
     set
     {
       SettingsBase settingsBase = this;
-      if (aro == value)
+      if (_SearchProductName2 == value)
         return;
       object oldValue = settingsBase.SearchProductName2;
-      aro = value;
+      _SearchProductName2 = value;
       object newValue = settingsBase.SearchProductName2;
       settingsBase.OnPropertyChanged("SearchProductName2", oldValue, newValue);
     }
@@ -468,14 +468,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderListEnableSelectDate
   {
-    get => arp;
+    get => _OrderListEnableSelectDate;
     set
     {
       SettingsBase settingsBase = this;
-      if (arp == value)
+      if (_OrderListEnableSelectDate == value)
         return;
       object oldValue = settingsBase.OrderListEnableSelectDate;
-      arp = value;
+      _OrderListEnableSelectDate = value;
       object newValue = settingsBase.OrderListEnableSelectDate;
       settingsBase.OnPropertyChanged("OrderListEnableSelectDate", oldValue, newValue);
     }
@@ -487,14 +487,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  string AmazonDir
   {
-    get => arq;
+    get => _AmazonDir;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(arq, value, StringComparison.Ordinal))
+      if (string.Equals(_AmazonDir, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.AmazonDir;
-      arq = value;
+      _AmazonDir = value;
       object newValue = (object) settingsBase.AmazonDir;
       settingsBase.OnPropertyChanged("AmazonDir", oldValue, newValue);
     }
@@ -502,14 +502,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool ProductShowColJian
   {
-    get => arr;
+    get => _ProductShowColJian;
     set
     {
       SettingsBase settingsBase = this;
-      if (arr == value)
+      if (_ProductShowColJian == value)
         return;
       object oldValue = settingsBase.ProductShowColJian;
-      arr = value;
+      _ProductShowColJian = value;
       object newValue = settingsBase.ProductShowColJian;
       settingsBase.OnPropertyChanged("ProductShowColJian", oldValue, newValue);
     }
@@ -517,14 +517,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderListShowBatchProc
   {
-    get => ars;
+    get => _OrderListShowBatchProc;
     set
     {
       SettingsBase settingsBase = this;
-      if (ars == value)
+      if (_OrderListShowBatchProc == value)
         return;
       object oldValue = settingsBase.OrderListShowBatchProc;
-      ars = value;
+      _OrderListShowBatchProc = value;
       object newValue = settingsBase.OrderListShowBatchProc;
       settingsBase.OnPropertyChanged("OrderListShowBatchProc", oldValue, newValue);
     }
@@ -532,14 +532,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool AmazonOrderIdUnique
   {
-    get => art;
+    get => _AmazonOrderIdUnique;
     set
     {
       SettingsBase settingsBase = this;
-      if (art == value)
+      if (_AmazonOrderIdUnique == value)
         return;
       object oldValue = settingsBase.AmazonOrderIdUnique;
-      art = value;
+      _AmazonOrderIdUnique = value;
       object newValue = settingsBase.AmazonOrderIdUnique;
       settingsBase.OnPropertyChanged("AmazonOrderIdUnique", oldValue, newValue);
     }
@@ -547,14 +547,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool exParkingSystem
   {
-    get => aru;
+    get => _exParkingSystem;
     set
     {
       SettingsBase settingsBase = this;
-      if (aru == value)
+      if (_exParkingSystem == value)
         return;
       object oldValue = settingsBase.exParkingSystem;
-      aru = value;
+      _exParkingSystem = value;
       object newValue = settingsBase.exParkingSystem;
       settingsBase.OnPropertyChanged("exParkingSystem", oldValue, newValue);
     }
@@ -562,14 +562,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool remoteSyncProductsArrStock2LocalStock
   {
-    get => arv;
+    get => _remoteSyncProductsArrStock2LocalStock;
     set
     {
       SettingsBase settingsBase = this;
-      if (arv == value)
+      if (_remoteSyncProductsArrStock2LocalStock == value)
         return;
       object oldValue = settingsBase.remoteSyncProductsArrStock2LocalStock;
-      arv = value;
+      _remoteSyncProductsArrStock2LocalStock = value;
       object newValue = settingsBase.remoteSyncProductsArrStock2LocalStock;
       settingsBase.OnPropertyChanged("remoteSyncProductsArrStock2LocalStock", oldValue, newValue);
     }
@@ -581,14 +581,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal exParkingMatticulaNumber
   {
-    get => arw;
+    get => _exParkingMatticulaNumber;
     set
     {
       SettingsBase settingsBase = this;
-      if (arw == value)
+      if (_exParkingMatticulaNumber == value)
         return;
       object oldValue = settingsBase.exParkingMatticulaNumber;
-      arw = value;
+      _exParkingMatticulaNumber = value;
       object newValue = settingsBase.exParkingMatticulaNumber;
       settingsBase.OnPropertyChanged("exParkingMatticulaNumber", oldValue, newValue);
     }
@@ -596,14 +596,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool NeverShowDebug
   {
-    get => arx;
+    get => _NeverShowDebug;
     set
     {
       SettingsBase settingsBase = this;
-      if (arx == value)
+      if (_NeverShowDebug == value)
         return;
       object oldValue = settingsBase.NeverShowDebug;
-      arx = value;
+      _NeverShowDebug = value;
       object newValue = settingsBase.NeverShowDebug;
       settingsBase.OnPropertyChanged("NeverShowDebug", oldValue, newValue);
     }
@@ -611,14 +611,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool AmazonOrderGBP2EUR
   {
-    get => ary;
+    get => _AmazonOrderGBP2EUR;
     set
     {
       SettingsBase settingsBase = this;
-      if (ary == value)
+      if (_AmazonOrderGBP2EUR == value)
         return;
       object oldValue = settingsBase.AmazonOrderGBP2EUR;
-      ary = value;
+      _AmazonOrderGBP2EUR = value;
       object newValue = settingsBase.AmazonOrderGBP2EUR;
       settingsBase.OnPropertyChanged("AmazonOrderGBP2EUR", oldValue, newValue);
     }
@@ -626,14 +626,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool exOrderBatchSent
   {
-    get => arz;
+    get => _exOrderBatchSent;
     set
     {
       SettingsBase settingsBase = this;
-      if (arz == value)
+      if (_exOrderBatchSent == value)
         return;
       object oldValue = settingsBase.exOrderBatchSent;
-      arz = value;
+      _exOrderBatchSent = value;
       object newValue = settingsBase.exOrderBatchSent;
       settingsBase.OnPropertyChanged("exOrderBatchSent", oldValue, newValue);
     }
@@ -641,14 +641,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool MyTaxCalcForce2Dits
   {
-    get => asa;
+    get => _MyTaxCalcForce2Dits;
     set
     {
       SettingsBase settingsBase = this;
-      if (asa == value)
+      if (_MyTaxCalcForce2Dits == value)
         return;
       object oldValue = settingsBase.MyTaxCalcForce2Dits;
-      asa = value;
+      _MyTaxCalcForce2Dits = value;
       object newValue = settingsBase.MyTaxCalcForce2Dits;
       settingsBase.OnPropertyChanged("MyTaxCalcForce2Dits", oldValue, newValue);
     }
@@ -656,14 +656,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool BarcodeExpressTypePro
   {
-    get => asb;
+    get => _BarcodeExpressTypePro;
     set
     {
       SettingsBase settingsBase = this;
-      if (asb == value)
+      if (_BarcodeExpressTypePro == value)
         return;
       object oldValue = settingsBase.BarcodeExpressTypePro;
-      asb = value;
+      _BarcodeExpressTypePro = value;
       object newValue = settingsBase.BarcodeExpressTypePro;
       settingsBase.OnPropertyChanged("BarcodeExpressTypePro", oldValue, newValue);
     }
@@ -671,14 +671,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool tscUseFixedCodeName
   {
-    get => asc;
+    get => _tscUseFixedCodeName;
     set
     {
       SettingsBase settingsBase = this;
-      if (asc == value)
+      if (_tscUseFixedCodeName == value)
         return;
       object oldValue = settingsBase.tscUseFixedCodeName;
-      asc = value;
+      _tscUseFixedCodeName = value;
       object newValue = settingsBase.tscUseFixedCodeName;
       settingsBase.OnPropertyChanged("tscUseFixedCodeName", oldValue, newValue);
     }
@@ -686,14 +686,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool exMultiBarcodes
   {
-    get => asd;
+    get => _exMultiBarcodes;
     set
     {
       SettingsBase settingsBase = this;
-      if (asd == value)
+      if (_exMultiBarcodes == value)
         return;
       object oldValue = settingsBase.exMultiBarcodes;
-      asd = value;
+      _exMultiBarcodes = value;
       object newValue = settingsBase.exMultiBarcodes;
       settingsBase.OnPropertyChanged("exMultiBarcodes", oldValue, newValue);
     }
@@ -701,14 +701,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrdersDtoLevelA0
   {
-    get => ase;
+    get => _OrdersDtoLevelA0;
     set
     {
       SettingsBase settingsBase = this;
-      if (ase == value)
+      if (_OrdersDtoLevelA0 == value)
         return;
       object oldValue = settingsBase.OrdersDtoLevelA0;
-      ase = value;
+      _OrdersDtoLevelA0 = value;
       object newValue = settingsBase.OrdersDtoLevelA0;
       settingsBase.OnPropertyChanged("OrdersDtoLevelA0", oldValue, newValue);
     }
@@ -716,14 +716,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string cus01Dir
   {
-    get => asf;
+    get => _cus01Dir;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(asf, value, StringComparison.Ordinal))
+      if (string.Equals(_cus01Dir, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.cus01Dir;
-      asf = value;
+      _cus01Dir = value;
       object newValue = (object) settingsBase.cus01Dir;
       settingsBase.OnPropertyChanged("cus01Dir", oldValue, newValue);
     }
@@ -731,14 +731,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool Cus01OrderIdUnique
   {
-    get => asg;
+    get => _Cus01OrderIdUnique;
     set
     {
       SettingsBase settingsBase = this;
-      if (asg == value)
+      if (_Cus01OrderIdUnique == value)
         return;
       object oldValue = settingsBase.Cus01OrderIdUnique;
-      asg = value;
+      _Cus01OrderIdUnique = value;
       object newValue = settingsBase.Cus01OrderIdUnique;
       settingsBase.OnPropertyChanged("Cus01OrderIdUnique", oldValue, newValue);
     }
@@ -751,14 +751,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal BarcodePagHeight
   {
-    get => ash;
+    get => _BarcodePagHeight;
     set
     {
       SettingsBase settingsBase = this;
-      if (ash == value)
+      if (_BarcodePagHeight == value)
         return;
       object oldValue = settingsBase.BarcodePagHeight;
-      ash = value;
+      _BarcodePagHeight = value;
       object newValue = settingsBase.BarcodePagHeight;
       settingsBase.OnPropertyChanged("BarcodePagHeight", oldValue, newValue);
     }
@@ -766,14 +766,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  decimal BarcodePagWidth
   {
-    get => asi;
+    get => _BarcodePagWidth;
     set
     {
       SettingsBase settingsBase = this;
-      if (asi == value)
+      if (_BarcodePagWidth == value)
         return;
       object oldValue = settingsBase.BarcodePagWidth;
-      asi = value;
+      _BarcodePagWidth = value;
       object newValue = settingsBase.BarcodePagWidth;
       settingsBase.OnPropertyChanged("BarcodePagWidth", oldValue, newValue);
     }
@@ -781,14 +781,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool TickADEnable
   {
-    get => asj;
+    get => _TickADEnable;
     set
     {
       SettingsBase settingsBase = this;
-      if (asj == value)
+      if (_TickADEnable == value)
         return;
       object oldValue = settingsBase.TickADEnable;
-      asj = value;
+      _TickADEnable = value;
       object newValue = settingsBase.TickADEnable;
       settingsBase.OnPropertyChanged("TickADEnable", oldValue, newValue);
     }
@@ -796,14 +796,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string TaxNo2
   {
-    get => ask;
+    get => _TaxNo2;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(ask, value, StringComparison.Ordinal))
+      if (string.Equals(_TaxNo2, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.TaxNo2;
-      ask = value;
+      _TaxNo2 = value;
       object newValue = (object) settingsBase.TaxNo2;
       settingsBase.OnPropertyChanged("TaxNo2", oldValue, newValue);
     }
@@ -811,14 +811,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderDetailsAllFun
   {
-    get => asl;
+    get => _OrderDetailsAllFun;
     set
     {
       SettingsBase settingsBase = this;
-      if (asl == value)
+      if (_OrderDetailsAllFun == value)
         return;
       object oldValue = settingsBase.OrderDetailsAllFun;
-      asl = value;
+      _OrderDetailsAllFun = value;
       object newValue = settingsBase.OrderDetailsAllFun;
       settingsBase.OnPropertyChanged("OrderDetailsAllFun", oldValue, newValue);
     }
@@ -826,14 +826,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool ExpPDFSingleTask
   {
-    get => asm;
+    get => _ExpPDFSingleTask;
     set
     {
       SettingsBase settingsBase = this;
-      if (asm == value)
+      if (_ExpPDFSingleTask == value)
         return;
       object oldValue = settingsBase.ExpPDFSingleTask;
-      asm = value;
+      _ExpPDFSingleTask = value;
       object newValue = settingsBase.ExpPDFSingleTask;
       settingsBase.OnPropertyChanged("ExpPDFSingleTask", oldValue, newValue);
     }
@@ -841,14 +841,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool StockListFillBySuppliers
   {
-    get => asn;
+    get => _StockListFillBySuppliers;
     set
     {
       SettingsBase settingsBase = this;
-      if (asn == value)
+      if (_StockListFillBySuppliers == value)
         return;
       object oldValue = settingsBase.StockListFillBySuppliers;
-      asn = value;
+      _StockListFillBySuppliers = value;
       object newValue = settingsBase.StockListFillBySuppliers;
       settingsBase.OnPropertyChanged("StockListFillBySuppliers", oldValue, newValue);
     }
@@ -856,14 +856,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool ex105
   {
-    get => aso;
+    get => _ex105;
     set
     {
       SettingsBase settingsBase = this;
-      if (aso == value)
+      if (_ex105 == value)
         return;
       object oldValue = settingsBase.ex105;
-      aso = value;
+      _ex105 = value;
       object newValue = settingsBase.ex105;
       settingsBase.OnPropertyChanged("ex105", oldValue, newValue);
     }
@@ -871,14 +871,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool ivareport_idremark
   {
-    get => asp;
+    get => _ivareport_idremark;
     set
     {
       SettingsBase settingsBase = this;
-      if (asp == value)
+      if (_ivareport_idremark == value)
         return;
       object oldValue = settingsBase.ivareport_idremark;
-      asp = value;
+      _ivareport_idremark = value;
       object newValue = settingsBase.ivareport_idremark;
       settingsBase.OnPropertyChanged("ivareport_idremark", oldValue, newValue);
     }
@@ -886,14 +886,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  string prnServerNo
   {
-    get => asq;
+    get => _prnServerNo;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(asq, value, StringComparison.Ordinal))
+      if (string.Equals(_prnServerNo, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.prnServerNo;
-      asq = value;
+      _prnServerNo = value;
       object newValue = (object) settingsBase.prnServerNo;
       settingsBase.OnPropertyChanged("prnServerNo", oldValue, newValue);
     }
@@ -901,14 +901,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool SaleReturns
   {
-    get => asr;
+    get => _SaleReturns;
     set
     {
       SettingsBase settingsBase = this;
-      if (asr == value)
+      if (_SaleReturns == value)
         return;
       object oldValue = settingsBase.SaleReturns;
-      asr = value;
+      _SaleReturns = value;
       object newValue = settingsBase.SaleReturns;
       settingsBase.OnPropertyChanged("SaleReturns", oldValue, newValue);
     }
@@ -916,14 +916,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderOrderByLast2UserCodes
   {
-    get => ass;
+    get => _OrderOrderByLast2UserCodes;
     set
     {
       SettingsBase settingsBase = this;
-      if (ass == value)
+      if (_OrderOrderByLast2UserCodes == value)
         return;
       object oldValue = settingsBase.OrderOrderByLast2UserCodes;
-      ass = value;
+      _OrderOrderByLast2UserCodes = value;
       object newValue = settingsBase.OrderOrderByLast2UserCodes;
       settingsBase.OnPropertyChanged("OrderOrderByLast2UserCodes", oldValue, newValue);
     }
@@ -931,14 +931,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool OrderOrderByLastUserCodes
   {
-    get => ast;
+    get => _OrderOrderByLastUserCodes;
     set
     {
       SettingsBase settingsBase = this;
-      if (ast == value)
+      if (_OrderOrderByLastUserCodes == value)
         return;
       object oldValue = settingsBase.OrderOrderByLastUserCodes;
-      ast = value;
+      _OrderOrderByLastUserCodes = value;
       object newValue = settingsBase.OrderOrderByLastUserCodes;
       settingsBase.OnPropertyChanged("OrderOrderByLastUserCodes", oldValue, newValue);
     }
@@ -946,14 +946,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool bakupServerDDNS
   {
-    get => asu;
+    get => _bakupServerDDNS;
     set
     {
       SettingsBase settingsBase = this;
-      if (asu == value)
+      if (_bakupServerDDNS == value)
         return;
       object oldValue = settingsBase.bakupServerDDNS;
-      asu = value;
+      _bakupServerDDNS = value;
       object newValue = settingsBase.bakupServerDDNS;
       settingsBase.OnPropertyChanged("bakupServerDDNS", oldValue, newValue);
     }
@@ -961,14 +961,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool SyncForceFileInfo
   {
-    get => asv;
+    get => _SyncForceFileInfo;
     set
     {
       SettingsBase settingsBase = this;
-      if (asv == value)
+      if (_SyncForceFileInfo == value)
         return;
       object oldValue = settingsBase.SyncForceFileInfo;
-      asv = value;
+      _SyncForceFileInfo = value;
       object newValue = settingsBase.SyncForceFileInfo;
       settingsBase.OnPropertyChanged("SyncForceFileInfo", oldValue, newValue);
     }
@@ -976,14 +976,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  bool prnTicketHeadNvLogo
   {
-    get => asw;
+    get => _prnTicketHeadNvLogo;
     set
     {
       SettingsBase settingsBase = this;
-      if (asw == value)
+      if (_prnTicketHeadNvLogo == value)
         return;
       object oldValue = settingsBase.prnTicketHeadNvLogo;
-      asw = value;
+      _prnTicketHeadNvLogo = value;
       object newValue = settingsBase.prnTicketHeadNvLogo;
       settingsBase.OnPropertyChanged("prnTicketHeadNvLogo", oldValue, newValue);
     }
@@ -995,14 +995,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal tscT0X
   {
-    get => asx;
+    get => _tscT0X;
     set
     {
       SettingsBase settingsBase = this;
-      if (asx == value)
+      if (_tscT0X == value)
         return;
       object oldValue = settingsBase.tscT0X;
-      asx = value;
+      _tscT0X = value;
       object newValue = settingsBase.tscT0X;
       settingsBase.OnPropertyChanged("tscT0X", oldValue, newValue);
     }
@@ -1010,14 +1010,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  decimal tscT0Y
   {
-    get => asy;
+    get => _tscT0Y;
     set
     {
       SettingsBase settingsBase = this;
-      if (asy == value)
+      if (_tscT0Y == value)
         return;
       object oldValue = settingsBase.tscT0Y;
-      asy = value;
+      _tscT0Y = value;
       object newValue = settingsBase.tscT0Y;
       settingsBase.OnPropertyChanged("tscT0Y", oldValue, newValue);
     }
@@ -1025,14 +1025,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  decimal tscT0H
   {
-    get => asz;
+    get => _tscT0H;
     set
     {
       SettingsBase settingsBase = this;
-      if (asz == value)
+      if (_tscT0H == value)
         return;
       object oldValue = settingsBase.tscT0H;
-      asz = value;
+      _tscT0H = value;
       object newValue = settingsBase.tscT0H;
       settingsBase.OnPropertyChanged("tscT0H", oldValue, newValue);
     }
@@ -1044,14 +1044,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  string tscT0_Text
   {
-    get => ata;
+    get => _tscT0_Text;
     set
     {
       SettingsBase settingsBase = this;
-      if (string.Equals(ata, value, StringComparison.Ordinal))
+      if (string.Equals(_tscT0_Text, value, StringComparison.Ordinal))
         return;
       object oldValue = (object) settingsBase.tscT0_Text;
-      ata = value;
+      _tscT0_Text = value;
       object newValue = (object)settingsBase.tscT0_Text;
       settingsBase.OnPropertyChanged("tscT0_Text", oldValue, newValue);
     }
@@ -1063,17 +1063,17 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal IVA_SYS5
   {
-    get => atb;
+    get => _IVA_SYS5;
     set
     {
       SettingsBase settingsBase = this;
       // The decimal equality ignores trailing zeros, so a rate entered as 22 and later as 22.00
       // keeps the first representation. That can affect how the value is formatted where it is
       // later displayed.
-      if (atb == value)
+      if (_IVA_SYS5 == value)
         return;
       object oldValue = settingsBase.IVA_SYS5;
-      atb = value;
+      _IVA_SYS5 = value;
       object newValue = settingsBase.IVA_SYS5;
       settingsBase.OnPropertyChanged("IVA_SYS5", oldValue, newValue);
     }
@@ -1081,14 +1081,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  decimal IVA_SYS5_1
   {
-    get => atc;
+    get => _IVA_SYS5_1;
     set
     {
       SettingsBase settingsBase = this;
-      if (atc == value)
+      if (_IVA_SYS5_1 == value)
         return;
       object oldValue = settingsBase.IVA_SYS5_1;
-      atc = value;
+      _IVA_SYS5_1 = value;
       object newValue = settingsBase.IVA_SYS5_1;
       settingsBase.OnPropertyChanged("IVA_SYS5_1", oldValue, newValue);
     }
@@ -1096,14 +1096,14 @@ public partial class SettingsBase : INotifyPropertyChanged
 
   public  decimal BarcodeExpBlank3
   {
-    get => atd;
+    get => _BarcodeExpBlank3;
     set
     {
       SettingsBase settingsBase = this;
-      if (atd == value)
+      if (_BarcodeExpBlank3 == value)
         return;
       object oldValue = settingsBase.BarcodeExpBlank3;
-      atd = value;
+      _BarcodeExpBlank3 = value;
       object newValue = settingsBase.BarcodeExpBlank3;
       settingsBase.OnPropertyChanged("BarcodeExpBlank3", oldValue, newValue);
     }
@@ -1130,14 +1130,14 @@ public partial class SettingsBase : INotifyPropertyChanged
   /// </summary>
   public  decimal BaiZhiAlert
   {
-    get => atf;
+    get => _BaiZhiAlert;
     set
     {
       SettingsBase settingsBase = this;
-      if (atf == value)
+      if (_BaiZhiAlert == value)
         return;
       object oldValue = settingsBase.BaiZhiAlert;
-      atf = value;
+      _BaiZhiAlert = value;
       object newValue = settingsBase.BaiZhiAlert;
       settingsBase.OnPropertyChanged("BaiZhiAlert", oldValue, newValue);
     }

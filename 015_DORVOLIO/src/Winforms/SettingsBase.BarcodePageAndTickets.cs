@@ -17,17 +17,17 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Returns the field as stored, with no default substituted; an unset connection string
         // comes back as null.
-        get => ath;
+        get => _Net_Remote_Connecting1;
         set
         {
             // Ordinal comparison means a change of letter case counts as a new value and raises a
             // notification, while assigning the same string again raises nothing. Two nulls
             // compare equal, so null to null is silent too.
-            if (string.Equals(ath, value, StringComparison.Ordinal)) return;
+            if (string.Equals(_Net_Remote_Connecting1, value, StringComparison.Ordinal)) return;
             // The old value is read through the getter before the field is overwritten; swapping
             // these two lines would report the new value as both old and new.
             var oldString = Net_Remote_Connecting1;
-            ath = value;
+            _Net_Remote_Connecting1 = value;
             var newString = Net_Remote_Connecting1;
             // Listeners receive the property name together with both values, so they can undo or
             // log a change without keeping their own copy of the previous setting.
@@ -58,14 +58,14 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ShiPinBaoZhiQi
     {
-        get => atg;
+        get => _ShiPinBaoZhiQi;
         set
         {
             // A bool setter only notifies on a real flip, so binding the same value back from a
             // control never causes a notification loop.
-            if (atg == value) return;
+            if (_ShiPinBaoZhiQi == value) return;
             var oldString = ShiPinBaoZhiQi;
-            atg = value;
+            _ShiPinBaoZhiQi = value;
             var newString = ShiPinBaoZhiQi;
             OnPropertyChanged(nameof(ShiPinBaoZhiQi), oldString, newString);
         }
@@ -73,12 +73,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool Debug
     {
-        get => atj;
+        get => _Debug;
         set
         {
-            if (atj == value) return;
+            if (_Debug == value) return;
             var oldString = Debug;
-            atj = value;
+            _Debug = value;
             var newString = Debug;
             OnPropertyChanged(nameof(Debug), oldString, newString);
         }
@@ -89,12 +89,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ProductExportPrice2
     {
-        get => atk;
+        get => _ProductExportPrice2;
         set
         {
-            if (atk == value) return;
+            if (_ProductExportPrice2 == value) return;
             var oldString = ProductExportPrice2;
-            atk = value;
+            _ProductExportPrice2 = value;
             var newString = ProductExportPrice2;
             OnPropertyChanged(nameof(ProductExportPrice2), oldString, newString);
         }
@@ -105,12 +105,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarcodePrice2
     {
-        get => atl;
+        get => _BarcodePrice2;
         set
         {
-            if (atl == value) return;
+            if (_BarcodePrice2 == value) return;
             var oldString = BarcodePrice2;
-            atl = value;
+            _BarcodePrice2 = value;
             var newString = BarcodePrice2;
             OnPropertyChanged(nameof(BarcodePrice2), oldString, newString);
         }
@@ -123,14 +123,14 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Top label margin; the shown setter accepts any decimal, including negative values, so
         // range limits must come from the editing control or the printing code.
-        get => atm;
+        get => _BarcodePagTop;
         set
         {
             // Decimal equality ignores trailing zeros, so setting 1.0 where 1.00 is stored counts
             // as no change and raises nothing.
-            if (atm == value) return;
+            if (_BarcodePagTop == value) return;
             var oldString = BarcodePagTop;
-            atm = value;
+            _BarcodePagTop = value;
             var newString = BarcodePagTop;
             OnPropertyChanged(nameof(BarcodePagTop), oldString, newString);
         }
@@ -142,12 +142,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal BarcodePagButtom
     {
         // Bottom label margin, stored without range checks like the other three margins.
-        get => atn;
+        get => _BarcodePagButtom;
         set
         {
-            if (atn == value) return;
+            if (_BarcodePagButtom == value) return;
             var oldString = BarcodePagButtom;
-            atn = value;
+            _BarcodePagButtom = value;
             var newString = BarcodePagButtom;
             OnPropertyChanged(nameof(BarcodePagButtom), oldString, newString);
         }
@@ -159,12 +159,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal BarcodePagLeft
     {
         // Left label margin; no clamping happens here.
-        get => ato;
+        get => _BarcodePagLeft;
         set
         {
-            if (ato == value) return;
+            if (_BarcodePagLeft == value) return;
             var oldString = BarcodePagLeft;
-            ato = value;
+            _BarcodePagLeft = value;
             var newString = BarcodePagLeft;
             OnPropertyChanged(nameof(BarcodePagLeft), oldString, newString);
         }
@@ -176,12 +176,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal BarcodePagRight
     {
         // Right label margin; no clamping happens here.
-        get => atp;
+        get => _BarcodePagRight;
         set
         {
-            if (atp == value) return;
+            if (_BarcodePagRight == value) return;
             var oldString = BarcodePagRight;
-            atp = value;
+            _BarcodePagRight = value;
             var newString = BarcodePagRight;
             OnPropertyChanged(nameof(BarcodePagRight), oldString, newString);
         }
@@ -192,12 +192,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarCodePagCustomer
     {
-        get => atq;
+        get => _BarCodePagCustomer;
         set
         {
-            if (atq == value) return;
+            if (_BarCodePagCustomer == value) return;
             var oldString = BarCodePagCustomer;
-            atq = value;
+            _BarCodePagCustomer = value;
             var newString = BarCodePagCustomer;
             OnPropertyChanged(nameof(BarCodePagCustomer), oldString, newString);
         }
@@ -208,12 +208,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarcodePrintPrview
     {
-        get => atr;
+        get => _BarcodePrintPrview;
         set
         {
-            if (atr == value) return;
+            if (_BarcodePrintPrview == value) return;
             var oldString = BarcodePrintPrview;
-            atr = value;
+            _BarcodePrintPrview = value;
             var newString = BarcodePrintPrview;
             OnPropertyChanged(nameof(BarcodePrintPrview), oldString, newString);
         }
@@ -244,12 +244,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Free text stored as given; comparison is ordinal, so two spellings that differ only in
         // case are distinct values.
-        get => att;
+        get => _ProductNameY1;
         set
         {
-            if (string.Equals(att, value, StringComparison.Ordinal)) return;
+            if (string.Equals(_ProductNameY1, value, StringComparison.Ordinal)) return;
             var oldString = ProductNameY1;
-            att = value;
+            _ProductNameY1 = value;
             var newString = ProductNameY1;
             OnPropertyChanged(nameof(ProductNameY1), oldString, newString);
         }
@@ -257,12 +257,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool SQLDDNS
     {
-        get => atu;
+        get => _SQLDDNS;
         set
         {
-            if (atu == value) return;
+            if (_SQLDDNS == value) return;
             var oldString = SQLDDNS;
-            atu = value;
+            _SQLDDNS = value;
             var newString = SQLDDNS;
             OnPropertyChanged(nameof(SQLDDNS), oldString, newString);
         }
@@ -270,12 +270,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool PshowPic
     {
-        get => atv;
+        get => _PshowPic;
         set
         {
-            if (atv == value) return;
+            if (_PshowPic == value) return;
             var oldString = PshowPic;
-            atv = value;
+            _PshowPic = value;
             var newString = PshowPic;
             OnPropertyChanged(nameof(PshowPic), oldString, newString);
         }
@@ -286,12 +286,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool TicketNew
     {
-        get => atw;
+        get => _TicketNew;
         set
         {
-            if (atw == value) return;
+            if (_TicketNew == value) return;
             var oldString = TicketNew;
-            atw = value;
+            _TicketNew = value;
             var newString = TicketNew;
             OnPropertyChanged(nameof(TicketNew), oldString, newString);
         }
@@ -302,12 +302,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool TicketCantDemil
     {
-        get => atx;
+        get => _TicketCantDemil;
         set
         {
-            if (atx == value) return;
+            if (_TicketCantDemil == value) return;
             var oldString = TicketCantDemil;
-            atx = value;
+            _TicketCantDemil = value;
             var newString = TicketCantDemil;
             OnPropertyChanged(nameof(TicketCantDemil), oldString, newString);
         }
@@ -318,12 +318,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool FacturaIvaDetails
     {
-        get => aty;
+        get => _FacturaIvaDetails;
         set
         {
-            if (aty == value) return;
+            if (_FacturaIvaDetails == value) return;
             var oldString = FacturaIvaDetails;
-            aty = value;
+            _FacturaIvaDetails = value;
             var newString = FacturaIvaDetails;
             OnPropertyChanged(nameof(FacturaIvaDetails), oldString, newString);
         }
@@ -334,12 +334,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool OrdersVarioProductNoUpdate
     {
-        get => atz;
+        get => _OrdersVarioProductNoUpdate;
         set
         {
-            if (atz == value) return;
+            if (_OrdersVarioProductNoUpdate == value) return;
             var oldString = OrdersVarioProductNoUpdate;
-            atz = value;
+            _OrdersVarioProductNoUpdate = value;
             var newString = OrdersVarioProductNoUpdate;
             OnPropertyChanged(nameof(OrdersVarioProductNoUpdate), oldString, newString);
         }
@@ -350,12 +350,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool V_Stock
     {
-        get => aua;
+        get => _V_Stock;
         set
         {
-            if (aua == value) return;
+            if (_V_Stock == value) return;
             var oldString = V_Stock;
-            aua = value;
+            _V_Stock = value;
             var newString = V_Stock;
             OnPropertyChanged(nameof(V_Stock), oldString, newString);
         }
@@ -366,12 +366,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool OrderDispChange
     {
-        get => aub;
+        get => _OrderDispChange;
         set
         {
-            if (aub == value) return;
+            if (_OrderDispChange == value) return;
             var oldString = OrderDispChange;
-            aub = value;
+            _OrderDispChange = value;
             var newString = OrderDispChange;
             OnPropertyChanged(nameof(OrderDispChange), oldString, newString);
         }
@@ -382,12 +382,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool OrderUnRegPDel
     {
-        get => auc;
+        get => _OrderUnRegPDel;
         set
         {
-            if (auc == value) return;
+            if (_OrderUnRegPDel == value) return;
             var oldString = OrderUnRegPDel;
-            auc = value;
+            _OrderUnRegPDel = value;
             var newString = OrderUnRegPDel;
             OnPropertyChanged(nameof(OrderUnRegPDel), oldString, newString);
         }
@@ -398,12 +398,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ProductSAdd
     {
-        get => aud;
+        get => _ProductSAdd;
         set
         {
-            if (aud == value) return;
+            if (_ProductSAdd == value) return;
             var oldString = ProductSAdd;
-            aud = value;
+            _ProductSAdd = value;
             var newString = ProductSAdd;
             OnPropertyChanged(nameof(ProductSAdd), oldString, newString);
         }
@@ -411,12 +411,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool OrderPrnById
     {
-        get => aue;
+        get => _OrderPrnById;
         set
         {
-            if (aue == value) return;
+            if (_OrderPrnById == value) return;
             var oldString = OrderPrnById;
-            aue = value;
+            _OrderPrnById = value;
             var newString = OrderPrnById;
             OnPropertyChanged(nameof(OrderPrnById), oldString, newString);
         }
@@ -427,12 +427,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool NewImportFuction
     {
-        get => auf;
+        get => _NewImportFuction;
         set
         {
-            if (auf == value) return;
+            if (_NewImportFuction == value) return;
             var oldString = NewImportFuction;
-            auf = value;
+            _NewImportFuction = value;
             var newString = NewImportFuction;
             OnPropertyChanged(nameof(NewImportFuction), oldString, newString);
         }
@@ -443,12 +443,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ProductUpdateOnlyPriceNoSame
     {
-        get => aug;
+        get => _ProductUpdateOnlyPriceNoSame;
         set
         {
-            if (aug == value) return;
+            if (_ProductUpdateOnlyPriceNoSame == value) return;
             var oldString = ProductUpdateOnlyPriceNoSame;
-            aug = value;
+            _ProductUpdateOnlyPriceNoSame = value;
             var newString = ProductUpdateOnlyPriceNoSame;
             OnPropertyChanged(nameof(ProductUpdateOnlyPriceNoSame), oldString, newString);
         }
@@ -459,12 +459,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ProductUpdateTimeOutDirect
     {
-        get => auh;
+        get => _ProductUpdateTimeOutDirect;
         set
         {
-            if (auh == value) return;
+            if (_ProductUpdateTimeOutDirect == value) return;
             var oldString = ProductUpdateTimeOutDirect;
-            auh = value;
+            _ProductUpdateTimeOutDirect = value;
             var newString = ProductUpdateTimeOutDirect;
             OnPropertyChanged(nameof(ProductUpdateTimeOutDirect), oldString, newString);
         }
@@ -477,12 +477,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Kept as a decimal, so a fractional time is stored as entered; nothing here rounds it or
         // rejects zero or negative values.
-        get => aui;
+        get => _ProductUpdateTimeOutDirectTime;
         set
         {
-            if (aui == value) return;
+            if (_ProductUpdateTimeOutDirectTime == value) return;
             var oldString = ProductUpdateTimeOutDirectTime;
-            aui = value;
+            _ProductUpdateTimeOutDirectTime = value;
             var newString = ProductUpdateTimeOutDirectTime;
             OnPropertyChanged(nameof(ProductUpdateTimeOutDirectTime), oldString, newString);
         }
@@ -493,12 +493,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool printOrders
     {
-        get => auj;
+        get => _printOrders;
         set
         {
-            if (auj == value) return;
+            if (_printOrders == value) return;
             var oldString = printOrders;
-            auj = value;
+            _printOrders = value;
             var newString = printOrders;
             OnPropertyChanged(nameof(printOrders), oldString, newString);
         }
@@ -509,12 +509,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool PrnTicketCountTotal
     {
-        get => auk;
+        get => _PrnTicketCountTotal;
         set
         {
-            if (auk == value) return;
+            if (_PrnTicketCountTotal == value) return;
             var oldString = PrnTicketCountTotal;
-            auk = value;
+            _PrnTicketCountTotal = value;
             var newString = PrnTicketCountTotal;
             OnPropertyChanged(nameof(PrnTicketCountTotal), oldString, newString);
         }
@@ -543,12 +543,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool PrnTicketFac
     {
-        get => aum;
+        get => _PrnTicketFac;
         set
         {
-            if (aum == value) return;
+            if (_PrnTicketFac == value) return;
             var oldString = PrnTicketFac;
-            aum = value;
+            _PrnTicketFac = value;
             var newString = PrnTicketFac;
             OnPropertyChanged(nameof(PrnTicketFac), oldString, newString);
         }
@@ -559,12 +559,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ProductNoInportImage
     {
-        get => aun;
+        get => _ProductNoInportImage;
         set
         {
-            if (aun == value) return;
+            if (_ProductNoInportImage == value) return;
             var oldString = ProductNoInportImage;
-            aun = value;
+            _ProductNoInportImage = value;
             var newString = ProductNoInportImage;
             OnPropertyChanged(nameof(ProductNoInportImage), oldString, newString);
         }
@@ -577,12 +577,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // The path is stored as text without checking that it exists; a trailing separator or
         // different letter case makes it a different value and raises a notification.
-        get => auo;
+        get => _ProductsPicPath;
         set
         {
-            if (string.Equals(auo, value, StringComparison.Ordinal)) return;
+            if (string.Equals(_ProductsPicPath, value, StringComparison.Ordinal)) return;
             var oldString = ProductsPicPath;
-            auo = value;
+            _ProductsPicPath = value;
             var newString = ProductsPicPath;
             OnPropertyChanged(nameof(ProductsPicPath), oldString, newString);
         }
@@ -593,12 +593,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ShowPicFollowMouse
     {
-        get => aup;
+        get => _ShowPicFollowMouse;
         set
         {
-            if (aup == value) return;
+            if (_ShowPicFollowMouse == value) return;
             var oldString = ShowPicFollowMouse;
-            aup = value;
+            _ShowPicFollowMouse = value;
             var newString = ShowPicFollowMouse;
             OnPropertyChanged(nameof(ShowPicFollowMouse), oldString, newString);
         }
@@ -609,12 +609,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool prnTicketFootDto
     {
-        get => auq;
+        get => _prnTicketFootDto;
         set
         {
-            if (auq == value) return;
+            if (_prnTicketFootDto == value) return;
             var oldString = prnTicketFootDto;
-            auq = value;
+            _prnTicketFootDto = value;
             var newString = prnTicketFootDto;
             OnPropertyChanged(nameof(prnTicketFootDto), oldString, newString);
         }
@@ -627,12 +627,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Any decimal is accepted, including zero or negative, so callers using it as a scale
         // factor must guard those cases themselves.
-        get => aur;
+        get => _DiamelBits;
         set
         {
-            if (aur == value) return;
+            if (_DiamelBits == value) return;
             var oldString = DiamelBits;
-            aur = value;
+            _DiamelBits = value;
             var newString = DiamelBits;
             OnPropertyChanged(nameof(DiamelBits), oldString, newString);
         }
@@ -643,12 +643,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarcodeRopaSupplier
     {
-        get => aus;
+        get => _BarcodeRopaSupplier;
         set
         {
-            if (aus == value) return;
+            if (_BarcodeRopaSupplier == value) return;
             var oldString = BarcodeRopaSupplier;
-            aus = value;
+            _BarcodeRopaSupplier = value;
             var newString = BarcodeRopaSupplier;
             OnPropertyChanged(nameof(BarcodeRopaSupplier), oldString, newString);
         }
@@ -659,12 +659,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarcodeRopaSupplier2
     {
-        get => aut;
+        get => _BarcodeRopaSupplier2;
         set
         {
-            if (aut == value) return;
+            if (_BarcodeRopaSupplier2 == value) return;
             var oldString = BarcodeRopaSupplier2;
-            aut = value;
+            _BarcodeRopaSupplier2 = value;
             var newString = BarcodeRopaSupplier2;
             OnPropertyChanged(nameof(BarcodeRopaSupplier2), oldString, newString);
         }
@@ -675,12 +675,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool BarcodeEAN13
     {
-        get => auu;
+        get => _BarcodeEAN13;
         set
         {
-            if (auu == value) return;
+            if (_BarcodeEAN13 == value) return;
             var oldString = BarcodeEAN13;
-            auu = value;
+            _BarcodeEAN13 = value;
             var newString = BarcodeEAN13;
             OnPropertyChanged(nameof(BarcodeEAN13), oldString, newString);
         }
@@ -692,12 +692,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal NumericUpDownSup
     {
         // Stored without range checks; the numeric control bound to it decides the allowed limits.
-        get => auv;
+        get => _NumericUpDownSup;
         set
         {
-            if (auv == value) return;
+            if (_NumericUpDownSup == value) return;
             var oldString = NumericUpDownSup;
-            auv = value;
+            _NumericUpDownSup = value;
             var newString = NumericUpDownSup;
             OnPropertyChanged(nameof(NumericUpDownSup), oldString, newString);
         }
@@ -709,12 +709,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal NumericUpDownUSE
     {
         // Stored without range checks, like NumericUpDownSup.
-        get => auw;
+        get => _NumericUpDownUSE;
         set
         {
-            if (auw == value) return;
+            if (_NumericUpDownUSE == value) return;
             var oldString = NumericUpDownUSE;
-            auw = value;
+            _NumericUpDownUSE = value;
             var newString = NumericUpDownUSE;
             OnPropertyChanged(nameof(NumericUpDownUSE), oldString, newString);
         }
@@ -742,12 +742,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool RopaSizeTrans
     {
-        get => auy;
+        get => _RopaSizeTrans;
         set
         {
-            if (auy == value) return;
+            if (_RopaSizeTrans == value) return;
             var oldString = RopaSizeTrans;
-            auy = value;
+            _RopaSizeTrans = value;
             var newString = RopaSizeTrans;
             OnPropertyChanged(nameof(RopaSizeTrans), oldString, newString);
         }
@@ -755,12 +755,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool RopaBusca
     {
-        get => auz;
+        get => _RopaBusca;
         set
         {
-            if (auz == value) return;
+            if (_RopaBusca == value) return;
             var oldString = RopaBusca;
-            auz = value;
+            _RopaBusca = value;
             var newString = RopaBusca;
             OnPropertyChanged(nameof(RopaBusca), oldString, newString);
         }
@@ -771,12 +771,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ConsumerOnPurchaseToolStripMenuItem
     {
-        get => ava;
+        get => _ConsumerOnPurchaseToolStripMenuItem;
         set
         {
-            if (ava == value) return;
+            if (_ConsumerOnPurchaseToolStripMenuItem == value) return;
             var oldString = ConsumerOnPurchaseToolStripMenuItem;
-            ava = value;
+            _ConsumerOnPurchaseToolStripMenuItem = value;
             var newString = ConsumerOnPurchaseToolStripMenuItem;
             OnPropertyChanged(nameof(ConsumerOnPurchaseToolStripMenuItem), oldString, newString);
         }
@@ -789,12 +789,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Stored as a plain decimal with no unit conversion or lower bound applied here; a zero or
         // negative interval reaches whoever schedules the sync.
-        get => avb;
+        get => _Numeric_SyncRemote;
         set
         {
-            if (avb == value) return;
+            if (_Numeric_SyncRemote == value) return;
             var oldString = Numeric_SyncRemote;
-            avb = value;
+            _Numeric_SyncRemote = value;
             var newString = Numeric_SyncRemote;
             OnPropertyChanged(nameof(Numeric_SyncRemote), oldString, newString);
         }
@@ -805,12 +805,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool RemoteSQLStock
     {
-        get => avc;
+        get => _RemoteSQLStock;
         set
         {
-            if (avc == value) return;
+            if (_RemoteSQLStock == value) return;
             var oldString = RemoteSQLStock;
-            avc = value;
+            _RemoteSQLStock = value;
             var newString = RemoteSQLStock;
             OnPropertyChanged(nameof(RemoteSQLStock), oldString, newString);
         }
@@ -821,12 +821,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ImpValeCid1
     {
-        get => avd;
+        get => _ImpValeCid1;
         set
         {
-            if (avd == value) return;
+            if (_ImpValeCid1 == value) return;
             var oldString = ImpValeCid1;
-            avd = value;
+            _ImpValeCid1 = value;
             var newString = ImpValeCid1;
             OnPropertyChanged(nameof(ImpValeCid1), oldString, newString);
         }
@@ -837,12 +837,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool remoteStockFiter
     {
-        get => ave;
+        get => _remoteStockFiter;
         set
         {
-            if (ave == value) return;
+            if (_remoteStockFiter == value) return;
             var oldString = remoteStockFiter;
-            ave = value;
+            _remoteStockFiter = value;
             var newString = remoteStockFiter;
             OnPropertyChanged(nameof(remoteStockFiter), oldString, newString);
         }
@@ -850,12 +850,12 @@ public partial class SettingsBase : INotifyPropertyChanged
 
     public bool CloseWindowAfterOrder
     {
-        get => avf;
+        get => _CloseWindowAfterOrder;
         set
         {
-            if (avf == value) return;
+            if (_CloseWindowAfterOrder == value) return;
             var oldString = CloseWindowAfterOrder;
-            avf = value;
+            _CloseWindowAfterOrder = value;
             var newString = CloseWindowAfterOrder;
             OnPropertyChanged(nameof(CloseWindowAfterOrder), oldString, newString);
         }
@@ -868,12 +868,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public String URL_upload_to_web
     {
         // Returns the plain address; encryption happens only when serialized.
-        get => avg;
+        get => _URL_upload_to_web;
         set
         {
-            if (string.Equals(avg, value, StringComparison.Ordinal)) return;
+            if (string.Equals(_URL_upload_to_web, value, StringComparison.Ordinal)) return;
             var oldString = URL_upload_to_web;
-            avg = value;
+            _URL_upload_to_web = value;
             var newString = URL_upload_to_web;
             OnPropertyChanged(nameof(URL_upload_to_web), oldString, newString);
         }
@@ -884,12 +884,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool RemoteSyncSupplier
     {
-        get => avh;
+        get => _RemoteSyncSupplier;
         set
         {
-            if (avh == value) return;
+            if (_RemoteSyncSupplier == value) return;
             var oldString = RemoteSyncSupplier;
-            avh = value;
+            _RemoteSyncSupplier = value;
             var newString = RemoteSyncSupplier;
             OnPropertyChanged(nameof(RemoteSyncSupplier), oldString, newString);
         }
@@ -900,12 +900,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool CheckBoxTaxDetailsAlb
     {
-        get => avi;
+        get => _CheckBoxTaxDetailsAlb;
         set
         {
-            if (avi == value) return;
+            if (_CheckBoxTaxDetailsAlb == value) return;
             var oldString = CheckBoxTaxDetailsAlb;
-            avi = value;
+            _CheckBoxTaxDetailsAlb = value;
             var newString = CheckBoxTaxDetailsAlb;
             OnPropertyChanged(nameof(CheckBoxTaxDetailsAlb), oldString, newString);
         }
@@ -916,12 +916,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool FiterBarcode
     {
-        get => avj;
+        get => _FiterBarcode;
         set
         {
-            if (avj == value) return;
+            if (_FiterBarcode == value) return;
             var oldString = FiterBarcode;
-            avj = value;
+            _FiterBarcode = value;
             var newString = FiterBarcode;
             OnPropertyChanged(nameof(FiterBarcode), oldString, newString);
         }
@@ -932,12 +932,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool printOrdersVale
     {
-        get => avk;
+        get => _printOrdersVale;
         set
         {
-            if (avk == value) return;
+            if (_printOrdersVale == value) return;
             var oldString = printOrdersVale;
-            avk = value;
+            _printOrdersVale = value;
             var newString = printOrdersVale;
             OnPropertyChanged(nameof(printOrdersVale), oldString, newString);
         }
@@ -948,12 +948,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool TaxTypeToAllType
     {
-        get => avl;
+        get => _TaxTypeToAllType;
         set
         {
-            if (avl == value) return;
+            if (_TaxTypeToAllType == value) return;
             var oldString = TaxTypeToAllType;
-            avl = value;
+            _TaxTypeToAllType = value;
             var newString = TaxTypeToAllType;
             OnPropertyChanged(nameof(TaxTypeToAllType), oldString, newString);
         }
@@ -964,12 +964,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool EditOrdersNoModifySaler
     {
-        get => avm;
+        get => _EditOrdersNoModifySaler;
         set
         {
-            if (avm == value) return;
+            if (_EditOrdersNoModifySaler == value) return;
             var oldString = EditOrdersNoModifySaler;
-            avm = value;
+            _EditOrdersNoModifySaler = value;
             var newString = EditOrdersNoModifySaler;
             OnPropertyChanged(nameof(EditOrdersNoModifySaler), oldString, newString);
         }
@@ -980,12 +980,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ImpAllNO
     {
-        get => avn;
+        get => _ImpAllNO;
         set
         {
-            if (avn == value) return;
+            if (_ImpAllNO == value) return;
             var oldString = ImpAllNO;
-            avn = value;
+            _ImpAllNO = value;
             var newString = ImpAllNO;
             OnPropertyChanged(nameof(ImpAllNO), oldString, newString);
         }
@@ -1013,12 +1013,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool orderSuper
     {
-        get => avp;
+        get => _orderSuper;
         set
         {
-            if (avp == value) return;
+            if (_orderSuper == value) return;
             var oldString = orderSuper;
-            avp = value;
+            _orderSuper = value;
             var newString = orderSuper;
             OnPropertyChanged(nameof(orderSuper), oldString, newString);
         }
@@ -1029,12 +1029,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool RemoteSyncNoPic
     {
-        get => avq;
+        get => _RemoteSyncNoPic;
         set
         {
-            if (avq == value) return;
+            if (_RemoteSyncNoPic == value) return;
             var oldString = RemoteSyncNoPic;
-            avq = value;
+            _RemoteSyncNoPic = value;
             var newString = RemoteSyncNoPic;
             OnPropertyChanged(nameof(RemoteSyncNoPic), oldString, newString);
         }
@@ -1045,12 +1045,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool RemoteNOSyncPic
     {
-        get => avr;
+        get => _RemoteNOSyncPic;
         set
         {
-            if (avr == value) return;
+            if (_RemoteNOSyncPic == value) return;
             var oldString = RemoteNOSyncPic;
-            avr = value;
+            _RemoteNOSyncPic = value;
             var newString = RemoteNOSyncPic;
             OnPropertyChanged(nameof(RemoteNOSyncPic), oldString, newString);
         }
@@ -1061,12 +1061,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool OrderPuntoSaveToPre
     {
-        get => avs;
+        get => _OrderPuntoSaveToPre;
         set
         {
-            if (avs == value) return;
+            if (_OrderPuntoSaveToPre == value) return;
             var oldString = OrderPuntoSaveToPre;
-            avs = value;
+            _OrderPuntoSaveToPre = value;
             var newString = OrderPuntoSaveToPre;
             OnPropertyChanged(nameof(OrderPuntoSaveToPre), oldString, newString);
         }
@@ -1079,12 +1079,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     {
         // Kept as a decimal with no range enforced here, so values above 1 or 100, or below zero,
         // are stored as entered and must be limited by whoever consumes the rate.
-        get => avt;
+        get => _OrderPuntoSaveToPreRate;
         set
         {
-            if (avt == value) return;
+            if (_OrderPuntoSaveToPreRate == value) return;
             var oldString = OrderPuntoSaveToPreRate;
-            avt = value;
+            _OrderPuntoSaveToPreRate = value;
             var newString = OrderPuntoSaveToPreRate;
             OnPropertyChanged(nameof(OrderPuntoSaveToPreRate), oldString, newString);
         }
@@ -1095,12 +1095,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool ReportHideDto
     {
-        get => avu;
+        get => _ReportHideDto;
         set
         {
-            if (avu == value) return;
+            if (_ReportHideDto == value) return;
             var oldString = ReportHideDto;
-            avu = value;
+            _ReportHideDto = value;
             var newString = ReportHideDto;
             OnPropertyChanged(nameof(ReportHideDto), oldString, newString);
         }
@@ -1111,12 +1111,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     /// </summary>
     public bool LockTaxStyle
     {
-        get => avv;
+        get => _LockTaxStyle;
         set
         {
-            if (avv == value) return;
+            if (_LockTaxStyle == value) return;
             var oldString = LockTaxStyle;
-            avv = value;
+            _LockTaxStyle = value;
             var newString = LockTaxStyle;
             OnPropertyChanged(nameof(LockTaxStyle), oldString, newString);
         }
@@ -1128,12 +1128,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public String ChnTicketDefaultFont
     {
         // Free text stored as given; an empty string and null are treated as different values.
-        get => avw;
+        get => _ChnTicketDefaultFont;
         set
         {
-            if (string.Equals(avw, value, StringComparison.Ordinal)) return;
+            if (string.Equals(_ChnTicketDefaultFont, value, StringComparison.Ordinal)) return;
             var oldString = ChnTicketDefaultFont;
-            avw = value;
+            _ChnTicketDefaultFont = value;
             var newString = ChnTicketDefaultFont;
             OnPropertyChanged(nameof(ChnTicketDefaultFont), oldString, newString);
         }
@@ -1145,12 +1145,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal ChnTicketCusSpace
     {
         // Any decimal is accepted, including zero or negative spacing.
-        get => avx;
+        get => _ChnTicketCusSpace;
         set
         {
-            if (avx == value) return;
+            if (_ChnTicketCusSpace == value) return;
             var oldString = ChnTicketCusSpace;
-            avx = value;
+            _ChnTicketCusSpace = value;
             var newString = ChnTicketCusSpace;
             OnPropertyChanged(nameof(ChnTicketCusSpace), oldString, newString);
         }
@@ -1163,12 +1163,12 @@ public partial class SettingsBase : INotifyPropertyChanged
     public decimal CookFontSize
     {
         // Returns the stored size unchanged, with no default substituted.
-        get => avy;
+        get => _CookFontSize;
         set
         {
-            if (avy == value) return;
+            if (_CookFontSize == value) return;
             var oldString = CookFontSize;
-            avy = value;
+            _CookFontSize = value;
             var newString = CookFontSize;
             OnPropertyChanged(nameof(CookFontSize), oldString, newString);
         }

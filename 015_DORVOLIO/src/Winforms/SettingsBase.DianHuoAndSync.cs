@@ -13,12 +13,12 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public bool RemoteSyncDto
         {
-            get { return this.aih; }
+            get { return this._RemoteSyncDto; }
             set
             {
                 // Booleans compare by value, so a true-to-true or false-to-false write is silent.
                 // Only a real flip reaches the notification below.
-                if ((this.aih == value))
+                if ((this._RemoteSyncDto == value))
                 {
                     return;
                 }
@@ -29,7 +29,7 @@ namespace DORVOLIO.Winforms
                     // new. Boxing to object lets bool, decimal, int and string properties share
                     // one OnPropertyChanged signature.
                     object oldValue = this.RemoteSyncDto;
-                    this.aih = value;
+                    this._RemoteSyncDto = value;
                     object newValue = this.RemoteSyncDto;
                     // The name passed here must match the property name exactly, including case.
                     // If the property is renamed, this string has to change with it, or listeners
@@ -41,17 +41,17 @@ namespace DORVOLIO.Winforms
 
         public bool remoteEnforceSyncCataSup
         {
-            get { return this.aii; }
+            get { return this._remoteEnforceSyncCataSup; }
             set
             {
-                if ((this.aii == value))
+                if ((this._remoteEnforceSyncCataSup == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.remoteEnforceSyncCataSup;
-                    this.aii = value;
+                    this._remoteEnforceSyncCataSup = value;
                     object newValue = this.remoteEnforceSyncCataSup;
                     this.OnPropertyChanged("remoteEnforceSyncCataSup", oldValue, newValue);
                 }
@@ -60,14 +60,14 @@ namespace DORVOLIO.Winforms
 
         public string RemoteServer
         {
-            get { return this.aij; }
+            get { return this._RemoteServer; }
             set
             {
                 // The static string.Equals is ordinal and case-sensitive, and it accepts null on
                 // either side. Two nulls count as equal and return early. Null and the empty
                 // string count as different, so switching between them raises a notification. A
                 // change only in letter case, such as "a" to "A", also notifies.
-                if (string.Equals(this.aij, value))
+                if (string.Equals(this._RemoteServer, value))
                 {
                     return;
                 }
@@ -76,7 +76,7 @@ namespace DORVOLIO.Winforms
                     object oldValue = this.RemoteServer;
                     // The field is assigned before the event is raised. A handler that reads
                     // RemoteServer back from this object therefore already sees the new value.
-                    this.aij = value;
+                    this._RemoteServer = value;
                     object newValue = this.RemoteServer;
                     this.OnPropertyChanged("RemoteServer", oldValue, newValue);
                 }
@@ -90,17 +90,17 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string DianHuopw
         {
-            get { return this.aik; }
+            get { return this._DianHuopw; }
             set
             {
-                if (string.Equals(this.aik, value))
+                if (string.Equals(this._DianHuopw, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuopw;
-                    this.aik = value;
+                    this._DianHuopw = value;
                     object newValue = this.DianHuopw;
                     this.OnPropertyChanged("DianHuopw", oldValue, newValue);
                 }
@@ -109,18 +109,18 @@ namespace DORVOLIO.Winforms
 
         public bool OrderReturnToPrepago
         {
-            get { return this.ail; }
+            get { return this._OrderReturnToPrepago; }
             set
             {
                 // A bool setting notifies only on an actual change of state.
-                if ((this.ail == value))
+                if ((this._OrderReturnToPrepago == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrderReturnToPrepago;
-                    this.ail = value;
+                    this._OrderReturnToPrepago = value;
                     object newValue = this.OrderReturnToPrepago;
                     this.OnPropertyChanged("OrderReturnToPrepago", oldValue, newValue);
                 }
@@ -129,17 +129,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoPublicShow
         {
-            get { return this.aim; }
+            get { return this._DianHuoPublicShow; }
             set
             {
-                if ((this.aim == value))
+                if ((this._DianHuoPublicShow == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoPublicShow;
-                    this.aim = value;
+                    this._DianHuoPublicShow = value;
                     object newValue = this.DianHuoPublicShow;
                     this.OnPropertyChanged("DianHuoPublicShow", oldValue, newValue);
                 }
@@ -148,17 +148,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoPublicShowFamily
         {
-            get { return this.ain; }
+            get { return this._DianHuoPublicShowFamily; }
             set
             {
-                if ((this.ain == value))
+                if ((this._DianHuoPublicShowFamily == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoPublicShowFamily;
-                    this.ain = value;
+                    this._DianHuoPublicShowFamily = value;
                     object newValue = this.DianHuoPublicShowFamily;
                     this.OnPropertyChanged("DianHuoPublicShowFamily", oldValue, newValue);
                 }
@@ -167,17 +167,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoPublicShowStatus
         {
-            get { return this.aio; }
+            get { return this._DianHuoPublicShowStatus; }
             set
             {
-                if ((this.aio == value))
+                if ((this._DianHuoPublicShowStatus == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoPublicShowStatus;
-                    this.aio = value;
+                    this._DianHuoPublicShowStatus = value;
                     object newValue = this.DianHuoPublicShowStatus;
                     this.OnPropertyChanged("DianHuoPublicShowStatus", oldValue, newValue);
                 }
@@ -186,17 +186,17 @@ namespace DORVOLIO.Winforms
 
         public bool dhZIP
         {
-            get { return this.aip; }
+            get { return this._dhZIP; }
             set
             {
-                if ((this.aip == value))
+                if ((this._dhZIP == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.dhZIP;
-                    this.aip = value;
+                    this._dhZIP = value;
                     object newValue = this.dhZIP;
                     this.OnPropertyChanged("dhZIP", oldValue, newValue);
                 }
@@ -211,12 +211,12 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal dhSyncPollInterval
         {
-            get { return this.aiq; }
+            get { return this._dhSyncPollInterval; }
             set
             {
                 // Early return on an equal numeric value. For example, 10 and 10.00 are treated as
                 // equal here.
-                if ((this.aiq == value))
+                if ((this._dhSyncPollInterval == value))
                 {
                     return;
                 }
@@ -225,7 +225,7 @@ namespace DORVOLIO.Winforms
                     // The old value is boxed as a decimal, so listeners receive the exact stored
                     // scale, for example 10.00 rather than 10.
                     object oldValue = this.dhSyncPollInterval;
-                    this.aiq = value;
+                    this._dhSyncPollInterval = value;
                     object newValue = this.dhSyncPollInterval;
                     this.OnPropertyChanged("dhSyncPollInterval", oldValue, newValue);
                 }
@@ -234,19 +234,19 @@ namespace DORVOLIO.Winforms
 
         public string DianHuoEmpID
         {
-            get { return this.air; }
+            get { return this._DianHuoEmpID; }
             set
             {
                 // Ordinal comparison: " 1" and "1" differ, so surrounding whitespace alone
                 // triggers a notification.
-                if (string.Equals(this.air, value))
+                if (string.Equals(this._DianHuoEmpID, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoEmpID;
-                    this.air = value;
+                    this._DianHuoEmpID = value;
                     object newValue = this.DianHuoEmpID;
                     this.OnPropertyChanged("DianHuoEmpID", oldValue, newValue);
                 }
@@ -255,19 +255,19 @@ namespace DORVOLIO.Winforms
 
         public string DianHuotextWebEmailAddress
         {
-            get { return this.ais; }
+            get { return this._DianHuotextWebEmailAddress; }
             set
             {
                 // Null-safe comparison. Clearing this setting to null from a non-null value raises
                 // an event whose new value is null, so listeners must accept a null newValue.
-                if (string.Equals(this.ais, value))
+                if (string.Equals(this._DianHuotextWebEmailAddress, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuotextWebEmailAddress;
-                    this.ais = value;
+                    this._DianHuotextWebEmailAddress = value;
                     object newValue = this.DianHuotextWebEmailAddress;
                     this.OnPropertyChanged("DianHuotextWebEmailAddress", oldValue, newValue);
                 }
@@ -276,17 +276,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoFtpOrder
         {
-            get { return this.ait; }
+            get { return this._DianHuoFtpOrder; }
             set
             {
-                if ((this.ait == value))
+                if ((this._DianHuoFtpOrder == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoFtpOrder;
-                    this.ait = value;
+                    this._DianHuoFtpOrder = value;
                     object newValue = this.DianHuoFtpOrder;
                     this.OnPropertyChanged("DianHuoFtpOrder", oldValue, newValue);
                 }
@@ -295,17 +295,17 @@ namespace DORVOLIO.Winforms
 
         public bool OrderTopSaleCheckBoxNoCombo
         {
-            get { return this.aiu; }
+            get { return this._OrderTopSaleCheckBoxNoCombo; }
             set
             {
-                if ((this.aiu == value))
+                if ((this._OrderTopSaleCheckBoxNoCombo == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrderTopSaleCheckBoxNoCombo;
-                    this.aiu = value;
+                    this._OrderTopSaleCheckBoxNoCombo = value;
                     object newValue = this.OrderTopSaleCheckBoxNoCombo;
                     this.OnPropertyChanged("OrderTopSaleCheckBoxNoCombo", oldValue, newValue);
                 }
@@ -314,19 +314,19 @@ namespace DORVOLIO.Winforms
 
         public string PrinterPiSerial
         {
-            get { return this.aiv; }
+            get { return this._PrinterPiSerial; }
             set
             {
                 // Case-sensitive comparison, so re-entering the same text in different case counts
                 // as a change and is stored as typed.
-                if (string.Equals(this.aiv, value))
+                if (string.Equals(this._PrinterPiSerial, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.PrinterPiSerial;
-                    this.aiv = value;
+                    this._PrinterPiSerial = value;
                     object newValue = this.PrinterPiSerial;
                     this.OnPropertyChanged("PrinterPiSerial", oldValue, newValue);
                 }
@@ -335,17 +335,17 @@ namespace DORVOLIO.Winforms
 
         public bool OrderStopDoubleUnits
         {
-            get { return this.aiw; }
+            get { return this._OrderStopDoubleUnits; }
             set
             {
-                if ((this.aiw == value))
+                if ((this._OrderStopDoubleUnits == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrderStopDoubleUnits;
-                    this.aiw = value;
+                    this._OrderStopDoubleUnits = value;
                     object newValue = this.OrderStopDoubleUnits;
                     this.OnPropertyChanged("OrderStopDoubleUnits", oldValue, newValue);
                 }
@@ -354,17 +354,17 @@ namespace DORVOLIO.Winforms
 
         public bool OrderStopUse3Units
         {
-            get { return this.aix; }
+            get { return this._OrderStopUse3Units; }
             set
             {
-                if ((this.aix == value))
+                if ((this._OrderStopUse3Units == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrderStopUse3Units;
-                    this.aix = value;
+                    this._OrderStopUse3Units = value;
                     object newValue = this.OrderStopUse3Units;
                     this.OnPropertyChanged("OrderStopUse3Units", oldValue, newValue);
                 }
@@ -373,19 +373,19 @@ namespace DORVOLIO.Winforms
 
         public string PrinterForNetwork
         {
-            get { return this.aiy; }
+            get { return this._PrinterForNetwork; }
             set
             {
                 // Stored as given. The empty string and null are distinct values here, and each
                 // transition between them notifies.
-                if (string.Equals(this.aiy, value))
+                if (string.Equals(this._PrinterForNetwork, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.PrinterForNetwork;
-                    this.aiy = value;
+                    this._PrinterForNetwork = value;
                     object newValue = this.PrinterForNetwork;
                     this.OnPropertyChanged("PrinterForNetwork", oldValue, newValue);
                 }
@@ -394,17 +394,17 @@ namespace DORVOLIO.Winforms
 
         public bool RemindUseParking
         {
-            get { return this.aiz; }
+            get { return this._RemindUseParking; }
             set
             {
-                if ((this.aiz == value))
+                if ((this._RemindUseParking == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.RemindUseParking;
-                    this.aiz = value;
+                    this._RemindUseParking = value;
                     object newValue = this.RemindUseParking;
                     this.OnPropertyChanged("RemindUseParking", oldValue, newValue);
                 }
@@ -413,17 +413,17 @@ namespace DORVOLIO.Winforms
 
         public bool RemindTicketUseReq
         {
-            get { return this.aja; }
+            get { return this._RemindTicketUseReq; }
             set
             {
-                if ((this.aja == value))
+                if ((this._RemindTicketUseReq == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.RemindTicketUseReq;
-                    this.aja = value;
+                    this._RemindTicketUseReq = value;
                     object newValue = this.RemindTicketUseReq;
                     this.OnPropertyChanged("RemindTicketUseReq", oldValue, newValue);
                 }
@@ -432,19 +432,19 @@ namespace DORVOLIO.Winforms
 
         public string Sys_Default_ReqName
         {
-            get { return this.ajb; }
+            get { return this._Sys_Default_ReqName; }
             set
             {
                 // Same string pattern as the other settings. Two consecutive null assignments
                 // produce no event.
-                if (string.Equals(this.ajb, value))
+                if (string.Equals(this._Sys_Default_ReqName, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.Sys_Default_ReqName;
-                    this.ajb = value;
+                    this._Sys_Default_ReqName = value;
                     object newValue = this.Sys_Default_ReqName;
                     this.OnPropertyChanged("Sys_Default_ReqName", oldValue, newValue);
                 }
@@ -457,11 +457,11 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public int LxxpFormat
         {
-            get { return this.ajc; }
+            get { return this._LxxpFormat; }
             set
             {
                 // Integer comparison. The early return keeps identical writes silent.
-                if ((this.ajc == value))
+                if ((this._LxxpFormat == value))
                 {
                     return;
                 }
@@ -470,7 +470,7 @@ namespace DORVOLIO.Winforms
                     // Boxed as int, so a listener casting oldValue must unbox to int, not to long
                     // or decimal.
                     object oldValue = this.LxxpFormat;
-                    this.ajc = value;
+                    this._LxxpFormat = value;
                     object newValue = this.LxxpFormat;
                     this.OnPropertyChanged("LxxpFormat", oldValue, newValue);
                 }
@@ -479,18 +479,18 @@ namespace DORVOLIO.Winforms
 
         public string Sys_Default_BaseName
         {
-            get { return this.ajd; }
+            get { return this._Sys_Default_BaseName; }
             set
             {
                 // Null-safe ordinal comparison, as for the other string settings.
-                if (string.Equals(this.ajd, value))
+                if (string.Equals(this._Sys_Default_BaseName, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.Sys_Default_BaseName;
-                    this.ajd = value;
+                    this._Sys_Default_BaseName = value;
                     object newValue = this.Sys_Default_BaseName;
                     this.OnPropertyChanged("Sys_Default_BaseName", oldValue, newValue);
                 }
@@ -503,11 +503,11 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal ticket_qty_length
         {
-            get { return this.aje; }
+            get { return this._ticket_qty_length; }
             set
             {
                 // Numeric equality, ignoring trailing zeros in the scale.
-                if ((this.aje == value))
+                if ((this._ticket_qty_length == value))
                 {
                     return;
                 }
@@ -516,7 +516,7 @@ namespace DORVOLIO.Winforms
                     // Listeners receive decimal boxes. Casting them to int or double directly
                     // would fail at unboxing.
                     object oldValue = this.ticket_qty_length;
-                    this.aje = value;
+                    this._ticket_qty_length = value;
                     object newValue = this.ticket_qty_length;
                     this.OnPropertyChanged("ticket_qty_length", oldValue, newValue);
                 }
@@ -525,17 +525,17 @@ namespace DORVOLIO.Winforms
 
         public bool PucharseDirectUpdateStock
         {
-            get { return this.ajf; }
+            get { return this._PucharseDirectUpdateStock; }
             set
             {
-                if ((this.ajf == value))
+                if ((this._PucharseDirectUpdateStock == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.PucharseDirectUpdateStock;
-                    this.ajf = value;
+                    this._PucharseDirectUpdateStock = value;
                     object newValue = this.PucharseDirectUpdateStock;
                     this.OnPropertyChanged("PucharseDirectUpdateStock", oldValue, newValue);
                 }
@@ -544,17 +544,17 @@ namespace DORVOLIO.Winforms
 
         public bool OnlyReadQuantityExceptManager
         {
-            get { return this.ajg; }
+            get { return this._OnlyReadQuantityExceptManager; }
             set
             {
-                if ((this.ajg == value))
+                if ((this._OnlyReadQuantityExceptManager == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OnlyReadQuantityExceptManager;
-                    this.ajg = value;
+                    this._OnlyReadQuantityExceptManager = value;
                     object newValue = this.OnlyReadQuantityExceptManager;
                     this.OnPropertyChanged("OnlyReadQuantityExceptManager", oldValue, newValue);
                 }
@@ -563,17 +563,17 @@ namespace DORVOLIO.Winforms
 
         public bool OnlyReadUnitPriceExceptManager
         {
-            get { return this.ajh; }
+            get { return this._OnlyReadUnitPriceExceptManager; }
             set
             {
-                if ((this.ajh == value))
+                if ((this._OnlyReadUnitPriceExceptManager == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OnlyReadUnitPriceExceptManager;
-                    this.ajh = value;
+                    this._OnlyReadUnitPriceExceptManager = value;
                     object newValue = this.OnlyReadUnitPriceExceptManager;
                     this.OnPropertyChanged("OnlyReadUnitPriceExceptManager", oldValue, newValue);
                 }
@@ -582,17 +582,17 @@ namespace DORVOLIO.Winforms
 
         public bool OnlyReadDiscountExceptManager
         {
-            get { return this.aji; }
+            get { return this._OnlyReadDiscountExceptManager; }
             set
             {
-                if ((this.aji == value))
+                if ((this._OnlyReadDiscountExceptManager == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OnlyReadDiscountExceptManager;
-                    this.aji = value;
+                    this._OnlyReadDiscountExceptManager = value;
                     object newValue = this.OnlyReadDiscountExceptManager;
                     this.OnPropertyChanged("OnlyReadDiscountExceptManager", oldValue, newValue);
                 }
@@ -601,17 +601,17 @@ namespace DORVOLIO.Winforms
 
         public bool ReportA4_withSuggestedRetailPrice
         {
-            get { return this.ajj; }
+            get { return this._ReportA4_withSuggestedRetailPrice; }
             set
             {
-                if ((this.ajj == value))
+                if ((this._ReportA4_withSuggestedRetailPrice == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ReportA4_withSuggestedRetailPrice;
-                    this.ajj = value;
+                    this._ReportA4_withSuggestedRetailPrice = value;
                     object newValue = this.ReportA4_withSuggestedRetailPrice;
                     this.OnPropertyChanged("ReportA4_withSuggestedRetailPrice", oldValue, newValue);
                 }
@@ -620,17 +620,17 @@ namespace DORVOLIO.Winforms
 
         public bool ShowLineNumberOrder
         {
-            get { return this.ajk; }
+            get { return this._ShowLineNumberOrder; }
             set
             {
-                if ((this.ajk == value))
+                if ((this._ShowLineNumberOrder == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ShowLineNumberOrder;
-                    this.ajk = value;
+                    this._ShowLineNumberOrder = value;
                     object newValue = this.ShowLineNumberOrder;
                     this.OnPropertyChanged("ShowLineNumberOrder", oldValue, newValue);
                 }
@@ -639,17 +639,17 @@ namespace DORVOLIO.Winforms
 
         public bool ShowLineNumberPucharse
         {
-            get { return this.ajl; }
+            get { return this._ShowLineNumberPucharse; }
             set
             {
-                if ((this.ajl == value))
+                if ((this._ShowLineNumberPucharse == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ShowLineNumberPucharse;
-                    this.ajl = value;
+                    this._ShowLineNumberPucharse = value;
                     object newValue = this.ShowLineNumberPucharse;
                     this.OnPropertyChanged("ShowLineNumberPucharse", oldValue, newValue);
                 }
@@ -658,17 +658,17 @@ namespace DORVOLIO.Winforms
 
         public bool isDSdebug
         {
-            get { return this.ajm; }
+            get { return this._isDSdebug; }
             set
             {
-                if ((this.ajm == value))
+                if ((this._isDSdebug == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.isDSdebug;
-                    this.ajm = value;
+                    this._isDSdebug = value;
                     object newValue = this.isDSdebug;
                     this.OnPropertyChanged("isDSdebug", oldValue, newValue);
                 }
@@ -681,18 +681,18 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal SyncOrders
         {
-            get { return this.ajn; }
+            get { return this._SyncOrders; }
             set
             {
                 // The early return compares decimal values, not their text form.
-                if ((this.ajn == value))
+                if ((this._SyncOrders == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SyncOrders;
-                    this.ajn = value;
+                    this._SyncOrders = value;
                     object newValue = this.SyncOrders;
                     this.OnPropertyChanged("SyncOrders", oldValue, newValue);
                 }
@@ -701,17 +701,17 @@ namespace DORVOLIO.Winforms
 
         public bool ProductList_Name2
         {
-            get { return this.ajo; }
+            get { return this._ProductList_Name2; }
             set
             {
-                if ((this.ajo == value))
+                if ((this._ProductList_Name2 == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ProductList_Name2;
-                    this.ajo = value;
+                    this._ProductList_Name2 = value;
                     object newValue = this.ProductList_Name2;
                     this.OnPropertyChanged("ProductList_Name2", oldValue, newValue);
                 }
@@ -720,17 +720,17 @@ namespace DORVOLIO.Winforms
 
         public bool ProductList_StorageLocation
         {
-            get { return this.ajp; }
+            get { return this._ProductList_StorageLocation; }
             set
             {
-                if ((this.ajp == value))
+                if ((this._ProductList_StorageLocation == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ProductList_StorageLocation;
-                    this.ajp = value;
+                    this._ProductList_StorageLocation = value;
                     object newValue = this.ProductList_StorageLocation;
                     this.OnPropertyChanged("ProductList_StorageLocation", oldValue, newValue);
                 }
@@ -739,17 +739,17 @@ namespace DORVOLIO.Winforms
 
         public bool ProductList_Tax
         {
-            get { return this.ajq; }
+            get { return this._ProductList_Tax; }
             set
             {
-                if ((this.ajq == value))
+                if ((this._ProductList_Tax == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ProductList_Tax;
-                    this.ajq = value;
+                    this._ProductList_Tax = value;
                     object newValue = this.ProductList_Tax;
                     this.OnPropertyChanged("ProductList_Tax", oldValue, newValue);
                 }
@@ -762,18 +762,18 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal SyncProducts
         {
-            get { return this.ajr; }
+            get { return this._SyncProducts; }
             set
             {
                 // Value comparison only. For example, 30 and 30.0 are equal here.
-                if ((this.ajr == value))
+                if ((this._SyncProducts == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SyncProducts;
-                    this.ajr = value;
+                    this._SyncProducts = value;
                     object newValue = this.SyncProducts;
                     this.OnPropertyChanged("SyncProducts", oldValue, newValue);
                 }
@@ -782,17 +782,17 @@ namespace DORVOLIO.Winforms
 
         public bool orders_Pic_show_cut_long_name
         {
-            get { return this.ajs; }
+            get { return this._orders_Pic_show_cut_long_name; }
             set
             {
-                if ((this.ajs == value))
+                if ((this._orders_Pic_show_cut_long_name == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.orders_Pic_show_cut_long_name;
-                    this.ajs = value;
+                    this._orders_Pic_show_cut_long_name = value;
                     object newValue = this.orders_Pic_show_cut_long_name;
                     this.OnPropertyChanged("orders_Pic_show_cut_long_name", oldValue, newValue);
                 }
@@ -801,17 +801,17 @@ namespace DORVOLIO.Winforms
 
         public bool SQL_Rounding
         {
-            get { return this.ajt; }
+            get { return this._SQL_Rounding; }
             set
             {
-                if ((this.ajt == value))
+                if ((this._SQL_Rounding == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SQL_Rounding;
-                    this.ajt = value;
+                    this._SQL_Rounding = value;
                     object newValue = this.SQL_Rounding;
                     this.OnPropertyChanged("SQL_Rounding", oldValue, newValue);
                 }
@@ -820,17 +820,17 @@ namespace DORVOLIO.Winforms
 
         public bool OrdersDownloadPriceChange
         {
-            get { return this.aju; }
+            get { return this._OrdersDownloadPriceChange; }
             set
             {
-                if ((this.aju == value))
+                if ((this._OrdersDownloadPriceChange == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrdersDownloadPriceChange;
-                    this.aju = value;
+                    this._OrdersDownloadPriceChange = value;
                     object newValue = this.OrdersDownloadPriceChange;
                     this.OnPropertyChanged("OrdersDownloadPriceChange", oldValue, newValue);
                 }
@@ -839,17 +839,17 @@ namespace DORVOLIO.Winforms
 
         public bool PucharseDianhuoOnlyQtqCorrctCheck
         {
-            get { return this.ajv; }
+            get { return this._PucharseDianhuoOnlyQtqCorrctCheck; }
             set
             {
-                if ((this.ajv == value))
+                if ((this._PucharseDianhuoOnlyQtqCorrctCheck == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.PucharseDianhuoOnlyQtqCorrctCheck;
-                    this.ajv = value;
+                    this._PucharseDianhuoOnlyQtqCorrctCheck = value;
                     object newValue = this.PucharseDianhuoOnlyQtqCorrctCheck;
                     this.OnPropertyChanged("PucharseDianhuoOnlyQtqCorrctCheck", oldValue, newValue);
                 }
@@ -858,17 +858,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoExpCSV
         {
-            get { return this.ajw; }
+            get { return this._DianHuoExpCSV; }
             set
             {
-                if ((this.ajw == value))
+                if ((this._DianHuoExpCSV == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoExpCSV;
-                    this.ajw = value;
+                    this._DianHuoExpCSV = value;
                     object newValue = this.DianHuoExpCSV;
                     this.OnPropertyChanged("DianHuoExpCSV", oldValue, newValue);
                 }
@@ -881,19 +881,19 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string DianHuoExpCSVPath
         {
-            get { return this.ajx; }
+            get { return this._DianHuoExpCSVPath; }
             set
             {
                 // Ordinal, case-sensitive comparison, even though Windows paths are
                 // case-insensitive.
-                if (string.Equals(this.ajx, value))
+                if (string.Equals(this._DianHuoExpCSVPath, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoExpCSVPath;
-                    this.ajx = value;
+                    this._DianHuoExpCSVPath = value;
                     object newValue = this.DianHuoExpCSVPath;
                     this.OnPropertyChanged("DianHuoExpCSVPath", oldValue, newValue);
                 }
@@ -902,17 +902,17 @@ namespace DORVOLIO.Winforms
 
         public bool StockListFillByStorageLocation
         {
-            get { return this.ajy; }
+            get { return this._StockListFillByStorageLocation; }
             set
             {
-                if ((this.ajy == value))
+                if ((this._StockListFillByStorageLocation == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.StockListFillByStorageLocation;
-                    this.ajy = value;
+                    this._StockListFillByStorageLocation = value;
                     object newValue = this.StockListFillByStorageLocation;
                     this.OnPropertyChanged("StockListFillByStorageLocation", oldValue, newValue);
                 }
@@ -921,17 +921,17 @@ namespace DORVOLIO.Winforms
 
         public bool DianHuoOnlyDownloadOneSup
         {
-            get { return this.ajz; }
+            get { return this._DianHuoOnlyDownloadOneSup; }
             set
             {
-                if ((this.ajz == value))
+                if ((this._DianHuoOnlyDownloadOneSup == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoOnlyDownloadOneSup;
-                    this.ajz = value;
+                    this._DianHuoOnlyDownloadOneSup = value;
                     object newValue = this.DianHuoOnlyDownloadOneSup;
                     this.OnPropertyChanged("DianHuoOnlyDownloadOneSup", oldValue, newValue);
                 }
@@ -944,17 +944,17 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string DianHuoOnlyDownloadOneSupName
         {
-            get { return this.aka; }
+            get { return this._DianHuoOnlyDownloadOneSupName; }
             set
             {
-                if (string.Equals(this.aka, value))
+                if (string.Equals(this._DianHuoOnlyDownloadOneSupName, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoOnlyDownloadOneSupName;
-                    this.aka = value;
+                    this._DianHuoOnlyDownloadOneSupName = value;
                     object newValue = this.DianHuoOnlyDownloadOneSupName;
                     this.OnPropertyChanged("DianHuoOnlyDownloadOneSupName", oldValue, newValue);
                 }
@@ -963,17 +963,17 @@ namespace DORVOLIO.Winforms
 
         public bool TimerUpdateP2P1095
         {
-            get { return this.akb; }
+            get { return this._TimerUpdateP2P1095; }
             set
             {
-                if ((this.akb == value))
+                if ((this._TimerUpdateP2P1095 == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.TimerUpdateP2P1095;
-                    this.akb = value;
+                    this._TimerUpdateP2P1095 = value;
                     object newValue = this.TimerUpdateP2P1095;
                     this.OnPropertyChanged("TimerUpdateP2P1095", oldValue, newValue);
                 }
@@ -982,17 +982,17 @@ namespace DORVOLIO.Winforms
 
         public bool ValeNoPrnSignaturestamp
         {
-            get { return this.akc; }
+            get { return this._ValeNoPrnSignaturestamp; }
             set
             {
-                if ((this.akc == value))
+                if ((this._ValeNoPrnSignaturestamp == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ValeNoPrnSignaturestamp;
-                    this.akc = value;
+                    this._ValeNoPrnSignaturestamp = value;
                     object newValue = this.ValeNoPrnSignaturestamp;
                     this.OnPropertyChanged("ValeNoPrnSignaturestamp", oldValue, newValue);
                 }
@@ -1001,17 +1001,17 @@ namespace DORVOLIO.Winforms
 
         public bool dhTempPathC
         {
-            get { return this.akd; }
+            get { return this._dhTempPathC; }
             set
             {
-                if ((this.akd == value))
+                if ((this._dhTempPathC == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.dhTempPathC;
-                    this.akd = value;
+                    this._dhTempPathC = value;
                     object newValue = this.dhTempPathC;
                     this.OnPropertyChanged("dhTempPathC", oldValue, newValue);
                 }
@@ -1024,17 +1024,17 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string A4PathStorageLocation
         {
-            get { return this.ake; }
+            get { return this._A4PathStorageLocation; }
             set
             {
-                if (string.Equals(this.ake, value))
+                if (string.Equals(this._A4PathStorageLocation, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.A4PathStorageLocation;
-                    this.ake = value;
+                    this._A4PathStorageLocation = value;
                     object newValue = this.A4PathStorageLocation;
                     this.OnPropertyChanged("A4PathStorageLocation", oldValue, newValue);
                 }
@@ -1043,17 +1043,17 @@ namespace DORVOLIO.Winforms
 
         public bool SyncToLocal
         {
-            get { return this.akf; }
+            get { return this._SyncToLocal; }
             set
             {
-                if ((this.akf == value))
+                if ((this._SyncToLocal == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SyncToLocal;
-                    this.akf = value;
+                    this._SyncToLocal = value;
                     object newValue = this.SyncToLocal;
                     this.OnPropertyChanged("SyncToLocal", oldValue, newValue);
                 }
@@ -1062,17 +1062,17 @@ namespace DORVOLIO.Winforms
 
         public bool TimerRefreshDiaohuodan
         {
-            get { return this.akg; }
+            get { return this._TimerRefreshDiaohuodan; }
             set
             {
-                if ((this.akg == value))
+                if ((this._TimerRefreshDiaohuodan == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.TimerRefreshDiaohuodan;
-                    this.akg = value;
+                    this._TimerRefreshDiaohuodan = value;
                     object newValue = this.TimerRefreshDiaohuodan;
                     this.OnPropertyChanged("TimerRefreshDiaohuodan", oldValue, newValue);
                 }
@@ -1081,17 +1081,17 @@ namespace DORVOLIO.Winforms
 
         public bool SalesNegativeQty
         {
-            get { return this.akh; }
+            get { return this._SalesNegativeQty; }
             set
             {
-                if ((this.akh == value))
+                if ((this._SalesNegativeQty == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SalesNegativeQty;
-                    this.akh = value;
+                    this._SalesNegativeQty = value;
                     object newValue = this.SalesNegativeQty;
                     this.OnPropertyChanged("SalesNegativeQty", oldValue, newValue);
                 }
@@ -1100,17 +1100,17 @@ namespace DORVOLIO.Winforms
 
         public bool loadSyncSimple
         {
-            get { return this.aki; }
+            get { return this._loadSyncSimple; }
             set
             {
-                if ((this.aki == value))
+                if ((this._loadSyncSimple == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.loadSyncSimple;
-                    this.aki = value;
+                    this._loadSyncSimple = value;
                     object newValue = this.loadSyncSimple;
                     this.OnPropertyChanged("loadSyncSimple", oldValue, newValue);
                 }
@@ -1119,17 +1119,17 @@ namespace DORVOLIO.Winforms
 
         public bool ReportA4_withPayMode
         {
-            get { return this.akj; }
+            get { return this._ReportA4_withPayMode; }
             set
             {
-                if ((this.akj == value))
+                if ((this._ReportA4_withPayMode == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ReportA4_withPayMode;
-                    this.akj = value;
+                    this._ReportA4_withPayMode = value;
                     object newValue = this.ReportA4_withPayMode;
                     this.OnPropertyChanged("ReportA4_withPayMode", oldValue, newValue);
                 }
@@ -1141,17 +1141,17 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string DirectImportFormat
         {
-            get { return this.akk; }
+            get { return this._DirectImportFormat; }
             set
             {
-                if (string.Equals(this.akk, value))
+                if (string.Equals(this._DirectImportFormat, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DirectImportFormat;
-                    this.akk = value;
+                    this._DirectImportFormat = value;
                     object newValue = this.DirectImportFormat;
                     this.OnPropertyChanged("DirectImportFormat", oldValue, newValue);
                 }
@@ -1160,17 +1160,17 @@ namespace DORVOLIO.Winforms
 
         public bool DirectImportFormatCheck
         {
-            get { return this.akl; }
+            get { return this._DirectImportFormatCheck; }
             set
             {
-                if ((this.akl == value))
+                if ((this._DirectImportFormatCheck == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DirectImportFormatCheck;
-                    this.akl = value;
+                    this._DirectImportFormatCheck = value;
                     object newValue = this.DirectImportFormatCheck;
                     this.OnPropertyChanged("DirectImportFormatCheck", oldValue, newValue);
                 }
@@ -1179,17 +1179,17 @@ namespace DORVOLIO.Winforms
 
         public bool SalesNegativeAddStar
         {
-            get { return this.akm; }
+            get { return this._SalesNegativeAddStar; }
             set
             {
-                if ((this.akm == value))
+                if ((this._SalesNegativeAddStar == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.SalesNegativeAddStar;
-                    this.akm = value;
+                    this._SalesNegativeAddStar = value;
                     object newValue = this.SalesNegativeAddStar;
                     this.OnPropertyChanged("SalesNegativeAddStar", oldValue, newValue);
                 }
@@ -1198,17 +1198,17 @@ namespace DORVOLIO.Winforms
 
         public bool product_must_selectone
         {
-            get { return this.akn; }
+            get { return this._product_must_selectone; }
             set
             {
-                if ((this.akn == value))
+                if ((this._product_must_selectone == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.product_must_selectone;
-                    this.akn = value;
+                    this._product_must_selectone = value;
                     object newValue = this.product_must_selectone;
                     this.OnPropertyChanged("product_must_selectone", oldValue, newValue);
                 }
@@ -1221,12 +1221,12 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string ConnectionStringORG
         {
-            get { return this.ako; }
+            get { return this._ConnectionStringORG; }
             set
             {
                 // The comparison is ordinal over the whole string. Reordering the same key/value
                 // pairs, or changing the case of a key, counts as a change and notifies.
-                if (string.Equals(this.ako, value))
+                if (string.Equals(this._ConnectionStringORG, value))
                 {
                     return;
                 }
@@ -1235,7 +1235,7 @@ namespace DORVOLIO.Winforms
                     // The old value is captured before the assignment so listeners can compare or
                     // revert to it.
                     object oldValue = this.ConnectionStringORG;
-                    this.ako = value;
+                    this._ConnectionStringORG = value;
                     object newValue = this.ConnectionStringORG;
                     this.OnPropertyChanged("ConnectionStringORG", oldValue, newValue);
                 }
@@ -1244,18 +1244,18 @@ namespace DORVOLIO.Winforms
 
         public bool ConnectionStringORGddns
         {
-            get { return this.akp; }
+            get { return this._ConnectionStringORGddns; }
             set
             {
                 // A bool setting. Only a real flip is reported.
-                if ((this.akp == value))
+                if ((this._ConnectionStringORGddns == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ConnectionStringORGddns;
-                    this.akp = value;
+                    this._ConnectionStringORGddns = value;
                     object newValue = this.ConnectionStringORGddns;
                     this.OnPropertyChanged("ConnectionStringORGddns", oldValue, newValue);
                 }
@@ -1264,12 +1264,12 @@ namespace DORVOLIO.Winforms
 
         public string ConnectionStringORGStr
         {
-            get { return this.akq; }
+            get { return this._ConnectionStringORGStr; }
             set
             {
                 // Same ordinal, null-safe comparison as ConnectionStringORG. The text is neither
                 // parsed nor validated here.
-                if (string.Equals(this.akq, value))
+                if (string.Equals(this._ConnectionStringORGStr, value))
                 {
                     return;
                 }
@@ -1277,7 +1277,7 @@ namespace DORVOLIO.Winforms
                 {
                     // The full old string is kept in the event arguments alongside the new one.
                     object oldValue = this.ConnectionStringORGStr;
-                    this.akq = value;
+                    this._ConnectionStringORGStr = value;
                     object newValue = this.ConnectionStringORGStr;
                     this.OnPropertyChanged("ConnectionStringORGStr", oldValue, newValue);
                 }
@@ -1286,17 +1286,17 @@ namespace DORVOLIO.Winforms
 
         public bool RemoteSyncPictureMd5
         {
-            get { return this.akr; }
+            get { return this._RemoteSyncPictureMd5; }
             set
             {
-                if ((this.akr == value))
+                if ((this._RemoteSyncPictureMd5 == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.RemoteSyncPictureMd5;
-                    this.akr = value;
+                    this._RemoteSyncPictureMd5 = value;
                     object newValue = this.RemoteSyncPictureMd5;
                     this.OnPropertyChanged("RemoteSyncPictureMd5", oldValue, newValue);
                 }
@@ -1305,17 +1305,17 @@ namespace DORVOLIO.Winforms
 
         public bool RopaPlusUseCodeName
         {
-            get { return this.aks; }
+            get { return this._RopaPlusUseCodeName; }
             set
             {
-                if ((this.aks == value))
+                if ((this._RopaPlusUseCodeName == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.RopaPlusUseCodeName;
-                    this.aks = value;
+                    this._RopaPlusUseCodeName = value;
                     object newValue = this.RopaPlusUseCodeName;
                     this.OnPropertyChanged("RopaPlusUseCodeName", oldValue, newValue);
                 }
@@ -1324,17 +1324,17 @@ namespace DORVOLIO.Winforms
 
         public bool CheckBoxFixYDiscount
         {
-            get { return this.akt; }
+            get { return this._CheckBoxFixYDiscount; }
             set
             {
-                if ((this.akt == value))
+                if ((this._CheckBoxFixYDiscount == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.CheckBoxFixYDiscount;
-                    this.akt = value;
+                    this._CheckBoxFixYDiscount = value;
                     object newValue = this.CheckBoxFixYDiscount;
                     this.OnPropertyChanged("CheckBoxFixYDiscount", oldValue, newValue);
                 }
@@ -1343,18 +1343,18 @@ namespace DORVOLIO.Winforms
 
         public string ProductsPicPathExp
         {
-            get { return this.aku; }
+            get { return this._ProductsPicPathExp; }
             set
             {
                 // A path-like value stored as given. Comparison is case-sensitive and ordinal.
-                if (string.Equals(this.aku, value))
+                if (string.Equals(this._ProductsPicPathExp, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.ProductsPicPathExp;
-                    this.aku = value;
+                    this._ProductsPicPathExp = value;
                     object newValue = this.ProductsPicPathExp;
                     this.OnPropertyChanged("ProductsPicPathExp", oldValue, newValue);
                 }
@@ -1363,19 +1363,19 @@ namespace DORVOLIO.Winforms
 
         public string DianHuoFTP2
         {
-            get { return this.akv; }
+            get { return this._DianHuoFTP2; }
             set
             {
                 // A string setting with the same rules: null-safe and ordinal, and two nulls count
                 // as equal.
-                if (string.Equals(this.akv, value))
+                if (string.Equals(this._DianHuoFTP2, value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.DianHuoFTP2;
-                    this.akv = value;
+                    this._DianHuoFTP2 = value;
                     object newValue = this.DianHuoFTP2;
                     this.OnPropertyChanged("DianHuoFTP2", oldValue, newValue);
                 }
@@ -1388,17 +1388,17 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public bool OrdersDisableColorSplitWhenMoreThen40Lines
         {
-            get { return this.akw; }
+            get { return this._OrdersDisableColorSplitWhenMoreThen40Lines; }
             set
             {
-                if ((this.akw == value))
+                if ((this._OrdersDisableColorSplitWhenMoreThen40Lines == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.OrdersDisableColorSplitWhenMoreThen40Lines;
-                    this.akw = value;
+                    this._OrdersDisableColorSplitWhenMoreThen40Lines = value;
                     object newValue = this.OrdersDisableColorSplitWhenMoreThen40Lines;
                     this.OnPropertyChanged("OrdersDisableColorSplitWhenMoreThen40Lines", oldValue, newValue);
                 }
@@ -1407,18 +1407,18 @@ namespace DORVOLIO.Winforms
 
         public bool StockListFillByStorageLocationPhoto
         {
-            get { return this.akx; }
+            get { return this._StockListFillByStorageLocationPhoto; }
             set
             {
                 // A bool compared by value, so repeated writes are silent.
-                if ((this.akx == value))
+                if ((this._StockListFillByStorageLocationPhoto == value))
                 {
                     return;
                 }
                 else
                 {
                     object oldValue = this.StockListFillByStorageLocationPhoto;
-                    this.akx = value;
+                    this._StockListFillByStorageLocationPhoto = value;
                     object newValue = this.StockListFillByStorageLocationPhoto;
                     this.OnPropertyChanged("StockListFillByStorageLocationPhoto", oldValue, newValue);
                 }

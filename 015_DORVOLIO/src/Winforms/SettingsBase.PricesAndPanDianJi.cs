@@ -17,18 +17,18 @@ namespace DORVOLIO.Winforms
 		{
 			// The getter returns the backing field directly, with no default, so an unset string
 			// reads as null.
-			get => act;
+			get => _exchange_rate;
 			set
 			{
 				// Ordinal comparison means a change in letter case alone, such as "abc" to "ABC",
 				// counts as a change and raises the notification. Two nulls compare equal and are
 				// skipped, but null and an empty string differ, so switching between them
 				// notifies.
-				if (string.Equals(act, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_exchange_rate, value, StringComparison.Ordinal)) return;
 				// The old value must be read before the field is written. Moving this line below
 				// the assignment would report the new value as both old and new.
 				var old =  exchange_rate;
-				act = value;
+				_exchange_rate = value;
 				// Reading back through the getter rather than reusing the parameter means the
 				// notification reports what the property now returns.
 				var cu =  exchange_rate;
@@ -41,14 +41,14 @@ namespace DORVOLIO.Winforms
 
 		public  bool Order_SaveErrAutoCopy
 		{
-			get => acu;
+			get => _Order_SaveErrAutoCopy;
 			set
 			{
 				// For a bool this early return means a notification always reports a flip: old is
 				// the negation of the new value.
-				if (acu == value) return;
+				if (_Order_SaveErrAutoCopy == value) return;
 				var old =  Order_SaveErrAutoCopy;
-				acu = value;
+				_Order_SaveErrAutoCopy = value;
 				var cu =  Order_SaveErrAutoCopy;
 				OnPropertyChanged(nameof(Order_SaveErrAutoCopy), old, cu);
 			}
@@ -57,12 +57,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool Barcode0NoPrint
 		{
-			get => acv;
+			get => _Barcode0NoPrint;
 			set
 			{
-				if (acv == value) return;
+				if (_Barcode0NoPrint == value) return;
 				var old =  Barcode0NoPrint;
-				acv = value;
+				_Barcode0NoPrint = value;
 				var cu =  Barcode0NoPrint;
 				OnPropertyChanged(nameof(Barcode0NoPrint), old, cu);
 			}
@@ -71,14 +71,14 @@ namespace DORVOLIO.Winforms
 
 		public  string DBphDir
 		{
-			get => acw;
+			get => _DBphDir;
 			set
 			{
 				// Paths are compared ordinally. Two spellings of the same folder that differ only
 				// in case or in a trailing separator are treated as different values.
-				if (string.Equals(acw, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_DBphDir, value, StringComparison.Ordinal)) return;
 				var old =  DBphDir;
-				acw = value;
+				_DBphDir = value;
 				var cu =  DBphDir;
 				OnPropertyChanged(nameof(DBphDir), old, cu);
 			}
@@ -87,12 +87,12 @@ namespace DORVOLIO.Winforms
 
 		public  string RopaCategory
 		{
-			get => acx;
+			get => _RopaCategory;
 			set
 			{
-				if (string.Equals(acx, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_RopaCategory, value, StringComparison.Ordinal)) return;
 				var old =  RopaCategory;
-				acx = value;
+				_RopaCategory = value;
 				var cu =  RopaCategory;
 				OnPropertyChanged(nameof(RopaCategory), old, cu);
 			}
@@ -101,12 +101,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool StartWaitSqlArriveb
 		{
-			get => acy;
+			get => _StartWaitSqlArriveb;
 			set
 			{
-				if (acy == value) return;
+				if (_StartWaitSqlArriveb == value) return;
 				var old =  StartWaitSqlArriveb;
-				acy = value;
+				_StartWaitSqlArriveb = value;
 				var cu =  StartWaitSqlArriveb;
 				OnPropertyChanged(nameof(StartWaitSqlArriveb), old, cu);
 			}
@@ -115,12 +115,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool DebugDispSQL
 		{
-			get => acz;
+			get => _DebugDispSQL;
 			set
 			{
-				if (acz == value) return;
+				if (_DebugDispSQL == value) return;
 				var old =  DebugDispSQL;
-				acz = value;
+				_DebugDispSQL = value;
 				var cu =  DebugDispSQL;
 				OnPropertyChanged(nameof(DebugDispSQL), old, cu);
 			}
@@ -129,12 +129,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrderNOPerStockF
 		{
-			get => ada;
+			get => _OrderNOPerStockF;
 			set
 			{
-				if (ada == value) return;
+				if (_OrderNOPerStockF == value) return;
 				var old =  OrderNOPerStockF;
-				ada = value;
+				_OrderNOPerStockF = value;
 				var cu =  OrderNOPerStockF;
 				OnPropertyChanged(nameof(OrderNOPerStockF), old, cu);
 			}
@@ -143,12 +143,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrderSaveTime
 		{
-			get => adb;
+			get => _OrderSaveTime;
 			set
 			{
-				if (adb == value) return;
+				if (_OrderSaveTime == value) return;
 				var old =  OrderSaveTime;
-				adb = value;
+				_OrderSaveTime = value;
 				var cu =  OrderSaveTime;
 				OnPropertyChanged(nameof(OrderSaveTime), old, cu);
 			}
@@ -157,14 +157,14 @@ namespace DORVOLIO.Winforms
 
 		public  int ProductStatus
 		{
-			get => adc;
+			get => _ProductStatus;
 			set
 			{
 				// Integer equality skips repeated writes of the same number, so binding a control
 				// that echoes its value back does not cause a second notification.
-				if (adc == value) return;
+				if (_ProductStatus == value) return;
 				var old =  ProductStatus;
-				adc = value;
+				_ProductStatus = value;
 				var cu =  ProductStatus;
 				OnPropertyChanged(nameof(ProductStatus), old, cu);
 			}
@@ -173,12 +173,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool RunOnly
 		{
-			get => ade;
+			get => _RunOnly;
 			set
 			{
-				if (ade == value) return;
+				if (_RunOnly == value) return;
 				var old =  RunOnly;
-				ade = value;
+				_RunOnly = value;
 				var cu =  RunOnly;
 				OnPropertyChanged(nameof(RunOnly), old, cu);
 			}
@@ -187,17 +187,17 @@ namespace DORVOLIO.Winforms
 
 		public  decimal Price1
 		{
-			get => adf;
+			get => _Price1;
 			set
 			{
 				// decimal.Equals compares numeric value only, not scale. Setting 1.00 over a
 				// stored 1.0 returns here with no notification, and the stored 1.0 keeps its
 				// original scale.
-				if (decimal.Equals(adf, value)) return;
+				if (decimal.Equals(_Price1, value)) return;
 				// Same order as the string and bool setters: capture old, assign, read back, then
 				// notify.
 				var old =  Price1;
-				adf = value;
+				_Price1 = value;
 				var cu =  Price1;
 				OnPropertyChanged(nameof(Price1), old, cu);
 			}
@@ -206,12 +206,12 @@ namespace DORVOLIO.Winforms
 
 		public  decimal Price2
 		{
-			get => adg;
+			get => _Price2;
 			set
 			{
-				if (decimal.Equals(adg, value)) return;
+				if (decimal.Equals(_Price2, value)) return;
 				var old =  Price2;
-				adg = value;
+				_Price2 = value;
 				var cu =  Price2;
 				OnPropertyChanged(nameof(Price2), old, cu);
 			}
@@ -220,12 +220,12 @@ namespace DORVOLIO.Winforms
 
 		public  decimal PriceBuy
 		{
-			get => adh;
+			get => _PriceBuy;
 			set
 			{
-				if (decimal.Equals(adh, value)) return;
+				if (decimal.Equals(_PriceBuy, value)) return;
 				var old =  PriceBuy;
-				adh = value;
+				_PriceBuy = value;
 				var cu =  PriceBuy;
 				OnPropertyChanged(nameof(PriceBuy), old, cu);
 			}
@@ -234,12 +234,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool orders_Pic_show
 		{
-			get => adi;
+			get => _orders_Pic_show;
 			set
 			{
-				if (adi == value) return;
+				if (_orders_Pic_show == value) return;
 				var old =  orders_Pic_show;
-				adi = value;
+				_orders_Pic_show = value;
 				var cu =  orders_Pic_show;
 				OnPropertyChanged(nameof(orders_Pic_show), old, cu);
 			}
@@ -248,12 +248,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool Orders_SQLSave_Orders
 		{
-			get => adj;
+			get => _Orders_SQLSave_Orders;
 			set
 			{
-				if (adj == value) return;
+				if (_Orders_SQLSave_Orders == value) return;
 				var old =  Orders_SQLSave_Orders;
-				adj = value;
+				_Orders_SQLSave_Orders = value;
 				var cu =  Orders_SQLSave_Orders;
 				OnPropertyChanged(nameof(Orders_SQLSave_Orders), old, cu);
 			}
@@ -262,12 +262,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool Orders_SQLSave_Order_Details
 		{
-			get => adk;
+			get => _Orders_SQLSave_Order_Details;
 			set
 			{
-				if (adk == value) return;
+				if (_Orders_SQLSave_Order_Details == value) return;
 				var old =  Orders_SQLSave_Order_Details;
-				adk = value;
+				_Orders_SQLSave_Order_Details = value;
 				var cu =  Orders_SQLSave_Order_Details;
 				OnPropertyChanged(nameof(Orders_SQLSave_Order_Details), old, cu);
 			}
@@ -279,12 +279,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal DSPLine
 		{
-			get => adl;
+			get => _DSPLine;
 			set
 			{
-				if (decimal.Equals(adl, value)) return;
+				if (decimal.Equals(_DSPLine, value)) return;
 				var old =  DSPLine;
-				adl = value;
+				_DSPLine = value;
 				var cu =  DSPLine;
 				OnPropertyChanged(nameof(DSPLine), old, cu);
 			}
@@ -293,12 +293,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool prnLPT
 		{
-			get => adm;
+			get => _prnLPT;
 			set
 			{
-				if (adm == value) return;
+				if (_prnLPT == value) return;
 				var old =  prnLPT;
-				adm = value;
+				_prnLPT = value;
 				var cu =  prnLPT;
 				OnPropertyChanged(nameof(prnLPT), old, cu);
 			}
@@ -311,12 +311,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal prn_LPTFont
 		{
-			get => adn;
+			get => _prn_LPTFont;
 			set
 			{
-				if (decimal.Equals(adn, value)) return;
+				if (decimal.Equals(_prn_LPTFont, value)) return;
 				var old =  prn_LPTFont;
-				adn = value;
+				_prn_LPTFont = value;
 				var cu =  prn_LPTFont;
 				OnPropertyChanged(nameof(prn_LPTFont), old, cu);
 			}
@@ -325,12 +325,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool product_food
 		{
-			get => ado;
+			get => _product_food;
 			set
 			{
-				if (ado == value) return;
+				if (_product_food == value) return;
 				var old =  product_food;
-				ado = value;
+				_product_food = value;
 				var cu =  product_food;
 				OnPropertyChanged(nameof(product_food), old, cu);
 			}
@@ -339,14 +339,14 @@ namespace DORVOLIO.Winforms
 
 		public  string CusText
 		{
-			get => adp;
+			get => _CusText;
 			set
 			{
 				// A null value is stored as given. Nothing here trims or replaces it with an empty
 				// string, so readers of this property must handle null.
-				if (string.Equals(adp, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_CusText, value, StringComparison.Ordinal)) return;
 				var old =  CusText;
-				adp = value;
+				_CusText = value;
 				var cu =  CusText;
 				OnPropertyChanged(nameof(CusText), old, cu);
 			}
@@ -355,12 +355,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool CashDCtrlByAdmin
 		{
-			get => adq;
+			get => _CashDCtrlByAdmin;
 			set
 			{
-				if (adq == value) return;
+				if (_CashDCtrlByAdmin == value) return;
 				var old =  CashDCtrlByAdmin;
-				adq = value;
+				_CashDCtrlByAdmin = value;
 				var cu =  CashDCtrlByAdmin;
 				OnPropertyChanged(nameof(CashDCtrlByAdmin), old, cu);
 			}
@@ -369,12 +369,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool AutoAddUserCode
 		{
-			get => adr;
+			get => _AutoAddUserCode;
 			set
 			{
-				if (adr == value) return;
+				if (_AutoAddUserCode == value) return;
 				var old =  AutoAddUserCode;
-				adr = value;
+				_AutoAddUserCode = value;
 				var cu =  AutoAddUserCode;
 				OnPropertyChanged(nameof(AutoAddUserCode), old, cu);
 			}
@@ -387,12 +387,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  string POSNET_PORT
 		{
-			get => ads;
+			get => _POSNET_PORT;
 			set
 			{
-				if (string.Equals(ads, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_POSNET_PORT, value, StringComparison.Ordinal)) return;
 				var old =  POSNET_PORT;
-				ads = value;
+				_POSNET_PORT = value;
 				var cu =  POSNET_PORT;
 				OnPropertyChanged(nameof(POSNET_PORT), old, cu);
 			}
@@ -401,12 +401,12 @@ namespace DORVOLIO.Winforms
 
 		public  decimal DefaultPriceValue
 		{
-			get => adt;
+			get => _DefaultPriceValue;
 			set
 			{
-				if (decimal.Equals(adt, value)) return;
+				if (decimal.Equals(_DefaultPriceValue, value)) return;
 				var old =  DefaultPriceValue;
-				adt = value;
+				_DefaultPriceValue = value;
 				var cu =  DefaultPriceValue;
 				OnPropertyChanged(nameof(DefaultPriceValue), old, cu);
 			}
@@ -415,12 +415,12 @@ namespace DORVOLIO.Winforms
 
 		public  string Orders_Cus_AlbaranPath
 		{
-			get => adu;
+			get => _Orders_Cus_AlbaranPath;
 			set
 			{
-				if (string.Equals(adu, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_Orders_Cus_AlbaranPath, value, StringComparison.Ordinal)) return;
 				var old =  Orders_Cus_AlbaranPath;
-				adu = value;
+				_Orders_Cus_AlbaranPath = value;
 				var cu =  Orders_Cus_AlbaranPath;
 				OnPropertyChanged(nameof(Orders_Cus_AlbaranPath), old, cu);
 			}
@@ -429,12 +429,12 @@ namespace DORVOLIO.Winforms
 
 		public  string Orders_Cus_FacturaPath
 		{
-			get => adv;
+			get => _Orders_Cus_FacturaPath;
 			set
 			{
-				if (string.Equals(adv, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_Orders_Cus_FacturaPath, value, StringComparison.Ordinal)) return;
 				var old =  Orders_Cus_FacturaPath;
-				adv = value;
+				_Orders_Cus_FacturaPath = value;
 				var cu =  Orders_Cus_FacturaPath;
 				OnPropertyChanged(nameof(Orders_Cus_FacturaPath), old, cu);
 			}
@@ -443,12 +443,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool prnOrderTAX
 		{
-			get => adw;
+			get => _prnOrderTAX;
 			set
 			{
-				if (adw == value) return;
+				if (_prnOrderTAX == value) return;
 				var old =  prnOrderTAX;
-				adw = value;
+				_prnOrderTAX = value;
 				var cu =  prnOrderTAX;
 				OnPropertyChanged(nameof(prnOrderTAX), old, cu);
 			}
@@ -457,12 +457,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PrnTicketSplit
 		{
-			get => adx;
+			get => _PrnTicketSplit;
 			set
 			{
-				if (adx == value) return;
+				if (_PrnTicketSplit == value) return;
 				var old =  PrnTicketSplit;
-				adx = value;
+				_PrnTicketSplit = value;
 				var cu =  PrnTicketSplit;
 				OnPropertyChanged(nameof(PrnTicketSplit), old, cu);
 			}
@@ -471,12 +471,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PrnTicketSplit2
 		{
-			get => ady;
+			get => _PrnTicketSplit2;
 			set
 			{
-				if (ady == value) return;
+				if (_PrnTicketSplit2 == value) return;
 				var old =  PrnTicketSplit2;
-				ady = value;
+				_PrnTicketSplit2 = value;
 				var cu =  PrnTicketSplit2;
 				OnPropertyChanged(nameof(PrnTicketSplit2), old, cu);
 			}
@@ -489,12 +489,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  string DirectPrint_Port
 		{
-			get => adz;
+			get => _DirectPrint_Port;
 			set
 			{
-				if (string.Equals(adz, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_DirectPrint_Port, value, StringComparison.Ordinal)) return;
 				var old =  DirectPrint_Port;
-				adz = value;
+				_DirectPrint_Port = value;
 				var cu =  DirectPrint_Port;
 				OnPropertyChanged(nameof(DirectPrint_Port), old, cu);
 			}
@@ -503,12 +503,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool BarcodeRemark
 		{
-			get => aea;
+			get => _BarcodeRemark;
 			set
 			{
-				if (aea == value) return;
+				if (_BarcodeRemark == value) return;
 				var old =  BarcodeRemark;
-				aea = value;
+				_BarcodeRemark = value;
 				var cu =  BarcodeRemark;
 				OnPropertyChanged(nameof(BarcodeRemark), old, cu);
 			}
@@ -517,12 +517,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool CajeroNoOption
 		{
-			get => aeb;
+			get => _CajeroNoOption;
 			set
 			{
-				if (aeb == value) return;
+				if (_CajeroNoOption == value) return;
 				var old =  CajeroNoOption;
-				aeb = value;
+				_CajeroNoOption = value;
 				var cu =  CajeroNoOption;
 				OnPropertyChanged(nameof(CajeroNoOption), old, cu);
 			}
@@ -531,12 +531,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PuchaseInputPreBarcode
 		{
-			get => aec;
+			get => _PuchaseInputPreBarcode;
 			set
 			{
-				if (aec == value) return;
+				if (_PuchaseInputPreBarcode == value) return;
 				var old =  PuchaseInputPreBarcode;
-				aec = value;
+				_PuchaseInputPreBarcode = value;
 				var cu =  PuchaseInputPreBarcode;
 				OnPropertyChanged(nameof(PuchaseInputPreBarcode), old, cu);
 			}
@@ -545,12 +545,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrdersOutPutPrebarcodeRemark
 		{
-			get => aed;
+			get => _OrdersOutPutPrebarcodeRemark;
 			set
 			{
-				if (aed == value) return;
+				if (_OrdersOutPutPrebarcodeRemark == value) return;
 				var old =  OrdersOutPutPrebarcodeRemark;
-				aed = value;
+				_OrdersOutPutPrebarcodeRemark = value;
 				var cu =  OrdersOutPutPrebarcodeRemark;
 				OnPropertyChanged(nameof(OrdersOutPutPrebarcodeRemark), old, cu);
 			}
@@ -559,12 +559,12 @@ namespace DORVOLIO.Winforms
 
 		public  string NewVV
 		{
-			get => aee;
+			get => _NewVV;
 			set
 			{
-				if (string.Equals(aee, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_NewVV, value, StringComparison.Ordinal)) return;
 				var old =  NewVV;
-				aee = value;
+				_NewVV = value;
 				var cu =  NewVV;
 				OnPropertyChanged(nameof(NewVV), old, cu);
 			}
@@ -573,12 +573,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool NoShowOID
 		{
-			get => aef;
+			get => _NoShowOID;
 			set
 			{
-				if (aef == value) return;
+				if (_NoShowOID == value) return;
 				var old =  NoShowOID;
-				aef = value;
+				_NoShowOID = value;
 				var cu =  NoShowOID;
 				OnPropertyChanged(nameof(NoShowOID), old, cu);
 			}
@@ -590,12 +590,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal PreBarcodeAutoSelectTimeOut
 		{
-			get => aeg;
+			get => _PreBarcodeAutoSelectTimeOut;
 			set
 			{
-				if (decimal.Equals(aeg, value)) return;
+				if (decimal.Equals(_PreBarcodeAutoSelectTimeOut, value)) return;
 				var old =  PreBarcodeAutoSelectTimeOut;
-				aeg = value;
+				_PreBarcodeAutoSelectTimeOut = value;
 				var cu =  PreBarcodeAutoSelectTimeOut;
 				OnPropertyChanged(nameof(PreBarcodeAutoSelectTimeOut), old, cu);
 			}
@@ -604,12 +604,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PreBarcodeMuitCodesAutoSelect
 		{
-			get => aeh;
+			get => _PreBarcodeMuitCodesAutoSelect;
 			set
 			{
-				if (aeh == value) return;
+				if (_PreBarcodeMuitCodesAutoSelect == value) return;
 				var old =  PreBarcodeMuitCodesAutoSelect;
-				aeh = value;
+				_PreBarcodeMuitCodesAutoSelect = value;
 				var cu =  PreBarcodeMuitCodesAutoSelect;
 				OnPropertyChanged(nameof(PreBarcodeMuitCodesAutoSelect), old, cu);
 			}
@@ -618,12 +618,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ShowA1
 		{
-			get => aei;
+			get => _ShowA1;
 			set
 			{
-				if (aei == value) return;
+				if (_ShowA1 == value) return;
 				var old =  ShowA1;
-				aei = value;
+				_ShowA1 = value;
 				var cu =  ShowA1;
 				OnPropertyChanged(nameof(ShowA1), old, cu);
 			}
@@ -632,12 +632,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ShowA2
 		{
-			get => aej;
+			get => _ShowA2;
 			set
 			{
-				if (aej == value) return;
+				if (_ShowA2 == value) return;
 				var old =  ShowA2;
-				aej = value;
+				_ShowA2 = value;
 				var cu =  ShowA2;
 				OnPropertyChanged(nameof(ShowA2), old, cu);
 			}
@@ -646,12 +646,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ShowA3
 		{
-			get => aek;
+			get => _ShowA3;
 			set
 			{
-				if (aek == value) return;
+				if (_ShowA3 == value) return;
 				var old =  ShowA3;
-				aek = value;
+				_ShowA3 = value;
 				var cu =  ShowA3;
 				OnPropertyChanged(nameof(ShowA3), old, cu);
 			}
@@ -660,12 +660,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ShowA4
 		{
-			get => ael;
+			get => _ShowA4;
 			set
 			{
-				if (ael == value) return;
+				if (_ShowA4 == value) return;
 				var old =  ShowA4;
-				ael = value;
+				_ShowA4 = value;
 				var cu =  ShowA4;
 				OnPropertyChanged(nameof(ShowA4), old, cu);
 			}
@@ -674,12 +674,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ImpDirectPrice2
 		{
-			get => aem;
+			get => _ImpDirectPrice2;
 			set
 			{
-				if (aem == value) return;
+				if (_ImpDirectPrice2 == value) return;
 				var old =  ImpDirectPrice2;
-				aem = value;
+				_ImpDirectPrice2 = value;
 				var cu =  ImpDirectPrice2;
 				OnPropertyChanged(nameof(ImpDirectPrice2), old, cu);
 			}
@@ -688,12 +688,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrdersPriceReadonly
 		{
-			get => aen;
+			get => _OrdersPriceReadonly;
 			set
 			{
-				if (aen == value) return;
+				if (_OrdersPriceReadonly == value) return;
 				var old =  OrdersPriceReadonly;
-				aen = value;
+				_OrdersPriceReadonly = value;
 				var cu =  OrdersPriceReadonly;
 				OnPropertyChanged(nameof(OrdersPriceReadonly), old, cu);
 			}
@@ -705,12 +705,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  int PucheseConunt
 		{
-			get => aeo;
+			get => _PucheseConunt;
 			set
 			{
-				if (aeo == value) return;
+				if (_PucheseConunt == value) return;
 				var old =  PucheseConunt;
-				aeo = value;
+				_PucheseConunt = value;
 				var cu =  PucheseConunt;
 				OnPropertyChanged(nameof(PucheseConunt), old, cu);
 			}
@@ -719,12 +719,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PanDianJi_1
 		{
-			get => aep;
+			get => _PanDianJi_1;
 			set
 			{
-				if (aep == value) return;
+				if (_PanDianJi_1 == value) return;
 				var old =  PanDianJi_1;
-				aep = value;
+				_PanDianJi_1 = value;
 				var cu =  PanDianJi_1;
 				OnPropertyChanged(nameof(PanDianJi_1), old, cu);
 			}
@@ -733,12 +733,12 @@ namespace DORVOLIO.Winforms
 
 		public  string PanDianJiModel
 		{
-			get => aeq;
+			get => _PanDianJiModel;
 			set
 			{
-				if (string.Equals(aeq, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_PanDianJiModel, value, StringComparison.Ordinal)) return;
 				var old =  PanDianJiModel;
-				aeq = value;
+				_PanDianJiModel = value;
 				var cu =  PanDianJiModel;
 				OnPropertyChanged(nameof(PanDianJiModel), old, cu);
 			}
@@ -751,12 +751,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  string PDJ_AutoRecivedDataString
 		{
-			get => aer;
+			get => _PDJ_AutoRecivedDataString;
 			set
 			{
-				if (string.Equals(aer, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_PDJ_AutoRecivedDataString, value, StringComparison.Ordinal)) return;
 				var old =  PDJ_AutoRecivedDataString;
-				aer = value;
+				_PDJ_AutoRecivedDataString = value;
 				var cu =  PDJ_AutoRecivedDataString;
 				OnPropertyChanged(nameof(PDJ_AutoRecivedDataString), old, cu);
 			}
@@ -765,12 +765,12 @@ namespace DORVOLIO.Winforms
 
 		public  string PDJ_AutoSendDataString
 		{
-			get => aes;
+			get => _PDJ_AutoSendDataString;
 			set
 			{
-				if (string.Equals(aes, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_PDJ_AutoSendDataString, value, StringComparison.Ordinal)) return;
 				var old =  PDJ_AutoSendDataString;
-				aes = value;
+				_PDJ_AutoSendDataString = value;
 				var cu =  PDJ_AutoSendDataString;
 				OnPropertyChanged(nameof(PDJ_AutoSendDataString), old, cu);
 			}
@@ -779,12 +779,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PDJ_SlientMode
 		{
-			get => aet;
+			get => _PDJ_SlientMode;
 			set
 			{
-				if (aet == value) return;
+				if (_PDJ_SlientMode == value) return;
 				var old =  PDJ_SlientMode;
-				aet = value;
+				_PDJ_SlientMode = value;
 				var cu =  PDJ_SlientMode;
 				OnPropertyChanged(nameof(PDJ_SlientMode), old, cu);
 			}
@@ -793,12 +793,12 @@ namespace DORVOLIO.Winforms
 
 		public  string PDJ_ComName
 		{
-			get => aeu;
+			get => _PDJ_ComName;
 			set
 			{
-				if (string.Equals(aeu, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_PDJ_ComName, value, StringComparison.Ordinal)) return;
 				var old =  PDJ_ComName;
-				aeu = value;
+				_PDJ_ComName = value;
 				var cu =  PDJ_ComName;
 				OnPropertyChanged(nameof(PDJ_ComName), old, cu);
 			}
@@ -807,12 +807,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PDA_Mode2
 		{
-			get => aev;
+			get => _PDA_Mode2;
 			set
 			{
-				if (aev == value) return;
+				if (_PDA_Mode2 == value) return;
 				var old =  PDA_Mode2;
-				aev = value;
+				_PDA_Mode2 = value;
 				var cu =  PDA_Mode2;
 				OnPropertyChanged(nameof(PDA_Mode2), old, cu);
 			}
@@ -821,12 +821,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool Use3SerialFacturaID
 		{
-			get => aew;
+			get => _Use3SerialFacturaID;
 			set
 			{
-				if (aew == value) return;
+				if (_Use3SerialFacturaID == value) return;
 				var old =  Use3SerialFacturaID;
-				aew = value;
+				_Use3SerialFacturaID = value;
 				var cu =  Use3SerialFacturaID;
 				OnPropertyChanged(nameof(Use3SerialFacturaID), old, cu);
 			}
@@ -835,12 +835,12 @@ namespace DORVOLIO.Winforms
 
 		public  string F2_Txt
 		{
-			get => aex;
+			get => _F2_Txt;
 			set
 			{
-				if (string.Equals(aex, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_F2_Txt, value, StringComparison.Ordinal)) return;
 				var old =  F2_Txt;
-				aex = value;
+				_F2_Txt = value;
 				var cu =  F2_Txt;
 				OnPropertyChanged(nameof(F2_Txt), old, cu);
 			}
@@ -849,12 +849,12 @@ namespace DORVOLIO.Winforms
 
 		public  string F3_Txt
 		{
-			get => aey;
+			get => _F3_Txt;
 			set
 			{
-				if (string.Equals(aey, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_F3_Txt, value, StringComparison.Ordinal)) return;
 				var old =  F3_Txt;
-				aey = value;
+				_F3_Txt = value;
 				var cu =  F3_Txt;
 				OnPropertyChanged(nameof(F3_Txt), old, cu);
 			}
@@ -863,12 +863,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ComInicio
 		{
-			get => aez;
+			get => _ComInicio;
 			set
 			{
-				if (aez == value) return;
+				if (_ComInicio == value) return;
 				var old =  ComInicio;
-				aez = value;
+				_ComInicio = value;
 				var cu =  ComInicio;
 				OnPropertyChanged(nameof(ComInicio), old, cu);
 			}
@@ -877,12 +877,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrdersPunto
 		{
-			get => afa;
+			get => _OrdersPunto;
 			set
 			{
-				if (afa == value) return;
+				if (_OrdersPunto == value) return;
 				var old =  OrdersPunto;
-				afa = value;
+				_OrdersPunto = value;
 				var cu =  OrdersPunto;
 				OnPropertyChanged(nameof(OrdersPunto), old, cu);
 			}
@@ -895,12 +895,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal OrderPuntoRate
 		{
-			get => afb;
+			get => _OrderPuntoRate;
 			set
 			{
-				if (decimal.Equals(afb, value)) return;
+				if (decimal.Equals(_OrderPuntoRate, value)) return;
 				var old =  OrderPuntoRate;
-				afb = value;
+				_OrderPuntoRate = value;
 				var cu =  OrderPuntoRate;
 				OnPropertyChanged(nameof(OrderPuntoRate), old, cu);
 			}
@@ -909,12 +909,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool CajeroNoShowStock
 		{
-			get => afc;
+			get => _CajeroNoShowStock;
 			set
 			{
-				if (afc == value) return;
+				if (_CajeroNoShowStock == value) return;
 				var old =  CajeroNoShowStock;
-				afc = value;
+				_CajeroNoShowStock = value;
 				var cu =  CajeroNoShowStock;
 				OnPropertyChanged(nameof(CajeroNoShowStock), old, cu);
 			}
@@ -923,12 +923,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool ListNoDelButton
 		{
-			get => afd;
+			get => _ListNoDelButton;
 			set
 			{
-				if (afd == value) return;
+				if (_ListNoDelButton == value) return;
 				var old =  ListNoDelButton;
-				afd = value;
+				_ListNoDelButton = value;
 				var cu =  ListNoDelButton;
 				OnPropertyChanged(nameof(ListNoDelButton), old, cu);
 			}
@@ -937,12 +937,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool PanDianJi_ExportePVP0
 		{
-			get => afe;
+			get => _PanDianJi_ExportePVP0;
 			set
 			{
-				if (afe == value) return;
+				if (_PanDianJi_ExportePVP0 == value) return;
 				var old =  PanDianJi_ExportePVP0;
-				afe = value;
+				_PanDianJi_ExportePVP0 = value;
 				var cu =  PanDianJi_ExportePVP0;
 				OnPropertyChanged(nameof(PanDianJi_ExportePVP0), old, cu);
 			}
@@ -955,12 +955,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal PandianjiPNAME_Leaght
 		{
-			get => aff;
+			get => _PandianjiPNAME_Leaght;
 			set
 			{
-				if (decimal.Equals(aff, value)) return;
+				if (decimal.Equals(_PandianjiPNAME_Leaght, value)) return;
 				var old =  PandianjiPNAME_Leaght;
-				aff = value;
+				_PandianjiPNAME_Leaght = value;
 				var cu =  PandianjiPNAME_Leaght;
 				OnPropertyChanged(nameof(PandianjiPNAME_Leaght), old, cu);
 			}
@@ -973,12 +973,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal Ropa_Size_Step
 		{
-			get => afg;
+			get => _Ropa_Size_Step;
 			set
 			{
-				if (decimal.Equals(afg, value)) return;
+				if (decimal.Equals(_Ropa_Size_Step, value)) return;
 				var old =  Ropa_Size_Step;
-				afg = value;
+				_Ropa_Size_Step = value;
 				var cu =  Ropa_Size_Step;
 				OnPropertyChanged(nameof(Ropa_Size_Step), old, cu);
 			}
@@ -987,12 +987,12 @@ namespace DORVOLIO.Winforms
 
 		public  string Cus_Dto_1
 		{
-			get => afh;
+			get => _Cus_Dto_1;
 			set
 			{
-				if (string.Equals(afh, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_Cus_Dto_1, value, StringComparison.Ordinal)) return;
 				var old =  Cus_Dto_1;
-				afh = value;
+				_Cus_Dto_1 = value;
 				var cu =  Cus_Dto_1;
 				OnPropertyChanged(nameof(Cus_Dto_1), old, cu);
 			}
@@ -1001,12 +1001,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrderProductUseP4Dto
 		{
-			get => afi;
+			get => _OrderProductUseP4Dto;
 			set
 			{
-				if (afi == value) return;
+				if (_OrderProductUseP4Dto == value) return;
 				var old =  OrderProductUseP4Dto;
-				afi = value;
+				_OrderProductUseP4Dto = value;
 				var cu =  OrderProductUseP4Dto;
 				OnPropertyChanged(nameof(OrderProductUseP4Dto), old, cu);
 			}
@@ -1015,12 +1015,12 @@ namespace DORVOLIO.Winforms
 
 		public  string ProductCanNotDto
 		{
-			get => afj;
+			get => _ProductCanNotDto;
 			set
 			{
-				if (string.Equals(afj, value, StringComparison.Ordinal)) return;
+				if (string.Equals(_ProductCanNotDto, value, StringComparison.Ordinal)) return;
 				var old =  ProductCanNotDto;
-				afj = value;
+				_ProductCanNotDto = value;
 				var cu =  ProductCanNotDto;
 				OnPropertyChanged(nameof(ProductCanNotDto), old, cu);
 			}
@@ -1029,12 +1029,12 @@ namespace DORVOLIO.Winforms
 
 		public  bool OrdersFacturaCobocalleja
 		{
-			get => afk;
+			get => _OrdersFacturaCobocalleja;
 			set
 			{
-				if (afk == value) return;
+				if (_OrdersFacturaCobocalleja == value) return;
 				var old =  OrdersFacturaCobocalleja;
-				afk = value;
+				_OrdersFacturaCobocalleja = value;
 				var cu =  OrdersFacturaCobocalleja;
 				OnPropertyChanged(nameof(OrdersFacturaCobocalleja), old, cu);
 			}
@@ -1047,12 +1047,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  bool RemoteSlientMode
 		{
-			get => afl;
+			get => _RemoteSlientMode;
 			set
 			{
-				if (afl == value) return;
+				if (_RemoteSlientMode == value) return;
 				var old =  RemoteSlientMode;
-				afl = value;
+				_RemoteSlientMode = value;
 				var cu =  RemoteSlientMode;
 				OnPropertyChanged(nameof(RemoteSlientMode), old, cu);
 			}
@@ -1065,12 +1065,12 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  bool RemoteSQL
 		{
-			get => afm;
+			get => _RemoteSQL;
 			set
 			{
-				if (afm == value) return;
+				if (_RemoteSQL == value) return;
 				var old =  RemoteSQL;
-				afm = value;
+				_RemoteSQL = value;
 				var cu =  RemoteSQL;
 				OnPropertyChanged(nameof(RemoteSQL), old, cu);
 			}
@@ -1083,14 +1083,14 @@ namespace DORVOLIO.Winforms
 		/// </summary>
 		public  decimal RemotePort
 		{
-			get => afn;
+			get => _RemotePort;
 			set
 			{
 				// As with the other decimals, 1433 and 1433.0 compare equal, so changing only the
 				// scale raises no notification.
-				if (decimal.Equals(afn, value)) return;
+				if (decimal.Equals(_RemotePort, value)) return;
 				var old =  RemotePort;
-				afn = value;
+				_RemotePort = value;
 				var cu =  RemotePort;
 				OnPropertyChanged(nameof(RemotePort), old, cu);
 			}

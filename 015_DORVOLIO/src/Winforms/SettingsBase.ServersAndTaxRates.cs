@@ -12,20 +12,20 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public Boolean puShowCode
         {
-            get { return this.aic; }
+            get { return this._puShowCode; }
             set
             {
                 SettingsBase caller = this;
                 // The early return means a repeated assignment of an equal value raises no
                 // notification. Listeners see only real changes.
-                if ((this.aic == value))
+                if ((this._puShowCode == value))
                 {
                     return;
                 }
                 // The old value has to be read before the store below. Reading it afterwards would
                 // make old and new identical in the notification.
                 object oldValue = caller.puShowCode;
-                this.aic = value;
+                this._puShowCode = value;
                 // The new value is read back through the getter rather than taken from the
                 // argument, so the notification carries what the property now reports.
                 object newValue = caller.puShowCode;
@@ -40,7 +40,7 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afo;
+                return this._SMSserver;
             }
             set
             {
@@ -48,12 +48,12 @@ namespace DORVOLIO.Winforms
                 // String == compares content, not references. An equal string from another source
                 // is treated as unchanged, but null and "" count as different, so switching
                 // between them raises a notification.
-                if ((this.afo == value))
+                if ((this._SMSserver == value))
                 {
                     return;
                 }
                 object oldValue = caller.SMSserver;
-                this.afo = value;
+                this._SMSserver = value;
                 object newValue = caller.SMSserver;
                 this.OnPropertyChanged("SMSserver", oldValue, newValue);
             }
@@ -63,17 +63,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afp;
+                return this._SMSserverDDNS;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afp == value))
+                if ((this._SMSserverDDNS == value))
                 {
                     return;
                 }
                 object oldValue = caller.SMSserverDDNS;
-                this.afp = value;
+                this._SMSserverDDNS = value;
                 object newValue = caller.SMSserverDDNS;
                 this.OnPropertyChanged("SMSserverDDNS", oldValue, newValue);
             }
@@ -83,19 +83,19 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afq;
+                return this._MainDiamelBits;
             }
             set
             {
                 SettingsBase caller = this;
                 // Decimal equality ignores scale, so 2m == 2.00m is true. Assigning 2.00m over a
                 // stored 2m is skipped, and the stored value keeps its old scale.
-                if ((this.afq == value))
+                if ((this._MainDiamelBits == value))
                 {
                     return;
                 }
                 object oldValue = caller.MainDiamelBits;
-                this.afq = value;
+                this._MainDiamelBits = value;
                 object newValue = caller.MainDiamelBits;
                 this.OnPropertyChanged("MainDiamelBits", oldValue, newValue);
             }
@@ -105,17 +105,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afr;
+                return this._MainSaleDiamelBits;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afr == value))
+                if ((this._MainSaleDiamelBits == value))
                 {
                     return;
                 }
                 object oldValue = caller.MainSaleDiamelBits;
-                this.afr = value;
+                this._MainSaleDiamelBits = value;
                 object newValue = caller.MainSaleDiamelBits;
                 this.OnPropertyChanged("MainSaleDiamelBits", oldValue, newValue);
             }
@@ -125,17 +125,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afs;
+                return this._StockShowSuppliers;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afs == value))
+                if ((this._StockShowSuppliers == value))
                 {
                     return;
                 }
                 object oldValue = caller.StockShowSuppliers;
-                this.afs = value;
+                this._StockShowSuppliers = value;
                 object newValue = caller.StockShowSuppliers;
                 this.OnPropertyChanged("StockShowSuppliers", oldValue, newValue);
             }
@@ -145,17 +145,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aft;
+                return this._PUNTOServer;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aft == value))
+                if ((this._PUNTOServer == value))
                 {
                     return;
                 }
                 object oldValue = caller.PUNTOServer;
-                this.aft = value;
+                this._PUNTOServer = value;
                 object newValue = caller.PUNTOServer;
                 this.OnPropertyChanged("PUNTOServer", oldValue, newValue);
             }
@@ -165,17 +165,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afu;
+                return this._PUNTOServerDDNS;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afu == value))
+                if ((this._PUNTOServerDDNS == value))
                 {
                     return;
                 }
                 object oldValue = caller.PUNTOServerDDNS;
-                this.afu = value;
+                this._PUNTOServerDDNS = value;
                 object newValue = caller.PUNTOServerDDNS;
                 this.OnPropertyChanged("PUNTOServerDDNS", oldValue, newValue);
             }
@@ -185,17 +185,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afv;
+                return this._CustomerList_VIP;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afv == value))
+                if ((this._CustomerList_VIP == value))
                 {
                     return;
                 }
                 object oldValue = caller.CustomerList_VIP;
-                this.afv = value;
+                this._CustomerList_VIP = value;
                 object newValue = caller.CustomerList_VIP;
                 this.OnPropertyChanged("CustomerList_VIP", oldValue, newValue);
             }
@@ -205,17 +205,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afw;
+                return this._RemotePunto;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afw == value))
+                if ((this._RemotePunto == value))
                 {
                     return;
                 }
                 object oldValue = caller.RemotePunto;
-                this.afw = value;
+                this._RemotePunto = value;
                 object newValue = caller.RemotePunto;
                 this.OnPropertyChanged("RemotePunto", oldValue, newValue);
             }
@@ -225,17 +225,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afx;
+                return this._PUNTOSqlLocal;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afx == value))
+                if ((this._PUNTOSqlLocal == value))
                 {
                     return;
                 }
                 object oldValue = caller.PUNTOSqlLocal;
-                this.afx = value;
+                this._PUNTOSqlLocal = value;
                 object newValue = caller.PUNTOSqlLocal;
                 this.OnPropertyChanged("PUNTOSqlLocal", oldValue, newValue);
             }
@@ -245,17 +245,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afy;
+                return this._PrnHead2WhenFac;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afy == value))
+                if ((this._PrnHead2WhenFac == value))
                 {
                     return;
                 }
                 object oldValue = caller.PrnHead2WhenFac;
-                this.afy = value;
+                this._PrnHead2WhenFac = value;
                 object newValue = caller.PrnHead2WhenFac;
                 this.OnPropertyChanged("PrnHead2WhenFac", oldValue, newValue);
             }
@@ -265,17 +265,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.afz;
+                return this._ProductNoInportImageUseSupplyID;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.afz == value))
+                if ((this._ProductNoInportImageUseSupplyID == value))
                 {
                     return;
                 }
                 object oldValue = caller.ProductNoInportImageUseSupplyID;
-                this.afz = value;
+                this._ProductNoInportImageUseSupplyID = value;
                 object newValue = caller.ProductNoInportImageUseSupplyID;
                 this.OnPropertyChanged("ProductNoInportImageUseSupplyID", oldValue, newValue);
             }
@@ -285,17 +285,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aga;
+                return this._ProductAutoClearExipDtoDate;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aga == value))
+                if ((this._ProductAutoClearExipDtoDate == value))
                 {
                     return;
                 }
                 object oldValue = caller.ProductAutoClearExipDtoDate;
-                this.aga = value;
+                this._ProductAutoClearExipDtoDate = value;
                 object newValue = caller.ProductAutoClearExipDtoDate;
                 this.OnPropertyChanged("ProductAutoClearExipDtoDate", oldValue, newValue);
             }
@@ -305,17 +305,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agb;
+                return this._ProductAddNoFill;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agb == value))
+                if ((this._ProductAddNoFill == value))
                 {
                     return;
                 }
                 object oldValue = caller.ProductAddNoFill;
-                this.agb = value;
+                this._ProductAddNoFill = value;
                 object newValue = caller.ProductAddNoFill;
                 this.OnPropertyChanged("ProductAddNoFill", oldValue, newValue);
             }
@@ -325,17 +325,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agc;
+                return this._ReportAM;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agc == value))
+                if ((this._ReportAM == value))
                 {
                     return;
                 }
                 object oldValue = caller.ReportAM;
-                this.agc = value;
+                this._ReportAM = value;
                 object newValue = caller.ReportAM;
                 this.OnPropertyChanged("ReportAM", oldValue, newValue);
             }
@@ -345,17 +345,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agd;
+                return this._RemoteShopNumber;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agd == value))
+                if ((this._RemoteShopNumber == value))
                 {
                     return;
                 }
                 object oldValue = caller.RemoteShopNumber;
-                this.agd = value;
+                this._RemoteShopNumber = value;
                 object newValue = caller.RemoteShopNumber;
                 this.OnPropertyChanged("RemoteShopNumber", oldValue, newValue);
             }
@@ -365,17 +365,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.age;
+                return this._OrdersEmployyeDayReport;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.age == value))
+                if ((this._OrdersEmployyeDayReport == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrdersEmployyeDayReport;
-                this.age = value;
+                this._OrdersEmployyeDayReport = value;
                 object newValue = caller.OrdersEmployyeDayReport;
                 this.OnPropertyChanged("OrdersEmployyeDayReport", oldValue, newValue);
             }
@@ -385,17 +385,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agf;
+                return this._OrderF8NoShowEveryThing;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agf == value))
+                if ((this._OrderF8NoShowEveryThing == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderF8NoShowEveryThing;
-                this.agf = value;
+                this._OrderF8NoShowEveryThing = value;
                 object newValue = caller.OrderF8NoShowEveryThing;
                 this.OnPropertyChanged("OrderF8NoShowEveryThing", oldValue, newValue);
             }
@@ -405,17 +405,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agg;
+                return this._OrdersTicketDetailsNoIncTax;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agg == value))
+                if ((this._OrdersTicketDetailsNoIncTax == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrdersTicketDetailsNoIncTax;
-                this.agg = value;
+                this._OrdersTicketDetailsNoIncTax = value;
                 object newValue = caller.OrdersTicketDetailsNoIncTax;
                 this.OnPropertyChanged("OrdersTicketDetailsNoIncTax", oldValue, newValue);
             }
@@ -425,17 +425,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agh;
+                return this._UseDoublePassword;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agh == value))
+                if ((this._UseDoublePassword == value))
                 {
                     return;
                 }
                 object oldValue = caller.UseDoublePassword;
-                this.agh = value;
+                this._UseDoublePassword = value;
                 object newValue = caller.UseDoublePassword;
                 this.OnPropertyChanged("UseDoublePassword", oldValue, newValue);
             }
@@ -445,17 +445,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agi;
+                return this._newVisionREG;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agi == value))
+                if ((this._newVisionREG == value))
                 {
                     return;
                 }
                 object oldValue = caller.newVisionREG;
-                this.agi = value;
+                this._newVisionREG = value;
                 object newValue = caller.newVisionREG;
                 this.OnPropertyChanged("newVisionREG", oldValue, newValue);
             }
@@ -465,17 +465,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agj;
+                return this._VIP_Dto_WZ;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agj == value))
+                if ((this._VIP_Dto_WZ == value))
                 {
                     return;
                 }
                 object oldValue = caller.VIP_Dto_WZ;
-                this.agj = value;
+                this._VIP_Dto_WZ = value;
                 object newValue = caller.VIP_Dto_WZ;
                 this.OnPropertyChanged("VIP_Dto_WZ", oldValue, newValue);
             }
@@ -485,17 +485,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agk;
+                return this._PDA2;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agk == value))
+                if ((this._PDA2 == value))
                 {
                     return;
                 }
                 object oldValue = caller.PDA2;
-                this.agk = value;
+                this._PDA2 = value;
                 object newValue = caller.PDA2;
                 this.OnPropertyChanged("PDA2", oldValue, newValue);
             }
@@ -505,17 +505,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agl;
+                return this._OrdersDtoDto;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agl == value))
+                if ((this._OrdersDtoDto == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrdersDtoDto;
-                this.agl = value;
+                this._OrdersDtoDto = value;
                 object newValue = caller.OrdersDtoDto;
                 this.OnPropertyChanged("OrdersDtoDto", oldValue, newValue);
             }
@@ -525,17 +525,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agm;
+                return this._Imp3Units;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agm == value))
+                if ((this._Imp3Units == value))
                 {
                     return;
                 }
                 object oldValue = caller.Imp3Units;
-                this.agm = value;
+                this._Imp3Units = value;
                 object newValue = caller.Imp3Units;
                 this.OnPropertyChanged("Imp3Units", oldValue, newValue);
             }
@@ -545,17 +545,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agn;
+                return this._SQL_Import;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agn == value))
+                if ((this._SQL_Import == value))
                 {
                     return;
                 }
                 object oldValue = caller.SQL_Import;
-                this.agn = value;
+                this._SQL_Import = value;
                 object newValue = caller.SQL_Import;
                 this.OnPropertyChanged("SQL_Import", oldValue, newValue);
             }
@@ -565,17 +565,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ago;
+                return this._OrderListShowEmplyye;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ago == value))
+                if ((this._OrderListShowEmplyye == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderListShowEmplyye;
-                this.ago = value;
+                this._OrderListShowEmplyye = value;
                 object newValue = caller.OrderListShowEmplyye;
                 this.OnPropertyChanged("OrderListShowEmplyye", oldValue, newValue);
             }
@@ -585,17 +585,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agp;
+                return this._OrderOrderByLast2Codes;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agp == value))
+                if ((this._OrderOrderByLast2Codes == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderOrderByLast2Codes;
-                this.agp = value;
+                this._OrderOrderByLast2Codes = value;
                 object newValue = caller.OrderOrderByLast2Codes;
                 this.OnPropertyChanged("OrderOrderByLast2Codes", oldValue, newValue);
             }
@@ -605,17 +605,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agq;
+                return this._OrdersSyncPriceChange;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agq == value))
+                if ((this._OrdersSyncPriceChange == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrdersSyncPriceChange;
-                this.agq = value;
+                this._OrdersSyncPriceChange = value;
                 object newValue = caller.OrdersSyncPriceChange;
                 this.OnPropertyChanged("OrdersSyncPriceChange", oldValue, newValue);
             }
@@ -625,21 +625,21 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agr;
+                return this._DefaultTax;
             }
             set
             {
                 SettingsBase caller = this;
                 // Float equality is false for NaN against NaN. Assigning NaN therefore always
                 // stores and notifies, even when DefaultTax is already NaN.
-                if ((this.agr == value))
+                if ((this._DefaultTax == value))
                 {
                     return;
                 }
                 // The float is boxed here. Listeners receive a float object, unlike the decimal
                 // rates further down.
                 object oldValue = caller.DefaultTax;
-                this.agr = value;
+                this._DefaultTax = value;
                 object newValue = caller.DefaultTax;
                 this.OnPropertyChanged("DefaultTax", oldValue, newValue);
             }
@@ -649,17 +649,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ags;
+                return this._PrintedNoChgOrdersDetails;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ags == value))
+                if ((this._PrintedNoChgOrdersDetails == value))
                 {
                     return;
                 }
                 object oldValue = caller.PrintedNoChgOrdersDetails;
-                this.ags = value;
+                this._PrintedNoChgOrdersDetails = value;
                 object newValue = caller.PrintedNoChgOrdersDetails;
                 this.OnPropertyChanged("PrintedNoChgOrdersDetails", oldValue, newValue);
             }
@@ -669,19 +669,19 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agt;
+                return this._IVA_SYS3;
             }
             set
             {
                 SettingsBase caller = this;
                 // Decimal comparison as in MainDiamelBits: values that differ only in trailing
                 // zeros, such as 21m and 21.0m, are treated as equal and not stored.
-                if ((this.agt == value))
+                if ((this._IVA_SYS3 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS3;
-                this.agt = value;
+                this._IVA_SYS3 = value;
                 object newValue = caller.IVA_SYS3;
                 this.OnPropertyChanged("IVA_SYS3", oldValue, newValue);
             }
@@ -691,17 +691,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agu;
+                return this._IVA_SYS2;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agu == value))
+                if ((this._IVA_SYS2 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS2;
-                this.agu = value;
+                this._IVA_SYS2 = value;
                 object newValue = caller.IVA_SYS2;
                 this.OnPropertyChanged("IVA_SYS2", oldValue, newValue);
             }
@@ -711,17 +711,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agv;
+                return this._IVA_SYS1;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agv == value))
+                if ((this._IVA_SYS1 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS1;
-                this.agv = value;
+                this._IVA_SYS1 = value;
                 object newValue = caller.IVA_SYS1;
                 this.OnPropertyChanged("IVA_SYS1", oldValue, newValue);
             }
@@ -731,17 +731,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agw;
+                return this._IVA_SYS1_1;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agw == value))
+                if ((this._IVA_SYS1_1 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS1_1;
-                this.agw = value;
+                this._IVA_SYS1_1 = value;
                 object newValue = caller.IVA_SYS1_1;
                 this.OnPropertyChanged("IVA_SYS1_1", oldValue, newValue);
             }
@@ -751,17 +751,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agx;
+                return this._IVA_SYS2_1;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agx == value))
+                if ((this._IVA_SYS2_1 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS2_1;
-                this.agx = value;
+                this._IVA_SYS2_1 = value;
                 object newValue = caller.IVA_SYS2_1;
                 this.OnPropertyChanged("IVA_SYS2_1", oldValue, newValue);
             }
@@ -771,17 +771,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agy;
+                return this._IVA_SYS3_1;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agy == value))
+                if ((this._IVA_SYS3_1 == value))
                 {
                     return;
                 }
                 object oldValue = caller.IVA_SYS3_1;
-                this.agy = value;
+                this._IVA_SYS3_1 = value;
                 object newValue = caller.IVA_SYS3_1;
                 this.OnPropertyChanged("IVA_SYS3_1", oldValue, newValue);
             }
@@ -791,17 +791,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.agz;
+                return this._OrderCountNegativeIsBroken;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.agz == value))
+                if ((this._OrderCountNegativeIsBroken == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderCountNegativeIsBroken;
-                this.agz = value;
+                this._OrderCountNegativeIsBroken = value;
                 object newValue = caller.OrderCountNegativeIsBroken;
                 this.OnPropertyChanged("OrderCountNegativeIsBroken", oldValue, newValue);
             }
@@ -811,17 +811,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aha;
+                return this._TxtFilterRule;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aha == value))
+                if ((this._TxtFilterRule == value))
                 {
                     return;
                 }
                 object oldValue = caller.TxtFilterRule;
-                this.aha = value;
+                this._TxtFilterRule = value;
                 object newValue = caller.TxtFilterRule;
                 this.OnPropertyChanged("TxtFilterRule", oldValue, newValue);
             }
@@ -831,17 +831,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahb;
+                return this._Todo1004;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahb == value))
+                if ((this._Todo1004 == value))
                 {
                     return;
                 }
                 object oldValue = caller.Todo1004;
-                this.ahb = value;
+                this._Todo1004 = value;
                 object newValue = caller.Todo1004;
                 this.OnPropertyChanged("Todo1004", oldValue, newValue);
             }
@@ -851,17 +851,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahc;
+                return this._puPriceFactory;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahc == value))
+                if ((this._puPriceFactory == value))
                 {
                     return;
                 }
                 object oldValue = caller.puPriceFactory;
-                this.ahc = value;
+                this._puPriceFactory = value;
                 object newValue = caller.puPriceFactory;
                 this.OnPropertyChanged("puPriceFactory", oldValue, newValue);
             }
@@ -871,17 +871,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahd;
+                return this._OrderImpClientDatesNoTransToRemark;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahd == value))
+                if ((this._OrderImpClientDatesNoTransToRemark == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderImpClientDatesNoTransToRemark;
-                this.ahd = value;
+                this._OrderImpClientDatesNoTransToRemark = value;
                 object newValue = caller.OrderImpClientDatesNoTransToRemark;
                 this.OnPropertyChanged("OrderImpClientDatesNoTransToRemark", oldValue, newValue);
             }
@@ -891,17 +891,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahe;
+                return this._DianHuoFTP;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahe == value))
+                if ((this._DianHuoFTP == value))
                 {
                     return;
                 }
                 object oldValue = caller.DianHuoFTP;
-                this.ahe = value;
+                this._DianHuoFTP = value;
                 object newValue = caller.DianHuoFTP;
                 this.OnPropertyChanged("DianHuoFTP", oldValue, newValue);
             }
@@ -911,17 +911,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahf;
+                return this._SyncTimes;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahf == value))
+                if ((this._SyncTimes == value))
                 {
                     return;
                 }
                 object oldValue = caller.SyncTimes;
-                this.ahf = value;
+                this._SyncTimes = value;
                 object newValue = caller.SyncTimes;
                 this.OnPropertyChanged("SyncTimes", oldValue, newValue);
             }
@@ -931,17 +931,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahg;
+                return this._F3_default_albaran;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahg == value))
+                if ((this._F3_default_albaran == value))
                 {
                     return;
                 }
                 object oldValue = caller.F3_default_albaran;
-                this.ahg = value;
+                this._F3_default_albaran = value;
                 object newValue = caller.F3_default_albaran;
                 this.OnPropertyChanged("F3_default_albaran", oldValue, newValue);
             }
@@ -951,17 +951,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahh;
+                return this._F3_VISA_default_albaran;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahh == value))
+                if ((this._F3_VISA_default_albaran == value))
                 {
                     return;
                 }
                 object oldValue = caller.F3_VISA_default_albaran;
-                this.ahh = value;
+                this._F3_VISA_default_albaran = value;
                 object newValue = caller.F3_VISA_default_albaran;
                 this.OnPropertyChanged("F3_VISA_default_albaran", oldValue, newValue);
             }
@@ -971,17 +971,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahi;
+                return this._sqlpw;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahi == value))
+                if ((this._sqlpw == value))
                 {
                     return;
                 }
                 object oldValue = caller.sqlpw;
-                this.ahi = value;
+                this._sqlpw = value;
                 object newValue = caller.sqlpw;
                 this.OnPropertyChanged("sqlpw", oldValue, newValue);
             }
@@ -991,17 +991,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahj;
+                return this._OldREG;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahj == value))
+                if ((this._OldREG == value))
                 {
                     return;
                 }
                 object oldValue = caller.OldREG;
-                this.ahj = value;
+                this._OldREG = value;
                 object newValue = caller.OldREG;
                 this.OnPropertyChanged("OldREG", oldValue, newValue);
             }
@@ -1011,17 +1011,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahk;
+                return this._ValeUseOtherTicket;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahk == value))
+                if ((this._ValeUseOtherTicket == value))
                 {
                     return;
                 }
                 object oldValue = caller.ValeUseOtherTicket;
-                this.ahk = value;
+                this._ValeUseOtherTicket = value;
                 object newValue = caller.ValeUseOtherTicket;
                 this.OnPropertyChanged("ValeUseOtherTicket", oldValue, newValue);
             }
@@ -1031,17 +1031,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahl;
+                return this._OnExpVISA;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahl == value))
+                if ((this._OnExpVISA == value))
                 {
                     return;
                 }
                 object oldValue = caller.OnExpVISA;
-                this.ahl = value;
+                this._OnExpVISA = value;
                 object newValue = caller.OnExpVISA;
                 this.OnPropertyChanged("OnExpVISA", oldValue, newValue);
             }
@@ -1051,17 +1051,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahm;
+                return this._FillByProductName2Barcode;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahm == value))
+                if ((this._FillByProductName2Barcode == value))
                 {
                     return;
                 }
                 object oldValue = caller.FillByProductName2Barcode;
-                this.ahm = value;
+                this._FillByProductName2Barcode = value;
                 object newValue = caller.FillByProductName2Barcode;
                 this.OnPropertyChanged("FillByProductName2Barcode", oldValue, newValue);
             }
@@ -1071,17 +1071,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahn;
+                return this._alwaysShowRightSide;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahn == value))
+                if ((this._alwaysShowRightSide == value))
                 {
                     return;
                 }
                 object oldValue = caller.alwaysShowRightSide;
-                this.ahn = value;
+                this._alwaysShowRightSide = value;
                 object newValue = caller.alwaysShowRightSide;
                 this.OnPropertyChanged("alwaysShowRightSide", oldValue, newValue);
             }
@@ -1091,17 +1091,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aho;
+                return this._OnlyReadQuantity;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aho == value))
+                if ((this._OnlyReadQuantity == value))
                 {
                     return;
                 }
                 object oldValue = caller.OnlyReadQuantity;
-                this.aho = value;
+                this._OnlyReadQuantity = value;
                 object newValue = caller.OnlyReadQuantity;
                 this.OnPropertyChanged("OnlyReadQuantity", oldValue, newValue);
             }
@@ -1111,17 +1111,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahp;
+                return this._OnlyReadUnitPrice;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahp == value))
+                if ((this._OnlyReadUnitPrice == value))
                 {
                     return;
                 }
                 object oldValue = caller.OnlyReadUnitPrice;
-                this.ahp = value;
+                this._OnlyReadUnitPrice = value;
                 object newValue = caller.OnlyReadUnitPrice;
                 this.OnPropertyChanged("OnlyReadUnitPrice", oldValue, newValue);
             }
@@ -1131,17 +1131,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahq;
+                return this._OnlyReadDiscount;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahq == value))
+                if ((this._OnlyReadDiscount == value))
                 {
                     return;
                 }
                 object oldValue = caller.OnlyReadDiscount;
-                this.ahq = value;
+                this._OnlyReadDiscount = value;
                 object newValue = caller.OnlyReadDiscount;
                 this.OnPropertyChanged("OnlyReadDiscount", oldValue, newValue);
             }
@@ -1151,17 +1151,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahr;
+                return this._OrderInventoryisnotEnoughCopytoNewOrder;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahr == value))
+                if ((this._OrderInventoryisnotEnoughCopytoNewOrder == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderInventoryisnotEnoughCopytoNewOrder;
-                this.ahr = value;
+                this._OrderInventoryisnotEnoughCopytoNewOrder = value;
                 object newValue = caller.OrderInventoryisnotEnoughCopytoNewOrder;
                 this.OnPropertyChanged("OrderInventoryisnotEnoughCopytoNewOrder", oldValue, newValue);
             }
@@ -1171,17 +1171,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahs;
+                return this._PurchaseplanFromOrders;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahs == value))
+                if ((this._PurchaseplanFromOrders == value))
                 {
                     return;
                 }
                 object oldValue = caller.PurchaseplanFromOrders;
-                this.ahs = value;
+                this._PurchaseplanFromOrders = value;
                 object newValue = caller.PurchaseplanFromOrders;
                 this.OnPropertyChanged("PurchaseplanFromOrders", oldValue, newValue);
             }
@@ -1191,17 +1191,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aht;
+                return this._DSP_botelv;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aht == value))
+                if ((this._DSP_botelv == value))
                 {
                     return;
                 }
                 object oldValue = caller.DSP_botelv;
-                this.aht = value;
+                this._DSP_botelv = value;
                 object newValue = caller.DSP_botelv;
                 this.OnPropertyChanged("DSP_botelv", oldValue, newValue);
             }
@@ -1211,17 +1211,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahu;
+                return this._Sys_Default_TaxName;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahu == value))
+                if ((this._Sys_Default_TaxName == value))
                 {
                     return;
                 }
                 object oldValue = caller.Sys_Default_TaxName;
-                this.ahu = value;
+                this._Sys_Default_TaxName = value;
                 object newValue = caller.Sys_Default_TaxName;
                 this.OnPropertyChanged("Sys_Default_TaxName", oldValue, newValue);
             }
@@ -1231,17 +1231,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahv;
+                return this._LectorSerialPort;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahv == value))
+                if ((this._LectorSerialPort == value))
                 {
                     return;
                 }
                 object oldValue = caller.LectorSerialPort;
-                this.ahv = value;
+                this._LectorSerialPort = value;
                 object newValue = caller.LectorSerialPort;
                 this.OnPropertyChanged("LectorSerialPort", oldValue, newValue);
             }
@@ -1251,17 +1251,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahw;
+                return this._ASMPvp;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahw == value))
+                if ((this._ASMPvp == value))
                 {
                     return;
                 }
                 object oldValue = caller.ASMPvp;
-                this.ahw = value;
+                this._ASMPvp = value;
                 object newValue = caller.ASMPvp;
                 this.OnPropertyChanged("ASMPvp", oldValue, newValue);
             }
@@ -1271,17 +1271,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahx;
+                return this._MainSaleTitcktTotalDiamelBits;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahx == value))
+                if ((this._MainSaleTitcktTotalDiamelBits == value))
                 {
                     return;
                 }
                 object oldValue = caller.MainSaleTitcktTotalDiamelBits;
-                this.ahx = value;
+                this._MainSaleTitcktTotalDiamelBits = value;
                 object newValue = caller.MainSaleTitcktTotalDiamelBits;
                 this.OnPropertyChanged("MainSaleTitcktTotalDiamelBits", oldValue, newValue);
             }
@@ -1291,17 +1291,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahy;
+                return this._OrderShowDtoPrice;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahy == value))
+                if ((this._OrderShowDtoPrice == value))
                 {
                     return;
                 }
                 object oldValue = caller.OrderShowDtoPrice;
-                this.ahy = value;
+                this._OrderShowDtoPrice = value;
                 object newValue = caller.OrderShowDtoPrice;
                 this.OnPropertyChanged("OrderShowDtoPrice", oldValue, newValue);
             }
@@ -1311,17 +1311,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.ahz;
+                return this._orders_Pic_show_noprice;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.ahz == value))
+                if ((this._orders_Pic_show_noprice == value))
                 {
                     return;
                 }
                 object oldValue = caller.orders_Pic_show_noprice;
-                this.ahz = value;
+                this._orders_Pic_show_noprice = value;
                 object newValue = caller.orders_Pic_show_noprice;
                 this.OnPropertyChanged("orders_Pic_show_noprice", oldValue, newValue);
             }
@@ -1331,17 +1331,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aia;
+                return this._CheckBoxFacturaSerial;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aia == value))
+                if ((this._CheckBoxFacturaSerial == value))
                 {
                     return;
                 }
                 object oldValue = caller.CheckBoxFacturaSerial;
-                this.aia = value;
+                this._CheckBoxFacturaSerial = value;
                 object newValue = caller.CheckBoxFacturaSerial;
                 this.OnPropertyChanged("CheckBoxFacturaSerial", oldValue, newValue);
             }
@@ -1351,17 +1351,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aib;
+                return this._HideDiscount;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aib == value))
+                if ((this._HideDiscount == value))
                 {
                     return;
                 }
                 object oldValue = caller.HideDiscount;
-                this.aib = value;
+                this._HideDiscount = value;
                 object newValue = caller.HideDiscount;
                 this.OnPropertyChanged("HideDiscount", oldValue, newValue);
             }
@@ -1371,17 +1371,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aid;
+                return this._remoteNoRefreshDate;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aid == value))
+                if ((this._remoteNoRefreshDate == value))
                 {
                     return;
                 }
                 object oldValue = caller.remoteNoRefreshDate;
-                this.aid = value;
+                this._remoteNoRefreshDate = value;
                 object newValue = caller.remoteNoRefreshDate;
                 this.OnPropertyChanged("remoteNoRefreshDate", oldValue, newValue);
             }
@@ -1391,17 +1391,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aie;
+                return this._ScanFirter;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aie == value))
+                if ((this._ScanFirter == value))
                 {
                     return;
                 }
                 object oldValue = caller.ScanFirter;
-                this.aie = value;
+                this._ScanFirter = value;
                 object newValue = caller.ScanFirter;
                 this.OnPropertyChanged("ScanFirter", oldValue, newValue);
             }
@@ -1436,17 +1436,17 @@ namespace DORVOLIO.Winforms
         {
             get
             {
-                return this.aig;
+                return this._iniName;
             }
             set
             {
                 SettingsBase caller = this;
-                if ((this.aig == value))
+                if ((this._iniName == value))
                 {
                     return;
                 }
                 object oldValue = caller.iniName;
-                this.aig = value;
+                this._iniName = value;
                 object newValue = caller.iniName;
                 this.OnPropertyChanged("iniName", oldValue, newValue);
             }

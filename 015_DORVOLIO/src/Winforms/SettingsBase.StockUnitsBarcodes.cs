@@ -15,7 +15,7 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zu;
+				return _MarginRight;
 			}
             set
 			{
@@ -23,13 +23,13 @@ namespace DORVOLIO.Winforms
 				SettingsBase settingsBase = this;
 				// The guard makes assigning the current value a no-op, so loading or rebinding the
 				// same settings raises no events. Only a real change reaches OnPropertyChanged.
-				if (zu != value)
+				if (_MarginRight != value)
 				{
 					// The old value is read through the getter before the field is overwritten.
 					// Swapping this line with the assignment would report the new value as both
 					// old and new.
 					object oldValue = settingsBase.MarginRight;
-					zu = value;
+					_MarginRight = value;
 					// The new value is read back through the getter rather than taken from the
 					// argument. What is reported is then what the property now returns.
 					object newValue = settingsBase.MarginRight;
@@ -45,19 +45,19 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zv;
+				return _StockEdit;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Assigning the current value is skipped, so only an actual flip of the flag
 				// raises a change.
-				if (zv != value)
+				if (_StockEdit != value)
 				{
 					// Old and new values are boxed into object, so listeners get a bool inside an
 					// object and must unbox it to that exact type.
 					object oldValue = settingsBase.StockEdit;
-					zv = value;
+					_StockEdit = value;
 					object newValue = settingsBase.StockEdit;
 					OnPropertyChanged("StockEdit", oldValue, newValue);
 				}
@@ -68,15 +68,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zw;
+				return _DtoOneTicket;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (zw != value)
+				if (_DtoOneTicket != value)
 				{
 					object oldValue = settingsBase.DtoOneTicket;
-					zw = value;
+					_DtoOneTicket = value;
 					object newValue = settingsBase.DtoOneTicket;
 					OnPropertyChanged("DtoOneTicket", oldValue, newValue);
 				}
@@ -87,15 +87,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zx;
+				return _AutoFillCash;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (zx != value)
+				if (_AutoFillCash != value)
 				{
 					object oldValue = settingsBase.AutoFillCash;
-					zx = value;
+					_AutoFillCash = value;
 					object newValue = settingsBase.AutoFillCash;
 					OnPropertyChanged("AutoFillCash", oldValue, newValue);
 				}
@@ -106,19 +106,19 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zy;
+				return _NumericUpDownEndTicket;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// The int guard skips assigning the current value. Any differing int, including
 				// negatives or zero, is accepted and reported; there is no range check here.
-				if (zy != value)
+				if (_NumericUpDownEndTicket != value)
 				{
 					// Boxed as int. Listeners that unbox it as another numeric type get an
 					// InvalidCastException.
 					object oldValue = settingsBase.NumericUpDownEndTicket;
-					zy = value;
+					_NumericUpDownEndTicket = value;
 					object newValue = settingsBase.NumericUpDownEndTicket;
 					OnPropertyChanged("NumericUpDownEndTicket", oldValue, newValue);
 				}
@@ -129,17 +129,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return zz;
+				return _DefaultTaxType;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// The setter takes any int without a range check. Only a value that differs from
 				// the current one raises a change.
-				if (zz != value)
+				if (_DefaultTaxType != value)
 				{
 					object oldValue = settingsBase.DefaultTaxType;
-					zz = value;
+					_DefaultTaxType = value;
 					object newValue = settingsBase.DefaultTaxType;
 					OnPropertyChanged("DefaultTaxType", oldValue, newValue);
 				}
@@ -150,15 +150,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaa;
+				return _FacturaNoStock;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aaa != value)
+				if (_FacturaNoStock != value)
 				{
 					object oldValue = settingsBase.FacturaNoStock;
-					aaa = value;
+					_FacturaNoStock = value;
 					object newValue = settingsBase.FacturaNoStock;
 					OnPropertyChanged("FacturaNoStock", oldValue, newValue);
 				}
@@ -169,15 +169,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aab;
+				return _DoubleUnits;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aab != value)
+				if (_DoubleUnits != value)
 				{
 					object oldValue = settingsBase.DoubleUnits;
-					aab = value;
+					_DoubleUnits = value;
 					object newValue = settingsBase.DoubleUnits;
 					OnPropertyChanged("DoubleUnits", oldValue, newValue);
 				}
@@ -188,15 +188,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aac;
+				return _Use3Units;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aac != value)
+				if (_Use3Units != value)
 				{
 					object oldValue = settingsBase.Use3Units;
-					aac = value;
+					_Use3Units = value;
 					object newValue = settingsBase.Use3Units;
 					OnPropertyChanged("Use3Units", oldValue, newValue);
 				}
@@ -207,15 +207,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aad;
+				return _StockAlert;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aad != value)
+				if (_StockAlert != value)
 				{
 					object oldValue = settingsBase.StockAlert;
-					aad = value;
+					_StockAlert = value;
 					object newValue = settingsBase.StockAlert;
 					OnPropertyChanged("StockAlert", oldValue, newValue);
 				}
@@ -226,15 +226,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aae;
+				return _DispPricePucharse;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aae != value)
+				if (_DispPricePucharse != value)
 				{
 					object oldValue = settingsBase.DispPricePucharse;
-					aae = value;
+					_DispPricePucharse = value;
 					object newValue = settingsBase.DispPricePucharse;
 					// The event name repeats the property's spelling exactly, so both must change
 					// together.
@@ -247,15 +247,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaf;
+				return _remote_noloadproductlist;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aaf != value)
+				if (_remote_noloadproductlist != value)
 				{
 					object oldValue = settingsBase.remote_noloadproductlist;
-					aaf = value;
+					_remote_noloadproductlist = value;
 					object newValue = settingsBase.remote_noloadproductlist;
 					// The reported name keeps the property's lowercase spelling. Listeners
 					// matching on it must use the same case.
@@ -268,15 +268,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aag;
+				return _Remote_User;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aag != value)
+				if (_Remote_User != value)
 				{
 					object oldValue = settingsBase.Remote_User;
-					aag = value;
+					_Remote_User = value;
 					object newValue = settingsBase.Remote_User;
 					OnPropertyChanged("Remote_User", oldValue, newValue);
 				}
@@ -306,7 +306,7 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aai;
+				return _RType;
 			}
             set
 			{
@@ -314,10 +314,10 @@ namespace DORVOLIO.Winforms
 				// Ordinal comparison is case-sensitive and culture-independent, so "a" to "A"
 				// counts as a change. string.Equals accepts null on either side: null over null
 				// raises nothing, while null over "" or "" over null counts as a change.
-				if (!string.Equals(aai, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_RType, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.RType;
-					aai = value;
+					_RType = value;
 					object newValue = settingsBase.RType;
 					OnPropertyChanged("RType", oldValue, newValue);
 				}
@@ -328,17 +328,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaj;
+				return _PrinterBarCodeName;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal and case-sensitive, so a printer name that differs only in case still
 				// raises a change. Null and empty count as different values.
-				if (!string.Equals(aaj, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_PrinterBarCodeName, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.PrinterBarCodeName;
-					aaj = value;
+					_PrinterBarCodeName = value;
 					object newValue = settingsBase.PrinterBarCodeName;
 					OnPropertyChanged("PrinterBarCodeName", oldValue, newValue);
 				}
@@ -349,15 +349,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aak;
+				return _ShowSqlSelect;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aak != value)
+				if (_ShowSqlSelect != value)
 				{
 					object oldValue = settingsBase.ShowSqlSelect;
-					aak = value;
+					_ShowSqlSelect = value;
 					object newValue = settingsBase.ShowSqlSelect;
 					OnPropertyChanged("ShowSqlSelect", oldValue, newValue);
 				}
@@ -368,7 +368,7 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aal;
+				return _AlbaranP;
 			}
             set
 			{
@@ -376,12 +376,12 @@ namespace DORVOLIO.Winforms
 				// decimal.Equals compares numeric value and ignores scale, so 1.0 and 1.00 are
 				// equal. Assigning 1.00 over a stored 1.0 raises no change and keeps 1.0, with its
 				// scale, in the field.
-				if (!decimal.Equals(aal, value))
+				if (!decimal.Equals(_AlbaranP, value))
 				{
 					// Boxed as decimal. Unboxing it as double or float fails; Convert must be used
 					// instead.
 					object oldValue = settingsBase.AlbaranP;
-					aal = value;
+					_AlbaranP = value;
 					object newValue = settingsBase.AlbaranP;
 					OnPropertyChanged("AlbaranP", oldValue, newValue);
 				}
@@ -392,17 +392,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aam;
+				return _FacturaP;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Same value-only comparison as AlbaranP: 5 and 5.000 count as equal, so no change
 				// is raised and the stored scale stays as it was.
-				if (!decimal.Equals(aam, value))
+				if (!decimal.Equals(_FacturaP, value))
 				{
 					object oldValue = settingsBase.FacturaP;
-					aam = value;
+					_FacturaP = value;
 					object newValue = settingsBase.FacturaP;
 					OnPropertyChanged("FacturaP", oldValue, newValue);
 				}
@@ -413,15 +413,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aan;
+				return _ShowPListWhen2SameBarcode;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aan != value)
+				if (_ShowPListWhen2SameBarcode != value)
 				{
 					object oldValue = settingsBase.ShowPListWhen2SameBarcode;
-					aan = value;
+					_ShowPListWhen2SameBarcode = value;
 					object newValue = settingsBase.ShowPListWhen2SameBarcode;
 					OnPropertyChanged("ShowPListWhen2SameBarcode", oldValue, newValue);
 				}
@@ -432,15 +432,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aao;
+				return _EAN13;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aao != value)
+				if (_EAN13 != value)
 				{
 					object oldValue = settingsBase.EAN13;
-					aao = value;
+					_EAN13 = value;
 					object newValue = settingsBase.EAN13;
 					OnPropertyChanged("EAN13", oldValue, newValue);
 				}
@@ -451,15 +451,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aap;
+				return _AfterAddProductTransToSale;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aap != value)
+				if (_AfterAddProductTransToSale != value)
 				{
 					object oldValue = settingsBase.AfterAddProductTransToSale;
-					aap = value;
+					_AfterAddProductTransToSale = value;
 					object newValue = settingsBase.AfterAddProductTransToSale;
 					OnPropertyChanged("AfterAddProductTransToSale", oldValue, newValue);
 				}
@@ -470,15 +470,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaq;
+				return _prnPrductPuchasePrice;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aaq != value)
+				if (_prnPrductPuchasePrice != value)
 				{
 					object oldValue = settingsBase.prnPrductPuchasePrice;
-					aaq = value;
+					_prnPrductPuchasePrice = value;
 					object newValue = settingsBase.prnPrductPuchasePrice;
 					// The name string keeps this exact spelling and case; a listener matching a
 					// corrected spelling would never fire.
@@ -491,15 +491,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aar;
+				return _prnStockNoCalcMzero;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aar != value)
+				if (_prnStockNoCalcMzero != value)
 				{
 					object oldValue = settingsBase.prnStockNoCalcMzero;
-					aar = value;
+					_prnStockNoCalcMzero = value;
 					object newValue = settingsBase.prnStockNoCalcMzero;
 					// The name must match the property as written, including its lowercase start.
 					OnPropertyChanged("prnStockNoCalcMzero", oldValue, newValue);
@@ -511,17 +511,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aas;
+				return _EAN13First;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal comparison, so null and "" are distinct, and any change in case or
 				// character raises a change.
-				if (!string.Equals(aas, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_EAN13First, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.EAN13First;
-					aas = value;
+					_EAN13First = value;
 					object newValue = settingsBase.EAN13First;
 					OnPropertyChanged("EAN13First", oldValue, newValue);
 				}
@@ -532,15 +532,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aat;
+				return _OrderUseBarCode;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aat != value)
+				if (_OrderUseBarCode != value)
 				{
 					object oldValue = settingsBase.OrderUseBarCode;
-					aat = value;
+					_OrderUseBarCode = value;
 					object newValue = settingsBase.OrderUseBarCode;
 					OnPropertyChanged("OrderUseBarCode", oldValue, newValue);
 				}
@@ -551,15 +551,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aau;
+				return _A4AlbarabPrintHead;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aau != value)
+				if (_A4AlbarabPrintHead != value)
 				{
 					object oldValue = settingsBase.A4AlbarabPrintHead;
-					aau = value;
+					_A4AlbarabPrintHead = value;
 					object newValue = settingsBase.A4AlbarabPrintHead;
 					// The event name repeats the property's spelling exactly; correcting one
 					// without the other breaks listeners.
@@ -572,15 +572,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aav;
+				return _ProductListSmartFill;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aav != value)
+				if (_ProductListSmartFill != value)
 				{
 					object oldValue = settingsBase.ProductListSmartFill;
-					aav = value;
+					_ProductListSmartFill = value;
 					object newValue = settingsBase.ProductListSmartFill;
 					OnPropertyChanged("ProductListSmartFill", oldValue, newValue);
 				}
@@ -591,15 +591,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaw;
+				return _CustomerSmartFill;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aaw != value)
+				if (_CustomerSmartFill != value)
 				{
 					object oldValue = settingsBase.CustomerSmartFill;
-					aaw = value;
+					_CustomerSmartFill = value;
 					object newValue = settingsBase.CustomerSmartFill;
 					OnPropertyChanged("CustomerSmartFill", oldValue, newValue);
 				}
@@ -610,15 +610,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aax;
+				return _Vista;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aax != value)
+				if (_Vista != value)
 				{
 					object oldValue = settingsBase.Vista;
-					aax = value;
+					_Vista = value;
 					object newValue = settingsBase.Vista;
 					OnPropertyChanged("Vista", oldValue, newValue);
 				}
@@ -629,15 +629,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aay;
+				return _PrnTicketUnicode;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aay != value)
+				if (_PrnTicketUnicode != value)
 				{
 					object oldValue = settingsBase.PrnTicketUnicode;
-					aay = value;
+					_PrnTicketUnicode = value;
 					object newValue = settingsBase.PrnTicketUnicode;
 					OnPropertyChanged("PrnTicketUnicode", oldValue, newValue);
 				}
@@ -648,15 +648,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aaz;
+				return _ProductListShowUni2Instock;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aaz != value)
+				if (_ProductListShowUni2Instock != value)
 				{
 					object oldValue = settingsBase.ProductListShowUni2Instock;
-					aaz = value;
+					_ProductListShowUni2Instock = value;
 					object newValue = settingsBase.ProductListShowUni2Instock;
 					OnPropertyChanged("ProductListShowUni2Instock", oldValue, newValue);
 				}
@@ -667,15 +667,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aba;
+				return _ProductListShowUni3Instock;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aba != value)
+				if (_ProductListShowUni3Instock != value)
 				{
 					object oldValue = settingsBase.ProductListShowUni3Instock;
-					aba = value;
+					_ProductListShowUni3Instock = value;
 					object newValue = settingsBase.ProductListShowUni3Instock;
 					OnPropertyChanged("ProductListShowUni3Instock", oldValue, newValue);
 				}
@@ -686,15 +686,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abb;
+				return _ProductListShowUni2;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abb != value)
+				if (_ProductListShowUni2 != value)
 				{
 					object oldValue = settingsBase.ProductListShowUni2;
-					abb = value;
+					_ProductListShowUni2 = value;
 					object newValue = settingsBase.ProductListShowUni2;
 					OnPropertyChanged("ProductListShowUni2", oldValue, newValue);
 				}
@@ -705,15 +705,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abc;
+				return _ProductListShowUni3;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abc != value)
+				if (_ProductListShowUni3 != value)
 				{
 					object oldValue = settingsBase.ProductListShowUni3;
-					abc = value;
+					_ProductListShowUni3 = value;
 					object newValue = settingsBase.ProductListShowUni3;
 					OnPropertyChanged("ProductListShowUni3", oldValue, newValue);
 				}
@@ -724,17 +724,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abd;
+				return _DefaultAlmacen;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal comparison. Null, empty and differently cased names are all treated as
 				// different values.
-				if (!string.Equals(abd, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_DefaultAlmacen, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.DefaultAlmacen;
-					abd = value;
+					_DefaultAlmacen = value;
 					object newValue = settingsBase.DefaultAlmacen;
 					OnPropertyChanged("DefaultAlmacen", oldValue, newValue);
 				}
@@ -745,15 +745,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abe;
+				return _OrderCheckStockInDefaultAlmacen;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abe != value)
+				if (_OrderCheckStockInDefaultAlmacen != value)
 				{
 					object oldValue = settingsBase.OrderCheckStockInDefaultAlmacen;
-					abe = value;
+					_OrderCheckStockInDefaultAlmacen = value;
 					object newValue = settingsBase.OrderCheckStockInDefaultAlmacen;
 					OnPropertyChanged("OrderCheckStockInDefaultAlmacen", oldValue, newValue);
 				}
@@ -764,17 +764,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abf;
+				return _Version;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal comparison, so any textual difference, even in case alone, raises a
 				// change. Null over null does not.
-				if (!string.Equals(abf, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_Version, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.Version;
-					abf = value;
+					_Version = value;
 					object newValue = settingsBase.Version;
 					OnPropertyChanged("Version", oldValue, newValue);
 				}
@@ -785,15 +785,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abg;
+				return _prnTicketUserCode;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abg != value)
+				if (_prnTicketUserCode != value)
 				{
 					object oldValue = settingsBase.prnTicketUserCode;
-					abg = value;
+					_prnTicketUserCode = value;
 					object newValue = settingsBase.prnTicketUserCode;
 					// The string keeps the lowercase start of the property name, and listeners are
 					// case-sensitive on it.
@@ -806,15 +806,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abh;
+				return _productPic2Monitor;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abh != value)
+				if (_productPic2Monitor != value)
 				{
 					object oldValue = settingsBase.productPic2Monitor;
-					abh = value;
+					_productPic2Monitor = value;
 					object newValue = settingsBase.productPic2Monitor;
 					// The string keeps the lowercase start of the property name, and listeners are
 					// case-sensitive on it.
@@ -827,15 +827,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abi;
+				return _prnOrderTop;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abi != value)
+				if (_prnOrderTop != value)
 				{
 					object oldValue = settingsBase.prnOrderTop;
-					abi = value;
+					_prnOrderTop = value;
 					object newValue = settingsBase.prnOrderTop;
 					// The string keeps the lowercase start of the property name, and listeners are
 					// case-sensitive on it.
@@ -848,15 +848,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abj;
+				return _ProductUpdateLowPrice;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abj != value)
+				if (_ProductUpdateLowPrice != value)
 				{
 					object oldValue = settingsBase.ProductUpdateLowPrice;
-					abj = value;
+					_ProductUpdateLowPrice = value;
 					object newValue = settingsBase.ProductUpdateLowPrice;
 					OnPropertyChanged("ProductUpdateLowPrice", oldValue, newValue);
 				}
@@ -867,17 +867,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abk;
+				return _PPPPrice;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Value-only decimal comparison, so trailing zeros alone never count as a change.
 				// The stored value keeps the scale it first had.
-				if (!decimal.Equals(abk, value))
+				if (!decimal.Equals(_PPPPrice, value))
 				{
 					object oldValue = settingsBase.PPPPrice;
-					abk = value;
+					_PPPPrice = value;
 					object newValue = settingsBase.PPPPrice;
 					OnPropertyChanged("PPPPrice", oldValue, newValue);
 				}
@@ -888,15 +888,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abl;
+				return _PPP;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abl != value)
+				if (_PPP != value)
 				{
 					object oldValue = settingsBase.PPP;
-					abl = value;
+					_PPP = value;
 					object newValue = settingsBase.PPP;
 					OnPropertyChanged("PPP", oldValue, newValue);
 				}
@@ -907,15 +907,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abm;
+				return _PrnHead1;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abm != value)
+				if (_PrnHead1 != value)
 				{
 					object oldValue = settingsBase.PrnHead1;
-					abm = value;
+					_PrnHead1 = value;
 					object newValue = settingsBase.PrnHead1;
 					OnPropertyChanged("PrnHead1", oldValue, newValue);
 				}
@@ -926,15 +926,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abn;
+				return _PrnHead2;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abn != value)
+				if (_PrnHead2 != value)
 				{
 					object oldValue = settingsBase.PrnHead2;
-					abn = value;
+					_PrnHead2 = value;
 					object newValue = settingsBase.PrnHead2;
 					OnPropertyChanged("PrnHead2", oldValue, newValue);
 				}
@@ -945,17 +945,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abo;
+				return _INVOICE_PERCENT;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Value-only decimal comparison, so 21 and 21.00 count as the same percentage.
 				// Assigning one over the other raises nothing.
-				if (!decimal.Equals(abo, value))
+				if (!decimal.Equals(_INVOICE_PERCENT, value))
 				{
 					object oldValue = settingsBase.INVOICE_PERCENT;
-					abo = value;
+					_INVOICE_PERCENT = value;
 					object newValue = settingsBase.INVOICE_PERCENT;
 					OnPropertyChanged("INVOICE_PERCENT", oldValue, newValue);
 				}
@@ -966,17 +966,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abp;
+				return _RopaName;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal comparison with null allowed on either side. Only an exact character
 				// match suppresses the change.
-				if (!string.Equals(abp, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_RopaName, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.RopaName;
-					abp = value;
+					_RopaName = value;
 					object newValue = settingsBase.RopaName;
 					OnPropertyChanged("RopaName", oldValue, newValue);
 				}
@@ -987,15 +987,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abq;
+				return _OrderReportFillAll;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abq != value)
+				if (_OrderReportFillAll != value)
 				{
 					object oldValue = settingsBase.OrderReportFillAll;
-					abq = value;
+					_OrderReportFillAll = value;
 					object newValue = settingsBase.OrderReportFillAll;
 					OnPropertyChanged("OrderReportFillAll", oldValue, newValue);
 				}
@@ -1006,17 +1006,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abr;
+				return _ComboBoxSqlType;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// The setter takes any int without a range check; only a differing value raises a
 				// change.
-				if (abr != value)
+				if (_ComboBoxSqlType != value)
 				{
 					object oldValue = settingsBase.ComboBoxSqlType;
-					abr = value;
+					_ComboBoxSqlType = value;
 					object newValue = settingsBase.ComboBoxSqlType;
 					OnPropertyChanged("ComboBoxSqlType", oldValue, newValue);
 				}
@@ -1027,15 +1027,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abs;
+				return _PloadSpeed;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abs != value)
+				if (_PloadSpeed != value)
 				{
 					object oldValue = settingsBase.PloadSpeed;
-					abs = value;
+					_PloadSpeed = value;
 					object newValue = settingsBase.PloadSpeed;
 					OnPropertyChanged("PloadSpeed", oldValue, newValue);
 				}
@@ -1046,15 +1046,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abt;
+				return _Debug_ReflashOrders;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abt != value)
+				if (_Debug_ReflashOrders != value)
 				{
 					object oldValue = settingsBase.Debug_ReflashOrders;
-					abt = value;
+					_Debug_ReflashOrders = value;
 					object newValue = settingsBase.Debug_ReflashOrders;
 					// The event name repeats the property's spelling exactly, so both must change
 					// together.
@@ -1067,15 +1067,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abu;
+				return _Order_Out_Pedido;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abu != value)
+				if (_Order_Out_Pedido != value)
 				{
 					object oldValue = settingsBase.Order_Out_Pedido;
-					abu = value;
+					_Order_Out_Pedido = value;
 					object newValue = settingsBase.Order_Out_Pedido;
 					// Underscores are part of the name that listeners receive.
 					OnPropertyChanged("Order_Out_Pedido", oldValue, newValue);
@@ -1087,17 +1087,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abv;
+				return _DefaultUnit2;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Ordinal comparison, so null, "" and differently cased texts all count as
 				// distinct values.
-				if (!string.Equals(abv, value, System.StringComparison.Ordinal))
+				if (!string.Equals(_DefaultUnit2, value, System.StringComparison.Ordinal))
 				{
 					object oldValue = settingsBase.DefaultUnit2;
-					abv = value;
+					_DefaultUnit2 = value;
 					object newValue = settingsBase.DefaultUnit2;
 					OnPropertyChanged("DefaultUnit2", oldValue, newValue);
 				}
@@ -1108,15 +1108,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abw;
+				return _PrnNifAlways;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abw != value)
+				if (_PrnNifAlways != value)
 				{
 					object oldValue = settingsBase.PrnNifAlways;
-					abw = value;
+					_PrnNifAlways = value;
 					object newValue = settingsBase.PrnNifAlways;
 					OnPropertyChanged("PrnNifAlways", oldValue, newValue);
 				}
@@ -1127,15 +1127,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abx;
+				return _BG;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (abx != value)
+				if (_BG != value)
 				{
 					object oldValue = settingsBase.BG;
-					abx = value;
+					_BG = value;
 					object newValue = settingsBase.BG;
 					OnPropertyChanged("BG", oldValue, newValue);
 				}
@@ -1146,15 +1146,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aby;
+				return _MainSaveLocation;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aby != value)
+				if (_MainSaveLocation != value)
 				{
 					object oldValue = settingsBase.MainSaveLocation;
-					aby = value;
+					_MainSaveLocation = value;
 					object newValue = settingsBase.MainSaveLocation;
 					// Reported as a bool. The window size itself travels through MainHeight and
 					// MainWidth.
@@ -1167,18 +1167,18 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return abz;
+				return _MainHeight;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// There is no bound on height here. Zero or a negative height is stored and
 				// reported like any other value.
-				if (abz != value)
+				if (_MainHeight != value)
 				{
 					object oldValue = settingsBase.MainHeight;
 					// Old height is read before the store so listeners can compare the two sizes.
-					abz = value;
+					_MainHeight = value;
 					object newValue = settingsBase.MainHeight;
 					OnPropertyChanged("MainHeight", oldValue, newValue);
 				}
@@ -1189,18 +1189,18 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aca;
+				return _MainWidth;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// There is no bound on width here. Zero or a negative width is stored and reported
 				// like any other value.
-				if (aca != value)
+				if (_MainWidth != value)
 				{
 					object oldValue = settingsBase.MainWidth;
 					// Old width is read before the store so listeners can compare the two sizes.
-					aca = value;
+					_MainWidth = value;
 					object newValue = settingsBase.MainWidth;
 					OnPropertyChanged("MainWidth", oldValue, newValue);
 				}
@@ -1211,15 +1211,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acb;
+				return _BarCodeName;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acb != value)
+				if (_BarCodeName != value)
 				{
 					object oldValue = settingsBase.BarCodeName;
-					acb = value;
+					_BarCodeName = value;
 					object newValue = settingsBase.BarCodeName;
 					// This bool shares its name root with the string PrinterBarCodeName. Listeners
 					// must unbox bool here, not string.
@@ -1232,15 +1232,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acc;
+				return _AskPrn;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acc != value)
+				if (_AskPrn != value)
 				{
 					object oldValue = settingsBase.AskPrn;
-					acc = value;
+					_AskPrn = value;
 					object newValue = settingsBase.AskPrn;
 					OnPropertyChanged("AskPrn", oldValue, newValue);
 				}
@@ -1251,15 +1251,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acd;
+				return _li;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acd != value)
+				if (_li != value)
 				{
 					object oldValue = settingsBase.li;
-					acd = value;
+					_li = value;
 					object newValue = settingsBase.li;
 					// The name passed matches this two-letter property exactly. Keep both in step
 					// if either is renamed.
@@ -1272,15 +1272,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return ace;
+				return _ProNameSave;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (ace != value)
+				if (_ProNameSave != value)
 				{
 					object oldValue = settingsBase.ProNameSave;
-					ace = value;
+					_ProNameSave = value;
 					object newValue = settingsBase.ProNameSave;
 					OnPropertyChanged("ProNameSave", oldValue, newValue);
 				}
@@ -1291,15 +1291,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acf;
+				return _OrderCheckStock;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acf != value)
+				if (_OrderCheckStock != value)
 				{
 					object oldValue = settingsBase.OrderCheckStock;
-					acf = value;
+					_OrderCheckStock = value;
 					object newValue = settingsBase.OrderCheckStock;
 					OnPropertyChanged("OrderCheckStock", oldValue, newValue);
 				}
@@ -1310,15 +1310,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acg;
+				return _Todo1002;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acg != value)
+				if (_Todo1002 != value)
 				{
 					object oldValue = settingsBase.Todo1002;
-					acg = value;
+					_Todo1002 = value;
 					object newValue = settingsBase.Todo1002;
 					OnPropertyChanged("Todo1002", oldValue, newValue);
 				}
@@ -1329,15 +1329,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return ach;
+				return _Todo1003;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (ach != value)
+				if (_Todo1003 != value)
 				{
 					object oldValue = settingsBase.Todo1003;
-					ach = value;
+					_Todo1003 = value;
 					object newValue = settingsBase.Todo1003;
 					OnPropertyChanged("Todo1003", oldValue, newValue);
 				}
@@ -1348,15 +1348,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aci;
+				return _KeySentTab;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (aci != value)
+				if (_KeySentTab != value)
 				{
 					object oldValue = settingsBase.KeySentTab;
-					aci = value;
+					_KeySentTab = value;
 					object newValue = settingsBase.KeySentTab;
 					OnPropertyChanged("KeySentTab", oldValue, newValue);
 				}
@@ -1367,15 +1367,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acj;
+				return _MainShowShoutDown;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acj != value)
+				if (_MainShowShoutDown != value)
 				{
 					object oldValue = settingsBase.MainShowShoutDown;
-					acj = value;
+					_MainShowShoutDown = value;
 					object newValue = settingsBase.MainShowShoutDown;
 					// The event name repeats the property's spelling exactly, so both must change
 					// together.
@@ -1388,17 +1388,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return ack;
+				return _LoginSQLTimer_Interval;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// The interval is stored as given, with no check for zero or negative values; only
 				// a real change is reported.
-				if (ack != value)
+				if (_LoginSQLTimer_Interval != value)
 				{
 					object oldValue = settingsBase.LoginSQLTimer_Interval;
-					ack = value;
+					_LoginSQLTimer_Interval = value;
 					object newValue = settingsBase.LoginSQLTimer_Interval;
 					OnPropertyChanged("LoginSQLTimer_Interval", oldValue, newValue);
 				}
@@ -1409,15 +1409,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acm;
+				return _DoubleUnitsPur;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acm != value)
+				if (_DoubleUnitsPur != value)
 				{
 					object oldValue = settingsBase.DoubleUnitsPur;
-					acm = value;
+					_DoubleUnitsPur = value;
 					object newValue = settingsBase.DoubleUnitsPur;
 					OnPropertyChanged("DoubleUnitsPur", oldValue, newValue);
 				}
@@ -1428,15 +1428,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acn;
+				return _Use3UnitsPu;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acn != value)
+				if (_Use3UnitsPu != value)
 				{
 					object oldValue = settingsBase.Use3UnitsPu;
-					acn = value;
+					_Use3UnitsPu = value;
 					object newValue = settingsBase.Use3UnitsPu;
 					OnPropertyChanged("Use3UnitsPu", oldValue, newValue);
 				}
@@ -1447,17 +1447,17 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return aco;
+				return _AutoSaveOrderingInv;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
 				// Value-only decimal comparison, so a difference in trailing zeros alone never
 				// raises a change.
-				if (!decimal.Equals(aco, value))
+				if (!decimal.Equals(_AutoSaveOrderingInv, value))
 				{
 					object oldValue = settingsBase.AutoSaveOrderingInv;
-					aco = value;
+					_AutoSaveOrderingInv = value;
 					object newValue = settingsBase.AutoSaveOrderingInv;
 					// Reported as a decimal, not an int, even though it is named like a toggle or
 					// count.
@@ -1470,15 +1470,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acp;
+				return _UpDateBarcode;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acp != value)
+				if (_UpDateBarcode != value)
 				{
 					object oldValue = settingsBase.UpDateBarcode;
-					acp = value;
+					_UpDateBarcode = value;
 					object newValue = settingsBase.UpDateBarcode;
 					OnPropertyChanged("UpDateBarcode", oldValue, newValue);
 				}
@@ -1489,15 +1489,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acq;
+				return _Order_Customer;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acq != value)
+				if (_Order_Customer != value)
 				{
 					object oldValue = settingsBase.Order_Customer;
-					acq = value;
+					_Order_Customer = value;
 					object newValue = settingsBase.Order_Customer;
 					// Underscores are part of the name that listeners receive.
 					OnPropertyChanged("Order_Customer", oldValue, newValue);
@@ -1509,15 +1509,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acr;
+				return _OrdersUsePrice2;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acr != value)
+				if (_OrdersUsePrice2 != value)
 				{
 					object oldValue = settingsBase.OrdersUsePrice2;
-					acr = value;
+					_OrdersUsePrice2 = value;
 					object newValue = settingsBase.OrdersUsePrice2;
 					OnPropertyChanged("OrdersUsePrice2", oldValue, newValue);
 				}
@@ -1528,15 +1528,15 @@ namespace DORVOLIO.Winforms
         {
             get
 			{
-				return acs;
+				return _OrdersImp2Codes;
 			}
             set
 			{
 				SettingsBase settingsBase = this;
-				if (acs != value)
+				if (_OrdersImp2Codes != value)
 				{
 					object oldValue = settingsBase.OrdersImp2Codes;
-					acs = value;
+					_OrdersImp2Codes = value;
 					object newValue = settingsBase.OrdersImp2Codes;
 					OnPropertyChanged("OrdersImp2Codes", oldValue, newValue);
 				}

@@ -22,19 +22,19 @@ namespace DORVOLIO.Winforms
         {
             // The getter returns the field directly, so reading a setting has no side effects and
             // raises no notice.
-            get => this.avz;
+            get => this._OrderPIC2010_Bulto2;
             set
             {
                 // The equality check runs before any write. Listeners are therefore told only
                 // about actual transitions, for example false to true, and never about repeated
                 // assignments of the same flag.
-                if ((this.avz != value))
+                if ((this._OrderPIC2010_Bulto2 != value))
                 {
                     // The old value must be read through the getter before the field is
                     // overwritten. Moving this line below the assignment would make oldValue and
                     // newValue identical in every notice.
                     var oldValue = this.OrderPIC2010_Bulto2;
-                    this.avz = value;
+                    this._OrderPIC2010_Bulto2 = value;
                     // The new value is read back through the getter rather than taken from the
                     // value parameter. The notice therefore carries whatever the getter reports
                     // after the write.
@@ -49,13 +49,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderA4_NoSort
         {
-            get => this.awa;
+            get => this._OrderA4_NoSort;
             set
             {
-                if ((this.awa != value))
+                if ((this._OrderA4_NoSort != value))
                 {
                     var oldValue = this.OrderA4_NoSort;
-                    this.awa = value;
+                    this._OrderA4_NoSort = value;
                     var newValue = this.OrderA4_NoSort;
                     OnPropertyChanged(nameof(OrderA4_NoSort), oldValue, newValue);
                 }
@@ -64,13 +64,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderUseAllDto
         {
-            get => this.awb;
+            get => this._OrderUseAllDto;
             set
             {
-                if ((this.awb != value))
+                if ((this._OrderUseAllDto != value))
                 {
                     var oldValue = this.OrderUseAllDto;
-                    this.awb = value;
+                    this._OrderUseAllDto = value;
                     var newValue = this.OrderUseAllDto;
                     OnPropertyChanged(nameof(OrderUseAllDto), oldValue, newValue);
                 }
@@ -83,15 +83,15 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal OrderAllDtoPersent
         {
-            get => this.awc;
+            get => this._OrderAllDtoPersent;
             set
             {
                 // 5m to 5.5m is a change and notifies. Setting 0m when the field already holds 0m
                 // does not.
-                if ((this.awc != value))
+                if ((this._OrderAllDtoPersent != value))
                 {
                     var oldValue = this.OrderAllDtoPersent;
-                    this.awc = value;
+                    this._OrderAllDtoPersent = value;
                     var newValue = this.OrderAllDtoPersent;
                     OnPropertyChanged(nameof(OrderAllDtoPersent), oldValue, newValue);
                 }
@@ -100,13 +100,13 @@ namespace DORVOLIO.Winforms
 
         public bool AutoCleanAlbaran
         {
-            get => this.awd;
+            get => this._AutoCleanAlbaran;
             set
             {
-                if ((this.awd != value))
+                if ((this._AutoCleanAlbaran != value))
                 {
                     var oldValue = this.AutoCleanAlbaran;
-                    this.awd = value;
+                    this._AutoCleanAlbaran = value;
                     var newValue = this.AutoCleanAlbaran;
                     OnPropertyChanged(nameof(AutoCleanAlbaran), oldValue, newValue);
                 }
@@ -119,13 +119,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal AutoCleanAlbaranDIA
         {
-            get => this.awe;
+            get => this._AutoCleanAlbaranDIA;
             set
             {
-                if ((this.awe != value))
+                if ((this._AutoCleanAlbaranDIA != value))
                 {
                     var oldValue = this.AutoCleanAlbaranDIA;
-                    this.awe = value;
+                    this._AutoCleanAlbaranDIA = value;
                     var newValue = this.AutoCleanAlbaranDIA;
                     OnPropertyChanged(nameof(AutoCleanAlbaranDIA), oldValue, newValue);
                 }
@@ -139,14 +139,14 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public System.DateTime AutoCleanDate
         {
-            get => this.awf;
+            get => this._AutoCleanDate;
             set
             {
                 // An assignment that differs by even one tick counts as a change and notifies.
-                if ((this.awf != value))
+                if ((this._AutoCleanDate != value))
                 {
                     var oldValue = this.AutoCleanDate;
-                    this.awf = value;
+                    this._AutoCleanDate = value;
                     var newValue = this.AutoCleanDate;
                     OnPropertyChanged(nameof(AutoCleanDate), oldValue, newValue);
                 }
@@ -175,13 +175,13 @@ namespace DORVOLIO.Winforms
         }
         public bool PurchaseDirectPriceFormBuy
         {
-            get => this.awh;
+            get => this._PurchaseDirectPriceFormBuy;
             set
             {
-                if ((this.awh != value))
+                if ((this._PurchaseDirectPriceFormBuy != value))
                 {
                     var oldValue = this.PurchaseDirectPriceFormBuy;
-                    this.awh = value;
+                    this._PurchaseDirectPriceFormBuy = value;
                     var newValue = this.PurchaseDirectPriceFormBuy;
                     OnPropertyChanged(nameof(PurchaseDirectPriceFormBuy), oldValue, newValue);
                 }
@@ -190,13 +190,13 @@ namespace DORVOLIO.Winforms
 
         public bool RemoteSyncCategories
         {
-            get => this.awi;
+            get => this._RemoteSyncCategories;
             set
             {
-                if ((this.awi != value))
+                if ((this._RemoteSyncCategories != value))
                 {
                     var oldValue = this.RemoteSyncCategories;
-                    this.awi = value;
+                    this._RemoteSyncCategories = value;
                     var newValue = this.RemoteSyncCategories;
                     OnPropertyChanged(nameof(RemoteSyncCategories), oldValue, newValue);
                 }
@@ -205,13 +205,13 @@ namespace DORVOLIO.Winforms
 
         public bool ReportA4_withLogo
         {
-            get => this.awj;
+            get => this._ReportA4_withLogo;
             set
             {
-                if ((this.awj != value))
+                if ((this._ReportA4_withLogo != value))
                 {
                     var oldValue = this.ReportA4_withLogo;
-                    this.awj = value;
+                    this._ReportA4_withLogo = value;
                     var newValue = this.ReportA4_withLogo;
                     OnPropertyChanged(nameof(ReportA4_withLogo), oldValue, newValue);
                 }
@@ -220,13 +220,13 @@ namespace DORVOLIO.Winforms
 
         public bool A4_format2011
         {
-            get => this.awk;
+            get => this._A4_format2011;
             set
             {
-                if ((this.awk != value))
+                if ((this._A4_format2011 != value))
                 {
                     var oldValue = this.A4_format2011;
-                    this.awk = value;
+                    this._A4_format2011 = value;
                     var newValue = this.A4_format2011;
                     OnPropertyChanged(nameof(A4_format2011), oldValue, newValue);
                 }
@@ -235,13 +235,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderPeditoCONiva
         {
-            get => this.awl;
+            get => this._OrderPeditoCONiva;
             set
             {
-                if ((this.awl != value))
+                if ((this._OrderPeditoCONiva != value))
                 {
                     var oldValue = this.OrderPeditoCONiva;
-                    this.awl = value;
+                    this._OrderPeditoCONiva = value;
                     var newValue = this.OrderPeditoCONiva;
                     OnPropertyChanged(nameof(OrderPeditoCONiva), oldValue, newValue);
                 }
@@ -250,13 +250,13 @@ namespace DORVOLIO.Winforms
 
         public bool SysLog_AutoRefresh
         {
-            get => this.awm;
+            get => this._SysLog_AutoRefresh;
             set
             {
-                if ((this.awm != value))
+                if ((this._SysLog_AutoRefresh != value))
                 {
                     var oldValue = this.SysLog_AutoRefresh;
-                    this.awm = value;
+                    this._SysLog_AutoRefresh = value;
                     var newValue = this.SysLog_AutoRefresh;
                     OnPropertyChanged(nameof(SysLog_AutoRefresh), oldValue, newValue);
                 }
@@ -265,13 +265,13 @@ namespace DORVOLIO.Winforms
 
         public bool orders_Remark_show
         {
-            get => this.awn;
+            get => this._orders_Remark_show;
             set
             {
-                if ((this.awn != value))
+                if ((this._orders_Remark_show != value))
                 {
                     var oldValue = this.orders_Remark_show;
-                    this.awn = value;
+                    this._orders_Remark_show = value;
                     var newValue = this.orders_Remark_show;
                     OnPropertyChanged(nameof(orders_Remark_show), oldValue, newValue);
                 }
@@ -280,13 +280,13 @@ namespace DORVOLIO.Winforms
 
         public bool orders_print_perdito_show
         {
-            get => this.awo;
+            get => this._orders_print_perdito_show;
             set
             {
-                if ((this.awo != value))
+                if ((this._orders_print_perdito_show != value))
                 {
                     var oldValue = this.orders_print_perdito_show;
-                    this.awo = value;
+                    this._orders_print_perdito_show = value;
                     var newValue = this.orders_print_perdito_show;
                     OnPropertyChanged(nameof(orders_print_perdito_show), oldValue, newValue);
                 }
@@ -295,13 +295,13 @@ namespace DORVOLIO.Winforms
 
         public bool ImpVale_No01
         {
-            get => this.awp;
+            get => this._ImpVale_No01;
             set
             {
-                if ((this.awp != value))
+                if ((this._ImpVale_No01 != value))
                 {
                     var oldValue = this.ImpVale_No01;
-                    this.awp = value;
+                    this._ImpVale_No01 = value;
                     var newValue = this.ImpVale_No01;
                     OnPropertyChanged(nameof(ImpVale_No01), oldValue, newValue);
                 }
@@ -310,13 +310,13 @@ namespace DORVOLIO.Winforms
 
         public bool CusPay_TodayNoCalc
         {
-            get => this.awq;
+            get => this._CusPay_TodayNoCalc;
             set
             {
-                if ((this.awq != value))
+                if ((this._CusPay_TodayNoCalc != value))
                 {
                     var oldValue = this.CusPay_TodayNoCalc;
-                    this.awq = value;
+                    this._CusPay_TodayNoCalc = value;
                     var newValue = this.CusPay_TodayNoCalc;
                     OnPropertyChanged(nameof(CusPay_TodayNoCalc), oldValue, newValue);
                 }
@@ -325,13 +325,13 @@ namespace DORVOLIO.Winforms
 
         public bool Order2010PIC_showPrice2
         {
-            get => this.awr;
+            get => this._Order2010PIC_showPrice2;
             set
             {
-                if ((this.awr != value))
+                if ((this._Order2010PIC_showPrice2 != value))
                 {
                     var oldValue = this.Order2010PIC_showPrice2;
-                    this.awr = value;
+                    this._Order2010PIC_showPrice2 = value;
                     var newValue = this.Order2010PIC_showPrice2;
                     OnPropertyChanged(nameof(Order2010PIC_showPrice2), oldValue, newValue);
                 }
@@ -340,13 +340,13 @@ namespace DORVOLIO.Winforms
 
         public bool ProductSelectedNoClose
         {
-            get => this.aws;
+            get => this._ProductSelectedNoClose;
             set
             {
-                if ((this.aws != value))
+                if ((this._ProductSelectedNoClose != value))
                 {
                     var oldValue = this.ProductSelectedNoClose;
-                    this.aws = value;
+                    this._ProductSelectedNoClose = value;
                     var newValue = this.ProductSelectedNoClose;
                     OnPropertyChanged(nameof(ProductSelectedNoClose), oldValue, newValue);
                 }
@@ -355,13 +355,13 @@ namespace DORVOLIO.Winforms
 
         public bool Order2010PIC_showNaviBar
         {
-            get => this.awt;
+            get => this._Order2010PIC_showNaviBar;
             set
             {
-                if ((this.awt != value))
+                if ((this._Order2010PIC_showNaviBar != value))
                 {
                     var oldValue = this.Order2010PIC_showNaviBar;
-                    this.awt = value;
+                    this._Order2010PIC_showNaviBar = value;
                     var newValue = this.Order2010PIC_showNaviBar;
                     OnPropertyChanged(nameof(Order2010PIC_showNaviBar), oldValue, newValue);
                 }
@@ -370,13 +370,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderReportShowValeCanTotal
         {
-            get => this.awu;
+            get => this._OrderReportShowValeCanTotal;
             set
             {
-                if ((this.awu != value))
+                if ((this._OrderReportShowValeCanTotal != value))
                 {
                     var oldValue = this.OrderReportShowValeCanTotal;
-                    this.awu = value;
+                    this._OrderReportShowValeCanTotal = value;
                     var newValue = this.OrderReportShowValeCanTotal;
                     OnPropertyChanged(nameof(OrderReportShowValeCanTotal), oldValue, newValue);
                 }
@@ -385,13 +385,13 @@ namespace DORVOLIO.Winforms
 
         public bool RemoteSyncStock
         {
-            get => this.awv;
+            get => this._RemoteSyncStock;
             set
             {
-                if ((this.awv != value))
+                if ((this._RemoteSyncStock != value))
                 {
                     var oldValue = this.RemoteSyncStock;
-                    this.awv = value;
+                    this._RemoteSyncStock = value;
                     var newValue = this.RemoteSyncStock;
                     OnPropertyChanged(nameof(RemoteSyncStock), oldValue, newValue);
                 }
@@ -400,13 +400,13 @@ namespace DORVOLIO.Winforms
 
         public bool RemoteSyncPC
         {
-            get => this.aww;
+            get => this._RemoteSyncPC;
             set
             {
-                if ((this.aww != value))
+                if ((this._RemoteSyncPC != value))
                 {
                     var oldValue = this.RemoteSyncPC;
-                    this.aww = value;
+                    this._RemoteSyncPC = value;
                     var newValue = this.RemoteSyncPC;
                     OnPropertyChanged(nameof(RemoteSyncPC), oldValue, newValue);
                 }
@@ -419,13 +419,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public int ProductExportFormat
         {
-            get => this.awx;
+            get => this._ProductExportFormat;
             set
             {
-                if ((this.awx != value))
+                if ((this._ProductExportFormat != value))
                 {
                     var oldValue = this.ProductExportFormat;
-                    this.awx = value;
+                    this._ProductExportFormat = value;
                     var newValue = this.ProductExportFormat;
                     OnPropertyChanged(nameof(ProductExportFormat), oldValue, newValue);
                 }
@@ -434,13 +434,13 @@ namespace DORVOLIO.Winforms
 
         public bool BarCodeUseP1andP2
         {
-            get => this.awy;
+            get => this._BarCodeUseP1andP2;
             set
             {
-                if ((this.awy != value))
+                if ((this._BarCodeUseP1andP2 != value))
                 {
                     var oldValue = this.BarCodeUseP1andP2;
-                    this.awy = value;
+                    this._BarCodeUseP1andP2 = value;
                     var newValue = this.BarCodeUseP1andP2;
                     OnPropertyChanged(nameof(BarCodeUseP1andP2), oldValue, newValue);
                 }
@@ -453,13 +453,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string Sys_Default_Currency
         {
-            get => this.awz;
+            get => this._Sys_Default_Currency;
             set
             {
-                if ((this.awz != value))
+                if ((this._Sys_Default_Currency != value))
                 {
                     var oldValue = this.Sys_Default_Currency;
-                    this.awz = value;
+                    this._Sys_Default_Currency = value;
                     var newValue = this.Sys_Default_Currency;
                     OnPropertyChanged(nameof(Sys_Default_Currency), oldValue, newValue);
                 }
@@ -472,13 +472,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public string Sys_Default_Currency2
         {
-            get => this.axa;
+            get => this._Sys_Default_Currency2;
             set
             {
-                if ((this.axa != value))
+                if ((this._Sys_Default_Currency2 != value))
                 {
                     var oldValue = this.Sys_Default_Currency2;
-                    this.axa = value;
+                    this._Sys_Default_Currency2 = value;
                     var newValue = this.Sys_Default_Currency2;
                     OnPropertyChanged(nameof(Sys_Default_Currency2), oldValue, newValue);
                 }
@@ -487,13 +487,13 @@ namespace DORVOLIO.Winforms
 
         public bool NewHWFingerPrinter
         {
-            get => this.axb;
+            get => this._NewHWFingerPrinter;
             set
             {
-                if ((this.axb != value))
+                if ((this._NewHWFingerPrinter != value))
                 {
                     var oldValue = this.NewHWFingerPrinter;
-                    this.axb = value;
+                    this._NewHWFingerPrinter = value;
                     var newValue = this.NewHWFingerPrinter;
                     OnPropertyChanged(nameof(NewHWFingerPrinter), oldValue, newValue);
                 }
@@ -506,13 +506,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public bool NewHWFingerPrinterMacAdress
         {
-            get => this.axc;
+            get => this._NewHWFingerPrinterMacAdress;
             set
             {
-                if ((this.axc != value))
+                if ((this._NewHWFingerPrinterMacAdress != value))
                 {
                     var oldValue = this.NewHWFingerPrinterMacAdress;
-                    this.axc = value;
+                    this._NewHWFingerPrinterMacAdress = value;
                     var newValue = this.NewHWFingerPrinterMacAdress;
                     OnPropertyChanged(nameof(NewHWFingerPrinterMacAdress), oldValue, newValue);
                 }
@@ -521,13 +521,13 @@ namespace DORVOLIO.Winforms
 
         public bool PayCusDefPayMode3
         {
-            get => this.axd;
+            get => this._PayCusDefPayMode3;
             set
             {
-                if ((this.axd != value))
+                if ((this._PayCusDefPayMode3 != value))
                 {
                     var oldValue = this.PayCusDefPayMode3;
-                    this.axd = value;
+                    this._PayCusDefPayMode3 = value;
                     var newValue = this.PayCusDefPayMode3;
                     OnPropertyChanged(nameof(PayCusDefPayMode3), oldValue, newValue);
                 }
@@ -536,13 +536,13 @@ namespace DORVOLIO.Winforms
 
         public bool EnableEditOrderLogoff
         {
-            get => this.axe;
+            get => this._EnableEditOrderLogoff;
             set
             {
-                if ((this.axe != value))
+                if ((this._EnableEditOrderLogoff != value))
                 {
                     var oldValue = this.EnableEditOrderLogoff;
-                    this.axe = value;
+                    this._EnableEditOrderLogoff = value;
                     var newValue = this.EnableEditOrderLogoff;
                     OnPropertyChanged(nameof(EnableEditOrderLogoff), oldValue, newValue);
                 }
@@ -551,13 +551,13 @@ namespace DORVOLIO.Winforms
 
         public bool EnableEditDefaultCustomer
         {
-            get => this.axf;
+            get => this._EnableEditDefaultCustomer;
             set
             {
-                if ((this.axf != value))
+                if ((this._EnableEditDefaultCustomer != value))
                 {
                     var oldValue = this.EnableEditDefaultCustomer;
-                    this.axf = value;
+                    this._EnableEditDefaultCustomer = value;
                     var newValue = this.EnableEditDefaultCustomer;
                     OnPropertyChanged(nameof(EnableEditDefaultCustomer), oldValue, newValue);
                 }
@@ -566,13 +566,13 @@ namespace DORVOLIO.Winforms
 
         public bool EnableDefaultCustomerPayDelay
         {
-            get => this.axg;
+            get => this._EnableDefaultCustomerPayDelay;
             set
             {
-                if ((this.axg != value))
+                if ((this._EnableDefaultCustomerPayDelay != value))
                 {
                     var oldValue = this.EnableDefaultCustomerPayDelay;
-                    this.axg = value;
+                    this._EnableDefaultCustomerPayDelay = value;
                     var newValue = this.EnableDefaultCustomerPayDelay;
                     OnPropertyChanged(nameof(EnableDefaultCustomerPayDelay), oldValue, newValue);
                 }
@@ -581,13 +581,13 @@ namespace DORVOLIO.Winforms
 
         public bool CheckVer
         {
-            get => this.axh;
+            get => this._CheckVer;
             set
             {
-                if ((this.axh != value))
+                if ((this._CheckVer != value))
                 {
                     var oldValue = this.CheckVer;
-                    this.axh = value;
+                    this._CheckVer = value;
                     var newValue = this.CheckVer;
                     OnPropertyChanged(nameof(CheckVer), oldValue, newValue);
                 }
@@ -596,13 +596,13 @@ namespace DORVOLIO.Winforms
 
         public string NOFACTURANAME
         {
-            get => this.axi;
+            get => this._NOFACTURANAME;
             set
             {
-                if ((this.axi != value))
+                if ((this._NOFACTURANAME != value))
                 {
                     var oldValue = this.NOFACTURANAME;
-                    this.axi = value;
+                    this._NOFACTURANAME = value;
                     var newValue = this.NOFACTURANAME;
                     OnPropertyChanged(nameof(NOFACTURANAME), oldValue, newValue);
                 }
@@ -611,13 +611,13 @@ namespace DORVOLIO.Winforms
 
         public bool PushNews
         {
-            get => this.axj;
+            get => this._PushNews;
             set
             {
-                if ((this.axj != value))
+                if ((this._PushNews != value))
                 {
                     var oldValue = this.PushNews;
-                    this.axj = value;
+                    this._PushNews = value;
                     var newValue = this.PushNews;
                     OnPropertyChanged(nameof(PushNews), oldValue, newValue);
                 }
@@ -626,13 +626,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrdersValeNoDevulveEfectivo
         {
-            get => this.axk;
+            get => this._OrdersValeNoDevulveEfectivo;
             set
             {
-                if ((this.axk != value))
+                if ((this._OrdersValeNoDevulveEfectivo != value))
                 {
                     var oldValue = this.OrdersValeNoDevulveEfectivo;
-                    this.axk = value;
+                    this._OrdersValeNoDevulveEfectivo = value;
                     var newValue = this.OrdersValeNoDevulveEfectivo;
                     OnPropertyChanged(nameof(OrdersValeNoDevulveEfectivo), oldValue, newValue);
                 }
@@ -641,13 +641,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderUseSerialValeNO
         {
-            get => this.axl;
+            get => this._OrderUseSerialValeNO;
             set
             {
-                if ((this.axl != value))
+                if ((this._OrderUseSerialValeNO != value))
                 {
                     var oldValue = this.OrderUseSerialValeNO;
-                    this.axl = value;
+                    this._OrderUseSerialValeNO = value;
                     var newValue = this.OrderUseSerialValeNO;
                     OnPropertyChanged(nameof(OrderUseSerialValeNO), oldValue, newValue);
                 }
@@ -656,13 +656,13 @@ namespace DORVOLIO.Winforms
 
         public bool D_historia_AllOrders
         {
-            get => this.axm;
+            get => this._D_historia_AllOrders;
             set
             {
-                if ((this.axm != value))
+                if ((this._D_historia_AllOrders != value))
                 {
                     var oldValue = this.D_historia_AllOrders;
-                    this.axm = value;
+                    this._D_historia_AllOrders = value;
                     var newValue = this.D_historia_AllOrders;
                     OnPropertyChanged(nameof(D_historia_AllOrders), oldValue, newValue);
                 }
@@ -671,13 +671,13 @@ namespace DORVOLIO.Winforms
 
         public bool AutoBakRemoteProducts
         {
-            get => this.axn;
+            get => this._AutoBakRemoteProducts;
             set
             {
-                if ((this.axn != value))
+                if ((this._AutoBakRemoteProducts != value))
                 {
                     var oldValue = this.AutoBakRemoteProducts;
-                    this.axn = value;
+                    this._AutoBakRemoteProducts = value;
                     var newValue = this.AutoBakRemoteProducts;
                     OnPropertyChanged(nameof(AutoBakRemoteProducts), oldValue, newValue);
                 }
@@ -686,13 +686,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderPuntoSaveToPreNoIncOthers
         {
-            get => this.axo;
+            get => this._OrderPuntoSaveToPreNoIncOthers;
             set
             {
-                if ((this.axo != value))
+                if ((this._OrderPuntoSaveToPreNoIncOthers != value))
                 {
                     var oldValue = this.OrderPuntoSaveToPreNoIncOthers;
-                    this.axo = value;
+                    this._OrderPuntoSaveToPreNoIncOthers = value;
                     var newValue = this.OrderPuntoSaveToPreNoIncOthers;
                     OnPropertyChanged(nameof(OrderPuntoSaveToPreNoIncOthers), oldValue, newValue);
                 }
@@ -701,13 +701,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderSpeed1
         {
-            get => this.axp;
+            get => this._OrderSpeed1;
             set
             {
-                if ((this.axp != value))
+                if ((this._OrderSpeed1 != value))
                 {
                     var oldValue = this.OrderSpeed1;
-                    this.axp = value;
+                    this._OrderSpeed1 = value;
                     var newValue = this.OrderSpeed1;
                     OnPropertyChanged(nameof(OrderSpeed1), oldValue, newValue);
                 }
@@ -716,13 +716,13 @@ namespace DORVOLIO.Winforms
 
         public bool ShowPListWhen2SameBarcodeInDDNS
         {
-            get => this.axq;
+            get => this._ShowPListWhen2SameBarcodeInDDNS;
             set
             {
-                if ((this.axq != value))
+                if ((this._ShowPListWhen2SameBarcodeInDDNS != value))
                 {
                     var oldValue = this.ShowPListWhen2SameBarcodeInDDNS;
-                    this.axq = value;
+                    this._ShowPListWhen2SameBarcodeInDDNS = value;
                     var newValue = this.ShowPListWhen2SameBarcodeInDDNS;
                     OnPropertyChanged(nameof(ShowPListWhen2SameBarcodeInDDNS), oldValue, newValue);
                 }
@@ -731,13 +731,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderReturnToXX
         {
-            get => this.axr;
+            get => this._OrderReturnToXX;
             set
             {
-                if ((this.axr != value))
+                if ((this._OrderReturnToXX != value))
                 {
                     var oldValue = this.OrderReturnToXX;
-                    this.axr = value;
+                    this._OrderReturnToXX = value;
                     var newValue = this.OrderReturnToXX;
                     OnPropertyChanged(nameof(OrderReturnToXX), oldValue, newValue);
                 }
@@ -746,13 +746,13 @@ namespace DORVOLIO.Winforms
 
         public bool CusLogEnable
         {
-            get => this.axs;
+            get => this._CusLogEnable;
             set
             {
-                if ((this.axs != value))
+                if ((this._CusLogEnable != value))
                 {
                     var oldValue = this.CusLogEnable;
-                    this.axs = value;
+                    this._CusLogEnable = value;
                     var newValue = this.CusLogEnable;
                     OnPropertyChanged(nameof(CusLogEnable), oldValue, newValue);
                 }
@@ -761,13 +761,13 @@ namespace DORVOLIO.Winforms
 
         public bool CusLogModiDelOldLog
         {
-            get => this.axt;
+            get => this._CusLogModiDelOldLog;
             set
             {
-                if ((this.axt != value))
+                if ((this._CusLogModiDelOldLog != value))
                 {
                     var oldValue = this.CusLogModiDelOldLog;
-                    this.axt = value;
+                    this._CusLogModiDelOldLog = value;
                     var newValue = this.CusLogModiDelOldLog;
                     OnPropertyChanged(nameof(CusLogModiDelOldLog), oldValue, newValue);
                 }
@@ -776,13 +776,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderBigFont
         {
-            get => this.axu;
+            get => this._OrderBigFont;
             set
             {
-                if ((this.axu != value))
+                if ((this._OrderBigFont != value))
                 {
                     var oldValue = this.OrderBigFont;
-                    this.axu = value;
+                    this._OrderBigFont = value;
                     var newValue = this.OrderBigFont;
                     OnPropertyChanged(nameof(OrderBigFont), oldValue, newValue);
                 }
@@ -791,13 +791,13 @@ namespace DORVOLIO.Winforms
 
         public bool log_showprosecc
         {
-            get => this.axv;
+            get => this._log_showprosecc;
             set
             {
-                if ((this.axv != value))
+                if ((this._log_showprosecc != value))
                 {
                     var oldValue = this.log_showprosecc;
-                    this.axv = value;
+                    this._log_showprosecc = value;
                     var newValue = this.log_showprosecc;
                     OnPropertyChanged(nameof(log_showprosecc), oldValue, newValue);
                 }
@@ -814,15 +814,15 @@ namespace DORVOLIO.Winforms
         {
             // The getter returns the in-memory value. Any transformation the converter applies
             // happens only while reading or writing JSON.
-            get => this.axw;
+            get => this._URL_upload_to_web_FtpHostName;
             set
             {
                 // The equality check compares the in-memory strings, so deserializing the same
                 // stored value again raises no notice.
-                if ((this.axw != value))
+                if ((this._URL_upload_to_web_FtpHostName != value))
                 {
                     var oldValue = this.URL_upload_to_web_FtpHostName;
-                    this.axw = value;
+                    this._URL_upload_to_web_FtpHostName = value;
                     var newValue = this.URL_upload_to_web_FtpHostName;
                     OnPropertyChanged(nameof(URL_upload_to_web_FtpHostName), oldValue, newValue);
                 }
@@ -836,13 +836,13 @@ namespace DORVOLIO.Winforms
         [JsonConverter(typeof(CryptAESJsonConverter))]
         public string URL_upload_to_web_FtpUsername
         {
-            get => this.axx;
+            get => this._URL_upload_to_web_FtpUsername;
             set
             {
-                if ((this.axx != value))
+                if ((this._URL_upload_to_web_FtpUsername != value))
                 {
                     var oldValue = this.URL_upload_to_web_FtpUsername;
-                    this.axx = value;
+                    this._URL_upload_to_web_FtpUsername = value;
                     var newValue = this.URL_upload_to_web_FtpUsername;
                     OnPropertyChanged(nameof(URL_upload_to_web_FtpUsername), oldValue, newValue);
                 }
@@ -856,13 +856,13 @@ namespace DORVOLIO.Winforms
         [JsonConverter(typeof(CryptAESJsonConverter))]
         public string URL_upload_to_web_FtpPassword
         {
-            get => this.axy;
+            get => this._URL_upload_to_web_FtpPassword;
             set
             {
-                if ((this.axy != value))
+                if ((this._URL_upload_to_web_FtpPassword != value))
                 {
                     var oldValue = this.URL_upload_to_web_FtpPassword;
-                    this.axy = value;
+                    this._URL_upload_to_web_FtpPassword = value;
                     var newValue = this.URL_upload_to_web_FtpPassword;
                     OnPropertyChanged(nameof(URL_upload_to_web_FtpPassword), oldValue, newValue);
                 }
@@ -910,13 +910,13 @@ namespace DORVOLIO.Winforms
 
         public bool RemoteSyncNoLoad
         {
-            get => this.ayb;
+            get => this._RemoteSyncNoLoad;
             set
             {
-                if ((this.ayb != value))
+                if ((this._RemoteSyncNoLoad != value))
                 {
                     var oldValue = this.RemoteSyncNoLoad;
-                    this.ayb = value;
+                    this._RemoteSyncNoLoad = value;
                     var newValue = this.RemoteSyncNoLoad;
                     OnPropertyChanged(nameof(RemoteSyncNoLoad), oldValue, newValue);
                 }
@@ -925,13 +925,13 @@ namespace DORVOLIO.Winforms
 
         public bool log_showprosecc_q
         {
-            get => this.ayc;
+            get => this._log_showprosecc_q;
             set
             {
-                if ((this.ayc != value))
+                if ((this._log_showprosecc_q != value))
                 {
                     var oldValue = this.log_showprosecc_q;
-                    this.ayc = value;
+                    this._log_showprosecc_q = value;
                     var newValue = this.log_showprosecc_q;
                     OnPropertyChanged(nameof(log_showprosecc_q), oldValue, newValue);
                 }
@@ -940,13 +940,13 @@ namespace DORVOLIO.Winforms
 
         public bool URL_upload_to_web_resize
         {
-            get => this.ayd;
+            get => this._URL_upload_to_web_resize;
             set
             {
-                if ((this.ayd != value))
+                if ((this._URL_upload_to_web_resize != value))
                 {
                     var oldValue = this.URL_upload_to_web_resize;
-                    this.ayd = value;
+                    this._URL_upload_to_web_resize = value;
                     var newValue = this.URL_upload_to_web_resize;
                     OnPropertyChanged(nameof(URL_upload_to_web_resize), oldValue, newValue);
                 }
@@ -958,13 +958,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal URL_upload_to_web_resize_H
         {
-            get => this.aye;
+            get => this._URL_upload_to_web_resize_H;
             set
             {
-                if ((this.aye != value))
+                if ((this._URL_upload_to_web_resize_H != value))
                 {
                     var oldValue = this.URL_upload_to_web_resize_H;
-                    this.aye = value;
+                    this._URL_upload_to_web_resize_H = value;
                     var newValue = this.URL_upload_to_web_resize_H;
                     OnPropertyChanged(nameof(URL_upload_to_web_resize_H), oldValue, newValue);
                 }
@@ -977,13 +977,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal URL_upload_to_web_resize_W
         {
-            get => this.ayf;
+            get => this._URL_upload_to_web_resize_W;
             set
             {
-                if ((this.ayf != value))
+                if ((this._URL_upload_to_web_resize_W != value))
                 {
                     var oldValue = this.URL_upload_to_web_resize_W;
-                    this.ayf = value;
+                    this._URL_upload_to_web_resize_W = value;
                     var newValue = this.URL_upload_to_web_resize_W;
                     OnPropertyChanged(nameof(URL_upload_to_web_resize_W), oldValue, newValue);
                 }
@@ -992,13 +992,13 @@ namespace DORVOLIO.Winforms
 
         public bool URL_upload_to_web_ChsName
         {
-            get => this.ayg;
+            get => this._URL_upload_to_web_ChsName;
             set
             {
-                if ((this.ayg != value))
+                if ((this._URL_upload_to_web_ChsName != value))
                 {
                     var oldValue = this.URL_upload_to_web_ChsName;
-                    this.ayg = value;
+                    this._URL_upload_to_web_ChsName = value;
                     var newValue = this.URL_upload_to_web_ChsName;
                     OnPropertyChanged(nameof(URL_upload_to_web_ChsName), oldValue, newValue);
                 }
@@ -1022,13 +1022,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderListShowPcName
         {
-            get => this.ayi;
+            get => this._OrderListShowPcName;
             set
             {
-                if ((this.ayi != value))
+                if ((this._OrderListShowPcName != value))
                 {
                     var oldValue = this.OrderListShowPcName;
-                    this.ayi = value;
+                    this._OrderListShowPcName = value;
                     var newValue = this.OrderListShowPcName;
                     OnPropertyChanged(nameof(OrderListShowPcName), oldValue, newValue);
                 }
@@ -1041,13 +1041,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public decimal ProgressBarStep
         {
-            get => this.ayj;
+            get => this._ProgressBarStep;
             set
             {
-                if ((this.ayj != value))
+                if ((this._ProgressBarStep != value))
                 {
                     var oldValue = this.ProgressBarStep;
-                    this.ayj = value;
+                    this._ProgressBarStep = value;
                     var newValue = this.ProgressBarStep;
                     OnPropertyChanged(nameof(ProgressBarStep), oldValue, newValue);
                 }
@@ -1056,13 +1056,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderReportSplitOthers
         {
-            get => this.ayk;
+            get => this._OrderReportSplitOthers;
             set
             {
-                if ((this.ayk != value))
+                if ((this._OrderReportSplitOthers != value))
                 {
                     var oldValue = this.OrderReportSplitOthers;
-                    this.ayk = value;
+                    this._OrderReportSplitOthers = value;
                     var newValue = this.OrderReportSplitOthers;
                     OnPropertyChanged(nameof(OrderReportSplitOthers), oldValue, newValue);
                 }
@@ -1071,13 +1071,13 @@ namespace DORVOLIO.Winforms
 
         public bool orders_PicCol_show
         {
-            get => this.ayl;
+            get => this._orders_PicCol_show;
             set
             {
-                if ((this.ayl != value))
+                if ((this._orders_PicCol_show != value))
                 {
                     var oldValue = this.orders_PicCol_show;
-                    this.ayl = value;
+                    this._orders_PicCol_show = value;
                     var newValue = this.orders_PicCol_show;
                     OnPropertyChanged(nameof(orders_PicCol_show), oldValue, newValue);
                 }
@@ -1086,13 +1086,13 @@ namespace DORVOLIO.Winforms
 
         public bool OrderPuntoDecimal
         {
-            get => this.aym;
+            get => this._OrderPuntoDecimal;
             set
             {
-                if ((this.aym != value))
+                if ((this._OrderPuntoDecimal != value))
                 {
                     var oldValue = this.OrderPuntoDecimal;
-                    this.aym = value;
+                    this._OrderPuntoDecimal = value;
                     var newValue = this.OrderPuntoDecimal;
                     OnPropertyChanged(nameof(OrderPuntoDecimal), oldValue, newValue);
                 }
@@ -1101,13 +1101,13 @@ namespace DORVOLIO.Winforms
 
         public bool remoteStockFiterByPID
         {
-            get => this.ayn;
+            get => this._remoteStockFiterByPID;
             set
             {
-                if ((this.ayn != value))
+                if ((this._remoteStockFiterByPID != value))
                 {
                     var oldValue = this.remoteStockFiterByPID;
-                    this.ayn = value;
+                    this._remoteStockFiterByPID = value;
                     var newValue = this.remoteStockFiterByPID;
                     OnPropertyChanged(nameof(remoteStockFiterByPID), oldValue, newValue);
                 }
@@ -1120,15 +1120,15 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public int StartingTimeOut
         {
-            get => this.ayo;
+            get => this._StartingTimeOut;
             set
             {
                 // Any numeric difference notifies. Setting the same timeout twice raises a notice
                 // only the first time.
-                if ((this.ayo != value))
+                if ((this._StartingTimeOut != value))
                 {
                     var oldValue = this.StartingTimeOut;
-                    this.ayo = value;
+                    this._StartingTimeOut = value;
                     var newValue = this.StartingTimeOut;
                     OnPropertyChanged(nameof(StartingTimeOut), oldValue, newValue);
                 }
@@ -1141,13 +1141,13 @@ namespace DORVOLIO.Winforms
         /// </summary>
         public bool StartingTimeOutEnable
         {
-            get => this.ayp;
+            get => this._StartingTimeOutEnable;
             set
             {
-                if ((this.ayp != value))
+                if ((this._StartingTimeOutEnable != value))
                 {
                     var oldValue = this.StartingTimeOutEnable;
-                    this.ayp = value;
+                    this._StartingTimeOutEnable = value;
                     var newValue = this.StartingTimeOutEnable;
                     OnPropertyChanged(nameof(StartingTimeOutEnable), oldValue, newValue);
                 }

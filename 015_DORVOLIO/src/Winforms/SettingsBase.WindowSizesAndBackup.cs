@@ -21,21 +21,21 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayq;
+            return _RemoteConnectTimeOut;
         }
         set
         {
             // decimal.Equals compares numeric value and ignores scale. Changing 30 to 30.0
             // therefore raises no notification and keeps the old scale, although a text display of
             // the two would differ.
-            if (decimal.Equals(ayq, value))
+            if (decimal.Equals(_RemoteConnectTimeOut, value))
             {
                 return;
             }
             // The old value is read through the getter and boxed before the field is overwritten.
             // Moving this read after the assignment would report the new value twice.
             object remoteConnectTimeOut = this.RemoteConnectTimeOut;
-            this.ayq = value;
+            this._RemoteConnectTimeOut = value;
             object newValue = this.RemoteConnectTimeOut;
             // The property name is passed as a literal. Renaming the property without changing
             // this string makes listeners receive a name that no longer matches any member.
@@ -52,17 +52,17 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayr;
+            return _BarcodeStock;
         }
         set
         {
             // Only a real change raises the event. Setting the same value again is silent, so
             // listeners can treat each event as a genuine transition.
-            if (ayr != value)
+            if (_BarcodeStock != value)
             {
                 // The bool is boxed here. A listener gets an object and must unbox it to bool.
                 object barcodeStock = this.BarcodeStock;
-                this.ayr = value;
+                this._BarcodeStock = value;
                 object newValue = this.BarcodeStock;
                 OnPropertyChanged("BarcodeStock", barcodeStock, newValue);
             }
@@ -73,14 +73,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ays;
+            return _CusAlwaysDelEnable;
         }
         set
         {
-            if (ays != value)
+            if (_CusAlwaysDelEnable != value)
             {
                 object cusAlwaysDelEnable = this.CusAlwaysDelEnable;
-                this.ays = value;
+                this._CusAlwaysDelEnable = value;
                 object newValue = this.CusAlwaysDelEnable;
                 OnPropertyChanged("CusAlwaysDelEnable", cusAlwaysDelEnable, newValue);
             }
@@ -91,19 +91,19 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayt;
+            return _BarCodeFileName;
         }
         set
         {
             // The comparison is ordinal, so a case-only change such as "a.lbl" to "A.lbl" counts
             // as a change and is reported. null and "" are unequal here, so switching between them
             // also raises a notification.
-            if (!string.Equals(ayt, value, StringComparison.Ordinal))
+            if (!string.Equals(_BarCodeFileName, value, StringComparison.Ordinal))
             {
                 // Old and new values are captured as objects because the change event takes both
                 // without knowing their type. For strings the boxed value may be null.
                 object barcodeFileName = BarCodeFileName;
-                this.ayt = value;
+                this._BarCodeFileName = value;
                 object newValue = BarCodeFileName;
                 OnPropertyChanged("BarCodeFileName", barcodeFileName, newValue);
             }
@@ -114,14 +114,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayu;
+            return _BarCode2012;
         }
         set
         {
-            if (ayu != value)
+            if (_BarCode2012 != value)
             {
                 object barcode = this.BarCode2012;
-                this.ayu = value;
+                this._BarCode2012 = value;
                 object newValue = this.BarCode2012;
                 OnPropertyChanged("BarCode2012", barcode, newValue);
             }
@@ -132,14 +132,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayv;
+            return _OrdersDtoDto2;
         }
         set
         {
-            if (ayv != value)
+            if (_OrdersDtoDto2 != value)
             {
                 object ordersDtoDto = this.OrdersDtoDto2;
-                this.ayv = value;
+                this._OrdersDtoDto2 = value;
                 object newValue = this.OrdersDtoDto2;
                 OnPropertyChanged("OrdersDtoDto2", ordersDtoDto, newValue);
             }
@@ -150,14 +150,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayw;
+            return _OrdersShowPrice2;
         }
         set
         {
-            if (ayw != value)
+            if (_OrdersShowPrice2 != value)
             {
                 object ordersShowPrice = OrdersShowPrice2;
-                ayw = value;
+                _OrdersShowPrice2 = value;
                 object newValue = OrdersShowPrice2;
                 OnPropertyChanged("OrdersShowPrice2", ordersShowPrice, newValue);
             }
@@ -168,14 +168,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayx;
+            return _StockInDefault_UseInteface1;
         }
         set
         {
-            if (ayx != value)
+            if (_StockInDefault_UseInteface1 != value)
             {
                 object stockInDefault_UseInteface = this.StockInDefault_UseInteface1;
-                this.ayx = value;
+                this._StockInDefault_UseInteface1 = value;
                 object newValue = this.StockInDefault_UseInteface1;
                 OnPropertyChanged("StockInDefault_UseInteface1", stockInDefault_UseInteface, newValue);
             }
@@ -206,14 +206,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ayz;
+            return _SavePtoP3;
         }
         set
         {
-            if (ayz != value)
+            if (_SavePtoP3 != value)
             {
                 object p = this.SavePtoP3;
-                this.ayz = value;
+                this._SavePtoP3 = value;
                 object newValue = this.SavePtoP3;
                 OnPropertyChanged("SavePtoP3", p, newValue);
             }
@@ -228,14 +228,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return aza;
+            return _DDNS_Active;
         }
         set
         {
-            if (aza != value)
+            if (_DDNS_Active != value)
             {
                 object dDNS_Active = this.DDNS_Active;
-                this.aza = value;
+                this._DDNS_Active = value;
                 object newValue = this.DDNS_Active;
                 OnPropertyChanged("DDNS_Active", dDNS_Active, newValue);
             }
@@ -286,14 +286,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azd;
+            return _DefClientNoDto;
         }
         set
         {
-            if (azd != value)
+            if (_DefClientNoDto != value)
             {
                 object defClientNo = this.DefClientNoDto;
-                this.azd = value;
+                this._DefClientNoDto = value;
                 object newValue = this.DefClientNoDto;
                 OnPropertyChanged("DefClientNoDto", defClientNo, newValue);
             }
@@ -308,14 +308,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return aze;
+            return _remoteSaveDatas;
         }
         set
         {
-            if (aze != value)
+            if (_remoteSaveDatas != value)
             {
                 object remoteSaveDatas = this.remoteSaveDatas;
-                this.aze = value;
+                this._remoteSaveDatas = value;
                 object newValue = this.remoteSaveDatas;
                 OnPropertyChanged("remoteSaveDatas", remoteSaveDatas, newValue);
             }
@@ -326,16 +326,16 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azf;
+            return _RemotePServer;
         }
         set
         {
             // A trailing space or a case difference in the server text is a change and raises a
             // notification.
-            if (!string.Equals(azf, value, StringComparison.Ordinal))
+            if (!string.Equals(_RemotePServer, value, StringComparison.Ordinal))
             {
                 object remotePServer = RemotePServer;
-                this.azf = value;
+                this._RemotePServer = value;
                 object newValue = RemotePServer;
                 OnPropertyChanged("RemotePServer", remotePServer, newValue);
             }
@@ -346,16 +346,16 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azg;
+            return _RemoteNoLoadUpdated;
         }
         set
         {
             // This string is compared ordinally like the others. null, "" and whitespace are all
             // distinct values.
-            if (!string.Equals(azg, value, StringComparison.Ordinal))
+            if (!string.Equals(_RemoteNoLoadUpdated, value, StringComparison.Ordinal))
             {
                 object remoteNoLoadUpdated = RemoteNoLoadUpdated;
-                this.azg = value;
+                this._RemoteNoLoadUpdated = value;
                 object newValue = RemoteNoLoadUpdated;
                 OnPropertyChanged("RemoteNoLoadUpdated", remoteNoLoadUpdated, newValue);
             }
@@ -370,14 +370,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azh;
+            return _bakServer_InvoiceOnly;
         }
         set
         {
-            if (azh != value)
+            if (_bakServer_InvoiceOnly != value)
             {
                 object bakServer_InvoiceOnly = this.bakServer_InvoiceOnly;
-                this.azh = value;
+                this._bakServer_InvoiceOnly = value;
                 object newValue = this.bakServer_InvoiceOnly;
                 OnPropertyChanged("bakServer_InvoiceOnly", bakServer_InvoiceOnly, newValue);
             }
@@ -388,14 +388,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azi;
+            return _DoubleUnitsFixRule;
         }
         set
         {
-            if (azi != value)
+            if (_DoubleUnitsFixRule != value)
             {
                 object doubleUnitsFixRule = this.DoubleUnitsFixRule;
-                this.azi = value;
+                this._DoubleUnitsFixRule = value;
                 object newValue = this.DoubleUnitsFixRule;
                 OnPropertyChanged("DoubleUnitsFixRule", doubleUnitsFixRule, newValue);
             }
@@ -406,14 +406,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azj;
+            return _OrdersRefBarcodeReadOnly;
         }
         set
         {
-            if (azj != value)
+            if (_OrdersRefBarcodeReadOnly != value)
             {
                 object ordersRefBarcodeReadOnly = this.OrdersRefBarcodeReadOnly;
-                this.azj = value;
+                this._OrdersRefBarcodeReadOnly = value;
                 object newValue = this.OrdersRefBarcodeReadOnly;
                 OnPropertyChanged("OrdersRefBarcodeReadOnly", ordersRefBarcodeReadOnly, newValue);
             }
@@ -424,14 +424,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azk;
+            return _OrderA4PrnFoot;
         }
         set
         {
-            if (azk != value)
+            if (_OrderA4PrnFoot != value)
             {
                 object orderA4PrnFoot = this.OrderA4PrnFoot;
-                this.azk = value;
+                this._OrderA4PrnFoot = value;
                 object newValue = this.OrderA4PrnFoot;
                 OnPropertyChanged("OrderA4PrnFoot", orderA4PrnFoot, newValue);
             }
@@ -442,14 +442,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azl;
+            return _Order2010PIC_noColPic;
         }
         set
         {
-            if (azl != value)
+            if (_Order2010PIC_noColPic != value)
             {
                 object order2010PIC_noColPic = this.Order2010PIC_noColPic;
-                this.azl = value;
+                this._Order2010PIC_noColPic = value;
                 object newValue = this.Order2010PIC_noColPic;
                 OnPropertyChanged("Order2010PIC_noColPic", order2010PIC_noColPic, newValue);
             }
@@ -460,14 +460,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azm;
+            return _OrderListShowOrderID;
         }
         set
         {
-            if (azm != value)
+            if (_OrderListShowOrderID != value)
             {
                 object orderListShowOrderID = this.OrderListShowOrderID;
-                this.azm = value;
+                this._OrderListShowOrderID = value;
                 object newValue = this.OrderListShowOrderID;
                 OnPropertyChanged("OrderListShowOrderID", orderListShowOrderID, newValue);
             }
@@ -478,14 +478,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azn;
+            return _OrderListShowAlbID;
         }
         set
         {
-            if (azn != value)
+            if (_OrderListShowAlbID != value)
             {
                 object orderListShowAlbID = this.OrderListShowAlbID;
-                this.azn = value;
+                this._OrderListShowAlbID = value;
                 object newValue = this.OrderListShowAlbID;
                 OnPropertyChanged("OrderListShowAlbID", orderListShowAlbID, newValue);
             }
@@ -496,14 +496,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azo;
+            return _OrderListShowFacID;
         }
         set
         {
-            if (azo != value)
+            if (_OrderListShowFacID != value)
             {
                 object orderListShowFacID = this.OrderListShowFacID;
-                this.azo = value;
+                this._OrderListShowFacID = value;
                 object newValue = this.OrderListShowFacID;
                 OnPropertyChanged("OrderListShowFacID", orderListShowFacID, newValue);
             }
@@ -514,14 +514,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azp;
+            return _OrderListShowRemark;
         }
         set
         {
-            if (azp != value)
+            if (_OrderListShowRemark != value)
             {
                 object orderListShowRemark = this.OrderListShowRemark;
-                this.azp = value;
+                this._OrderListShowRemark = value;
                 object newValue = this.OrderListShowRemark;
                 OnPropertyChanged("OrderListShowRemark", orderListShowRemark, newValue);
             }
@@ -532,14 +532,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azq;
+            return _OrderListSaveLocation;
         }
         set
         {
-            if (azq != value)
+            if (_OrderListSaveLocation != value)
             {
                 object orderListSaveLocation = this.OrderListSaveLocation;
-                this.azq = value;
+                this._OrderListSaveLocation = value;
                 object newValue = this.OrderListSaveLocation;
                 OnPropertyChanged("OrderListSaveLocation", orderListSaveLocation, newValue);
             }
@@ -554,14 +554,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azr;
+            return _OrderListHeight;
         }
         set
         {
-            if (azr != value)
+            if (_OrderListHeight != value)
             {
                 object orderListHeight = this.OrderListHeight;
-                this.azr = value;
+                this._OrderListHeight = value;
                 object newValue = this.OrderListHeight;
                 OnPropertyChanged("OrderListHeight", orderListHeight, newValue);
             }
@@ -575,14 +575,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azs;
+            return _OrderListWidth;
         }
         set
         {
-            if (azs != value)
+            if (_OrderListWidth != value)
             {
                 object orderListWidth = this.OrderListWidth;
-                this.azs = value;
+                this._OrderListWidth = value;
                 object newValue = this.OrderListWidth;
                 OnPropertyChanged("OrderListWidth", orderListWidth, newValue);
             }
@@ -593,14 +593,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azt;
+            return _Order_SaveLocation;
         }
         set
         {
-            if (azt != value)
+            if (_Order_SaveLocation != value)
             {
                 object order_SaveLocation = this.Order_SaveLocation;
-                this.azt = value;
+                this._Order_SaveLocation = value;
                 object newValue = this.Order_SaveLocation;
                 OnPropertyChanged("Order_SaveLocation", order_SaveLocation, newValue);
             }
@@ -615,14 +615,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azu;
+            return _Order_Height;
         }
         set
         {
-            if (azu != value)
+            if (_Order_Height != value)
             {
                 object order_Height = this.Order_Height;
-                this.azu = value;
+                this._Order_Height = value;
                 object newValue = this.Order_Height;
                 OnPropertyChanged("Order_Height", order_Height, newValue);
             }
@@ -633,14 +633,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azv;
+            return _Order_Width;
         }
         set
         {
-            if (azv != value)
+            if (_Order_Width != value)
             {
                 object order_Width = this.Order_Width;
-                this.azv = value;
+                this._Order_Width = value;
                 object newValue = this.Order_Width;
                 OnPropertyChanged("Order_Width", order_Width, newValue);
             }
@@ -651,14 +651,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azw;
+            return _Purchase_SaveLocation;
         }
         set
         {
-            if (azw != value)
+            if (_Purchase_SaveLocation != value)
             {
                 object purchase_SaveLocation = this.Purchase_SaveLocation;
-                this.azw = value;
+                this._Purchase_SaveLocation = value;
                 object newValue = this.Purchase_SaveLocation;
                 OnPropertyChanged("Purchase_SaveLocation", purchase_SaveLocation, newValue);
             }
@@ -672,14 +672,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azx;
+            return _Purchase_H;
         }
         set
         {
-            if (azx != value)
+            if (_Purchase_H != value)
             {
                 object purchase_H = this.Purchase_H;
-                this.azx = value;
+                this._Purchase_H = value;
                 object newValue = this.Purchase_H;
                 OnPropertyChanged("Purchase_H", purchase_H, newValue);
             }
@@ -690,14 +690,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azy;
+            return _Purchase_W;
         }
         set
         {
-            if (azy != value)
+            if (_Purchase_W != value)
             {
                 object purchase_W = this.Purchase_W;
-                this.azy = value;
+                this._Purchase_W = value;
                 object newValue = this.Purchase_W;
                 OnPropertyChanged("Purchase_W", purchase_W, newValue);
             }
@@ -708,14 +708,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return azz;
+            return _Product_SaveLocation;
         }
         set
         {
-            if (azz != value)
+            if (_Product_SaveLocation != value)
             {
                 object product_SaveLocation = this.Product_SaveLocation;
-                this.azz = value;
+                this._Product_SaveLocation = value;
                 object newValue = this.Product_SaveLocation;
                 OnPropertyChanged("Product_SaveLocation", product_SaveLocation, newValue);
             }
@@ -729,14 +729,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baa;
+            return _Product_H;
         }
         set
         {
-            if (baa != value)
+            if (_Product_H != value)
             {
                 object product_H = this.Product_H;
-                this.baa = value;
+                this._Product_H = value;
                 object newValue = this.Product_H;
                 OnPropertyChanged("Product_H", product_H, newValue);
             }
@@ -747,14 +747,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bab;
+            return _Product_W;
         }
         set
         {
-            if (bab != value)
+            if (_Product_W != value)
             {
                 object product_W = this.Product_W;
-                this.bab = value;
+                this._Product_W = value;
                 object newValue = this.Product_W;
                 OnPropertyChanged("Product_W", product_W, newValue);
             }
@@ -765,14 +765,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bac;
+            return _PurchaseList_SaveLocation;
         }
         set
         {
-            if (bac != value)
+            if (_PurchaseList_SaveLocation != value)
             {
                 object purchaseList_SaveLocation = this.PurchaseList_SaveLocation;
-                this.bac = value;
+                this._PurchaseList_SaveLocation = value;
                 object newValue = this.PurchaseList_SaveLocation;
                 OnPropertyChanged("PurchaseList_SaveLocation", purchaseList_SaveLocation, newValue);
             }
@@ -786,14 +786,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bad;
+            return _PurchaseList_H;
         }
         set
         {
-            if (bad != value)
+            if (_PurchaseList_H != value)
             {
                 object purchaseList_H = this.PurchaseList_H;
-                this.bad = value;
+                this._PurchaseList_H = value;
                 object newValue = this.PurchaseList_H;
                 OnPropertyChanged("PurchaseList_H", purchaseList_H, newValue);
             }
@@ -804,14 +804,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bae;
+            return _PurchaseList_W;
         }
         set
         {
-            if (bae != value)
+            if (_PurchaseList_W != value)
             {
                 object purchaseList_W = this.PurchaseList_W;
-                this.bae = value;
+                this._PurchaseList_W = value;
                 object newValue = this.PurchaseList_W;
                 OnPropertyChanged("PurchaseList_W", purchaseList_W, newValue);
             }
@@ -822,14 +822,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baf;
+            return _bakServer_CopyToOrderForm;
         }
         set
         {
-            if (baf != value)
+            if (_bakServer_CopyToOrderForm != value)
             {
                 object bakServer_CopyToOrderForm = this.bakServer_CopyToOrderForm;
-                this.baf = value;
+                this._bakServer_CopyToOrderForm = value;
                 object newValue = this.bakServer_CopyToOrderForm;
                 OnPropertyChanged("bakServer_CopyToOrderForm", bakServer_CopyToOrderForm, newValue);
             }
@@ -840,14 +840,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bag;
+            return _bakServer_Pucharse;
         }
         set
         {
-            if (bag != value)
+            if (_bakServer_Pucharse != value)
             {
                 object bakServer_Pucharse = this.bakServer_Pucharse;
-                this.bag = value;
+                this._bakServer_Pucharse = value;
                 object newValue = this.bakServer_Pucharse;
                 OnPropertyChanged("bakServer_Pucharse", bakServer_Pucharse, newValue);
             }
@@ -858,14 +858,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bah;
+            return _RemoteSQLStockAndPuchaseTotal;
         }
         set
         {
-            if (bah != value)
+            if (_RemoteSQLStockAndPuchaseTotal != value)
             {
                 object remoteSQLStockAndPuchaseTotal = this.RemoteSQLStockAndPuchaseTotal;
-                this.bah = value;
+                this._RemoteSQLStockAndPuchaseTotal = value;
                 object newValue = this.RemoteSQLStockAndPuchaseTotal;
                 OnPropertyChanged("RemoteSQLStockAndPuchaseTotal", remoteSQLStockAndPuchaseTotal, newValue);
             }
@@ -876,14 +876,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bai;
+            return _RemoteSQLNoCalcLocal;
         }
         set
         {
-            if (bai != value)
+            if (_RemoteSQLNoCalcLocal != value)
             {
                 object remoteSQLNoCalcLocal = this.RemoteSQLNoCalcLocal;
-                this.bai = value;
+                this._RemoteSQLNoCalcLocal = value;
                 object newValue = this.RemoteSQLNoCalcLocal;
                 OnPropertyChanged("RemoteSQLNoCalcLocal", remoteSQLNoCalcLocal, newValue);
             }
@@ -894,14 +894,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baj;
+            return _RemoteSQLnoOrderByDate;
         }
         set
         {
-            if (baj != value)
+            if (_RemoteSQLnoOrderByDate != value)
             {
                 object remoteSQLnoOrderByDate = this.RemoteSQLnoOrderByDate;
-                this.baj = value;
+                this._RemoteSQLnoOrderByDate = value;
                 object newValue = this.RemoteSQLnoOrderByDate;
                 OnPropertyChanged("RemoteSQLnoOrderByDate", remoteSQLnoOrderByDate, newValue);
             }
@@ -912,14 +912,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bak;
+            return _RemotePicShowCatalog1;
         }
         set
         {
-            if (bak != value)
+            if (_RemotePicShowCatalog1 != value)
             {
                 object remotePicShowCatalog = this.RemotePicShowCatalog1;
-                this.bak = value;
+                this._RemotePicShowCatalog1 = value;
                 object newValue = this.RemotePicShowCatalog1;
                 OnPropertyChanged("RemotePicShowCatalog1", remotePicShowCatalog, newValue);
             }
@@ -937,15 +937,15 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bal;
+            return _ConnectionString_bak;
         }
         set
         {
             // The comparison is on the plain text held in memory. Only the JSON form is encrypted.
-            if (!string.Equals(bal, value, StringComparison.Ordinal))
+            if (!string.Equals(_ConnectionString_bak, value, StringComparison.Ordinal))
             {
                 object connectionString_bak = this.ConnectionString_bak;
-                this.bal = value;
+                this._ConnectionString_bak = value;
                 object newValue = this.ConnectionString_bak;
                 OnPropertyChanged("ConnectionString_bak", connectionString_bak, newValue);
             }
@@ -956,16 +956,16 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bam;
+            return _BakupPath;
         }
         set
         {
             // Ordinal comparison means path text differing only in case counts as a new value,
             // even where the file system would treat both as the same folder.
-            if (!string.Equals(bam, value, StringComparison.Ordinal))
+            if (!string.Equals(_BakupPath, value, StringComparison.Ordinal))
             {
                 object bakupPath = this.BakupPath;
-                this.bam = value;
+                this._BakupPath = value;
                 object newValue = this.BakupPath;
                 OnPropertyChanged("BakupPath", bakupPath, newValue);
             }
@@ -976,14 +976,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return ban;
+            return _XianSBFB;
         }
         set
         {
-            if (ban != value)
+            if (_XianSBFB != value)
             {
                 object xianSBFB = this.XianSBFB;
-                this.ban = value;
+                this._XianSBFB = value;
                 object newValue = this.XianSBFB;
                 OnPropertyChanged("XianSBFB", xianSBFB, newValue);
             }
@@ -994,14 +994,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bao;
+            return _OrdersVarioNameFijo;
         }
         set
         {
-            if (bao != value)
+            if (_OrdersVarioNameFijo != value)
             {
                 object ordersVarioNameFijo = this.OrdersVarioNameFijo;
-                this.bao = value;
+                this._OrdersVarioNameFijo = value;
                 object newValue = this.OrdersVarioNameFijo;
                 OnPropertyChanged("OrdersVarioNameFijo", ordersVarioNameFijo, newValue);
             }
@@ -1012,14 +1012,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bap;
+            return _MainNoDateTime;
         }
         set
         {
-            if (bap != value)
+            if (_MainNoDateTime != value)
             {
                 object mainNoDateTime = this.MainNoDateTime;
-                this.bap = value;
+                this._MainNoDateTime = value;
                 object newValue = this.MainNoDateTime;
                 OnPropertyChanged("MainNoDateTime", mainNoDateTime, newValue);
             }
@@ -1030,14 +1030,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baq;
+            return _Remind_Orders_ChgProduct;
         }
         set
         {
-            if (baq != value)
+            if (_Remind_Orders_ChgProduct != value)
             {
                 object remind_Orders_ChgProduct = this.Remind_Orders_ChgProduct;
-                this.baq = value;
+                this._Remind_Orders_ChgProduct = value;
                 object newValue = this.Remind_Orders_ChgProduct;
                 OnPropertyChanged("Remind_Orders_ChgProduct", remind_Orders_ChgProduct, newValue);
             }
@@ -1048,14 +1048,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bas;
+            return _Remind_Bakup_dbsize_more_then_500mb;
         }
         set
         {
-            if (bas != value)
+            if (_Remind_Bakup_dbsize_more_then_500mb != value)
             {
                 object remind_Bakup_dbsize_more_then_500mb = this.Remind_Bakup_dbsize_more_then_500mb;
-                this.bas = value;
+                this._Remind_Bakup_dbsize_more_then_500mb = value;
                 object newValue = this.Remind_Bakup_dbsize_more_then_500mb;
                 OnPropertyChanged("Remind_Bakup_dbsize_more_then_500mb", remind_Bakup_dbsize_more_then_500mb, newValue);
             }
@@ -1066,14 +1066,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bat;
+            return _OrdersFindIncPname;
         }
         set
         {
-            if (bat != value)
+            if (_OrdersFindIncPname != value)
             {
                 object ordersFindIncPname = this.OrdersFindIncPname;
-                this.bat = value;
+                this._OrdersFindIncPname = value;
                 object newValue = this.OrdersFindIncPname;
                 OnPropertyChanged("OrdersFindIncPname", ordersFindIncPname, newValue);
             }
@@ -1084,14 +1084,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bau;
+            return _Order2010PIC_ColPriceShow;
         }
         set
         {
-            if (bau != value)
+            if (_Order2010PIC_ColPriceShow != value)
             {
                 object order2010PIC_ColPriceShow = this.Order2010PIC_ColPriceShow;
-                this.bau = value;
+                this._Order2010PIC_ColPriceShow = value;
                 object newValue = this.Order2010PIC_ColPriceShow;
                 OnPropertyChanged("Order2010PIC_ColPriceShow", order2010PIC_ColPriceShow, newValue);
             }
@@ -1105,14 +1105,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bav;
+            return _PrnHead;
         }
         set
         {
-            if (bav != value)
+            if (_PrnHead != value)
             {
                 object prnHead = this.PrnHead;
-                this.bav = value;
+                this._PrnHead = value;
                 object newValue = this.PrnHead;
                 OnPropertyChanged("PrnHead", prnHead, newValue);
             }
@@ -1123,14 +1123,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baw;
+            return _TicketPrintHead1;
         }
         set
         {
-            if (baw != value)
+            if (_TicketPrintHead1 != value)
             {
                 object ticketPrintHead = this.TicketPrintHead1;
-                this.baw = value;
+                this._TicketPrintHead1 = value;
                 object newValue = this.TicketPrintHead1;
                 OnPropertyChanged("TicketPrintHead1", ticketPrintHead, newValue);
             }
@@ -1141,14 +1141,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bax;
+            return _PrintTicketTaxDetails;
         }
         set
         {
-            if (bax != value)
+            if (_PrintTicketTaxDetails != value)
             {
                 object printTicketTaxDetails = this.PrintTicketTaxDetails;
-                this.bax = value;
+                this._PrintTicketTaxDetails = value;
                 object newValue = this.PrintTicketTaxDetails;
                 OnPropertyChanged("PrintTicketTaxDetails", printTicketTaxDetails, newValue);
             }
@@ -1179,16 +1179,16 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return baz;
+            return _ChnTicketSubTotalCusSpace;
         }
         set
         {
             // decimal equality is by value, so 2 and 2.00 are equal and the setter returns without
             // storing the new scale.
-            if (!decimal.Equals(baz, value))
+            if (!decimal.Equals(_ChnTicketSubTotalCusSpace, value))
             {
                 object chnTicketSubTotalCusSpace = this.ChnTicketSubTotalCusSpace;
-                this.baz = value;
+                this._ChnTicketSubTotalCusSpace = value;
                 object newValue = this.ChnTicketSubTotalCusSpace;
                 OnPropertyChanged("ChnTicketSubTotalCusSpace", chnTicketSubTotalCusSpace, newValue);
             }
@@ -1199,14 +1199,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bba;
+            return _OrderReturnToXX2;
         }
         set
         {
-            if (bba != value)
+            if (_OrderReturnToXX2 != value)
             {
                 object orderReturnToXX = this.OrderReturnToXX2;
-                this.bba = value;
+                this._OrderReturnToXX2 = value;
                 object newValue = this.OrderReturnToXX2;
                 OnPropertyChanged("OrderReturnToXX2", orderReturnToXX, newValue);
             }
@@ -1221,14 +1221,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbb;
+            return _IsClientPC;
         }
         set
         {
-            if (bbb != value)
+            if (_IsClientPC != value)
             {
                 object isClientPC = this.IsClientPC;
-                this.bbb = value;
+                this._IsClientPC = value;
                 object newValue = this.IsClientPC;
                 OnPropertyChanged("IsClientPC", isClientPC, newValue);
             }
@@ -1243,14 +1243,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbc;
+            return _PuntoEnCode;
         }
         set
         {
-            if (bbc != value)
+            if (_PuntoEnCode != value)
             {
                 object puntoEnCode = this.PuntoEnCode;
-                this.bbc = value;
+                this._PuntoEnCode = value;
                 object newValue = this.PuntoEnCode;
                 OnPropertyChanged("PuntoEnCode", puntoEnCode, newValue);
             }
@@ -1261,14 +1261,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbd;
+            return _RemindSyncDatetime;
         }
         set
         {
-            if (bbd != value)
+            if (_RemindSyncDatetime != value)
             {
                 object remindSyncDatetime = this.RemindSyncDatetime;
-                this.bbd = value;
+                this._RemindSyncDatetime = value;
                 object newValue = this.RemindSyncDatetime;
                 OnPropertyChanged("RemindSyncDatetime", remindSyncDatetime, newValue);
             }
@@ -1279,16 +1279,16 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbe;
+            return _OrderValeUseDateLimit;
         }
         set
         {
             // The same value rule applies. A limit of 0 is stored and reported like any other
             // number, and no range is enforced here.
-            if (!decimal.Equals(bbe, value))
+            if (!decimal.Equals(_OrderValeUseDateLimit, value))
             {
                 object orderValeUseDateLimit = this.OrderValeUseDateLimit;
-                this.bbe = value;
+                this._OrderValeUseDateLimit = value;
                 object newValue = this.OrderValeUseDateLimit;
                 OnPropertyChanged("OrderValeUseDateLimit", orderValeUseDateLimit, newValue);
             }
@@ -1299,14 +1299,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbf;
+            return _OrderValeNoIncStarProducts;
         }
         set
         {
-            if (bbf != value)
+            if (_OrderValeNoIncStarProducts != value)
             {
                 object orderValeNoIncStarProducts = this.OrderValeNoIncStarProducts;
-                this.bbf = value;
+                this._OrderValeNoIncStarProducts = value;
                 object newValue = this.OrderValeNoIncStarProducts;
                 OnPropertyChanged("OrderValeNoIncStarProducts", orderValeNoIncStarProducts, newValue);
             }
@@ -1317,14 +1317,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbg;
+            return _CusPriceTrack;
         }
         set
         {
-            if (bbg != value)
+            if (_CusPriceTrack != value)
             {
                 object cusPriceTrack = this.CusPriceTrack;
-                this.bbg = value;
+                this._CusPriceTrack = value;
                 object newValue = this.CusPriceTrack;
                 OnPropertyChanged("CusPriceTrack", cusPriceTrack, newValue);
             }
@@ -1335,14 +1335,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbh;
+            return _OrderExactCalcProfit;
         }
         set
         {
-            if (bbh != value)
+            if (_OrderExactCalcProfit != value)
             {
                 object orderExactCalcProfit = this.OrderExactCalcProfit;
-                this.bbh = value;
+                this._OrderExactCalcProfit = value;
                 object newValue = this.OrderExactCalcProfit;
                 OnPropertyChanged("OrderExactCalcProfit", orderExactCalcProfit, newValue);
             }
@@ -1353,14 +1353,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbi;
+            return _PurchaseUpdateSupplier;
         }
         set
         {
-            if (bbi != value)
+            if (_PurchaseUpdateSupplier != value)
             {
                 object purchaseUpdateSupplier = this.PurchaseUpdateSupplier;
-                this.bbi = value;
+                this._PurchaseUpdateSupplier = value;
                 object newValue = this.PurchaseUpdateSupplier;
                 OnPropertyChanged("PurchaseUpdateSupplier", purchaseUpdateSupplier, newValue);
             }
@@ -1371,14 +1371,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbj;
+            return _OrderOrderByLastCode;
         }
         set
         {
-            if (bbj != value)
+            if (_OrderOrderByLastCode != value)
             {
                 object orderOrderByLastCode = this.OrderOrderByLastCode;
-                this.bbj = value;
+                this._OrderOrderByLastCode = value;
                 object newValue = this.OrderOrderByLastCode;
                 OnPropertyChanged("OrderOrderByLastCode", orderOrderByLastCode, newValue);
             }
@@ -1389,14 +1389,14 @@ public partial class SettingsBase:INotifyPropertyChanged
     {
         get
         {
-            return bbk;
+            return _PayModeCusPrePay;
         }
         set
         {
-            if (bbk != value)
+            if (_PayModeCusPrePay != value)
             {
                 object payModeCusPrePay = this.PayModeCusPrePay;
-                this.bbk = value;
+                this._PayModeCusPrePay = value;
                 object newValue = this.PayModeCusPrePay;
                 OnPropertyChanged("PayModeCusPrePay", payModeCusPrePay, newValue);
             }

@@ -17,1239 +17,1239 @@ public partial class SettingsBase
     public bool SkipSaveSettings { get; set; }
 
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xi;
+    private string _CompanyName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xj;
+    private string _CompanyName2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xk;
+    private string _CIF_text;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xl;
+    private string _TaxNo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xm;
+    private string _Adress;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xn;
+    private string _City;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xo;
+    private string _Region;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xp;
+    private string _PostalCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xq;
+    private string _Phone;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xr;
+    private string _foot_txt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xs;
+    private string _foot_txt2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xt;
+    private string _foot_txt3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xu;
+    private string _foot_txt_Vale;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xv;
+    private string _Fax;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xw;
+    private string _CashDrawer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xx;
+    private string _PrintTicketLang1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string xy;
+    private string _PrnOneLineWords;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool xz;
+    private bool _PrintTicket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ya;
+    private string _AutoLoginID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yb;
+    private string _AutoLoginPW;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yc;
+    private string _Language;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yd;
+    private string _PrinterName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ye;
+    private bool _PRINT_PREVIEW;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yf;
+    private string _PrinterCookName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yg;
+    private string _NAME;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yh;
+    private string _ID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yi;
+    private string _REG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yj;
+    private string _MainBG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yk;
+    private string _URL;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yl;
+    private string _dbfilename;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ym;
+    private string _ListBoxSerialPortNames;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yn;
+    private string _CashCom;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool yo;
+    private bool _RadioButtonLoadAll;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool yp;
+    private bool _CloseCustomerPay;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool yq;
+    private bool _PrnChnTicket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yr;
+    private string _ConnectionString;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ys;
+    private bool _TicketChn;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yt;
+    private string _SQLDB_name;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int yv;
+    private int _SqlServer_Tpye;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yw;
+    private string _SQLServerName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yx;
+    private string _SQLuser_name;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string yy;
+    private string _SQLpassword;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool yz;
+    private bool _PrnA4;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool za;
+    private bool _PrintTaxDetails;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zb;
+    private bool _IamSuke;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zc;
+    private bool _AutoBak;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ze;
+    private bool _AutoOpenSaleWindow;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zf;
+    private bool _AutoLogin;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zg;
+    private bool _Quantity;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zh;
+    private bool _Discount;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zi;
+    private bool _UnitPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zj;
+    private bool _BProductID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zk;
+    private bool _BQuantity;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zl;
+    private bool _BDiscount;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zm;
+    private bool _BUnitPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int zn;
+    private int _AutobakNumber;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int zo;
+    private int _AutobakDay;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zp;
+    private float _PageHeight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zq;
+    private float _PageWidth;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zr;
+    private float _MarginTop;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zs;
+    private float _MarginLeft;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zt;
+    private float _MarginBottom;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float zu;
+    private float _MarginRight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zv;
+    private bool _StockEdit;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zw;
+    private bool _DtoOneTicket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool zx;
+    private bool _AutoFillCash;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int zy;
+    private int _NumericUpDownEndTicket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int zz;
+    private int _DefaultTaxType;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aaa;
+    private bool _FacturaNoStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aab;
+    private bool _DoubleUnits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aac;
+    private bool _Use3Units;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aad;
+    private bool _StockAlert;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aae;
+    private bool _DispPricePucharse;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aaf;
+    private bool _remote_noloadproductlist;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aag;
+    private bool _Remote_User;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aai;
+    private string _RType;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aaj;
+    private string _PrinterBarCodeName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aak;
+    private bool _ShowSqlSelect;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aal;
+    private decimal _AlbaranP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aam;
+    private decimal _FacturaP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aan;
+    private bool _ShowPListWhen2SameBarcode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aao;
+    private bool _EAN13;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aap;
+    private bool _AfterAddProductTransToSale;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aaq;
+    private bool _prnPrductPuchasePrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aar;
+    private bool _prnStockNoCalcMzero;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aas;
+    private string _EAN13First;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aat;
+    private bool _OrderUseBarCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aau;
+    private bool _A4AlbarabPrintHead;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aav;
+    private bool _ProductListSmartFill;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aaw;
+    private bool _CustomerSmartFill;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aax;
+    private bool _Vista;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aay;
+    private bool _PrnTicketUnicode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aaz;
+    private bool _ProductListShowUni2Instock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aba;
+    private bool _ProductListShowUni3Instock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abb;
+    private bool _ProductListShowUni2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abc;
+    private bool _ProductListShowUni3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string abd;
+    private string _DefaultAlmacen;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abe;
+    private bool _OrderCheckStockInDefaultAlmacen;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string abf;
+    private string _Version;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abg;
+    private bool _prnTicketUserCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abh;
+    private bool _productPic2Monitor;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abi;
+    private bool _prnOrderTop;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abj;
+    private bool _ProductUpdateLowPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal abk;
+    private decimal _PPPPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abl;
+    private bool _PPP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abm;
+    private bool _PrnHead1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abn;
+    private bool _PrnHead2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal abo;
+    private decimal _INVOICE_PERCENT;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string abp;
+    private string _RopaName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abq;
+    private bool _OrderReportFillAll;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int abr;
+    private int _ComboBoxSqlType;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abs;
+    private bool _PloadSpeed;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abt;
+    private bool _Debug_ReflashOrders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abu;
+    private bool _Order_Out_Pedido;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string abv;
+    private string _DefaultUnit2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abw;
+    private bool _PrnNifAlways;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool abx;
+    private bool _BG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aby;
+    private bool _MainSaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int abz;
+    private int _MainHeight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int aca;
+    private int _MainWidth;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acb;
+    private bool _BarCodeName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acc;
+    private bool _AskPrn;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acd;
+    private bool _li;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ace;
+    private bool _ProNameSave;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acf;
+    private bool _OrderCheckStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acg;
+    private bool _Todo1002;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ach;
+    private bool _Todo1003;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aci;
+    private bool _KeySentTab;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acj;
+    private bool _MainShowShoutDown;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int ack;
+    private int _LoginSQLTimer_Interval;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acm;
+    private bool _DoubleUnitsPur;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acn;
+    private bool _Use3UnitsPu;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aco;
+    private decimal _AutoSaveOrderingInv;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acp;
+    private bool _UpDateBarcode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acq;
+    private bool _Order_Customer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acr;
+    private bool _OrdersUsePrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acs;
+    private bool _OrdersImp2Codes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string act;
+    private string _exchange_rate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acu;
+    private bool _Order_SaveErrAutoCopy;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acv;
+    private bool _Barcode0NoPrint;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string acw;
+    private string _DBphDir;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string acx;
+    private string _RopaCategory;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acy;
+    private bool _StartWaitSqlArriveb;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool acz;
+    private bool _DebugDispSQL;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ada;
+    private bool _OrderNOPerStockF;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adb;
+    private bool _OrderSaveTime;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int adc;
+    private int _ProductStatus;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ade;
+    private bool _RunOnly;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adf;
+    private decimal _Price1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adg;
+    private decimal _Price2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adh;
+    private decimal _PriceBuy;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adi;
+    private bool _orders_Pic_show;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adj;
+    private bool _Orders_SQLSave_Orders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adk;
+    private bool _Orders_SQLSave_Order_Details;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adl;
+    private decimal _DSPLine;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adm;
+    private bool _prnLPT;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adn;
+    private decimal _prn_LPTFont;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ado;
+    private bool _product_food;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string adp;
+    private string _CusText;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adq;
+    private bool _CashDCtrlByAdmin;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adr;
+    private bool _AutoAddUserCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ads;
+    private string _POSNET_PORT;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal adt;
+    private decimal _DefaultPriceValue;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string adu;
+    private string _Orders_Cus_AlbaranPath;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string adv;
+    private string _Orders_Cus_FacturaPath;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adw;
+    private bool _prnOrderTAX;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool adx;
+    private bool _PrnTicketSplit;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ady;
+    private bool _PrnTicketSplit2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string adz;
+    private string _DirectPrint_Port;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aea;
+    private bool _BarcodeRemark;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aeb;
+    private bool _CajeroNoOption;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aec;
+    private bool _PuchaseInputPreBarcode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aed;
+    private bool _OrdersOutPutPrebarcodeRemark;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aee;
+    private string _NewVV;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aef;
+    private bool _NoShowOID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aeg;
+    private decimal _PreBarcodeAutoSelectTimeOut;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aeh;
+    private bool _PreBarcodeMuitCodesAutoSelect;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aei;
+    private bool _ShowA1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aej;
+    private bool _ShowA2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aek;
+    private bool _ShowA3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ael;
+    private bool _ShowA4;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aem;
+    private bool _ImpDirectPrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aen;
+    private bool _OrdersPriceReadonly;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int aeo;
+    private int _PucheseConunt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aep;
+    private bool _PanDianJi_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aeq;
+    private string _PanDianJiModel;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aer;
+    private string _PDJ_AutoRecivedDataString;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aes;
+    private string _PDJ_AutoSendDataString;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aet;
+    private bool _PDJ_SlientMode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aeu;
+    private string _PDJ_ComName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aev;
+    private bool _PDA_Mode2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aew;
+    private bool _Use3SerialFacturaID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aex;
+    private string _F2_Txt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aey;
+    private string _F3_Txt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aez;
+    private bool _ComInicio;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afa;
+    private bool _OrdersPunto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal afb;
+    private decimal _OrderPuntoRate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afc;
+    private bool _CajeroNoShowStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afd;
+    private bool _ListNoDelButton;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afe;
+    private bool _PanDianJi_ExportePVP0;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aff;
+    private decimal _PandianjiPNAME_Leaght;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal afg;
+    private decimal _Ropa_Size_Step;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string afh;
+    private string _Cus_Dto_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afi;
+    private bool _OrderProductUseP4Dto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string afj;
+    private string _ProductCanNotDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afk;
+    private bool _OrdersFacturaCobocalleja;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afl;
+    private bool _RemoteSlientMode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afm;
+    private bool _RemoteSQL;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal afn;
+    private decimal _RemotePort;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string afo;
+    private string _SMSserver;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afp;
+    private bool _SMSserverDDNS;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal afq;
+    private decimal _MainDiamelBits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal afr;
+    private decimal _MainSaleDiamelBits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afs;
+    private bool _StockShowSuppliers;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aft;
+    private string _PUNTOServer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afu;
+    private bool _PUNTOServerDDNS;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afv;
+    private bool _CustomerList_VIP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afw;
+    private bool _RemotePunto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afx;
+    private bool _PUNTOSqlLocal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afy;
+    private bool _PrnHead2WhenFac;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool afz;
+    private bool _ProductNoInportImageUseSupplyID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aga;
+    private bool _ProductAutoClearExipDtoDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agb;
+    private bool _ProductAddNoFill;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string agc;
+    private string _ReportAM;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string agd;
+    private string _RemoteShopNumber;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool age;
+    private bool _OrdersEmployyeDayReport;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agf;
+    private bool _OrderF8NoShowEveryThing;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agg;
+    private bool _OrdersTicketDetailsNoIncTax;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agh;
+    private bool _UseDoublePassword;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agi;
+    private bool _newVisionREG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string agj;
+    private string _VIP_Dto_WZ;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agk;
+    private bool _PDA2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agl;
+    private bool _OrdersDtoDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agm;
+    private bool _Imp3Units;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agn;
+    private bool _SQL_Import;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ago;
+    private bool _OrderListShowEmplyye;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agp;
+    private bool _OrderOrderByLast2Codes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agq;
+    private bool _OrdersSyncPriceChange;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private float agr;
+    private float _DefaultTax;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ags;
+    private bool _PrintedNoChgOrdersDetails;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agt;
+    private decimal _IVA_SYS3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agu;
+    private decimal _IVA_SYS2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agv;
+    private decimal _IVA_SYS1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agw;
+    private decimal _IVA_SYS1_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agx;
+    private decimal _IVA_SYS2_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal agy;
+    private decimal _IVA_SYS3_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool agz;
+    private bool _OrderCountNegativeIsBroken;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aha;
+    private string _TxtFilterRule;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahb;
+    private bool _Todo1004;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahc;
+    private bool _puPriceFactory;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahd;
+    private bool _OrderImpClientDatesNoTransToRemark;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ahe;
+    private string _DianHuoFTP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ahf;
+    private decimal _SyncTimes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahg;
+    private bool _F3_default_albaran;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahh;
+    private bool _F3_VISA_default_albaran;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ahi;
+    private string _sqlpw;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ahj;
+    private string _OldREG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahk;
+    private bool _ValeUseOtherTicket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahl;
+    private bool _OnExpVISA;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahm;
+    private bool _FillByProductName2Barcode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahn;
+    private bool _alwaysShowRightSide;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aho;
+    private bool _OnlyReadQuantity;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahp;
+    private bool _OnlyReadUnitPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahq;
+    private bool _OnlyReadDiscount;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahr;
+    private bool _OrderInventoryisnotEnoughCopytoNewOrder;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahs;
+    private bool _PurchaseplanFromOrders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aht;
+    private string _DSP_botelv;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ahu;
+    private string _Sys_Default_TaxName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ahv;
+    private string _LectorSerialPort;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ahw;
+    private decimal _ASMPvp;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ahx;
+    private decimal _MainSaleTitcktTotalDiamelBits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahy;
+    private bool _OrderShowDtoPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ahz;
+    private bool _orders_Pic_show_noprice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aia;
+    private bool _CheckBoxFacturaSerial;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aib;
+    private bool _HideDiscount;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aic;
+    private bool _puShowCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aid;
+    private bool _remoteNoRefreshDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aie;
+    private bool _ScanFirter;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aig;
+    private string _iniName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aih;
+    private bool _RemoteSyncDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aii;
+    private bool _remoteEnforceSyncCataSup;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aij;
+    private string _RemoteServer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aik;
+    private string _DianHuopw;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ail;
+    private bool _OrderReturnToPrepago;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aim;
+    private bool _DianHuoPublicShow;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ain;
+    private bool _DianHuoPublicShowFamily;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aio;
+    private bool _DianHuoPublicShowStatus;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aip;
+    private bool _dhZIP;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aiq;
+    private decimal _dhSyncPollInterval;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string air;
+    private string _DianHuoEmpID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ais;
+    private string _DianHuotextWebEmailAddress;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ait;
+    private bool _DianHuoFtpOrder;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aiu;
+    private bool _OrderTopSaleCheckBoxNoCombo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aiv;
+    private string _PrinterPiSerial;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aiw;
+    private bool _OrderStopDoubleUnits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aix;
+    private bool _OrderStopUse3Units;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aiy;
+    private string _PrinterForNetwork;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aiz;
+    private bool _RemindUseParking;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aja;
+    private bool _RemindTicketUseReq;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ajb;
+    private string _Sys_Default_ReqName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int ajc;
+    private int _LxxpFormat;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ajd;
+    private string _Sys_Default_BaseName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aje;
+    private decimal _ticket_qty_length;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajf;
+    private bool _PucharseDirectUpdateStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajg;
+    private bool _OnlyReadQuantityExceptManager;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajh;
+    private bool _OnlyReadUnitPriceExceptManager;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aji;
+    private bool _OnlyReadDiscountExceptManager;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajj;
+    private bool _ReportA4_withSuggestedRetailPrice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajk;
+    private bool _ShowLineNumberOrder;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajl;
+    private bool _ShowLineNumberPucharse;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajm;
+    private bool _isDSdebug;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ajn;
+    private decimal _SyncOrders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajo;
+    private bool _ProductList_Name2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajp;
+    private bool _ProductList_StorageLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajq;
+    private bool _ProductList_Tax;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ajr;
+    private decimal _SyncProducts;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajs;
+    private bool _orders_Pic_show_cut_long_name;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajt;
+    private bool _SQL_Rounding;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aju;
+    private bool _OrdersDownloadPriceChange;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajv;
+    private bool _PucharseDianhuoOnlyQtqCorrctCheck;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajw;
+    private bool _DianHuoExpCSV;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ajx;
+    private string _DianHuoExpCSVPath;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajy;
+    private bool _StockListFillByStorageLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ajz;
+    private bool _DianHuoOnlyDownloadOneSup;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aka;
+    private string _DianHuoOnlyDownloadOneSupName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akb;
+    private bool _TimerUpdateP2P1095;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akc;
+    private bool _ValeNoPrnSignaturestamp;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akd;
+    private bool _dhTempPathC;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ake;
+    private string _A4PathStorageLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akf;
+    private bool _SyncToLocal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akg;
+    private bool _TimerRefreshDiaohuodan;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akh;
+    private bool _SalesNegativeQty;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aki;
+    private bool _loadSyncSimple;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akj;
+    private bool _ReportA4_withPayMode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string akk;
+    private string _DirectImportFormat;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akl;
+    private bool _DirectImportFormatCheck;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akm;
+    private bool _SalesNegativeAddStar;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akn;
+    private bool _product_must_selectone;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ako;
+    private string _ConnectionStringORG;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akp;
+    private bool _ConnectionStringORGddns;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string akq;
+    private string _ConnectionStringORGStr;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akr;
+    private bool _RemoteSyncPictureMd5;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aks;
+    private bool _RopaPlusUseCodeName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akt;
+    private bool _CheckBoxFixYDiscount;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aku;
+    private string _ProductsPicPathExp;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string akv;
+    private string _DianHuoFTP2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akw;
+    private bool _OrdersDisableColorSplitWhenMoreThen40Lines;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool akx;
+    private bool _StockListFillByStorageLocationPhoto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aqn;
+    private bool _exWebAutCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aqo;
+    private decimal _CartPrintFontSize;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aqp;
+    private decimal _StockNamePrintFontSize;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqq;
+    private string _ProductBatchUpdateStr1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqr;
+    private string _ProductBatchUpdateStr2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqs;
+    private string _ProductBatchUpdateStr3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqt;
+    private string _ProductBatchUpdateStr4;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqu;
+    private string _ProductBatchUpdateStr5;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aqv;
+    private bool _UseEDx;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string aqw;
+    private string _PrinterED;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aqx;
+    private bool _AutoStartPrintServer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aqy;
+    private bool _PucharseDirectAutoExt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aqz;
+    private bool _UseLocalPrinter;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ara;
+    private string _TaxNumberAtt;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string arb;
+    private string _Country;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arc;
+    private bool _PrintStocknameCode128;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ard;
+    private decimal _StocknameCode128FontSize;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool are;
+    private bool _BarcodeExpressCode128;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string arf;
+    private string _MyPEC;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string arg;
+    private string _MyIdCodice;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string arh;
+    private string _MyEmail;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ari;
+    private bool _ProductPY;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arj;
+    private bool _Exp2Excel2007Plus;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ark;
+    private bool _OrderForceSelectClient;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arl;
+    private bool _Remind_Customer_VipExpDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arm;
+    private bool _OrdersAutoPrintEDticket;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arn;
+    private bool _OrdersEmpDtoForce;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aro;
+    private bool _SearchProductName2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arp;
+    private bool _OrderListEnableSelectDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string arq;
+    private string _AmazonDir;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arr;
+    private bool _ProductShowColJian;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ars;
+    private bool _OrderListShowBatchProc;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool art;
+    private bool _AmazonOrderIdUnique;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aru;
+    private bool _exParkingSystem;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arv;
+    private bool _remoteSyncProductsArrStock2LocalStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal arw;
+    private decimal _exParkingMatticulaNumber;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arx;
+    private bool _NeverShowDebug;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ary;
+    private bool _AmazonOrderGBP2EUR;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool arz;
+    private bool _exOrderBatchSent;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asa;
+    private bool _MyTaxCalcForce2Dits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asb;
+    private bool _BarcodeExpressTypePro;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asc;
+    private bool _tscUseFixedCodeName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asd;
+    private bool _exMultiBarcodes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ase;
+    private bool _OrdersDtoLevelA0;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string asf;
+    private string _cus01Dir;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asg;
+    private bool _Cus01OrderIdUnique;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ash;
+    private decimal _BarcodePagHeight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal asi;
+    private decimal _BarcodePagWidth;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asj;
+    private bool _TickADEnable;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ask;
+    private string _TaxNo2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asl;
+    private bool _OrderDetailsAllFun;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asm;
+    private bool _ExpPDFSingleTask;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asn;
+    private bool _StockListFillBySuppliers;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aso;
+    private bool _ex105;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asp;
+    private bool _ivareport_idremark;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string asq;
+    private string _prnServerNo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asr;
+    private bool _SaleReturns;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ass;
+    private bool _OrderOrderByLast2UserCodes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ast;
+    private bool _OrderOrderByLastUserCodes;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asu;
+    private bool _bakupServerDDNS;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asv;
+    private bool _SyncForceFileInfo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool asw;
+    private bool _prnTicketHeadNvLogo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal asx;
+    private decimal _tscT0X;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal asy;
+    private decimal _tscT0Y;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal asz;
+    private decimal _tscT0H;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ata;
+    private string _tscT0_Text;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atb;
+    private decimal _IVA_SYS5;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atc;
+    private decimal _IVA_SYS5_1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atd;
+    private decimal _BarcodeExpBlank3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atf;
+    private decimal _BaiZhiAlert;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atg;
+    private bool _ShiPinBaoZhiQi;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ath;
+    private string _Net_Remote_Connecting1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atj;
+    private bool _Debug;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atk;
+    private bool _ProductExportPrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atl;
+    private bool _BarcodePrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atm;
+    private decimal _BarcodePagTop;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atn;
+    private decimal _BarcodePagButtom;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ato;
+    private decimal _BarcodePagLeft;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal atp;
+    private decimal _BarcodePagRight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atq;
+    private bool _BarCodePagCustomer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atr;
+    private bool _BarcodePrintPrview;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string att;
+    private string _ProductNameY1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atu;
+    private bool _SQLDDNS;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atv;
+    private bool _PshowPic;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atw;
+    private bool _TicketNew;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atx;
+    private bool _TicketCantDemil;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aty;
+    private bool _FacturaIvaDetails;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool atz;
+    private bool _OrdersVarioProductNoUpdate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aua;
+    private bool _V_Stock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aub;
+    private bool _OrderDispChange;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auc;
+    private bool _OrderUnRegPDel;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aud;
+    private bool _ProductSAdd;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aue;
+    private bool _OrderPrnById;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auf;
+    private bool _NewImportFuction;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aug;
+    private bool _ProductUpdateOnlyPriceNoSame;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auh;
+    private bool _ProductUpdateTimeOutDirect;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aui;
+    private decimal _ProductUpdateTimeOutDirectTime;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auj;
+    private bool _printOrders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auk;
+    private bool _PrnTicketCountTotal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aum;
+    private bool _PrnTicketFac;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aun;
+    private bool _ProductNoInportImage;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string auo;
+    private string _ProductsPicPath;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aup;
+    private bool _ShowPicFollowMouse;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auq;
+    private bool _prnTicketFootDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aur;
+    private decimal _DiamelBits;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aus;
+    private bool _BarcodeRopaSupplier;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aut;
+    private bool _BarcodeRopaSupplier2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auu;
+    private bool _BarcodeEAN13;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal auv;
+    private decimal _NumericUpDownSup;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal auw;
+    private decimal _NumericUpDownUSE;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auy;
+    private bool _RopaSizeTrans;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool auz;
+    private bool _RopaBusca;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ava;
+    private bool _ConsumerOnPurchaseToolStripMenuItem;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal avb;
+    private decimal _Numeric_SyncRemote;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avc;
+    private bool _RemoteSQLStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avd;
+    private bool _ImpValeCid1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ave;
+    private bool _remoteStockFiter;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avf;
+    private bool _CloseWindowAfterOrder;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string avg;
+    private string _URL_upload_to_web;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avh;
+    private bool _RemoteSyncSupplier;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avi;
+    private bool _CheckBoxTaxDetailsAlb;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avj;
+    private bool _FiterBarcode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avk;
+    private bool _printOrdersVale;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avl;
+    private bool _TaxTypeToAllType;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avm;
+    private bool _EditOrdersNoModifySaler;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avn;
+    private bool _ImpAllNO;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avp;
+    private bool _orderSuper;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avq;
+    private bool _RemoteSyncNoPic;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avr;
+    private bool _RemoteNOSyncPic;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avs;
+    private bool _OrderPuntoSaveToPre;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal avt;
+    private decimal _OrderPuntoSaveToPreRate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avu;
+    private bool _ReportHideDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avv;
+    private bool _LockTaxStyle;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string avw;
+    private string _ChnTicketDefaultFont;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal avx;
+    private decimal _ChnTicketCusSpace;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal avy;
+    private decimal _CookFontSize;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool avz;
+    private bool _OrderPIC2010_Bulto2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awa;
+    private bool _OrderA4_NoSort;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awb;
+    private bool _OrderUseAllDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal awc;
+    private decimal _OrderAllDtoPersent;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awd;
+    private bool _AutoCleanAlbaran;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal awe;
+    private decimal _AutoCleanAlbaranDIA;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private DateTime awf;
+    private DateTime _AutoCleanDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awh;
+    private bool _PurchaseDirectPriceFormBuy;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awi;
+    private bool _RemoteSyncCategories;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awj;
+    private bool _ReportA4_withLogo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awk;
+    private bool _A4_format2011;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awl;
+    private bool _OrderPeditoCONiva;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awm;
+    private bool _SysLog_AutoRefresh;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awn;
+    private bool _orders_Remark_show;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awo;
+    private bool _orders_print_perdito_show;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awp;
+    private bool _ImpVale_No01;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awq;
+    private bool _CusPay_TodayNoCalc;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awr;
+    private bool _Order2010PIC_showPrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aws;
+    private bool _ProductSelectedNoClose;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awt;
+    private bool _Order2010PIC_showNaviBar;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awu;
+    private bool _OrderReportShowValeCanTotal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awv;
+    private bool _RemoteSyncStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aww;
+    private bool _RemoteSyncPC;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int awx;
+    private int _ProductExportFormat;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool awy;
+    private bool _BarCodeUseP1andP2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string awz;
+    private string _Sys_Default_Currency;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string axa;
+    private string _Sys_Default_Currency2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axb;
+    private bool _NewHWFingerPrinter;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axc;
+    private bool _NewHWFingerPrinterMacAdress;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axd;
+    private bool _PayCusDefPayMode3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axe;
+    private bool _EnableEditOrderLogoff;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axf;
+    private bool _EnableEditDefaultCustomer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axg;
+    private bool _EnableDefaultCustomerPayDelay;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axh;
+    private bool _CheckVer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string axi;
+    private string _NOFACTURANAME;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axj;
+    private bool _PushNews;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axk;
+    private bool _OrdersValeNoDevulveEfectivo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axl;
+    private bool _OrderUseSerialValeNO;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axm;
+    private bool _D_historia_AllOrders;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axn;
+    private bool _AutoBakRemoteProducts;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axo;
+    private bool _OrderPuntoSaveToPreNoIncOthers;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axp;
+    private bool _OrderSpeed1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axq;
+    private bool _ShowPListWhen2SameBarcodeInDDNS;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axr;
+    private bool _OrderReturnToXX;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axs;
+    private bool _CusLogEnable;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axt;
+    private bool _CusLogModiDelOldLog;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axu;
+    private bool _OrderBigFont;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool axv;
+    private bool _log_showprosecc;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string axw;
+    private string _URL_upload_to_web_FtpHostName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string axx;
+    private string _URL_upload_to_web_FtpUsername;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string axy;
+    private string _URL_upload_to_web_FtpPassword;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayb;
+    private bool _RemoteSyncNoLoad;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayc;
+    private bool _log_showprosecc_q;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayd;
+    private bool _URL_upload_to_web_resize;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal aye;
+    private decimal _URL_upload_to_web_resize_H;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ayf;
+    private decimal _URL_upload_to_web_resize_W;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayg;
+    private bool _URL_upload_to_web_ChsName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayi;
+    private bool _OrderListShowPcName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ayj;
+    private decimal _ProgressBarStep;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayk;
+    private bool _OrderReportSplitOthers;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayl;
+    private bool _orders_PicCol_show;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aym;
+    private bool _OrderPuntoDecimal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayn;
+    private bool _remoteStockFiterByPID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int ayo;
+    private int _StartingTimeOut;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayp;
+    private bool _StartingTimeOutEnable;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal ayq;
+    private decimal _RemoteConnectTimeOut;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayr;
+    private bool _BarcodeStock;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ays;
+    private bool _CusAlwaysDelEnable;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string ayt;
+    private string _BarCodeFileName;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayu;
+    private bool _BarCode2012;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayv;
+    private bool _OrdersDtoDto2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayw;
+    private bool _OrdersShowPrice2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayx;
+    private bool _StockInDefault_UseInteface1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ayz;
+    private bool _SavePtoP3;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aza;
+    private bool _DDNS_Active;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azd;
+    private bool _DefClientNoDto;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool aze;
+    private bool _remoteSaveDatas;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string azf;
+    private string _RemotePServer;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string azg;
+    private string _RemoteNoLoadUpdated;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azh;
+    private bool _bakServer_InvoiceOnly;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azi;
+    private bool _DoubleUnitsFixRule;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azj;
+    private bool _OrdersRefBarcodeReadOnly;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azk;
+    private bool _OrderA4PrnFoot;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azl;
+    private bool _Order2010PIC_noColPic;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azm;
+    private bool _OrderListShowOrderID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azn;
+    private bool _OrderListShowAlbID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azo;
+    private bool _OrderListShowFacID;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azp;
+    private bool _OrderListShowRemark;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azq;
+    private bool _OrderListSaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azr;
+    private int _OrderListHeight;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azs;
+    private int _OrderListWidth;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azt;
+    private bool _Order_SaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azu;
+    private int _Order_Height;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azv;
+    private int _Order_Width;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azw;
+    private bool _Purchase_SaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azx;
+    private int _Purchase_H;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int azy;
+    private int _Purchase_W;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool azz;
+    private bool _Product_SaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int baa;
+    private int _Product_H;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int bab;
+    private int _Product_W;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bac;
+    private bool _PurchaseList_SaveLocation;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int bad;
+    private int _PurchaseList_H;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int bae;
+    private int _PurchaseList_W;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool baf;
+    private bool _bakServer_CopyToOrderForm;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bag;
+    private bool _bakServer_Pucharse;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bah;
+    private bool _RemoteSQLStockAndPuchaseTotal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bai;
+    private bool _RemoteSQLNoCalcLocal;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool baj;
+    private bool _RemoteSQLnoOrderByDate;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bak;
+    private bool _RemotePicShowCatalog1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string bal;
+    private string _ConnectionString_bak;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private string bam;
+    private string _BakupPath;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool ban;
+    private bool _XianSBFB;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bao;
+    private bool _OrdersVarioNameFijo;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bap;
+    private bool _MainNoDateTime;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool baq;
+    private bool _Remind_Orders_ChgProduct;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bas;
+    private bool _Remind_Bakup_dbsize_more_then_500mb;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bat;
+    private bool _OrdersFindIncPname;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bau;
+    private bool _Order2010PIC_ColPriceShow;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private int bav;
+    private int _PrnHead;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool baw;
+    private bool _TicketPrintHead1;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bax;
+    private bool _PrintTicketTaxDetails;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal baz;
+    private decimal _ChnTicketSubTotalCusSpace;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bba;
+    private bool _OrderReturnToXX2;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbb;
+    private bool _IsClientPC;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbc;
+    private bool _PuntoEnCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbd;
+    private bool _RemindSyncDatetime;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private decimal bbe;
+    private decimal _OrderValeUseDateLimit;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbf;
+    private bool _OrderValeNoIncStarProducts;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbg;
+    private bool _CusPriceTrack;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbh;
+    private bool _OrderExactCalcProfit;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbi;
+    private bool _PurchaseUpdateSupplier;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbj;
+    private bool _OrderOrderByLastCode;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
-    private bool bbk;
+    private bool _PayModeCusPrePay;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
     private bool puntoRemoteUse;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)]
