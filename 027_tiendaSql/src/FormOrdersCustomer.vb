@@ -25,9 +25,9 @@ Public Class FormOrdersCustomer
 
     Public Sub find(cid As Integer)
         _cid = cid
-        Dim dt = Global.DORVOLIO.vb.MsSQL.GetDataSet("SELECT CompanyName, ConsumerOnOrder, Prepaid FROM Customers WHERE CustomerID = @c", "", {New SqlParameter("@c", cid)})
-        If dt Is Nothing OrElse dt.Tables(0).Rows.Count = 0 Then Return
-        Dim r = dt.Tables(0).Rows(0)
+        Dim ds = Global.DORVOLIO.vb.MsSQL.GetDataSet("SELECT CompanyName, ConsumerOnOrder, Prepaid FROM Customers WHERE CustomerID = @c", "", {New SqlParameter("@c", cid)})
+        If ds Is Nothing OrElse ds.Tables(0).Rows.Count = 0 Then Return
+        Dim r = ds.Tables(0).Rows(0)
         CompanyNameLabel.Text = Convert.ToString(r("CompanyName"))
         ConsumerOnOrderTextBox.Text = Convert.ToString(r("ConsumerOnOrder"))
         PrepaidTextBox.Text = Convert.ToString(r("Prepaid"))
