@@ -8,8 +8,8 @@ Partial Friend Class ClassOrders
         Dim id = Convert.ToInt32(OrderID)
         FormSelectEmp.OrderID = id
         If FormSelectEmp.ShowDialog() = DialogResult.Yes Then
-            Dim uid1 = FormSelectEmp.ConfigDataGridView.Rows(FormSelectEmp.ConfigDataGridView.CurrentCell.RowIndex).Cells("EmployeeID").Value.ToString()
-            Fjsonadd("distribute", "True", "SELECT fjson FROM Orders where  OrderID =" & id.ToString(), " UPDATE Orders SET fjson = N'fjsonnew'  WHERE ([OrderID] = " & id.ToString() & ")", "disEmployeeID", uid1)
+            Dim employeeID = FormSelectEmp.ConfigDataGridView.Rows(FormSelectEmp.ConfigDataGridView.CurrentCell.RowIndex).Cells("EmployeeID").Value.ToString()
+            Fjsonadd("distribute", "True", "SELECT fjson FROM Orders where  OrderID =" & id.ToString(), " UPDATE Orders SET fjson = N'fjsonnew'  WHERE ([OrderID] = " & id.ToString() & ")", "disEmployeeID", employeeID)
         End If
         FormSelectEmp.Dispose()
     End Sub
