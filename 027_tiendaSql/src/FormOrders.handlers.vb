@@ -26,8 +26,7 @@ Partial Class FormOrders
             TextBoxRemark.Visible = True
             TextBoxRemark.Text = TextBoxRemark.Text & InputBox("请输入记号或者客户名字以方便调单。如不需要，直接按Intro即可。", "挂单操作")
             OrdersBindingNavigatorSaveItem.PerformClick()
-            Dim sms As MsgBoxResult = MsgBox("建立新单据吗?", MsgBoxStyle.YesNo, "销售")
-            If sms = MsgBoxResult.Yes Then
+            If MsgBox("建立新单据吗?", MsgBoxStyle.YesNo, "销售") = MsgBoxResult.Yes Then
                 Me.BindingNavigatorAddNewItem.PerformClick()
             End If
         End If
