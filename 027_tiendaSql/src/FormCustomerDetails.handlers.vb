@@ -452,9 +452,8 @@ Partial Class FormCustomerDetails
         If img Is Nothing Then Exit Sub
         SaveFileDialog.FileName = CompanyNameTextBox.Text
         If SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim file = SaveFileDialog.FileName
             ' The picture is always written as JPEG, whatever extension the user chose.
-            img.Save(file, Imaging.ImageFormat.Jpeg)
+            img.Save(SaveFileDialog.FileName, Imaging.ImageFormat.Jpeg)
         End If
         SaveFileDialog.Dispose()
     End Sub
@@ -790,8 +789,7 @@ Partial Class FormCustomerDetails
     End Sub
 
     Private Sub TextBoxEMP_MouseClick(sender As Object, e As MouseEventArgs) Handles TextBoxEMP.MouseClick
-        Dim rs As DialogResult = DialogSelEmp.ShowDialog
-        If rs = DialogResult.OK Then
+        If DialogSelEmp.ShowDialog = DialogResult.OK Then
             Try
                 Me.TextBoxEMP.Text = DialogSelEmp.ConfigDataGridView.Rows(DialogSelEmp.ConfigDataGridView.CurrentCell.RowIndex).Cells("EmployeeID").Value.ToString
             Catch ex As Exception
