@@ -593,21 +593,21 @@ Partial Class FormCustomerDetails
 
                     comm2.Parameters.AddWithValue("@VIPID", Me.TextBoxVIP.Text)
                     comm2.CommandText = " select HomePage from  Customers    WHERE   (VIPID =  @VIPID)"
-                    Dim aa As String = ""
+                    Dim remoteHomePage As String = ""
                     Try
-                        aa = comm2.ExecuteScalar
-                        If aa.Length > 0 Then
-                            Me.HomePageRichTextBox.Text = aa
+                        remoteHomePage = comm2.ExecuteScalar
+                        If remoteHomePage.Length > 0 Then
+                            Me.HomePageRichTextBox.Text = remoteHomePage
                         End If
                     Catch ex As Exception When Not TypeOf ex Is SqlException
 
                     End Try
                     comm2.CommandText = " select ConsumerOnPurchase from  Customers    WHERE   (VIPID =  @VIPID)"
-                    Dim b As String = ""
+                    Dim remotePrepaid As String = ""
                     Try
-                        b = CDbl(comm2.ExecuteScalar)
-                        If b.Length > 0 Then
-                            Me.TextBoxADD.Text = b
+                        remotePrepaid = CDbl(comm2.ExecuteScalar)
+                        If remotePrepaid.Length > 0 Then
+                            Me.TextBoxADD.Text = remotePrepaid
                         End If
                     Catch ex As Exception When Not TypeOf ex Is SqlException
 
@@ -626,16 +626,16 @@ Partial Class FormCustomerDetails
 
         End If
 
-        Dim xx As String = "请输入充值金额"
-        Dim xTitle As String = "充值"
+        Dim prompt As String = "请输入充值金额"
+        Dim title As String = "充值"
         If My.Settings.Language = "es-ES" Then
-            xx = "Introduzca la cantidad de recarga"
-            xTitle = "recarga"
+            prompt = "Introduzca la cantidad de recarga"
+            title = "recarga"
         End If
-        Dim cje As Double = 0
+        Dim prepaidTotal As Double = 0
         Try
             If Me.TextBoxADD.Text.Length > 0 Then
-                cje = Convert.ToDouble(Me.TextBoxADD.Text)
+                prepaidTotal = Convert.ToDouble(Me.TextBoxADD.Text)
             End If
 
         Catch ex As Exception
@@ -643,25 +643,25 @@ Partial Class FormCustomerDetails
         End Try
 
         Try
-            Dim cev As Decimal = Convert.ToDecimal(InputBox(xx, xTitle, "0"))
-            cje += cev
+            Dim recharge As Decimal = Convert.ToDecimal(InputBox(prompt, title, "0"))
+            prepaidTotal += recharge
             Dim oldHome As String = Me.HomePageRichTextBox.Text
             Try
 
                 If Me.HomePageRichTextBox.Text.Length = 0 Then
-                    Me.HomePageRichTextBox.Text = Now.ToString.PadRight(21, " ") & " 初始充值:" & cev & " " & My.Settings.Sys_Default_Currency2 & String.Format("{0}", PCNameAndUid()) & vbNewLine &
+                    Me.HomePageRichTextBox.Text = Now.ToString.PadRight(21, " ") & " 初始充值:" & recharge & " " & My.Settings.Sys_Default_Currency2 & String.Format("{0}", PCNameAndUid()) & vbNewLine &
                      "-------------------------------------------------------------"
                 Else
-                    Me.HomePageRichTextBox.Text &= vbNewLine & Now.ToString.PadRight(21, " ") & " 充值:" & cev & " " & My.Settings.Sys_Default_Currency2 & String.Format("{0}", PCNameAndUid()) & vbNewLine &
-                        "".PadRight(21, " ") & " 预付费总额为:" & cje & " " & My.Settings.Sys_Default_Currency2 & vbNewLine &
+                    Me.HomePageRichTextBox.Text &= vbNewLine & Now.ToString.PadRight(21, " ") & " 充值:" & recharge & " " & My.Settings.Sys_Default_Currency2 & String.Format("{0}", PCNameAndUid()) & vbNewLine &
+                        "".PadRight(21, " ") & " 预付费总额为:" & prepaidTotal & " " & My.Settings.Sys_Default_Currency2 & vbNewLine &
                      "-------------------------------------------------------------"
                 End If
                 Try
                     If VIP_puntoserver_online = True And Me.TextBoxVIP.TextLength > 0 Then
-                        Dim insT2 As IFreeSql = fsql_Punto()
+                        Dim puntoDb As IFreeSql = fsql_Punto()
                         Try
-                            insT2.Update(Of Customers).Set(Function(x) x.ConsumerOnPurchase + cev).Set(Function(x) x.LastPurchaseDate = Now).Set(Function(x) x.HomePage = Me.HomePageRichTextBox.Text).Where(Function(a) a.VIPID = Me.TextBoxVIP.Text AndAlso a.VIPID.Length > 0).ExecuteAffrows()
-                            insT2.Insert(Of OrdersRemoteVIP).AppendData(New OrdersRemoteVIP() With {.CustomerID = VIPID, .EmployeeID = 当前用户.Username, .OrderDate = Now, .RequiredDate = Now, .ShipAddress = Environment.MachineName, .Remark = "存入" & FormatNumber_SaleDiamelBits(cev) & "到客户预付款." & "  操作员 " & 当前用户.UidPublic, .Subtotal = cev}).ExecuteAffrows()
+                            puntoDb.Update(Of Customers).Set(Function(x) x.ConsumerOnPurchase + recharge).Set(Function(x) x.LastPurchaseDate = Now).Set(Function(x) x.HomePage = Me.HomePageRichTextBox.Text).Where(Function(a) a.VIPID = Me.TextBoxVIP.Text AndAlso a.VIPID.Length > 0).ExecuteAffrows()
+                            puntoDb.Insert(Of OrdersRemoteVIP).AppendData(New OrdersRemoteVIP() With {.CustomerID = VIPID, .EmployeeID = 当前用户.Username, .OrderDate = Now, .RequiredDate = Now, .ShipAddress = Environment.MachineName, .Remark = "存入" & FormatNumber_SaleDiamelBits(recharge) & "到客户预付款." & "  操作员 " & 当前用户.UidPublic, .Subtotal = recharge}).ExecuteAffrows()
                         Catch ex As Exception
                             Throw
                         End Try
@@ -669,7 +669,7 @@ Partial Class FormCustomerDetails
                 Catch ex As Exception
                     VIP_puntoserver_online = False
                     Me.HomePageRichTextBox.Text = oldHome
-                    cje -= cev
+                    prepaidTotal -= recharge
                     MsgBox(ex.Message)
                 End Try
             Catch ex As Exception
@@ -680,7 +680,7 @@ Partial Class FormCustomerDetails
 
         End Try
 
-        Me.TextBoxADD.Text = cje.ToString
+        Me.TextBoxADD.Text = prepaidTotal.ToString
     End Sub
 
     Private Sub ButtonADDAdress_Click(sender As Object, e As EventArgs) Handles ButtonADDAdress.Click
@@ -690,10 +690,10 @@ Partial Class FormCustomerDetails
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim xc As New CustomerDetailsHomePageDialog
-        xc.Text &= " " & Me.CompanyNameTextBox.Text
-        xc.HomePageRichTextBox.Text = Me.HomePageRichTextBox.Text
-        xc.Show()
+        Dim dialog As New CustomerDetailsHomePageDialog
+        dialog.Text &= " " & Me.CompanyNameTextBox.Text
+        dialog.HomePageRichTextBox.Text = Me.HomePageRichTextBox.Text
+        dialog.Show()
 
     End Sub
 
@@ -707,23 +707,23 @@ Partial Class FormCustomerDetails
 
     Private Sub TextBoxVIP_LostFocus(sender As Object, e As EventArgs) Handles TextBoxVIP.LostFocus
         If Me.TextBoxVIP.TextLength > 0 Then
-            Dim xt2 As String = Button3.Text
+            Dim buttonText As String = Button3.Text
             Button3.ForeColor = Color.Red
             Button3.Text = "稍等..."
-            Dim x1 As String = SQL_quiry1(" select [VIPID] from  Customers    WHERE   CustomerID =  " & CustomerIDLabel1.Text & " and DATALENGTH([VIPID])>0", True, False)
+            Dim storedVIPID As String = SQL_quiry1(" select [VIPID] from  Customers    WHERE   CustomerID =  " & CustomerIDLabel1.Text & " and DATALENGTH([VIPID])>0", True, False)
             If VIP_puntoserver_online Then
 
                 Try
-                    Dim xx As String = ""
+                    Dim companyName As String = ""
                     Try
-                        xx = SQL_quiry(ConnectionString_Punto, " select [CompanyName] from  Customers    WHERE   (VIPID =  '" & Me.TextBoxVIP.Text.Replace("'", "''") & "')", True)
-                        If xx.Length > 0 And xx <> Me.CompanyNameTextBox.Text Then
-                            MsgBox("远程主机已存在此VIP卡号。  客户名 : " & vbNewLine & xx)
+                        companyName = SQL_quiry(ConnectionString_Punto, " select [CompanyName] from  Customers    WHERE   (VIPID =  '" & Me.TextBoxVIP.Text.Replace("'", "''") & "')", True)
+                        If companyName.Length > 0 And companyName <> Me.CompanyNameTextBox.Text Then
+                            MsgBox("远程主机已存在此VIP卡号。  客户名 : " & vbNewLine & companyName)
                             Me.TextBoxVIP.SelectAll()
-                            Me.TextBoxVIP.Text = x1
+                            Me.TextBoxVIP.Text = storedVIPID
                             Me.TextBoxVIP.Focus()
                             Button3.ForeColor = Color.Black
-                            Button3.Text = xt2
+                            Button3.Text = buttonText
                             Exit Sub
                         End If
                     Catch ex As Exception
@@ -735,14 +735,14 @@ Partial Class FormCustomerDetails
             End If
 
             Try
-                Dim xx As String = SQL_quiry1(" select [CompanyName] from  Customers    WHERE   VIPID =  '" & Me.TextBoxVIP.Text.Replace("'", "''") & "' and DATALENGTH([VIPID])>0", True, False)
-                If xx.Length > 0 And xx <> Me.CompanyNameTextBox.Text Then
-                    MsgBox("已存在此VIP卡号。 客户名 : " & vbNewLine & xx)
+                Dim companyName As String = SQL_quiry1(" select [CompanyName] from  Customers    WHERE   VIPID =  '" & Me.TextBoxVIP.Text.Replace("'", "''") & "' and DATALENGTH([VIPID])>0", True, False)
+                If companyName.Length > 0 And companyName <> Me.CompanyNameTextBox.Text Then
+                    MsgBox("已存在此VIP卡号。 客户名 : " & vbNewLine & companyName)
                     Me.TextBoxVIP.SelectAll()
-                    Me.TextBoxVIP.Text = x1
+                    Me.TextBoxVIP.Text = storedVIPID
                     Me.TextBoxVIP.Focus()
                     Button3.ForeColor = Color.Black
-                    Button3.Text = xt2
+                    Button3.Text = buttonText
                     Exit Sub
                 End If
 
@@ -750,7 +750,7 @@ Partial Class FormCustomerDetails
 
             End Try
             Button3.ForeColor = Color.Black
-            Button3.Text = xt2
+            Button3.Text = buttonText
         End If
     End Sub
 
@@ -803,10 +803,10 @@ Partial Class FormCustomerDetails
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         '获取折扣组
         If TabControl1.SelectedIndex = 1 Then
-            Dim sx As String = SQL_quiry1("SELECT  dbo.fn_parsejson(Customers.fjson, N'DG')   FROM  [Customers] where [CustomerID]=" & CustomerIDLabel1.Text, True, False)
-            If DORVOLIO.Tools.IsNumeric(sx, False) Then
-                If CInt(sx) > 0 Then
-                    LabelDG.Text = "折扣组 ： " & sx
+            Dim discountGroup As String = SQL_quiry1("SELECT  dbo.fn_parsejson(Customers.fjson, N'DG')   FROM  [Customers] where [CustomerID]=" & CustomerIDLabel1.Text, True, False)
+            If DORVOLIO.Tools.IsNumeric(discountGroup, False) Then
+                If CInt(discountGroup) > 0 Then
+                    LabelDG.Text = "折扣组 ： " & discountGroup
                     LabelDG.Visible = True
                 End If
             End If
@@ -816,12 +816,12 @@ Partial Class FormCustomerDetails
 
     Private Sub LabelDG_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LabelDG.LinkClicked
         CustomersBindingNavigatorSaveItem.PerformClick()
-        Dim xx As New FormCusJson
-        xx.Edit_CustomerID = CustomerIDLabel1.Text
-        If xx.ShowDialog = DialogResult.Yes Then
-            Me.objOne = _state.fsql.Select(Of Customers).Where(Function(a) a.CustomerID = Convert.ToInt32(xx.Edit_CustomerID)).ToOne
+        Dim jsonForm As New FormCusJson
+        jsonForm.Edit_CustomerID = CustomerIDLabel1.Text
+        If jsonForm.ShowDialog = DialogResult.Yes Then
+            Me.objOne = _state.fsql.Select(Of Customers).Where(Function(a) a.CustomerID = Convert.ToInt32(jsonForm.Edit_CustomerID)).ToOne
         End If
-        xx.Dispose()
+        jsonForm.Dispose()
     End Sub
 
     Private Sub ButtonUseBirthdayGift_Click(sender As Object, e As EventArgs) Handles ButtonUseBirthdayGift.Click
