@@ -22,7 +22,7 @@ Partial Class FormOrders
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripMenuItem.Click
         ' Only status 0 orders can be held; the typed note is appended to any existing remark.
-        If StatusComboBox.SelectedIndex = 0 Then
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then
             TextBoxRemark.Visible = True
             TextBoxRemark.Text = TextBoxRemark.Text & InputBox("请输入记号或者客户名字以方便调单。如不需要，直接按Intro即可。", "挂单操作")
             OrdersBindingNavigatorSaveItem.PerformClick()
@@ -126,7 +126,7 @@ Partial Class FormOrders
     ''' <summary>A new ticket: a new sale row, shown empty and open for entry.</summary>
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         If 是否正在编辑单元格() Then Exit Sub
-        If StatusComboBox.SelectedIndex = 0 AndAlso Order_DetailsDataGridView.RowCount > 1 Then SaveOrders("新建单据,保存单据", False, Nothing)
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 AndAlso Order_DetailsDataGridView.RowCount > 1 Then SaveOrders("新建单据,保存单据", False, Nothing)
         Load_Order_ID = 0
         打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
         CheckBoxFac.Checked = False
@@ -135,7 +135,7 @@ Partial Class FormOrders
 
     ''' <summary>Only an open ticket (服务中) or an order (订货单) takes new lines.</summary>
     Private Sub StatusComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles StatusComboBox.SelectedIndexChanged
-        Dim 可编辑 = StatusComboBox.SelectedIndex = 0 OrElse StatusComboBox.SelectedIndex = 6
+        Dim 可编辑 = StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 OrElse StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.订货单
         Order_DetailsDataGridView.ReadOnly = Not 可编辑
         Order_DetailsDataGridView.SelectionMode = If(可编辑, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
         ToolStripButtonMenu.Enabled = 可编辑
@@ -153,8 +153,8 @@ Partial Class FormOrders
 
     ''' <summary>An open ticket is cancelled: saved as 被注销.</summary>
     Private Sub ClearToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearToolStripMenuItem.Click
-        If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
-        StatusComboBox.SelectedIndex = 3
+        If StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then Exit Sub
+        StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.被注销
         TextBoxStatus.Text = StatusComboBox.Text
         _销售._orders.Status = StatusComboBox.Text
         SaveOrders("注销单据,保存单据", False, Nothing)
@@ -179,7 +179,7 @@ Partial Class FormOrders
     End Sub
 
     Private Sub TimerAutoSave_Tick(sender As Object, e As EventArgs) Handles TimerAutoSave.Tick
-        If StatusComboBox.SelectedIndex = 0 AndAlso 界面可用 AndAlso Not _销售.EditIng Then SaveOrders("定时保存单据", False, Nothing)
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 AndAlso 界面可用 AndAlso Not _销售.EditIng Then SaveOrders("定时保存单据", False, Nothing)
     End Sub
 
     Private Sub 刷新ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 刷新ToolStripMenuItem.Click
@@ -413,8 +413,8 @@ Partial Class FormOrders
 
     ''' <summary>A quotation or order becomes a sale ticket again (服务中).</summary>
     Private Sub 销售单ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 销售单ToolStripMenuItem.Click, 确认订单ToolStripMenuItem.Click
-        If StatusComboBox.SelectedIndex <> 5 AndAlso StatusComboBox.SelectedIndex <> 6 Then Exit Sub
-        StatusComboBox.SelectedIndex = 0
+        If StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.报价单 AndAlso StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.订货单 Then Exit Sub
+        StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中
         TextBoxStatus.Text = StatusComboBox.Text
         _销售._orders.Status = StatusComboBox.Text
         SaveOrders(CType(sender, ToolStripItem).Name & ",保存单据", False, Nothing)
@@ -422,8 +422,8 @@ Partial Class FormOrders
 
     ''' <summary>The ticket is kept as a quotation (报价单) and printed on A4.</summary>
     Private Sub ToolStripMenuItem打印报价单_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem打印报价单.Click
-        If StatusComboBox.SelectedIndex = 0 Then
-            StatusComboBox.SelectedIndex = 5
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then
+            StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.报价单
             TextBoxStatus.Text = StatusComboBox.Text
             _销售._orders.Status = StatusComboBox.Text
             SaveOrders("打印报价单,保存单据", False, Nothing)
@@ -434,7 +434,7 @@ Partial Class FormOrders
 
     ''' <summary>A new ticket with the lines of this one.</summary>
     Private Sub CopyCreartNewOrderToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyCreartNewOrderToolStripMenuItem1.Click
-        If StatusComboBox.SelectedIndex = 0 Then SaveOrders("复制单据,保存单据", False, Nothing)
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then SaveOrders("复制单据,保存单据", False, Nothing)
         Dim 原单 = Convert.ToInt32(OrderIDTextBox.Text)
         Dim 新单 = ClassOrders.NewOrder("复制 " & 原单, "服务中", Label_CID.Text, Nothing)
         Using con As New SqlClient.SqlConnection(ConPublic.ConnectionString)
@@ -465,7 +465,7 @@ Partial Class FormOrders
     ''' ticket prints, in the order the quick edit's checkout keeps.
     ''' </summary>
     Private Sub ToolStripButtonToPay_Click(sender As Object, e As EventArgs) Handles ToolStripButtonToPay.Click
-        If 是否正在编辑单元格() OrElse StatusComboBox.SelectedIndex <> 0 OrElse Not _销售.付款打印完成 Then Exit Sub
+        If 是否正在编辑单元格() OrElse StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 OrElse Not _销售.付款打印完成 Then Exit Sub
         _单据合计处理.计算合计接口("结账", True)
         Dim 合计 As Decimal = If(IsNumeric(SubtotalLabel1.Text, False), Convert.ToDecimal(SubtotalLabel1.Text), 0D)
         Dim pago As New FormPay
@@ -504,7 +504,7 @@ Partial Class FormOrders
         TextBoxVISA.Text = pay_info.刷卡.ToString
         TextBoxOthers.Text = pay_info.其他.ToString
         ReceivdTextBox.Text = pay_info.实收.ToString
-        StatusComboBox.SelectedIndex = 2
+        StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.已结账
         TextBoxStatus.Text = StatusComboBox.Text
         _销售._orders.Status = StatusComboBox.Text
         ' A checked-out ticket is final (reopening it sets Final back to "0").
@@ -664,7 +664,7 @@ Partial Class FormOrders
     Private Sub 对货ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 对货ToolStripMenuItem.Click
         Dim ID As Integer = CInt(Val(OrderIDTextBox.Text))
         If ID = 0 Then Exit Sub
-        If StatusComboBox.SelectedIndex <> 0 Then
+        If StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then
             MsgBox("不能打开非服务中单据")
             Exit Sub
         End If

@@ -195,7 +195,7 @@ Partial Public Class FormOrders
         TaxTypeComboBox.SelectedIndex = If(税类型 >= 0 AndAlso 税类型 < TaxTypeComboBox.Items.Count, 税类型, -1)
         _销售.IsEdit = True
         StatusComboBox.SelectedIndex = Math.Max(0, StatusComboBox.Items.IndexOf(TextBoxStatus.Text))
-        Order_DetailsDataGridView.ReadOnly = StatusComboBox.SelectedIndex <> 0 AndAlso StatusComboBox.SelectedIndex <> 6
+        Order_DetailsDataGridView.ReadOnly = StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 AndAlso StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.订货单
         _销售.init_ok = True
         _销售.loadok = True
         _单据合计处理.计算合计接口("打开单据", True)
@@ -279,7 +279,7 @@ Partial Public Class FormOrders
 
     ''' <summary>Saves an open ticket before a tool that works on the stored order runs.</summary>
     Friend Sub 执行功能前检查并保存单据(功能 As String)
-        If StatusComboBox.SelectedIndex = 0 OrElse StatusComboBox.SelectedIndex = 6 Then
+        If StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.服务中 OrElse StatusComboBox.SelectedIndex = DORVOLIO.Enums.销售单状态_销售窗体.订货单 Then
             SaveOrders(功能 & ",保存单据", False, Nothing)
         End If
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class FormOrders
     ''' checked out yet: such a ticket must be paid (F12) before the screen closes.
     ''' </summary>
     Private Function 单行只读判定() As Boolean
-        If Not My.Settings.PrintedNoChgOrdersDetails OrElse StatusComboBox.SelectedIndex <> 0 Then Return False
+        If Not My.Settings.PrintedNoChgOrdersDetails OrElse StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then Return False
         Return Order_DetailsDataGridView.Rows.Cast(Of DataGridViewRow).Any(Function(r) Not r.IsNewRow AndAlso r.ReadOnly)
     End Function
 
