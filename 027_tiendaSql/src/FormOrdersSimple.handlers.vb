@@ -63,8 +63,8 @@ Partial Class FormOrdersSimple
 
     ''' <summary>销单: an open ticket is cancelled (saved as 被注销) and a new one starts.</summary>
     Private Sub ClearToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearToolStripMenuItem.Click
-        If StatusComboBox.SelectedIndex <> 0 Then Exit Sub
-        JalvitiaDataSet.Orders(0).Status = StatusComboBox.Items(3)
+        If StatusComboBox.SelectedIndex <> DORVOLIO.Enums.销售单状态_销售窗体.服务中 Then Exit Sub
+        JalvitiaDataSet.Orders(0).Status = StatusComboBox.Items(DORVOLIO.Enums.销售单状态_销售窗体.被注销)
         保存单据()
         打开单据(ClassOrders.NewOrder("", "服务中", "", Nothing))
     End Sub
