@@ -250,10 +250,10 @@ Partial Class FormCustomerDetails
             ' warning.
             If My.Settings.LockTaxStyle And (LabelTaxType.Text <> My.Settings.DefaultTaxType) Then
                 If My.Settings.Language = "es-ES" Then
-                    MsgBox("El cliente antes de impuestos de los mecanismos y sistemas, como el mecanismo de impuestos no es obligatorio el uso del mecanismo de impuestos por defecto", 48, "sistemas de tax")
+                    MsgBox("El cliente antes de impuestos de los mecanismos y sistemas, como el mecanismo de impuestos no es obligatorio el uso del mecanismo de impuestos por defecto", MsgBoxStyle.Exclamation, "sistemas de tax")
 
                 Else
-                    MsgBox("本客户税收机制和系统预设税收机制不一样，强制使用默认税收机制。", 48, "税收机制")
+                    MsgBox("本客户税收机制和系统预设税收机制不一样，强制使用默认税收机制。", MsgBoxStyle.Exclamation, "税收机制")
 
                 End If
 
