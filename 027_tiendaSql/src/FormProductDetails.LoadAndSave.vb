@@ -16,7 +16,7 @@ Partial Class FormProductDetails
         Try
             If ProduceAdd_status Then
                 ProductsBindingSource.AddNew()
-                TaxTextBox.Text = Convert.ToDouble(My.Settings.DefaultTax).ToString
+                TaxTextBox.Text = My.Settings.DefaultTax.ToString
                 Exit Sub
             ElseIf Not String.IsNullOrEmpty(Edit_Usercode) Then
                 ProductsTableAdapter.FillByUserCode(JalvitiaDataSet.Products, Edit_Usercode)

@@ -136,7 +136,7 @@ Partial Public Class FormSyncApp
         End While
 
         ' A False result covers both a cancelled upload and a failed one.
-        If Not CBool(ModuleMain.Upload("sync/config.txt", Me.ftpPath & "\config.txt", True)) Then
+        If Not ModuleMain.Upload("sync/config.txt", Me.ftpPath & "\config.txt", True) Then
             MsgBox("用户取消或者出现错误！", vbInformation, "提示")
         End If
     End Sub
@@ -195,8 +195,8 @@ Partial Public Class FormSyncApp
 
             ' Only loadingbg is set by this form's picker. The iPad file is uploaded as it already
             ' stands on disk.
-            Dim uploadedB As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True))
-            Dim uploadedIpad As Boolean = CBool(ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True))
+            Dim uploadedB As Boolean = ModuleMain.Upload("sync/loadingBG-b.png", Me.loadingbg, True)
+            Dim uploadedIpad As Boolean = ModuleMain.Upload("sync/loadingBG-ipad.png", Me.loadingbgipad, True)
             If Not uploadedB OrElse Not uploadedIpad Then
                 MsgBox("用户取消或者出现错误！", vbInformation, "提示")
                 Exit Sub

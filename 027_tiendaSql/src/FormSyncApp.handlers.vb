@@ -192,7 +192,7 @@ Partial Class FormSyncApp
 
                 ' Image.FromStream needs its stream for as long as the image is used, so the picture
                 ' is copied into a new bitmap and the stream is closed after the save below.
-                myStream = CType(New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete), FileStream)
+                myStream = New FileStream(OpenFileDialogIMG.FileName, FileMode.Open, FileAccess.Read, FileShare.Delete)
                 Try
                     Using img As Image = Image.FromStream(myStream)
                         PictureBoxBG.Image = New Bitmap(img)
