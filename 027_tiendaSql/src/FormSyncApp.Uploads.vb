@@ -203,9 +203,8 @@ Partial Public Class FormSyncApp
             End If
 
             Try
-                Dim id As String = "0"
                 ' A logging failure is swallowed so it cannot stop the success message.
-                ModuleMain.Set_log_sale(id, "--------------" & "(" & My.Computer.Name & ")" & "[" & ModuleMain.EmployeID & "]" & "[同步系统] " & "上传数据文件loadingBG.png/loadingBG-ipad.png", 9999)
+                ModuleMain.Set_log_sale("0", "--------------" & "(" & My.Computer.Name & ")" & "[" & ModuleMain.EmployeID & "]" & "[同步系统] " & "上传数据文件loadingBG.png/loadingBG-ipad.png", 9999)
             Catch ex As Exception
             End Try
 

@@ -220,15 +220,11 @@ Partial Class FormSyncApp
     End Sub
 
     Private Sub 临时文件夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 临时文件夹ToolStripMenuItem.Click
-        Dim tempPath As String
-        tempPath = ftpPath
-        System.Diagnostics.Process.Start(tempPath)
+        System.Diagnostics.Process.Start(ftpPath)
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick
-        Dim tempPath As String
-        tempPath = ftpPath
-        System.Diagnostics.Process.Start(tempPath)
+        System.Diagnostics.Process.Start(ftpPath)
     End Sub
 
     ''' <summary>The product list as shown (its filters applied) to an Excel file.</summary>
