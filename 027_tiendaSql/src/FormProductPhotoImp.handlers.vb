@@ -375,9 +375,9 @@ Partial Class FormProductPhotoImp
                 If CheckBoxDoEvent.Checked Then Application.DoEvents()
             Next
             watch.Stop()
-            MsgBox("导入完成。" & vbCrLf & "成功导入" & s & "/" & ProductsRemoteDataGridView.Rows.Count & "条记录。   " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟", 0 + 64, "导入导出")
+            MsgBox("导入完成。" & vbCrLf & "成功导入" & s & "/" & ProductsRemoteDataGridView.Rows.Count & "条记录。   " & watch.Elapsed.Minutes & "'" & watch.Elapsed.Seconds & "分钟", MsgBoxStyle.Information, "导入导出")
         Catch ex As Exception
-            MsgBox(ex.Message & vbCrLf & "建议重启程序重试", 0 + 64, "导入导出")
+            MsgBox(ex.Message & vbCrLf & "建议重启程序重试", MsgBoxStyle.Information, "导入导出")
         End Try
     End Sub
 

@@ -42,7 +42,7 @@ Public Class FormTicketLPT
 
     ''' <summary>Sends the pulse that opens the cash drawer wired to the printer (ESC p 0 25 250).</summary>
     Public Sub Open_CashDrawer()
-        发送(Chr(27) & "p" & Chr(0) & Chr(25) & Chr(250), My.Settings.PrinterForNetwork)
+        发送(vbEsc & "p" & Chr(0) & Chr(25) & Chr(250), My.Settings.PrinterForNetwork)
     End Sub
 
     ''' <summary>
