@@ -51,7 +51,7 @@ Partial Public Class FormPurchase
     ''' </summary>
     Private Sub 执行Handler(步骤 As Integer, reason As String)
         Select Case 步骤
-            Case 12
+            Case DORVOLIO.Enums.进货Handler.保存主单
                 SavePucharseDetails(reason)
         End Select
     End Sub
