@@ -269,7 +269,7 @@ Partial Class FormOrdersSimple
                     total += subtotal
             End Select
         Next
-        Dim attachtax As Double = If(CheckBoxAttachTax.Checked, base * 0.04, 0)
+        Dim attachtax As Double = If(CheckBoxAttachTax.Checked, base * 单据合计处理.附加税率, 0)
         TextBoxBase.Text = FormatNumber_BuyDiamelBits(base)
         TextBoxTax.Text = FormatNumber_BuyDiamelBits(taxTotal)
         TextBoxPriceIncTax.Text = FormatNumber_BuyDiamelBits(If(TaxTypeComboBox.SelectedIndex = 1 Or TaxTypeComboBox.SelectedIndex = 2, total, 0))

@@ -139,7 +139,7 @@ Partial Class FormOrders_Style2
     ''' <summary>The attach tax (4% of the base shown) follows the base while it is on.</summary>
     Private Sub TextBoxBase_TextChanged(sender As Object, e As EventArgs) Handles TextBoxBase.TextChanged
         If Not CheckBoxAttachTax.Checked OrElse Not IsNumeric(TextBoxBase.Text) Then Exit Sub
-        TextBoxAttachTax.Text = FormatNumber_BuyDiamelBits(CDbl(TextBoxBase.Text) * 0.04)
+        TextBoxAttachTax.Text = FormatNumber_BuyDiamelBits(CDbl(TextBoxBase.Text) * 单据合计处理.附加税率)
     End Sub
 
     ''' <summary>The ticket (prn_string under its head prn_string_head), as FormOrders prints it.</summary>
