@@ -183,7 +183,7 @@ Partial Class FormOrdersSimple
     ''' either way.
     ''' </summary>
     Private Sub TaxTypeComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TaxTypeComboBox.SelectedIndexChanged
-        Dim conTax As Boolean = Not (TaxTypeComboBox.SelectedIndex = 0 Or TaxTypeComboBox.SelectedIndex = 3 Or TaxTypeComboBox.SelectedIndex = 4)
+        Dim conTax As Boolean = Not (TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.不计算 Or TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.海岛税 Or TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.出口税)
         PanelTax.Visible = conTax
         CheckBoxAttachTax.Enabled = conTax
         If Not conTax Then CheckBoxAttachTax.Checked = False
@@ -201,7 +201,7 @@ Partial Class FormOrdersSimple
         If CheckBoxFac.Checked = True Then
             TaxTypeComboBox.SelectedIndex = My.Settings.DefaultTaxType
         Else
-            TaxTypeComboBox.SelectedIndex = 0
+            TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.不计算
         End If
     End Sub
 
@@ -261,9 +261,9 @@ Partial Class FormOrdersSimple
             Dim subtotal As Double = CDbl(row.Cells("Subtotal_Orders").Value)
             Dim rate As Double = If(IsNumeric(row.Cells("Tax").Value), CDbl(row.Cells("Tax").Value), 0)
             Select Case TaxTypeComboBox.SelectedIndex
-                Case 1
+                Case DORVOLIO.Enums.计税方式_销售.不含税
                     base += subtotal : taxTotal += subtotal * rate : total += subtotal * (1 + rate)
-                Case 2
+                Case DORVOLIO.Enums.计税方式_销售.含税
                     base += subtotal / (1 + rate) : taxTotal += subtotal - subtotal / (1 + rate) : total += subtotal
                 Case Else
                     total += subtotal
@@ -272,7 +272,7 @@ Partial Class FormOrdersSimple
         Dim attachtax As Double = If(CheckBoxAttachTax.Checked, base * 单据合计处理.附加税率, 0)
         TextBoxBase.Text = FormatNumber_BuyDiamelBits(base)
         TextBoxTax.Text = FormatNumber_BuyDiamelBits(taxTotal)
-        TextBoxPriceIncTax.Text = FormatNumber_BuyDiamelBits(If(TaxTypeComboBox.SelectedIndex = 1 Or TaxTypeComboBox.SelectedIndex = 2, total, 0))
+        TextBoxPriceIncTax.Text = FormatNumber_BuyDiamelBits(If(TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.不含税 Or TaxTypeComboBox.SelectedIndex = DORVOLIO.Enums.计税方式_销售.含税, total, 0))
         TextBoxAttachTax.Text = FormatNumber_BuyDiamelBits(attachtax)
         SubtotalLabel1.Text = FormatNumber_BuyDiamelBits(total + attachtax)
     End Sub

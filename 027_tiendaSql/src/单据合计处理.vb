@@ -80,9 +80,9 @@ Public Class 单据合计处理
     Private Function 拆分税额(金额 As Decimal, 税率 As Decimal, 类型 As Integer) As Decimal()
         Dim 附加 As Decimal = If(勾选(_销售.CheckBoxAttachTax), 附加税率, 0D)
         Select Case 类型
-            Case 1
+            Case Enums.计税方式_销售.不含税
                 Return {金额, 金额 * 税率, 金额 * 附加}
-            Case 2
+            Case Enums.计税方式_销售.含税
                 ' With the attach tax included, the price holds base, tax and attach tax.
                 Dim 基数 = 金额 / (1 + 税率 + If(勾选(_销售.CheckBoxAttachTaxInc), 附加, 0D))
                 Return {基数, 金额 - 基数 - If(勾选(_销售.CheckBoxAttachTaxInc), 基数 * 附加, 0D), 基数 * 附加}
@@ -177,7 +177,7 @@ Public Class 单据合计处理
                 .推销员提成合计 = 提成
                 ' The amount due: with tax added on top, base plus tax; else the lines' sum. The
                 ' attach tax is added unless the prices already hold it.
-                .pub_Total = If(类型 = 1, .BaseTotal + .TaxTotal, 合计) + If(勾选(.CheckBoxAttachTaxInc), 0D, .AttTaxTotal)
+                .pub_Total = If(类型 = Enums.计税方式_销售.不含税, .BaseTotal + .TaxTotal, 合计) + If(勾选(.CheckBoxAttachTaxInc), 0D, .AttTaxTotal)
                 ._orders.SubTotal = .pub_Total
                 ._orders.TaxC = .TaxTotal
                 ._orders.PriceBase = .BaseTotal
