@@ -73,10 +73,10 @@ Partial Class FormProductDetails
             ' so 15 and 20 give 3.
             SendKeys.SendWait("{TAB}")
             Try
-                Dim dou1 As Double = Convert.ToDouble(DiscountTextBox.Text)
+                Dim discount As Double = Convert.ToDouble(DiscountTextBox.Text)
 
-                Dim dou2 As Double = Convert.ToDouble(UnitPriceTextBox.Text)
-                TextBox8.Text = Convert.ToString(dou1 * dou2 / 100)
+                Dim unitPrice As Double = Convert.ToDouble(UnitPriceTextBox.Text)
+                TextBox8.Text = Convert.ToString(discount * unitPrice / 100)
             Catch ex As Exception
             End Try
         ElseIf e.KeyCode = Keys.Up Then
@@ -116,8 +116,8 @@ Partial Class FormProductDetails
         Dim textBrush As Brush
         ' Text colour is chosen by the sum of R, G and B. Above 384, an average above 128, text is
         ' black. Yellow gives 510 and black text, Navy gives 128 and white text.
-        Dim g As Integer = CInt(colorBrush.Color.R) + colorBrush.Color.G + colorBrush.Color.B
-        If g > 384 Then
+        Dim rgbSum As Integer = CInt(colorBrush.Color.R) + colorBrush.Color.G + colorBrush.Color.B
+        If rgbSum > 384 Then
             textBrush = Brushes.Black
         Else
             textBrush = Brushes.White
