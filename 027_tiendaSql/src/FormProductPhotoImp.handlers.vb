@@ -69,7 +69,7 @@ Partial Class FormProductPhotoImp
 
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         Dim str As String = ""
-        Dim ex As String
+        Dim baseName As String
         同步目录()
 
         ' Only files directly in picpath are listed, not subfolders, with the .jpg, .jpeg and .png
@@ -77,11 +77,11 @@ Partial Class FormProductPhotoImp
         For Each file As String In My.Computer.FileSystem.GetFiles(
                 picpath, FileIO.SearchOption.SearchTopLevelOnly, "*.jpg", "*.jpeg", "*.png")
             Try
-                ex = Path.GetFileName(file).Replace(".jpg", "")
+                baseName = Path.GetFileName(file).Replace(".jpg", "")
 
                 ' One tab-separated line per file: the name three times, then 0 and 0. The result
                 ' is pasted into the purchase form below.
-                str = str & ex & vbTab & ex & vbTab & ex & vbTab & "0" & vbTab & "0" & vbCrLf
+                str = str & baseName & vbTab & baseName & vbTab & baseName & vbTab & "0" & vbTab & "0" & vbCrLf
 
 
             Catch ex1 As Exception
