@@ -74,4 +74,25 @@ public class CashlogyTests
             service.Dispose();
         }
     }
+
+    [Fact]
+    public async Task APaymentStartedAgainPollsTheMachineFromOneLoopOnly()
+    {
+        using (var machine = new CashlogyMachine())
+        {
+            Cashlogy.Port = machine.Port;
+            var service = new CashlogyConnectorService();
+            while (service.Cashtor == null || service.IsRefreshing) await Task.Delay(50);
+
+            Assert.True(await service.自动收钱II("12.50"));
+            Assert.True(await service.自动收钱II("12.50"));
+            int Polls() => machine.Commands.FindAll(c => c.StartsWith("#Q#")).Count;
+            var before = Polls();
+            await Task.Delay(5000);
+
+            // One loop asks for the amount about once a second.
+            Assert.InRange(Polls() - before, 1, 6);
+            service.Dispose();
+        }
+    }
 }

@@ -538,21 +538,23 @@ namespace CashlogyConnector
         private void OnStart( )
         {
             //重置标识
+            CancelTokenSource?.Cancel();
             CancelTokenSource?.Dispose();
             CancelTokenSource = new CancellationTokenSource();
+            var token = CancelTokenSource.Token;
 
             Task.Run(async () =>
             {
-                while (!(CancelTokenSource?.IsCancellationRequested ?? true))
+                while (!token.IsCancellationRequested)
                 {
-                    await Task.Delay( TimeSpan.FromSeconds( 1 ), CancelTokenSource?.Token ?? new CancellationToken(true) );
+                    await Task.Delay( TimeSpan.FromSeconds( 1 ), token );
 
-                    if (!(CancelTokenSource?.IsCancellationRequested ?? true))
+                    if (!token.IsCancellationRequested)
                     {
                         await this.定时金额查询();
 
                         //判断是否结束付款
-                        if (IsPaying && IsAutoPay)
+                        if (IsPaying && IsAutoPay && !token.IsCancellationRequested)
                         {
                             Debug.WriteLine( "自动结算--关闭刷新" );
                             FootInfo = isES() ? "Automática liquidación" : "自动结算--关闭刷新";
@@ -571,6 +573,7 @@ namespace CashlogyConnector
         /// </summary>
         private void OnClickCancel()
         {
+            CancelTokenSource?.Cancel();
             CancelTokenSource?.Dispose();
             CancelTokenSource = null;
         }
@@ -580,6 +583,7 @@ namespace CashlogyConnector
         /// </summary>
         public void Dispose()
         {
+            CancelTokenSource?.Cancel();
             CancelTokenSource?.Dispose();
             CancelTokenSource = null;
         }
