@@ -566,7 +566,7 @@ cont_1:  '附加数据库
                     Process.Start(MSSEurl)
                 Catch ex As Exception
                     If MsgBox(ex.Message + MSSEurl + ",下载吗?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        DownFile("http://download.microsoft.com/download/5/4/F/54F476B4-2348-4D4A-B705-0C8C9AB2A14A/SQLServer2005_SSMSEE.msi", MSSEurl, LinkLabelMSES)
+                        DownFile("https://download.microsoft.com/download/5/4/F/54F476B4-2348-4D4A-B705-0C8C9AB2A14A/SQLServer2005_SSMSEE.msi", MSSEurl, LinkLabelMSES)
                     End If
                 End Try
             End If
@@ -580,7 +580,7 @@ cont_1:  '附加数据库
             Process.Start(MSSEurl)
         Catch ex As Exception
             If MsgBox(ex.Message + MSSEurl + ",下载吗?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                DownFile("http://download.microsoft.com/download/5/4/F/54F476B4-2348-4D4A-B705-0C8C9AB2A14A/SQLServer2005_SSMSEE_x64.msi", MSSEurl, LinkLabelMSES)
+                DownFile("https://download.microsoft.com/download/5/4/F/54F476B4-2348-4D4A-B705-0C8C9AB2A14A/SQLServer2005_SSMSEE_x64.msi", MSSEurl, LinkLabelMSES)
             End If
 
         End Try
@@ -1157,7 +1157,7 @@ Application.StartupPath + "\Data\", FileIO.SearchOption.SearchTopLevelOnly, "*.m
                 Process.Start(run)
             Catch ex As Exception
                 If MsgBox("文件" + run + "本地不存在,下载吗?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    DownFile("http://files.example/cusfile/GarneTia.exe", run, LinkLabelMSES)
+                    DownFile("https://files.example/cusfile/GarneTia.exe", run, LinkLabelMSES)
                 End If
             End Try
         End If
