@@ -502,9 +502,8 @@ namespace DORVOLIO.Models.Restaurant
 								this.MultiSelectValues.Add(item);
 								if (item.UnitPrice != 0)
 								{
-									// Each non-zero price overwrites PriceAdd rather than adding
-									// to it, so only the last priced item counts here.
-									this.PriceAdd = item.UnitPrice;
+									// PriceAdd is the sum of the preselected items' prices.
+									this.PriceAdd = this.MultiSelectValues.Sum(a => a.UnitPrice * a.Quantity);
 								}
 							}
 						}
