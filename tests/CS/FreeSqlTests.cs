@@ -3,6 +3,7 @@ using System.IO;
 using System.Linq;
 using DORVOLIO;
 using DORVOLIO.Models;
+using DORVOLIO.Models.Restaurant;
 using FreeSql;
 using Xunit;
 
@@ -74,5 +75,19 @@ public class FreeSqlTests : IDisposable
 
         Assert.Equal(new[] { "old", "new" }, _fsql.Select<ObsFile>().OrderBy(a => a.ID).ToList(a => a.FileName));
         Assert.Equal("t", _fsql.Select<ObsFile>().Where(a => a.FileName == "new").First().ETag);
+    }
+
+    [Fact]
+    public void AVoucherCardLoadsItsDetailLines()
+    {
+        var card = _fsql.Insert(new ResVouchers { CustomerID = "V1", CompanyName = "Ana", Cash = 30 }).ExecuteIdentity();
+        var other = _fsql.Insert(new ResVouchers { CustomerID = "V2", CompanyName = "Luis", Cash = 5 }).ExecuteIdentity();
+        _fsql.Insert(new ResVoucherDetails { VoucherID = (int)card, CustomerID = "V1", Total = 50 }).ExecuteAffrows();
+        _fsql.Insert(new ResVoucherDetails { VoucherID = (int)other, CustomerID = "V2", Total = 5 }).ExecuteAffrows();
+        _fsql.Insert(new ResVoucherDetails { VoucherID = (int)card, CustomerID = "V1", Total = -20, Type = ResVoucherDetailsType.消费 }).ExecuteAffrows();
+
+        var read = _fsql.Select<ResVouchers>().IncludeMany(a => a.Details).Where(a => a.ID == card).First();
+
+        Assert.Equal(new decimal?[] { 50, -20 }, read.Details.OrderBy(d => d.ID).Select(d => d.Total));
     }
 }

@@ -2,6 +2,7 @@ using BootstrapBlazor.Components;
 using FreeSql.DataAnnotations;
 using Newtonsoft.Json;
 using System;
+using System.Collections.Generic;
 using System.ComponentModel;
 using System.ComponentModel.DataAnnotations;
 using System.Diagnostics;
@@ -28,7 +29,7 @@ public class ResVouchers : Dto.DataTableBase
     /// </summary>
     [DebuggerBrowsable(DebuggerBrowsableState.Never)] private bool enable = true;
     [DebuggerBrowsable(DebuggerBrowsableState.Never)] private int? userid = 1;
-    [DebuggerBrowsable(DebuggerBrowsableState.Never)] private ResVoucherDetails details;
+    [DebuggerBrowsable(DebuggerBrowsableState.Never)] private List<ResVoucherDetails> details;
 
     #region lg:属性
     /// <summary>
@@ -219,7 +220,7 @@ public class ResVouchers : Dto.DataTableBase
     /// </summary>	
     [AutoGenerateColumn(Ignore = true)]
     [Navigate(nameof(ResVoucherDetails.VoucherID))]
-    public virtual ResVoucherDetails Details
+    public virtual List<ResVoucherDetails> Details
     {
         // Navigation through ResVoucherDetails.VoucherID. The grid ignores it and JSON skips it,
         // and equality is by reference unless the type overrides Equals.
