@@ -90,4 +90,12 @@ public class FreeSqlTests : IDisposable
 
         Assert.Equal(new decimal?[] { 50, -20 }, read.Details.OrderBy(d => d.ID).Select(d => d.Total));
     }
+
+    [Fact]
+    public void ATablesOwnPictureIsStoredAndReadBack()
+    {
+        var id = _fsql.Insert(new StoreMaps { CustomerID = "M1", ElementID = 1, Picture = "mesa-terraza.png" }).ExecuteIdentity();
+
+        Assert.Equal("mesa-terraza.png", _fsql.Select<StoreMaps>().Where(a => a.StoreMapsID == id).First().Picture);
+    }
 }

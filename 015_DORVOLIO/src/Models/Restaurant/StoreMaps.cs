@@ -66,7 +66,7 @@ namespace DORVOLIO.Models.Restaurant
         /// </summary>
         [AutoGenerateColumn(Order = 3, IsVisibleWhenAdd = true, IsVisibleWhenEdit = true)]
         [JsonProperty]
-        [Column(IsIgnore = true)]
+        [Column(StringLength = -1)]
         [DisplayName("图片")]
         public string? Picture {
             // A null own picture falls back to the element type's picture, so reading Picture can
