@@ -1,3 +1,5 @@
+using System;
+using System.IO;
 using DORVOLIO.Salvador;
 using Xunit;
 
@@ -30,5 +32,24 @@ public class EInvoiceTests
     public void SalvadorAmountInWordsSaysTeensAsOneWord()
     {
         Assert.Equal("QUINCE DOLARES 00/100", 15m.NumeroALetras());
+    }
+
+    [Fact]
+    public void SalvadorServiceStartsWithoutADataFolderAndWritesTheDefaultIssuerAndLogin()
+    {
+        var data = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data");
+        if (Directory.Exists(data)) Directory.Delete(data, true);
+        try
+        {
+            var service = new SalvadorService();
+
+            Assert.Equal("06142911231019", service.Emisor.nit);
+            Assert.True(File.Exists(Path.Combine(data, "Salvador_emisor.ini")));
+            Assert.True(File.Exists(Path.Combine(data, "Salvador_auth.ini")));
+        }
+        finally
+        {
+            if (Directory.Exists(data)) Directory.Delete(data, true);
+        }
     }
 }

@@ -96,6 +96,7 @@ namespace DORVOLIO.Salvador
             {
                 // 若未传入认证信息，则使用默认值
                 string emisorFile = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", $"{EType}_emisor.ini");
+                System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(emisorFile));
                 AltaFacturaRequest.Emisor emisor = new AltaFacturaRequest.Emisor
                 {
                     nit = "06142911231019",
@@ -182,7 +183,7 @@ namespace DORVOLIO.Salvador
             if (!string.IsNullOrEmpty(Token)) return;
 
             string token = string.Empty;
-            System.IO.Directory.CreateDirectory("data");
+            System.IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(tokenfileName));
             if (System.IO.File.Exists(tokenfileName))
             {
                 token = System.IO.File.ReadAllText(tokenfileName);
