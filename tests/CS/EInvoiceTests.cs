@@ -52,4 +52,14 @@ public class EInvoiceTests
             if (Directory.Exists(data)) Directory.Delete(data, true);
         }
     }
+
+    [Fact]
+    public void SalvadorReceiverCountryNameGivesItsOwnCode()
+    {
+        var samoa = new AltaFacturaRequest.Receptor { nombrePais = "Samoa Americana" };
+        var chagos = new AltaFacturaRequest.Receptor { nombrePais = "Territorio Británico Océano Indico" };
+
+        Assert.Equal("AS", samoa.codPais);
+        Assert.Equal("IO", chagos.codPais);
+    }
 }

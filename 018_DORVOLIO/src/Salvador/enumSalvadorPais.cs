@@ -4,7 +4,7 @@ namespace DORVOLIO.Salvador
 {
     /// <summary>
     /// Countries, in two numbering schemes held in one enum. The first block numbers two-letter
-    /// codes 0 to 247 in alphabetical order, except that AI follows AL and GQ precedes GP. The second block uses four-digit values equal to the
+    /// codes 0 to 248 in alphabetical order, except that AI follows AL, GQ precedes GP and IO comes last. The second block uses four-digit values equal to the
     /// number shown in its label. Code that needs the country code must read it from the member
     /// name or the label prefix, not from the numeric value.
     /// </summary>
@@ -31,7 +31,7 @@ namespace DORVOLIO.Salvador
         [Description("AR - Argentina")] AR = 9,
         /// <summary>
         /// From here on, each value is one higher than the entry above and the list stays
-        /// alphabetical by code, except that GQ comes before GP. For example, DM is 59 because DK above it is 58.
+        /// alphabetical by code, except that GQ comes before GP and IO comes last. For example, DM is 59 because DK above it is 58.
         /// </summary>
         [Description("AS - Samoa Americana")] AS = 10,
         [Description("AT - Austria")] AT = 11,
@@ -280,11 +280,9 @@ namespace DORVOLIO.Salvador
         [Description("ZM - Zambia")] ZM = 246,
         [Description("ZW - Zimbabue")] ZW = 247,
         /// <summary>
-        /// This member has the value 10, which AS also has. The two names are therefore the same
-        /// enum value. Comparisons cannot tell them apart, and converting 10 to text or reading its
-        /// Description attribute returns only one of the two names.
+        /// IO comes after ZW, at the end of the first block, so the values above do not change.
         /// </summary>
-        [Description("10 - Territorio Británico Océano Indico")] Territorio_Británico_Océano_Indico = 10,
+        [Description("IO - Territorio Británico Océano Indico")] Territorio_Británico_Océano_Indico = 248,
         /// <summary>
         /// The four-digit block starts here. Each value equals the number before the dash in its
         /// label, so 9300 is shown as "9300 - EL SALVADOR". Gaps between values such as 9300 and
