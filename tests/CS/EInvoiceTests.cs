@@ -1,6 +1,7 @@
 using System;
 using System.IO;
 using DORVOLIO.Salvador;
+using DORVOLIO.TicketBAI;
 using Xunit;
 
 public class EInvoiceTests
@@ -61,5 +62,14 @@ public class EInvoiceTests
 
         Assert.Equal("AS", samoa.codPais);
         Assert.Equal("IO", chagos.codPais);
+    }
+
+    [Fact]
+    public void EcuadorCreditNoteSampleIsSentAsACreditNote()
+    {
+        var note = EcuadorEInvoice.Demo5();
+
+        Assert.Equal("04", note.CodigoDoc);
+        Assert.Equal("001002000000453", note.Documento_modificado.Numero_documento_sustento);
     }
 }

@@ -105,8 +105,8 @@ namespace DORVOLIO.TicketBAI
         public static EcuadorInvoice Demo5()
         {
             // This credit-note sample carries documento_modificado, which binds to
-            // Documento_modificado. As with Demo, "codigoDoc" "04" is not read back, so 收据类型 must
-            // be set before CodigoDoc is "04".
+            // Documento_modificado. As with Demo, "codigoDoc" "04" is not read back, so 收据类型 is
+            // set below to make CodigoDoc "04".
             string json = @"{
   ""api_key"": ""API_KEY_PLACEHOLDER"",
   ""codigoDoc"": ""04"",
@@ -153,6 +153,7 @@ namespace DORVOLIO.TicketBAI
   ]
 }";
             var invoice = Newtonsoft.Json.JsonConvert.DeserializeObject<EcuadorInvoice>(json);
+            invoice.收据类型 = 收据类型代码.CREDITO;
             return invoice;
         }
     }
