@@ -166,4 +166,25 @@ public class ConnectorTests : IDisposable
         Assert.Equal(12, Assert.Single(lines).OrderID);
         Assert.Equal(-10m, state.fsql.Select<cus_log>().First().SubTotal);
     }
+
+    [Fact]
+    public void TheSingleSqliteSetupIsTheStoreItsDataInitialisationFills()
+    {
+        var connector = _provider.GetRequiredService<Connector>();
+        var init = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "数据", "init", "TagColor.txt");
+        Directory.CreateDirectory(Path.GetDirectoryName(init));
+        File.WriteAllText(init, "[{\"Colorname\":\"绿\",\"Colorvalue\":\"#00ff00\"}]");
+        try
+        {
+            using (var single = connector.初始化SQlite(Path.Combine(_dir, "single"), true))
+            {
+                connector.导入表<TagColor>(true);   // the step the data initialisation takes for each table
+                Assert.Equal("#00ff00", single.Select<TagColor>().Where(a => a.Colorname == "绿").First().Colorvalue);
+            }
+        }
+        finally
+        {
+            File.Delete(init);
+        }
+    }
 }

@@ -379,6 +379,7 @@ namespace DORVOLIO.Services
                    .UseMonitorCommand(cmd => Ultis.Log("\r\n SQL==> \r\n" + cmd.CommandText))
                    .UseNoneCommandParameter(true)
                    .Build();
+            _fsql = fsql;
             if (初始化数据)
             {
                 fsql.CodeFirst.IsAutoSyncStructure = true;
