@@ -1004,10 +1004,13 @@ Partial Public Class FormOrders
                             End While
                             IsOPOSPrinting = True
 
-                            PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
-                            PrintDocument1.Print()
-
-                            IsOPOSPrinting = False
+                            Try
+                                PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
+                                PrintDocument1.Print()
+                            Finally
+                                IsOPOSPrinting = False
+                                Me.Enabled = True
+                            End Try
 
                             Try
                                 ClassMain.f1 = Me

@@ -135,4 +135,35 @@ Public Class FormOrdersTests
                    Assert.True(sale.Order_DetailsDataGridView.ReadOnly)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub A_discount_voucher_the_printer_refuses_leaves_the_sale_usable()
+        Dim s = Global.My.MySettings.Default
+        Dim before = (s.PrnTicketUnicode, s.PrinterName, s.PRINT_PREVIEW, s.OrderUseAllDto, s.OrderAllDtoPersent)
+        ' Tickets go to a printer that is not there; a sale earns a 10 % voucher.
+        s.PrnTicketUnicode = True
+        s.PrinterName = "Impresora apagada"
+        s.PRINT_PREVIEW = False
+        s.OrderUseAllDto = True
+        s.OrderAllDtoPersent = 10D
+        Try
+            在销售界面(Sub(sale, cnn)
+                       ' A stored ticket of 75.00, as a reprint finds it.
+                       sale.SaveToolStripMenuItem.PerformClick()
+                       sale.RequiredDateLabel.Text = Now.ToString()
+                       sale.SubtotalLabel1.Text = "75.00"
+                       sale.TextBoxOthers.Text = "0"
+                       ' The ticket's reprint as gift ticket with its voucher (its error boxes closed).
+                       GetType(FormOrders).GetMethod("PrnDayChn", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sale, {New DORVOLIO.Model.Pay.Pay_Information With {.重打礼品单 = True, .打印代金券 = True}})
+                       Assert.True(sale.Enabled)
+                       Assert.False(ModuleMain.IsOPOSPrinting)
+                   End Sub)
+        Finally
+            s.PrnTicketUnicode = before.Item1
+            s.PrinterName = before.Item2
+            s.PRINT_PREVIEW = before.Item3
+            s.OrderUseAllDto = before.Item4
+            s.OrderAllDtoPersent = before.Item5
+        End Try
+    End Sub
 End Class
