@@ -490,15 +490,15 @@ Partial Public Class FormProductDetails
             ' Save first so Products.ProductName holds the current name before the UPDATE copies
             ' it.
             Save()
-            ' Only detail lines whose name differs, and whose order status is not 已结账, are
-            ' rewritten. A non-numeric ID becomes ProductID 0 through Val.
+            ' Only detail lines whose name differs, on orders not 已结账 and not shipped (no
+            ' ShippedDate), are rewritten. A non-numeric ID becomes ProductID 0 through Val.
             Dim newSqlUpdateUnconfirmedOrders = String.Format("UPDATE [Order Details]
 SET         ProductName = Products.ProductName
 FROM      [Order Details] INNER JOIN
                 Orders ON [Order Details].OrderID = Orders.OrderID INNER JOIN
                 Products ON [Order Details].ProductID = Products.ProductID AND 
                 [Order Details].ProductName <> Products.ProductName
-WHERE   (Orders.Status <> N'已结账') and Products.ProductID={0}", Val(ProductIDTextBox.Text))
+WHERE   (Orders.Status <> N'已结账') and (Orders.ShippedDate IS NULL) and Products.ProductID={0}", Val(ProductIDTextBox.Text))
 
             SQL_quiry1(newSqlUpdateUnconfirmedOrders, False, False)
             MsgBox("完成")

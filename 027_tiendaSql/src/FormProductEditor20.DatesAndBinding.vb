@@ -148,16 +148,16 @@ Partial Public Class FormProductEditor20
             ' Saves first because the UPDATE copies the name from the Products table, so an
             ' unsaved new name would not reach the orders.
             save()
-            ' Only rows whose stored name differs are touched, and the only order filter is Status
-            ' not equal to 已结账. Val and Int turn the ID text into a number, and non-numeric text
-            ' becomes 0.
+            ' Only rows whose stored name differs are touched, on orders whose Status is not 已结账
+            ' and that have no ShippedDate. Val and Int turn the ID text into a number, and
+            ' non-numeric text becomes 0.
             Dim sqlCommand As String = String.Format("UPDATE [Order Details]
 SET         ProductName = Products.ProductName
 FROM      [Order Details] INNER JOIN
                 Orders ON [Order Details].OrderID = Orders.OrderID INNER JOIN
                 Products ON [Order Details].ProductID = Products.ProductID AND 
                 [Order Details].ProductName <> Products.ProductName
-WHERE   (Orders.Status <> N'已结账') and Products.ProductID={0}", Int(Val(ProductIDTextBox.Text)))
+WHERE   (Orders.Status <> N'已结账') and (Orders.ShippedDate IS NULL) and Products.ProductID={0}", Int(Val(ProductIDTextBox.Text)))
 
             SQL_quiry1(sqlCommand, False, False)
 

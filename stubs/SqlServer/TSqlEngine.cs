@@ -200,6 +200,27 @@ public sealed partial class TSqlEngine
                     var source = st.Skip(fromAt + 1).Take((whereAt < 0 ? st.Count : whereAt) - fromAt - 1).Where(x => x.Kind != K.WS).ToList();
                     if (source.Count == 1 && source[0].Value.Equals(Sig(st, 1).Value, StringComparison.OrdinalIgnoreCase))
                         st = st.Take(fromAt).Concat(whereAt < 0 ? new Tok[0] : st.Skip(whereAt)).ToList(); // T-SQL's UPDATE t ... FROM t
+                    else if (source.Count > 2 && source[0].Up == Sig(st, 1).Up && source[1].Kind == K.Word && source[1].Up == "INNER")
+                    {   // T-SQL's UPDATE t ... FROM t INNER JOIN a ON c ... WHERE w: SQLite's FROM a, ... WHERE (c) AND ... AND (w), as its target stands in no FROM
+                        var tables = new List<List<Tok>>(); var ons = new List<List<Tok>>(); List<Tok> part = null; int depth = 0;
+                        for (int i = NextSig(st, NextSig(st, fromAt + 1) + 1); i < (whereAt < 0 ? st.Count : whereAt); i++)
+                        {
+                            if (st[i].Text == "(") depth++; else if (st[i].Text == ")") depth--;
+                            if (depth == 0 && st[i].Kind == K.Word && st[i].Up == "INNER") continue;
+                            if (depth == 0 && st[i].Kind == K.Word && st[i].Up == "JOIN") tables.Add(part = new List<Tok>());
+                            else if (depth == 0 && st[i].Kind == K.Word && st[i].Up == "ON") ons.Add(part = new List<Tok>());
+                            else part?.Add(st[i]);
+                        }
+                        var joined = st.Take(fromAt + 1).ToList();
+                        for (int i = 0; i < tables.Count; i++) { if (i > 0) joined.Add(new Tok(K.Punct, ",")); joined.AddRange(tables[i]); }
+                        joined.Add(new Tok(K.WS, " ")); joined.Add(new Tok(K.Word, "WHERE"));
+                        foreach (var c in whereAt < 0 ? ons : ons.Append(st.Skip(whereAt + 1).ToList()))
+                        {
+                            if (joined.Last().Text == ")") joined.AddRange(new[] { new Tok(K.WS, " "), new Tok(K.Word, "AND"), new Tok(K.WS, " ") });
+                            joined.Add(new Tok(K.Punct, "(")); joined.AddRange(c); joined.Add(new Tok(K.Punct, ")"));
+                        }
+                        st = joined;
+                    }
                 }
                 Exec(Rewrite(st), results, 0xC5);
                 return;

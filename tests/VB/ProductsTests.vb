@@ -90,4 +90,35 @@ Public Class ProductsTests
         Assert.Equal("TAZA AZUL", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'RP1'", True))
         Assert.Equal("TAZA ROJA XL", MsSQL.SQL_quiry1("SELECT ProductName FROM Products WHERE UserCode = N'RP2'", True))
     End Sub
+
+    <Fact>
+    Public Sub The_forced_rename_on_the_editor_rewrites_the_open_orders_but_not_the_shipped_or_closed_ones()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'FN1', N'Jarra', 3)")
+        Dim pid = MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'FN1'", True)
+        ' An open order, an open one already shipped and a closed one, each with a line of the product.
+        For Each o In {"N'服务中', NULL, N'FN abierto'", "N'服务中', GETDATE(), N'FN enviado'", "N'已结账', NULL, N'FN cerrado'"}
+            MsSQL.SQL_quiry1("INSERT INTO Orders (Status, ShippedDate, Remark) VALUES (" & o & ")")
+            MsSQL.SQL_quiry1("INSERT INTO [Order Details] (OrderID, ProductID, ProductName) SELECT MAX(OrderID), " & pid & ", N'Jarra' FROM Orders")
+        Next
+        Using editor As New FormProductDetails With {.Edit_Usercode = "FN1"}
+            editor.Show()
+            editor.ProductNameTextBox.Text = "Jarra azul"
+            editor.ProductNameTextBox.DataBindings("Text").WriteValue()
+            ' Its question answered Yes, then its "完成" closed.
+            Dim answer As New Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                            box.DialogResult = DialogResult.Yes
+                                        Next
+                                    End Sub
+            answer.Start()
+            Try
+                editor.强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem.PerformClick()
+            Finally
+                answer.Dispose()
+            End Try
+        End Using
+        Dim names = MsSQL.GetData("SELECT o.Remark, d.ProductName FROM [Order Details] d INNER JOIN Orders o ON o.OrderID = d.OrderID WHERE d.ProductID = " & pid & " ORDER BY o.OrderID")
+        Assert.Equal({"FN abierto=Jarra azul", "FN enviado=Jarra", "FN cerrado=Jarra"}, names.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & "=" & r(1).ToString()).ToArray())
+    End Sub
 End Class
