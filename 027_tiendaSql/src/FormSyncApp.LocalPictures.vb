@@ -420,7 +420,7 @@ Partial Public Class FormSyncApp
 
                 Try
                     My.Computer.FileSystem.RenameFile(filenamebarcodejpg, unicodesmall + ".chg")
-                    My.Computer.FileSystem.RenameFile(picpath & BarCodeLabel1.Text + ".chg", unicode + ".jpg")
+                    My.Computer.FileSystem.RenameFile(filenamebarcode + ".chg", unicode + ".jpg")
 
                 Catch ex As Exception
 

@@ -178,4 +178,39 @@ Public Class ConfigSyncTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub The_app_sync_scan_names_a_photo_found_under_its_barcode_by_the_products_code()
+        Dim s = Global.My.MySettings.Default
+        s.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'LP1', N'8400000000301', N'Jarra', 3)")
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'LP2', N'8400000000302', N'Cuenco', 2)")
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "sync027-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Dim antes = (s.ProductsPicPath, s.remoteStockFiter, s.FiterBarcode)
+        s.ProductsPicPath = carpeta
+        s.remoteStockFiter = False
+        s.FiterBarcode = False
+        Try
+            Using f As New FormSyncApp
+                f.Show()
+                ' 扫描本地图片 lists the products (no photo yet).
+                f.ToolStripButtonScanLocalFile.PerformClick()
+                Dim fila = f.ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("QUserCode").Value) = "LP1").Index
+                ' Jarra's photo only under its barcode, while the list stands on Cuenco.
+                Using bmp As New Drawing.Bitmap(4, 4)
+                    bmp.Save(Path.Combine(carpeta, "8400000000301.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
+                f.ProductsRemoteBindingSource.Position = f.ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("QUserCode").Value) = "LP2").Index
+                GetType(FormSyncApp).GetMethod("处理本地图片_自动命名为编号JPG", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {fila, Type.Missing})
+            End Using
+            Assert.Equal({"LP1.jpg"}, Directory.GetFiles(carpeta).Select(Function(x) Path.GetFileName(x)).ToArray())
+        Finally
+            s.ProductsPicPath = antes.Item1
+            s.remoteStockFiter = antes.Item2
+            s.FiterBarcode = antes.Item3
+            Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
 End Class
