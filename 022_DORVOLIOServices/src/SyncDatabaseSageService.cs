@@ -837,7 +837,7 @@ namespace DORVOLIO.Services
                 return "同步客户:Sage数据未就绪,请稍后重试!";
             }
             目标 ??= _connector.ib连接数据(DSID);
-            来源 ??= sageDataService.GetCustomers();
+            来源 ??= sageDataService.GetCustomers(code);
             NLogUtil.WriteDBLog(LogLevel.Trace, LogType.Operate, 耗时(sw) + " | 客户清空" + 一般信息, null, DSID);
             var count = 0;
             foreach (var item in 来源.Where(a => !string.IsNullOrWhiteSpace(a.CUSTOMERID_0)).ToList())

@@ -8,6 +8,7 @@ using DORVOLIO.Models.Entity;
 using DORVOLIO.Models.Sage;
 using DORVOLIO.Services;
 using FreeSql;
+using Microsoft.Extensions.Logging.Abstractions;
 using Xunit;
 
 /// <summary>022's sync steps write the Sage ERP's rows into a shop's store (a sqlite store of the Connector).</summary>
@@ -47,5 +48,37 @@ public class SyncDatabaseSageTests : IDisposable
         Assert.Equal(new[] { "默认客户", "Bar Central" }, rows.Select(a => a.CompanyName));
         var moved = rows[1];
         Assert.Equal(("C001", "C001", "77", "Madrid", true), (moved.username, moved.pw, moved.VIPID, moved.City, moved.app));
+    }
+
+    // The new-style sync asked for one data code takes that code's customers only, as its app customers' sync does.
+    [Fact]
+    public void SyncingCustomersOfOneDataCodeTakesThatCodesCustomersOnly()
+    {
+        _store.Insert(new Customers { CompanyName = "默认客户" }).ExecuteAffrows();
+        var sageDb = Path.Combine(Path.GetTempPath(), "sage-" + Guid.NewGuid().ToString("N") + ".db");
+        var ib = new IdleBus<IFreeSql>();
+        ib.Register("sageWzsc", () => new FreeSqlBuilder().UseConnectionString(DataType.Sqlite, $"data source={sageDb};", typeof(FreeSql.Sqlite.SqliteProvider<>)).UseAutoSyncStructure(true).Build());
+        try
+        {
+            var sage = ib.Get("sageWzsc");
+            sage.Insert(new sage_PROTO_ZITMNAPPCH { CODE = 2, UPDDATTIM_0 = DateTime.Now }).ExecuteAffrows();
+            sage.Insert(new List<sage_PROTO_ZBPCNAPP>
+            {
+                new sage_PROTO_ZBPCNAPP { CODE = 1, CUSTOMERID_0 = "C001", CUSTOMERNAME_0 = "Otro Lote", TIPOTARIFA_0 = "PV" },
+                new sage_PROTO_ZBPCNAPP { CODE = 2, CUSTOMERID_0 = "C002", CUSTOMERNAME_0 = "Bar Central", TIPOTARIFA_0 = "PV" },
+            }).ExecuteAffrows();
+            var connector = new Connector(ib, NullLogger<Connector>.Instance, null, null);
+            var service = new SyncDatabaseSageService(new GlobalValue(), null, null, ib, NullLogger<CategoriesLite>.Instance, null, connector, new SageDataService(connector), null);
+
+            var info = service.同步客户_新版("shop", 目标: _store, code: 2);
+
+            Assert.Contains("成功1", info);
+            Assert.Equal(new[] { "默认客户", "Bar Central" }, _store.Select<CustomersLite>().OrderBy(a => a.CustomerID).ToList(a => a.CompanyName));
+        }
+        finally
+        {
+            ib.Dispose();
+            File.Delete(sageDb);
+        }
     }
 }
