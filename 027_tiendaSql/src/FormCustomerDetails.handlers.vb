@@ -520,7 +520,7 @@ Partial Class FormCustomerDetails
             Try
                 Dim ms As String
                 ms = InputBox("Introduzca el código de gestión", "--", , )
-                If ms = "DS" Then
+                If ms = My.Settings.CustomerManageCode Then
                     PrepaidTextBox.ReadOnly = False
                     ConsumerOnOrderTextBox.ReadOnly = False
                     TextBoxNeedPay.ReadOnly = False
@@ -534,7 +534,7 @@ Partial Class FormCustomerDetails
         Try
             Dim ms As String
             ms = InputBox("请输入管理代码", "--", , )
-            If ms = "DS" Then
+            If ms = My.Settings.CustomerManageCode Then
                 PrepaidTextBox.ReadOnly = False
                 ConsumerOnOrderTextBox.ReadOnly = False
                 TextBoxNeedPay.ReadOnly = False

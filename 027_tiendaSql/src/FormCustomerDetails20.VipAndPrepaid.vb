@@ -11,7 +11,7 @@ Partial Public Class FormCustomerDetails20
             Try
                 Dim ms As String
                 ms = InputBox("Introduzca el código de gestión", "--", , )
-                If ms = "DS" Then
+                If ms = My.Settings.CustomerManageCode Then
                     PrepaidTextBox.ReadOnly = False
                     ConsumerOnOrderTextBox.ReadOnly = False
                     TextBoxNeedPay.ReadOnly = False
@@ -25,7 +25,7 @@ Partial Public Class FormCustomerDetails20
         Try
             Dim ms As String
             ms = InputBox("请输入管理代码", "--", , )
-            If ms = "DS" Then
+            If ms = My.Settings.CustomerManageCode Then
                 PrepaidTextBox.ReadOnly = False
                 ConsumerOnOrderTextBox.ReadOnly = False
                 TextBoxNeedPay.ReadOnly = False

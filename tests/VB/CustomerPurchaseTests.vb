@@ -114,6 +114,27 @@ Public Class CustomerPurchaseTests
             Assert.Equal("M", f.ComboBoxRegionISO.SelectedItem)
         End Using
     End Sub
+    ' The prepaid and amount-due boxes open with the management code of the settings; another answer leaves them read-only.
+    <Fact>
+    Public Sub The_customer_screen_opens_the_prepaid_boxes_with_the_management_code_of_the_settings()
+        Dim settings = Global.My.MySettings.Default
+        Dim antes = settings.CustomerManageCode
+        settings.CustomerManageCode = "7391"
+        Try
+            Using f As New FormCustomerDetails
+                f.Show()
+                f.TabControl1.SelectedTab = f.TabPage2
+                Application.DoEvents()
+                ProductsMoreTests.模态(Sub() f.Button2.PerformClick(), "DS")
+                Assert.True(f.PrepaidTextBox.ReadOnly)
+                ProductsMoreTests.模态(Sub() f.Button2.PerformClick(), "7391")
+                Assert.False(f.PrepaidTextBox.ReadOnly)
+                Assert.False(f.TextBoxNeedPay.ReadOnly)
+            End Using
+        Finally
+            settings.CustomerManageCode = antes
+        End Try
+    End Sub
     <Fact>
     Public Sub The_direct_entry_takes_the_Chinese_out_of_the_names_before_the_add()
         Using f = tienda_Sql.App.serviceProvider.GetRequiredService(Of FormPurchaseDirect20)()

@@ -3573,5 +3573,17 @@ Namespace My
                 Me("UpdateFieldProductsQuantity") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("DS")>  _
+        Public Property CustomerManageCode() As String
+            Get
+                Return CType(Me("CustomerManageCode"),String)
+            End Get
+            Set
+                Me("CustomerManageCode") = value
+            End Set
+        End Property
     End Class
 End Namespace
