@@ -18,7 +18,7 @@ Partial Public Class FormOrderPic2013
                     msg2 = "询问"
                 End If
                 ' Any other answer leaves the lock on.
-                If InputBox(msg1, msg2, "") = "0000" Then
+                If InputBox(msg1, msg2, "") = My.Settings.PicOrderUnlockCode Then
                     My.Settings.isLock = False
                     My.Settings.Save()
                 End If

@@ -92,4 +92,31 @@ Public Class PictureOrderTests
         End Try
     End Sub
 
+    ' The lock (Button1) locks at once and opens only with the unlock code of the settings.
+    <Fact>
+    Public Sub The_lock_opens_only_with_the_unlock_code_of_the_settings()
+        Dim settings = Global.My.MySettings.Default
+        Dim antes = (settings.isLock, settings.PicOrderUnlockCode)
+        settings.isLock = False
+        settings.PicOrderUnlockCode = "7391"
+        Try
+            Dim menu = Global.My.MyProject.Forms.FormMainMenu
+            menu.Show()
+            menu.TSMenuItem_MM_Orders_PicOrder.PerformClick()
+            Application.DoEvents()
+            Dim f = Application.OpenForms.OfType(Of FormOrderPic2013)().Single()
+            f.Button1.PerformClick()
+            Assert.False(f.ButtonReset.Enabled)
+            ProductsMoreTests.模态(Sub() f.Button1.PerformClick(), "0000")
+            Assert.False(f.ButtonReset.Enabled)
+            ProductsMoreTests.模态(Sub() f.Button1.PerformClick(), "7391")
+            Assert.True(f.ButtonReset.Enabled)
+            f.Close()
+        Finally
+            settings.isLock = antes.Item1
+            settings.PicOrderUnlockCode = antes.Item2
+            settings.Save()
+        End Try
+    End Sub
+
 End Class

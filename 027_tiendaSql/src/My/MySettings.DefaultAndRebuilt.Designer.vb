@@ -3585,5 +3585,17 @@ Namespace My
                 Me("CustomerManageCode") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0000")>  _
+        Public Property PicOrderUnlockCode() As String
+            Get
+                Return CType(Me("PicOrderUnlockCode"),String)
+            End Get
+            Set
+                Me("PicOrderUnlockCode") = value
+            End Set
+        End Property
     End Class
 End Namespace
