@@ -29,8 +29,8 @@ Public Class FormAD
             If OpenFileDialog.ShowDialog() = DialogResult.OK Then
                 ' The typed name is appended to the remote folder; the default is today's date
                 ' followed by the user name.
-                uploadto = "ftp://203.0.113.10/httpdocs/file/" & InputBox("文件名", Now.Date & My.User.Name)
-                My.Computer.Network.UploadFile(OpenFileDialog.FileName, uploadto, "ftpuser", "YOUR_FTP_PASSWORD", True, 10000)
+                uploadto = My.Settings.FileUploadFtp & InputBox("文件名", Now.Date & My.User.Name)
+                My.Computer.Network.UploadFile(OpenFileDialog.FileName, uploadto, My.Settings.FileUploadFtpUser, My.Settings.FileUploadFtpPassword, True, 10000)
 
             End If
             ' Disposes the OpenFileDialog

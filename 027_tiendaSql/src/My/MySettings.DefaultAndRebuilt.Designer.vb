@@ -3597,5 +3597,41 @@ Namespace My
                 Me("PicOrderUnlockCode") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ftp://203.0.113.10/httpdocs/file/")>  _
+        Public Property FileUploadFtp() As String
+            Get
+                Return CType(Me("FileUploadFtp"),String)
+            End Get
+            Set
+                Me("FileUploadFtp") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ftpuser")>  _
+        Public Property FileUploadFtpUser() As String
+            Get
+                Return CType(Me("FileUploadFtpUser"),String)
+            End Get
+            Set
+                Me("FileUploadFtpUser") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_FTP_PASSWORD")>  _
+        Public Property FileUploadFtpPassword() As String
+            Get
+                Return CType(Me("FileUploadFtpPassword"),String)
+            End Get
+            Set
+                Me("FileUploadFtpPassword") = value
+            End Set
+        End Property
     End Class
 End Namespace
