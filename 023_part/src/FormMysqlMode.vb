@@ -87,8 +87,8 @@ Public Class FormMysqlMode
             Next
             copyStr.Append(vbCrLf)
         Next
-        ' Clipboard.SetText rejects an empty string, so at least one row must have been appended.
-        My.Computer.Clipboard.SetText(copyStr.ToString)
+        ' Clipboard.SetText rejects an empty string: with no rows nothing is copied.
+        If copyStr.Length > 0 Then My.Computer.Clipboard.SetText(copyStr.ToString)
     End Sub
     #End Region
 End Class

@@ -70,6 +70,17 @@ Public Class PartTests
         End Try
     End Sub
 
+    ' Copy data before any query has filled the grid: nothing to copy, and the handler goes on.
+    <Fact>
+    Public Sub CopyDataBeforeAnyQueryLeavesTheClipboardAsItWas()
+        Clipboard.SetText("antes")
+        Using f As New 博浩导入助手.FormMysqlMode()
+            f.Show()
+            f.复制数据ToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("antes", Clipboard.GetText())
+    End Sub
+
     Private Shared Sub Run(ByVal program As String, ByVal args As String)
         Using p As Process = Process.Start(New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             p.StandardOutput.ReadToEnd()
