@@ -57,6 +57,7 @@ Partial Class FormJiXiaoPing
         'PurchaseBindingSource
         '
         Me.PurchaseBindingSource.DataMember = "Purchase"
+        Me.PurchaseBindingSource.DataSource = Me.JalvitiaDataSet
         '
         'PurchaseTableAdapter
         '

@@ -8,7 +8,8 @@ Public Class FormJiXiaoPing
         add_clume()
     End Sub
     Private Sub add_clume()
-        ' Each value lands in the first column, so the grid needs a column.
+        ' The grid has no columns of its own: one is made here, and each value lands in it.
+        Me.DataGridView1.ColumnCount = 1
         Me.DataGridView1.Rows.Add("jojojo1")
         Me.DataGridView1.Rows.Add("jojojo2")
         Me.DataGridView1.Rows.Add("jojojo3")
