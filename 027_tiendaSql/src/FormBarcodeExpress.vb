@@ -72,7 +72,7 @@ Public Class FormBarcodeExpress
 
                 If NumericUpDownH.Value > 0 Then
                     If My.Settings.BarcodeExpressCode128 Then
-                        strvalue = strvalue & ChrW(29) & "H" & Chr(NumericUpDownH.Value) & "" & Chr(pcode.Length + 2) & "{B" & pcode 'Print barcode CODE128
+                        strvalue = strvalue & ChrW(29) & "h" & Chr(NumericUpDownH.Value) & ChrW(29) & "k" & ChrW(73) & Chr(pcode.Length + 2) & "{B" & pcode 'Print barcode CODE128
                     Else
                         strvalue = strvalue & ChrW(29) & "h" & Chr(NumericUpDownH.Value) & ChrW(29) & "k" & ChrW(5) & pcode & Chr(0)
                     End If
@@ -196,7 +196,7 @@ Public Class FormBarcodeExpress
         strvalue = strvalue & Chr(27) & "@" 'Set printer to default parameters
         strvalue = strvalue & "CODE128"
         strvalue = strvalue & Chr(27) & "@" 'Set printer to default parameters
-        strvalue = strvalue & "" & Chr(TextBoxBarcode.Text.Length + 2) & "{B" & TextBoxBarcode.Text 'Print barcode CODE128
+        strvalue = strvalue & ChrW(29) & "k" & ChrW(73) & Chr(TextBoxBarcode.Text.Length + 2) & "{B" & TextBoxBarcode.Text 'Print barcode CODE128
         strvalue = strvalue & Chr(27) & "d" & Chr(1) 'Feeding 1 blank line
 
         strvalue = strvalue & "FOO CORP Ltd."

@@ -1,0 +1,86 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading.Tasks
+Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
+Imports tienda_Sql
+
+' The price label screens (FormBarcodeExpress, FormBarcodeExpressPro) print a product found by its barcode to an ESC/POS
+' printer listening on this machine, on the program's schema in the SQL Server stand-in.
+Public Class PriceLabelTests
+    Implements IClassFixture(Of SqlServerStandIn)
+
+    Public Sub New(server As SqlServerStandIn)
+        Dim cs = server.ConnectionString("label027t")
+        ModuleMain.ConPublic = New SqlClient.SqlConnection(cs)
+        MsSQL.ConnectionString = cs
+        Global.My.MySettings.Default.ConnectionString = cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
+            server.LoadSchema("label027t", "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'P7', N'8412345678905', N'Te verde', 2.5)")
+        End If
+        Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
+        state.dbname = "label027t"
+        state.connectionString = cs
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, cs)
+    End Sub
+
+    ''' <summary>Clicks 打印 with the CODE128 setting on and the printer setting at a listener here; gives what it got.</summary>
+    Private Shared Function 打印(f As Form, code As TextBox, prn As Button) As String
+        ' A port under 32768: the printer setting's port is read as a 16-bit number.
+        Dim listener As TcpListener = Nothing
+        For port = 19300 To 19399
+            Try
+                listener = New TcpListener(IPAddress.Loopback, port)
+                listener.Start()
+                Exit For
+            Catch ex As SocketException
+                listener = Nothing
+            End Try
+        Next
+        Try
+            Dim received As Task(Of Byte()) = Task.Run(Function()
+                                                           Using client = listener.AcceptTcpClient(), ms As New MemoryStream()
+                                                               client.GetStream().CopyTo(ms)
+                                                               Return ms.ToArray()
+                                                           End Using
+                                                       End Function)
+            Global.My.MySettings.Default.DirectPrint_Port = "127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port
+            Global.My.MySettings.Default.BarcodeExpressCode128 = True
+            Global.My.MySettings.Default.BarcodeExpressTypePro = False
+            f.Show()
+            code.Text = "8412345678905"
+            prn.PerformClick()
+            Assert.True(received.Wait(5000))
+            Return Text.Encoding.GetEncoding(28591).GetString(received.Result)
+        Finally
+            listener.Stop()
+            f.Close()
+        End Try
+    End Function
+
+    ' CODE128: GS h sets the bars' height, GS k 73 prints them from the "{B" code set and the code.
+    <Fact>
+    Public Sub A_CODE128_label_sends_the_height_and_the_barcode()
+        Global.My.MySettings.Default.BarcodeExpH = 50
+        Dim f As New FormBarcodeExpress()
+        Dim sent = 打印(f, f.TextBoxBarcode, f.ButtonPrn)
+        Assert.Contains(ChrW(29) & "h" & ChrW(50) & ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", sent)
+    End Sub
+
+    ' 设置 > 测试 writes its sample label, a CODE128 barcode among them, to the file it hands the shared printer.
+    <Fact>
+    Public Sub The_test_label_prints_its_CODE128_barcode()
+        Dim file = Path.Combine(Path.GetTempPath(), "RennonoPOS", "prnfile.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.Delete(file)
+        Using f As New FormBarcodeExpress()
+            f.Show()
+            f.TextBoxBarcode.Text = "8412345678905"
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.Button1.PerformClick()
+        End Using
+        Assert.Contains(ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", IO.File.ReadAllText(file, Text.Encoding.GetEncoding("GB2312")))
+    End Sub
+End Class
