@@ -148,7 +148,7 @@ Public Class FormBarcodeExpressPro
             '条码
             If Pcolor(3) > 0 Then
                 If My.Settings.BarcodeExpressCode128 = True Then
-                    cmd = cmd & $"{Chr(29)}H{Chr(Pcolor(3))}{Chr(pcode.Length + 2)}{"{"}B{pcode}"
+                    cmd = cmd & $"{Chr(29)}h{Chr(Pcolor(3))}{Chr(29)}k{Chr(73)}{Chr(pcode.Length + 2)}{"{"}B{pcode}"
                 Else
                     cmd = cmd & $"{Chr(29)}h{Chr(Pcolor(3))}{Chr(29)}k{Chr(5)}{pcode}{Chr(0)}"
                 End If

@@ -83,4 +83,11 @@ Public Class PriceLabelTests
         End Using
         Assert.Contains(ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", IO.File.ReadAllText(file, Text.Encoding.GetEncoding("GB2312")))
     End Sub
+
+    <Fact>
+    Public Sub A_CODE128_label_of_the_pro_screen_sends_the_height_and_the_barcode()
+        Dim f As New FormBarcodeExpressPro()
+        Dim sent = 打印(f, f.TextBoxBarcode, f.ButtonPrn)
+        Assert.Contains(ChrW(29) & "h" & ChrW(60) & ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", sent)
+    End Sub
 End Class
