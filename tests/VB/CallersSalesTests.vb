@@ -32,7 +32,7 @@ Public Class CallersSalesTests
     ''' Runs 做 while each modal dialog that opens is handed to 答 (once); returns the type names
     ''' of the dialogs answered.
     ''' </summary>
-    Private Shared Function 应答(答 As Action(Of Form), 做 As Action) As List(Of String)
+    Friend Shared Function 应答(答 As Action(Of Form), 做 As Action) As List(Of String)
         Dim seen As New List(Of Form)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()

@@ -43,7 +43,7 @@ Public Class MissingFormsTests
     End Sub
 
     ''' <summary>A printer on this machine: returns the port and the task that yields all it received.</summary>
-    Private Shared Function 打印机(ByRef port As Integer, Optional encoding As String = "GB2312") As Task(Of String)
+    Friend Shared Function 打印机(ByRef port As Integer, Optional encoding As String = "GB2312") As Task(Of String)
         ' The program's socket sender reads the port as a 16-bit number: one below 32768 is taken.
         Dim l As TcpListener = Nothing
         For p = 20000 + (Process.GetCurrentProcess().Id Mod 1000) * 10 To 32000

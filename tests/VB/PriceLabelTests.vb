@@ -1,7 +1,4 @@
 Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading.Tasks
 Imports DORVOLIO.vb
 Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
@@ -28,34 +25,18 @@ Public Class PriceLabelTests
 
     ''' <summary>Clicks 打印 with the CODE128 setting on and the printer setting at a listener here; gives what it got.</summary>
     Private Shared Function 打印(f As Form, code As TextBox, prn As Button) As String
-        ' A port under 32768: the printer setting's port is read as a 16-bit number.
-        Dim listener As TcpListener = Nothing
-        For port = 19300 To 19399
-            Try
-                listener = New TcpListener(IPAddress.Loopback, port)
-                listener.Start()
-                Exit For
-            Catch ex As SocketException
-                listener = Nothing
-            End Try
-        Next
+        Dim port As Integer
+        Dim received = MissingFormsTests.打印机(port, "iso-8859-1")
         Try
-            Dim received As Task(Of Byte()) = Task.Run(Function()
-                                                           Using client = listener.AcceptTcpClient(), ms As New MemoryStream()
-                                                               client.GetStream().CopyTo(ms)
-                                                               Return ms.ToArray()
-                                                           End Using
-                                                       End Function)
-            Global.My.MySettings.Default.DirectPrint_Port = "127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port
+            Global.My.MySettings.Default.DirectPrint_Port = "127.0.0.1:" & port
             Global.My.MySettings.Default.BarcodeExpressCode128 = True
             Global.My.MySettings.Default.BarcodeExpressTypePro = False
             f.Show()
             code.Text = "8412345678905"
             prn.PerformClick()
             Assert.True(received.Wait(5000))
-            Return Text.Encoding.GetEncoding(28591).GetString(received.Result)
+            Return received.Result
         Finally
-            listener.Stop()
             f.Close()
         End Try
     End Function

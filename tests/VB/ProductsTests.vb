@@ -105,18 +105,8 @@ Public Class ProductsTests
             editor.ProductNameTextBox.Text = "Jarra azul"
             editor.ProductNameTextBox.DataBindings("Text").WriteValue()
             ' Its question answered Yes, then its "完成" closed.
-            Dim answer As New Timer With {.Interval = 100}
-            AddHandler answer.Tick, Sub()
-                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                            box.DialogResult = DialogResult.Yes
-                                        Next
-                                    End Sub
-            answer.Start()
-            Try
-                editor.强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem.PerformClick()
-            Finally
-                answer.Dispose()
-            End Try
+            CallersSalesTests.应答(Sub(box) box.DialogResult = DialogResult.Yes,
+                                 Sub() editor.强制更新单据商品名称为当前名称功能只更新未结账未出库的单子ToolStripMenuItem.PerformClick())
         End Using
         Dim names = MsSQL.GetData("SELECT o.Remark, d.ProductName FROM [Order Details] d INNER JOIN Orders o ON o.OrderID = d.OrderID WHERE d.ProductID = " & pid & " ORDER BY o.OrderID")
         Assert.Equal({"FN abierto=Jarra azul", "FN enviado=Jarra", "FN cerrado=Jarra"}, names.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & "=" & r(1).ToString()).ToArray())
