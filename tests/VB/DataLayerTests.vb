@@ -119,6 +119,19 @@ Public Class DataLayerTests
         Assert.Equal(40D, back.CustomerPay.Single().Receivd)
         Assert.Equal(40D, Convert.ToDecimal(New CustomerPayTableAdapter().ScalarQueryTotal(New Date(2024, 3, 1), New Date(2024, 3, 31))))
     End Sub
+
+    ' A supplier's prepaid amount set alone (UpdateQueryPreid) keeps its cents.
+    <Fact>
+    Public Sub SupplierPrepaidKeepsItsCents()
+        Dim suppliers As New SuppliersTableAdapter()
+        Dim id As Integer
+        Using con As New SqlConnection(ModuleMain.ConPublic.ConnectionString)
+            con.Open()
+            id = CInt(New SqlCommand("INSERT INTO Suppliers (CompanyName) VALUES (N'Loza Sur'); SELECT CAST(SCOPE_IDENTITY() AS int)", con).ExecuteScalar())
+        End Using
+        Assert.Equal(1, suppliers.UpdateQueryPreid(12.5D, id))
+        Assert.Equal(12.5D, suppliers.GetDataBy2(id).Single().Prepaid)
+    End Sub
     ' Every statement of every adapter (its queries and its insert, update and delete) runs on the
     ' schema the program ships, so the two name the same tables and columns.
     <Fact>
