@@ -153,9 +153,12 @@ Public Class FormStockMoveOrders
 
 
             ' The source row gets the negative quantity and the destination row the positive one.
-            ' Both rows are dated today and carry the current employee.
-            StockTableAdapter.Insert(0, SourceGridView.CurrentRow.Cells("StockId").Value, ProductID1, -NumericUpDownMove1.Value, "MOVE_ORG", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
-            StockTableAdapter.Insert(0, LabelDestAlmacenID.Text, ProductID1, NumericUpDownMove1.Value, "MOVE_TAR", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
+            ' Both rows are dated today and carry the current employee; both are stored or neither.
+            Using move As New Transactions.TransactionScope()
+                StockTableAdapter.Insert(0, SourceGridView.CurrentRow.Cells("StockId").Value, ProductID1, -NumericUpDownMove1.Value, "MOVE_ORG", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
+                StockTableAdapter.Insert(0, LabelDestAlmacenID.Text, ProductID1, NumericUpDownMove1.Value, "MOVE_TAR", Now.Date, ModuleMain.当前用户.EmployeeID & " " & ModuleMain.当前用户.Username)
+                move.Complete()
+            End Using
             UinStock += CInt(NumericUpDownMove1.Value)
             If ModuleMain.Form_Ordering Then _log.sale(FormOrders.OrderIDTextBox.Text, String.Format("{0}--库位调拨完成", ModuleMain.PCNameAndUid), CDec(FormOrders.SubtotalLabel1.Text))
 

@@ -118,4 +118,26 @@ Public Class StockScreensTests
             bzq.Close()
         End Try
     End Sub
+
+    ' 库位调拨 (FormStockMoveOrders) whose destination can't be stored moves nothing: B-01 keeps its 4 Manzana.
+    <Fact>
+    Public Sub A_stock_move_that_cannot_store_its_destination_takes_nothing_from_the_source()
+        Dim f As New FormStockMoveOrders With {.ProductID1 = 1}
+        f.Timer1.Enabled = False
+        f.Show()
+        f.StockDetailsTableAdapter.FillByStockIdNoInside(f.JalvitiaDataSet.StockDetails, 1, 0)
+        f.NumericUpDownMove1.Value = 2
+        f.LabelDestAlmacenID.Text = ""
+        Using 答 As New Timer With {.Interval = 200}
+            AddHandler 答.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(m) m.Close())
+            答.Start()
+            Try
+                f.ButtonAdd.PerformClick()
+            Catch ex As InvalidCastException
+                ' The source list's refill on the empty destination; the program's error handler reports it.
+            End Try
+        End Using
+        f.Close()
+        Assert.Equal("4", MsSQL.SQL_quiry1("SELECT SUM(Units) FROM Stock WHERE StockId = 1 AND ProductID = 1", True))
+    End Sub
 End Class
