@@ -180,12 +180,15 @@ Partial Public Class FormOrders
                 ' first would make the new rows differ from ActionId and delete them too.
                 If ict >= _销售._orderDetails.Count Then
                     Try
-                        ' If this delete throws, the exception is ignored and the tag clearing
-                        ' below still runs.
+                        ' If this delete throws, the rows of this save are dropped instead, so the
+                        ' old lines stay as they were, and the user is warned.
                         _销售._state.fsql.Delete(Of OrderDetailsLite) _
                             .Where(Function(a) a.OrderID.Value = SQL_OrderID AndAlso
                                                If(a.Action, "") <> ActionId).ExecuteAffrows()
                     Catch ex As Exception
+                        _销售._state.fsql.Delete(Of OrderDetailsLite) _
+                            .Where(Function(a) a.OrderID.Value = SQL_OrderID AndAlso a.Action = ActionId).ExecuteAffrows()
+                        MsgBox("错误")
                     End Try
 
                     _销售._state.fsql.Update(Of OrderDetailsLite)() _

@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.IO
+Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027 FormOrders, the sale screen: opened from the main menu with a product line, then held
@@ -117,6 +118,29 @@ Public Class FormOrdersTests
                        Assert.Equal(3D, r.GetDecimal(3))
                        Assert.False(r.Read())
                    End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_save_whose_removal_of_the_old_lines_fails_leaves_the_line_once()
+        在销售界面(Sub(sale, cnn)
+                   sale.OrdersBindingNavigatorSaveItem.PerformClick()
+                   Dim oid = CInt(sale.OrderIDTextBox.Text)
+                   ' The next save's first delete (the old lines') runs into a lock timeout.
+                   Dim fsql = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)().fsql
+                   Dim 拒绝 = 1
+                   Dim 超时 As EventHandler(Of FreeSql.Aop.CommandBeforeEventArgs) =
+                       Sub(o, e)
+                           If 拒绝 > 0 AndAlso e.Command.CommandText.TrimStart().StartsWith("DELETE", StringComparison.OrdinalIgnoreCase) Then 拒绝 = 0 : Throw New TimeoutException("Lock request time out period exceeded.")
+                       End Sub
+                   AddHandler fsql.Aop.CommandBefore, 超时
+                   Try
+                       sale.OrdersBindingNavigatorSaveItem.PerformClick()
+                   Finally
+                       RemoveHandler fsql.Aop.CommandBefore, 超时
+                   End Try
+                   Assert.Equal(0, 拒绝)
+                   Assert.Equal(1, CInt(New SqlCommand("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & oid, cnn).ExecuteScalar()))
                End Sub)
     End Sub
 
