@@ -1027,99 +1027,76 @@ Partial Public Class FormOrders
 
 
         ' Auto gift runs only when not a reprint and the subtotal is strictly above the configured
-        ' threshold. Its body builds and prints the same voucher ticket as the block above, again
-        ' only with 打印代金券 set.
+        ' threshold. Its body builds and prints the gift ticket, unless one was asked for
+        ' (礼品单 or 重打礼品单) and printed above.
         If Not 已打单据是否为全退 AndAlso ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicket").ToString Then
             If Decimal.Parse(SubtotalLabel1.Text) > Convert.ToDecimal(ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicketValue").ToString) Then
                 Me.Toast("自动出礼品兑换单", Rookie.Component.AlertType.Success)
                 Try
-                    If pay_info.打印代金券 AndAlso Convert.ToDecimal(SubtotalLabel1.Text) > 0 Then
+                    If Not (pay_info.礼品单 OrElse pay_info.重打礼品单) AndAlso Convert.ToDecimal(SubtotalLabel1.Text) > 0 Then
                         Dim left_space_max = (klw - 5 - 5 - 3 - 6 - 1)
-                        ticket_Class = ""
+                        ticket_Class = multi_leng_str.DescribcionGift_txt.PadRight(klw - 4, " ") & "    " & vbCrLf
                         ticket_Classh = ticket_Classh.PadRight(klw, "-")
-                        Dim 代金券金额 = ClassOrders.CheckVale(Convert.ToDecimal(SubtotalLabel1.Text), Convert.ToDecimal(TextBoxOthers.Text), _静态.不带星号产品合计)
-                        Dim 有代金券 = False
-                        If ClassOrders._公共.appSetting.VoucherPrintAfterCheckout Then
-                            If 代金券金额 <> 0 Then
-                                ticket_Class &= ticket_Classh & vbCrLf & multi_leng_str.VoucherDto_txt & FormatNumber_SaleDiamelBits(代金券金额) & " " & My.Settings.Sys_Default_Currency & vbCrLf
-                                有代金券 = True
-                            End If
-                        Else
-                            If Int(代金券金额) <> 0 Then
-                                ticket_Class &= ticket_Classh & vbCrLf & multi_leng_str.VoucherDto_txt & Int(代金券金额) & " " & My.Settings.Sys_Default_Currency & vbCrLf
-                                有代金券 = True
-                            End If
-                        End If
+                        ticket_Class &= ticket_Classh & vbCrLf
+                        FormTicket.Show()
+                        FormTicket.PrintTicket2(OrderIDTextBox.Text)
+                        ticket_Class &= FormTicket.TicketNew
+                        FormTicket.Close()
 
-                        If 有代金券 Then
-                            ticket_Class &= ticket_Classh & vbCrLf
-                            ticket_Classh = ""
-                            Try
-                                Dim footxt_vale = My.Settings.foot_txt_Vale
-                                Dim copy_str = multi_leng_str.Copy_txt & multi_leng_str.menber_number_txt & " " & Me.AlbaranIDTextBox.Text
-                                If My.Settings.NoShowOID Then copy_str = " "
-                                If if_fa Then
-                                    If My.Settings.Use3SerialFacturaID Then
-                                        使用两套发票_标签展示()
-                                        copy_str = multi_leng_str.Copy_txt & multi_leng_str.InvoiceID_txt & ": " & Me.LabelFacOffice.Text
-                                    Else
-                                        copy_str = multi_leng_str.Copy_txt & multi_leng_str.InvoiceID_txt & ": " & Me.FacturaIDTextBox.Text
-                                    End If
-                                End If
-
-                                If (klw - (Len(copy_str)) - Len(multi_leng_str.TicketIvaInclu_txt) > 0) Then
-                                    copy_str = copy_str.PadRight(klw - (Len(copy_str)) - Len(multi_leng_str.TicketIvaInclu_txt), " ")
-                                End If
-
-                                If My.Settings.prnLPT Then
-                                    ticket_Class &= Chr(27) & vbCrLf & Chr(27) & multi_leng_str.TicketVoucherDto_txt & vbCrLf & copy_str & vbCrLf
-                                    ticket_Class &= Chr(27) & ticket_Classh & vbCrLf
-                                    ticket_Class &= footxt_vale & vbCrLf
+                        ticket_Class &= ticket_Classh & vbCrLf
+                        ticket_Classh = ""
+                        Try
+                            Dim footxt = My.Settings.foot_txt
+                            Dim footxt2 = My.Settings.foot_txt2
+                            Dim footxt3 = My.Settings.foot_txt3
+                            Dim copy_str = multi_leng_str.Copy_txt & multi_leng_str.menber_number_txt & " " & Me.AlbaranIDTextBox.Text
+                            If My.Settings.NoShowOID Then copy_str = " "
+                            If if_fa Then
+                                If My.Settings.Use3SerialFacturaID Then
+                                    使用两套发票_标签展示()
+                                    copy_str = multi_leng_str.Copy_txt & multi_leng_str.InvoiceID_txt & ": " & Me.LabelFacOffice.Text
                                 Else
-                                    ticket_Class &= Chr(27) & vbCrLf & ClassPrintTicket.EscNew & Chr(27) & "|bC" & Chr(27) & "|cA" & multi_leng_str.TicketVoucher_txt & vbCrLf & copy_str & vbCrLf
-                                    ticket_Class &= ClassPrintTicket.EscNew & ticket_Classh & vbCrLf
-                                    ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|cA" & footxt_vale & vbCrLf
+                                    copy_str = multi_leng_str.Copy_txt & multi_leng_str.InvoiceID_txt & ": " & Me.FacturaIDTextBox.Text
                                 End If
+                            End If
 
-                                If My.Settings.OrderUseSerialValeNO Then
-                                    ticket_Class &= multi_leng_str.NO_VoucherV_txt & OrderIDTextBox.Text & vbCrLf
-                                    If Not My.Settings.ValeNoPrnSignaturestamp Then
-                                        ticket_Class &= multi_leng_str.Voucher1_txt & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf
-                                        ticket_Class &= multi_leng_str.Voucher1_txt & vbCrLf
-                                    End If
-                                    barcodeNo = "V" & OrderIDTextBox.Text
-                                    Try
-                                        If OrderIDTextBox.Text.Length < 3 Then
-                                            barcodeNo = "V00" & OrderIDTextBox.Text
-                                        End If
-                                    Catch ex As Exception
+                            If (klw - (Len(copy_str)) - Len(multi_leng_str.TicketIvaInclu_txt) > 0) Then
+                                copy_str = copy_str.PadRight(klw - (Len(copy_str)) - Len(multi_leng_str.TicketIvaInclu_txt), " ")
+                            End If
 
-                                    End Try
+                            If My.Settings.prnLPT Then
+                                ticket_Class &= Chr(27) & vbCrLf & ClassPrintTicket.EscNew & Chr(27) & "|bC" & multi_leng_str.TicketGift_txt & vbCrLf & copy_str & vbCrLf
+                            Else
+                                ticket_Class &= Chr(27) & vbCrLf & ClassPrintTicket.EscNew & Chr(27) & "|bC" & Chr(27) & "|cA" & multi_leng_str.TicketGift_txt & vbCrLf & copy_str & vbCrLf
+                            End If
+                            ticket_Class &= ClassPrintTicket.EscNew & ticket_Classh & vbCrLf
+                            ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|cA" & footxt & vbCrLf
+                            If Not footxt2 = "" Then ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|cA" & footxt2 & vbCrLf
+                            If Not footxt3 = "" Then ticket_Class &= Chr(27) & "|bC" & Chr(27) & "|cA" & footxt3 & vbCrLf
+
+                            ticket_Class &= vbCrLf
+                            If 出票类型为调货单进价售价为空ToolStripMenuItem.Checked Then
+                                ticket_Class &= multi_leng_str.TrasToOtherShop_txt & "[" & Me.Label_CID.Text & "] " & LabelCustomer.Text & "***   " & vbCrLf
+                            End If
+                        Catch ex As Exception
+
+                        End Try
+
+
+                        Try
+                            For index1 = 1 To Convert.ToInt32(My.Settings.AlbaranP)
+                                If My.Settings.PRINT_PREVIEW Then
+                                    MsgBox("continue ")
                                 End If
-
-                                ticket_Class &= vbCrLf
-                                If 出票类型为调货单进价售价为空ToolStripMenuItem.Checked Then
-                                    ticket_Class &= multi_leng_str.TrasToOtherShop_txt & "[" & Me.Label_CID.Text & "] " & LabelCustomer.Text & "***   " & vbCrLf
+                                If My.Settings.prnLPT Then
+                                    If res Then FormTicketLPT.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
+                                Else
+                                    If res Then FormTicketHead.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
                                 End If
-                            Catch ex As Exception
+                            Next
+                        Catch ex As Exception
 
-                            End Try
-
-                            Try
-                                For index1 = 1 To Convert.ToInt32(My.Settings.AlbaranP)
-                                    If My.Settings.PRINT_PREVIEW Then
-                                        MsgBox("continue ")
-                                    End If
-                                    If My.Settings.prnLPT Then
-                                        If res Then FormTicketLPT.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
-                                    Else
-                                        If res Then FormTicketHead.PrintTicket(ticket_Class, OrderDateLabel1.Text, OrderDateLabel1.Text, if_fa, 0, ticket_orderWithGuid)
-                                    End If
-                                Next
-                            Catch ex As Exception
-
-                            End Try
-                        End If
+                        End Try
                     End If
                 Catch ex As Exception
 

@@ -906,38 +906,34 @@ lbtotxt:
             End Try
         End If
         ' This block runs only on a first print, and only when the subtotal exceeds the configured
-        ' threshold. A toast is shown, then it builds and prints only when pay_info.打印代金券 is set.
+        ' threshold. A toast is shown, then it builds and prints the gift ticket, unless one was
+        ' asked for at payment (pay_info.礼品单) and printed above.
         If Not si_fac Then
             '自动打印礼品单
             If CBool(ConfigLocalOld.cfgs.Item("OrdersAutoPrintGiftTicket").ToString) Then
                 If Convert.ToDecimal(ov.SubTotal) > Convert.ToDecimal(ConfigLocalOld.cfgs.Item("OrdersAutoPrintGiftTicketValue").ToString) Then
                     FormExtensions.ToastOrders("自动出礼品兑换单", Rookie.Component.AlertType.Success)
                     Try
-                        If pay_info.打印代金券 Then
+                        If Not pay_info.礼品单 Then
                             ' Jumping to lbtotxt2 ends the section without printing.
                             If ov.SubTotal <= 0 Then
                                 GoTo lbtotxt2
                             End If
                             Dim OneLineWords1a = OneLineWords - 5 - 5 - 3 - 6 - 1
-                            小票抬头 = ""
+                            小票抬头 = multi_leng_str.DescribcionGift_txt.PadRight(OneLineWords - 4, " ") & "    " & vbNewLine
                             Line0 = Line0.PadRight(OneLineWords, "-")
-                            Dim qq3 = ClassOrders.CheckVale(ov.SubTotal, ov.PayOthers.Value, 不带星号产品合计)
-                            If _公共.appSetting.VoucherPrintAfterCheckout Then
-                                If qq3 = 0 Then
-                                    GoTo lbtotxt2
-                                End If
-                                小票抬头 &= Line0 & vbNewLine & multi_leng_str.VoucherDto_txt & FormatNumber_SaleDiamelBits(qq3) & " " & My.Settings.Sys_Default_Currency & vbNewLine
-                            Else
-                                If Int(qq3) = 0 Then
-                                    GoTo lbtotxt2
-                                End If
-                                小票抬头 &= Line0 & vbNewLine & multi_leng_str.VoucherDto_txt & Int(qq3) & " " & My.Settings.Sys_Default_Currency & vbNewLine
-                            End If
+                            小票抬头 &= Line0 & vbNewLine
+                            FormTicket.Show()
+                            FormTicket.PrintTicket2(OrderID)
+                            小票抬头 &= FormTicket.TicketNew
+                            FormTicket.Close()
                             小票抬头 &= Line0 & vbNewLine
 
                             Line0 = ""
                             Try
-                                Dim Line00 As String = My.Settings.foot_txt_Vale
+                                Dim Line00 As String = My.Settings.foot_txt
+                                Dim Line01 = My.Settings.foot_txt2
+                                Dim Line02 = My.Settings.foot_txt3
                                 Dim Inva_prifix = multi_leng_str.Copy_txt & multi_leng_str.menber_number_txt & " " & ov.AlbaranID.Value
                                 If My.Settings.NoShowOID Then
                                     Inva_prifix = " "
@@ -953,28 +949,14 @@ lbtotxt:
                                     Inva_prifix = Inva_prifix.PadRight(OneLineWords - Len(Inva_prifix) - Len(multi_leng_str.TicketIvaInclu_txt), " ")
                                 End If
                                 If PrnLPT Then
-                                    小票抬头 &= ESC & vbNewLine & ESC & multi_leng_str.TicketVoucherDto_txt & vbNewLine & Inva_prifix & vbNewLine
-                                    小票抬头 &= ESC & Line0 & vbNewLine
-                                    小票抬头 &= Line00 & vbNewLine
+                                    小票抬头 &= ESC & vbNewLine & ClassPrintTicket.EscNew & ESC & "|bC" & multi_leng_str.TicketGift_txt & vbNewLine & Inva_prifix & vbNewLine
                                 Else
-                                    小票抬头 &= ESC & vbNewLine & ClassPrintTicket.EscNew & ESC & "|bC" & ESC & "|cA" & multi_leng_str.TicketVoucher_txt & vbNewLine & Inva_prifix & vbNewLine
-                                    小票抬头 &= ClassPrintTicket.EscNew & Line0 & vbNewLine
-                                    小票抬头 &= ESC & "|bC" & ESC & "|cA" & Line00 & vbNewLine
+                                    小票抬头 &= ESC & vbNewLine & ClassPrintTicket.EscNew & ESC & "|bC" & ESC & "|cA" & multi_leng_str.TicketGift_txt & vbNewLine & Inva_prifix & vbNewLine
                                 End If
-                                If My.Settings.OrderUseSerialValeNO Then
-                                    小票抬头 &= multi_leng_str.NO_VoucherV_txt & OrderID & vbNewLine
-                                    If My.Settings.ValeNoPrnSignaturestamp = False Then
-                                        小票抬头 &= multi_leng_str.Voucher1_txt & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine
-                                        小票抬头 &= multi_leng_str.Voucher1_txt & vbNewLine
-                                    End If
-                                    barcodeNo = "V" & OrderID
-                                    Try
-                                        If OrderID.ToString.Length < 3 Then
-                                            barcodeNo = "V00" & OrderID
-                                        End If
-                                    Catch ex As Exception
-                                    End Try
-                                End If
+                                小票抬头 &= ClassPrintTicket.EscNew & Line0 & vbNewLine
+                                小票抬头 &= ESC & "|bC" & ESC & "|cA" & Line00 & vbNewLine
+                                If Line01 <> "" Then 小票抬头 &= ESC & "|bC" & ESC & "|cA" & Line01 & vbNewLine
+                                If Line02 <> "" Then 小票抬头 &= ESC & "|bC" & ESC & "|cA" & Line02 & vbNewLine
 
                                 '终端信息，条形码
                                 小票抬头 &= vbNewLine

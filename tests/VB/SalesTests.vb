@@ -81,6 +81,32 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub A_sale_over_the_gift_threshold_ends_with_a_gift_ticket_not_a_second_voucher()
+        MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, EmployeeID, Status, SubTotal, OrderDate, RequiredDate, AlbaranID, FacturaID, Receivd, Cash, VISA, Bank, PayOthers, Vouchers, Discount, TaxType) VALUES (1, 1, N'已结账', 16, GETDATE(), GETDATE(), 1, 0, 16, 16, 0, 0, 0, 0, 0, 0)")
+        Dim id = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
+        MsSQL.SQL_quiry1($"INSERT INTO [Order Details] (OrderID, ProductID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES ({id}, 1, N'A1', N'Pan', 2, 8, 0)")
+        tienda_Sql.App.连接数据(ModuleMain.ConPublic.ConnectionString)
+        ' A gift ticket from 10 on; a sale earns a 10 % voucher; the tickets are built, none printed.
+        ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicket") = "True"
+        ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicketValue") = "10"
+        Dim s = Global.My.MySettings.Default
+        Dim before = (s.AlbaranP, s.OrderUseAllDto, s.OrderAllDtoPersent)
+        s.PRINT_PREVIEW = True
+        s.AlbaranP = 0
+        s.OrderUseAllDto = True
+        s.OrderAllDtoPersent = 10D
+        Try
+            Dim 小票 = New 打印处理().PrnDay(id, False, "", "", False, 16, New DORVOLIO.Model.Pay.Pay_Information With {.打印代金券 = True})
+            Assert.Contains(ModuleMain.multi_leng_str.TicketGift_txt, 小票)
+        Finally
+            ConfigLocalOld.cfgs("OrdersAutoPrintGiftTicket") = "False"
+            s.AlbaranP = before.Item1
+            s.OrderUseAllDto = before.Item2
+            s.OrderAllDtoPersent = before.Item3
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_reprint_of_a_sale_paid_in_cash_and_by_bank_shows_nothing_pending()
         MsSQL.SQL_quiry1("INSERT INTO Orders (CustomerID, EmployeeID, Status, SubTotal, OrderDate, RequiredDate, AlbaranID, FacturaID, Receivd, Cash, VISA, Bank, PayOthers, Vouchers, Discount, TaxType) VALUES (1, 1, N'已结账', 16, GETDATE(), GETDATE(), 1, 0, 16, 10, 0, 6, 0, 0, 0, 0)")
         Dim id = CInt(MsSQL.SQL_quiry1("SELECT MAX(OrderID) FROM Orders", True))
