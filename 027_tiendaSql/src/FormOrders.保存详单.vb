@@ -23,6 +23,7 @@ Partial Public Class FormOrders
         ' Every row inserted by this save carries this tag, so afterwards the old lines of the
         ' order can be told apart from the new ones.
         Dim ActionId As String = Guid.NewGuid.ToString
+        Dim 跳过行 As Boolean = False
         ' In edit mode the existing list object is emptied and reused. New orders get a fresh
         ' list.
         If _销售.方式 = 保存方式.修改 Then
@@ -74,8 +75,8 @@ Partial Public Class FormOrders
 
                     Catch ex As Exception
                     End Try
-                    ' A row that fails to convert is logged and skipped. The other rows are still
-                    ' saved.
+                    ' A row that fails to convert is logged and skipped, and the save then keeps
+                    ' the order's old lines (see below).
                     Try
                         Dim orderDetails As New OrderDetailsLite With {
                                 .OrderID = SQL_OrderID,
@@ -115,6 +116,7 @@ Partial Public Class FormOrders
                                            orderDetails.Discount & vbCrLf)
                     Catch ex As Exception
                         _销售._logger.LogError("Loop_ORM_保存详单{0}", ex.Message)
+                        跳过行 = True
                     End Try
                 End With
             Next
@@ -175,10 +177,10 @@ Partial Public Class FormOrders
                 Dim ict = _销售._state.fsql.Insert(Of OrderDetailsLite)() _
                         .AppendData(_销售._orderDetails) _
                         .ExecuteAffrows
-                ' Only when every line was inserted: first delete the order's rows with any other
-                ' tag (a null tag counts as ""), then clear the tag on the new rows. Clearing
-                ' first would make the new rows differ from ActionId and delete them too.
-                If ict >= _销售._orderDetails.Count Then
+                ' Only when every row was built and inserted: first delete the order's rows with
+                ' any other tag (a null tag counts as ""), then clear the tag on the new rows.
+                ' Clearing first would make the new rows differ from ActionId and delete them too.
+                If ict >= _销售._orderDetails.Count AndAlso Not 跳过行 Then
                     Try
                         ' If this delete throws, the rows of this save are dropped instead, so the
                         ' old lines stay as they were, and the user is warned.
@@ -196,9 +198,9 @@ Partial Public Class FormOrders
                             .Where(Function(a) a.OrderID.Value = SQL_OrderID AndAlso a.Action = ActionId) _
                             .ExecuteAffrows()
                 Else
-                    ' Partial insert: drop only the rows from this save, clear the tag on all
-                    ' remaining rows of the order so the old lines stay as they were, then warn
-                    ' the user.
+                    ' Partial insert or a skipped row: drop only the rows from this save, clear the
+                    ' tag on all remaining rows of the order so the old lines stay as they were,
+                    ' then warn the user.
                     _销售._state.fsql.Delete(Of OrderDetailsLite) _
                         .Where(Function(a) a.OrderID.Value = SQL_OrderID AndAlso
                                a.Action = ActionId).ExecuteAffrows()
