@@ -41,4 +41,20 @@ public class PrinterTests
         Assert.Contains("Ma\u001bR\u0007|\u001bR\0ana", text);
         Assert.EndsWith("\u001dVA\u0003", text);
     }
+
+    [Fact]
+    public void PrnTxtToAnOfflineNetworkPrinterReportsTheFailure()
+    {
+        // A free port below 32768 that nothing listens on.
+        var port = 29200;
+        for (; ; port++)
+        {
+            try { var listener = new TcpListener(IPAddress.Loopback, port); listener.Start(); listener.Stop(); break; }
+            catch (SocketException) { }
+        }
+
+        var result = Printer.Prn_txt("TIENDA", "Ticket 8", "1 x Pan", "TOTAL 1,50", "", $"127.0.0.1:{port}");
+
+        Assert.StartsWith("Couldn't print to this printer: ", result);
+    }
 }

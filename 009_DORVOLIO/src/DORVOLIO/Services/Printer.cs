@@ -101,8 +101,8 @@ namespace DORVOLIO.Services
 
         /// <summary>
         /// The printer string picks the route: a value containing a double backslash returns OK
-        /// without sending anything, a dotted address is sent over TCP, and anything else returns
-        /// OK without sending.
+        /// without sending anything, a dotted address is sent over TCP (a failed send returns its
+        /// error message), and anything else returns OK without sending.
         /// </summary>
         public static string ESC_POS_Write(string strOutputData, string printer)
         {
@@ -133,8 +133,8 @@ namespace DORVOLIO.Services
                     if (numberDots > 2)
                     {
                         // Direc IP impre SOCKET printer " " x.x.x.x
-                        SocketPrn(strOutputData, printer);
-                        return ("OK");
+                        string sent = SocketPrn(strOutputData, printer);
+                        return sent == "Send!" ? "OK" : sent;
                     }
                 }
             }
@@ -356,11 +356,10 @@ namespace DORVOLIO.Services
                 // GS V 65 n: function 65 feeds n lines and then makes a full cut.
                 Cut(65, 3); // Corte de papel
 
-                // The result of the send is not checked, so this method reports success even when
-                // the socket send returned an error message.
-                ESC_POS_Write(OutputData, CFG_Printer1);
+                // A send that returned an error message is reported as a failure.
+                string sent = ESC_POS_Write(OutputData, CFG_Printer1);
 
-                return "Print sucess!";
+                return sent == "OK" ? "Print sucess!" : "Couldn't print to this printer: " + sent + CRLF;
             }
             catch (Exception e)
             {
@@ -384,9 +383,9 @@ namespace DORVOLIO.Services
 
                 // Only the pulse command is sent. The Initialize output stays in the shared
                 // OutputData until the next Prn_txt clears it.
-                ESC_POS_Write(Pulse(), CFG_Printer1);
+                string sent = ESC_POS_Write(Pulse(), CFG_Printer1);
 
-                return "pulse sucess!";
+                return sent == "OK" ? "pulse sucess!" : "Couldn't pulse on this printer: " + sent + CRLF;
             }
             catch (Exception e)
             {
@@ -610,9 +609,9 @@ namespace DORVOLIO.Services
                 Initialize();
 
                 // As with the pulse, only the beep command is sent.
-                ESC_POS_Write(Beep(), CFG_Printer1);
+                string sent = ESC_POS_Write(Beep(), CFG_Printer1);
 
-                return "Beep sucess!";
+                return sent == "OK" ? "Beep sucess!" : "Couldn't Beep on this printer: " + sent + CRLF;
             }
             catch (Exception e)
             {
