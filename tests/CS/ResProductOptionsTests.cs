@@ -23,4 +23,15 @@ public class ResProductOptionsTests
         Assert.Equal(new[] { "queso", "bacon" }, option.SelectValues);
         Assert.Equal(3.50m, option.PriceAdd);
     }
+
+    [Fact]
+    public void RestoringAnOptionReadsItsOwnLineAndNotOneWhoseIDStartsTheSame()
+    {
+        var option = new ResProductOptions { OptionID = 1, OptionType = OptionType.Multiple };
+
+        option.DatasToProperties(new List<string> { "[12]Salsa:Picante＋3", "[1]Extras:Queso×2＋1" });
+
+        Assert.Equal(new[] { "Queso" }, option.SelectValues);
+        Assert.Equal(2m, option.PriceAdd);
+    }
 }

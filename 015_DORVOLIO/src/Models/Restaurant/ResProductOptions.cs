@@ -551,9 +551,8 @@ namespace DORVOLIO.Models.Restaurant
 
 		public void DatasToProperties(List<string> optionIDList)
 		{
-			// Matches on the prefix "[" plus the option ID, so ID 1 also matches a line for ID 12;
-			// whichever comes first in the list wins.
-			var optionLine = optionIDList.Where(x => x.StartsWith($"[{this.OptionID}")).FirstOrDefault();
+			// Matches on the option ID in brackets, so ID 1 does not match a line for ID 12.
+			var optionLine = optionIDList.Where(x => x.StartsWith($"[{this.OptionID}]")).FirstOrDefault();
 			if (optionLine != null)
 			{
 				// The text after the first ':' is the selection; any later ':' splits it further
