@@ -1036,6 +1036,7 @@ namespace CashlogyConnector
             {
                 Debug.WriteLine("c.收银机开机初始化...");
                 await Task.Delay( TimeSpan.FromSeconds( 0.5 ) );
+                IsRefreshing = Cashtor.IsBusy;
             }
 
             IsConnected = true;
