@@ -1009,6 +1009,8 @@ namespace DORVOLIO.Services
                     count += 目标.InsertOrUpdate<MiniUsers>().SetSource(end).ExecuteAffrows();
                 }
             }
+            var 新APP客户 = 目标.Select<MiniUsers>().Where(a => a.source == "sage").ToList();
+            miniUsersAddress.Where(x => x.MiniUserID == 0).ToList().ForEach(x => x.MiniUserID = 新APP客户.First(a => a.openId == x.openId).ID);
             {
                 for (int i = 0; i < miniUsersAddress.Count; i += 批量更新)
                 {

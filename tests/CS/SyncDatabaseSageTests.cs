@@ -81,4 +81,21 @@ public class SyncDatabaseSageTests : IDisposable
             File.Delete(sageDb);
         }
     }
+
+    // A customer new to the app gets its ID from the store; its address is linked to that ID.
+    [Fact]
+    public void SyncingAppCustomersLinksANewCustomersAddressToIt()
+    {
+        _store.CodeFirst.SyncStructure<MiniUsers>();
+        _store.CodeFirst.SyncStructure<MiniUsersAddres>();
+        var ib = new IdleBus<IFreeSql>();
+        var connector = new Connector(ib, NullLogger<Connector>.Instance, null, null);
+        var service = new SyncDatabaseSageService(new GlobalValue(), null, null, ib, NullLogger<CategoriesLite>.Instance, null, connector, new SageDataService(connector), null);
+
+        service.同步APP客户_新版("shop", new List<sage_PROTO_ZBPCNAPP> { new sage_PROTO_ZBPCNAPP { CUSTOMERID_0 = "C002", CUSTOMERNAME_0 = "Bar Central", TIPOTARIFA_0 = "PV" } }, _store);
+
+        var user = _store.Select<MiniUsers>().Where(a => a.openId == "C002").First();
+        Assert.Equal(user.ID, _store.Select<MiniUsersAddres>().Where(a => a.openId == "C002").First().MiniUserID);
+        ib.Dispose();
+    }
 }
