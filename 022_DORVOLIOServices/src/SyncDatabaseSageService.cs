@@ -991,12 +991,14 @@ namespace DORVOLIO.Services
                 }
             });
             var APP客户 = 目标.Select<MiniUsers>().Where(a => a.description == "sage" || a.source == "sage").ToList();
+            var APP客户地址 = 目标.Select<MiniUsersAddres>().Where(a => a.source == "sage").ToList();
             res.ForEach(a =>
             {
                 if (APP客户.Any(x => x.username == a.username))
                 {
                     a.ID = APP客户.Where(x => x.username == a.username).First().ID;
                     miniUsersAddress.Where(x => x.openId == a.openId).First().MiniUserID = a.ID;
+                    miniUsersAddress.Where(x => x.openId == a.openId).First().ID = APP客户地址.FirstOrDefault(x => x.MiniUserID == a.ID)?.ID ?? 0;
                 }
             });
             目标.Update<MiniUsers>().Set(a => a.source == "sage_last").Where(a => a.description == "sage" || a.source == "sage").ExecuteAffrows();

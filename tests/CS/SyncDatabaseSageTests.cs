@@ -82,7 +82,7 @@ public class SyncDatabaseSageTests : IDisposable
         }
     }
 
-    // A customer new to the app gets its ID from the store; its address is linked to that ID.
+    // A customer new to the app gets its ID from the store; its address is linked to that ID, and kept as one on the next sync.
     [Fact]
     public void SyncingAppCustomersLinksANewCustomersAddressToIt()
     {
@@ -96,6 +96,9 @@ public class SyncDatabaseSageTests : IDisposable
 
         var user = _store.Select<MiniUsers>().Where(a => a.openId == "C002").First();
         Assert.Equal(user.ID, _store.Select<MiniUsersAddres>().Where(a => a.openId == "C002").First().MiniUserID);
+        // A second sync updates that address instead of adding another one.
+        service.同步APP客户_新版("shop", new List<sage_PROTO_ZBPCNAPP> { new sage_PROTO_ZBPCNAPP { CUSTOMERID_0 = "C002", CUSTOMERNAME_0 = "Bar Central", TIPOTARIFA_0 = "PV" } }, _store);
+        Assert.Equal(1, _store.Select<MiniUsersAddres>().Where(a => a.openId == "C002").Count());
         ib.Dispose();
     }
 }
