@@ -492,14 +492,14 @@ Partial Class FormTSC
         '
         'NumericUpDown10
         '
-        Me.NumericUpDown10.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "tscH", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NumericUpDown10.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "tscH0", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NumericUpDown10.Location = New System.Drawing.Point(561, 93)
         Me.NumericUpDown10.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
         Me.NumericUpDown10.Name = "NumericUpDown10"
         Me.NumericUpDown10.Size = New System.Drawing.Size(58, 21)
         Me.NumericUpDown10.TabIndex = 36
         Me.NumericUpDown10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.NumericUpDown10.Value = My.MySettings.Default.tscH
+        Me.NumericUpDown10.Value = My.MySettings.Default.tscH0
         '
         'NumericUpDown11
         '

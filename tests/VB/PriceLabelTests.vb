@@ -71,4 +71,17 @@ Public Class PriceLabelTests
         Dim sent = 打印(f, f.TextBoxBarcode, f.ButtonPrn)
         Assert.Contains(ChrW(29) & "h" & ChrW(60) & ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", sent)
     End Sub
+
+    ' 专用条码打印机 > 设置: the label's height and the product name's height are two settings.
+    <Fact>
+    Public Sub The_TSC_label_height_and_the_name_height_are_kept_apart()
+        Dim s = Global.My.MySettings.Default
+        Using f As New FormTSC()
+            f.Show()
+            f.NumericUpDown7.Value = 30
+            f.NumericUpDown10.Value = 12
+        End Using
+        Assert.Equal(30D, s.tscH)
+        s.tscH = 24
+    End Sub
 End Class
