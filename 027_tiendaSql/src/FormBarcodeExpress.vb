@@ -74,7 +74,7 @@ Public Class FormBarcodeExpress
                     If My.Settings.BarcodeExpressCode128 Then
                         strvalue = strvalue & ChrW(29) & "h" & Chr(NumericUpDownH.Value) & ChrW(29) & "k" & ChrW(73) & Chr(pcode.Length + 2) & "{B" & pcode 'Print barcode CODE128
                     Else
-                        strvalue = strvalue & ChrW(29) & "h" & Chr(NumericUpDownH.Value) & ChrW(29) & "k" & ChrW(5) & pcode & Chr(0)
+                        strvalue = strvalue & ChrW(29) & "h" & Chr(NumericUpDownH.Value) & ChrW(29) & "k" & ChrW(4) & pcode & Chr(0) 'Print barcode CODE39
                     End If
 
                     strvalue = strvalue & Chr(27) & "@" 'Set printer to default parameters

@@ -150,7 +150,7 @@ Public Class FormBarcodeExpressPro
                 If My.Settings.BarcodeExpressCode128 = True Then
                     cmd = cmd & $"{Chr(29)}h{Chr(Pcolor(3))}{Chr(29)}k{Chr(73)}{Chr(pcode.Length + 2)}{"{"}B{pcode}"
                 Else
-                    cmd = cmd & $"{Chr(29)}h{Chr(Pcolor(3))}{Chr(29)}k{Chr(5)}{pcode}{Chr(0)}"
+                    cmd = cmd & $"{Chr(29)}h{Chr(Pcolor(3))}{Chr(29)}k{Chr(4)}{pcode}{Chr(0)}"
                 End If
                 cmd = cmd & vbEsc & Chr(64)
                 cmd = cmd & vbEsc & Chr(97) & Chr(1)

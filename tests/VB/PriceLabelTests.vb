@@ -23,16 +23,16 @@ Public Class PriceLabelTests
         tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.Connector)().ib连接数据(state.dbname, cs)
     End Sub
 
-    ''' <summary>Clicks 打印 with the CODE128 setting on and the printer setting at a listener here; gives what it got.</summary>
-    Private Shared Function 打印(f As Form, code As TextBox, prn As Button) As String
+    ''' <summary>Clicks 打印 for the barcode with the CODE128 setting as given and the printer setting at a listener here; gives what it got.</summary>
+    Private Shared Function 打印(f As Form, code As TextBox, prn As Button, Optional barcode As String = "8412345678905", Optional code128 As Boolean = True) As String
         Dim port As Integer
         Dim received = MissingFormsTests.打印机(port, "iso-8859-1")
         Try
             Global.My.MySettings.Default.DirectPrint_Port = "127.0.0.1:" & port
-            Global.My.MySettings.Default.BarcodeExpressCode128 = True
+            Global.My.MySettings.Default.BarcodeExpressCode128 = code128
             Global.My.MySettings.Default.BarcodeExpressTypePro = False
             f.Show()
-            code.Text = "8412345678905"
+            code.Text = barcode
             prn.PerformClick()
             Assert.True(received.Wait(5000))
             Return received.Result
@@ -70,6 +70,15 @@ Public Class PriceLabelTests
         Dim f As New FormBarcodeExpressPro()
         Dim sent = 打印(f, f.TextBoxBarcode, f.ButtonPrn)
         Assert.Contains(ChrW(29) & "h" & ChrW(60) & ChrW(29) & "k" & ChrW(73) & ChrW(15) & "{B8412345678905", sent)
+    End Sub
+
+    ' With CODE128 off the 13 digits go out whole as CODE39 (GS k 4, ended by NUL), on either screen.
+    <Fact>
+    Public Sub A_label_with_CODE128_off_sends_the_thirteen_digits_as_CODE39()
+        Dim f As New FormBarcodeExpress()
+        Assert.Contains(ChrW(29) & "k" & ChrW(4) & "8412345678905" & ChrW(0), 打印(f, f.TextBoxBarcode, f.ButtonPrn, code128:=False))
+        Dim pro As New FormBarcodeExpressPro()
+        Assert.Contains(ChrW(29) & "k" & ChrW(4) & "8412345678905" & ChrW(0), 打印(pro, pro.TextBoxBarcode, pro.ButtonPrn, code128:=False))
     End Sub
 
     ' 专用条码打印机 > 设置: the label's height and the product name's height are two settings.
