@@ -119,7 +119,7 @@ Public Class FormBarcodeExpressPro
         Findcode()
         ButtonTest.Enabled = False
         If pcode.Length > 0 Then
-            Dim strH0 As String = one.UserCode
+            Dim strH0 As String = If(one.UserCode, "")
             If strH0.Length > My.Settings.BarcodeExpH0Words Then
                 strH0 = strH0.Substring(0, My.Settings.BarcodeExpH0Words)
             End If

@@ -15,7 +15,7 @@ Public Class PriceLabelTests
         Global.My.MySettings.Default.ConnectionString = cs
         If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
         If MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Employees", True) = "" Then
-            server.LoadSchema("label027t", "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'P7', N'8412345678905', N'Te verde', 2.5)")
+            server.LoadSchema("label027t", "INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'P7', N'8412345678905', N'Te verde', 2.5); INSERT INTO Products (BarCode, ProductName, UnitPrice) VALUES (N'8412345000417', N'Taza', 1)")
         End If
         Dim state = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Models.SessionState)()
         state.dbname = "label027t"
@@ -79,6 +79,13 @@ Public Class PriceLabelTests
         Assert.Contains(ChrW(29) & "k" & ChrW(4) & "8412345678905" & ChrW(0), 打印(f, f.TextBoxBarcode, f.ButtonPrn, code128:=False))
         Dim pro As New FormBarcodeExpressPro()
         Assert.Contains(ChrW(29) & "k" & ChrW(4) & "8412345678905" & ChrW(0), 打印(pro, pro.TextBoxBarcode, pro.ButtonPrn, code128:=False))
+    End Sub
+
+    ' The pro screen's label of a product with no user code prints, its title line empty.
+    <Fact>
+    Public Sub The_pro_screen_prints_a_product_with_no_user_code()
+        Dim f As New FormBarcodeExpressPro()
+        Assert.Contains("{B8412345000417", 打印(f, f.TextBoxBarcode, f.ButtonPrn, "8412345000417"))
     End Sub
 
     ' 专用条码打印机 > 设置: the label's height and the product name's height are two settings.
