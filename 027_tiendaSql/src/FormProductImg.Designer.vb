@@ -61,7 +61,7 @@ Partial Class FormProductImg
         Me.PicturePictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PicturePictureBox.TabIndex = 76
         Me.PicturePictureBox.TabStop = False
-        Me.PicturePictureBox.Visible = False
+        Me.PicturePictureBox.Visible = True
         '
         'FormProductImg
         '

@@ -64,6 +64,12 @@ Public Class ProductsTests
         ModuleMain.saveDB(photo, "PH1", True)
         Assert.Equal(ModuleMain.GetFileMd5Hash(photo), MsSQL.SQL_quiry1("SELECT Picture FROM Products WHERE UserCode = N'PH1'", True))
         Assert.NotEqual("", MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'PH1' AND Image IS NOT NULL", True))
+        ' The product's picture window shows it.
+        Using f As New FormProductImg
+            f.loadpic(CInt(MsSQL.SQL_quiry1("SELECT ProductID FROM Products WHERE UserCode = N'PH1'", True)))
+            f.Show()
+            Assert.True(f.PicturePictureBox.Visible AndAlso f.PicturePictureBox.Image IsNot Nothing)
+        End Using
     End Sub
 
     <Fact>
