@@ -29,19 +29,19 @@ Partial Public Class FormProductPhotoImp
 
         Dim md5List As String
 
-        ' Retries with no pause or limit until the reply is anything other than "F". Only the
-        ' first ten characters are shown, and shorter replies are shown whole.
-        Do
-            md5List = getReg(My.Settings.URL_upload_to_web_HttpPath & "/md5list.php", "")
-            ToolStripStatusLabel1.Text = "下载缓存时间戳..."
-            ToolStripStatusLabel2.Text = md5List.Substring(0, IIf(md5List.Length > 10, 10, md5List.Length))
-        Loop Until md5List <> "F"
+        ' A reply of "F" ends the scan as a failed connection does. Only the first ten
+        ' characters are shown, and shorter replies are shown whole.
+        md5List = getReg(My.Settings.URL_upload_to_web_HttpPath & "/md5list.php", "")
+        ToolStripStatusLabel1.Text = "下载缓存时间戳..."
+        ToolStripStatusLabel2.Text = md5List.Substring(0, IIf(md5List.Length > 10, 10, md5List.Length))
 
         Dim httpstr As String = My.Settings.URL_upload_to_web_HttpPath
-        Do
-            serverVer = getReg(httpstr & "/ver", "")
-            ToolStripStatusLabel1.Text = "检查服务器版本..."
-        Loop Until serverVer <> "F"
+        serverVer = getReg(httpstr & "/ver", "")
+        ToolStripStatusLabel1.Text = "检查服务器版本..."
+        If md5List = "F" OrElse serverVer = "F" Then
+            ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+            Return
+        End If
 
         ToolStripStatusLabel3.Text = serverVer
 

@@ -61,10 +61,10 @@ Public Class ConfigSyncTests
     End Sub
 
     ''' <summary>
-    ''' An FTP server on this machine that takes one file (STOR, passive mode): gives its port and
-    ''' the task that yields the path and the bytes it received.
+    ''' An FTP server on this machine that takes one file (STOR, passive mode) and lists an empty folder (NLST):
+    ''' gives its port and the task that yields the path and the bytes it received.
     ''' </summary>
-    Private Shared Function FTP服务器(ByRef port As Integer) As Task(Of KeyValuePair(Of String, Byte()))
+    Friend Shared Function FTP服务器(ByRef port As Integer) As Task(Of KeyValuePair(Of String, Byte()))
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start()
         port = CType(l.LocalEndpoint, IPEndPoint).Port
@@ -93,6 +93,10 @@ Public Class ConfigSyncTests
                                                 l.Stop()
                                                 Return New KeyValuePair(Of String, Byte())(line.Substring(5), ms.ToArray())
                                             End Using
+                                        Case "NLST"
+                                            w.WriteLine("150 go")
+                                            data.AcceptTcpClient().Close()
+                                            w.WriteLine("226 done")
                                         Case Else : w.WriteLine("200 ok")
                                     End Select
                                 Loop

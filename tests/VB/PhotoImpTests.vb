@@ -1,6 +1,7 @@
 Imports System.Drawing
 Imports System.IO
 Imports DORVOLIO.vb
+Imports Microsoft.Extensions.DependencyInjection
 Imports tienda_Sql
 
 ' 027's photo import (FormProductPhotoImp): its scan of the picture folder and of the database, on
@@ -153,5 +154,35 @@ Public Class PhotoImpTests
             timer.Dispose()
         End Try
         Assert.Equal("2", MsSQL.SQL_quiry1("SELECT COUNT(*) FROM Products WHERE UserCode IN (N'8410003000035', N'8410004000042') AND BarCode = UserCode", True))
+    End Sub
+
+    ' The upload's scan while the web answers "F" to its lists: it ends on the connection failure. (The web
+    ' stops after ten seconds, so that a scan that asks again and again ends too.)
+    <Fact>
+    Public Sub The_upload_scan_ends_when_the_web_answers_F()
+        Global.My.MySettings.Default.ConnectionString = _cs
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim port As Integer
+        ConfigSyncTests.FTP服务器(port)
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)().appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting With {.HostName = "127.0.0.1", .Port = port, .Username = "shop", .Password = "pw"}}
+        Dim web As New Net.HttpListener
+        web.Prefixes.Add("http://127.0.0.1:" & (port + 1) & "/")
+        web.Start()
+        Task.Run(Sub()
+                     Do
+                         Dim c = web.GetContext()
+                         c.Response.OutputStream.Write(New Byte() {70}, 0, 1)
+                         c.Response.Close()
+                     Loop
+                 End Sub)
+        Global.My.MySettings.Default.URL_upload_to_web_HttpPath = "http://127.0.0.1:" & (port + 1)
+        Using stopper As New Threading.Timer(Sub(o) web.Stop(), Nothing, 10000, Threading.Timeout.Infinite), f As New FormProductPhotoImp
+            f.Show()
+            ' Its folders, then the scan, as its button (left disabled by the screen) starts them.
+            For Each paso In {"同步目录", "scanfiles"}
+                GetType(FormProductPhotoImp).GetMethod(paso, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+            Next
+            Assert.Equal("网络连接故障，请检查是否连接上internet。", f.ToolStripStatusLabel3.Text)
+        End Using
     End Sub
 End Class
