@@ -27,13 +27,10 @@ Partial Public Class FormSyncApp
                 Return
             End If
 
-            ' "F" marks a failed request. The loop retries with no delay or limit, blocking the
-            ' form until the list arrives.
-            Do
-                result = GetHttpFile(My.Settings.URL_upload_to_web_HttpPath & "/md5list.php", "")
-                Me.ToolStripStatusLabel1.Text = "下载缓存时间戳..."
-                Me.ToolStripStatusLabel2.Text = result.Substring(0, If(result.Length > 10, 10, result.Length))
-            Loop While result = "F"
+            ' "F" marks a failed request: it holds no separator, so the scan ends below.
+            result = GetHttpFile(My.Settings.URL_upload_to_web_HttpPath & "/md5list.php", "")
+            Me.ToolStripStatusLabel1.Text = "下载缓存时间戳..."
+            Me.ToolStripStatusLabel2.Text = result.Substring(0, If(result.Length > 10, 10, result.Length))
 
             ' Without the separator, the reply is not treated as the cached list. Every later
             ' lookup searches this text.
@@ -43,10 +40,12 @@ Partial Public Class FormSyncApp
             End If
             Dim pathftp As String = My.Settings.URL_upload_to_web_HttpPath
 
-            Do
-                serverVer = GetHttpFile(pathftp & "/ver", "")
-                Me.ToolStripStatusLabel1.Text = "检查服务器版本..."
-            Loop While serverVer = "F"
+            serverVer = GetHttpFile(pathftp & "/ver", "")
+            Me.ToolStripStatusLabel1.Text = "检查服务器版本..."
+            If serverVer = "F" Then
+                Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Return
+            End If
 
             Me.ToolStripStatusLabel3.Text = serverVer
             Me.ToolStripStatusLabel1.Text = "比对时间戳..."
