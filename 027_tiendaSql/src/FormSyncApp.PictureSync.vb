@@ -486,7 +486,8 @@ CloseDB:
                     End Try
                 End If
 
-                Me.ProgressBar1.Maximum = 40
+                ' The bar starts at 1 and takes one step a picture, so it ends at their count + 1.
+                Me.ProgressBar1.Maximum = My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg").Count + 1
                 Me.ProgressBar1.Value = 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg")
                     Try
