@@ -434,10 +434,11 @@ CloseDB:
         End Try
     End Sub
 
+    ''' <summary>Runs on SyncHome's thread: the form's controls are set through Invoke, on the form's own thread.</summary>
     Friend Sub SyncHomeProcess()
         Try
             If GetFtpInfo("") = "F" Then
-                ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.ToolStripStatusLabel3.Text = "网络连接故障，请检查是否连接上internet。"))
                 Exit Sub
             End If
             Dim md5listhome As String = GetHttpFile(My.Settings.URL_upload_to_web_HttpPath & "/md5listhome.php", "")
@@ -487,17 +488,21 @@ CloseDB:
                 End If
 
                 ' The bar starts at 1 and takes one step a picture, so it ends at their count + 1.
-                Me.ProgressBar1.Maximum = My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg").Count + 1
-                Me.ProgressBar1.Value = 1
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
+                                                                     Me.ProgressBar1.Maximum = My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg").Count + 1
+                                                                     Me.ProgressBar1.Value = 1
+                                                                 End Sub))
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg")
                     Try
                         ' Removing the folder prefix leaves the bare file name, which is used for
                         ' the remote path.
                         Dim shotname As String = foundFile.Replace(AppPath & "\Bakup\Photo\home\", "")
-                        Me.ProgressBar1.Value += 1
-                        Me.ToolStripStatusLabel1.Text = "检查/上传" & shotname
+                        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
+                                                                             Me.ProgressBar1.Value += 1
+                                                                             Me.ToolStripStatusLabel1.Text = "检查/上传" & shotname
 
-                        Application.DoEvents()
+                                                                             Application.DoEvents()
+                                                                         End Sub))
                         '本地图片MD5和远程图片MD5
                         Dim MD5Local = Tools.GetFileMd5Hash(foundFile)
 
@@ -516,19 +521,19 @@ CloseDB:
                     Catch ex As Exception
                         Log("err " & ex.Message, "", Nothing)
                         Try
-                            Application.DoEvents()
+                            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf Application.DoEvents))
                             _log.sale(0, String.Format("--------------{0}[同步系统] 上传HOME图片 Error:", PCNameAndUid()) & "文件" & foundFile & " [信息] " & ex.Message, 9999)
                         Catch exa As Exception
                         End Try
-                        Application.DoEvents()
+                        Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf Application.DoEvents))
                     End Try
                 Next
 
-                Me.ProgressBar1.Value = Me.ProgressBar1.Maximum
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.ProgressBar1.Value = Me.ProgressBar1.Maximum))
                 MsgBox("成功上传HOME资料", MsgBoxStyle.Information, "提示")
                 isSyncingHomePic = False
 
-                Me.ToolStripStatusLabel1.Text = "成功上传HOME资料"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.ToolStripStatusLabel1.Text = "成功上传HOME资料"))
                 sqlConnection1.Close()
                 sqlConnection1.Dispose()
 
