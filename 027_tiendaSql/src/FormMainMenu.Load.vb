@@ -138,6 +138,8 @@ Partial Public Class FormMainMenu
     ''' The toasts that any part of the program sends on the "总线消息" token are shown here.
     ''' </summary>
     Sub 注册消息()
+        ' The toasts are built on this thread alone (ShowToastInvoke asks Tools.IsMainThread).
+        Tools.mainThreadId = Thread.CurrentThread.ManagedThreadId
         Messenger.Default.Register(Of OptionToast)(Me, "总线消息", Sub(o) BeginInvoke(Sub() ShowToastInvoke(o)))
     End Sub
 

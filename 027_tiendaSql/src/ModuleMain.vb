@@ -177,7 +177,7 @@ Partial Module ModuleMain
     End Sub
 
     Friend Sub ShowToastInvoke(InfoChn As String, Optional form As Form = Nothing, Optional alertType As Rookie.Component.AlertType = Nothing, Optional duration As AlertDuration = Nothing)
-        Tools.mainThreadId = Thread.CurrentThread.ManagedThreadId
+        ' The main menu sets the id of its own thread; a toast asked from another thread is not built.
         If Tools.IsMainThread Then
             Dim MsgBoxDSwin = New Toast(InfoChn, alertType, form, duration)
         End If

@@ -101,4 +101,11 @@ Public Class MainMenuJoinsTests
         点击(Of FormProduct)(Function(m) m.ToolStripButton_Product).Close()
     End Sub
 
+    <Fact>
+    Public Sub A_toast_asked_from_another_thread_than_the_menus_is_not_built()
+        Global.My.MyProject.Forms.FormMainMenu.Show()
+        Threading.Tasks.Task.Run(Sub() ModuleMain.ShowToastInvoke("otro hilo", Global.My.MyProject.Forms.FormMainMenu)).Wait()
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of Rookie.Component.Toast)(), Function(t) t.Controls(0).Text = "otro hilo")
+    End Sub
+
 End Class
