@@ -91,7 +91,8 @@ Partial Public Class FormSyncApp
             ' The loop can run Maximum + 1 times. It ends when the navigator position reaches the
             ' count on the last row.
             For indexproduct = 0 To Me.ProgressBar1.Maximum
-                Me.ProgressBar1.Value = CInt(Me.BindingNavigatorPositionItem.Text)
+                ' The bar counts from the row the scan started on (count minus Maximum).
+                Me.ProgressBar1.Value = CInt(Me.BindingNavigatorPositionItem.Text) - (CInt(Me.BindingNavigatorCountItem.Text) - Me.ProgressBar1.Maximum)
 
                 Dim userCodePath As String = picpath & ProductsRemoteDataGridView.Rows(indexproduct).Cells("QUserCode").Value
 

@@ -94,8 +94,9 @@ Public Class ConfigSyncTests
                                                 Return New KeyValuePair(Of String, Byte())(line.Substring(5), ms.ToArray())
                                             End Using
                                         Case "NLST"
-                                            w.WriteLine("150 go")
+                                            w.WriteLine("150 list")
                                             data.AcceptTcpClient().Close()
+                                            data.Stop()
                                             w.WriteLine("226 done")
                                         Case Else : w.WriteLine("200 ok")
                                     End Select
@@ -125,6 +126,32 @@ Public Class ConfigSyncTests
             Assert.Equal("productos", Text.Encoding.UTF8.GetString(recibido.Result.Value))
             Assert.Equal("上传数据文件完成", f.ToolStripStatusLabel1.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub The_app_sync_picture_list_goes_on_from_the_current_row_to_the_last()
+        Dim s = Global.My.MySettings.Default
+        s.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'RP1', N'8400000000401', N'Foto', 1)")
+        Dim port As Integer
+        Dim servidor = FTP服务器(port)
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)().appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting With {.HostName = "127.0.0.1", .Port = port, .Username = "shop", .Password = "pw"}}
+        Dim antes = (s.remoteStockFiter, s.FiterBarcode)
+        s.remoteStockFiter = False
+        s.FiterBarcode = False
+        Try
+            Using f As New FormSyncApp
+                f.Show()
+                f.CheckBox数据库有图片.CheckState = CheckState.Indeterminate
+                ' 继续 (CheckBox2): the bar covers the rows from the current one on.
+                f.CheckBox2.Checked = True
+                Assert.Empty(ProductsMoreTests.模态(Sub() f.查询同步图片表ToolStripMenuItem.PerformClick(), ""))
+            End Using
+        Finally
+            s.remoteStockFiter = antes.Item1
+            s.FiterBarcode = antes.Item2
+        End Try
     End Sub
 
     <Fact>
