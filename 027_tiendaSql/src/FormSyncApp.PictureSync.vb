@@ -489,11 +489,12 @@ CloseDB:
                 End If
 
                 ' The bar starts at 1 and takes one step a picture, so it ends at their count + 1.
+                Dim homeFiles = My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg")
                 Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
-                                                                     Me.ProgressBar1.Maximum = My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg").Count + 1
+                                                                     Me.ProgressBar1.Maximum = homeFiles.Count + 1
                                                                      Me.ProgressBar1.Value = 1
                                                                  End Sub))
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(AppPath & "\Bakup\Photo\home\", FileIO.SearchOption.SearchTopLevelOnly, "*.jpg")
+                For Each foundFile As String In homeFiles
                     Try
                         ' Removing the folder prefix leaves the bare file name, which is used for
                         ' the remote path.
