@@ -280,8 +280,8 @@ Partial Public Class FormProductEditor20
 
                 Try
                     Dim conn As SqlClient.SqlConnection = New SqlClient.SqlConnection(ConPublic.ConnectionString)
-                    ' An open failure is swallowed here. The update then throws and is swallowed
-                    ' below, yet the label still receives the hash.
+                    ' An open failure is swallowed here. The update then throws, and that failure
+                    ' goes on to the ex3 handler, so the label keeps its hash.
                     Try
                         conn.Open()
                     Catch ex As Exception
@@ -315,11 +315,13 @@ Partial Public Class FormProductEditor20
                     ' update.
                     MsSQL.SetSettings("LastUpdate", Now.Ticks.ToString, "最后更新资料时间")
                 Catch ex As Exception
+                    Throw
                 End Try
             Catch ex3 As Exception
                 ' The failure shows in the form caption with the user code rather than in a
-                ' message box.
+                ' message box, and the label keeps the hash it had.
                 Text = "商品[带图片]   " & QQQUserCode & " 更新出错Ex3：" & ex3.Message
+                Exit Sub
             End Try
 
             LabelTimeStampPicture.Text = QQQMd5

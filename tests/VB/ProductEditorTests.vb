@@ -197,4 +197,27 @@ Public Class ProductEditorTests
         Assert.Equal("8400000000999", MsSQL.SQL_quiry1("SELECT Remark FROM Products WHERE UserCode = N'C100'", True))
         list.Close()
     End Sub
+
+    ' A picture stored with the database out of reach showed its new hash as if it was saved.
+    <Fact>
+    Public Sub A_picture_that_cannot_be_stored_leaves_the_editor_showing_the_hash_it_had()
+        Dim photo = IO.Path.Combine(IO.Path.GetTempPath(), "A102-" & Guid.NewGuid().ToString("N") & ".jpg")
+        Using bmp As New Bitmap(4, 4)
+            bmp.Save(photo, Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim shown = "", after = ""
+        Dim con = ModuleMain.ConPublic
+        Assert.True(编辑("A102", Sub(f)
+                                     shown = f.LabelTimeStampPicture.Text
+                                     ModuleMain.ConPublic = New SqlConnection("Data Source=127.0.0.1,1;Initial Catalog=x;User ID=sa;Password=;Connect Timeout=2")
+                                     Try
+                                         f.saveDB(photo, "A102")
+                                     Finally
+                                         ModuleMain.ConPublic = con
+                                     End Try
+                                     after = f.LabelTimeStampPicture.Text
+                                     f.Close()
+                                 End Sub), "A102's editor stayed open")
+        Assert.Equal(shown, after)
+    End Sub
 End Class
