@@ -237,7 +237,7 @@ Partial Public Class FormProductEditor20
             Dim QQQMd5 As String = DORVOLIO.Tools.GetFileMd5Hash(filename)
             Dim mystrm2 As New FileStream(filename, FileMode.Open, FileAccess.Read, FileShare.Delete)
             Try
-                PicturePictureBox.Image = Image.FromStream(mystrm2)
+                PicturePictureBox.Image = New Bitmap(Image.FromStream(mystrm2))
                 mystrm2.Flush()
 
                 Dim aStream As MemoryStream = New MemoryStream
