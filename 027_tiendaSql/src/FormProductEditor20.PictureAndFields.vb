@@ -358,8 +358,6 @@ Partial Public Class FormProductEditor20
                 ' Non-JPEG pictures are shown and hashed from a JPEG temp copy, so the hash always
                 ' describes JPEG data.
                 If extension.ToLower <> ".jpg" And extension.ToLower <> ".jpeg" Then
-                    myStream.Close()
-                    myStream.Dispose()
 
                     ' Year, month and day are joined unpadded. The appended tick count keeps each
                     ' temp name distinct.
@@ -369,6 +367,8 @@ Partial Public Class FormProductEditor20
                     Catch ex As Exception
                         MsgBox("更新MD5出错")
                     End Try
+                    myStream.Close()
+                    myStream.Dispose()
                     MD5STRING = DORVOLIO.Tools.GetFileMd5Hash(temp)
                     LabelTimeStampPicture.Text = MD5STRING
 
