@@ -76,6 +76,30 @@ public class CashlogyTests
     }
 
     [Fact]
+    public async Task SettlingBeforeEnoughCashIsInKeepsWatchingThePaymentUntilItIsPaid()
+    {
+        using (var machine = new CashlogyMachine())
+        {
+            Cashlogy.Port = machine.Port;
+            var service = new CashlogyConnectorService();
+            var paid = new TaskCompletionSource<bool>();
+            service.OnPaySuccessfulEvent += ok => paid.TrySetResult(ok);
+            while (service.Cashtor == null || service.IsRefreshing) await Task.Delay(50);
+
+            Assert.True(await service.自动收钱II("12.50"));
+            machine.Insert(1000);
+            await Task.Delay(1500);
+            await service.收钱II("1");
+            Assert.False(paid.Task.IsCompleted);
+            machine.Insert(1000);
+
+            Assert.Same(paid.Task, await Task.WhenAny(paid.Task, Task.Delay(15000)));
+            Assert.True(await paid.Task);
+            service.Dispose();
+        }
+    }
+
+    [Fact]
     public async Task APaymentStartedAgainPollsTheMachineFromOneLoopOnly()
     {
         using (var machine = new CashlogyMachine())

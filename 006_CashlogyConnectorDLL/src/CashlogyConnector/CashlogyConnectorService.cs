@@ -741,7 +741,7 @@ namespace CashlogyConnector
                     if(res) OnStart();
                     break;
                 case 1:
-                    if(res) OnStart();
+                    OnStart();
                     break;
                 case 2:
                     if(res) OnStart();
