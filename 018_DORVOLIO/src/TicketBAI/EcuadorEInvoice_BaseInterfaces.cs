@@ -227,7 +227,7 @@ namespace DORVOLIO.TicketBAI
             public string descripcion { get; set; }
             public int tipoproducto { get; set; }
             public int tipo_iva { get; set; }
-            public int precio_unitario { get; set; }
+            public float precio_unitario { get; set; }
             public int cantidad { get; set; }
             public int descuento { get; set; }
             public int tipo_ice { get; set; }
