@@ -554,9 +554,9 @@ namespace DORVOLIO.Winforms {
                     break;
                 case "ComboBox": {
                     var cb= ((ComboBox)Controls1);
-                    // Non-bound lists are always rebuilt. Bound lists are replaced only when
-                    // TransDataSource is set, and this replaces the binding with a plain list of
-                    // translated strings. Items are translated by their ToString text.
+                    // Non-bound lists are always rebuilt. A bound list of strings is replaced
+                    // only when TransDataSource is set, by a plain list of the translated strings;
+                    // a list bound to other items keeps its binding and value member.
                     if (cb.DataSource == null | TransDataSource) { 
                         var selectedIndex = cb.SelectedIndex;
                         var items = cb.Items.Cast<object>().ToList();
@@ -565,7 +565,7 @@ namespace DORVOLIO.Winforms {
                         if (cb.DataSource == null) {
                             cb.Items.Clear();
                             cb.Items.AddRange(items.Select((x, i) => x is string ? (object)itemsStr[i] : x).ToArray());
-                        } else {
+                        } else if (items.All(x => x is string)) {
                             cb.DataSource = itemsStr;
                         }
                         // The selection is restored by index, since string items have been
@@ -584,7 +584,7 @@ namespace DORVOLIO.Winforms {
                         if (cb2.DataSource == null) {
                             cb2.Items.Clear();
                             cb2.Items.AddRange(itemsStr.ToArray());
-                        } else {
+                        } else if (items.All(x => x is string)) {
                             cb2.DataSource = itemsStr;
                         }
                         cb2.SelectedIndex = selectedIndex;
@@ -601,7 +601,7 @@ namespace DORVOLIO.Winforms {
                         if (lb.DataSource == null) {
                             lb.Items.Clear();
                             lb.Items.AddRange(itemsStr.ToArray());
-                        } else {
+                        } else if (items.All(x => x is string)) {
                             lb.DataSource = itemsStr;
                         }
                         lb.SelectedIndex = selectedIndex;
