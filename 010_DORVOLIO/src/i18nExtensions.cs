@@ -643,9 +643,9 @@ public static class i18nExtensions
                 break;
             case nameof(ComboBox):
                 var comboBox = (ComboBox)Controls1;
-                // Bound lists are left alone unless TransDataSource is set. When they are rebound,
-                // the DataSource becomes a plain List<string>, so the original item objects and
-                // their display or value members are lost.
+                // Bound lists are left alone unless TransDataSource is set. Then a bound list of
+                // strings becomes a plain List<string> of their translations; a list bound to
+                // other items keeps its binding and its display and value members.
                 if (comboBox.DataSource == null | TransDataSource)
                 {
                     // The selection is saved and restored by index, which works because
@@ -659,7 +659,7 @@ public static class i18nExtensions
                         comboBox.Items.Clear();
                         comboBox.Items.AddRange(source.Select((x, i) => x is string ? (object)items[i] : x).ToArray());
                     }
-                    else
+                    else if (source.All(x => x is string))
                     {
                         comboBox.DataSource = items;
                     }
@@ -679,7 +679,7 @@ public static class i18nExtensions
                         listBox.Items.Clear();
                         listBox.Items.AddRange(items.ToArray());
                     }
-                    else
+                    else if (source.All(x => x is string))
                     {
                         listBox.DataSource = items;
                     }

@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System.Globalization;
 using System.Threading;
 using System.Windows.Forms;
@@ -39,6 +40,22 @@ public class I18nFormsTests
             // A numbered header or label keeps its number in front of the translation.
             Assert.Equal("1.Configuración", grid.Columns[0].HeaderText);
             Assert.Equal("2-Configuración", "2-设置".翻译标签("es"));
+        }
+    }
+
+    [Fact]
+    public void TranslatingABoundComboBoxWithItsDataSourceKeepsTheBoundItemsAndTheirValues()
+    {
+        using (var form = new Form())
+        {
+            var source = new List<KeyValuePair<string, int>> { new KeyValuePair<string, int>("设置", 7) };
+            var combo = new ComboBox { DisplayMember = "Key", ValueMember = "Value", DataSource = source };
+            form.Controls.Add(combo);
+            form.Show();
+
+            i18nExtensions.TransTitleForeachPanelControls(form, "es", checktitle: false, TransDataSource: true);
+            Assert.Same(source, combo.DataSource);
+            Assert.Equal(7, combo.SelectedValue);
         }
     }
 }
