@@ -296,7 +296,11 @@ namespace DORVOLIO.Services
                                 string.Format(" : 批量更新 {0}/{1}", i, 商品列表.Count / 批量更新));
                             Thread.Sleep(批次更新执行间隔);
                         }
-                        catch {; }
+                        catch (Exception ex)
+                        {
+                            res序号 -= Math.Min(批量更新, 商品列表.Count - i);
+                            sbErr.AppendLine("批量更新商品异常 : " + ex.Message);
+                        }
                     }
                     var ignoreColumnsI = new string[] { nameof(ProductsLite.ProductID) };
                     for (int i = 0; i < 插入列表.Count; i += 批量更新)
