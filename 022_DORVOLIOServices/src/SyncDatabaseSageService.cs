@@ -312,7 +312,11 @@ namespace DORVOLIO.Services
                                 string.Format(" : 批量添加 {0}/{1}", i, 插入列表.Count / 10));
                             Thread.Sleep(批次更新执行间隔);
                         }
-                        catch { ; }
+                        catch (Exception ex)
+                        {
+                            新添序号 -= Math.Min(批量更新, 插入列表.Count - i);
+                            sbErr.AppendLine("批量新添商品异常 : " + ex.Message);
+                        }
                     }
                 }
                 catch (Exception ex)
