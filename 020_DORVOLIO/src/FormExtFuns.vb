@@ -250,10 +250,10 @@ Public Class FormExtFuns
     End Sub
     ''' <summary>
     ''' On failure the method waits 300 ms and calls itself with the same arguments, so an item is
-    ''' retried until 打印 succeeds. Completed is raised only on success, so the batch finishes only
-    ''' after every item has printed.
+    ''' retried, as the A4 form's reload is, at most 10 times; after that the label shows it failed.
+    ''' Completed is raised only on success, so the batch finishes only after every item has printed.
     ''' </summary>
-    Public Sub 打印A4_输出PDF(ByVal arr1 As Object())
+    Public Sub 打印A4_输出PDF(ByVal arr1 As Object(), Optional ByVal tries As Integer = 0)
         Try
             Console.WriteLine($"{Now.ToString}: Task {arr1(2)}/{arr1(3)} started")
             手撸控件.打印(arr1)
@@ -264,10 +264,11 @@ Public Class FormExtFuns
             Me.Invoke(New 信息Delegate(AddressOf Thread信息), txt)
         Catch ex As Exception
             Console.WriteLine($"{Now.ToString}: Task {arr1(2)} err : {ex.Message}")
-            Dim txt = $"任务重试{arr1(2)}/{arr1(3)}"
+            Dim txt = If(tries < 10, $"任务重试{arr1(2)}/{arr1(3)}", $"任务失败{arr1(2)}/{arr1(3)}")
             Me.Invoke(New 信息Delegate(AddressOf Thread信息), txt)
+            If tries >= 10 Then Return
             Threading.Thread.Sleep(300)
-            打印A4_输出PDF(arr1)
+            打印A4_输出PDF(arr1, tries + 1)
         End Try
     End Sub
     Private Event Completed As EventHandler
