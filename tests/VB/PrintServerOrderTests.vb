@@ -65,6 +65,29 @@ Public Class PrintServerOrderTests
         End Try
     End Sub
 
+    ' 重打 prints again the order of the configuration the tray was given, not a fixed demo one.
+    <Fact>
+    Public Sub TheReprintPrintsTheOrderOfTheGivenConfigurationOnItsDatabase()
+        Try
+            手撸控件.获取设置(设置("none"))
+            Using f As New FormExtFuns()
+                f.Show()
+                f.btnReprint.PerformClick()
+                Dim until = Now.AddSeconds(30)
+                While Now < until AndAlso Not File.Exists(Pdf)
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Threading.Thread.Sleep(500)
+            End Using
+            Assert.Contains("Total: 13.07", File.ReadAllText(Pdf))
+        Finally
+            File.Delete(Pdf)
+            DORVOLIO.My.MySettings.Default.cfgs = ""
+            DORVOLIO.My.MySettings.Default.Save()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TheTrayOpensTheDrawerAndPrintsTheChineseNamesAfter中文()
         ' The drawer's printer on a port the printer code reads (a 16-bit signed number).
