@@ -24,7 +24,7 @@ Public Class FormSQL_Muit
             sql(CheckBoxSQLDDNS5.Checked, TextBoxRemoteCon5.Text, False)
         End If
     End Sub
-    Private Sub sql(ByVal DDNS As Boolean, ByVal ip As String, ByVal save As Boolean)
+    Private Function sql(ByVal DDNS As Boolean, ByVal ip As String, ByVal save As Boolean) As Boolean
         Dim cnn As New SqlConnection
 
         Dim Pot As String = "1433"
@@ -44,20 +44,12 @@ Public Class FormSQL_Muit
         ' "ERROR": no address in the box (or a DDNS name that does not resolve), nothing to connect to.
         If 连接 = "ERROR" Then
             TextBoxMsg.Text = Now & " " & ip & "　连接错误"
-            Return
+            Return False
         End If
         Try
             cnn.ConnectionString = 连接
             cnn.Open()
             TextBoxMsg.Text = Now & " " & ip & "　成功连接"
-            ButtonSave.Enabled = True
-            If save Then
-                My.Settings.ConnectionString = cnn.ConnectionString
-                My.Settings.SqlServer_Tpye = 0
-                My.Settings.Net_Remote_Connecting1 = ip
-                My.Settings.SQLDDNS = True
-                My.Settings.Save()
-            End If
         Catch ex As Exception
             TextBoxMsg.Text = Now & ex.Message & " 使用备用连接"
 
@@ -67,23 +59,36 @@ Public Class FormSQL_Muit
                 TextBoxMsg.Text = Now & " " & ip & "　成功连接"
             Catch ex2 As Exception
                 TextBoxMsg.Text = Now & ex.Message
+                Return False
             End Try
         End Try
-
-    End Sub
+        ' Either connection opened: it can be applied, and is kept when saving.
+        ButtonSave.Enabled = True
+        If save Then
+            My.Settings.ConnectionString = cnn.ConnectionString
+            My.Settings.SqlServer_Tpye = 0
+            My.Settings.Net_Remote_Connecting1 = ip
+            My.Settings.SQLDDNS = True
+            My.Settings.Save()
+        End If
+        Return True
+    End Function
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
+        Dim saved As Boolean
         If RadioButton1.Checked Then
-            sql(CheckBoxSQLDDNS1.Checked, TextBoxRemoteCon1.Text, True)
+            saved = sql(CheckBoxSQLDDNS1.Checked, TextBoxRemoteCon1.Text, True)
         ElseIf RadioButton2.Checked Then
-            sql(CheckBoxSQLDDNS2.Checked, TextBoxRemoteCon2.Text, True)
+            saved = sql(CheckBoxSQLDDNS2.Checked, TextBoxRemoteCon2.Text, True)
         ElseIf RadioButton3.Checked Then
-            sql(CheckBoxSQLDDNS3.Checked, TextBoxRemoteCon3.Text, True)
+            saved = sql(CheckBoxSQLDDNS3.Checked, TextBoxRemoteCon3.Text, True)
         ElseIf RadioButton4.Checked Then
-            sql(CheckBoxSQLDDNS4.Checked, TextBoxRemoteCon4.Text, True)
+            saved = sql(CheckBoxSQLDDNS4.Checked, TextBoxRemoteCon4.Text, True)
         ElseIf RadioButton5.Checked Then
-            sql(CheckBoxSQLDDNS5.Checked, TextBoxRemoteCon5.Text, True)
+            saved = sql(CheckBoxSQLDDNS5.Checked, TextBoxRemoteCon5.Text, True)
         End If
+        ' Nothing saved (no connection opened): the form stays open, the reason in its box.
+        If Not saved Then Return
         Try
             FormMainMenu.Hide()
         Catch ex As Exception

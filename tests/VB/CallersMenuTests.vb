@@ -174,6 +174,30 @@ Public Class CallersMenuTests
         End Try
     End Sub
 
+    ' 多点数据连接's 套用 (enabled by a test that connects) on an address that does not connect saves nothing, so the
+    ' form stays open with the reason and the main menu stays up.
+    <Fact>
+    Public Sub The_multi_point_connections_apply_on_an_address_that_does_not_connect_stays_on_the_form()
+        Dim menu = Global.My.MyProject.Forms.FormMainMenu
+        menu.Show()
+        menu.TSMenuItem_MM_Config_多点数据连接.PerformClick()
+        Dim f = 已打开(Of FormSQL_Muit)()
+        Dim b As New SqlClient.SqlConnectionStringBuilder(_cs)
+        Try
+            f.TextBoxRemoteCon1.Text = b.DataSource.Replace(",", "," & b.InitialCatalog & ",")
+            f.ButtonTest.PerformClick()
+            f.TextBoxRemoteCon1.Text = ""
+            f.ButtonSave.PerformClick()
+            Assert.False(f.IsDisposed)
+            Assert.EndsWith("连接错误", f.TextBoxMsg.Text)
+            Assert.True(menu.Visible)
+        Finally
+            f.TextBoxRemoteCon1.Text = ""
+            关闭(f)
+            menu.Close()
+        End Try
+    End Sub
+
     ' 锁定系统 and 供应商 open from the main menu as the dialogs they are: the lock holds the menu until a user of
     ' Config unlocks it, the supplier's OK stores it and closes it.
     <Fact>
