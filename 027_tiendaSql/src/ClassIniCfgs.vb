@@ -16,8 +16,10 @@ Class ClassIniCfgs
             fuzhi重置路径上级 = fuzhi重置路径上级.Substring(0, fuzhi重置路径上级.LastIndexOf("\"))
             Diagnostics.Process.Start(fuzhi重置路径上级 + "\quarelix_Rennono_Informatica,C")
 
-            ' The pointer file holds a folder path; user.config is read from inside that folder.
-            Dim oldConfigFileDir = My.Computer.FileSystem.ReadAllText(AppTemp & "\" & AppName & ".net2.0.txt")
+            ' The 2013 version kept its settings under the folder opened above: the folder of the
+            ' first user.config found there is the source. The pointer file holds the current
+            ' folder, the target; user.config is read from inside each folder.
+            Dim oldConfigFileDir = IO.Path.GetDirectoryName(My.Computer.FileSystem.GetFiles(fuzhi重置路径上级 + "\quarelix_Rennono_Informatica,C", FileIO.SearchOption.SearchAllSubDirectories, "user.config")(0))
 
             Dim newConfigFileDir = My.Computer.FileSystem.ReadAllText(AppTemp & "\" & AppName & ".net2.0.txt")
 
@@ -66,7 +68,8 @@ Class ClassIniCfgs
     End Sub
 
     ''' <summary>
-    ''' Same flow as above, but the target folder comes from the .net4.0.txt pointer file.
+    ''' Same flow as above, but from the folder in the .net2.0.txt pointer file to the one in the
+    ''' .net4.0.txt pointer file.
     ''' </summary>
     Friend Shared Sub Fun从老版本升级配置文件()
 
