@@ -306,8 +306,7 @@ CloseDB:
                 ' The "##%" format multiplies by 100, so 0.42 shows as 42%.
                 Me.Text = "升级图片时间戳->" & ver & Format(indexproduct / Me.ProgressBar1.Maximum, "##%") & "扫描  跳过" & upload_skip
 
-                ' A null product name throws here, and the outer catch ends the whole run
-                ' silently.
+                ' A null product name throws here, and the outer catch ends the whole run.
                 Dim Pname = ProductsRemoteDataGridView.Rows(indexproduct).Cells("QProductName").Value.ToString
                 ' This is a plain substring search over the whole downloaded list. Any product
                 ' name found anywhere in it counts as already present and the row is skipped.
@@ -346,7 +345,10 @@ CloseDB:
             Call SetSettings("LastUpdate", DateAndTime.Now.Ticks.ToString, "最后更新资料时间")
 
         Catch exa As Exception
-
+            ' A row that fails (an undecodable picture) ends the run: the button gets its caption
+            ' back, so TimerRepeat syncs again, and the error is shown.
+            Me.ButtonSync.Text = "发送点货版数据"
+            MsgBox(exa.Message, MsgBoxStyle.Information, "导入导出")
         End Try
 
     End Sub

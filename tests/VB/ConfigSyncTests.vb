@@ -155,6 +155,22 @@ Public Class ConfigSyncTests
     End Sub
 
     <Fact>
+    Public Sub The_app_sync_timestamp_update_gives_the_sync_button_back_when_a_stored_picture_cannot_be_read()
+        Global.My.MySettings.Default.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, ProductName5, UnitPrice, [Image]) VALUES (N'TS1', N'8400000000501', N'Roto', N'web', 1, 0x0102)")
+        Dim port As Integer
+        Dim servidor = FTP服务器(port)
+        tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)().appSetting.FTPs = New List(Of DORVOLIO.Models.Entity.FtpSetting) From {New DORVOLIO.Models.Entity.FtpSetting With {.HostName = "127.0.0.1", .Port = port, .Username = "shop", .Password = "pw"}}
+        Using f As New FormSyncApp
+            f.Show()
+            ' The run ends at the picture that is no image; TimerRepeat syncs only while the button shows its own caption.
+            Assert.Single(ProductsMoreTests.模态(Sub() f.升级图片时间戳ToolStripMenuItem.PerformClick(), ""))
+            Assert.Equal("发送点货版数据", f.ButtonSync.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
         Global.My.MySettings.Default.DateFormat = 0
         Global.My.MySettings.Default.Save()
