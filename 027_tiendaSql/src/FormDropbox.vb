@@ -80,8 +80,8 @@ Public Class FormDropbox
 
         Debug.WriteLine(_公共.Syncprogress)
 
-        ' Exact equality holds once 已处理 equals 总文件, since n/n is exactly 1.
-        If _公共.Syncprogress = 100 Then
+        ' The last notice of a run is marked 已完成, also when there were no files to process.
+        If info.已完成 Then
             _公共.IsBusy = False
             GalaSoft.MvvmLight.Messaging.Messenger.Default.Send(Of String)("云端同步完毕", "云端同步消息")
 
@@ -89,8 +89,8 @@ Public Class FormDropbox
     End Sub
 
     Private Sub 更新缓存()
-        ' IsBusy stays set until Logger sees 100 or the start fails, so a second run from here
-        ' waits.
+        ' IsBusy stays set until Logger gets the run's last notice or the start fails, so a
+        ' second run from here waits.
         If _公共.IsBusy Then
             MessageBox.Show("上次同步进程还在进行中。", "确定")
             Exit Sub

@@ -171,6 +171,28 @@ Public Class ConfigSyncTests
     End Sub
 
     <Fact>
+    Public Sub The_cloud_cache_update_is_no_longer_busy_after_a_run_with_no_files()
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        Dim g = tienda_Sql.App.serviceProvider.GetRequiredService(Of DORVOLIO.Services.GlobalValue)()
+        Dim antes = g.FolderPath
+        Dim busy As Boolean
+        ' An empty cache folder: the run has no files to send.
+        g.FolderPath = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Try
+            Using f As New FormDropbox
+                f.Show()
+                f.Button更新缓存.PerformClick()
+                ProductsMoreTests.等(Function() Not g.IsBusy)
+                busy = g.IsBusy
+                g.IsBusy = False
+            End Using
+        Finally
+            g.FolderPath = antes
+        End Try
+        Assert.False(busy)
+    End Sub
+
+    <Fact>
     Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
         Global.My.MySettings.Default.DateFormat = 0
         Global.My.MySettings.Default.Save()
