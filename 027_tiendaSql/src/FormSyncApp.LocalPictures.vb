@@ -130,17 +130,17 @@ Partial Public Class FormSyncApp
             End Try
 
 
-            ' Unchecked restarts from the first row. Checked continues from the current position,
-            ' so only count minus position rows are walked.
+            ' Unchecked restarts from the first row. Checked continues from the current row, so
+            ' the rows from it to the last are walked, and the bar counts from it.
             If CheckBox2.Checked = False Then
                 BindingNavigatorMoveFirstItem.PerformClick()
                 ProgressBar1.Maximum = BindingNavigatorCountItem.Text
             Else
-                ProgressBar1.Maximum = CInt(BindingNavigatorCountItem.Text) - BindingNavigatorPositionItem.Text
+                ProgressBar1.Maximum = CInt(BindingNavigatorCountItem.Text) - BindingNavigatorPositionItem.Text + 1
             End If
 
-            For i = 0 To ProgressBar1.Maximum - 1
-                ProgressBar1.Value = BindingNavigatorPositionItem.Text
+            For i = CInt(BindingNavigatorCountItem.Text) - ProgressBar1.Maximum To CInt(BindingNavigatorCountItem.Text) - 1
+                ProgressBar1.Value = BindingNavigatorPositionItem.Text - (CInt(BindingNavigatorCountItem.Text) - ProgressBar1.Maximum)
 
 
                 Dim unicode As String = ProductsRemoteDataGridView.Rows(i).Cells("QUserCode").Value
@@ -331,13 +331,13 @@ Partial Public Class FormSyncApp
                 ProgressBar1.Maximum = BindingNavigatorCountItem.Text
 
             Else
-                ProgressBar1.Maximum = CInt(BindingNavigatorCountItem.Text) - BindingNavigatorPositionItem.Text
+                ProgressBar1.Maximum = CInt(BindingNavigatorCountItem.Text) - BindingNavigatorPositionItem.Text + 1
 
             End If
 
-            For i = 0 To ProgressBar1.Maximum - 1
+            For i = CInt(BindingNavigatorCountItem.Text) - ProgressBar1.Maximum To CInt(BindingNavigatorCountItem.Text) - 1
 
-                ProgressBar1.Value = BindingNavigatorPositionItem.Text
+                ProgressBar1.Value = BindingNavigatorPositionItem.Text - (CInt(BindingNavigatorCountItem.Text) - ProgressBar1.Maximum)
                 处理本地图片_自动命名为编号JPG(i)
                 If CheckBoxDoEvent.Checked Then
                     Application.DoEvents()

@@ -193,6 +193,36 @@ Public Class ConfigSyncTests
     End Sub
 
     <Fact>
+    Public Sub The_local_picture_scan_goes_on_from_the_current_row_to_the_last()
+        Dim s = Global.My.MySettings.Default
+        s.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice) VALUES (N'ZZ9', N'8400000000901', N'Ultimo', 1)")
+        Dim carpeta = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(carpeta)
+        File.WriteAllText(Path.Combine(carpeta, "ZZ9.jpg"), "jpg")
+        Dim antes = (s.remoteStockFiter, s.FiterBarcode, s.ProductsPicPath)
+        s.remoteStockFiter = False
+        s.FiterBarcode = False
+        s.ProductsPicPath = carpeta
+        Try
+            Using f As New FormSyncApp
+                f.Show()
+                ' skip (CheckBox2): the scan goes on from the current row, here the first.
+                f.CheckBox2.Checked = True
+                Assert.Empty(ProductsMoreTests.模态(Sub() f.ToolStripButtonScanLocalFile.PerformClick(), ""))
+                Dim ultimo = f.ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow)().Last()
+                Assert.Equal("ZZ9", ultimo.Cells("QUserCode").Value)
+                Assert.EndsWith("ZZ9.jpg", CStr(ultimo.Cells("Column1").Value))
+            End Using
+        Finally
+            s.remoteStockFiter = antes.Item1
+            s.FiterBarcode = antes.Item2
+            s.ProductsPicPath = antes.Item3
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
         Global.My.MySettings.Default.DateFormat = 0
         Global.My.MySettings.Default.Save()
