@@ -88,9 +88,9 @@ Partial Public Class FormSyncApp
                 Me.ProgressBar1.Maximum = CInt(CInt(Me.BindingNavigatorCountItem.Text) - Me.BindingNavigatorPositionItem.Text)
             End If
 
-            ' The loop can run Maximum + 1 times. It ends when the navigator position reaches the
-            ' count on the last row.
-            For indexproduct = 0 To Me.ProgressBar1.Maximum
+            ' The loop walks the rows from the current one to the last, in step with the navigator.
+            ' It ends when the navigator position reaches the count on the last row.
+            For indexproduct = CInt(Me.BindingNavigatorPositionItem.Text) - 1 To CInt(Me.BindingNavigatorCountItem.Text) - 1
                 ' The bar counts from the row the scan started on (count minus Maximum).
                 Me.ProgressBar1.Value = CInt(Me.BindingNavigatorPositionItem.Text) - (CInt(Me.BindingNavigatorCountItem.Text) - Me.ProgressBar1.Maximum)
 
