@@ -145,7 +145,7 @@ Partial Public Class FormSyncApp
 
                 Dim unicode As String = ProductsRemoteDataGridView.Rows(i).Cells("QUserCode").Value
 
-                Dim unicodesmall As String = ProductsRemoteDataGridView.Rows(i).Cells("QBarCode").Value
+                Dim unicodesmall As String = ProductsRemoteDataGridView.Rows(i).Cells("QBarCode").Value.ToString
 
                 Dim filename = picpath & unicode
                 Dim filenamebarcode = picpath & unicodesmall
@@ -374,7 +374,7 @@ Partial Public Class FormSyncApp
 
         Dim unicode As String = ProductsRemoteDataGridView.Rows(j).Cells("QUserCode").Value
 
-        Dim unicodesmall As String = ProductsRemoteDataGridView.Rows(j).Cells("QBarCode").Value
+        Dim unicodesmall As String = ProductsRemoteDataGridView.Rows(j).Cells("QBarCode").Value.ToString
 
         Dim filename = picpath & unicode
         Dim filenamebarcode = picpath & unicodesmall
@@ -464,7 +464,7 @@ Partial Public Class FormSyncApp
         Try
             ' Without a checked radio button, the barcode is used. "/", "\" and "*" become "-"
             ' because Windows rejects them in file names. For example, "A/1" becomes "A-1.jpg".
-            Dim 商品编号 = CStr(ProductsRemoteDataGridView.Rows(j).Cells("QBarCode").Value.Replace("/", "-").Replace("\", "-").Replace("*", "-"))
+            Dim 商品编号 = CStr(ProductsRemoteDataGridView.Rows(j).Cells("QBarCode").Value.ToString.Replace("/", "-").Replace("\", "-").Replace("*", "-"))
 
             If RadioButton1.Checked Then
                 Dim s = CStr(ProductsRemoteDataGridView.Rows(j).Cells("QBarCode").Value)

@@ -223,6 +223,25 @@ Public Class ConfigSyncTests
     End Sub
 
     <Fact>
+    Public Sub The_picture_export_by_product_code_copies_the_picture_of_a_product_with_no_barcode()
+        Global.My.MySettings.Default.ConnectionString = _server.ConnectionString("sync027a")
+        If tienda_Sql.App.serviceProvider Is Nothing Then tienda_Sql.App.Main()
+        MsSQL.SQL_quiry1("INSERT INTO Products (UserCode, ProductName, UnitPrice) VALUES (N'NB1', N'Sin codigo', 1)")
+        Dim carpeta = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(carpeta)
+        Dim foto = Path.Combine(carpeta, "foto.jpg")
+        File.WriteAllText(foto, "jpg")
+        Using f As New FormSyncApp
+            f.Show()
+            ProductsMoreTests.模态(Sub() f.ToolStripButtonScanLocalFile.PerformClick(), "")
+            f.RadioButton2.Checked = True
+            Dim fila = f.ProductsRemoteDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("QUserCode").Value) = "NB1")
+            f.复制为新文件(foto, fila.Index, carpeta)
+        End Using
+        Assert.Equal("jpg", File.ReadAllText(Path.Combine(carpeta, "NB1.jpg")))
+    End Sub
+
+    <Fact>
     Public Sub The_old_settings_dialog_keeps_the_date_format_and_the_tax_type_chosen()
         Global.My.MySettings.Default.DateFormat = 0
         Global.My.MySettings.Default.Save()
