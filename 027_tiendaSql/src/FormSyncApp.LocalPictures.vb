@@ -610,7 +610,12 @@ Partial Public Class FormSyncApp
             End Try
 
         Next
-        ' With no matching files, str stays empty, and Clipboard.SetText throws on empty text.
+        ' With no matching files, str stays empty: there is nothing to copy, and Clipboard.SetText
+        ' would throw on empty text.
+        If str = "" Then
+            MsgBox("无图片")
+            Exit Sub
+        End If
         My.Computer.Clipboard.SetText(str)
         MsgBox("数据已经复制,按确定打开期初商品录入窗口")
         Dim AddBatchFrmNew As FormPurchaseDirect20 = App.serviceProvider.GetService(GetType(FormPurchaseDirect20))
