@@ -442,9 +442,9 @@ Partial Public Class FormOrders_Style2
                             TicketTail = TicketTail + Cant + desc + "  " + pri + line_
 
                         Catch ex As Exception
-                            ' A row with a missing cell value ends the loop, so no later rows are
-                            ' printed.
-                            Exit For
+                            ' A row with a missing cell value is left out, and the later rows are
+                            ' still printed.
+                            Continue For
                         End Try
 
                     Next

@@ -286,4 +286,36 @@ Public Class SaleBetaTests
                      Assert.Equal(2.0, CDbl(g("Subtotal_Orders", 0).Value))
                  End Sub)
     End Sub
+
+    ''' <summary>On 开单Beta with the products 商品, 做 prints the Chinese ticket (打印中文小票, TicketNew as 明细 says); the
+    ''' ticket's text.</summary>
+    Private Function 中文小票(商品 As String, 明细 As Boolean, 做 As Action(Of FormOrders_Style2)) As String
+        Dim 小票 As String = Nothing
+        在开单Beta(商品, Sub(beta, cnn)
+                          Dim s = Global.My.MySettings.Default
+                          Dim before = (s.PrnA4, s.TicketChn, s.PrnTicketUnicode, s.TicketNew)
+                          Try
+                              s.PrnA4 = False : s.TicketChn = True : s.PrnTicketUnicode = True : s.TicketNew = 明细
+                              做(beta)
+                              小票 = CStr(GetType(FormOrders_Style2).GetField("prn_string", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(beta))
+                          Finally
+                              s.PrnA4 = before.Item1 : s.TicketChn = before.Item2 : s.PrnTicketUnicode = before.Item3 : s.TicketNew = before.Item4
+                          End Try
+                      End Sub)
+        Return 小票
+    End Function
+
+    ' The Chinese ticket of a quotation leaves out a line without discount (the column takes NULL) and prints the lines
+    ' after it (that line ended the ticket's lines).
+    <Fact>
+    Public Sub The_chinese_ticket_prints_the_lines_after_a_line_without_discount()
+        Dim 小票 = 中文小票("(N'B16', N'8400000000326', N'Arroz', 2, 0.1, 10), (N'B17', N'8400000000327', N'Sopa', 3, 0.1, 10)", False,
+                        Sub(beta)
+                            输入(beta.Order_DetailsDataGridView, "B16")
+                            输入(beta.Order_DetailsDataGridView, "B17")
+                            beta.Order_DetailsDataGridView("Discount_Orders", 0).Value = DBNull.Value
+                            beta.打印报价单ToolStripMenuItem.PerformClick()
+                        End Sub)
+        Assert.Contains("Sopa", 小票)
+    End Sub
 End Class
