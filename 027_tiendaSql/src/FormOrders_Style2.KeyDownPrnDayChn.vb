@@ -468,16 +468,16 @@ Partial Public Class FormOrders_Style2
 
                 ' Payment lines are added only when the amount on FormPay has been filled in.
                 If FormPay.TextBoxPay.Text <> "" Then
-                    ' Empty or non-numeric text fails this numeric comparison and skips the
-                    ' remaining payment and change lines.
-                    If TextBoxVISA.Text <> 0 Then
+                    ' The card and voucher boxes are read as FormPay reads them: empty or
+                    ' non-numeric text counts as 0 and prints no line.
+                    If FormPay.金额(TextBoxVISA) <> 0 Then
                         TicketTail = TicketTail + "                                 " + "VISA   " + Subtotal & FormatNumber_BuyDalriNex(TextBoxVISA.Text) & line_
 
                     End If
 
 
                     'Imprimir resto pagar a vale
-                    If TextBoxOthers.Text <> 0 Then
+                    If FormPay.金额(TextBoxOthers) <> 0 Then
                         Dim Description As String = Lineas.PadRight(PrintLine - Len(bone_String) - Len(FormatNumber_BuyDalriNex(FormPay.TextBoxOthers.Text)) - 18)
                         TicketTail = TicketTail + "                                 " + bone_String + Description & FormatNumber_BuyDalriNex(TextBoxOthers.Text) & line_
                     End If

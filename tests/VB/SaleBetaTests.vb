@@ -318,4 +318,17 @@ Public Class SaleBetaTests
                         End Sub)
         Assert.Contains("Sopa", 小票)
     End Sub
+
+    ' With a payment of 10 taken and the ticket's card and voucher boxes empty (a new ticket's), the Chinese ticket
+    ' of a quotation shows the cash given (the empty boxes failed their comparison, which dropped every payment line).
+    <Fact>
+    Public Sub The_chinese_ticket_shows_the_cash_given_when_the_card_box_is_empty()
+        Dim 小票 = 中文小票("(N'B18', N'8400000000328', N'Te', 4, 0.1, 10)", False,
+                        Sub(beta)
+                            输入(beta.Order_DetailsDataGridView, "B18")
+                            Global.My.MyProject.Forms.FormPay.TextBoxPay.Text = "10"
+                            beta.打印报价单ToolStripMenuItem.PerformClick()
+                        End Sub)
+        Assert.Contains(ModuleMain.FormatNumber_BuyDalriNex(10), 小票)
+    End Sub
 End Class
