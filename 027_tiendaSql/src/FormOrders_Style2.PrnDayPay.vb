@@ -204,13 +204,13 @@ Partial Public Class FormOrders_Style2
                 val11 = Divider2.PadRight(MYNUM - Len("Total") - Len(SubtotalLabel1.Text) - 18, " ")
                 If FormPay.TextBoxPay.Text <> "" Then
 
-                    ' The amount texts are compared as numbers. Text that does not convert raises
-                    ' an exception that skips the remaining payment lines.
-                    If TextBoxVISA.Text <> 0 Then
+                    ' The card and voucher boxes are read as FormPay reads them: empty or
+                    ' non-numeric text counts as 0 and prints no line.
+                    If FormPay.金额(TextBoxVISA) <> 0 Then
                         Ticket = Ticket & Escape & "|N" & Escape & "|2rC" & "                " & "VISA" & val11 & FormatNumber_BuyDiamelBits(TextBoxVISA.Text) & Divider
                     End If
 
-                    If TextBoxOthers.Text <> 0 Then
+                    If FormPay.金额(TextBoxOthers) <> 0 Then
                         Dim val31 As String
                         val31 = Divider2.PadRight(MYNUM - Len(kitprint_other) - Len(FormatNumber_BuyDiamelBits(FormPay.TextBoxOthers.Text)) - 18, " ")
                         Ticket = Ticket & Escape & "|N" & "              " & kitprint_other & val31 & FormatNumber_BuyDiamelBits(TextBoxOthers.Text) & Divider
