@@ -267,7 +267,8 @@ Partial Public Class FormOrders_Style2
     End Sub
 
     ''' <summary>
-    ''' Errors are swallowed, so callers cannot tell whether the save succeeded.
+    ''' A failed save is shown as the order's save shows it, so the user knows the order was not
+    ''' stored.
     ''' </summary>
     Private Sub Save_main()
         Try
@@ -276,6 +277,7 @@ Partial Public Class FormOrders_Style2
             Me.OrdersBindingSource.EndEdit()
             Me.OrdersTableAdapter.Update(Me.JalvitiaDataSet.Orders)
         Catch ex As Exception
+            MsgBox("保存单子 失败 ,请在挂单界面调单 单号：" & OrderIDTextBox.Text & vbLf & vbCr & ex.Source & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
         End Try
     End Sub
 

@@ -331,4 +331,29 @@ Public Class SaleBetaTests
                         End Sub)
         Assert.Contains(ModuleMain.FormatNumber_BuyDalriNex(10), 小票)
     End Sub
+
+    ' A ticket cancelled (Clear) after another till deleted it says that it was not stored before it offers a new
+    ' ticket (the failed save was dropped).
+    <Fact>
+    Public Sub A_cancel_that_is_not_stored_says_so()
+        Dim boxes As New List(Of String)
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        boxes.Add(f.Text)
+                                        f.Close()
+                                    Next
+                                End Sub
+        Try
+            在开单Beta("(N'B20', N'8400000000330', N'Sal', 1, 0.21, 10)",
+                     Sub(beta, cnn)
+                         Call New SqlCommand("DELETE FROM Orders WHERE OrderID = " & CInt(beta.OrderIDTextBox.Text), cnn).ExecuteNonQuery()
+                         answer.Start()
+                         beta.ClearToolStripMenuItem.PerformClick()
+                     End Sub)
+        Finally
+            answer.Dispose()
+        End Try
+        Assert.Equal({"数据存储出现问题", "销售"}, boxes)
+    End Sub
 End Class
