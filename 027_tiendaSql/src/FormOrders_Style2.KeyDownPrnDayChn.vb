@@ -373,7 +373,7 @@ Partial Public Class FormOrders_Style2
             If My.Settings.TicketNew Then
                 FormTicket.Show()
                 FormTicket.PrintTicket(OrderIDTextBox.Text)
-                TicketTail += TicketNew
+                TicketTail += FormTicket.TicketNew
                 FormTicket.Close()
             Else
 

@@ -356,4 +356,16 @@ Public Class SaleBetaTests
         End Try
         Assert.Equal({"数据存储出现问题", "销售"}, boxes)
     End Sub
+
+    ' With TicketNew on (its default), the Chinese ticket of a quotation holds the lines FormTicket gives (it took the
+    ' screen's own TicketNew, which nothing fills: no line).
+    <Fact>
+    Public Sub The_chinese_ticket_with_TicketNew_holds_the_lines()
+        Dim 小票 = 中文小票("(N'B19', N'8400000000329', N'Cafe', 5, 0.1, 10)", True,
+                        Sub(beta)
+                            输入(beta.Order_DetailsDataGridView, "B19")
+                            beta.打印报价单ToolStripMenuItem.PerformClick()
+                        End Sub)
+        Assert.Contains("Cafe", 小票)
+    End Sub
 End Class
