@@ -749,10 +749,11 @@ Public Class FormDbviewer
                 cmd.CommandText = "UPDATE   Products  SET Image =  @bytes  WHERE UserCode = @UserCode "
                 cmd.Parameters.Add("@bytes", SqlDbType.Binary).Value = Bytes
                 cmd.Parameters.Add("@UserCode", SqlDbType.NVarChar).Value = UserCode
-                ' The UPDATE's result is discarded. Any failure is swallowed with no message, as
-                ' is a UserCode that matches no row.
+                ' The UPDATE's result is discarded, so a UserCode that matches no row passes with
+                ' no message. A failure is added to TextBoxMsg, as the form's other errors are.
                 cmd.ExecuteScalar()
             Catch myerror As Exception
+                TextBoxMsg.Text &= vbNewLine & vbNewLine & myerror.Message
             End Try
         Catch myerror As Exception
 

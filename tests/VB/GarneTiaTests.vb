@@ -32,6 +32,10 @@ Public Class GarneTiaTests
             f.ButtonSQL.PerformClick()
             Dim shown As DataTable = CType(f.DataGridView1.DataSource, DataTable)
             Assert.Equal({"茶叶", "Caja"}, shown.Rows.Cast(Of DataRow).Select(Function(r) r("nombre").ToString()).ToArray())
+
+            ' A picture that can't be stored (this database has no Products table) is shown, not passed over.
+            f.SQL_quirySaveImg("A101", {1, 2})
+            Assert.Contains("Invalid object name 'Products'", f.TextBoxMsg.Text)
         End Using
     End Sub
 End Class
