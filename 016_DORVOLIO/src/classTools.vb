@@ -181,6 +181,7 @@ Public Class ClassTools
             MyProcess.StartInfo.RedirectStandardError = True
             MyProcess.StartInfo.CreateNoWindow = True
             MyProcess.Start()
+            MyProcess.BeginErrorReadLine()
             Application.DoEvents()
             MyProcess.StandardInput.WriteLine(Data)
             MyProcess.StandardInput.WriteLine("Exit")
